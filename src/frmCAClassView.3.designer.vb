@@ -1,0 +1,4 @@
+Partial Class frmCAClassView
+    Inherits System.Windows.Forms.Form
+
+End Class

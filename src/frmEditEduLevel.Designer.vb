@@ -1,0 +1,201 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmEditEduLevel
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmEditEduLevel))
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.stbCut = New System.Windows.Forms.ToolStripButton()
+        Me.stbCopy = New System.Windows.Forms.ToolStripButton()
+        Me.stbPaste = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripButton9 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.stbRedo = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.stbSave = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.stbUndo = New System.Windows.Forms.ToolStripButton()
+        Me.txtEduLevelID = New System.Windows.Forms.TextBox()
+        Me.rtbEdulevel = New System.Windows.Forms.RichTextBox()
+        Me.ToolStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(7, 63)
+        Me.Label1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(45, 17)
+        Me.Label1.TabIndex = 22
+        Me.Label1.Text = "Name"
+        '
+        'stbCut
+        '
+        Me.stbCut.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.stbCut.Image = CType(resources.GetObject("stbCut.Image"), System.Drawing.Image)
+        Me.stbCut.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.stbCut.Name = "stbCut"
+        Me.stbCut.Size = New System.Drawing.Size(24, 24)
+        Me.stbCut.Text = "ToolStripButton5"
+        Me.stbCut.ToolTipText = "Cut"
+        '
+        'stbCopy
+        '
+        Me.stbCopy.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.stbCopy.Image = CType(resources.GetObject("stbCopy.Image"), System.Drawing.Image)
+        Me.stbCopy.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.stbCopy.Name = "stbCopy"
+        Me.stbCopy.Size = New System.Drawing.Size(24, 24)
+        Me.stbCopy.Text = "ToolStripButton6"
+        Me.stbCopy.ToolTipText = "Copy"
+        '
+        'stbPaste
+        '
+        Me.stbPaste.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.stbPaste.Image = CType(resources.GetObject("stbPaste.Image"), System.Drawing.Image)
+        Me.stbPaste.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.stbPaste.Name = "stbPaste"
+        Me.stbPaste.Size = New System.Drawing.Size(24, 24)
+        Me.stbPaste.Text = "ToolStripButton7"
+        Me.stbPaste.ToolTipText = "Paste"
+        '
+        'ToolStripSeparator7
+        '
+        Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
+        Me.ToolStripSeparator7.Size = New System.Drawing.Size(6, 27)
+        '
+        'ToolStripButton9
+        '
+        Me.ToolStripButton9.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripButton9.Image = CType(resources.GetObject("ToolStripButton9.Image"), System.Drawing.Image)
+        Me.ToolStripButton9.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton9.Name = "ToolStripButton9"
+        Me.ToolStripButton9.Size = New System.Drawing.Size(24, 24)
+        Me.ToolStripButton9.Text = "ToolStripButton9"
+        '
+        'ToolStripSeparator4
+        '
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(6, 27)
+        '
+        'stbRedo
+        '
+        Me.stbRedo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.stbRedo.Image = CType(resources.GetObject("stbRedo.Image"), System.Drawing.Image)
+        Me.stbRedo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.stbRedo.Name = "stbRedo"
+        Me.stbRedo.Size = New System.Drawing.Size(24, 24)
+        Me.stbRedo.Text = "ToolStripButton4"
+        Me.stbRedo.ToolTipText = "Redo"
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ToolStrip1.ImageScalingSize = New System.Drawing.Size(20, 20)
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.stbSave, Me.ToolStripSeparator2, Me.stbUndo, Me.stbRedo, Me.ToolStripSeparator4, Me.stbCut, Me.stbCopy, Me.stbPaste, Me.ToolStripSeparator7, Me.ToolStripButton9})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(345, 27)
+        Me.ToolStrip1.TabIndex = 24
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'stbSave
+        '
+        Me.stbSave.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.stbSave.Image = CType(resources.GetObject("stbSave.Image"), System.Drawing.Image)
+        Me.stbSave.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.stbSave.Name = "stbSave"
+        Me.stbSave.Size = New System.Drawing.Size(24, 24)
+        Me.stbSave.Text = "Save"
+        Me.stbSave.ToolTipText = "Save"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 27)
+        '
+        'stbUndo
+        '
+        Me.stbUndo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.stbUndo.Image = CType(resources.GetObject("stbUndo.Image"), System.Drawing.Image)
+        Me.stbUndo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.stbUndo.Name = "stbUndo"
+        Me.stbUndo.Size = New System.Drawing.Size(24, 24)
+        Me.stbUndo.Text = "ToolStripButton3"
+        Me.stbUndo.ToolTipText = "Undo"
+        '
+        'txtEduLevelID
+        '
+        Me.txtEduLevelID.Enabled = False
+        Me.txtEduLevelID.Location = New System.Drawing.Point(149, 91)
+        Me.txtEduLevelID.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.txtEduLevelID.Name = "txtEduLevelID"
+        Me.txtEduLevelID.Size = New System.Drawing.Size(51, 22)
+        Me.txtEduLevelID.TabIndex = 23
+        Me.txtEduLevelID.Visible = False
+        '
+        'rtbEdulevel
+        '
+        Me.rtbEdulevel.Location = New System.Drawing.Point(79, 59)
+        Me.rtbEdulevel.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.rtbEdulevel.Name = "rtbEdulevel"
+        Me.rtbEdulevel.Size = New System.Drawing.Size(195, 24)
+        Me.rtbEdulevel.TabIndex = 25
+        Me.rtbEdulevel.Text = ""
+        '
+        'frmEditEduLevel
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.DarkOrange
+        Me.ClientSize = New System.Drawing.Size(345, 106)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Controls.Add(Me.txtEduLevelID)
+        Me.Controls.Add(Me.rtbEdulevel)
+        Me.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.Name = "frmEditEduLevel"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Edit Educational Level"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents stbCut As System.Windows.Forms.ToolStripButton
+    Friend WithEvents stbCopy As System.Windows.Forms.ToolStripButton
+    Friend WithEvents stbPaste As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents stbRedo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents stbSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents stbUndo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents txtEduLevelID As System.Windows.Forms.TextBox
+    Friend WithEvents rtbEdulevel As System.Windows.Forms.RichTextBox
+End Class

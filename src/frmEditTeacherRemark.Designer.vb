@@ -1,0 +1,201 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmEditTeacherRemark
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmEditTeacherRemark))
+        Me.txtWeekID = New System.Windows.Forms.TextBox()
+        Me.tsbCopy = New System.Windows.Forms.ToolStripButton()
+        Me.tsbPaste = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
+        Me.tsbHelp = New System.Windows.Forms.ToolStripButton()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.tsbCut = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.tsbSave = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.tsbUndo = New System.Windows.Forms.ToolStripButton()
+        Me.tsbRedo = New System.Windows.Forms.ToolStripButton()
+        Me.rtbRemark = New System.Windows.Forms.RichTextBox()
+        Me.ToolStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'txtWeekID
+        '
+        Me.txtWeekID.Enabled = False
+        Me.txtWeekID.Location = New System.Drawing.Point(237, 92)
+        Me.txtWeekID.Margin = New System.Windows.Forms.Padding(4)
+        Me.txtWeekID.Name = "txtWeekID"
+        Me.txtWeekID.Size = New System.Drawing.Size(50, 22)
+        Me.txtWeekID.TabIndex = 32
+        Me.txtWeekID.Visible = False
+        '
+        'tsbCopy
+        '
+        Me.tsbCopy.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tsbCopy.Image = CType(resources.GetObject("tsbCopy.Image"), System.Drawing.Image)
+        Me.tsbCopy.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbCopy.Name = "tsbCopy"
+        Me.tsbCopy.Size = New System.Drawing.Size(23, 22)
+        Me.tsbCopy.Text = "ToolStripButton6"
+        Me.tsbCopy.ToolTipText = "Copy"
+        '
+        'tsbPaste
+        '
+        Me.tsbPaste.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tsbPaste.Image = CType(resources.GetObject("tsbPaste.Image"), System.Drawing.Image)
+        Me.tsbPaste.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbPaste.Name = "tsbPaste"
+        Me.tsbPaste.Size = New System.Drawing.Size(23, 22)
+        Me.tsbPaste.Text = "ToolStripButton7"
+        Me.tsbPaste.ToolTipText = "Paste"
+        '
+        'ToolStripSeparator7
+        '
+        Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
+        Me.ToolStripSeparator7.Size = New System.Drawing.Size(6, 25)
+        '
+        'tsbHelp
+        '
+        Me.tsbHelp.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tsbHelp.Image = CType(resources.GetObject("tsbHelp.Image"), System.Drawing.Image)
+        Me.tsbHelp.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbHelp.Name = "tsbHelp"
+        Me.tsbHelp.Size = New System.Drawing.Size(23, 22)
+        Me.tsbHelp.Text = "ToolStripButton8"
+        Me.tsbHelp.ToolTipText = "Help"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(13, 52)
+        Me.Label1.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(64, 17)
+        Me.Label1.TabIndex = 31
+        Me.Label1.Text = "Remarks"
+        '
+        'tsbCut
+        '
+        Me.tsbCut.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tsbCut.Image = CType(resources.GetObject("tsbCut.Image"), System.Drawing.Image)
+        Me.tsbCut.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbCut.Name = "tsbCut"
+        Me.tsbCut.Size = New System.Drawing.Size(23, 22)
+        Me.tsbCut.Text = "ToolStripButton5"
+        Me.tsbCut.ToolTipText = "Cut"
+        '
+        'ToolStripSeparator4
+        '
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbSave, Me.ToolStripSeparator2, Me.tsbUndo, Me.tsbRedo, Me.ToolStripSeparator4, Me.tsbCut, Me.tsbCopy, Me.tsbPaste, Me.ToolStripSeparator7, Me.tsbHelp})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Padding = New System.Windows.Forms.Padding(0, 0, 2, 0)
+        Me.ToolStrip1.Size = New System.Drawing.Size(634, 25)
+        Me.ToolStrip1.TabIndex = 33
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'tsbSave
+        '
+        Me.tsbSave.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tsbSave.Image = CType(resources.GetObject("tsbSave.Image"), System.Drawing.Image)
+        Me.tsbSave.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbSave.Name = "tsbSave"
+        Me.tsbSave.Size = New System.Drawing.Size(23, 22)
+        Me.tsbSave.Text = "ToolStripButton1"
+        Me.tsbSave.ToolTipText = "Save"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'tsbUndo
+        '
+        Me.tsbUndo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tsbUndo.Image = CType(resources.GetObject("tsbUndo.Image"), System.Drawing.Image)
+        Me.tsbUndo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbUndo.Name = "tsbUndo"
+        Me.tsbUndo.Size = New System.Drawing.Size(23, 22)
+        Me.tsbUndo.Text = "ToolStripButton3"
+        Me.tsbUndo.ToolTipText = "Undo"
+        '
+        'tsbRedo
+        '
+        Me.tsbRedo.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tsbRedo.Image = CType(resources.GetObject("tsbRedo.Image"), System.Drawing.Image)
+        Me.tsbRedo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbRedo.Name = "tsbRedo"
+        Me.tsbRedo.Size = New System.Drawing.Size(23, 22)
+        Me.tsbRedo.Text = "ToolStripButton4"
+        Me.tsbRedo.ToolTipText = "Redo"
+        '
+        'rtbRemark
+        '
+        Me.rtbRemark.Location = New System.Drawing.Point(108, 49)
+        Me.rtbRemark.Margin = New System.Windows.Forms.Padding(4)
+        Me.rtbRemark.Multiline = False
+        Me.rtbRemark.Name = "rtbRemark"
+        Me.rtbRemark.Size = New System.Drawing.Size(499, 27)
+        Me.rtbRemark.TabIndex = 34
+        Me.rtbRemark.Text = ""
+        '
+        'frmEditTeacherRemark
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(634, 114)
+        Me.Controls.Add(Me.txtWeekID)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Controls.Add(Me.rtbRemark)
+        Me.Name = "frmEditTeacherRemark"
+        Me.Text = "Edit Teacher Remark"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents txtWeekID As System.Windows.Forms.TextBox
+    Friend WithEvents tsbCopy As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbPaste As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbHelp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents tsbCut As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbUndo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbRedo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents rtbRemark As System.Windows.Forms.RichTextBox
+End Class

@@ -1,0 +1,169 @@
+Imports elneTec.mdlGeneral
+Imports elneTec.repository
+Imports System.Data.SqlClient
+
+
+Partial Public Class frmUpdateDB
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Ensures the kindergarten progress-report print table exists. It creates the table only when
+    ''' it is absent and never alters, empties or drops an existing one. Running the database update
+    ''' step again leaves the table and its rows untouched.
+    ''' </summary>
+    Private Sub tblPrintProgressReportKG2()
+        ' The statement is built entirely from constant text. No runtime value is joined into it,
+        ' so it needs no parameters or quoting.
+        Dim sSQL As String
+        ' Creation runs only when no user table of this name exists, so an existing table keeps
+        ' its old shape. Editing this column list changes new databases only; an existing database
+        ' needs its own ALTER TABLE step.
+        sSQL = "IF NOT EXISTS (SELECT * FROM sys.objects WHERE object_id = OBJECT_ID(N'[dbo].[tblPrintProgressReportKG2]') AND type in (N'U')) " _
+        & "BEGIN " _
+        & "CREATE TABLE [dbo].[tblPrintProgressReportKG2]([id] [int] NOT NULL,[studentid] [varchar](20) NULL,[academicyear] [varchar](15) NULL,[term] [varchar](20) NULL,[class] [int] NULL," _
+        & "[remarktype] [varchar](250) NULL,[remarkdata] [varchar](400) NULL,[outstanding] [varchar](3) NULL,[achieved] [varchar](3) NULL,[need] [varchar](3) NULL,[types] [varchar](250) NULL," _
+        & "[remarktype1] [varchar](250) NULL,[remarkdata1] [varchar](400) NULL,[outstanding1] [varchar](3) NULL,[achieved1] [varchar](3) NULL,[need1] [varchar](3) NULL,[types1] [varchar](250) NULL," _
+        & "[remarktype2] [varchar](250) NULL,[remarkdata2] [varchar](400) NULL,[outstanding2] [varchar](3) NULL,[achieved2] [varchar](3) NULL,[need2] [varchar](3) NULL,[types2] [varchar](250) NULL," _
+        & "[remarktype3] [varchar](250) NULL,[remarkdata3] [varchar](400) NULL,[outstanding3] [varchar](3) NULL,[achieved3] [varchar](3) NULL,[need3] [varchar](3) NULL,[types3] [varchar](250) NULL," _
+        & "[remarktype4] [varchar](250) NULL,[remarkdata4] [varchar](400) NULL,[outstanding4] [varchar](3) NULL,[achieved4] [varchar](3) NULL,[need4] [varchar](3) NULL,[types4] [varchar](250) NULL," _
+        & "[remarktype5] [varchar](250) NULL,[remarkdata5] [varchar](400) NULL,[outstanding5] [varchar](3) NULL,[achieved5] [varchar](3) NULL,[need5] [varchar](3) NULL,[types5] [varchar](250) NULL," _
+        & "[remarktype6] [varchar](250) NULL,[remarkdata6] [varchar](400) NULL,[outstanding6] [varchar](3) NULL,[achieved6] [varchar](3) NULL,[need6] [varchar](3) NULL,[types6] [varchar](250) NULL," _
+        & "[remarktype7] [varchar](250) NULL,[remarkdata7] [varchar](400) NULL,[outstanding7] [varchar](3) NULL,[achieved7] [varchar](3) NULL,[need7] [varchar](3) NULL,[types7] [varchar](250) NULL," _
+        & "[remarktype8] [varchar](250) NULL,[remarkdata8] [varchar](400) NULL,[outstanding8] [varchar](3) NULL,[achieved8] [varchar](3) NULL,[need8] [varchar](3) NULL,[types8] [varchar](250) NULL," _
+        & "[remarktype9] [varchar](250) NULL,[remarkdata9] [varchar](400) NULL,[outstanding9] [varchar](3) NULL,[achieved9] [varchar](3) NULL,[need9] [varchar](3) NULL,[types9] [varchar](250) NULL," _
+        & "[remarktype10] [varchar](250) NULL,[remarkdata10] [varchar](400) NULL,[outstanding10] [varchar](3) NULL,[achieved10] [varchar](3) NULL,[need10] [varchar](3) NULL,[types10] [varchar](250) NULL," _
+        & "[remarktype11] [varchar](250) NULL,[remarkdata11] [varchar](400) NULL,[outstanding11] [varchar](3) NULL,[achieved11] [varchar](3) NULL,[need11] [varchar](3) NULL,[types11] [varchar](250) NULL," _
+        & "[remarktype12] [varchar](250) NULL,[remarkdata12] [varchar](400) NULL,[outstanding12] [varchar](3) NULL,[achieved12] [varchar](3) NULL,[need12] [varchar](3) NULL,[types12] [varchar](250) NULL," _
+        & "[remarktype13] [varchar](250) NULL,[remarkdata13] [varchar](400) NULL,[outstanding13] [varchar](3) NULL,[achieved13] [varchar](3) NULL,[need13] [varchar](3) NULL,[types13] [varchar](250) NULL," _
+        & "[remarktype14] [varchar](250) NULL,[remarkdata14] [varchar](400) NULL,[outstanding14] [varchar](3) NULL,[achieved14] [varchar](3) NULL,[need14] [varchar](3) NULL,[types14] [varchar](250) NULL," _
+        & "[remarktype15] [varchar](250) NULL,[remarkdata15] [varchar](400) NULL,[outstanding15] [varchar](3) NULL,[achieved15] [varchar](3) NULL,[need15] [varchar](3) NULL,[types15] [varchar](250) NULL," _
+        & "[remarkdata16] [varchar](400) NULL,[outstanding16] [varchar](3) NULL,[achieved16] [varchar](3) NULL,[need16] [varchar](3) NULL,[types16] [varchar](250) NULL," _
+        & "[remarkdata17] [varchar](400) NULL,[outstanding17] [varchar](3) NULL,[achieved17] [varchar](3) NULL,[need17] [varchar](3) NULL,[types17] [varchar](250) NULL," _
+        & "[remarkdata18] [varchar](400) NULL,[outstanding18] [varchar](3) NULL,[achieved18] [varchar](3) NULL,[need18] [varchar](3) NULL,[types18] [varchar](250) NULL," _
+        & "[remarkdata19] [varchar](400) NULL,[outstanding19] [varchar](3) NULL,[achieved19] [varchar](3) NULL,[need19] [varchar](3) NULL,[types19] [varchar](250) NULL," _
+        & "[remarkdata20] [varchar](400) NULL,[outstanding20] [varchar](3) NULL,[achieved20] [varchar](3) NULL,[need20] [varchar](3) NULL,[types20] [varchar](250) NULL," _
+        & "[remarkdata21] [varchar](400) NULL,[outstanding21] [varchar](3) NULL,[achieved21] [varchar](3) NULL,[need21] [varchar](3) NULL,[types21] [varchar](250) NULL," _
+        & "[remarkdata22] [varchar](400) NULL,[outstanding22] [varchar](3) NULL,[achieved22] [varchar](3) NULL,[need22] [varchar](3) NULL,[types22] [varchar](250) NULL," _
+        & "[remarkdata23] [varchar](400) NULL,[outstanding23] [varchar](3) NULL,[achieved23] [varchar](3) NULL,[need23] [varchar](3) NULL,[types23] [varchar](250) NULL," _
+        & "[remarkdata24] [varchar](400) NULL,[outstanding24] [varchar](3) NULL,[achieved24] [varchar](3) NULL,[need24] [varchar](3) NULL,[types24] [varchar](250) NULL," _
+        & "[remarkdata25] [varchar](400) NULL,[outstanding25] [varchar](3) NULL,[achieved25] [varchar](3) NULL,[need25] [varchar](3) NULL,[types25] [varchar](250) NULL," _
+        & "[remarkdata26] [varchar](400) NULL,[outstanding26] [varchar](3) NULL,[achieved26] [varchar](3) NULL,[need26] [varchar](3) NULL,[types26] [varchar](250) NULL," _
+        & "[remarkdata27] [varchar](400) NULL,[outstanding27] [varchar](3) NULL,[achieved27] [varchar](3) NULL,[need27] [varchar](3) NULL,[types27] [varchar](250) NULL," _
+        & "[remarkdata28] [varchar](400) NULL,[outstanding28] [varchar](3) NULL,[achieved28] [varchar](3) NULL,[need28] [varchar](3) NULL,[types28] [varchar](250) NULL," _
+        & "[remarkdata29] [varchar](400) NULL,[outstanding29] [varchar](3) NULL,[achieved29] [varchar](3) NULL,[need29] [varchar](3) NULL,[types29] [varchar](250) NULL," _
+        & "[remarkdata30] [varchar](400) NULL,[outstanding30] [varchar](3) NULL,[achieved30] [varchar](3) NULL,[need30] [varchar](3) NULL,[types30] [varchar](250) NULL," _
+        & "[remarkdata31] [varchar](400) NULL,[outstanding31] [varchar](3) NULL,[achieved31] [varchar](3) NULL,[need31] [varchar](3) NULL,[types31] [varchar](250) NULL," _
+        & "[remarkdata32] [varchar](400) NULL,[outstanding32] [varchar](3) NULL,[achieved32] [varchar](3) NULL,[need32] [varchar](3) NULL,[types32] [varchar](250) NULL," _
+        & "[remarkdata33] [varchar](400) NULL,[outstanding33] [varchar](3) NULL,[achieved33] [varchar](3) NULL,[need33] [varchar](3) NULL,[types33] [varchar](250) NULL," _
+        & "[remarkdata34] [varchar](400) NULL,[outstanding34] [varchar](3) NULL,[achieved34] [varchar](3) NULL,[need34] [varchar](3) NULL,[types34] [varchar](250) NULL," _
+        & "[remarkdata35] [varchar](400) NULL,[outstanding35] [varchar](3) NULL,[achieved35] [varchar](3) NULL,[need35] [varchar](3) NULL,[types35] [varchar](250) NULL," _
+        & "[remarkdata36] [varchar](250) NULL,[outstanding36] [varchar](3) NULL,[achieved36] [varchar](3) NULL,[need36] [varchar](3) NULL,[types36] [varchar](250) NULL," _
+        & "[remarkdata37] [varchar](400) NULL,[outstanding37] [varchar](3) NULL,[achieved37] [varchar](3) NULL,[need37] [varchar](3) NULL,[types37] [varchar](250) NULL," _
+        & "[remarkdata38] [varchar](400) NULL,[outstanding38] [varchar](3) NULL,[achieved38] [varchar](3) NULL,[need38] [varchar](3) NULL,[types38] [varchar](250) NULL," _
+        & "[remarkdata39] [varchar](400) NULL,[outstanding39] [varchar](3) NULL,[achieved39] [varchar](3) NULL,[need39] [varchar](3) NULL,[types39] [varchar](250) NULL," _
+        & "[remarkdata40] [varchar](400) NULL,[outstanding40] [varchar](3) NULL,[achieved40] [varchar](3) NULL,[need40] [varchar](3) NULL,[types40] [varchar](250) NULL," _
+        & "[remarktype41] [varchar](250) NULL,[remarkdata41] [varchar](3) NULL,[outstanding41] [varchar](3) NULL,[achieved41] [varchar](3) NULL,[need41] [varchar](3) NULL,[types41] [varchar](250) NULL," _
+        & "[remarkdata42] [varchar](400) NULL,[outstanding42] [varchar](3) NULL,[achieved42] [varchar](3) NULL,[need42] [varchar](3) NULL,[types42] [varchar](250) NULL," _
+        & "[remarkdata43] [varchar](400) NULL,[outstanding43] [varchar](3) NULL,[achieved43] [varchar](3) NULL,[need43] [varchar](3) NULL,[types43] [varchar](250) NULL," _
+        & "[remarkdata44] [varchar](400) NULL,[outstanding44] [varchar](3) NULL,[achieved44] [varchar](3) NULL,[need44] [varchar](3) NULL,[types44] [varchar](250) NULL," _
+        & "[remarkdata45] [varchar](400) NULL,[outstanding45] [varchar](3) NULL,[achieved45] [varchar](3) NULL,[need45] [varchar](3) NULL,[types45][varchar](250) NULL," _
+        & "[remarkdata46] [varchar](400) NULL,[outstanding46] [varchar](3) NULL,[achieved46] [varchar](3) NULL,[need46] [varchar](3) NULL,[types46] [varchar](250) NULL," _
+        & "[remarkdata47] [varchar](400) NULL,[outstanding47] [varchar](3) NULL,[achieved47] [varchar](3) NULL,[need47] [varchar](3) NULL,[types47] [varchar](250) NULL," _
+        & "[remarkdata48] [varchar](400) NULL,[outstanding48] [varchar](3) NULL,[achieved48] [varchar](3) NULL,[need48] [varchar](3) NULL,[types48] [varchar](250) NULL," _
+        & "[remarkdata49] [varchar](400) NULL,[outstanding49] [varchar](3) NULL,[achieved49] [varchar](3) NULL,[need49] [varchar](3) NULL,[types49] [varchar](250) NULL," _
+        & "[remarkdata50] [varchar](400) NULL,[outstanding50] [varchar](3) NULL,[achieved50] [varchar](3) NULL,[need50] [varchar](3) NULL,[types50] [varchar](250) NULL," _
+        & "[remarkdata51] [varchar](400) NULL,[outstanding51] [varchar](3) NULL,[achieved51] [varchar](3) NULL,[need51] [varchar](3) NULL,[types51] [varchar](250) NULL," _
+        & "[remarkdata52] [varchar](400) NULL,[outstanding52] [varchar](3) NULL,[achieved52] [varchar](3) NULL,[need52] [varchar](3) NULL,[types52] [varchar](250) NULL," _
+        & "[remarkdata53] [varchar](400) NULL,[outstanding53] [varchar](3) NULL,[achieved53] [varchar](3) NULL,[need53] [varchar](3) NULL,[types53] [varchar](250) NULL," _
+        & "[remarkdata54] [varchar](400) NULL,[outstanding54] [varchar](3) NULL,[achieved54] [varchar](3) NULL,[need54] [varchar](3) NULL,[types54] [varchar](250) NULL," _
+        & "[remarkdata55] [varchar](400) NULL,[outstanding55] [varchar](3) NULL,[achieved55] [varchar](3) NULL,[need55] [varchar](3) NULL,[types55] [varchar](250) NULL," _
+        & "[remarkdata56] [varchar](400) NULL,[outstanding56] [varchar](3) NULL,[achieved56] [varchar](3) NULL,[need56] [varchar](3) NULL,[types56] [varchar](250) NULL," _
+        & "[remarkdata57] [varchar](400) NULL,[outstanding57] [varchar](3) NULL,[achieved57] [varchar](3) NULL,[need57] [varchar](3) NULL,[types57] [varchar](250) NULL," _
+        & "[remarkdata58] [varchar](400) NULL,[outstanding58] [varchar](3) NULL,[achieved58] [varchar](3) NULL,[need58] [varchar](3) NULL,[types58] [varchar](250) NULL," _
+        & "[remarkdata59] [varchar](400) NULL,[outstanding59] [varchar](3) NULL,[achieved59] [varchar](3) NULL,[need59] [varchar](3) NULL,[types59] [varchar](250) NULL," _
+        & "[remarkdata60] [varchar](400) NULL,[outstanding60] [varchar](3) NULL,[achieved60] [varchar](3) NULL,[need60] [varchar](3) NULL,[types60] [varchar](250) NULL," _
+        & "[remarkdata61] [varchar](400) NULL,[outstanding61] [varchar](3) NULL,[achieved61] [varchar](3) NULL,[need61] [varchar](3) NULL,[types61] [varchar](250) NULL," _
+        & "[remarkdata62] [varchar](400) NULL,[outstanding62] [varchar](3) NULL,[achieved62] [varchar](3) NULL,[need62] [varchar](3) NULL,[types62] [varchar](250) NULL," _
+        & "[remarkdata63] [varchar](400) NULL,[outstanding63] [varchar](3) NULL,[achieved63] [varchar](3) NULL,[need63] [varchar](3) NULL,[types63] [varchar](250) NULL," _
+        & "[remarkdata64] [varchar](400) NULL,[outstanding64] [varchar](3) NULL,[achieved64] [varchar](3) NULL,[need64] [varchar](3) NULL,[types64] [varchar](250) NULL," _
+        & "[remarkdata65] [varchar](400) NULL,[outstanding65] [varchar](3) NULL,[achieved65] [varchar](3) NULL,[need65] [varchar](3) NULL,[types65] [varchar](250) NULL," _
+        & "[remarkdata66] [varchar](400) NULL,[outstanding66] [varchar](3) NULL,[achieved66] [varchar](3) NULL,[need66] [varchar](3) NULL,[types66] [varchar](250) NULL," _
+        & "[remarkdata67] [varchar](400) NULL,[outstanding67] [varchar](3) NULL,[achieved67] [varchar](3) NULL,[need67] [varchar](3) NULL,[types67] [varchar](250) NULL," _
+        & "[remarkdata68] [varchar](400) NULL,[outstanding68] [varchar](3) NULL,[achieved68] [varchar](3) NULL,[need68] [varchar](3) NULL,[types68] [varchar](250) NULL," _
+        & "[remarkdata69] [varchar](400) NULL,[outstanding69] [varchar](3) NULL,[achieved69] [varchar](3) NULL,[need69] [varchar](3) NULL,[types69] [varchar](250) NULL," _
+        & "[remarkdata70] [varchar](400) NULL,[outstanding70] [varchar](3) NULL,[achieved70] [varchar](3) NULL,[need70] [varchar](3) NULL,[types70] [varchar](250) NULL," _
+        & "[remarkdata71] [varchar](400) NULL,[outstanding71] [varchar](3) NULL,[achieved71] [varchar](3) NULL,[need71] [varchar](3) NULL,[types71] [varchar](250) NULL," _
+        & "[remarkdata72] [varchar](400) NULL,[outstanding72] [varchar](3) NULL,[achieved72] [varchar](3) NULL,[need72] [varchar](3) NULL,[types72] [varchar](250) NULL," _
+        & "[remarkdata73] [varchar](400) NULL,[outstanding73] [varchar](3) NULL,[achieved73] [varchar](3) NULL,[need73] [varchar](3) NULL,[types73] [varchar](250) NULL," _
+        & "[remarkdata74] [varchar](400) NULL,[outstanding74] [varchar](3) NULL,[achieved74] [varchar](3) NULL,[need74] [varchar](3) NULL,[types74] [varchar](250) NULL," _
+        & "[remarkdata75] [varchar](400) NULL,[outstanding75] [varchar](3) NULL,[achieved75] [varchar](3) NULL,[need75] [varchar](3) NULL,[types75] [varchar](250) NULL," _
+        & "[remarkdata76] [varchar](400) NULL,[outstanding76] [varchar](3) NULL,[achieved76] [varchar](3) NULL,[need76] [varchar](3) NULL,[types76] [varchar](250) NULL," _
+        & "[remarkdata77] [varchar](400) NULL,[outstanding77] [varchar](3) NULL,[achieved77] [varchar](3) NULL,[need77] [varchar](3) NULL,[types77] [varchar](250) NULL," _
+        & "[remarkdata78] [varchar](400) NULL,[outstanding78] [varchar](3) NULL,[achieved78] [varchar](3) NULL,[need78] [varchar](3) NULL,[types78] [varchar](250) NULL," _
+        & "[remarkdata79] [varchar](400) NULL,[outstanding79] [varchar](3) NULL,[achieved79] [varchar](3) NULL,[need79] [varchar](3) NULL,[types79] [varchar](250) NULL," _
+        & "[remarkdata80] [varchar](400) NULL,[outstanding80] [varchar](3) NULL,[achieved80] [varchar](3) NULL,[need80] [varchar](3) NULL,[types80] [varchar](250) NULL," _
+        & "[remarkdata81] [varchar](400) NULL,[outstanding81] [varchar](3) NULL,[achieved81] [varchar](3) NULL,[need81] [varchar](3) NULL,[types81] [varchar](250) NULL," _
+        & "[remarkdata82] [varchar](400) NULL,[outstanding82] [varchar](3) NULL,[achieved82] [varchar](3) NULL,[need82] [varchar](3) NULL,[types82] [varchar](250) NULL," _
+        & "[remarkdata83] [varchar](400) NULL,[outstanding83] [varchar](3) NULL,[achieved83] [varchar](3) NULL,[need83] [varchar](3) NULL,[types83] [varchar](250) NULL," _
+        & "[remarkdata84] [varchar](400) NULL,[outstanding84] [varchar](3) NULL,[achieved84] [varchar](3) NULL,[need84] [varchar](3) NULL,[types84] [varchar](250) NULL," _
+        & "[remarkdata85] [varchar](400) NULL,[outstanding85] [varchar](3) NULL,[achieved85] [varchar](3) NULL,[need85] [varchar](3) NULL,[types85] [varchar](250) NULL," _
+        & "[remarkdata86] [varchar](400) NULL,[outstanding86] [varchar](3) NULL,[achieved86] [varchar](3) NULL,[need86] [varchar](3) NULL,[types86] [varchar](250) NULL," _
+        & "[remarkdata87] [varchar](400) NULL,[outstanding87] [varchar](3) NULL,[achieved87] [varchar](3) NULL,[need87] [varchar](3) NULL,[types87] [varchar](250) NULL," _
+        & "[remarkdata88] [varchar](250) NULL,[outstanding88] [varchar](3) NULL,[achieved88] [varchar](3) NULL,[need88] [varchar](3) NULL,[types88] [varchar](250) NULL," _
+        & "[remarkdata89] [varchar](400) NULL,[outstanding89] [varchar](3) NULL,[achieved89] [varchar](3) NULL,[need89] [varchar](3) NULL,[types89] [varchar](250) NULL," _
+        & "[remarkdata90] [varchar](400) NULL,[outstanding90] [varchar](3) NULL,[achieved90] [varchar](3) NULL,[need90] [varchar](3) NULL,[types90] [varchar](250) NULL," _
+        & "[remarkdata91] [varchar](400) NULL,[outstanding91] [varchar](3) NULL,[achieved91] [varchar](3) NULL,[need91] [varchar](3) NULL,[types91] [varchar](250) NULL," _
+        & "[remarkdata92] [varchar](400) NULL,[outstanding92] [varchar](3) NULL,[achieved92] [varchar](3) NULL,[need92] [varchar](3) NULL,[types92] [varchar](250) NULL," _
+        & "[remarkdata93] [varchar](400) NULL,[outstanding93] [varchar](3) NULL,[achieved93] [varchar](3) NULL,[need93] [varchar](3) NULL,[types93] [varchar](250) NULL," _
+        & "[remarkdata94] [varchar](400) NULL,[outstanding94] [varchar](3) NULL,[achieved94] [varchar](3) NULL,[need94] [varchar](3) NULL,[types94] [varchar](250) NULL," _
+        & "[remarkdata95] [varchar](400) NULL,[outstanding95] [varchar](3) NULL,[achieved95] [varchar](3) NULL,[need95] [varchar](3) NULL,[types95] [varchar](250) NULL," _
+        & "[remarkdata96] [varchar](400) NULL,[outstanding96] [varchar](3) NULL,[achieved96] [varchar](3) NULL,[need96] [varchar](3) NULL,[types96] [varchar](250) NULL," _
+        & "[remarkdata97] [varchar](400) NULL,[outstanding97] [varchar](3) NULL,[achieved97] [varchar](3) NULL,[need97] [varchar](3) NULL,[types97] [varchar](250) NULL," _
+        & "[remarkdata98] [varchar](400) NULL,[outstanding98] [varchar](3) NULL,[achieved98] [varchar](3) NULL,[need98] [varchar](3) NULL,[types98] [varchar](250) NULL," _
+        & "[remarkdata99] [varchar](400) NULL,[outstanding99] [varchar](3) NULL,[achieved99] [varchar](3) NULL,[need99] [varchar](3) NULL,[types99] [varchar](250) NULL," _
+        & "[remarkdata100] [varchar](400) NULL,[outstanding100] [varchar](3) NULL,[achieved100] [varchar](3) NULL,[need100] [varchar](3) NULL,[types100] [varchar](250) NULL,[fullname] [varchar](100) NULL," _
+        & "[remarkdata101] [varchar](400) NULL,[outstanding101] [varchar](3) NULL,[achieved101] [varchar](3) NULL,[need101] [varchar](3) NULL,[types101] [varchar](250) NULL," _
+        & "[remarkdata102] [varchar](400) NULL,[outstanding102] [varchar](3) NULL,[achieved102] [varchar](3) NULL,[need102] [varchar](3) NULL,[types102] [varchar](250) NULL," _
+        & "[remarkdata103] [varchar](400) NULL,[outstanding103] [varchar](3) NULL,[achieved103] [varchar](3) NULL,[need103] [varchar](3) NULL,[types103] [varchar](250) NULL," _
+        & "[remarkdata104] [varchar](400) NULL,[outstanding104] [varchar](3) NULL,[achieved104] [varchar](3) NULL,[need104] [varchar](3) NULL,[types104] [varchar](250) NULL," _
+        & "[remarkdata105] [varchar](400) NULL,[outstanding105] [varchar](3) NULL,[achieved105] [varchar](3) NULL,[need105] [varchar](3) NULL,[types105] [varchar](250) NULL," _
+        & "[remarkdata106] [varchar](400) NULL,[outstanding106] [varchar](3) NULL,[achieved106] [varchar](3) NULL,[need106] [varchar](3) NULL,[types106] [varchar](250) NULL," _
+        & "[remarkdata107] [varchar](400) NULL,[outstanding107] [varchar](3) NULL,[achieved107] [varchar](3) NULL,[need107] [varchar](3) NULL,[types107] [varchar](250) NULL," _
+        & "[remarkdata108] [varchar](400) NULL,[outstanding108] [varchar](3) NULL,[achieved108] [varchar](3) NULL,[need108] [varchar](3) NULL,[types108] [varchar](250) NULL," _
+        & "[remarkdata109] [varchar](400) NULL,[outstanding109] [varchar](3) NULL,[achieved109] [varchar](3) NULL,[need109] [varchar](3) NULL,[types109] [varchar](250) NULL," _
+        & "[remarkdata110] [varchar](400) NULL,[outstanding110] [varchar](3) NULL,[achieved110] [varchar](3) NULL,[need110] [varchar](3) NULL,[types110] [varchar](250) NULL," _
+        & "[remarkdata111] [varchar](400) NULL,[outstanding111] [varchar](3) NULL,[achieved111] [varchar](3) NULL,[need111] [varchar](3) NULL,[types111] [varchar](250) NULL," _
+        & "[remarkdata112] [varchar](400) NULL,[outstanding112] [varchar](3) NULL,[achieved112] [varchar](3) NULL,[need112] [varchar](3) NULL,[types112] [varchar](250) NULL," _
+        & "[remarkdata113] [varchar](400) NULL,[outstanding113] [varchar](3) NULL,[achieved113] [varchar](3) NULL,[need113] [varchar](3) NULL,[types113] [varchar](250) NULL," _
+        & "[remarkdata114] [varchar](400) NULL,[outstanding114] [varchar](3) NULL,[achieved114] [varchar](3) NULL,[need114] [varchar](3) NULL,[types114] [varchar](250) NULL," _
+        & "[remarkdata115] [varchar](400) NULL,[outstanding115] [varchar](3) NULL,[achieved115] [varchar](3) NULL,[need115] [varchar](3) NULL,[types115] [varchar](250) NULL," _
+        & "[remarkdata116] [varchar](400) NULL,[outstanding116] [varchar](3) NULL,[achieved116] [varchar](3) NULL,[need116] [varchar](3) NULL,[types116] [varchar](250) NULL," _
+        & "[remarkdata117] [varchar](400) NULL,[outstanding117] [varchar](3) NULL,[achieved117] [varchar](3) NULL,[need117] [varchar](3) NULL,[types117] [varchar](250) NULL," _
+        & "[remarkdata118] [varchar](400) NULL,[outstanding118] [varchar](3) NULL,[achieved118] [varchar](3) NULL,[need118] [varchar](3) NULL,[types118] [varchar](250) NULL," _
+        & "[remarkdata119] [varchar](400) NULL,[outstanding119] [varchar](3) NULL,[achieved119] [varchar](3) NULL,[need119] [varchar](3) NULL,[types119] [varchar](250) NULL," _
+        & "[remarkdata120] [varchar](400) NULL,[outstanding120] [varchar](3) NULL,[achieved120] [varchar](3) NULL,[need120] [varchar](3) NULL,[types120] [varchar](250) NULL," _
+        & "[remarkdata121] [varchar](400) NULL,[outstanding121] [varchar](3) NULL,[achieved121] [varchar](3) NULL,[need121] [varchar](3) NULL,[types121] [varchar](250) NULL," _
+        & "[remarkdata122] [varchar](400) NULL,[outstanding122] [varchar](3) NULL,[achieved122] [varchar](3) NULL,[need122] [varchar](3) NULL,[types122] [varchar](250) NULL," _
+        & "[remarkdata123] [varchar](400) NULL,[outstanding123] [varchar](3) NULL,[achieved123] [varchar](3) NULL,[need123] [varchar](3) NULL,[types123] [varchar](250) NULL," _
+        & "[remarkdata124] [varchar](400) NULL,[outstanding124] [varchar](3) NULL,[achieved124] [varchar](3) NULL,[need124] [varchar](3) NULL,[types124] [varchar](250) NULL," _
+        & "[remarkdata125] [varchar](400) NULL,[outstanding125] [varchar](3) NULL,[achieved125] [varchar](3) NULL,[need125] [varchar](3) NULL,[types125] [varchar](250) NULL," _
+        & "[remarkdata126] [varchar](400) NULL,[outstanding126] [varchar](3) NULL,[achieved126] [varchar](3) NULL,[need126] [varchar](3) NULL,[types126] [varchar](250) NULL," _
+        & "[remarkdata127] [varchar](400) NULL,[outstanding127] [varchar](3) NULL,[achieved127] [varchar](3) NULL,[need127] [varchar](3) NULL,[types127] [varchar](250) NULL," _
+        & "[remarkdata128] [varchar](400) NULL,[outstanding128] [varchar](3) NULL,[achieved128] [varchar](3) NULL,[need128] [varchar](3) NULL,[types128] [varchar](250) NULL," _
+        & "[remarkdata129] [varchar](400) NULL,[outstanding129] [varchar](3) NULL,[achieved129] [varchar](3) NULL,[need129] [varchar](3) NULL,[types129] [varchar](250) NULL," _
+        & "[remarkdata130] [varchar](400) NULL,[outstanding130] [varchar](3) NULL,[achieved130] [varchar](3) NULL,[need130] [varchar](3) NULL,[types130] [varchar](250) NULL," _
+        & "[remarkdata131] [varchar](400) NULL,[outstanding131] [varchar](3) NULL,[achieved131] [varchar](3) NULL,[need131] [varchar](3) NULL,[types131] [varchar](250) NULL," _
+        & "[remarkdata132] [varchar](400) NULL,[outstanding132] [varchar](3) NULL,[achieved132] [varchar](3) NULL,[need132] [varchar](3) NULL,[types132] [varchar](250) NULL," _
+        & "[remarkdata133] [varchar](400) NULL,[outstanding133] [varchar](3) NULL,[achieved133] [varchar](3) NULL,[need133] [varchar](3) NULL,[types133] [varchar](250) NULL," _
+        & "[remarkdata134] [varchar](400) NULL,[outstanding134] [varchar](3) NULL,[achieved134] [varchar](3) NULL,[need134] [varchar](3) NULL,[types134] [varchar](250) NULL," _
+        & "[remarkdata135] [varchar](400) NULL,[outstanding135] [varchar](3) NULL,[achieved135] [varchar](3) NULL,[need135] [varchar](3) NULL,[types135] [varchar](250) NULL," _
+        & "[remarkdata136] [varchar](400) NULL,[outstanding136] [varchar](3) NULL,[achieved136] [varchar](3) NULL,[need136] [varchar](3) NULL,[types136] [varchar](250) NULL,) ON [PRIMARY] " _
+        & "END"
+        ' The existence check and the CREATE TABLE are sent as one batch. That way the IF decides
+        ' on the server whether the creation runs, and the client never has to read the result of
+        ' a separate query first.
+        ExecuteSQLStmt(sSQL)
+    End Sub
+
+
+End Class
