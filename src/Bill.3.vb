@@ -677,7 +677,7 @@ Partial Public Class Bill
             ' Any failure in the query, the reader or a grid cell ends up here. The grid keeps
             ' whatever rows were filled before the failure, and txtRowCount is not updated. The
             ' error is written to the log, and the same message with its stack trace is emailed.
-            log.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim message As String
 
             message = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"

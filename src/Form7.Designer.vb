@@ -226,7 +226,7 @@ Partial Class Form7
     Friend WithEvents DataGridView1 As DataGridView
     Friend WithEvents StudentInfoDataSetBindingSource As BindingSource
     Friend WithEvents StudentInfoDataSet As Global.elneTec.StudentInfoDataSet
-    Friend WithEvents VwStudentInformationTableAdapter As Global.elneTec.elneTec.StudentInfoDataSetTableAdapters.vwStudentInformationTableAdapter
+    Friend WithEvents VwStudentInformationTableAdapter As Global.elneTec.StudentInfoDataSetTableAdapters.vwStudentInformationTableAdapter
     Friend WithEvents HousenameDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents NationalityDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
     Friend WithEvents ProgramnameDataGridViewTextBoxColumn As DataGridViewTextBoxColumn

@@ -343,7 +343,7 @@ ErrorHandler:
         Dim tmpTwip As Single
         Dim tmpReturn As Single
 
-        Select Case UCase$(fromUnit)
+        Select Case UCase(fromUnit)
             Case "C"
                 tmpTwip = baseSize * 566.92914!
             Case "H"
@@ -358,7 +358,7 @@ ErrorHandler:
                 Return baseSize
         End Select
 
-        Select Case UCase$(toUnit)
+        Select Case UCase(toUnit)
             Case "C"
                 tmpReturn = tmpTwip / 566.92914!
             Case "H"

@@ -368,7 +368,7 @@ Partial Public Class frmCAClassView
     ''' Clicking the marked column again flips its direction. Any other column starts ascending.
     ''' Example: "Name" becomes "&gt; Name", then "&lt; Name", then "&gt; Name".
     ''' </summary>
-    Private Sub lsbStudent_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+    Private Sub lsbStudent_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lsbStudent.ColumnClick
 
         Dim clickedCol As ColumnHeader = Me.lsbStudent.Columns(e.Column)
 
@@ -438,7 +438,7 @@ Partial Public Class frmCAClassView
     ''' The subject lists have to be filled before GetSubjectClass, because it selects items by
     ''' looking them up in those lists.
     ''' </summary>
-    Private Sub cboSelectClass_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cboSelectClass_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSelectClass.SelectedIndexChanged
         ClearScores()
 
         GetElectiveSubject()
@@ -560,11 +560,11 @@ Partial Public Class frmCAClassView
         End Try
 
     End Sub
-    Private Sub lsbStudent_ItemMouseHover(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemMouseHoverEventArgs)
+    Private Sub lsbStudent_ItemMouseHover(ByVal sender As Object, ByVal e As System.Windows.Forms.ListViewItemMouseHoverEventArgs) Handles lsbStudent.ItemMouseHover
 
     End Sub
 
-    Private Sub lsbStudent_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lsbStudent_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lsbStudent.SelectedIndexChanged
 
         ' With several students selected, the labels end up holding the last one in the loop.
         For Each myitem As ListViewItem In lsbStudent.SelectedItems
@@ -602,7 +602,7 @@ Partial Public Class frmCAClassView
     ''' <summary>
     ''' Enter in an exam box recomputes only that subject's total and remark.
     ''' </summary>
-    Private Sub rtbExamScore1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub rtbExamScore1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtbExamScore1.KeyDown
         If e.KeyCode = Keys.Enter Then
             CalculateScores1()
 
@@ -610,7 +610,7 @@ Partial Public Class frmCAClassView
 
     End Sub
 
-    Private Sub rtbExamScore2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub rtbExamScore2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtbExamScore2.KeyDown
         If e.KeyCode = Keys.Enter Then
             CalculateScores2()
 
@@ -618,7 +618,7 @@ Partial Public Class frmCAClassView
 
     End Sub
 
-    Private Sub rtbExamScore3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub rtbExamScore3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtbExamScore3.KeyDown
         If e.KeyCode = Keys.Enter Then
             CalculateScores3()
 
@@ -626,7 +626,7 @@ Partial Public Class frmCAClassView
 
     End Sub
 
-    Private Sub rtbExamScore4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub rtbExamScore4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtbExamScore4.KeyDown
         If e.KeyCode = Keys.Enter Then
             CalculateScores4()
 
@@ -634,7 +634,7 @@ Partial Public Class frmCAClassView
 
     End Sub
 
-    Private Sub rtbExamScore5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub rtbExamScore5_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtbExamScore5.KeyDown
         If e.KeyCode = Keys.Enter Then
             CalculateScores5()
 
@@ -642,7 +642,7 @@ Partial Public Class frmCAClassView
 
     End Sub
 
-    Private Sub rtbExamScore6_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub rtbExamScore6_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtbExamScore6.KeyDown
         If e.KeyCode = Keys.Enter Then
             CalculateScores6()
 
@@ -650,21 +650,21 @@ Partial Public Class frmCAClassView
 
     End Sub
 
-    Private Sub rtbExamScore7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub rtbExamScore7_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtbExamScore7.KeyDown
         If e.KeyCode = Keys.Enter Then
             CalculateScores7()
 
         End If
     End Sub
 
-    Private Sub rtbExamScore8_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub rtbExamScore8_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtbExamScore8.KeyDown
         If e.KeyCode = Keys.Enter Then
             CalculateScores8()
 
         End If
     End Sub
 
-    Private Sub rtbExamScore9_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub rtbExamScore9_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtbExamScore9.KeyDown
         If e.KeyCode = Keys.Enter Then
             CalculateScores9()
 

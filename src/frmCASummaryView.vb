@@ -53,7 +53,7 @@ Public Class frmCASummaryView
     Private Function GetCADetailsCount() As Boolean
 
         Dim strSQL As String
-        Dim Reader As SqlclientDataReader
+        Dim Reader As SqlClient.SqlDataReader
         Dim CARead As Boolean
         Try
             If Me.Tag = "ReadOnly" Then
@@ -84,7 +84,7 @@ Public Class frmCASummaryView
     Private Function GetStudentCount() As Boolean
 
         Dim strSQL As String
-        Dim Reader As SqlclientDataReader
+        Dim Reader As SqlClient.SqlDataReader
 
         Try
             If Me.Tag = "ReadOnly" Then
@@ -119,7 +119,7 @@ Public Class frmCASummaryView
     End Function
     Private Function GetCAScore(ByVal StudentID As String) As Boolean
         Dim strSQL As String
-        Dim Reader As SQLClientDataReader
+        Dim Reader As SqlClient.SqlDataReader
         Dim CARead As Boolean = False
         Try
             If Me.Tag = "ReadOnly" Then
@@ -153,7 +153,7 @@ Public Class frmCASummaryView
 
         Dim Label As Label
         Dim strSQL As String
-        Dim Reader As SqlclientDataReader
+        Dim Reader As SqlClient.SqlDataReader
         Dim StudentName As String
         Dim StudentID As String
         Dim RichTextboxtemp As RichTextBox
@@ -245,7 +245,7 @@ Public Class frmCASummaryView
     Private Sub GetNewOrTranferedStudents()
 
         Dim strSQL As String
-        Dim Reader As SqlclientDataReader
+        Dim Reader As SqlClient.SqlDataReader
         Dim StudentName As String
         Dim StudentID As String
         Dim RichTextboxtemp As RichTextBox
@@ -332,7 +332,7 @@ Public Class frmCASummaryView
         Try
 
             Dim strSQL As String
-            Dim Reader As SqlclientDataReader
+            Dim Reader As SqlClient.SqlDataReader
             Dim Label As Label
             Dim RichTextboxtemp, RichTextboxtemp2, RichTextboxtemp3 As RichTextBox
             Dim Studentname As String
@@ -550,7 +550,7 @@ Public Class frmCASummaryView
     Private Sub ArrangePositions()
 
         Dim StudentSQL As String
-        Dim Reader As SqlclientDataReader
+        Dim Reader As SqlClient.SqlDataReader
         Dim Term, schYear, Class1, studID As String
         Dim total As Decimal
         Dim newTotal As Decimal = 0.0
@@ -625,7 +625,7 @@ Public Class frmCASummaryView
         On Error GoTo L0
 
         Dim strSQL As String
-        Dim Reader As SqlclientDataReader
+        Dim Reader As SqlClient.SqlDataReader
 
         strSQL = "SELECT percentage1,percentage2 FROM percentage"
 

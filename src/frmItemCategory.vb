@@ -4,7 +4,7 @@ Public Class frmItemCategory
     Dim el As New ErrorLogger
     Private Sub frmItemCategory_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
-        Me.BackColor = General.Theme()
+        Me.BackColor = General.Theme
         GetData()
     End Sub
 

@@ -73,10 +73,12 @@ Partial Public Class frmMainForm
     ''' </summary>
     Private Sub mnuActivationCode_Click(sender As System.Object, e As System.EventArgs) Handles mnuActivationCode.Click
         'KEY GENERATION
-        frmGenerateKey.ShowDialog()
+        ' frmGenerateKey is left out of the build: it needs key routines that are not written (README).
+        'frmGenerateKey.ShowDialog()
     End Sub
     Private Sub mnuRegister_Click(sender As System.Object, e As System.EventArgs) Handles mnuRegister.Click
-        frmRegisterKey.ShowDialog()
+        ' frmRegisterKey is left out of the build with frmGenerateKey (README).
+        'frmRegisterKey.ShowDialog()
     End Sub
 
     Private Sub tsbDailyCash_Click(sender As System.Object, e As System.EventArgs) Handles tsbDailyCash.Click

@@ -85,7 +85,7 @@ Partial Public Class frmMonthlyReceiptPreview
 
 
         Catch ex As Exception
-            WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim strErrorMail As String
             strErrorMail = ex.Message & ControlChars.NewLine & ex.StackTrace & ControlChars.NewLine & "Error"
             SendEmail(strErrorMail)
@@ -261,7 +261,7 @@ Partial Public Class frmMonthlyReceiptPreview
             Me.StartPosition = FormStartPosition.CenterScreen
 
         Catch ex As Exception
-            WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim strErrorMail As String
             strErrorMail = ex.Message & ControlChars.NewLine & ex.StackTrace & ControlChars.NewLine & "Error"
             SendEmail(strErrorMail)
@@ -322,7 +322,7 @@ Partial Public Class frmMonthlyReceiptPreview
                 recCorporate = Nothing
 
             End If
-            WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim strErrorMail As String
             strErrorMail = ex.Message & ControlChars.NewLine & ex.StackTrace & ControlChars.NewLine & "Error"
             SendEmail(strErrorMail)

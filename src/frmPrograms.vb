@@ -111,7 +111,7 @@ ErrLabel:
         On Error Resume Next
         ' On Error Resume Next keeps a failing Close from raising a second error inside the
         ' handler.
-        If General.ConnADO.State = ConnectionState.Open Then
+        If General.HyperplusDB.State = ConnectionState.Open Then
             rsTemp.Close()
             rsTemp = Nothing
         End If

@@ -11,7 +11,7 @@ Partial Public Class frmStudentReport
     ''' descending. Clicking the same ascending column again switches it to descending, and any
     ''' other click sorts ascending.
     ''' </summary>
-    Private Sub lsbStudent_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs)
+    Private Sub lsbStudent_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles lsbStudent.ColumnClick
         Dim new_sorting_column As ColumnHeader = _
             lsbStudent.Columns(e.Column)
         Dim sort_order As System.Windows.Forms.SortOrder
@@ -47,7 +47,7 @@ Partial Public Class frmStudentReport
 
     End Sub
 
-    Private Sub lsbStudent_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lsbStudent_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lsbStudent.SelectedIndexChanged
         If lsbStudent.SelectedItems.Count > 0 Then
             For Each lsbitem As ListViewItem In lsbStudent.SelectedItems
                 GetStudentDetails(lsbitem.Text)

@@ -634,14 +634,14 @@ ValidateFormData_Error:
         lblRemarkType.Text = frmMainForm.lblTeacherRemark.Text
 
         'Get Theme for the application
-        Me.BackColor = General.Theme()
+        Me.BackColor = General.Theme
 
     End Sub
 
     Private Sub frmTeacherRemark_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Icon = My.Resources.elnetec
         'Get Theme for the application
-        Me.BackColor = General.Theme()
+        Me.BackColor = General.Theme
 
     End Sub
 

@@ -1,0 +1,20 @@
+''' <summary>A list or combo box entry: the text shown and the ID behind it.</summary>
+Public Class ListItemData
+
+    Public ItemText As String
+    Public ItemData As Integer
+
+    Public Sub New(ByVal text As String, ByVal data As Integer)
+        ItemText = text
+        ItemData = data
+    End Sub
+
+    Public Overrides Function ToString() As String
+        Return ItemText
+    End Function
+
+    Public Shared Narrowing Operator CType(ByVal item As ListItemData) As Integer
+        Return item.ItemData
+    End Operator
+
+End Class
