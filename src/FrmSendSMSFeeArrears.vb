@@ -222,8 +222,8 @@ Public Class frmSendSMSFeeArrears
     Public Function Decrypt(ByVal cipherText As String) As String
 
         'Protecting the pass phrase, salt, Hash Algorithm and iterations -------------------------------------------------------------------------------------------
-        Dim passPhrase As String = "YOUR_PASSPHRASE"
-        Dim saltValue As String = "YOUR_SALT_VALUE"
+        Dim passPhrase As String = "mySMSvalue"
+        Dim saltValue As String = "mySaltValue"
         Dim hashAlgorithm As String = "SHA1"
         Dim passwordIterations As Integer = 2
         Dim initVector As String = "@1B2c3D4e5F6g7H8"
@@ -349,8 +349,8 @@ Public Class frmSendSMSFeeArrears
         GetSMSDetails()
         Dim request As WebRequest
         Dim response As WebResponse
-        Dim server As String = "rslr.connectbind.com"
-        Dim port As String = "8080"
+        Dim server As String = My.Settings.SMSGatewayHost
+        Dim port As String = My.Settings.SMSGatewayPort
         Dim type As Integer = 0
         If Me.dgvArrears.RowCount > 0 Then
 

@@ -96,8 +96,8 @@ Public Class frmBusFeeReceiptPreview
         End Try
     End Sub
     Public Function Decrypt(ByVal cipherText As String) As String
-        Dim passPhrase As String = "SMS_PASSPHRASE_PLACEHOLDER" 'can be any string
-        Dim saltValue As String = "SMS_SALT_PLACEHOLDER" ' can be any string
+        Dim passPhrase As String = "mySMSvalue" 'can be any string
+        Dim saltValue As String = "mySaltValue" ' can be any string
         Dim hashAlgorithm As String = "SHA1" ' can be "MD5"
         Dim passwordIterations As Integer = 2 ' can be any number
         Dim initVector As String = "@1B2c3D4e5F6g7H8" ' must be 16 bytes
@@ -296,8 +296,8 @@ Public Class frmBusFeeReceiptPreview
         'This is the main function to send http request
         Dim myHttpWebRequest As WebRequest
         Dim myHttpWebResponse As WebResponse
-        Dim SMSServer As String = "rslr.connectbind.com"
-        Dim SMSPort As String = "8080"
+        Dim SMSServer As String = My.Settings.SMSGatewayHost
+        Dim SMSPort As String = My.Settings.SMSGatewayPort
         Dim messageType As Integer = 0
         Dim message As String = "FEES RECEIVED FROM:" + lblReceivedForm.Text + vbNewLine
         message = message + "CREDIT: GHC" + lblAmount.Text + vbNewLine

@@ -89,9 +89,9 @@ Public Class frmFeedingReceiptPreview
         End Try
     End Sub
     Public Function Decrypt(ByVal cipherText As String) As String
-        Dim passPhrase As String = "PASSPHRASE_PLACEHOLDER"
+        Dim passPhrase As String = "mySMSvalue"
         'Can be any string
-        Dim saltValue As String = "SALT_PLACEHOLDER"
+        Dim saltValue As String = "mySaltValue"
         'Can be any string
         Dim hashAlgorithm As String = "SHA1"
         'Can be either SHA1 or MD5
@@ -295,8 +295,8 @@ Public Class frmFeedingReceiptPreview
     ''' </summary>
     Private Sub SendSMS()
         Dim strResult As String
-        Dim Provider As String = "rslr.connectbind.com"
-        Dim Port As String = "8080"
+        Dim Provider As String = My.Settings.SMSGatewayHost
+        Dim Port As String = My.Settings.SMSGatewayPort
         Dim MessageType As Integer = 0
         Dim Message As String = "FEES RECEIVED FROM:" & lblReceivedForm.Text & vbNewLine
         Message = Message & "CREDIT: GHC" & lblAmount.Text & vbNewLine

@@ -117,7 +117,7 @@ Partial Public Class frmMainForm
         ListEditRecords = Nothing
     End Sub
 
-    Private Sub frmMainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Icon = My.Resources.elnetec
 

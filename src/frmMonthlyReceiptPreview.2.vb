@@ -105,8 +105,8 @@ Partial Public Class frmMonthlyReceiptPreview
     ''' CryptographicException.
     ''' </summary>
     Public Function Decrypt(ByVal cipherText As String) As String
-        Dim EncryptionKey As String = "<ENCRYPTION_KEY>"
-        Dim salt As String = "<SALT_VALUE>"
+        Dim EncryptionKey As String = "mySMSvalue"
+        Dim salt As String = "mySaltValue"
 
         Dim hashAlgorithm As String = "SHA1" 'RijndaelManaged parameters
         Dim passwordIterations As Integer = 2

@@ -194,8 +194,8 @@ Partial Public Class frmMonthlyReceiptPreview
     Private Sub SendSMS()
         Dim request As WebRequest
         Dim response As WebResponse
-        Dim sServer As String = "rslr.connectbind.com" 'smsserver
-        Dim sPort As String = "8080"                  'smsportnumber
+        Dim sServer As String = My.Settings.SMSGatewayHost 'smsserver
+        Dim sPort As String = My.Settings.SMSGatewayPort                  'smsportnumber
         Dim iType As Integer = 0                    'smstype 1 is FLash,0 normal
         Dim sMessage As String
         sMessage = "FEES RECEIVED FROM:" & Me.lblReceivedForm.Text & vbNewLine

@@ -722,8 +722,8 @@ Public Class frmPrintMonthlyBill
         ' This is a decryption function that turns the stored encrypted SMS password back into plain text.
         ' The same values must be supplied here as in the encryption to decrypt to the original value.
 
-        Dim passPhrase As String = "<PASS_PHRASE>"
-        Dim saltValue As String = "<SALT_VALUE>"
+        Dim passPhrase As String = "mySMSvalue"
+        Dim saltValue As String = "mySaltValue"
         Dim hashAlgorithm As String = "SHA1"             ' hashing algorithm used to derive the key
         Dim passwordIterations As Integer = 2                  ' number of times hashing algorithm is run
         Dim initVector As String = "@1B2c3D4e5F6g7H8" ' must be 16 bytes

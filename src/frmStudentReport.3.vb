@@ -455,8 +455,8 @@ Err_Handler:
 
     Private Sub SendSMS()
 
-        Dim serviceAddress As String = "rslr.connectbind.com"
-        Dim portNumber As String = "8080"
+        Dim serviceAddress As String = My.Settings.SMSGatewayHost
+        Dim portNumber As String = My.Settings.SMSGatewayPort
         Dim messageType As Integer = 0
         Dim messageBody As String = ""
         Dim destinationNumber As String = PhoneNum
@@ -512,8 +512,8 @@ Err_Handler:
     End Function
 
     Public Function Decrypt(ByVal cipherText As String) As String
-        Dim passPhrase As String = "YOUR_SMS_PASSPHRASE"
-        Dim saltValue As String = "YOUR_SALT_VALUE"
+        Dim passPhrase As String = "mySMSvalue"
+        Dim saltValue As String = "mySaltValue"
         Dim hashAlgorithm As String = "SHA1"
         Dim passwordIterations As Integer = 2
         Dim initVector As String = "@1B2c3D4e5F6g7H8"

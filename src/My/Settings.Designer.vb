@@ -131,6 +131,54 @@ Namespace My
             End Get
         End Property
 
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("rslr.connectbind.com")>
+        Public Property SMSGatewayHost() As String
+            Get
+                Return CType(Me("SMSGatewayHost"), String)
+            End Get
+            Set
+                Me("SMSGatewayHost") = Value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("8080")>
+        Public Property SMSGatewayPort() As String
+            Get
+                Return CType(Me("SMSGatewayPort"), String)
+            End Get
+            Set
+                Me("SMSGatewayPort") = Value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("mail.vendor.example")>
+        Public Property SmtpHost() As String
+            Get
+                Return CType(Me("SmtpHost"), String)
+            End Get
+            Set
+                Me("SmtpHost") = Value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("25")>
+        Public Property SmtpPort() As Integer
+            Get
+                Return CType(Me("SmtpPort"), Integer)
+            End Get
+            Set
+                Me("SmtpPort") = Value
+            End Set
+        End Property
+
         ' The typed TableAdapters read these two names; the program keeps its connection in DBConnection.
         Public ReadOnly Property GalvezaConnectionString() As String
             Get

@@ -1,0 +1,109 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs the tests' steps on one UI thread, as the program runs on one, and answers its modal
+''' dialogs as a user would: a queued answer for the next matching dialog, else a message box gets
+''' its default button. Every message box text is kept in Messages.
+''' </summary>
+Public Module Ui
+
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private ReadOnly answers As New List(Of Func(Of Form, Boolean))
+    Private ReadOnly pending As New HashSet(Of Form)
+    Private uiThread As Thread
+
+    ''' <summary>Runs the steps on the UI thread and waits for them.</summary>
+    Public Sub Run(ByVal steps As Action)
+        If uiThread Is Nothing Then
+            uiThread = New Thread(AddressOf Loop) With {.IsBackground = True}
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Dim done As New ManualResetEventSlim
+        work.Add(Sub()
+                     Try
+                         steps()
+                     Catch ex As Exception
+                         failure = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        If Not done.Wait(TimeSpan.FromMinutes(3)) Then
+            Throw New TimeoutException("The UI did not come back; messages: " & String.Join(" | ", Messages))
+        End If
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    Private Sub [Loop]()
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, AddressOf Tick
+        timer.Start()
+        For Each steps In work.GetConsumingEnumerable()
+            steps()
+        Next
+    End Sub
+
+    ''' <summary>The next modal dialog that <paramref name="handle"/> accepts (returns True) is its to answer.</summary>
+    Public Sub OnDialog(ByVal handle As Func(Of Form, Boolean))
+        answers.Add(handle)
+    End Sub
+
+    ''' <summary>The next message box is answered with this button.</summary>
+    Public Sub Answer(ByVal button As DialogResult)
+        OnDialog(Function(f)
+                     If Not IsMessageBox(f) Then Return False
+                     Messages.Add(MessageText(f))
+                     f.DialogResult = button
+                     Return True
+                 End Function)
+    End Sub
+
+    ''' <summary>The next modal form of type T is filled in and confirmed by <paramref name="fill"/>.</summary>
+    Public Sub OnForm(Of T As Form)(ByVal fill As Action(Of T))
+        OnDialog(Function(f)
+                     If Not TypeOf f Is T Then Return False
+                     pending.Add(f)
+                     f.BeginInvoke(Sub()
+                                       pending.Remove(f)
+                                       fill(DirectCast(f, T))
+                                   End Sub)
+                     Return True
+                 End Function)
+    End Sub
+
+    ''' <summary>Lets the program handle what is queued for it (loads, timers, invoked clicks).</summary>
+    Public Sub Pump(Optional ByVal milliseconds As Integer = 200)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While Now < until
+    End Sub
+
+    Public Function IsMessageBox(ByVal f As Form) As Boolean
+        Return f.GetType().Name = "MessageBoxForm"
+    End Function
+
+    Public Function MessageText(ByVal f As Form) As String
+        Return CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+    End Function
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible OrElse Not f.Modal OrElse pending.Contains(f) Then Continue For
+            Dim handler = answers.FirstOrDefault(Function(a) a(f))
+            If handler IsNot Nothing Then
+                answers.Remove(handler)
+            ElseIf IsMessageBox(f) Then
+                Messages.Add(MessageText(f))
+                Dim buttons = DirectCast(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
+                f.DialogResult = buttons(0).DialogResult
+            End If
+        Next
+    End Sub
+
+End Module
