@@ -11,16 +11,16 @@ Public Class frmAddToStudentBill
 
     Private Sub tsbSave_Click(sender As Object, e As EventArgs) Handles tsbSave.Click
         If ValidateFormData() = False Then Exit Sub
-        ' The amount is handed back to frmTermlyBill before the database write, so it is set even
+        ' The amount is handed back to Bill before the database write, so it is set even
         ' if the write later fails.
-        frmTermlyBill.AmountAddFromAddToStudentBill = CDec(txtAmount.Text)
+        Bill.AmountAddFromAddToStudentBill = CDec(txtAmount.Text)
         ' Option Compare Text makes this match case-insensitive, and any other Tag value means
         ' edit.
         If Me.Tag = "Add" = True Then
-            frmTermlyBill.lblNewValue.Text = txtAmount.Text
+            Bill.lblNewValue.Text = txtAmount.Text
             AddFee()
         Else
-            frmTermlyBill.lblNewValue.Text = txtAmount.Text
+            Bill.lblNewValue.Text = txtAmount.Text
             EditFee()
         End If
         ClearForm()
@@ -63,15 +63,15 @@ Public Class frmAddToStudentBill
         End If
         ' This runs after ClearForm and GetFee, so in Add mode the origin value is empty and in
         ' edit mode it is the row's current amount.
-        frmTermlyBill.lblOriginValue.Text = txtAmount.Text
+        Bill.lblOriginValue.Text = txtAmount.Text
     End Sub
 
     Private Sub GetFee()
         Try
             ' Cells 0, 1 and 2 of the selected grid row hold the fee name, currency and amount.
-            txtFeeName.Text = frmTermlyBill.dgvFees.CurrentRow.Cells(0).Value
-            txtCurrency.Text = frmTermlyBill.dgvFees.CurrentRow.Cells(1).Value
-            txtAmount.Text = frmTermlyBill.dgvFees.CurrentRow.Cells(2).Value
+            txtFeeName.Text = Bill.dgvFees.CurrentRow.Cells(0).Value
+            txtCurrency.Text = Bill.dgvFees.CurrentRow.Cells(1).Value
+            txtAmount.Text = Bill.dgvFees.CurrentRow.Cells(2).Value
         Catch ex As Exception
             ' Errors are logged and emailed, not shown, so the form still opens with whatever
             ' fields were filled.
@@ -98,7 +98,7 @@ Public Class frmAddToStudentBill
 
             ' Index points at the last grid row, whose colColumnName holds the highest bill slot
             ' in use.
-            Index = Val(frmTermlyBill.txtRowCount.Text) - 1
+            Index = Val(Bill.txtRowCount.Text) - 1
 
             If cboScholarship.Text = "Scholarship, Bursary, Discount etc" = True Then
                 ' This fee type is stored as a negative, so an amount of 500 is saved as -500.
@@ -108,39 +108,39 @@ Public Class frmAddToStudentBill
             End If
 
             ' Slots run up to 30, so a last slot above 29 means the bill is full.
-            If frmTermlyBill.dgvFees.Rows(Index).Cells("colColumnName").Value > 29 = True Then
-                frmTermlyBill.AddBillAccepted = False
+            If Bill.dgvFees.Rows(Index).Cells("colColumnName").Value > 29 = True Then
+                Bill.AddBillAccepted = False
 
                 MsgBox("You have exhausted the number of items you can add to a bill. The limit is 30 items. If there exist more items to be added please join two or more items together. Example PTA & SRC etc.")
             Else
-                frmTermlyBill.AddBillAccepted = True
+                Bill.AddBillAccepted = True
 
                 ' Only one of these branches runs, because all of them test the same value. A last
                 ' slot of 27 writes the new fee to ColName28 and Col28. Any value below 26 writes
                 ' to slot 26.
-                If frmTermlyBill.dgvFees.Rows(Index).Cells("colColumnName").Value < 26 = True Then
+                If Bill.dgvFees.Rows(Index).Cells("colColumnName").Value < 26 = True Then
                     SQL = "UPDATE tblStudentBill SET " & "ColName" & 26 & "=" & DBText(txtFeeName.Text) & ", " & "Col" & 26 & "=" & _
-                           DBNum(CStr(Amount)) & " WHERE StudentID=" & DBText(frmTermlyBill.lblStudentID.Text) & " AND " & "Term" & "=" & DBText(frmTermlyBill.cboTerm.Text) & " AND " & "AcademicYear" & "=" & DBText(frmTermlyBill.cboAcademicYear.Text)
+                           DBNum(CStr(Amount)) & " WHERE StudentID=" & DBText(Bill.lblStudentID.Text) & " AND " & "Term" & "=" & DBText(Bill.cboTerm.Text) & " AND " & "AcademicYear" & "=" & DBText(Bill.cboAcademicYear.Text)
                     ExecuteSQL(SQL)
                 End If
-                If frmTermlyBill.dgvFees.Rows(Index).Cells("colColumnName").Value = 26 = True Then
+                If Bill.dgvFees.Rows(Index).Cells("colColumnName").Value = 26 = True Then
                     SQL = "UPDATE tblStudentBill SET " & "ColName" & 27 & "=" & DBText(txtFeeName.Text) & ", " & "Col" & 27 & "=" & _
-                           DBNum(CStr(Amount)) & " WHERE StudentID=" & DBText(frmTermlyBill.lblStudentID.Text) & " AND " & "Term" & "=" & DBText(frmTermlyBill.cboTerm.Text) & " AND " & "AcademicYear" & "=" & DBText(frmTermlyBill.cboAcademicYear.Text)
+                           DBNum(CStr(Amount)) & " WHERE StudentID=" & DBText(Bill.lblStudentID.Text) & " AND " & "Term" & "=" & DBText(Bill.cboTerm.Text) & " AND " & "AcademicYear" & "=" & DBText(Bill.cboAcademicYear.Text)
                     ExecuteSQL(SQL)
                 End If
-                If frmTermlyBill.dgvFees.Rows(Index).Cells("colColumnName").Value = 27 = True Then
+                If Bill.dgvFees.Rows(Index).Cells("colColumnName").Value = 27 = True Then
                     SQL = "UPDATE tblStudentBill SET " & "ColName" & 28 & "=" & DBText(txtFeeName.Text) & ", " & "Col" & 28 & "=" & _
-                           DBNum(CStr(Amount)) & " WHERE StudentID=" & DBText(frmTermlyBill.lblStudentID.Text) & " AND " & "Term" & "=" & DBText(frmTermlyBill.cboTerm.Text) & " AND " & "AcademicYear" & "=" & DBText(frmTermlyBill.cboAcademicYear.Text)
+                           DBNum(CStr(Amount)) & " WHERE StudentID=" & DBText(Bill.lblStudentID.Text) & " AND " & "Term" & "=" & DBText(Bill.cboTerm.Text) & " AND " & "AcademicYear" & "=" & DBText(Bill.cboAcademicYear.Text)
                     ExecuteSQL(SQL)
                 End If
-                If frmTermlyBill.dgvFees.Rows(Index).Cells("colColumnName").Value = 28 = True Then
+                If Bill.dgvFees.Rows(Index).Cells("colColumnName").Value = 28 = True Then
                     SQL = "UPDATE tblStudentBill SET " & "ColName" & 29 & "=" & DBText(txtFeeName.Text) & ", " & "Col" & 29 & "=" & _
-                           DBNum(CStr(Amount)) & " WHERE StudentID=" & DBText(frmTermlyBill.lblStudentID.Text) & " AND " & "Term" & "=" & DBText(frmTermlyBill.cboTerm.Text) & " AND " & "AcademicYear" & "=" & DBText(frmTermlyBill.cboAcademicYear.Text)
+                           DBNum(CStr(Amount)) & " WHERE StudentID=" & DBText(Bill.lblStudentID.Text) & " AND " & "Term" & "=" & DBText(Bill.cboTerm.Text) & " AND " & "AcademicYear" & "=" & DBText(Bill.cboAcademicYear.Text)
                     ExecuteSQL(SQL)
                 End If
-                If frmTermlyBill.dgvFees.Rows(Index).Cells("colColumnName").Value = 29 = True Then
+                If Bill.dgvFees.Rows(Index).Cells("colColumnName").Value = 29 = True Then
                     SQL = "UPDATE tblStudentBill SET " & "ColName" & 30 & "=" & DBText(txtFeeName.Text) & ", " & "Col" & 30 & "=" & _
-                           DBNum(CStr(Amount)) & " WHERE StudentID=" & DBText(frmTermlyBill.lblStudentID.Text) & " AND " & "Term" & "=" & DBText(frmTermlyBill.cboTerm.Text) & " AND " & "AcademicYear" & "=" & DBText(frmTermlyBill.cboAcademicYear.Text)
+                           DBNum(CStr(Amount)) & " WHERE StudentID=" & DBText(Bill.lblStudentID.Text) & " AND " & "Term" & "=" & DBText(Bill.cboTerm.Text) & " AND " & "AcademicYear" & "=" & DBText(Bill.cboAcademicYear.Text)
                     ExecuteSQL(SQL)
                 End If
             End If
@@ -162,16 +162,16 @@ Public Class frmAddToStudentBill
         Dim dr As SqlDataReader
         Try
 
-            frmTermlyBill.EditBillAccepted = True
+            Bill.EditBillAccepted = True
 
             ' Cells 4 and 5 hold the table column names for this fee's name and amount, so the
             ' edit writes back to the same slot.
-            FName = frmTermlyBill.dgvFees.CurrentRow.Cells(4).Value
-            Famount = frmTermlyBill.dgvFees.CurrentRow.Cells(5).Value
+            FName = Bill.dgvFees.CurrentRow.Cells(4).Value
+            Famount = Bill.dgvFees.CurrentRow.Cells(5).Value
 
             ' The amount is written as typed, and no negation is applied here.
             SQL = "UPDATE tblStudentBill SET " & FName & "=" & DBText(txtFeeName.Text) & ", " & Famount & "=" _
-                   & DBNum(txtAmount.Text) & " WHERE StudentID=" & DBText(frmTermlyBill.lblStudentID.Text) & " AND Term=" & DBText(frmTermlyBill.cboTerm.Text) & " AND AcademicYear=" & DBText(frmTermlyBill.cboAcademicYear.Text)
+                   & DBNum(txtAmount.Text) & " WHERE StudentID=" & DBText(Bill.lblStudentID.Text) & " AND Term=" & DBText(Bill.cboTerm.Text) & " AND AcademicYear=" & DBText(Bill.cboAcademicYear.Text)
 
             ExecuteSQL(SQL)
 
@@ -193,8 +193,8 @@ Public Class frmAddToStudentBill
         Dim dr As SqlDataReader
         Try
 
-            FName = frmTermlyBill.dgvFees.CurrentRow.Cells(4).Value
-            Famount = frmTermlyBill.dgvFees.CurrentRow.Cells(5).Value
+            FName = Bill.dgvFees.CurrentRow.Cells(4).Value
+            Famount = Bill.dgvFees.CurrentRow.Cells(5).Value
 
             ExecuteSQL(SQL)
 
@@ -215,10 +215,10 @@ Public Class frmAddToStudentBill
     Private Sub txtAmount_KeyDown(sender As Object, e As KeyEventArgs) Handles txtAmount.KeyDown
         If e.KeyCode = Keys.Enter = True Then
             If Me.Tag = "Add" = True Then
-                frmTermlyBill.lblNewValue.Text = txtAmount.Text
+                Bill.lblNewValue.Text = txtAmount.Text
                 AddFee()
             Else
-                frmTermlyBill.lblNewValue.Text = txtAmount.Text
+                Bill.lblNewValue.Text = txtAmount.Text
                 EditFee()
             End If
             ClearForm()

@@ -189,7 +189,7 @@ Public Class frmBusFeeReceiptPreview
             Else
                 '  This is an update of an old receipt that is being retrieved
                 'and passed on to the ReceiptPreview form
-                lblDate.Text = Receipt.dtpReceivedDate.Value
+                lblDate.Text = frmReceiveBusFee.dtpReceivedDate.Value
                 lblCurrency.Text = "GHANA CEDIS"
                 lblReceivedForm.Text = frmRetrieveReceipt.rtbReceivedFrom.Text.ToUpper
                 lblPaymentMode.Text = (frmRetrieveReceipt.txtCash.Text + "/" + frmRetrieveReceipt.txtCheque.Text + "/" + frmRetrieveReceipt.txtPostalOrder.Text + "/" + frmRetrieveReceipt.txtPayInSlip.Text).ToUpper()
@@ -252,7 +252,7 @@ Public Class frmBusFeeReceiptPreview
             chkSendText.Visible = False
             GetFormImage()
             CalculateBalance()
-            If Receipt.lblPhoneSMS.Text <> String.Empty Then
+            If frmReceiveBusFee.lblPhoneSMS.Text <> String.Empty Then
                 If chkSendText.Checked = True Then
                     SendSMS()
                 End If
@@ -308,7 +308,7 @@ Public Class frmBusFeeReceiptPreview
         'Force delivery reports
         Dim reportType As Integer
         reportType = 1
-        Dim number As String = "233" & Replace(Receipt.lblPhoneSMS.Text, 0, "", 1, 1, CompareMethod.Text)
+        Dim number As String = "233" & Replace(frmReceiveBusFee.lblPhoneSMS.Text, 0, "", 1, 1, CompareMethod.Text)
         Dim result As String = ""
 
         Dim URL As String = "http://" & SMSServer & ":" & SMSPort & "/bulksms/bulksms?" & "username=" & UserName & "&password=" & Password & "&type=" & messageType & "&dlr=" & reportType & "&destination=" & number & "&source=" & SenderName & "&message=" & message & ""
@@ -321,7 +321,7 @@ Public Class frmBusFeeReceiptPreview
             Dim myRead As StreamReader = New StreamReader(myHttpWebResponse.GetResponseStream())
             result = myRead.ReadToEnd()
             myHttpWebResponse.Close()
-            MsgBox("Message(s) send to recepient: Tel " + Receipt.lblPhoneSMS.Text, vbOKOnly, "ElneTec")
+            MsgBox("Message(s) send to recepient: Tel " + frmReceiveBusFee.lblPhoneSMS.Text, vbOKOnly, "ElneTec")
         Catch expected As Exception
             result = "Request Timeout: Message failed - Note: This message usually displays when  you don't have enough credit for SMS or you are presently not connected to the internet."
             MsgBox(result)
@@ -411,7 +411,7 @@ Public Class frmBusFeeReceiptPreview
                 rst = Nothing
             End If
             If counter > 0 Then
-                Dim newBalance As Decimal = (CType(prevPayment, Double) + Val(Receipt.rtbAmountPaid.Text))
+                Dim newBalance As Decimal = (CType(prevPayment, Double) + Val(frmReceiveBusFee.rtbAmountPaid.Text))
                 Me.Cursor = Cursors.WaitCursor
                 strSQL = "UPDATE tblTotalTransportbill SET amountpaid =" + General.DBNum(newBalance) + " where studentid=" + General.DBText(frmReceiveBusFee.lblStudentID.Text)
                 General.ExecuteSQL(strSQL)

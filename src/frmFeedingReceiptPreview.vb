@@ -168,7 +168,7 @@ Public Class frmFeedingReceiptPreview
                 ' advanced value. A stored 41 at open gives SFD42 here.
                 GetAutomaticReceiptID()
             Else
-                lblDate.Text = Receipt.dtpReceivedDate.Value
+                lblDate.Text = frmReceiveFeedingFee.dtpReceivedDate.Value
                 lblCurrency.Text = "GHANA CEDIS"
                 lblReceivedForm.Text = frmReceiveFeedingFee.rtbReceivedFrom.Text.ToUpper
                 lblPaymentMode.Text = "CASH"
@@ -243,7 +243,7 @@ Public Class frmFeedingReceiptPreview
             ' Me.Balance in the text, so this call must stay before it.
             CalculateBalance()
 
-            If Not Receipt.lblPhoneSMS.Text = String.Empty Then
+            If Not frmReceiveFeedingFee.lblPhoneSMS.Text = String.Empty Then
                 If chkSendText.Checked = True Then
                     SendSMS()
                 End If
@@ -314,7 +314,7 @@ Public Class frmFeedingReceiptPreview
         'Delivery report 1=yes 0=no
         Dim DeliveryReport As Integer = 1
         'recipent phone number format e.g 23300000000
-        Dim Destination As String = "233" & Replace(Receipt.lblPhoneSMS.Text, 0, "", 1, 1)
+        Dim Destination As String = "233" & Replace(frmReceiveFeedingFee.lblPhoneSMS.Text, 0, "", 1, 1)
 
         Dim StrRes As String = ""
         Dim request As String = "http://" & Provider & ":" & Port & "/bulksms/bulksms?" & "username=" & Me.UserName & "&password=" & Password & "&type=" & MessageType & "&dlr=" & DeliveryReport & "&destination=" & Destination & "&source=" & SenderName & "&message=" & Message
@@ -329,7 +329,7 @@ Public Class frmFeedingReceiptPreview
             Dim oStreamReader As New System.IO.StreamReader(oResponse.GetResponseStream())
             StrRes = oStreamReader.ReadToEnd()
             oResponse.Close()
-            MsgBox("Message(s) send to recepient: Tel " & Receipt.lblPhoneSMS.Text, MsgBoxStyle.OkOnly, "ElneTec")
+            MsgBox("Message(s) send to recepient: Tel " & frmReceiveFeedingFee.lblPhoneSMS.Text, MsgBoxStyle.OkOnly, "ElneTec")
         Catch ex As Exception
             ' Every exception, not only a timeout, ends here with the same message. The reply in
             ' StrRes is not inspected, so any answer without an exception is reported as sent.
@@ -426,7 +426,7 @@ Public Class frmFeedingReceiptPreview
             If CheckBillExists > 0 Then 'update if the bill already exists
 
                 ' A previous 300 plus a payment of 100 stores 400.
-                Dim Val3 As Decimal = System.Convert.ToDouble(PreviousPaid) + Val(Receipt.rtbAmountPaid.Text)
+                Dim Val3 As Decimal = System.Convert.ToDouble(PreviousPaid) + Val(frmReceiveFeedingFee.rtbAmountPaid.Text)
                 Me.Cursor = Cursors.WaitCursor
                 strSQLBill = "UPDATE tblTotalTransportbill SET amountpaid =" & General.DBNum(Val3) & " where studentid=" & General.DBText(frmReceiveFeedingFee.lblStudentID.Text)
                 General.ExecuteSQL(strSQLBill)

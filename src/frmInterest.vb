@@ -163,7 +163,7 @@ DbErrorHandler:
     ''' There is no Return, so this always yields 0.
     ''' </summary>
     Public Overrides Function PrintRecord() As Integer
-        frmPrintSetupData.Tag = "Remark Values"
+        frmPrintSetupData.Tag = "Interest Values"
         frmPrintSetupData.Show()
     End Function
 

@@ -709,7 +709,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
-        frmTermlyBillCopy.Show()
+        Bill.Show()
 
     End Sub
 

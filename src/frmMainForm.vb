@@ -503,12 +503,12 @@ Partial Public Class frmMainForm
 
 
     Private Sub mnuReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReceipt.Click
-        Receipt.Show()
+        frmReceiveMonthlyFees.Show()
     End Sub
 
 
     Private Sub mnuBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBill.Click
-        frmTermlyBill.Show()
+        Bill.Show()
 
     End Sub
     Private Sub mnuBillSetUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -586,7 +586,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuGeneralAccounts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGeneralAccounts.Click
-        frmFrontAccounting.Show()
+        frmAccountDetails.Show()
     End Sub
 
     Private Sub mnuNationality_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNationality.Click
@@ -678,7 +678,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub AccountingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        frmFrontAccounting.Show()
+        frmAccountDetails.Show()
     End Sub
 
     Private Sub tsbAddStaff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAddStaff.Click
@@ -694,8 +694,7 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' The toolbar bill button opens Bill, while mnuBill opens frmTermlyBill. The two entry points
-    ''' lead to different screens.
+    ''' The toolbar bill button and mnuBill both open Bill, the termly bill screen.
     ''' </summary>
     Private Sub tsbBill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbBill.Click
         Bill.Show()
@@ -723,7 +722,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub tsbGeneralLedger_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbGeneralLedger.Click
-        frmFrontAccounting.Show()
+        frmAccountDetails.Show()
     End Sub
 
     Private Sub tsbStaffInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbStaffInfo.Click
@@ -751,7 +750,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub tsbReceipt_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbReceipt.Click
-        Receipt.Show()
+        frmReceiveMonthlyFees.Show()
     End Sub
 
     Private Sub tsbPercentage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPercentage.Click

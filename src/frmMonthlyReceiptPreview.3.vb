@@ -281,7 +281,7 @@ Partial Public Class frmMonthlyReceiptPreview
                     & "itemname=" & General.DBText(frmRetrieveReceipt.rtbSchoolFees.Text) & ","
                 strSql = strSql & "unitprice=" & General.DBNum(Val(frmRetrieveReceipt.rtbAmountPaid.Text)) & ","
                 strSql = strSql & "TotalPrice=" & General.DBNum(Val(frmRetrieveReceipt.rtbAmountDue.Text)) & ","
-                strSql = strSql & "paymentdate=" & General.DBDate(Receipt.dtpReceivedDate.Value) & ","
+                strSql = strSql & "paymentdate=" & General.DBDate(frmReceiveMonthlyFees.dtpReceivedDate.Value) & ","
                 strSql = strSql & "receiptno=" & General.DBText(frmRetrieveReceipt.lblReceiptNo.Text) & ","
                 strSql = strSql & "paymentType=" & General.DBText("Receipt") & ","
                 strSql = strSql & "receivedfrom=" & General.DBText(PayerName) & ","

@@ -559,13 +559,13 @@ Public Class frmReceiveBusFee
 
     Private Sub rtbAmountPaid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles rtbAmountPaid.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' These are the same two checks as the Preview button, but this path opens
-            ' frmReceiptPreview, while the button opens frmBusFeeReceiptPreview.
+            ' These are the same two checks as the Preview button, and this path opens the same
+            ' frmBusFeeReceiptPreview.
             If FindBill() = False Then Exit Sub
             If ValidateFormData() = False Then Exit Sub
             ' Tag is set before ShowDialog so the value is already in place when the dialog opens.
-            frmReceiptPreview.Tag = "New"
-            frmReceiptPreview.ShowDialog()
+            frmBusFeeReceiptPreview.Tag = "New"
+            frmBusFeeReceiptPreview.ShowDialog()
         End If
     End Sub
 

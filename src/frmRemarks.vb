@@ -162,7 +162,7 @@ LocalErr:
 
         'Show the print setup form for the setup data.
 
-        frmPrintSetupData.Tag = "Interest Values"
+        frmPrintSetupData.Tag = "Remark Values"
         frmPrintSetupData.Show()
 
     End Function

@@ -525,8 +525,8 @@ L0:
             Exit Sub
         Else
             ' The Tag is set before ShowDialog so it is already in place when the dialog opens.
-            frmReceiptPreview.Tag = "Retrieve"
-            frmReceiptPreview.ShowDialog()
+            frmMonthlyReceiptPreview.Tag = "Retrieve"
+            frmMonthlyReceiptPreview.ShowDialog()
         End If
     End Sub
 

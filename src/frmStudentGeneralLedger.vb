@@ -55,7 +55,7 @@ Public Class frmStudentGeneralLedger
                     SqlStudentID = frmFullPayment.txtStudent_ID.Text
                     Me.lblStudentID.Text = SqlStudentID
                 Else
-                    SqlStudentID = frmTermlyBillCopy.lblStudentID.Text
+                    SqlStudentID = Bill.lblStudentID.Text
                     Me.lblStudentID.Text = SqlStudentID
                 End If
 

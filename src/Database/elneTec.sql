@@ -1,9 +1,10 @@
 -- elneTec database: the tables and views the program uses that no code of the program creates,
 -- and the rows the first start needs. Tables and views that frmUpdateDB creates are left to
 -- System Setup > Administrative Tools > Update Database, which is meant to run on a database made from this script.
--- Exceptions, both kept identical to the code that also creates them: tempcontinuousassessment (frmMoveCA copies
--- ContinuousAssessment into it with INSERT ... SELECT *, so it needs all of its columns) and tblStudentCredit
--- (vw_FeePaymentStatus reads it).
+-- Two exceptions: tempcontinuousassessment, made here with all of ContinuousAssessment's columns because frmMoveCA copies
+-- into it with INSERT ... SELECT * (the CREATE in frmMoveCA/frmUpdateDB lacks the six columns the ALTERs add to
+-- ContinuousAssessment), and tblStudentCredit, with the columns of frmUpdateDB.2.vb, because vw_FeePaymentStatus reads it.
+-- frmUpdateDB.23.vb re-creates vwStudentClass, vwStudentDetails, vwStudentInformation and vw_FeePaymentStatus with the same text.
 -- Same column order, for INSERT x SELECT * FROM y: Student/OldStudents, studentotherinfo/oldstudentotherinfo,
 -- studentsubject/oldstudentsubject, ContinuousAssessment/CAPastStudents/tempcontinuousassessment.
 
@@ -126,13 +127,11 @@ CREATE TABLE [dbo].[attendance] (
 )
 GO
 CREATE TABLE [dbo].[tblweeklyattendance] (
-    [ID] [int] IDENTITY(1,1) NOT NULL, [StudentID] [varchar](50), [WeekName] [varchar](50), [Term] [varchar](15),
-    [AcademicYear] [varchar](15), [ClassID] [int], [Day1] [varchar](10), [Day2] [varchar](10), [Day3] [varchar](10),
-    [Day4] [varchar](10), [Day5] [varchar](10)
+    [StudentID] [varchar](50), [WeekName] [varchar](50), [Term] [varchar](15), [AcademicYear] [varchar](15), [ClassID] [int],
+    [Day1] [varchar](10), [Day2] [varchar](10), [Day3] [varchar](10), [Day4] [varchar](10), [Day5] [varchar](10)
 )
 GO
 CREATE TABLE [dbo].[tblpromotecriteria] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [class] [int],
     [subject] [int],
     [mark] [decimal](18, 2)
@@ -147,11 +146,10 @@ CREATE TABLE [dbo].[staff] (
 )
 GO
 CREATE TABLE [dbo].[oldstaff] (
-    [id] [int] IDENTITY(1,1) NOT NULL, [staffID] [varchar](50), [firstname] [varchar](100), [middlename] [varchar](100),
-    [lastname] [varchar](100), [sex] [int], [maritalstatus] [int], [datebirth] [datetime], [dateemployed] [datetime],
-    [department] [int], [position] [varchar](100), [qualifications] [varchar](4000), [phone] [varchar](100),
-    [email] [varchar](100), [salary] [varchar](50), [physicaladdress] [varchar](4000), [postaladdress] [varchar](4000),
-    [image] [varchar](400)
+    [staffID] [varchar](50), [firstname] [varchar](100), [middlename] [varchar](100), [lastname] [varchar](100), [sex] [int],
+    [maritalstatus] [int], [datebirth] [datetime], [dateemployed] [datetime], [department] [int], [position] [varchar](100),
+    [qualifications] [varchar](4000), [phone] [varchar](100), [email] [varchar](100), [salary] [varchar](50),
+    [physicaladdress] [varchar](4000), [postaladdress] [varchar](4000), [image] [varchar](400)
 )
 GO
 CREATE TABLE [dbo].[staffotherinfo] (
@@ -260,17 +258,14 @@ CREATE TABLE [dbo].[Year] (
 )
 GO
 CREATE TABLE [dbo].[studentIDPrefix] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [prefix] [varchar](20)
 )
 GO
 CREATE TABLE [dbo].[tblReOpeningDate] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [OpeningDate] [datetime]
 )
 GO
 CREATE TABLE [dbo].[tblExchangeRate] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [ExchangeRate] [decimal](18, 2)
 )
 GO
@@ -321,7 +316,6 @@ CREATE TABLE [dbo].[tblCodes] (
 )
 GO
 CREATE TABLE [dbo].[tblTax] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [TaxName] [varchar](50),
     [Amount] [decimal](18, 2)
 )
@@ -371,7 +365,6 @@ CREATE TABLE [dbo].[Activity] (
 )
 GO
 CREATE TABLE [dbo].[GroupActivity] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [GroupID] [int],
     [ActivityID] [int]
 )
@@ -471,7 +464,6 @@ CREATE TABLE [dbo].[tblBillsMerge] (
 )
 GO
 CREATE TABLE [dbo].[tblBillMerge] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [StudentID] [varchar](50)
 )
 GO
@@ -483,7 +475,6 @@ CREATE TABLE [dbo].[Totalbill] (
 )
 GO
 CREATE TABLE [dbo].[BillSetup] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [StudentID] [varchar](50),
     [Amount] [decimal](18, 2),
     [Type] [varchar](100),
@@ -498,7 +489,6 @@ CREATE TABLE [dbo].[BillPayable] (
 )
 GO
 CREATE TABLE [dbo].[tblDebitCredit] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [StudentID] [varchar](50),
     [Debit] [decimal](18, 2),
     [Credit] [decimal](18, 2),
@@ -512,8 +502,8 @@ CREATE TABLE [dbo].[feesPaid] (
     [paymenttype] [varchar](50), [receivedfrom] [varchar](150), [academicyear] [varchar](15), [cashpayment] [varchar](5),
     [chequepayment] [varchar](5), [bankdraft] [varchar](5), [payinslip] [varchar](5), [chequeamount] [decimal](18, 2),
     [ReceivedBy] [varchar](100), [bankdraftamount] [varchar](50), [payinslipamount] [varchar](50), [draftreceiptno] [varchar](50),
-    [chequeno] [varchar](50), [Bank] [varchar](100), [Branch] [varchar](100), [PayInSlipNo] [varchar](50), [AmtPaid] [decimal](18,
-    2)
+    [chequeno] [varchar](50), [Bank] [varchar](100), [Branch] [varchar](100), [PayInSlipNo] [varchar](50),
+    [AmtPaid] [decimal](18, 2)
 )
 GO
 CREATE TABLE [dbo].[feePaid] (
@@ -566,7 +556,6 @@ CREATE TABLE [dbo].[tblAccounts] (
 )
 GO
 CREATE TABLE [dbo].[tblEntry] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [TransID] [varchar](50),
     [TransactionDate] [datetime],
     [AccountType] [int],
@@ -749,7 +738,6 @@ CREATE TABLE [dbo].[tblItemLocQty] (
 )
 GO
 CREATE TABLE [dbo].[tblItemUoM] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [ItemCode] [varchar](50),
     [StandardUoM] [int],
     [ShipUoM] [int],
@@ -757,7 +745,6 @@ CREATE TABLE [dbo].[tblItemUoM] (
 )
 GO
 CREATE TABLE [dbo].[tblProductVendors] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [VendorID] [int],
     [ItemCode] [varchar](50),
     [UnitPrice] [decimal](18, 2),
@@ -765,20 +752,19 @@ CREATE TABLE [dbo].[tblProductVendors] (
 )
 GO
 CREATE TABLE [dbo].[tblItemsIssued] (
-    [ID] [int] IDENTITY(1,1) NOT NULL, [issueNo] [int], [Itemcode] [varchar](50), [ItemName] [varchar](100), [CategoryID] [int],
-    [Qty] [decimal](18, 2), [Price] [decimal](18, 2), [SubTotal] [decimal](18, 2), [GrandTotal] [decimal](18, 2),
-    [IssuedBy] [varchar](100), [IssuedDate] [datetime], [Receiver] [varchar](100), [Remark] [varchar](250)
+    [issueNo] [int], [Itemcode] [varchar](50), [ItemName] [varchar](100), [CategoryID] [int], [Qty] [decimal](18, 2),
+    [Price] [decimal](18, 2), [SubTotal] [decimal](18, 2), [GrandTotal] [decimal](18, 2), [IssuedBy] [varchar](100),
+    [IssuedDate] [datetime], [Receiver] [varchar](100), [Remark] [varchar](250)
 )
 GO
 CREATE TABLE [dbo].[tblIssues] (
     [ID] [int] IDENTITY(1,1) NOT NULL, [ReceiptNo] [varchar](50), [DateIssued] [datetime], [ItemCode] [varchar](50),
-    [Article] [varchar](100), [Qty] [decimal](18, 2), [Unit] [varchar](50), [UnitPrice] [decimal](18, 2), [Discount] [decimal](18,
-    2), [TotalPrice] [decimal](18, 2), [Class] [int], [IssueTo] [varchar](100), [SaleType] [varchar](50),
+    [Article] [varchar](100), [Qty] [decimal](18, 2), [Unit] [varchar](50), [UnitPrice] [decimal](18, 2),
+    [Discount] [decimal](18, 2), [TotalPrice] [decimal](18, 2), [Class] [int], [IssueTo] [varchar](100), [SaleType] [varchar](50),
     [EnteredBy] [varchar](100)
 )
 GO
 CREATE TABLE [dbo].[tblProductMovement] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [ItemCode] [varchar](50),
     [MovementDate] [datetime],
     [Region] [varchar](100),
@@ -798,9 +784,9 @@ CREATE TABLE [dbo].[tblPrintOrderHistory] (
 )
 GO
 CREATE TABLE [dbo].[sales] (
-    [ID] [int] IDENTITY(1,1) NOT NULL, [receiptno] [varchar](50), [dateofsale] [datetime], [customername] [varchar](100),
-    [itemcode] [varchar](50), [itemname] [varchar](100), [itemcategory] [varchar](50), [unitprice] [decimal](18, 2),
-    [quantity] [int], [totalcost] [decimal](18, 2), [discountpercentage] [decimal](18, 2), [discountamount] [decimal](18, 2),
+    [receiptno] [varchar](50), [dateofsale] [datetime], [customername] [varchar](100), [itemcode] [varchar](50),
+    [itemname] [varchar](100), [itemcategory] [varchar](50), [unitprice] [decimal](18, 2), [quantity] [int],
+    [totalcost] [decimal](18, 2), [discountpercentage] [decimal](18, 2), [discountamount] [decimal](18, 2),
     [taxespercentage] [decimal](18, 2), [taxamount] [decimal](18, 2), [totalbill] [decimal](18, 2)
 )
 GO
@@ -810,13 +796,12 @@ CREATE TABLE [dbo].[customerCreditLimit] (
 )
 GO
 CREATE TABLE [dbo].[tblClientContact] (
-    [ID] [int] IDENTITY(1,1) NOT NULL, [ClientID] [int], [Address] [varchar](250), [PostalAddress] [varchar](250), [Region] [int],
-    [City] [varchar](50), [Phone1] [varchar](50), [Phone2] [varchar](50), [CellPhone] [varchar](50), [Fax] [varchar](50),
-    [Email1] [varchar](100), [Email2] [varchar](100), [Website] [varchar](100)
+    [ClientID] [int], [Address] [varchar](250), [PostalAddress] [varchar](250), [Region] [int], [City] [varchar](50),
+    [Phone1] [varchar](50), [Phone2] [varchar](50), [CellPhone] [varchar](50), [Fax] [varchar](50), [Email1] [varchar](100),
+    [Email2] [varchar](100), [Website] [varchar](100)
 )
 GO
 CREATE TABLE [dbo].[tblClientIndustry] (
-    [ID] [int] IDENTITY(1,1) NOT NULL,
     [ClientID] [int],
     [Industry] [int],
     [BizNature] [varchar](250)
