@@ -13,6 +13,16 @@ Public Class ListItemData
         Return ItemText
     End Function
 
+    ' Callers find an entry by its ID: Items.IndexOf(id).
+    Public Overrides Function Equals(ByVal obj As Object) As Boolean
+        If TypeOf obj Is Integer Then Return CInt(obj) = ItemData
+        Return MyBase.Equals(obj)
+    End Function
+
+    Public Overrides Function GetHashCode() As Integer
+        Return ItemData
+    End Function
+
     Public Shared Narrowing Operator CType(ByVal item As ListItemData) As Integer
         Return item.ItemData
     End Operator

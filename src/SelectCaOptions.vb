@@ -194,13 +194,13 @@ L0:     'Error Handle
         ' are.
         If rdoSBA.Checked Then
             If Me.Tag = "PastStudent" Then
-                frmSBAView.Text = "ReadOnly"
-                frmSBAView.Tag = "ReadOnly"
+                frmCASummaryView.Text = "ReadOnly"
+                frmCASummaryView.Tag = "ReadOnly"
             Else
 
             End If
 
-            frmSBAView.Show()
+            frmCASummaryView.Show()
         End If
 
         If rdoReport.Checked Then
@@ -222,14 +222,14 @@ L0:     'Error Handle
         End If
         If rdoConverted.Checked Then
             If Me.Tag = "PastStudent" Then
-                frmCAConvertedView.Text = "ReadOnly"
-                frmCAConvertedView.Tag = "ReadOnly"
+                EnterCA.Text = "ReadOnly"
+                EnterCA.Tag = "ReadOnly"
             Else
-                frmCAConvertedView.Text = "Modify"
-                frmCAConvertedView.Tag = "Modify"
+                EnterCA.Text = "Modify"
+                EnterCA.Tag = "Modify"
             End If
 
-            frmCAConvertedView.Show()
+            EnterCA.Show()
         End If
         If rdoStudentView.Checked Then
             If Me.Tag = "PastStudent" Then

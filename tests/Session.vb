@@ -64,6 +64,21 @@ Public Module Session
         MySettings.Default.DBConnection = ConnectionString
         RunStartup()
         SignIn(login, password)
+        ShowMainForm()
+    End Sub
+
+    ''' <summary>Shows the main form, whose Load asks for the sign-in; the administrator is then asked for a current term when there is none.</summary>
+    Public Sub ShowMainForm()
+        If Not General.GetAcademicYear() Then
+            OnForm(Of elneTec.frmAcademicYear)(Sub(f)
+                                                   f.dtpFrom.Value = Today.AddMonths(-1)
+                                                   f.dtpTo.Value = Today.AddMonths(3)
+                                                   f.cboTerm.SelectedIndex = 0
+                                                   f.txtAcademicYear.Text = Today.Year & "/" & (Today.Year + 1)
+                                                   f.tsbSave.PerformClick()
+                                                   f.Close()
+                                               End Sub)
+        End If
         MyProject.Forms.frmMainForm.Show()
         Pump()
     End Sub
