@@ -83,6 +83,25 @@ Public Module Session
         Pump()
     End Sub
 
+    ''' <summary>The program started and signed in as the administrator, once for the run.</summary>
+    Public Sub SignedIn()
+        If MyProject.Forms.frmMainForm.Visible AndAlso General.LoggedInGroupID = 1 Then Return
+        Start()
+    End Sub
+
+    ''' <summary>Reads the database as the program left it, on a connection of the test's own.</summary>
+    Public Function Query(ByVal sql As String, ParamArray values() As Object) As DataTable
+        Using connection As New SqlClient.SqlConnection(ConnectionString), command As New SqlClient.SqlCommand(sql, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Dim table As New DataTable
+            connection.Open()
+            table.Load(command.ExecuteReader())
+            Return table
+        End Using
+    End Function
+
     ''' <summary>Answers the next sign-in dialog with this login.</summary>
     Public Sub SignIn(ByVal login As String, ByVal password As String)
         OnForm(Of elneTec.ChangeUser)(Sub(f)

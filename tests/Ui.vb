@@ -18,7 +18,7 @@ Public Module Ui
     ''' <summary>Runs the steps on the UI thread and waits for them.</summary>
     Public Sub Run(ByVal steps As Action)
         If uiThread Is Nothing Then
-            uiThread = New Thread(AddressOf Loop) With {.IsBackground = True}
+            uiThread = New Thread(AddressOf UiLoop) With {.IsBackground = True}
             uiThread.SetApartmentState(ApartmentState.STA)
             uiThread.Start()
         End If
@@ -38,7 +38,7 @@ Public Module Ui
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    Private Sub [Loop]()
+    Private Sub UiLoop()
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, AddressOf Tick
         timer.Start()
