@@ -135,7 +135,7 @@ Partial Public Class AddStaff
 
         Dim strFilename As String = "trash.txt"
 
-        Dim strPath As String = "c:\"
+        Dim strPath As String = My.Settings.PrintFolder
 
         PrintDocument1.DocumentName = strFilename
 

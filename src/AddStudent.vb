@@ -656,7 +656,7 @@ Public Class AddStudent
         ' If the parent ID is not in any parent table yet, a parent-entry dialog opens. The school
         ' name decides which of two forms is used. Otherwise only a confirmation is shown.
         If FindParentID(txtParentID.Text) = False Then
-            If SchoolName.ToUpper() = "DORLEVEX MONTESSORI SCHOOL" Then
+            If UCase(SchoolName) = "DORLEVEX MONTESSORI SCHOOL" Then
                 frmAddStudent2Monthly.ShowDialog()
             Else
                 AddStudent2.ShowDialog()
@@ -1056,9 +1056,9 @@ UpdateStudentNoError:
         ' The camera is stopped before saving so that the frame in picPhoto no longer changes. The
         ' target folder must already exist, because Save does not create it.
         webcam.Stop()
-        picPhoto.Image.Save("c:\sasDocs\saspix\" & txtStudent_ID.Text & ".jpg", Imaging.ImageFormat.Jpeg)
+        picPhoto.Image.Save(My.Settings.PhotoFolder & txtStudent_ID.Text & ".jpg", Imaging.ImageFormat.Jpeg)
 
-        txtFilePath.Text = "c:\sasDocs\saspix\" & txtStudent_ID.Text & ".jpg"
+        txtFilePath.Text = My.Settings.PhotoFolder & txtStudent_ID.Text & ".jpg"
     End Sub
 
     Private Sub btnSigStartCamera_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartCam.Click
@@ -1079,8 +1079,8 @@ UpdateStudentNoError:
                 Dim newImage As Image
                 newImage = CType(iData.GetData(GetType(System.Drawing.Bitmap)), Image)
                 picPhoto.Image = newImage
-                newImage.Save("c:\sasDocs\saspix\" & txtStudent_ID.Text & ".jpg", Imaging.ImageFormat.Jpeg)
-                txtFilePath.Text = "c:\sasDocs\saspix\" & lblPrefix.Text & txtStudent_ID.Text & ".jpg"
+                newImage.Save(My.Settings.PhotoFolder & txtStudent_ID.Text & ".jpg", Imaging.ImageFormat.Jpeg)
+                txtFilePath.Text = My.Settings.PhotoFolder & lblPrefix.Text & txtStudent_ID.Text & ".jpg"
             End If
             btnStartCam.Text = "Start Camera"
         End If

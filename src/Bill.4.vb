@@ -85,7 +85,7 @@ Partial Public Class Bill
         End Try
     End Sub
 
-    Private Sub Bill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GetIcons()
         GetNationality()
         Me.Icon = My.Resources.elnetec

@@ -2,7 +2,7 @@ Imports System.Drawing.Printing
 
 ''' <summary>
 ''' Prints a DataGridView: an optional title, the visible columns' headers on every page, all rows
-''' (the new-row placeholder left out) and page numbers. DrawDataGridView draws one page a call and
+''' (the new-row placeholder left out), the columns that do not fit on later pages, and page numbers. DrawDataGridView draws one page a call and
 ''' returns True while rows remain; after the last page it starts again at row 0.
 ''' </summary>
 Public Class DataGridViewPrinter
@@ -13,7 +13,7 @@ Public Class DataGridViewPrinter
     Private ReadOnly title As String
     Private ReadOnly titleFont As Font
     Private ReadOnly titleColor As Color
-    Private currentRow As Integer
+    Private currentRow, currentColumn As Integer
     Private pageNumber As Integer
 
     Public Sub New(ByVal dgv As DataGridView, ByVal doc As PrintDocument, ByVal centerOnPage As Boolean, ByVal withTitle As Boolean,
@@ -29,16 +29,31 @@ Public Class DataGridViewPrinter
     End Sub
 
     Public Function DrawDataGridView(ByVal g As Graphics) As Boolean
-        Dim margins As Margins = document.DefaultPageSettings.Margins
-        Dim bounds As Rectangle = document.DefaultPageSettings.Bounds
-        Dim left As Single = margins.Left, top As Single = margins.Top
-        Dim width As Single = bounds.Width - margins.Left - margins.Right
-        Dim bottom As Single = bounds.Height - margins.Bottom
-        Dim columns = grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+        ' The page is laid out in points (page settings are in 1/100 inch, so times 0.72): Mono's
+        ' PostScript printing places text in points whatever the page unit is.
+        g.PageUnit = GraphicsUnit.Point
+        Dim settings As PageSettings = document.DefaultPageSettings
+        Dim margins As Margins = settings.Margins
+        Dim paper As New SizeF(settings.PaperSize.Width * 0.72F, settings.PaperSize.Height * 0.72F)
+        If settings.Landscape Then paper = New SizeF(paper.Height, paper.Width)
+        Dim left As Single = margins.Left * 0.72F, top As Single = margins.Top * 0.72F
+        Dim width As Single = paper.Width - (margins.Left + margins.Right) * 0.72F
+        Dim bottom As Single = paper.Height - margins.Bottom * 0.72F
+        ' Columns that do not fit across the page go to later pages: all rows for the first set of
+        ' columns, then all rows for the next set.
+        Dim columns As New List(Of DataGridViewColumn), x As Single, firstColumn As Integer
+        For Each c In grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(col) col.Visible).OrderBy(Function(col) col.DisplayIndex)
+            If x > 0 AndAlso x + c.Width * 0.72F > width Then
+                If firstColumn = currentColumn Then Exit For
+                firstColumn += columns.Count : columns.Clear() : x = 0
+            End If
+            columns.Add(c) : x += c.Width * 0.72F
+        Next
+        Dim moreColumns As Boolean = grid.Columns.GetColumnCount(DataGridViewElementStates.Visible) > currentColumn + columns.Count
         Dim rows = grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
         Dim font As Font = grid.Font
         Dim total As Single = Math.Max(1, columns.Sum(Function(c) c.Width))
-        Dim scale As Single = Math.Min(1, width / total)
+        Dim scale As Single = Math.Min(0.72F, width / total)
         If centerOnPage Then left += (width - total * scale) / 2
         Dim lineHeight As Single = font.GetHeight(g) + 6
 
@@ -48,7 +63,7 @@ Public Class DataGridViewPrinter
             top += titleFont.GetHeight(g) + 8
         End If
         If withPaging Then
-            g.DrawString("Page " & pageNumber, font, Brushes.Black, bounds.Width - margins.Right - 80, bounds.Height - margins.Bottom + 5)
+            g.DrawString("Page " & pageNumber, font, Brushes.Black, left + width - 60, bottom + 4)
         End If
 
         DrawLine(g, columns.Select(Function(c) c.HeaderText).ToList(), columns, left, top, scale, lineHeight, New Font(font, FontStyle.Bold), Brushes.LightGray)
@@ -62,6 +77,9 @@ Public Class DataGridViewPrinter
 
         If currentRow < rows.Count Then Return True
         currentRow = 0
+        currentColumn += columns.Count
+        If moreColumns Then Return True
+        currentColumn = 0
         pageNumber = 0
         Return False
     End Function

@@ -384,7 +384,7 @@ L0:
     Private Sub ReadDocument()
 
         Dim fileToPrint As String = "trash.txt"
-        Dim filePath As String = "c:\"
+        Dim filePath As String = My.Settings.PrintFolder
 
         PrintDocument1.DocumentName = fileToPrint
         Using streamToPrint As New FileStream(filePath & fileToPrint, FileMode.Open)

@@ -128,8 +128,8 @@ Partial Public Class EditStudentInfo
         camSigCapture.Visible = False
         camSigStop.Visible = False
         webcam.Stop()
-        picPhoto.Image.Save("c:\sasDocs\saspix\" + txtStudent_ID.Text + ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-        txtFilePath.Text = "c:\sasDocs\saspix\" + txtStudent_ID.Text + ".jpg"
+        picPhoto.Image.Save(My.Settings.PhotoFolder + txtStudent_ID.Text + ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+        txtFilePath.Text = My.Settings.PhotoFolder + txtStudent_ID.Text + ".jpg"
     End Sub
 
     Private Sub btnSigStartCamera_Click(sender As Object, e As EventArgs) Handles btnStartCam.Click
@@ -152,8 +152,8 @@ Partial Public Class EditStudentInfo
             If data.GetDataPresent(GetType(System.Drawing.Bitmap)) Then
                 pastedImage = CType(data.GetData(GetType(System.Drawing.Bitmap)), System.Drawing.Image)
                 picPhoto.Image = pastedImage
-                pastedImage.Save("c:\sasDocs\saspix\" + txtStudent_ID.Text + ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
-                txtFilePath.Text = "c:\sasDocs\saspix\" + txtStudent_ID.Text + ".jpg"
+                pastedImage.Save(My.Settings.PhotoFolder + txtStudent_ID.Text + ".jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
+                txtFilePath.Text = My.Settings.PhotoFolder + txtStudent_ID.Text + ".jpg"
             End If
             btnStartCam.Text = "Start Camera"
         End If

@@ -134,7 +134,7 @@ Partial Public Class EditStudentInfo
     ''' </summary>
     Private Sub ReadDocument()
         Dim strFileName As String = "trash.txt"
-        Dim strPath As String = "c:\"
+        Dim strPath As String = My.Settings.PrintFolder
         Dim strFilePath As String = strPath & strFileName
         ' DocumentName is the name the print queue shows for this job.
         PrintDocument1.DocumentName = strFileName

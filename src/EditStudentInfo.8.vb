@@ -12,7 +12,7 @@ Partial Public Class EditStudentInfo
         ' OpenMode.Output replaces any earlier contents of the file, so each call writes a fresh
         ' record. File number 1 must not already be open when this runs, and the FileClose at the
         ' end releases it for the next call.
-        FileOpen(1, "c:\trash.txt", OpenMode.Output)
+        FileOpen(1, My.Settings.PrintFolder & "trash.txt", OpenMode.Output)
         Dim subject As String
         ' Each section is gated only on its own first-name box, so the parent, guardian and other
         ' sections are still written when the student name is blank.

@@ -15,7 +15,10 @@ Public Class PCPrint
 
     Protected Overrides Sub OnPrintPage(ByVal e As PrintPageEventArgs)
         MyBase.OnPrintPage(e)
-        Dim area As New RectangleF(e.MarginBounds.Left, e.MarginBounds.Top, e.MarginBounds.Width, e.MarginBounds.Height)
+        ' Laid out in points (the margins are in 1/100 inch): Mono's PostScript printing places
+        ' text in points whatever the page unit is.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim area As New RectangleF(e.MarginBounds.Left * 0.72F, e.MarginBounds.Top * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
         Dim rest As String = TextToPrint.Substring(printed)
         Dim chars, lines As Integer
         e.Graphics.MeasureString(rest, PrinterFont, area.Size, StringFormat.GenericTypographic, chars, lines)

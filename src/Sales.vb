@@ -968,7 +968,7 @@ GetItemsToPrintReceip_Error:
 
         Try
 
-            outFile = New FileStream("C:\MyFile1.txt", FileMode.Create)
+            outFile = New FileStream(My.Settings.PrintFolder & "MyFile1.txt", FileMode.Create)
             myWriter = New StreamWriter(outFile)
 
             myWriter.WriteLine("{0,15}", "------------- Official Receipt -----------")
@@ -1017,7 +1017,7 @@ GetItemsToPrintReceip_Error:
             myWriter.Close()
             outFile.Close()
 
-            Dim inFile As New FileStream("c:\MyFile1.txt", FileMode.Open)
+            Dim inFile As New FileStream(My.Settings.PrintFolder & "MyFile1.txt", FileMode.Open)
             Dim myReader As New StreamReader(inFile)
             Me.txtDisplay.Text = myReader.ReadToEnd()
             myReader.Close()

@@ -520,9 +520,9 @@ Public Class frmBusFeeReceiptPreview
         Dim border_height As Integer = Me.Height - Me.ClientRectangle.Height
         Dim x0 As Integer = 0
         Dim y0 As Integer = 0
-        BitBlt(src_dc, 0, 0, Me.ClientRectangle.Width +
+        Me.DrawToBitmap(formImage, New Rectangle(-y0, -x0, Me.ClientRectangle.Width +
             border_width, Me.ClientRectangle.Height +
-            border_height, dest_dc, -y0, -x0, &HCC0020)
+            border_height))
         frm_gr.ReleaseHdc(dest_dc)
         img_gr.ReleaseHdc(src_dc)
     End Sub

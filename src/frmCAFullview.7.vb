@@ -117,7 +117,7 @@ Partial Public Class frmCAFullview
         GetStudentCount()
         ArrangePositions()
         UpdatePositions()
-        ArrayCount1(CShort(lblForm.Text))
+        ArrayCount1(CShort(lblClassID.Text))
         GetPosition(CShort(lblClassID.Text), cboTerm.Text, cboAcademicYear.Text)
         UpdateClassPositions()
 

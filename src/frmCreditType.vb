@@ -133,9 +133,9 @@ ErrHandler:
 
     Public Overrides Function PrintRecord() As Integer
         ' The function never assigns a result, so it always returns 0.
-        ReportBuiltinViewer.Tag = "Credit"
+        frmPrintSetupData.Tag = "Credit"
 
-        ReportBuiltinViewer.Show()
+        frmPrintSetupData.Show()
     End Function
 
     Public Overrides Sub FillListWithRecords(ByRef destList As ListBox, ByRef exceededMatches As Boolean)

@@ -406,8 +406,8 @@ ValidateFormData_Error:
     Public Overrides Function PrintRecord() As Integer
         ' The Tag tells the shared report viewer which report to show. The function sets no return
         ' value, so it returns 0.
-        ReportBuiltinViewer.Tag = "Edulevel"
-        ReportBuiltinViewer.Show()
+        frmPrintSetupData.Tag = "Edulevel"
+        frmPrintSetupData.Show()
     End Function
 
 End Class

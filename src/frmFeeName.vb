@@ -166,8 +166,8 @@ DbErr:
 
     Public Overrides Function PrintRecord() As Integer
 
-        ReportBuiltinViewer.Tag = "Fee Name"
-        ReportBuiltinViewer.Show()
+        frmPrintSetupData.Tag = "Fee Name"
+        frmPrintSetupData.Show()
 
     End Function
 

@@ -558,9 +558,8 @@ Public Class frmFeedingReceiptPreview
         Dim windowBorderHeight As Integer = (Me.Height - Me.ClientRectangle.Height) 'get the form height of the borders
         Dim windowTitleHeight As Integer = 0                                      'set to 0
         Dim windowTitleWidth As Integer = 0                                       'set to 0
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + windowBorderWidth, _
-               Me.ClientRectangle.Height + windowBorderHeight, dc1, _
-               -windowTitleWidth, -windowTitleHeight, 13369376)   'move image. Note: 13369376 is just copy - see Windows API for more info
+        Me.DrawToBitmap(formImage, New Rectangle(-windowTitleWidth, -windowTitleHeight, Me.ClientRectangle.Width + windowBorderWidth, _
+               Me.ClientRectangle.Height + windowBorderHeight))   'copy the form's image
         g.ReleaseHdc(dc1)                                                         'release the form handle
         mg.ReleaseHdc(dc2)                                                        'release the bitmap handle
     End Sub

@@ -425,14 +425,14 @@ Partial Public Class frmMainForm
     Private Sub TermlyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles munFeedingTermly.Click
         ' The termly report form is shared the same way, with the fee type passed in Tag before
         ' Show.
-        frmReportFeedingFeeTermly.Tag = "transport"
+        frmReportFeedingFeeTermly.Tag = "Feeding"
         frmReportFeedingFeeTermly.Show()
     End Sub
 
     Private Sub MonthlyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles munTransportTermly.Click
         ' This handler and the one above differ only in the Tag string given to the shared termly
         ' form.
-        frmReportFeedingFeeTermly.Tag = "Feeding"
+        frmReportFeedingFeeTermly.Tag = "transport"
         frmReportFeedingFeeTermly.Show()
     End Sub
 

@@ -718,7 +718,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub tsbExpenditure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEditExpenditure.Click
-
+        Expenses.Show()
     End Sub
 
     Private Sub tsbGeneralLedger_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbGeneralLedger.Click
@@ -746,7 +746,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub tsbAllStudents_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAllStudents.Click
-
+        frmAllStudent.Show()
     End Sub
 
     Private Sub tsbReceipt_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbReceipt.Click

@@ -379,8 +379,8 @@ Error_Renamed:
     End Sub
 
     Public Overrides Function PrintRecord() As Integer
-        ReportBuiltinViewer.Tag = "MedicalInfo"
-        ReportBuiltinViewer.Show()
+        frmPrintSetupData.Tag = "MedicalInfo"
+        frmPrintSetupData.Show()
     End Function
 
     ''' <summary>

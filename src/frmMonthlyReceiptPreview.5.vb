@@ -131,8 +131,8 @@ Partial Public Class frmMonthlyReceiptPreview
 
         Dim borderLeft As Integer = 0
 
-        ' BitBlt copy the screen to the graphic
-        BitBlt(ihdcDest, 0, 0, Me.ClientRectangle.Width + borderWidth, Me.ClientRectangle.Height + bottomHeight, hdcSource, 0 - borderLeft, 0 - titlebarHeight, &HCC0020)
+        ' copy the form to the graphic
+        Me.DrawToBitmap(formImage, New Rectangle(0 - borderLeft, 0 - titlebarHeight, Me.ClientRectangle.Width + borderWidth, Me.ClientRectangle.Height + bottomHeight))
 
         ' Release GDI objects
         g.ReleaseHdc(hdcSource)

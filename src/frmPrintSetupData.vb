@@ -29,6 +29,11 @@ Public Class frmPrintSetupData
                 Case "Teacher Remarks" : sql = "SELECT Remark_Data AS Description FROM tblTeacherRemark WHERE Remark_Type=@Type ORDER BY Remark_Data"
                 Case "Vehicle Make" : sql = "SELECT MAKE AS Description FROM tblVehicleMake ORDER BY MAKE"
                 Case "Weeks" : sql = "SELECT WeekName AS Description FROM tblWeeks ORDER BY WeekName"
+                Case "Credit" : sql = "SELECT CreditName AS Description FROM tblCreditType ORDER BY CreditName"
+                Case "Edulevel" : sql = "SELECT edulevel AS Description FROM tbleducationlevel ORDER BY edulevel"
+                Case "Fee Name" : sql = "SELECT FeeName AS Description FROM tblFeeNames ORDER BY FeeName"
+                Case "MedicalInfo" : sql = "SELECT otherinfo AS Description FROM medicalinfo ORDER BY otherinfo"
+                Case "Receipt Description" : sql = "SELECT DescriptionText AS Description FROM ReceiptDescription ORDER BY DescriptionText"
                 Case Else : Exit Sub
             End Select
 

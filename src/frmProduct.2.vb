@@ -419,7 +419,7 @@ errHandler:
         End Try
 
     End Sub
-    Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
 
         With Me.ofdSelectPhoto
 
@@ -461,7 +461,7 @@ errHandler:
         picPhoto.Invalidate()
         ' Save without a format writes PNG data whatever the extension. The folder must already
         ' exist, or Save throws.
-        bmPhotoSmall.Save("C:\StoreKeeperDocs\Pix\pix.jpg")
+        bmPhotoSmall.Save(My.Settings.ProductPictureFile)
 
     End Sub
     Private Sub tsbSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -48,7 +48,7 @@ Partial Public Class frmProduct
             Dim con As SqlConnection = New SqlConnection(connectionString)
             If txtFilePath.Text <> "" Then
                 ResizeImage(txtFilePath.Text)
-                Dim fp As FileInfo = New FileInfo("C:\StoreKeeperDocs\Pix\pix.jpg")
+                Dim fp As FileInfo = New FileInfo(My.Settings.ProductPictureFile)
                 Dim s As Stream = fp.OpenRead()
                 Dim b() As Byte = New [Byte](s.Length) {}
                 s.Read(b, 0, fp.Length)

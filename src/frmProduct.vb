@@ -38,7 +38,7 @@ Partial Public Class frmProduct
     Friend WithEvents Label30 As Label
 
     'Private Declaration
-    Dim connectionString As String
+    Dim connectionString As String = My.Settings.DBConnection
     ''' <summary>
     ''' This field stays Nothing until a collection is assigned. A TextBox or grid editor given it
     ''' as AutoCompleteCustomSource needs it created first.

@@ -154,8 +154,8 @@ DeleteRecordError:
 
     Public Overrides Function PrintRecord() As Integer
         ' The Tag is set before Show so it is already in place when the viewer loads.
-        ReportBuiltinViewer.Tag = "Receipt Description"
-        ReportBuiltinViewer.Show()
+        frmPrintSetupData.Tag = "Receipt Description"
+        frmPrintSetupData.Show()
     End Function
 
     ' Function Name: FillListWithRecords

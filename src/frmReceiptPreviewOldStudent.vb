@@ -1652,10 +1652,9 @@ L0:
         Dim ytrax As Integer = Me.Height - Me.ClientRectangle.Height
         Dim xmov As Integer = 0
         Dim ymov As Integer = 0
-        ' Copies from the form's device context into the bitmap's, starting at 0,0; xmov and ymov
-        ' shift the source and are both 0 here. The last argument is passed as dwRop, the
-        ' raster-operation code.
-        BitBlt(dc2, 0, 0, Me.ClientRectangle.Width + xtrax, Me.ClientRectangle.Height + ytrax, dc1, 0 - xmov, 0 - ymov, 13369376)
+        ' Draws the form into the bitmap, starting at 0,0; xmov and ymov shift it and are both 0
+        ' here.
+        Me.DrawToBitmap(memoryImage, New Rectangle(0 - xmov, 0 - ymov, Me.ClientRectangle.Width + xtrax, Me.ClientRectangle.Height + ytrax))
         graph.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
         ' formImage is set only after both device contexts are released, so the bitmap holds the

@@ -19,7 +19,7 @@ Partial Public Class frmReceiveItems
     '                   3: GetWayBillNo
     '                   4: GetVendors
     '*************************************************************************************************************************************
-    Private Sub frmReceiveAdvice_Load(sender As Object, e As EventArgs)
+    Private Sub frmReceiveAdvice_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The grid holds only rows added in code, with no blank row for new entries. GetOrder sets
         ' this again after filling.
         dgvItems.AllowUserToAddRows = False

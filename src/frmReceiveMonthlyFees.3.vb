@@ -418,7 +418,7 @@ Partial Public Class frmReceiveMonthlyFees
 
         ' Any failure is swallowed, leaving rtbDisplay with its previous text.
         Try
-            Const FILE_NAME As String = "C:\MyFile1.txt"
+            Dim FILE_NAME As String = My.Settings.PrintFolder & "MyFile1.txt"
             ' FileMode.Create overwrites the file on every receipt. The text is then read back
             ' into rtbDisplay, which is what PrintDocument prints.
             fsReceipt = New FileStream(FILE_NAME, FileMode.Create)
@@ -455,7 +455,7 @@ Partial Public Class frmReceiveMonthlyFees
             srReceiptWriter.Close()
             fsReceipt.Close()
             ' Opens the text file in the FileStream object.
-            fsReceipt1 = New FileStream("c:\MyFile1.txt", FileMode.Open)
+            fsReceipt1 = New FileStream(My.Settings.PrintFolder & "MyFile1.txt", FileMode.Open)
             'Now open the file using Sr. Write to read the file and copy content to the display.
             Dim myreader As New StreamReader(fsReceipt1)
             rtbDisplay.Text = myreader.ReadToEnd()

@@ -106,7 +106,7 @@ Partial Public Class frmStudentReport
         GetConduct()
     End Sub
 
-    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         If SaveFormData() = False Then
             Exit Sub
         End If

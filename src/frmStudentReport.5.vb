@@ -10,6 +10,47 @@ Partial Public Class frmStudentReport
     ''' that SaveFormDataForPrint writes to PrintStudentReport. The father is used when there is one,
     ''' otherwise the mother.
     ''' </summary>
+    ''' <summary>
+    ''' Fills the class, year, term and value lists and reads the attendance total SaveFormData
+    ''' writes as OutOf. With Tag "Add" (Add / Modify Conduct, ...) the entry boxes and Save show
+    ''' instead of the read-only labels, as GetAttendance and GetConduct fill them.
+    ''' </summary>
+    Private Sub frmStudentReport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.Icon = My.Resources.elnetec
+        Me.BackColor = General.Theme
+        el = New ErrorLogger
+        GetIcons()
+        Dim dr As SqlDataReader = CreateReader("SELECT classID,ClassName FROM CLASS WHERE ISSHOW='Yes' ORDER BY ClassName")
+        While dr.Read
+            cboClass.Items.Add(New ListItemData(dr("ClassName"), dr("classID")))
+        End While
+        dr.Close()
+        cboAcademicYear.Items.Clear()
+        FillList(cboAcademicYear, "SELECT DISTINCT academicyear FROM Year ORDER BY AcademicYear DESC")
+        FillList(cboConduct, "SELECT Conduct_Data FROM tblConductValues")
+        FillList(cboInterest, "SELECT Interest_Data FROM tblInterestValues")
+        FillList(cboRemark1, "SELECT Remark_Data FROM tblRemarkValues")
+        FillList(cboRemark2, "SELECT Remark_Data FROM tblRemarkValues")
+        GetTotalAttendance()
+        Dim add As Boolean = Me.Tag = "Add"
+        For Each c As Control In New Control() {txtAttendance, cboConduct, cboInterest, cboRemark1, cboRemark2, btnSave}
+            c.Visible = add
+        Next
+        For Each c As Control In New Control() {lblAttendancetext, lblConduct, lblInterest, lblClassTeacherRemark, lblHeadMasterRemarks}
+            c.Visible = Not add
+        Next
+        cboTerm.Text = General.CurrentTerm
+        cboAcademicYear.Text = General.CurrentAcademicYear
+    End Sub
+
+    Private Sub FillList(ByVal list As ComboBox, ByVal sql As String)
+        Dim dr As SqlDataReader = CreateReader(sql)
+        While dr.Read
+            list.Items.Add(DBGetText(dr(0)))
+        End While
+        dr.Close()
+    End Sub
+
     Private Sub GetStudentDetails(ByVal StudentID As String)
         Dim strsql As String
         Dim objDataReader As SqlClient.SqlDataReader

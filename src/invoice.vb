@@ -147,7 +147,7 @@ L0:
     'Read data from txt file and set to print
     Private Sub ReadDocument()
         Dim document_name As String = "trash.txt"
-        Dim folder As String = "c:\"
+        Dim folder As String = My.Settings.PrintFolder
         PrintDocument1.DocumentName = document_name
         'Use FileStream to open the file
         Using fs As New FileStream(folder & document_name, FileMode.Open)
@@ -577,7 +577,7 @@ L0:
         Dim writedata As StreamWriter
         Dim readdata As StreamReader
         Try
-            lpctdata = New FileStream("C:\MyFile1.txt", FileMode.Create)
+            lpctdata = New FileStream(My.Settings.PrintFolder & "MyFile1.txt", FileMode.Create)
             writedata = New StreamWriter(lpctdata)
             writedata.WriteLine("{0,15}", "------------- Official Receipt -----------")
             writedata.WriteLine()
@@ -613,7 +613,7 @@ L0:
             writedata.Close()
             lpctdata.Close()
 
-            lpctreader = New FileStream("c:\MyFile1.txt", FileMode.Open)
+            lpctreader = New FileStream(My.Settings.PrintFolder & "MyFile1.txt", FileMode.Open)
             readdata = New StreamReader(lpctreader)
             txtDisplay.Text = readdata.ReadToEnd()
             readdata.Close()

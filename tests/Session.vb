@@ -36,8 +36,9 @@ Public Module Session
             Quote(Path.Combine(Root, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServer.dll")),
             "--port", Port, "--db", Quote(Path.Combine(data, "elneTec.sqlite")), "--user sa --password", SqlPassword,
             "--schema", Quote(Path.Combine(Root, "src", "Database")), "--log", Quote(Path.Combine(data, "sql.log")))) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True}
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
         standIn = Process.Start(info)
+        standIn.BeginErrorReadLine()
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not standIn.HasExited Then standIn.Kill()
         Do
             Dim line As String = standIn.StandardOutput.ReadLine()
@@ -60,6 +61,8 @@ Public Module Session
 
     ''' <summary>Starts the program and signs in; with no login given, as the seeded administrator.</summary>
     Public Sub Start(Optional ByVal login As String = AdminLogin, Optional ByVal password As String = AdminPassword)
+        ' A main form left from an earlier test is closed, so the new one signs in again.
+        If MyProject.Forms.m_frmMainForm IsNot Nothing Then MyProject.Forms.frmMainForm.Close()
         StartDatabase()
         MySettings.Default.DBConnection = ConnectionString
         RunStartup()

@@ -50,15 +50,8 @@ Public Class StartTests
     <Fact>
     Public Sub J1_AdministratorSignsInAndAWrongPasswordIsRefused()
         Run(Sub()
-                StartDatabase()
-                MySettings.Default.DBConnection = ConnectionString
-                RunStartup()
                 SignIn(AdminLogin, "not-the-password")
-                OnForm(Of ChangeUser)(Sub(f)
-                                          f.Password.Text = AdminPassword
-                                          f.ActOK.PerformClick()
-                                      End Sub)
-                ShowMainForm()
+                Start()
                 Assert.Contains("Invalid login ID or password.", Messages)
                 Assert.Equal(1, General.LoggedInGroupID)
                 Assert.True(MyProject.Forms.frmMainForm.Enabled)

@@ -26,6 +26,9 @@ Public Module Ui
         Dim done As New ManualResetEventSlim
         work.Add(Sub()
                      Try
+                         ' Each test starts with no answers left over and no messages seen.
+                         answers.Clear()
+                         Messages.Clear()
                          steps()
                      Catch ex As Exception
                          failure = ex
@@ -55,9 +58,8 @@ Public Module Ui
     ''' <summary>The next message box is answered with this button.</summary>
     Public Sub Answer(ByVal button As DialogResult)
         OnDialog(Function(f)
-                     If Not IsMessageBox(f) Then Return False
-                     Messages.Add(MessageText(f))
-                     f.DialogResult = button
+                     If Not IsMessageBox(f) OrElse Not Buttons(f).Any(Function(b) b IsNot Nothing AndAlso b.DialogResult = button) Then Return False
+                     Close(f, button)
                      Return True
                  End Function)
     End Sub
@@ -92,6 +94,17 @@ Public Module Ui
         Return CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
     End Function
 
+    ''' <summary>Answers a message box by clicking its button.</summary>
+    Private Sub Close(ByVal f As Form, ByVal button As DialogResult)
+        Messages.Add(MessageText(f))
+        pending.Add(f)
+        Buttons(f).First(Function(b) b IsNot Nothing AndAlso b.DialogResult = button).PerformClick()
+    End Sub
+
+    Private Function Buttons(ByVal f As Form) As Button()
+        Return DirectCast(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
+    End Function
+
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible OrElse Not f.Modal OrElse pending.Contains(f) Then Continue For
@@ -99,9 +112,7 @@ Public Module Ui
             If handler IsNot Nothing Then
                 answers.Remove(handler)
             ElseIf IsMessageBox(f) Then
-                Messages.Add(MessageText(f))
-                Dim buttons = DirectCast(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
-                f.DialogResult = buttons(0).DialogResult
+                Close(f, Buttons(f)(0).DialogResult)
             End If
         Next
     End Sub

@@ -128,7 +128,7 @@ CREATE TABLE [dbo].[attendance] (
 GO
 CREATE TABLE [dbo].[tblweeklyattendance] (
     [StudentID] [varchar](50), [WeekName] [varchar](50), [Term] [varchar](15), [AcademicYear] [varchar](15), [ClassID] [int],
-    [Day1] [varchar](10), [Day2] [varchar](10), [Day3] [varchar](10), [Day4] [varchar](10), [Day5] [varchar](10)
+    [Day1] [bit], [Day2] [bit], [Day3] [bit], [Day4] [bit], [Day5] [bit]
 )
 GO
 CREATE TABLE [dbo].[tblpromotecriteria] (
@@ -177,7 +177,7 @@ GO
 CREATE TABLE [dbo].[CLASS] (
     [ClassID] [int] IDENTITY(1,1) NOT NULL,
     [ClassName] [varchar](50),
-    [ISSHOW] [varchar](3),
+    [ISSHOW] [varchar](3) DEFAULT 'Yes',
     [no_on_roll] [int]
 )
 GO
@@ -757,6 +757,23 @@ CREATE TABLE [dbo].[tblItemsIssued] (
     [IssuedDate] [datetime], [Receiver] [varchar](100), [Remark] [varchar](250)
 )
 GO
+CREATE TABLE [dbo].[tblItems] (
+    [ID] [int] IDENTITY(1,1) NOT NULL, [ItemCode] [varchar](50), [ItemName] [varchar](100), [Description] [text],
+    [ReceivedDate] [datetime], [CategoryID] [int], [Cost] [decimal](18, 2), [Picture] [varbinary](max), [Type] [int],
+    [ClassID] [varchar](250), [Remarks] [varchar](250), [SellingPrice] [decimal](18, 2), [barcodeval] [varchar](100),
+    [ReceivedBy] [varchar](100), [ReceivedID] [varchar](50), [Qty] [decimal](18, 2), [SubTotal] [decimal](18, 2)
+)
+GO
+CREATE TABLE [dbo].[tblItemType] (
+    [ID] [int] IDENTITY(1,1) NOT NULL, [CategoryName] [int], [IsShow] [char](3), [ItemType] [varchar](50), [ItemCode] [varchar](50)
+)
+GO
+CREATE TABLE [dbo].[tblItemLocQtyHistory] (
+    [ID] [int] IDENTITY(1,1) NOT NULL, [ItemCode] [varchar](50), [Location] [int], [Qty] [float], [QtyBefore] [float],
+    [QtyAfter] [float], [ReceivedDate] [datetime], [TransType] [varchar](20), [UserID] [int], [Customer] [varchar](100),
+    [ClassID] [decimal](18, 0)
+)
+GO
 CREATE TABLE [dbo].[tblIssues] (
     [ID] [int] IDENTITY(1,1) NOT NULL, [ReceiptNo] [varchar](50), [DateIssued] [datetime], [ItemCode] [varchar](50),
     [Article] [varchar](100), [Qty] [decimal](18, 2), [Unit] [varchar](50), [UnitPrice] [decimal](18, 2),
@@ -838,11 +855,52 @@ CREATE TABLE [dbo].[tblStudentCredit] (
     [Term] [varchar](12)
 )
 GO
+-- The feeding and transport tables below are those frmUpdateDB creates with fewer columns than the code uses
+-- (Clone, ledgers, AmountPaid): declared here with frmUpdateDB's columns and the ones the code adds.
+CREATE TABLE [dbo].[tblBusFeeSetup] (
+    [id] [int] IDENTITY(1,1) NOT NULL, [academicyear] [varchar](9), [term] [varchar](11), [LocationID] [varchar](100),
+    [LocationName] [varchar](600), [BusName] [varchar](100), [BusID] [int], [Trip] [varchar](11), [Amount] [decimal](18, 2),
+    [feecode] [varchar](50), [fee_name] [varchar](100), [feetype] [varchar](50), [Form] [varchar](1000), [formID] [varchar](600),
+    [term1] [varchar](5), [term2] [varchar](5), [term3] [varchar](5), [Female] [varchar](5), [Male] [varchar](5),
+    [DayStudent] [varchar](5), [Boarding] [varchar](5), [InternationalStudent] [varchar](5), [LocalStudent] [varchar](5), [isshow] [varchar](3)
+)
+GO
+CREATE TABLE [dbo].[tblFeedingFeeSetupTermly] (
+    [id] [int] IDENTITY(1,1) NOT NULL, [AcademicYear] [varchar](9), [term] [varchar](11), [ClassID] [varchar](100),
+    [ClassName] [varchar](600), [Amount] [decimal](18, 2),
+    [feecode] [varchar](50), [fee_name] [varchar](100), [feetype] [varchar](50), [Form] [varchar](1000), [formID] [varchar](600),
+    [term1] [varchar](5), [term2] [varchar](5), [term3] [varchar](5), [Female] [varchar](5), [Male] [varchar](5),
+    [DayStudent] [varchar](5), [Boarding] [varchar](5), [InternationalStudent] [varchar](5), [LocalStudent] [varchar](5), [isshow] [varchar](3)
+)
+GO
+CREATE TABLE [dbo].[tblTransportLedger] (
+    [id] [int] IDENTITY(1,1) NOT NULL, [Amount] [decimal](18, 2), [Type] [varchar](200), [Term] [varchar](15),
+    [AcademicYear] [varchar](50), [StudentID] [varchar](50), [BillDate] [datetime], [StudentName] [varchar](100),
+    [TransDate] [varchar](50), [ReceiptNo] [varchar](50), [Particulars] [varchar](150), [Debit] [decimal](18, 2),
+    [Credit] [decimal](18, 2), [Balance] [decimal](18, 2)
+)
+GO
+CREATE TABLE [dbo].[tblStudentFeedingBill] (
+    [ID] [bigint] IDENTITY(1,1) NOT NULL, [StudentID] [varchar](255), [Term] [varchar](255), [AcademicYear] [varchar](255),
+    [Bus] [int], [ColName1] [varchar](255), [Col1] [decimal](18, 2), [BillDate] [datetime], [AmountPaid] [decimal](18, 2)
+)
+GO
+CREATE TABLE [dbo].[tblStudentTransportBill] (
+    [ID] [bigint] IDENTITY(1,1) NOT NULL, [StudentID] [varchar](255), [Term] [varchar](255), [AcademicYear] [varchar](255),
+    [Bus] [int], [ColName1] [varchar](255), [Col1] [decimal](18, 2), [ColName2] [varchar](255), [Col2] [decimal](18, 2),
+    [ColName3] [varchar](255), [Col3] [decimal](18, 2), [ColName4] [varchar](255), [Col4] [decimal](18, 2),
+    [ColName5] [varchar](255), [Col5] [decimal](18, 2), [ColName6] [varchar](255), [Col6] [decimal](18, 2),
+    [BillDate] [datetime], [AmountPaid] [decimal](18, 2)
+)
+GO
 
 CREATE VIEW [dbo].[vwStudentClass] AS SELECT dbo.Student.student_ID, dbo.Student.student_ID AS studentid, dbo.Student.firstname,
     dbo.Student.middlenames, dbo.Student.lastname, dbo.Student.parentid, dbo.Student.PhoneSMS, dbo.Student.class, dbo.class.classname,
     dbo.class.no_on_roll, dbo.programs.program_name FROM dbo.Student INNER JOIN dbo.class ON dbo.Student.class = dbo.class.classID
     LEFT OUTER JOIN dbo.programs ON dbo.Student.program = dbo.programs.id
+GO
+-- frmUpdateDB.3.vb's CreateView() holds this view, but nothing calls it; EditStudentInfo and the CA screens read it.
+CREATE VIEW [dbo].[VW_studentsubject] AS SELECT dbo.studentsubject.student_id, dbo.Student.firstname,dbo.Student.middlenames, dbo.Student.lastname, dbo.Student.educationlevel, dbo.subject.subjectname,dbo.studentsubject.subject, dbo.Student.class, dbo.subject.category FROM dbo.studentsubject INNER JOIN dbo.Student ON dbo.studentsubject.student_id = dbo.Student.student_ID INNER JOIN dbo.subject ON dbo.studentsubject.subject = dbo.subject.subjectID
 GO
 CREATE VIEW [dbo].[vwStudentDetails] AS SELECT dbo.Student.student_ID, dbo.Student.firstname, dbo.Student.middlenames, dbo.Student.lastname,
     dbo.Student.class, dbo.house.housename, dbo.programs.program_name FROM dbo.Student

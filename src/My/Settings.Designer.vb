@@ -179,6 +179,42 @@ Namespace My
             End Set
         End Property
 
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("c:\sasDocs\saspix\")>
+        Public Property PhotoFolder() As String
+            Get
+                Return CType(Me("PhotoFolder"), String)
+            End Get
+            Set
+                Me("PhotoFolder") = Value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("c:\")>
+        Public Property PrintFolder() As String
+            Get
+                Return CType(Me("PrintFolder"), String)
+            End Get
+            Set
+                Me("PrintFolder") = Value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("C:\StoreKeeperDocs\Pix\pix.jpg")>
+        Public Property ProductPictureFile() As String
+            Get
+                Return CType(Me("ProductPictureFile"), String)
+            End Get
+            Set
+                Me("ProductPictureFile") = Value
+            End Set
+        End Property
+
         ' The typed TableAdapters read these two names; the program keeps its connection in DBConnection.
         Public ReadOnly Property GalvezaConnectionString() As String
             Get

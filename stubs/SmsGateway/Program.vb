@@ -3,6 +3,8 @@
 ' Usage: SmsGateway --port 8080 --record sms.jsonl [--fail FILE]
 ' Each message is appended to --record as one line of JSON (destination, message decoded, username,
 ' password, source, type, dlr) and answered 200 "1701|<destination>|<id>"; while FILE exists it answers 500.
+' GET /CreditCheck/checkcredits?username=&password= (frmOnlineSMS's credit status) answers the credit left:
+' --credit N (default 1000) less the messages taken so far.
 Imports System.IO
 Imports System.Net
 Imports System.Text
@@ -17,7 +19,7 @@ Module Program
     End Function
 
     Sub Main(args As String())
-        Dim port = Opt(args, "--port", "8080"), record = Opt(args, "--record", "sms.jsonl"), failFile = Opt(args, "--fail", "")
+        Dim port = Opt(args, "--port", "8080"), record = Opt(args, "--record", "sms.jsonl"), failFile = Opt(args, "--fail", ""), credit = CInt(Opt(args, "--credit", "1000"))
         Dim listener As New HttpListener()
         listener.Prefixes.Add($"http://127.0.0.1:{port}/")
         listener.Start()
@@ -29,6 +31,8 @@ Module Program
             Dim body As String
             If failFile <> "" AndAlso File.Exists(failFile) Then
                 ctx.Response.StatusCode = 500 : body = "1025|service unavailable"
+            ElseIf ctx.Request.Url.AbsolutePath = "/CreditCheck/checkcredits" Then
+                body = CStr(credit - id)
             ElseIf ctx.Request.Url.AbsolutePath <> "/bulksms/bulksms" Then
                 ctx.Response.StatusCode = 404 : body = "not found"
             Else

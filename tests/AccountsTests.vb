@@ -1,0 +1,213 @@
+Imports elneTec
+Imports elneTec.My
+
+''' <summary>Accounts: expenses, other income, cash book, income and expenditure (J87-J95).</summary>
+Public Class AccountsTests
+
+    Private Shared updated As Boolean
+
+    ''' <summary>Signed in, on a database System Setup > Update Database has brought up to date once.</summary>
+    Friend Shared Sub Ready()
+        SignedIn()
+        If updated Then Return
+        MyProject.Forms.frmMainForm.mnuUpdateDatabase.PerformClick()
+        MyProject.Forms.frmUpdateDB.rdoYes.Checked = True
+        MyProject.Forms.frmUpdateDB.btnUpdate.PerformClick()
+        Assert.Contains("Database Updated", Messages)
+        updated = True
+    End Sub
+
+    <Fact>
+    Public Sub J89_ExpenseTypeIsAddedAndRenamed()
+        Run(Sub()
+                Ready()
+                OnForm(Of ListEditRecords)(Sub(f)
+                                               OnForm(Of frmExpenseType)(Sub(t)
+                                                                             t.NumericUpDown1.Value = 1
+                                                                             t.stbSave.PerformClick()
+                                                                             t.Controls.OfType(Of TextBox)().First().Text = "Stationery J89"
+                                                                             t.stbSave.PerformClick()
+                                                                         End Sub)
+                                               f.ActAdd.PerformClick()
+                                               OnForm(Of frmEditExpense)(Sub(d)
+                                                                             d.txtName.Text = "Paper J89"
+                                                                             d.btnSave.PerformClick()
+                                                                         End Sub)
+                                               f.ActEdit.PerformClick()
+                                               f.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.mnuExpenseType.PerformClick()
+                Assert.Contains("Please supply ExpenseType", Messages)
+                Assert.Equal(1, Query("SELECT ID FROM ExpenseType WHERE CategoryName='Paper J89'").Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J87_ExpenseIsSavedAndItsVoucherShown()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO ExpenseType (CategoryName) VALUES ('Fuel J87')")
+                MyProject.Forms.frmMainForm.mnuExpenditureAdd.PerformClick()
+                Dim f As Expenses = MyProject.Forms.Expenses
+                f.txtExpenses.Text = "Diesel for the bus"
+                f.cboExpenseCategory.SelectedIndex = f.cboExpenseCategory.FindStringExact("Fuel J87")
+                f.txtAmount.Text = "150"
+                f.chkCash.Checked = True
+                f.txtAuthorizedBy.Text = "Head"
+                f.btnOK.PerformClick()
+                Assert.Contains("Please enter Received By", Messages)
+                f.txtReceivedBy.Text = "Driver J87"
+                f.btnOK.PerformClick()
+                Dim voucher As String = f.lblVoucherNumber.Text
+                Assert.Equal(150D, CDec(Query("SELECT amount FROM expenses WHERE RefNo=@p0 AND ReceivedBy='Driver J87'", voucher).Rows(0)(0)))
+                Dim viewer = MyProject.Forms.ReportBuiltinViewer
+                Assert.Equal("elneTec.ReportVoucher.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Dim rows As DataTable = CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable)
+                Assert.Equal("Diesel for the bus", rows.Rows(0)("expensename"))
+                viewer.Close()
+                OnForm(Of frmExpenseSearchVoucher)(Sub(d)
+                                                       d.txtVoucher.Text = voucher
+                                                       d.btnSearch.PerformClick()
+                                                   End Sub)
+                f.cboSearch.SelectedIndex = 0
+                Assert.Equal(1, f.dgvExpenses.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J88_ExpensesOfAPeriodArePrinted()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO ExpenseType (CategoryName) VALUES ('Repairs J88')")
+                Dim id As Integer = CInt(Query("SELECT ID FROM ExpenseType WHERE CategoryName='Repairs J88'").Rows(0)(0))
+                Query("INSERT INTO expenses (expensename,amount,dateofexpense,expensecategory,RefNo) VALUES ('Roof J88',75,@p0,@p1,'88')", Today, id)
+                MyProject.Forms.frmMainForm.mnuViewExpenditure.PerformClick()
+                Dim f As frmExpenditureReport = MyProject.Forms.frmExpenditureReport
+                f.dtpStartDate.Value = Today.AddDays(-1)
+                f.cboExpenseCategory.SelectedIndex = f.cboExpenseCategory.FindStringExact("Repairs J88")
+                f.btnView.PerformClick()
+                Assert.Equal(1, CType(f.dgvExpenses.DataSource, DataTable).Rows.Count)
+                f.btnPrint.PerformClick()
+                Dim viewer = MyProject.Forms.ReportBuiltinViewer
+                Assert.Equal("elneTec.ReportExpenditure.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Dim rows As DataTable = CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable)
+                Assert.Equal("Roof J88", rows.Rows(0)("Narration"))
+                viewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J91_IncomeTypeIsAdded()
+        Run(Sub()
+                Ready()
+                OnForm(Of ListEditRecords)(Sub(f)
+                                               OnForm(Of frmIncomeType)(Sub(t)
+                                                                            t.NumericUpDown1.Value = 1
+                                                                            t.stbSave.PerformClick()
+                                                                            t.Controls.OfType(Of TextBox)().First().Text = "Donations J91"
+                                                                            t.stbSave.PerformClick()
+                                                                        End Sub)
+                                               f.ActAdd.PerformClick()
+                                               Assert.Equal("Donations J91", f.RecordsList.Text)
+                                               f.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.mnuIncomeType.PerformClick()
+                Assert.Contains("Please supply tblIncomeType", Messages)
+                Assert.Equal(1, Query("SELECT ID FROM tblIncomeType WHERE CategoryName='Donations J91'").Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J90_OtherIncomeIsRecorded()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO tblIncomeType (CategoryName) VALUES ('Rent J90')")
+                MyProject.Forms.frmMainForm.mnuOtherIncome.PerformClick()
+                Dim f As frmEnterIncome = MyProject.Forms.frmEnterIncome
+                f.cboAcademicYear.SelectedIndex = 0
+                f.btnSave.PerformClick()
+                Assert.Contains("Please selected term", Messages)
+                f.cboterm.SelectedIndex = 0
+                f.cboIncomeCategory.SelectedIndex = f.cboIncomeCategory.FindStringExact("Rent J90")
+                f.txtAmount.Text = "90"
+                f.rtbNarration.Text = "Hall rent J90"
+                f.btnSave.PerformClick()
+                Assert.Contains("Amount successfully saved", Messages)
+                Assert.Equal(90D, CDec(Query("SELECT FeeAmt FROM tblOtherIncome WHERE Narration='Hall rent J90'").Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J92_DailyCashBookListsTheIncomeOfThePeriodAndPrintsIt()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO tblFeedingFeePaid (FeeAmt,StudentName,PaidDate,Narration) VALUES (92,'Pupil J92',@p0,'Feeding J92')", Today)
+                MyProject.Forms.frmMainForm.mnuDailyCashBook.PerformClick()
+                Dim f As frmDailyCashBook = MyProject.Forms.frmDailyCashBook
+                f.dtpStartDate.Value = Today.AddDays(-1)
+                f.btnSearch.PerformClick()
+                f.btnPrint.PerformClick()
+                Dim viewer = MyProject.Forms.ReportBuiltinViewer
+                Assert.Equal("elneTec.ReportDailyCashBook.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Dim rows As DataTable = CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable)
+                Assert.Contains(rows.Rows.Cast(Of DataRow), Function(r) r("StudentName").ToString = "Pupil J92")
+                viewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J93_J94_IncomeAndExpenditureAndItsSummaryArePrinted()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO tblOtherIncome (FeeAmt,PaidDate,Narration) VALUES (93,@p0,'Gift J93')", Today)
+                MyProject.Forms.frmMainForm.mnuIncomeExpenditure.PerformClick()
+                Dim f As frmIncomeExpenditure = MyProject.Forms.frmIncomeExpenditure
+                f.dtpStartDate.Value = Today.AddDays(-1)
+                f.btnSearch.PerformClick()
+                f.btnPrint.PerformClick()
+                Dim viewer = MyProject.Forms.ReportBuiltinViewer
+                Assert.Equal("elneTec.ReportIncomeExpenditure.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Assert.NotEmpty(CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows)
+                viewer.Close()
+                f.btnSummary.PerformClick()
+                Dim s As frmIncomeExpenditureSummary = MyProject.Forms.frmIncomeExpenditureSummary
+                s.dtpStartDate.Value = Today.AddDays(1)
+                s.btnSearch.PerformClick()
+                Assert.Contains("Start Date for search cannot be greater than end date", Messages)
+                s.dtpStartDate.Value = Today.AddDays(-1)
+                s.btnSearch.PerformClick()
+                s.btnPrint.PerformClick()
+                viewer = MyProject.Forms.ReportBuiltinViewer
+                Assert.Equal("elneTec.ReportIncomeExpenditureSummary.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Assert.NotEmpty(CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows)
+                viewer.Close()
+                s.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J95_GeneralLedgerShowsAnAccountsEntriesAndBalance()
+        Run(Sub()
+                Ready()
+                ' The ledger never lists account ID 1, which a fresh database gives the first account.
+                Query("INSERT INTO tblAccounts (AccountName,Abbrev,Type) VALUES ('Bank J95','BJ95','A')")
+                Query("INSERT INTO tblAccounts (AccountName,Abbrev,Type,Description) VALUES ('Cash J95','CJ95','A','Cash at hand')")
+                Dim id As DataTable = Query("SELECT ID FROM tblAccounts WHERE Abbrev IN ('BJ95','CJ95') ORDER BY Abbrev")
+                Query("INSERT INTO tblEntry (TransID,TransactionDate,AccountType,OtherAC,Description,Dr_Amount,Cr_Amount) VALUES ('T95',@p0,@p1,@p1,'Float J95',500,200)", Today, id.Rows(1)(0))
+                MyProject.Forms.frmMainForm.tsbGeneralLedger.PerformClick()
+                Dim f As frmAccountDetails = MyProject.Forms.frmAccountDetails
+                f.cboAccount.SelectedIndex = f.cboAccount.FindStringExact("CJ95 - Cash J95")
+                Assert.Equal("Float J95", f.dgvAccounts.Rows(0).Cells(2).Value)
+                Assert.Equal("Cash J95", f.dgvAccounts.Rows(0).Cells(5).Value)
+                Assert.Equal("300.00 Cr", f.lblBalanceText.Text)
+                Assert.Equal("A - Asset", f.lblTypeText.Text)
+                f.Close()
+            End Sub)
+    End Sub
+
+End Class

@@ -1,0 +1,324 @@
+Imports elneTec
+Imports elneTec.My
+
+''' <summary>Book shop, stores and inventory (J119-J133).</summary>
+Public Class ShopTests
+
+    Private Shared classID As Integer
+
+    ''' <summary>Signed in, the shop's tables made by Admin Tools > Update Database, and a class of the shop's own.</summary>
+    Private Shared Sub Ready()
+        SignedIn()
+        If classID <> 0 Then Return
+        If Query("SELECT OBJECT_ID('vwItemCategory') AS v").Rows(0)(0) Is DBNull.Value Then
+            MyProject.Forms.frmMainForm.mnuUpdateDatabase.PerformClick()
+            MyProject.Forms.frmUpdateDB.rdoYes.Checked = True
+            MyProject.Forms.frmUpdateDB.btnUpdate.PerformClick()
+            MyProject.Forms.frmUpdateDB.Close()
+        End If
+        Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('SHOP CLASS', 'Yes'); INSERT INTO tblItemCategory (CategoryName, IsShow, CatID) VALUES ('SHOP BOOKS', 'Yes', 0); " &
+              "INSERT INTO tblTempItemCategory (CategoryName, IsShow, CatID) VALUES ('SHOP BOOKS', 'Yes', 0); " &
+              "INSERT INTO tblItemType (CategoryName, IsShow, ItemType) SELECT MAX(ID), 'Yes', 'NOTEBOOKS' FROM tblItemCategory WHERE CategoryName='SHOP BOOKS'; " &
+              "INSERT INTO tblUnits (UnitName, Units, isshow) VALUES ('BOX J122', 'BOX J122', 'Yes')")
+        classID = CInt(Query("SELECT MAX(ClassID) FROM CLASS WHERE ClassName='SHOP CLASS'").Rows(0)(0))
+    End Sub
+
+    ''' <summary>An item in stock, as a receipt leaves it.</summary>
+    Private Shared Sub Stock(ByVal code As String, ByVal name As String, ByVal price As Decimal, ByVal qty As Decimal)
+        Query("INSERT INTO tblItems (ItemCode, ItemName, SellingPrice, Cost, CategoryID) SELECT @p0, @p1, @p2, @p2, MAX(ID) FROM tblItemCategory WHERE CategoryName='SHOP BOOKS'; " &
+              "INSERT INTO tblItemLocQty (ItemCode, Location, Qty) VALUES (@p0, 1, @p3); INSERT INTO tblItemCode (ItemCode, ItemName) VALUES (@p0, @p1)", code, name, price, qty)
+    End Sub
+
+    Private Shared Function Pick(ByVal box As ListControl, ByVal text As String) As Integer
+        Dim items As IList = If(TypeOf box Is ComboBox, CType(CType(box, ComboBox).Items, IList), CType(box, ListBox).Items)
+        Return items.Cast(Of Object).ToList().FindIndex(Function(i) i.ToString() = text)
+    End Function
+
+    Private Shared Function Report() As Microsoft.Reporting.WinForms.LocalReport
+        Pump()
+        Return MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
+    End Function
+
+    <Fact>
+    Public Sub J119_NewItemIsReceivedIntoStockAndAMissingQuantityIsRefused()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO tblClient (BusinessName) VALUES ('SHOP VENDOR J119')")
+                MyProject.Forms.frmMainForm.ShippmentToolStripMenuItem.PerformClick()
+                Dim f As frmReceiveItems = MyProject.Forms.frmReceiveItems
+                f.rdoNew.Checked = True
+                f.cboCategory.SelectedIndex = Pick(f.cboCategory, "SHOP BOOKS")
+                f.cboType.SelectedIndex = Pick(f.cboType, "NOTEBOOKS")
+                Dim code As String = f.txtItemCode.Text
+                Assert.StartsWith("SHONOTE-", code)
+                f.txtWayBill.Text = "119"
+                f.txtDetails.Text = "Jotter J119"
+                f.cboVendor.SelectedIndex = Pick(f.cboVendor, "SHOP VENDOR J119")
+                f.lsbClass.SetItemChecked(Pick(f.lsbClass, "SHOP CLASS"), True)
+                f.txtCost.Text = "1"
+                f.txtSellingPrice.Text = "1.5"
+                f.btnAdd_Modify.PerformClick()
+                Assert.Contains("Enter quantity", Messages)
+                f.nudQuantity.Text = "20"
+                f.btnAdd_Modify.PerformClick()
+                f.btnSave.PerformClick()
+                Assert.Contains("Receive Advice Updated", Messages)
+                Assert.Equal(1.5D, CDec(Query("SELECT SellingPrice FROM tblItems WHERE ItemCode=@p0 AND ItemName='Jotter J119'", code).Rows(0)(0)))
+                Assert.Equal(20D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode=@p0", code).Rows(0)(0)))
+                Assert.Equal(1, Query("SELECT * FROM tblReceiveAdvice WHERE ItemCode=@p0 AND AdviceNo='119'", code).Rows.Count)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J120_ItemPickedFromTheProductListIsSoldAndLeavesStock()
+        Run(Sub()
+                Ready()
+                Stock("SHOP-J120", "Exercise Book J120", 2.5D, 40)
+                MyProject.Forms.frmMainForm.SellToolStripMenuItem.PerformClick()
+                Dim sale As frmSale = MyProject.Forms.frmSale
+                sale.btnSearch.PerformClick()
+                Dim picker As frmViewProducts = MyProject.Forms.frmViewProducts
+                picker.txtSearch.Text = "Exercise Book J120"
+                picker.dgvProducts.CurrentCell = picker.dgvProducts.Rows(0).Cells(0)
+                picker.btnSelect.PerformClick()
+                Assert.Equal("2.5", sale.lblTotalCost.Text)
+                sale.btnSave.PerformClick()
+                Assert.Contains("Sale Complete", Messages)
+                Assert.Equal(1, Query("SELECT * FROM tblIssues WHERE ItemCode='SHOP-J120' AND Qty=1").Rows.Count)
+                Assert.Equal(39D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode='SHOP-J120'").Rows(0)(0)))
+                sale.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J121_ClassItemIsIssuedOnAStoreIssueVoucherAndTooManyAreRefused()
+        Run(Sub()
+                Ready()
+                Stock("121121", "Slate J121", 3D, 10)
+                Query("UPDATE tblItems SET barcodeval='121121' WHERE ItemCode='121121'; INSERT INTO tblClassItems (ItemCode, ClassID) VALUES ('121121', @p0)", classID)
+                OnForm(Of frmIssue)(Sub(f)
+                                        f.cboClass.SelectedIndex = Pick(f.cboClass, "SHOP CLASS")
+                                        f.txtBarcode.Text = "121121"
+                                        f.cboItemCode.SelectedIndex = Pick(f.cboItemCode, "121121 :: Slate J121")
+                                        f.nudQuantity.Value = 11
+                                        f.btnOK.PerformClick()
+                                        f.nudQuantity.Value = 4
+                                        f.btnOK.PerformClick()
+                                        f.btnSave.PerformClick()
+                                        Dim r = Report()
+                                        Assert.Equal("elneTec.ReportSIV.rdlc", r.ReportEmbeddedResource)
+                                        Assert.Equal("Slate J121", CStr(CType(r.DataSources(0).Value, DataTable).Rows(0)("Article")))
+                                        MyProject.Forms.ReportBuiltinViewer.Close()
+                                        f.Close()
+                                    End Sub)
+                MyProject.Forms.frmIssue.ShowDialog()
+                Assert.Contains("Quantity to be issued is not avaliable, Please enter a less quantity or restock", Messages)
+                Assert.Contains("Sale Complete", Messages)
+                Assert.Equal(6D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode='121121'").Rows(0)(0)))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J122_ProductWithAPictureIsCreatedAndOneWithoutANameIsRefused()
+        Run(Sub()
+                Ready()
+                MySettings.Default.ProductPictureFile = IO.Path.Combine(IO.Path.GetTempPath(), "elneTec-pix-" & Port & ".jpg")
+                MyProject.Forms.frmMainForm.mnuProductDetails.PerformClick()
+                Dim f As frmProduct = MyProject.Forms.frmProduct
+                f.btnAdd.PerformClick()
+                f.cboCategory.SelectedIndex = Pick(f.cboCategory, "SHOP BOOKS")
+                f.cboType.SelectedIndex = Pick(f.cboType, "NOTEBOOKS")
+                f.nudUnitSellingPrice.Value = 4
+                f.cboIssueUoM.SelectedIndex = Pick(f.cboIssueUoM, "BOX J122")
+                f.cboMonths.SelectedIndex = 0
+                f.btnSave.PerformClick()
+                Assert.Contains("Please enter Item name", Messages)
+                Dim code As String = f.txtItemCode.Text
+                f.txtItemName.Text = "Map J122"
+                f.picPhoto.Image = New Bitmap(40, 30)
+                f.txtFilePath.Text = "map.jpg"
+                f.btnSave.PerformClick()
+                Dim item As DataRow = Query("SELECT SellingPrice, Picture FROM tblItems WHERE ItemCode=@p0 AND ItemName='Map J122'", code).Rows(0)
+                Assert.Equal(4D, CDec(item(0)))
+                Dim picture As Byte() = IO.File.ReadAllBytes(MySettings.Default.ProductPictureFile)
+                Assert.Equal(picture, CType(item(1), Byte()).Take(picture.Length))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J123_ProductListIsShownByCategory()
+        Run(Sub()
+                Ready()
+                Stock("SHOP-J123", "Ruler J123", 1D, 5)
+                MyProject.Forms.frmMainForm.mnuProductList.PerformClick()
+                Dim f As frmProductList = MyProject.Forms.frmProductList
+                f.cboCategory.SelectedIndex = Pick(f.cboCategory, "SHOP BOOKS")
+                f.btnShow.PerformClick()
+                Dim r = Report()
+                Assert.Equal("elneTec.ReportProductList.rdlc", r.ReportEmbeddedResource)
+                Assert.Contains(CType(r.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow), Function(row) CStr(row("ItemName")) = "Ruler J123")
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                Assert.Equal("SHOP BOOKS", r.Parameters.First(Function(p) p.Name = "ItemCategory").Values(0))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J124_CurrentStockIsFoundByNameAndPrintedOnlyAfterASearch()
+        Run(Sub()
+                Ready()
+                Stock("SHOP-J124", "Pencil J124", 0.5D, 12)
+                MyProject.Forms.frmMainForm.mnuCurrentStock.PerformClick()
+                Dim f As frmCurrentStock = MyProject.Forms.frmCurrentStock
+                f.btnPrint.PerformClick()
+                Assert.False(MyProject.Forms.ReportBuiltinViewer.Visible)
+                f.rtbSearchString.Text = "Pencil J124"
+                f.btnSearchID.PerformClick()
+                Assert.Equal(12, CInt(f.dgvStock.Rows(0).Cells(3).Value))
+                f.btnPrint.PerformClick()
+                Dim r = Report()
+                Assert.Equal("elneTec.ReportCurrentStock.rdlc", r.ReportEmbeddedResource)
+                Assert.Equal("SHOP-J124", CStr(CType(r.DataSources(0).Value, DataTable).Rows(0)("ItemCode")))
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J125_ItemsReceivedInThePeriodAreListed()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO tblReceiveAdvice (AdviceNo, ReceivedDate, Details, ReceivedQty, ItemCode) VALUES ('125', @p0, 'Globe J125', 4, 'SHOP-J125')", Today)
+                MyProject.Forms.frmMainForm.mnuReceivedItems.PerformClick()
+                Dim f As frmReceiveReport = MyProject.Forms.frmReceiveReport
+                f.dtpStartDate.Value = Today.AddDays(-1)
+                f.dtpEndDate.Value = Today
+                f.btnSearch.PerformClick()
+                Dim row As DataGridViewRow = f.dgvReceivedItems.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(3).Value) = "Globe J125")
+                Assert.Equal(4D, CDec(row.Cells(5).Value))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J127_IssuedItemsShowTheStockLeft()
+        Run(Sub()
+                Ready()
+                Stock("SHOP-J127", "Chalk J127", 1D, 7)
+                Query("INSERT INTO tblItemsIssued (issueNo, Itemcode, ItemName, Qty) VALUES (127, 'SHOP-J127', 'Chalk J127', 3)")
+                MyProject.Forms.frmIssuedStockLeft.Show()
+                Dim row As DataGridViewRow = MyProject.Forms.frmIssuedStockLeft.dgvIssued.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "SHOP-J127")
+                Assert.Equal(7D, CDec(row.Cells(3).Value))
+                MyProject.Forms.frmIssuedStockLeft.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J126_SalesOfThePeriodAreListedAndReported()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO tblIssues (Qty, ItemCode, TotalPrice, UnitPrice, DateIssued, Article, ReceiptNo) VALUES (2, 'SHOP-J126', 6, 3, @p0, 'Atlas J126', 9126)", Today)
+                MyProject.Forms.frmMainForm.mnuIssuedItems.PerformClick()
+                Dim f As frmIssueReport = MyProject.Forms.frmIssueReport
+                f.dtpStartDate.Value = Today.AddDays(-1)
+                f.dtpEndDate.Value = Today
+                f.btnSearch.PerformClick()
+                Assert.Contains(f.dgvIssued.Rows.Cast(Of DataGridViewRow), Function(row) CStr(row.Cells(5).Value) = "Atlas J126")
+                f.tsbPrint.PerformClick()
+                Dim r = Report()
+                Assert.Equal("elneTec.ReportDailySales.rdlc", r.ReportEmbeddedResource)
+                Assert.Contains(CType(r.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow), Function(row) CStr(row("Article")) = "Atlas J126")
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J130_SupplierIsAddedAndOneWithoutATelephoneIsRefused()
+        Run(Sub()
+                Ready()
+                MyProject.Forms.frmMainForm.mnuSuppliers.PerformClick()
+                Dim f As frmAddVendor = MyProject.Forms.frmAddVendor
+                f.rtbBusinessName.Text = "Shop Books Ltd"
+                f.btnSave.PerformClick()
+                Assert.Contains("Please enter Telephone number", Messages)
+                f.rtbTel1.Text = "0302000130"
+                f.btnSave.PerformClick()
+                Assert.Contains("New Client has been added to the database", Messages)
+                Assert.Equal(1, Query("SELECT c.ClientID FROM tblClient c JOIN tblClientContact t ON t.ClientID=c.ClientID WHERE c.BusinessName='Shop Books Ltd' AND t.Phone1='0302000130'").Rows.Count)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J131_ItemCategoryIsAddedAndABlankOneIsRefused()
+        Run(Sub()
+                Ready()
+                MyProject.Forms.frmMainForm.mnuItemCategory.PerformClick()
+                OnForm(Of frmCategoryForm)(Sub(f)
+                                               f.btnSave.PerformClick()
+                                               f.rtbCategory.Text = "SHOP STATIONERY"
+                                               f.cboActive.Text = "Yes"
+                                               f.btnSave.PerformClick()
+                                               f.Close()
+                                           End Sub)
+                MyProject.Forms.frmItemCategory.btnAdd.PerformClick()
+                Assert.Contains("Please supply Body Type", Messages)
+                Assert.Contains("New Category added", Messages)
+                Assert.Equal(1, Query("SELECT * FROM tblItemCategory WHERE CategoryName='SHOP STATIONERY' AND IsShow='Yes'").Rows.Count)
+                MyProject.Forms.frmItemCategory.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J132_CategoryIDIsAdjusted()
+        Run(Sub()
+                Ready()
+                MyProject.Forms.frmMainForm.AdjustProductIDToolStripMenuItem.PerformClick()
+                Dim f As frmAdjustID = MyProject.Forms.frmAdjustID
+                f.dgvItemCategory.CurrentCell = f.dgvItemCategory.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(2).Value) = "SHOP BOOKS").Cells(2)
+                OnForm(Of frmadjustpdtform)(Sub(a)
+                                                Assert.Equal("SHOP BOOKS", a.rtbCategory.Text)
+                                                a.nudID.Value = 40
+                                                a.btnSave.PerformClick()
+                                                a.Close()
+                                            End Sub)
+                f.btnEdit.PerformClick()
+                Assert.Contains("ID Information is updated", Messages)
+                Assert.Equal(40, CInt(Query("SELECT MAX(CatID) FROM tblItemCategory WHERE CategoryName='SHOP BOOKS'").Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J133_ClassroomInventoryIsRecordedFoundAndReported()
+        Run(Sub()
+                Ready()
+                MyProject.Forms.frmMainForm.InventoryToolStripMenuItem.PerformClick()
+                Dim f As frmClassInventoryRecords = MyProject.Forms.frmClassInventoryRecords
+                f.cboClass.SelectedIndex = Pick(f.cboClass, "SHOP CLASS")
+                f.cboTerm.SelectedIndex = 2
+                f.cboAcademicYear.SelectedIndex = 0
+                f.nudChair.Value = 31
+                f.btnSave.PerformClick()
+                Assert.Contains("Inventory added", Messages)
+                f.cboSearchClass.SelectedIndex = f.cboClass.SelectedIndex
+                f.cboSearchTerm.SelectedIndex = 0
+                f.cboSearchYear.SelectedIndex = 0
+                f.btnSearch.PerformClick()
+                Assert.Contains("No Results found", Messages)
+                f.cboSearchTerm.SelectedIndex = 2
+                f.btnSearch.PerformClick()
+                Assert.Equal(31, CInt(f.dgvData.Rows(0).Cells(1).Value))
+                f.btnViewReport.PerformClick()
+                Dim r = Report()
+                Assert.Equal("elneTec.ReportInventory.rdlc", r.ReportEmbeddedResource)
+                Assert.Equal(1, CType(r.DataSources(0).Value, DataTable).Rows.Count)
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+End Class

@@ -1,0 +1,341 @@
+Imports System.IO
+Imports System.Reflection
+Imports elneTec
+Imports elneTec.My
+
+''' <summary>Students (J5-J16): admit, print the form, find/edit, details, scholarship, past students, lists, attendance.</summary>
+Public Class StudentsTests
+
+    Private Shared ReadOnly Tag As String = CStr(Now.Ticks Mod 1000000)
+
+    ''' <summary>A hidden button's click, as the code would raise it.</summary>
+    Private Shared Sub ClickHidden(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Picks the "add new" entry of a combo and fills the quick-add form it opens.</summary>
+    Private Shared Sub QuickAdd(Of T As Form)(ByVal cbo As ComboBox, ByVal fill As Action(Of T))
+        OnForm(Of T)(Sub(f)
+                         fill(f)
+                         f.Close()
+                     End Sub)
+        cbo.SelectedIndex = cbo.Items.Count - 1
+    End Sub
+
+    ''' <summary>Answers the next open-file dialog of <paramref name="dialog"/> with this file.</summary>
+    Private Shared Sub PickFile(ByVal dialog As FileDialog, ByVal file As String)
+        Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+        OnDialog(Function(f)
+                     If f IsNot field("form") Then Return False
+                     f.BeginInvoke(Sub()
+                                       DirectCast(field("fileNameComboBox"), ComboBox).Text = file
+                                       DirectCast(field("openSaveButton"), Button).PerformClick()
+                                   End Sub)
+                     Return True
+                 End Function)
+    End Sub
+
+    ''' <summary>Education levels have no quick-add: System Setup's list gets one.</summary>
+    Private Shared Sub SeedLevel()
+        If Query("SELECT ID FROM tblEducationLevel WHERE EduLevel='JHS'").Rows.Count = 0 Then Query("INSERT INTO tblEducationLevel (EduLevel) VALUES ('JHS')")
+        If Query("SELECT ID FROM tblAcademicYear").Rows.Count = 0 Then Query("INSERT INTO tblAcademicYear (AcademicYear) VALUES (@p0)", CurrentAcademicYear)
+    End Sub
+
+    Private Shared Sub Pick(ByVal cbo As ComboBox, ByVal text As String)
+        cbo.SelectedIndex = cbo.FindStringExact(text)
+    End Sub
+
+    ''' <summary>Admits a student through Add Student (the class, house and programme of this run, quick-added once) and returns the new ID.</summary>
+    Private Shared Function Admit(ByVal first As String) As String
+        SeedLevel()
+        MyProject.Forms.frmMainForm.mnuAddStudent.PerformClick()
+        Pump()
+        Dim f As AddStudent = MyProject.Forms.AddStudent
+        Dim id As String = f.lblPrefix.Text & f.txtStudent_ID.Text
+        If f.cboClass.FindStringExact("Class " & Tag) < 0 Then
+            QuickAdd(Of frmClassForm)(f.cboClass, Sub(c)
+                                                      c.txtClass.Text = "Class " & Tag
+                                                      c.btnSave.PerformClick()
+                                                  End Sub)
+            QuickAdd(Of frmHouseForm)(f.cboHouse, Sub(h)
+                                                      h.txtHouse.Text = "House " & Tag
+                                                      h.btnSave.PerformClick()
+                                                  End Sub)
+            QuickAdd(Of frmProgramForm)(f.cboProgramme, Sub(p)
+                                                            p.txtProgram.Text = "Prog " & Tag
+                                                            p.btnSave.PerformClick()
+                                                        End Sub)
+        End If
+        Pick(f.cboClass, "Class " & Tag)
+        Pick(f.cboHouse, "House " & Tag)
+        Pick(f.cboProgramme, "Prog " & Tag)
+        Pick(f.cboSex, "Male")
+        Pick(f.cboEducationLevel, "JHS")
+        f.txtFirstname.Text = first
+        f.txtLastName.Text = "Mensah"
+        f.txtPhoneSMS.Text = "0244123456"
+        f.dtpDOB.Value = New Date(2012, 3, 4)
+        OnForm(Of AddStudent2)(Sub(p) p.tsbSave.PerformClick())
+        Answer(DialogResult.Yes)
+        f.tsbSave.PerformClick()
+        Return id
+    End Function
+
+    ''' <summary>Finds a student by ID on Student Information (current or past) and selects it.</summary>
+    Private Shared Sub Find(ByVal rtbIndexNo As RichTextBox, ByVal search As Button, ByVal list As ListView, ByVal id As String)
+        rtbIndexNo.Text = id
+        search.PerformClick()
+        list.Items(0).Selected = True
+        Pump()
+    End Sub
+
+    Private Shared listed As String
+
+    ''' <summary>One student of this run's class, admitted once, for the lists.</summary>
+    Private Shared Function Student() As String
+        AccountsTests.Ready()
+        If listed Is Nothing Then
+            listed = Admit("Ato" & Tag)
+            MyProject.Forms.AddStudent.Close()
+        End If
+        Return listed
+    End Function
+
+    Private Shared Function Report() As Microsoft.Reporting.WinForms.LocalReport
+        Pump()
+        Return MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
+    End Function
+
+    <Fact>
+    Public Sub J5_AdmitAStudentWithQuickAddsPhotoAndParents()
+        Run(Sub()
+                SignedIn()
+                SeedLevel()
+                MyProject.Forms.frmMainForm.tsbAddStudent.PerformClick()
+                Pump()
+                Dim f As AddStudent = MyProject.Forms.AddStudent
+                QuickAdd(Of frmNationalityForm)(f.cboNationality, Sub(n)
+                                                                      n.txtNationality.Text = "Natl " & Tag
+                                                                      n.btnSave.PerformClick()
+                                                                  End Sub)
+                Assert.Equal("Natl " & Tag, f.cboNationality.Text)
+                Dim photo As String = Path.Combine(Path.GetTempPath(), "stud" & Tag & ".png")
+                Using b As New Bitmap(40, 50)
+                    b.Save(photo, Imaging.ImageFormat.Png)
+                End Using
+                PickFile(f.ofdSelectPhoto, photo)
+                f.btnOpenDialog.PerformClick()
+                Assert.Equal(photo, f.txtFilePath.Text)
+                MySettings.Default.PhotoFolder = Path.GetTempPath()
+                ClickHidden(f.btnStartCam)
+                ClickHidden(f.camSigCapture)
+                Assert.True(File.Exists(f.txtFilePath.Text))
+                Dim id As String = Admit("Kofi" & Tag)
+                Dim row As DataRow = Query("SELECT s.*, c.no_on_roll FROM student s JOIN class c ON c.ClassID=s.class WHERE student_ID=@p0", id).Rows(0)
+                Assert.Equal("Kofi" & Tag, row("firstname"))
+                Assert.Equal("Natl " & Tag, Query("SELECT Nationality FROM tblNationality WHERE id=@p0", row("Nationality")).Rows(0)(0))
+                Assert.Equal(Query("SELECT * FROM student WHERE class=@p0", row("class")).Rows.Count, CInt(row("no_on_roll")))
+                Assert.NotNull(Image.FromStream(New MemoryStream(DirectCast(row("image"), Byte()))))
+                Assert.Equal("Kofi" & Tag, Query("SELECT fatherfirstname FROM tblFather WHERE stu_ParentID=@p0", row("parentid")).Rows(0)(0))
+                Assert.Contains("Student Information added", Messages)
+                Assert.Equal(CInt(id.Substring(f.lblPrefix.Text.Length)) + 1, CInt(f.txtStudent_ID.Text))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J5_AStudentWithoutALastNameIsNotSaved()
+        Run(Sub()
+                SignedIn()
+                MyProject.Forms.frmMainForm.mnuAddStudent.PerformClick()
+                Dim f As AddStudent = MyProject.Forms.AddStudent
+                Dim before As Integer = Query("SELECT * FROM student").Rows.Count
+                f.txtFirstname.Text = "Ama"
+                f.tsbSave.PerformClick()
+                Assert.Equal("Please supply a Last Name", Messages.Last())
+                Assert.Equal(before, Query("SELECT * FROM student").Rows.Count)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J6_PrintTheAdmissionForm()
+        Run(Sub()
+                SignedIn()
+                MyProject.Forms.frmMainForm.mnuAddStudent.PerformClick()
+                MyProject.Forms.AddStudent.tsbPrint.PerformClick()
+                Assert.Equal("elneTec.ReportPrintableAdmissionForm.rdlc", Report().ReportEmbeddedResource)
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                MyProject.Forms.AddStudent.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J7_J8_FindEditWithACameraPhotoAndPrintDetails()
+        Run(Sub()
+                AccountsTests.Ready()
+                Dim id As String = Admit("Esi" & Tag)
+                MyProject.Forms.AddStudent.Close()
+                MySettings.Default.PhotoFolder = Path.GetTempPath()
+                MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
+                Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
+                Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
+                Assert.Equal("Esi" & Tag, f.txtFirstname.Text)
+                f.txtLastName.Text = "Owusu"
+                ClickHidden(f.btnStartCam)
+                ClickHidden(f.camSigCapture)
+                Assert.True(File.Exists(Path.Combine(Path.GetTempPath(), id & ".jpg")))
+                f.tsbSaveDetail.PerformClick()
+                Assert.Equal("Student Information updated", Messages.Last())
+                Dim row As DataRow = Query("SELECT lastname, image FROM student WHERE student_ID=@p0", id).Rows(0)
+                Assert.Equal("Owusu", row("lastname"))
+                Assert.Equal(100, Image.FromStream(New MemoryStream(DirectCast(row("image"), Byte()))).Height)
+                f.tsbPrintDetails.PerformClick()
+                Dim r = Report()
+                Assert.Equal("elneTec.ReportStudentDetails.rdlc", r.ReportEmbeddedResource)
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J10_J11_MoveToPastStudentsAndRestore()
+        Run(Sub()
+                AccountsTests.Ready()
+                Dim id As String = Admit("Yaw" & Tag)
+                MyProject.Forms.AddStudent.Close()
+                MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
+                Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
+                Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
+                OnForm(Of frmSelectMoveType)(Sub(m)
+                                                 m.btnMove.PerformClick()
+                                                 m.cboYearGroup.SelectedIndex = 0
+                                                 m.btnMove.PerformClick()
+                                             End Sub)
+                f.tsbMoveTo.PerformClick()
+                Assert.Contains("Please select year group", Messages)
+                Assert.Equal(0, Query("SELECT * FROM student WHERE student_ID=@p0", id).Rows.Count)
+                Assert.Equal("Yaw" & Tag, Query("SELECT firstname FROM oldstudents WHERE student_ID=@p0", id).Rows(0)(0))
+                f.Close()
+                MyProject.Forms.frmMainForm.ViewStudentsPast.PerformClick()
+                Dim o As OldStudentInformation = MyProject.Forms.OldStudentInformation
+                Find(o.rtbIndexNo, o.btnSearchID, o.lsbStudent, id)
+                OnForm(Of frmSelectMoveType)(Sub(m) m.btnMove.PerformClick())
+                o.tsbMoveTo.PerformClick()
+                Assert.Equal(0, Query("SELECT * FROM oldstudents WHERE student_ID=@p0", id).Rows.Count)
+                Assert.Equal("Yaw" & Tag, Query("SELECT firstname FROM student WHERE student_ID=@p0", id).Rows(0)(0))
+                o.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J7_AnUnknownIDIsNotFoundAndAnEmptyFirstNameIsNotSaved()
+        Run(Sub()
+                Dim id As String = Student()
+                MyProject.Forms.frmMainForm.tsbStudent.PerformClick()
+                Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
+                f.rtbIndexNo.Text = "none" & Tag
+                f.btnSearchID.PerformClick()
+                Assert.Equal("No Records found", Messages.Last())
+                Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
+                f.txtFirstname.Text = ""
+                f.tsbSaveDetail.PerformClick()
+                Assert.Equal("Please supply a First Name", Messages.Last())
+                Assert.Equal("Ato" & Tag, Query("SELECT firstname FROM student WHERE student_ID=@p0", id).Rows(0)(0))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J9_GiveAStudentABursary()
+        Run(Sub()
+                Dim id As String = Student()
+                If Query("SELECT * FROM tblCreditType WHERE CreditName='Bursary'").Rows.Count = 0 Then Query("INSERT INTO tblCreditType (CreditName, Isshow) VALUES ('Bursary', 'Yes')")
+                MyProject.Forms.frmMainForm.mnuScholarship.PerformClick()
+                Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
+                Assert.Equal(7, f.tabStudentInfo.SelectedIndex)
+                Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
+                Dim r As DataGridViewRow = f.dgvCredit.Rows(f.dgvCredit.Rows.Add())
+                r.Cells("colCreditType").Value = "Bursary"
+                r.Cells("colAmount").Value = "50"
+                r.Cells("colCreditTerm").Value = "FIRST TERM"
+                r.Cells("colCreditAcademicYear").Value = CurrentAcademicYear
+                f.tsbSaveDetail.PerformClick()
+                Assert.Equal(50D, CDec(Query("SELECT Amount FROM tblStudentCredit WHERE StudentID=@p0 AND CreditType='Bursary'", id).Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J12_ListAllStudents()
+        Run(Sub()
+                Dim id As String = Student()
+                MyProject.Forms.frmMainForm.tsbAllStudents.PerformClick()
+                Pump()
+                Dim grid As DataGridView = MyProject.Forms.frmAllStudent.dgvStudents
+                Assert.Contains(grid.Rows.Cast(Of DataGridViewRow)(), Function(r) id = CStr(r.Cells("colStudentID").Value))
+                MyProject.Forms.frmAllStudent.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J13_PrintAClassList()
+        Run(Sub()
+                Dim id As String = Student()
+                MyProject.Forms.frmMainForm.mnuPrintClassList.PerformClick()
+                Pick(MyProject.Forms.frmPrintClassList.cboSelectClass, "Class " & Tag)
+                MyProject.Forms.frmPrintClassList.btnPrint.PerformClick()
+                Dim r = Report()
+                Assert.Equal("elneTec.ReportClassList.rdlc", r.ReportEmbeddedResource)
+                Assert.Contains(DirectCast(r.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)(), Function(row) id = CStr(row("student_ID")))
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                MyProject.Forms.frmPrintClassList.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J14_StudentPopulationPerClass()
+        Run(Sub()
+                Student()
+                MyProject.Forms.frmMainForm.mnuStudentPop.PerformClick()
+                Dim f As frmStudentPopulation = MyProject.Forms.frmStudentPopulation
+                Dim roll As Integer = Query("SELECT * FROM student s JOIN class c ON c.ClassID=s.class WHERE c.ClassName=@p0", "Class " & Tag).Rows.Count
+                Assert.Contains(f.dvgPoplutaion.Rows.Cast(Of DataGridViewRow)(), Function(r) "Class " & Tag = CStr(r.Cells("colClass").Value) AndAlso CStr(roll) = CStr(r.Cells("colNoOnRoll").Value))
+                f.btnPrint.PerformClick()
+                Assert.Equal("elneTec.ReportClassInfo.rdlc", Report().ReportEmbeddedResource)
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J15_J16_WeeklyAttendanceAndOneStudentsAttendance()
+        Run(Sub()
+                Dim id As String = Student()
+                MyProject.Forms.frmAttendance.Show()
+                Dim f As frmAttendance = MyProject.Forms.frmAttendance
+                Pick(f.cboTerm, "First Term")
+                Pick(f.cboWeek, "Week 1")
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                Pick(f.cboClass, "Class " & Tag)
+                f.dgvAttendance.Rows.Cast(Of DataGridViewRow)().First(Function(r) id = CStr(r.Cells("colStudentID").Value)).Cells("colMonday").Value = True
+                f.btnSave.PerformClick()
+                Assert.Equal("Data Saved", Messages.Last())
+                Assert.Equal("True", CStr(Query("SELECT Day1 FROM tblWeeklyAttendance WHERE StudentID=@p0", id).Rows(0)(0)))
+                f.btnPrint.PerformClick()
+                Assert.Equal("elneTec.ReportClassAttendance.rdlc", Report().ReportEmbeddedResource)
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+                MyProject.Forms.frmIndividualAttendance.Show()
+                Dim i As frmIndividualAttendance = MyProject.Forms.frmIndividualAttendance
+                Pick(i.cboTerm, "First Term")
+                Pick(i.cboAcademicYear, CurrentAcademicYear)
+                Pick(i.cboClass, "Class " & Tag)
+                i.lsbStudent.Items.Cast(Of ListViewItem)().First(Function(l) l.Text = id).Selected = True
+                Assert.Equal("Week 1", CStr(i.dgvAttendance.Rows(0).Cells(0).Value))
+                Assert.True(CBool(i.dgvAttendance.Rows(0).Cells(1).Value))
+                i.Close()
+            End Sub)
+    End Sub
+
+End Class

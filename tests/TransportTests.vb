@@ -1,0 +1,337 @@
+Imports elneTec
+Imports elneTec.My
+
+''' <summary>Feeding, transport and fleet (J96-J118).</summary>
+Public Class TransportTests
+
+    Private Shared ReadOnly Property Main As frmMainForm
+        Get
+            Return MyProject.Forms.frmMainForm
+        End Get
+    End Property
+
+    ''' <summary>Adds one record through a System Setup list (ListEditRecords and its editor T), first trying it empty.</summary>
+    Private Shared Sub AddInList(Of E As BaseCodeForm)(ByVal menu As ToolStripMenuItem, ByVal name As String)
+        OnForm(Of ListEditRecords)(Sub(f)
+                                       OnForm(Of E)(Sub(t)
+                                                        CType(t.Controls.Find("NumericUpDown1", True)(0), NumericUpDown).Value = 1
+                                                        Dim save As ToolStripButton = CType(t.Controls.OfType(Of ToolStrip)().First().Items("stbSave"), ToolStripButton)
+                                                        save.PerformClick()
+                                                        t.Controls.OfType(Of TextBox)().First().Text = name
+                                                        save.PerformClick()
+                                                        If t.Visible Then t.Close()
+                                                    End Sub)
+                                       f.ActAdd.PerformClick()
+                                       f.ActClose.PerformClick()
+                                   End Sub)
+        menu.PerformClick()
+    End Sub
+
+    ''' <summary>A control of a form, by name.</summary>
+    Private Shared Function Ctl(Of C As Control)(ByVal f As Form, ByVal name As String) As C
+        Return CType(f.Controls.Find(name, True)(0), C)
+    End Function
+
+    ''' <summary>A make and a bus of it, as J114 and J115 keep them.</summary>
+    Private Shared Sub NewBus(ByVal make As String, ByVal regNo As String)
+        Query("INSERT INTO tblVehicleMake (make) VALUES (@p0)", make)
+        Query("INSERT INTO tblVehicles (make,model,regno,busname,active) SELECT id,@p1,@p1,@p1,'Yes' FROM tblVehicleMake WHERE make=@p0", make, regNo)
+    End Sub
+
+    ''' <summary>A pupil of a new class, with the details billing counts pupils by.</summary>
+    Private Shared Sub NewStudent(ByVal id As String, ByVal className As String)
+        Query("INSERT INTO CLASS (ClassName,ISSHOW) VALUES (@p0,'Yes')", className)
+        Query("INSERT INTO Student (student_ID,firstname,middlenames,lastname,class,sex,ResidenceType,Nationality,house) SELECT @p0,'Ama','',@p0,ClassID,1,1,1,1 FROM CLASS WHERE ClassName=@p1", id, className)
+    End Sub
+
+    ''' <summary>Picks a vehicle on an entry form: its make, then the first model and registration.</summary>
+    Private Shared Sub FillVehicle(ByVal f As Form, ByVal make As String)
+        Dim cbo As ComboBox = Ctl(Of ComboBox)(f, "cboMake")
+        cbo.SelectedIndex = cbo.FindStringExact(make)
+        Ctl(Of ComboBox)(f, "cboModel").SelectedIndex = 0
+        Ctl(Of ComboBox)(f, "cboRegNo").SelectedIndex = 0
+    End Sub
+
+    <Fact>
+    Public Sub J96_J113_WeeksAndResidentialAreasAreAdded()
+        Run(Sub()
+                AccountsTests.Ready()
+                AddInList(Of frmWeeks)(Main.mnuFeedingWeeks, "Wk J96")
+                Assert.Contains("Please supply Week Name", Messages)
+                Assert.Equal(1, Query("SELECT * FROM tblWeeks WHERE WeekName='Wk J96'").Rows.Count)
+                AddInList(Of frmResidentialArea)(Main.ResidentialAreaToolStripMenuItem, "Area J113")
+                Assert.Contains("Please supply Residential Area", Messages)
+                Assert.Equal(1, Query("SELECT * FROM tblResidentialArea WHERE AreaName='Area J113'").Rows.Count)
+                OnForm(Of ListEditRecords)(Sub(f)
+                                               f.RecordsList.SelectedIndex = f.RecordsList.FindStringExact("Area J113")
+                                               OnForm(Of frmEditResidentialArea)(Sub(d)
+                                                                                     d.txtName.Text = "Zone J113"
+                                                                                     d.btnSave.PerformClick()
+                                                                                 End Sub)
+                                               f.ActEdit.PerformClick()
+                                               f.ActClose.PerformClick()
+                                           End Sub)
+                Main.ResidentialAreaToolStripMenuItem.PerformClick()
+                Assert.Equal(1, Query("SELECT * FROM tblResidentialArea WHERE AreaName='Zone J113'").Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J114_J115_VehicleMakeAndVehicleAreAdded()
+        Run(Sub()
+                AccountsTests.Ready()
+                AddInList(Of frmAddVehicleMake)(Main.mnuVehicleMake, "Make J114")
+                Assert.Contains("Please supply Vehicle Make", Messages)
+                OnForm(Of ListEditRecords)(Sub(f)
+                                               f.RecordsList.SelectedIndex = f.RecordsList.FindStringExact("Make J114")
+                                               OnForm(Of frmEditVehicleMake)(Sub(d)
+                                                                                 d.txtName.Text = "Toyota J114"
+                                                                                 d.btnSave.PerformClick()
+                                                                             End Sub)
+                                               f.ActEdit.PerformClick()
+                                               f.ActClose.PerformClick()
+                                           End Sub)
+                Main.mnuVehicleMake.PerformClick()
+                Assert.Equal(1, Query("SELECT * FROM tblVehicleMake WHERE make='Toyota J114'").Rows.Count)
+                Main.mnuVehicles.PerformClick()
+                Dim list As frmDisplayVehicles = MyProject.Forms.frmDisplayVehicles
+                list.btnAdd.PerformClick()
+                Dim v As frmAddVehicle = MyProject.Forms.frmAddVehicle
+                v.btnSave.PerformClick()
+                Assert.Contains("Select vehicle make", Messages)
+                v.cboMake.SelectedIndex = v.cboMake.FindStringExact("Toyota J114")
+                v.txtModel.Text = "Hiace"
+                v.txtRegNo.Text = "GR 115-J"
+                v.btnSave.PerformClick()
+                Assert.Contains("Save Successful", Messages)
+                v.Close()
+                list.btnShow.PerformClick()
+                Assert.Contains(list.dgvDisplay.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(3).Value) = "GR 115-J")
+                list.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J116_J117_MileageAndDowntimeAreLogged()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewBus("Make J116", "GR 116-J")
+                Main.mnuMileage.PerformClick()
+                MyProject.Forms.frmDisplayMileage.btnAdd.PerformClick()
+                Dim m As frmmileage = MyProject.Forms.frmmileage
+                FillVehicle(m, "Make J116")
+                Ctl(Of NumericUpDown)(m, "nudMileage").Value = 16
+                Ctl(Of Button)(m, "btnSave").PerformClick()
+                m.Close()
+                Assert.Equal(16, CInt(Query("SELECT mileage FROM tblMileage WHERE regno='GR 116-J'").Rows(0)(0)))
+                MyProject.Forms.frmDisplayMileage.Close()
+                Main.mnuDowntime.PerformClick()
+                MyProject.Forms.frmDisplayDownTime.btnAdd.PerformClick()
+                Dim d As frmDownTime = MyProject.Forms.frmDownTime
+                FillVehicle(d, "Make J116")
+                Ctl(Of Button)(d, "btnSave").PerformClick()
+                d.Close()
+                Assert.Equal(1, Query("SELECT * FROM tblDownTime WHERE regno='GR 116-J'").Rows.Count)
+                MyProject.Forms.frmDisplayDownTime.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J118_InsuranceAndFleetListsShowTheirRecords()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewBus("Make J118", "GR 118-J")
+                Main.mnuInsurance.PerformClick()
+                Dim list As frmdisplayDLVA = MyProject.Forms.frmdisplayDLVA
+                list.btnAdd.PerformClick()
+                Dim f As frmDVLA = MyProject.Forms.frmDVLA
+                Ctl(Of Button)(f, "btnSave").PerformClick()
+                Assert.Contains("Select vechile make", Messages)
+                FillVehicle(f, "Make J118")
+                Ctl(Of Button)(f, "btnSave").PerformClick()
+                f.Close()
+                Assert.Equal(1, Query("SELECT * FROM tblInsuranceDVLA WHERE regno='GR 118-J'").Rows.Count)
+                list.cboMake.SelectedIndex = list.cboMake.FindStringExact("Make J118")
+                list.cboModel.SelectedIndex = 0
+                list.cboRegNo.SelectedIndex = 0
+                Assert.Equal("GR 118-J", list.dgvDisplay.Rows(0).Cells(3).Value)
+                list.Close()
+                Query("INSERT INTO tblMaintenance (make,regno,maintdate,cost) SELECT make,regno,@p0,50 FROM tblVehicles WHERE regno='GR 118-J'", Today)
+                Query("INSERT INTO tblFuelAllocation (make,regno,datereceived,gallons,cost) SELECT make,regno,@p0,10,70 FROM tblVehicles WHERE regno='GR 118-J'", Today)
+                Main.mnuVehicleMaint.PerformClick()
+                MyProject.Forms.frmDisplayMaintenance.btnShow.PerformClick()
+                Assert.Contains(MyProject.Forms.frmDisplayMaintenance.dgvDisplay.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(3).Value) = "GR 118-J")
+                MyProject.Forms.frmDisplayMaintenance.Close()
+                Main.mnuFuelAllocation.PerformClick()
+                MyProject.Forms.frmDisplayFuelAllocation.btnShow.PerformClick()
+                Assert.Contains(MyProject.Forms.frmDisplayFuelAllocation.dgvDisplay.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(3).Value) = "GR 118-J")
+                MyProject.Forms.frmDisplayFuelAllocation.Close()
+                Main.mnuRunningCost.PerformClick()
+                Dim cost As frmBusRunningCost = MyProject.Forms.frmBusRunningCost
+                cost.btnShow.PerformClick()
+                Assert.Contains(cost.dgvDisplay.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.Value) = "GR 118-J"))
+                cost.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J97_J110_WeeklyFeedingAndTransportFeesAreSetUp()
+        Run(Sub()
+                AccountsTests.Ready()
+                Query("INSERT INTO tblWeeks (WeekName) VALUES ('Wk J97')")
+                Query("INSERT INTO CLASS (ClassName,ISSHOW) VALUES ('Class J97','Yes')")
+                Query("INSERT INTO tblResidentialArea (AreaName) VALUES ('Area J110')")
+                Main.mnuFeedingFeeSetupWeekly.PerformClick()
+                Dim f As frmFeedingFeeSetup = MyProject.Forms.frmFeedingFeeSetup
+                f.btnSave.PerformClick()
+                Assert.Contains("Tick at least one week and one class", Messages)
+                f.clbWeeks.SetItemChecked(f.clbWeeks.FindStringExact("Wk J97"), True)
+                f.clbClass.SetItemChecked(f.clbClass.FindStringExact("Class J97"), True)
+                f.nudAmount.Value = 20
+                f.btnSave.PerformClick()
+                Assert.Equal(20D, CDec(Query("SELECT Amt FROM tblFeedingFeeSetup WHERE WeekName='Wk J97' AND ClassName LIKE '%Class J97%'").Rows(0)(0)))
+                f.Close()
+                Main.TransportFeeSetupToolStripMenuItem.PerformClick()
+                Dim t As frmTransportFeeSetup = MyProject.Forms.frmTransportFeeSetup
+                t.clbWeeks.SetItemChecked(t.clbWeeks.FindStringExact("Wk J97"), True)
+                t.clbArea.SetItemChecked(t.clbArea.FindStringExact("Area J110"), True)
+                t.btnSave.PerformClick()
+                Assert.Contains("Enter the amount for a week", Messages)
+                t.nudAmount.Value = 15
+                t.btnSave.PerformClick()
+                Assert.Equal(15D, CDec(Query("SELECT Amt FROM tblTransportationFeeSetupBK WHERE WeekName='Wk J97' AND LocationName='Area J110'").Rows(0)(0)))
+                t.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J103_J112_CollectionReportsShowTheirOwnFee()
+        Run(Sub()
+                AccountsTests.Ready()
+                Query("INSERT INTO tblFeedingFeesPaid (itemname,unitprice,PaymentDate,StudentID,receivedfrom) VALUES ('Feeding',30,@p0,'S103','Feeder J103')", Today)
+                Query("INSERT INTO tblTransportfeesPaid (itemname,unitprice,PaymentDate,StudentID,receivedfrom) VALUES ('Bus',40,@p0,'S112','Rider J112')", Today)
+                Query("INSERT INTO tblFeedingFeePaid (FeeAmt,StudentName,PaidDate,Narration) VALUES (31,'Weekly J103',@p0,'Feeding Fee')", Today)
+                Dim names = Function(g As DataGridView) g.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(3).Value)).ToList()
+                Main.munFeedingTermly.PerformClick()
+                Dim f As frmReportFeedingFeeTermly = MyProject.Forms.frmReportFeedingFeeTermly
+                f.dtpStartDate.Value = Today.AddDays(-1)
+                f.btnSearch.PerformClick()
+                Assert.Equal("Feeding Fee Report", f.Text)
+                Assert.Contains("Feeder J103", names(f.dgvGeneralLedger))
+                Assert.DoesNotContain("Rider J112", names(f.dgvGeneralLedger))
+                f.btnPrint.PerformClick()
+                Assert.Equal("elneTec.ReportFeedingFeeReceived.rdlc", MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+                Main.munTransportTermly.PerformClick()
+                f = MyProject.Forms.frmReportFeedingFeeTermly
+                f.dtpStartDate.Value = Today.AddDays(-1)
+                f.btnSearch.PerformClick()
+                Assert.Equal("Transportation Fee Report", f.Text)
+                Assert.Contains("Rider J112", names(f.dgvGeneralLedger))
+                f.Close()
+                Main.mnuFeedingWeekly.PerformClick()
+                Dim w As frmReportFeedingFee = MyProject.Forms.frmReportFeedingFee
+                w.dtpStartDate.Value = Today.AddDays(-1)
+                w.btnSearch.PerformClick()
+                Assert.Contains(w.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.Value) = "Weekly J103"))
+                w.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J104_BusIsGivenItsPickUpLocations()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewBus("Make J104", "GR 104-J")
+                Query("INSERT INTO tblResidentialArea (AreaName) VALUES ('Area J104')")
+                OnForm(Of frmBusLocation)(Sub(f)
+                                              f.cboBus.SelectedIndex = f.cboBus.FindString("GR 104-J")
+                                              f.clbLocation.SetItemChecked(f.clbLocation.FindStringExact("Area J104"), True)
+                                              f.btnSave.PerformClick()
+                                              f.Close()
+                                          End Sub)
+                Main.mnuLocationBus.PerformClick()
+                Assert.Contains("Locations has been added to the database", Messages)
+                Assert.Equal(1, Query("SELECT * FROM tblBusLocation b JOIN tblVehicles v ON v.id=b.bus JOIN tblResidentialArea a ON a.id=b.location WHERE v.regno='GR 104-J' AND a.AreaName='Area J104'").Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J105_StudentIsPutOnABusWithJourneyAndLocation()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewBus("Make J105", "GR 105-J")
+                Query("INSERT INTO tblResidentialArea (AreaName) VALUES ('Area J105')")
+                Query("INSERT INTO tblBusLocation (bus,location) SELECT v.id,a.id FROM tblVehicles v, tblResidentialArea a WHERE v.regno='GR 105-J' AND a.AreaName='Area J105'")
+                NewStudent("S105", "Class J105")
+                Main.mnuStudentBus.PerformClick()
+                Dim f As frmBusStudents = MyProject.Forms.frmBusStudents
+                f.cboClass.SelectedIndex = f.cboClass.FindStringExact("Class J105")
+                f.lvwStudents.Items(0).Selected = True
+                f.btnAddOne.PerformClick()
+                Assert.Contains("Please select Bus", Messages)
+                f.cboBus.SelectedIndex = f.cboBus.FindString("GR 105-J")
+                OnForm(Of frmJourneyType)(Sub(j)
+                                              j.cboJourneyType.SelectedIndex = 0
+                                              j.btnOK.PerformClick()
+                                          End Sub)
+                f.btnAddOne.PerformClick()
+                f.btnSave.PerformClick()
+                Dim row As DataRow = Query("SELECT trip,location FROM tblStudentBus WHERE studentid='S105'").Rows(0)
+                Assert.Equal("One Way", row("trip"))
+                Assert.Equal("Area J105", row("location"))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J106_BusFeeIsSetUpAndBilledToItsRiders()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewBus("Make J106", "GR 106-J")
+                Query("INSERT INTO tblResidentialArea (AreaName) VALUES ('Area J106')")
+                Query("INSERT INTO tblBusLocation (bus,location) SELECT v.id,a.id FROM tblVehicles v, tblResidentialArea a WHERE v.regno='GR 106-J' AND a.AreaName='Area J106'")
+                Query("INSERT INTO tblStudentBus (bus,studentid,locationid,location,trip) SELECT v.id,'S106',a.id,'Area J106','Round Trip' FROM tblVehicles v, tblResidentialArea a WHERE v.regno='GR 106-J' AND a.AreaName='Area J106'")
+                Main.mnuBusFeeSetup.PerformClick()
+                Dim f As frmBusFeeSetup = MyProject.Forms.frmBusFeeSetup
+                f.cboBus.SelectedIndex = f.cboBus.FindString("GR 106-J")
+                f.clbLocation.SetItemChecked(0, True)
+                f.stbSave.PerformClick()
+                Assert.Contains("Please supply  Fee Amount", Messages)
+                f.rtbAmount.Text = "60"
+                f.cboTerm.Text = General.CurrentTerm
+                f.cboAcademicYear.Text = General.CurrentAcademicYear
+                f.stbSave.PerformClick()
+                Assert.Equal(60D, CDec(Query("SELECT amount FROM tblBusFeeSetup WHERE LocationName=',Area J106'").Rows(0)(0)))
+                f.cboBus.SelectedIndex = f.cboBus.FindString("GR 106-J")
+                f.tsbApplyBill.PerformClick()
+                Assert.Contains("Fee successfully applied to all student", Messages)
+                Assert.Equal(60D, CDec(Query("SELECT feedue FROM tblTotalTransportBill WHERE studentid='S106'").Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J99_TermlyFeedingFeeIsSetUpAndBilledToTheClass()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewStudent("S99", "Class J99")
+                Main.mnuFeedingFeeSetupTermly.PerformClick()
+                Dim f As frmFeedingFeeSetupTermly = MyProject.Forms.frmFeedingFeeSetupTermly
+                f.lsbClass.SetItemChecked(f.lsbClass.FindStringExact("Class J99"), True)
+                f.stbSave.PerformClick()
+                Assert.Contains("Please supply  Fee Amount", Messages)
+                f.rtbAmount.Text = "45"
+                f.cboTerm.Text = General.CurrentTerm
+                f.cboAcademicYear.Text = General.CurrentAcademicYear
+                f.stbSave.PerformClick()
+                Assert.Equal(45D, CDec(Query("SELECT amount FROM tblFeedingFeeSetupTermly WHERE ClassName LIKE '%Class J99%'").Rows(0)(0)))
+                f.tsbApplyBill.PerformClick()
+                Assert.Contains("Fee successfully applied to all student", Messages)
+                Assert.Equal(45D, CDec(Query("SELECT feedue FROM tblTotalFeedingBill WHERE studentid='S99'").Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+End Class
