@@ -26,6 +26,12 @@ Public Class DataGridViewPrinter
         Me.titleFont = titleFont
         Me.titleColor = titleColor
         Me.withPaging = withPaging
+        ' Each print or preview starts at the first page. Mono's print preview leaves its own
+        ' controller on the document, so the document is given back one that prints.
+        doc.PrintController = New StandardPrintController()
+        AddHandler doc.BeginPrint, Sub()
+                                       currentRow = 0 : currentColumn = 0 : pageNumber = 0
+                                   End Sub
     End Sub
 
     Public Function DrawDataGridView(ByVal g As Graphics) As Boolean
@@ -42,14 +48,15 @@ Public Class DataGridViewPrinter
         ' Columns that do not fit across the page go to later pages: all rows for the first set of
         ' columns, then all rows for the next set.
         Dim columns As New List(Of DataGridViewColumn), x As Single, firstColumn As Integer
-        For Each c In grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(col) col.Visible).OrderBy(Function(col) col.DisplayIndex)
+        Dim visible = grid.Columns.Cast(Of DataGridViewColumn)().Where(Function(col) col.Visible).OrderBy(Function(col) col.DisplayIndex).ToList()
+        For Each c In visible
             If x > 0 AndAlso x + c.Width * 0.72F > width Then
                 If firstColumn = currentColumn Then Exit For
                 firstColumn += columns.Count : columns.Clear() : x = 0
             End If
             columns.Add(c) : x += c.Width * 0.72F
         Next
-        Dim moreColumns As Boolean = grid.Columns.GetColumnCount(DataGridViewElementStates.Visible) > currentColumn + columns.Count
+        Dim moreColumns As Boolean = visible.Count > currentColumn + columns.Count
         Dim rows = grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
         Dim font As Font = grid.Font
         Dim total As Single = Math.Max(1, columns.Sum(Function(c) c.Width))

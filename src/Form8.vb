@@ -130,8 +130,7 @@ Public Class Form8
                 'Covert the image to byte
                 cmd = New SqlCommand("UPDATE Student SET Image=@image WHERE Student_id=@studentid", con)
                 Dim photoStream As New MemoryStream
-                ' This stores the picture loaded from the database, re-encoded as JPEG; the
-                ' 120x100 copy from ResizeImage goes only to the Photos folder.
+                ' This stores the 120x100 copy ResizeImage left in picPhoto, as JPEG.
                 picPhoto.Image.Save(photoStream, System.Drawing.Imaging.ImageFormat.Jpeg)
                 Dim photo() As Byte = photoStream.ToArray()
                 'holds our photo that will be stored in the db
@@ -170,5 +169,6 @@ Public Class Form8
         ' The file is named after the student id, one file per student in Photos under the program
         ' folder.
         NewImage.Save(photodir & "\" & imagefilename, System.Drawing.Imaging.ImageFormat.Jpeg)
+        picPhoto.Image = NewImage
     End Sub
 End Class

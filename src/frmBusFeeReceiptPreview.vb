@@ -520,7 +520,7 @@ Public Class frmBusFeeReceiptPreview
         Dim border_height As Integer = Me.Height - Me.ClientRectangle.Height
         Dim x0 As Integer = 0
         Dim y0 As Integer = 0
-        Me.DrawToBitmap(formImage, New Rectangle(-y0, -x0, Me.ClientRectangle.Width +
+        Graphics.FromImage(formImage).CopyFromScreen(Me.PointToScreen(New Point(-y0, -x0)), Point.Empty, New Size(Me.ClientRectangle.Width +
             border_width, Me.ClientRectangle.Height +
             border_height))
         frm_gr.ReleaseHdc(dest_dc)

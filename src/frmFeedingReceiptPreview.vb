@@ -558,8 +558,8 @@ Public Class frmFeedingReceiptPreview
         Dim windowBorderHeight As Integer = (Me.Height - Me.ClientRectangle.Height) 'get the form height of the borders
         Dim windowTitleHeight As Integer = 0                                      'set to 0
         Dim windowTitleWidth As Integer = 0                                       'set to 0
-        Me.DrawToBitmap(formImage, New Rectangle(-windowTitleWidth, -windowTitleHeight, Me.ClientRectangle.Width + windowBorderWidth, _
-               Me.ClientRectangle.Height + windowBorderHeight))   'copy the form's image
+        Graphics.FromImage(formImage).CopyFromScreen(Me.PointToScreen(New Point(-windowTitleWidth, -windowTitleHeight)), Point.Empty, _
+               New Size(Me.ClientRectangle.Width + windowBorderWidth, Me.ClientRectangle.Height + windowBorderHeight))   'copy the form's image from the screen
         g.ReleaseHdc(dc1)                                                         'release the form handle
         mg.ReleaseHdc(dc2)                                                        'release the bitmap handle
     End Sub

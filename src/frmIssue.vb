@@ -471,8 +471,6 @@ LoadError:
                 UpdateStock(dgvIssues.Rows(i).Cells("colItemCodeID").Value, dgvIssues.Rows(i).Cells("colQuantity").Value, "Edit", OriginalQty)
             End If
         Next
-        ' Clears the grid after a successful save, so the later clear in btnSave_Click finds it
-        ' already empty.
         ClearControlContent()
         MsgBox("Sale Complete", MsgBoxStyle.OkOnly, "ElneTec")
         Me.Cursor = Cursors.Default
@@ -491,7 +489,6 @@ LoadError:
         cboItemCode.SelectedIndex = -1
         nudQuantity.Text = 1
         intCounter = 1
-        dgvIssues.Rows.Clear()
     End Sub
     ''' <summary>
     ''' In "Add" mode the stock is reduced by the whole issued quantity. In any other mode it moves

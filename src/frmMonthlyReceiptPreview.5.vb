@@ -131,8 +131,8 @@ Partial Public Class frmMonthlyReceiptPreview
 
         Dim borderLeft As Integer = 0
 
-        ' copy the form to the graphic
-        Me.DrawToBitmap(formImage, New Rectangle(0 - borderLeft, 0 - titlebarHeight, Me.ClientRectangle.Width + borderWidth, Me.ClientRectangle.Height + bottomHeight))
+        ' copy the form from the screen to the graphic
+        Graphics.FromImage(formImage).CopyFromScreen(Me.PointToScreen(New Point(0 - borderLeft, 0 - titlebarHeight)), Point.Empty, New Size(Me.ClientRectangle.Width + borderWidth, Me.ClientRectangle.Height + bottomHeight))
 
         ' Release GDI objects
         g.ReleaseHdc(hdcSource)

@@ -1652,9 +1652,9 @@ L0:
         Dim ytrax As Integer = Me.Height - Me.ClientRectangle.Height
         Dim xmov As Integer = 0
         Dim ymov As Integer = 0
-        ' Draws the form into the bitmap, starting at 0,0; xmov and ymov shift it and are both 0
-        ' here.
-        Me.DrawToBitmap(memoryImage, New Rectangle(0 - xmov, 0 - ymov, Me.ClientRectangle.Width + xtrax, Me.ClientRectangle.Height + ytrax))
+        ' Copies the form from the screen into the bitmap, starting at 0,0; xmov and ymov shift
+        ' the source and are both 0 here.
+        Graphics.FromImage(memoryImage).CopyFromScreen(Me.PointToScreen(New Point(0 - xmov, 0 - ymov)), Point.Empty, New Size(Me.ClientRectangle.Width + xtrax, Me.ClientRectangle.Height + ytrax))
         graph.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
         ' formImage is set only after both device contexts are released, so the bitmap holds the

@@ -26,6 +26,11 @@ Public Module Session
     ''' <summary>Starts the SQL Server stand-in once for the run, on a new database made from src/Database.</summary>
     Public Sub StartDatabase()
         If standIn IsNot Nothing Then Return
+        ' Until a test starts the SMS and SMTP stand-ins, mail and texts go to a closed port here.
+        MySettings.Default.SmtpHost = "127.0.0.1"
+        MySettings.Default.SmtpPort = 9
+        MySettings.Default.SMSGatewayHost = "127.0.0.1"
+        MySettings.Default.SMSGatewayPort = "9"
         Dim listener As New TcpListener(Net.IPAddress.Loopback, 0)
         listener.Start()
         Port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port

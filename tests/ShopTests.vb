@@ -236,6 +236,56 @@ Public Class ShopTests
     End Sub
 
     <Fact>
+    Public Sub J128_PurchaseOrderIsRaisedAndALineWithoutAQuantityIsRefused()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO tblClient (BusinessName) VALUES ('SHOP VENDOR J128')")
+                MyProject.Forms.frmPurchaseOrder.Show()
+                Dim f As frmPurchaseOrder = MyProject.Forms.frmPurchaseOrder
+                f.cboSupplier.SelectedIndex = Pick(f.cboSupplier, "SHOP VENDOR J128")
+                f.rtbProforma.Text = "LPO128"
+                f.rtbDescription.Text = "Atlases J128"
+                f.rtbUnitPrice.Text = "5"
+                f.btnOK.PerformClick()
+                Assert.Contains("Please enter quantity", Messages)
+                f.rtbQuantity.Text = "3"
+                f.btnOK.PerformClick()
+                f.btnSave.PerformClick()
+                Assert.Contains("Purchase Order Saved", Messages)
+                Dim order As DataRow = Query("SELECT Quantity, UnitPrice, Description FROM tblProductOrder WHERE Proforma='LPO128'").Rows(0)
+                Assert.Equal(3D, CDec(order(0)))
+                Assert.Equal("Atlases J128", CStr(order(2)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J129_ItemsAreIssuedToAReceiverWhoMustBeNamed()
+        Run(Sub()
+                Ready()
+                Stock("SHOP-J129", "Crayon J129", 2D, 9)
+                Query("INSERT INTO tblProductVendors (ItemCode, VendorID, Price) VALUES ('SHOP-J129', 1, 2)")
+                Dim f As frmShipping = MyProject.Forms.frmShipping
+                f.Tag = "Issue"
+                f.Show()
+                Dim row As DataGridViewRow = f.dgvItems.Rows(f.dgvItems.Rows.Add())
+                row.Cells("colItemName").Value = "Crayon J129"
+                f.dgvItems.CurrentCell = row.Cells(2)
+                row.Cells("colQty").Value = 3
+                f.dgvItems.CurrentCell = row.Cells(3)
+                f.tsbSave.PerformClick()
+                Assert.Contains("Please supply Receiver", Messages)
+                f.txtReceiver.Text = "Class Teacher J129"
+                f.tsbSave.PerformClick()
+                Assert.Contains("Transaction Complete", Messages)
+                Dim issued As DataRow = Query("SELECT Qty, Price, SubTotal FROM tblItemsIssued WHERE ItemCode='SHOP-J129' AND Receiver='Class Teacher J129'").Rows(0)
+                Assert.Equal(3D, CDec(issued(0)))
+                Assert.Equal(6D, CDec(issued(2)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J130_SupplierIsAddedAndOneWithoutATelephoneIsRefused()
         Run(Sub()
                 Ready()
@@ -253,7 +303,7 @@ Public Class ShopTests
     End Sub
 
     <Fact>
-    Public Sub J131_ItemCategoryIsAddedAndABlankOneIsRefused()
+    Public Sub J131_IndustryCategoryTypeAndUnitAreAddedAndABlankCategoryIsRefused()
         Run(Sub()
                 Ready()
                 MyProject.Forms.frmMainForm.mnuItemCategory.PerformClick()
@@ -269,6 +319,42 @@ Public Class ShopTests
                 Assert.Contains("New Category added", Messages)
                 Assert.Equal(1, Query("SELECT * FROM tblItemCategory WHERE CategoryName='SHOP STATIONERY' AND IsShow='Yes'").Rows.Count)
                 MyProject.Forms.frmItemCategory.Close()
+                MyProject.Forms.frmMainForm.mnuIndustry.PerformClick()
+                OnForm(Of frmIndustryForm)(Sub(f)
+                                               f.rtbCategory.Text = "SHOP PUBLISHING"
+                                               f.cboActive.Text = "Yes"
+                                               f.btnSave.PerformClick()
+                                               f.Close()
+                                           End Sub)
+                MyProject.Forms.frmIndustry.btnAdd.PerformClick()
+                MyProject.Forms.frmIndustry.Close()
+                MyProject.Forms.frmMainForm.mnuItemType.PerformClick()
+                OnForm(Of frmItemTypeForm)(Sub(f)
+                                               f.rtbItemType.Text = "PENS J131"
+                                               f.cboCategory.SelectedIndex = Pick(f.cboCategory, "SHOP STATIONERY")
+                                               f.cboActive.Text = "Yes"
+                                               f.btnSave.PerformClick()
+                                               f.Close()
+                                           End Sub)
+                MyProject.Forms.frmItemType.btnAdd.PerformClick()
+                MyProject.Forms.frmItemType.Close()
+                OnForm(Of frmUnit)(Sub(u)
+                                       OnForm(Of frmUnitForm)(Sub(f)
+                                                                  f.rtbUnitName.Text = "CARTON J131"
+                                                                  f.rtbReceivePieces.Text = "12"
+                                                                  f.rtbIssuingUnits.Text = "PIECE"
+                                                                  f.rtbIssuingPieces.Text = "1"
+                                                                  f.cboActive.Text = "Yes"
+                                                                  f.btnSave.PerformClick()
+                                                                  f.Close()
+                                                              End Sub)
+                                       u.btnAdd.PerformClick()
+                                       u.Close()
+                                   End Sub)
+                MyProject.Forms.frmMainForm.mnuUOM.PerformClick()
+                Assert.Equal(1, Query("SELECT * FROM tblIndustry WHERE IndustryName='SHOP PUBLISHING'").Rows.Count)
+                Assert.Equal(1, Query("SELECT t.ID FROM tblItemType t JOIN tblItemCategory c ON c.ID=t.CategoryName WHERE t.ItemType='PENS J131' AND c.CategoryName='SHOP STATIONERY'").Rows.Count)
+                Assert.Equal(12D, CDec(Query("SELECT MainUnitQty FROM tblUnits WHERE UnitName='CARTON J131'").Rows(0)(0)))
             End Sub)
     End Sub
 

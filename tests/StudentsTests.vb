@@ -109,7 +109,7 @@ Public Class StudentsTests
     <Fact>
     Public Sub J5_AdmitAStudentWithQuickAddsPhotoAndParents()
         Run(Sub()
-                SignedIn()
+                AccountsTests.Ready()
                 SeedLevel()
                 MyProject.Forms.frmMainForm.tsbAddStudent.PerformClick()
                 Pump()
@@ -138,6 +138,7 @@ Public Class StudentsTests
                 Assert.NotNull(Image.FromStream(New MemoryStream(DirectCast(row("image"), Byte()))))
                 Assert.Equal("Kofi" & Tag, Query("SELECT fatherfirstname FROM tblFather WHERE stu_ParentID=@p0", row("parentid")).Rows(0)(0))
                 Assert.Contains("Student Information added", Messages)
+                Assert.Equal(1, Query("SELECT * FROM tblStudentBill WHERE StudentID=@p0 AND AcademicYear=@p1", id, CurrentAcademicYear).Rows.Count)
                 Assert.Equal(CInt(id.Substring(f.lblPrefix.Text.Length)) + 1, CInt(f.txtStudent_ID.Text))
                 f.Close()
             End Sub)

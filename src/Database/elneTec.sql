@@ -403,9 +403,9 @@ CREATE TABLE [dbo].[receipt] (
 GO
 CREATE TABLE [dbo].[otherfees] (
     [id] [int] IDENTITY(1,1) NOT NULL, [feecode] [varchar](50), [fee_name] [varchar](100), [amount] [decimal](18, 2),
-    [feetype] [varchar](50), [form] [varchar](1000), [FormID] [varchar](600), [term1] [varchar](5), [term2] [varchar](5),
-    [term3] [varchar](5), [Female] [varchar](5), [Male] [varchar](5), [DayStudent] [varchar](5), [Boarding] [varchar](5),
-    [InternationalStudent] [varchar](5), [LocalStudent] [varchar](5), [academicyear] [varchar](15), [isshow] [varchar](3),
+    [feetype] [varchar](50), [form] [varchar](1000), [FormID] [varchar](600), [term1] [bit], [term2] [bit],
+    [term3] [bit], [Female] [bit], [Male] [bit], [DayStudent] [bit], [Boarding] [bit],
+    [InternationalStudent] [bit], [LocalStudent] [bit], [academicyear] [varchar](15), [isshow] [varchar](3),
     [BillMonth] [varchar](12)
 )
 GO

@@ -1,0 +1,316 @@
+Imports elneTec
+Imports elneTec.My
+
+''' <summary>Academics: CA marks, terminal and progress reports, promotion (J20-J37).</summary>
+Public Class AcademicsTests
+
+    Private Shared classID As Integer, subjectID As Integer
+
+    Private Shared Sub Exec(ByVal sql As String, ParamArray values() As Object)
+        Using connection As New SqlClient.SqlConnection(ConnectionString), command As New SqlClient.SqlCommand(sql, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            connection.Open()
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>Signed in, the database updated as System Setup > Update Database does, and a class ACA 1 of two pupils taking ACA Maths.</summary>
+    Private Shared Sub Ready()
+        SignedIn()
+        If classID <> 0 Then Return
+        If Query("SELECT * FROM sys.views WHERE name='vwStudentCA'").Rows.Count = 0 Then
+            MyProject.Forms.frmMainForm.mnuUpdateDatabase.PerformClick()
+            MyProject.Forms.frmUpdateDB.rdoYes.Checked = True
+            MyProject.Forms.frmUpdateDB.btnUpdate.PerformClick()
+        End If
+        If Query("SELECT * FROM school_Details").Rows.Count = 0 Then Exec("INSERT INTO school_Details(school_name,school_tel3,school_logo) VALUES('ACA SCHOOL','False',@p0)", New Byte() {0})
+        Exec("UPDATE school_Details SET school_tel3='False' WHERE school_tel3 IS NULL OR school_tel3=''; UPDATE school_Details SET school_logo=@p0 WHERE school_logo IS NULL", New Byte() {0})
+        General.GetSchoolDetails()
+        Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES('ACA 1','Yes',2); INSERT INTO SUBJECT(SubjectName,CATEGORY) VALUES('ACA Maths','CORE');" &
+             "INSERT INTO percentage(percentage1,percentage2,levels) VALUES(40,60,'JHS'); INSERT INTO grade(grade,lower_range,upper_range,comment) VALUES('A',50,100,'PASS'),('F',0,49.99,'FAIL')")
+        classID = CInt(Query("SELECT ClassID FROM CLASS WHERE ClassName='ACA 1'").Rows(0)(0))
+        subjectID = CInt(Query("SELECT SubjectID FROM SUBJECT WHERE SubjectName='ACA Maths'").Rows(0)(0))
+        Exec("UPDATE SUBJECT SET stage=@p0 WHERE SubjectID=@p1", CStr(classID), subjectID)
+        For Each id In {"ACA001", "ACA002"}
+            Exec("INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS) VALUES(@p0,'Ama',@p1,@p2,1,1,'0244000001'); INSERT INTO studentsubject VALUES(@p0,@p3)", id, "Pupil" & id, classID, subjectID)
+        Next
+    End Sub
+
+
+    ''' <summary>Picks class ACA 1 and ACA Maths on the CA options dialog in the given view.</summary>
+    Private Shared Sub ChooseCA(ByVal view As Func(Of SelectCAOptions, RadioButton))
+        OnForm(Of SelectCAOptions)(Sub(f)
+                                       f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 1")
+                                       CType(f.tlpSubject.Controls(subjectID.ToString()), RadioButton).Checked = True
+                                       view(f).Checked = True
+                                       f.btnContinue.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        MyProject.Forms.frmMainForm.mnuCA.PerformClick()
+        Pump()
+    End Sub
+
+    <Fact>
+    Public Sub J20_EnterCAMarksForAClassAndSubject()
+        Run(Sub()
+                Ready()
+                ChooseCA(Function(f) f.rdoFull)
+                Dim v = MyProject.Forms.frmCAFullview
+                Assert.Equal(2, v.dgvCAs.RowCount)
+                v.btnSave.PerformClick()
+                Assert.Contains("Please select Term", Messages)
+                v.cboTerm.Text = General.CurrentTerm
+                v.cboAcademicYear.Text = General.CurrentAcademicYear
+                v.cboPercentageType.SelectedIndex = 0
+                v.dgvCAs.Rows(0).Cells("colClassTest1").Value = "9"
+                v.dgvCAs.Rows(0).Cells("colExamination").Value = "80"
+                v.btnSave.PerformClick()
+                Assert.Contains("Scores saved", Messages)
+                Dim row = Query("SELECT endoftermscorepercentage,overalltotalpercentage,positions FROM ContinuousAssessment WHERE Student_ID='ACA001' AND Subject=@p0", subjectID).Rows(0)
+                Assert.Equal(48D, CDec(row(0)))
+                Assert.Equal(51D, CDec(row(1)))
+                Assert.Equal(1, CInt(row(2)))
+                v.Close()
+            End Sub)
+    End Sub
+
+    ''' <summary>Opens the student report as the menu item does and picks pupil ACA001 of ACA 1.</summary>
+    Private Shared Function OpenReport(ByVal item As ToolStripMenuItem) As frmStudentReport
+        item.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.frmStudentReport
+        f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 1")
+        f.lsbStudent.Items(0).Selected = True
+        Pump()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub J25_J26_TerminalReportExtrasAreSavedAndTheReportPrinted()
+        Run(Sub()
+                Ready()
+                Dim f = OpenReport(MyProject.Forms.frmMainForm.mnuAddModifyConduct)
+                Assert.True(f.btnSave.Visible)
+                f.txtAttendance.Text = "58"
+                f.cboConduct.Text = "Good"
+                f.cboRemark1.Text = "Works hard"
+                f.btnSave.PerformClick()
+                Assert.Contains("Details added", Messages)
+                Assert.Equal("Good", Query("SELECT Conduct FROM tblConduct WHERE IndexNo='ACA001'").Rows(0)(0))
+                Assert.Equal(58, CInt(Query("SELECT attendance FROM attendance WHERE IndexNo='ACA001'").Rows(0)(0)))
+                f.Close()
+                f = OpenReport(MyProject.Forms.frmMainForm.mnuStudentReport)
+                Assert.False(f.btnSave.Visible)
+                Assert.Equal("Good", f.lblConduct.Text)
+                f.tsbPrint.PerformClick()
+                Pump()
+                Dim viewer = MyProject.Forms.ReportBuiltinViewer
+                Assert.EndsWith("ReportTerminal.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Assert.Equal(General.SchoolName, viewer.ReportContent.LocalReport.Parameters.First(Function(p) p.Name = "SchoolName").Values(0))
+                viewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    ''' <summary>Saves an exam mark of 80 for ACA001 through the Full view, as J20 does.</summary>
+    Private Shared Sub EnterMarks()
+        ChooseCA(Function(f) f.rdoFull)
+        Dim v = MyProject.Forms.frmCAFullview
+        v.cboTerm.Text = General.CurrentTerm
+        v.cboAcademicYear.Text = General.CurrentAcademicYear
+        v.cboPercentageType.SelectedIndex = 0
+        v.dgvCAs.Rows(0).Cells("colExamination").Value = "80"
+        v.btnSave.PerformClick()
+        v.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J21_FindCAShowsTheSavedMarksReadOnly()
+        Run(Sub()
+                Ready()
+                EnterMarks()
+                MyProject.Forms.frmMainForm.mnuFindCA.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmFindCA
+                f.cboAcademicYear.Text = General.CurrentAcademicYear
+                f.cboTerm.Text = General.CurrentTerm
+                f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 1")
+                CType(f.tlpSubject.Controls(subjectID.ToString()), RadioButton).Checked = True
+                f.rdoFull.Checked = True
+                f.btnContinue.PerformClick()
+                Pump()
+                Dim v = MyProject.Forms.frmCAFullview
+                Assert.Equal(80D, CDec(v.dgvCAs.Rows(0).Cells("colExamination").Value))
+                Assert.False(v.tsbSave.Enabled)
+                v.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J22_J23_J24_ClassReportBroadSheetAndCumulativeRecord()
+        Run(Sub()
+                Ready()
+                EnterMarks()
+                Dim total As Decimal = CDec(Query("SELECT overalltotalpercentage FROM ContinuousAssessment WHERE Student_ID='ACA001'").Rows(0)(0))
+                MyProject.Forms.frmMainForm.mnuClassReport.PerformClick()
+                Pump()
+                Dim cr = MyProject.Forms.frmClassTestReport
+                cr.cboAcademicYear.Text = General.CurrentAcademicYear
+                cr.cboClass.SelectedIndex = cr.cboClass.FindStringExact("ACA 1")
+                cr.cboTerm.Text = General.CurrentTerm
+                CType(cr.tlpSubject.Controls(subjectID.ToString()), RadioButton).Checked = True
+                Assert.Equal(total, CDec(cr.dgvStudentReport.Rows(0).Cells(3).Value))
+                cr.Close()
+                MyProject.Forms.frmMainForm.mnuBroadSheet.PerformClick()
+                Pump()
+                Dim bs = MyProject.Forms.frmBoardSheet
+                bs.cboAcademicYear.Text = General.CurrentAcademicYear
+                bs.cboTerm.Text = General.CurrentTerm
+                bs.cboClass.SelectedIndex = bs.cboClass.FindStringExact("ACA 1")
+                Assert.Equal("ACA001", bs.dgvBoardSheet.Rows(0).Cells(0).Value)
+                Assert.Equal(total, CDec(bs.dgvBoardSheet.Rows(0).Cells(3).Value))
+                bs.Close()
+                MyProject.Forms.frmMainForm.mnuCummulative.PerformClick()
+                Pump()
+                Dim cu = MyProject.Forms.CummulativeRecordStudents
+                cu.cboClass.SelectedIndex = cu.cboClass.FindStringExact("ACA 1")
+                cu.lsbStudent.Items(0).Selected = True
+                Assert.Equal("ACA Maths", cu.dgvCummulative.Rows(0).Cells(0).Value)
+                Assert.Equal(total, CDec(cu.dgvCummulative.Rows(0).Cells(1).Value))
+                cu.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J37_PromotionCriteriaAreSavedAndAnUngradedSubjectIsRefused()
+        Run(Sub()
+                Ready()
+                MyProject.Forms.frmPromotionCriteria.Show()
+                Pump()
+                Dim f = MyProject.Forms.frmPromotionCriteria
+                f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 1")
+                f.dgvSubjects.Rows(0).Cells("colChkGrade").Value = "True"
+                f.tsbSave.PerformClick()
+                Assert.Contains("Please Select Least Grade for Checked Subjects", Messages)
+                f.dgvSubjects.Rows(0).Cells("colLeastGrade").Value = "A"
+                f.tsbSave.PerformClick()
+                Assert.Contains("Promotion Criteria Updated", Messages)
+                Assert.Equal(50D, CDec(Query("SELECT mark FROM tblpromotecriteria WHERE class=@p0 AND subject=@p1", classID, subjectID).Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J32_TeacherRemarkIsAddedToItsLearningArea()
+        Run(Sub()
+                Ready()
+                OnForm(Of ListEditRecords)(Sub(f)
+                                               OnForm(Of frmTeacherRemark)(Sub(t)
+                                                                               t.NumericUpDown1.Value = 1
+                                                                               t.stbSave.PerformClick()
+                                                                               t.Controls.OfType(Of TextBox)().First().Text = "Listens well J32"
+                                                                               t.stbSave.PerformClick()
+                                                                           End Sub)
+                                               f.ActAdd.PerformClick()
+                                               f.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.mnuComm.PerformClick()
+                Assert.Contains("Please supply remark", Messages)
+                Assert.Equal("Communication, Language and Literacy", Query("SELECT Remark_Type FROM tblTeacherRemark WHERE Remark_Data='Listens well J32'").Rows(0)(0))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J33_ProgressReportItemIsAddedAndRenamed()
+        Run(Sub()
+                Ready()
+                OnForm(Of ListEditRecords)(Sub(f)
+                                               OnForm(Of frmProgressReport)(Sub(t)
+                                                                                t.NumericUpDown1.Value = 1
+                                                                                t.stbSave.PerformClick()
+                                                                                t.Controls.OfType(Of TextBox)().First().Text = "Shares toys J33"
+                                                                                t.stbSave.PerformClick()
+                                                                            End Sub)
+                                               f.ActAdd.PerformClick()
+                                               OnForm(Of frmEditProgressReport)(Sub(d)
+                                                                                    d.txtName.Text = ""
+                                                                                    d.btnSave.PerformClick()
+                                                                                    d.txtName.Text = "Shares toys well J33"
+                                                                                    d.btnSave.PerformClick()
+                                                                                End Sub)
+                                               f.ActEdit.PerformClick()
+                                               f.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.SocialAndEmotionalDevelopmentToolStripMenuItem.PerformClick()
+                Assert.Contains("Please supply remark", Messages)
+                Assert.Contains("Please supply Remark.", Messages)
+                Dim row = Query("SELECT Remark_Type,Class_ID FROM tblProgressReport WHERE Remark_Data='Shares toys well J33'").Rows(0)
+                Assert.Equal("Social And Emotional Development", row(0))
+                Assert.Equal("Nursery Lower", row(1))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J36_StudentsArePromotedOnlyIntoAnEmptyClass()
+        Run(Sub()
+                Ready()
+                Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES('ACA 3','Yes',1),('ACA 4','Yes',0); INSERT INTO Student(student_ID,firstname,lastname,class) SELECT 'ACA003','Kofi','PupilACA003',ClassID FROM CLASS WHERE ClassName='ACA 3'")
+                MyProject.Forms.frmMainForm.mnuPromoteStu.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmPromote
+                f.cboFromClass.SelectedIndex = f.cboFromClass.FindStringExact("ACA 3")
+                f.cboToClass.SelectedIndex = f.cboToClass.FindStringExact("ACA 1")
+                f.btnPromote.PerformClick()
+                Assert.Contains(Messages, Function(m) m.StartsWith("Student(s) already exist in the class"))
+                f.cboToClass.SelectedIndex = f.cboToClass.FindStringExact("ACA 4")
+                f.btnPromote.PerformClick()
+                Assert.Contains("Student(s) promoted", Messages)
+                Assert.Equal("ACA 4", Query("SELECT ClassName FROM Student INNER JOIN CLASS ON class=ClassID WHERE student_ID='ACA003'").Rows(0)(0))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J34_J35_ProgressReportIsEnteredAndPreparedForPrint()
+        Run(Sub()
+                Ready()
+                MyProject.Forms.frmMainForm.ProgressReportToolStripMenuItem.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmCAProgressReport
+                f.btnSave.PerformClick()
+                f.cboAcademicYear.Text = General.CurrentAcademicYear
+                f.cboTerm.Text = General.CurrentTerm
+                f.cboMonth.Text = "March"
+                f.cboStageType.Text = "Nursery Lower"
+                f.cboSelectClass.SelectedIndex = f.cboSelectClass.FindStringExact("ACA 1")
+                f.lsbStudent.Items(0).Selected = True
+                Pump()
+                f.cboType.SelectedIndex = 0
+                f.dgvProgressReport.Rows(0).Cells(2).Value = True
+                f.btnSave.PerformClick()
+                Assert.Contains("Select the student, academic year, term, month, stage and remark type first", Messages)
+                Assert.Contains("Progress report saved", Messages)
+                Dim row = Query("SELECT remarkdata,outstanding,achieved FROM tblPrintProgressReport_NL WHERE studentid=@p0 AND types100='March'", f.lblStudentID.Text).Rows(0)
+                Assert.Equal(f.dgvProgressReport.Rows(0).Cells(1).Value, row(0))
+                Assert.Equal("Yes", row(1))
+                Assert.Equal("No", row(2))
+                Dim id As String = f.lblStudentID.Text
+                f.Close()
+                MyProject.Forms.frmMainForm.PrintProgressReportToolStripMenuItem.PerformClick()
+                Pump()
+                Dim p = MyProject.Forms.frmPrintProgressReport
+                p.cboAcademicYear.Text = General.CurrentAcademicYear
+                p.cboTerm.Text = General.CurrentTerm
+                p.cboMonth.Text = "March"
+                p.cboStageType.Text = "Nursery Lower"
+                p.cboClass.SelectedIndex = p.cboClass.FindStringExact("ACA 1")
+                p.btnPrintReport.PerformClick()
+                Assert.Contains("Report Ready. Open the related word document and print", Messages)
+                Assert.Equal("Yes", Query("SELECT outstanding FROM tblPrintProgressReportNL WHERE studentid=@p0", id).Rows(0)(0))
+            End Sub)
+    End Sub
+
+End Class

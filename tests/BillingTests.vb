@@ -1,0 +1,253 @@
+Imports elneTec
+Imports elneTec.My
+
+''' <summary>Billing, fees and receipts (J58-J86).</summary>
+Public Class BillingTests
+
+    Private Shared student As String
+    Private Shared applied As Boolean
+
+    ''' <summary>Signed in, the database updated as System Setup > Update Database does, and a class with one student of this file's own.</summary>
+    Private Shared Sub Ready()
+        SignedIn()
+        If student IsNot Nothing Then Return
+        If Query("SELECT OBJECT_ID('vwTotalStudentBill') AS v").Rows(0)(0) Is DBNull.Value Then
+            MyProject.Forms.frmUpdateDB.Show()
+            MyProject.Forms.frmUpdateDB.rdoYes.Checked = True
+            MyProject.Forms.frmUpdateDB.btnUpdate.PerformClick()
+        End If
+        If Query("SELECT id FROM tblNationality WHERE Nationality='Ghanaian'").Rows.Count = 0 Then Query("INSERT INTO tblNationality (Nationality) VALUES ('Ghanaian')")
+        Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 1', 'Yes'); INSERT INTO HOUSE (housename) VALUES ('BILLING HOUSE')")
+        student = "BIL001"
+        Query("INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType, PhoneSMS) SELECT @p0, 'Ama', 'Billing', 1, " &
+              "(SELECT MAX(id) FROM tblNationality WHERE Nationality='Ghanaian'), (SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 1'), (SELECT MAX(id) FROM HOUSE WHERE housename='BILLING HOUSE'), 1, '0244000001'", student)
+    End Sub
+
+    ''' <summary>J58's steps: a tuition fee for the first term of this file's class, applied to all students.</summary>
+    Private Shared Sub ApplyTuition()
+        Ready()
+        If applied Then Return
+        applied = True
+        MyProject.Forms.frmMainForm.tsbFeeSetup.PerformClick()
+        Dim f As BillSetup = MyProject.Forms.BillSetup
+        f.rtbFeeName.Text = "TUITION"
+        f.rtbAmount.Text = "500"
+        f.rtbFeeCode.Text = "1"
+        f.cboFeeType.SelectedIndex = 0
+        f.cboShow.Text = "Yes"
+        f.chk1stTerm.Checked = True
+        f.lsbClass.SetItemChecked(f.lsbClass.Items.Cast(Of Object).ToList.FindIndex(Function(i) i.ToString = "BILLING 1"), True)
+        f.stbSave.PerformClick()
+        Pick(f.cboFindAcademicYear, CurrentAcademicYear)
+        f.rdoFirst.Checked = True
+        Answer(DialogResult.Yes)
+        f.tsbApplyBill.PerformClick()
+        Assert.Contains("Fee successfully applied to all student", Messages)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J58_TermFeeIsSetUpAndAppliedToAllStudents()
+        Run(Sub()
+                ApplyTuition()
+                Dim bill = Query("SELECT ColName1, Col1 FROM tblStudentBill WHERE StudentID=@p0 AND Term='FIRST TERM'", student)
+                Assert.Equal("TUITION", bill.Rows(0)("ColName1"))
+                Assert.Equal(500D, CDec(bill.Rows(0)("Col1")))
+                Assert.True(CDec(Query("SELECT feedue FROM Totalbill WHERE studentid=@p0", student).Rows(0)(0)) >= 500D)
+            End Sub)
+    End Sub
+
+    Private Shared Sub Pick(ByVal box As ComboBox, ByVal text As String)
+        box.SelectedIndex = box.FindStringExact(text)
+    End Sub
+
+    <Fact>
+    Public Sub J61_StudentsTermBillIsShownAndPrinted()
+        Run(Sub()
+                ApplyTuition()
+                MyProject.Forms.frmMainForm.tsbBill.PerformClick()
+                Dim f As Bill = MyProject.Forms.Bill
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                Pick(f.cboTerm, "FIRST TERM")
+                Pick(f.cboClass, "BILLING 1")
+                f.lsbStudent.Items(0).Selected = True
+                Assert.Contains(f.dgvFees.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("colFeeName").Value) = "TUITION")
+                f.tsbPrint.PerformClick()
+                Dim report = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
+                Assert.Equal("elneTec.ReportBill.rdlc", report.ReportEmbeddedResource)
+                Assert.Contains(CType(report.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow), Function(r) CStr(r("Details")) = "TUITION")
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J64_TermBillsOfAClassArePrinted()
+        Run(Sub()
+                ApplyTuition()
+                MyProject.Forms.frmMainForm.mnuTermlyBill.PerformClick()
+                Dim f As frmSelectBillToPrint = MyProject.Forms.frmSelectBillToPrint
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                Pick(f.cboTerm, "FIRST TERM")
+                Pick(f.cboClass, "BILLING 1")
+                Dim rows As DataTable = Nothing
+                OnForm(Of ReportBuiltinViewer)(Sub(v)
+                                                   rows = CType(v.ReportContent.LocalReport.DataSources(0).Value, DataTable)
+                                                   v.Close()
+                                               End Sub)
+                f.btnPrintReport.PerformClick()
+                Assert.Contains(rows.Rows.Cast(Of DataRow), Function(r) CStr(r("StudentID")) = student AndAlso CStr(r("ColName1")) = "TUITION")
+            End Sub)
+    End Sub
+
+    Private Shared Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Shown(ByVal grid As DataGridView, ByVal text As String) As Boolean
+        Return grid.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) Convert.ToString(c.Value) = text))
+    End Function
+
+    Private Shared Function ReportRows() As List(Of DataRow)
+        Return CType(MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).ToList
+    End Function
+
+    <Fact>
+    Public Sub J70_PaymentStatusListsTheBilledStudentAndPrints()
+        Run(Sub()
+                ApplyTuition()
+                MyProject.Forms.frmMainForm.mnuFeeStatus.PerformClick()
+                Dim f As frmFullPayment = MyProject.Forms.frmFullPayment
+                Pick(f.cboacadyear, CurrentAcademicYear)
+                Pick(f.cboterm, "FIRST TERM")
+                Assert.True(Shown(f.dgvArrears, student))
+                f.tsbPrint.PerformClick()
+                Assert.Equal("elneTec.ReportFeeStatus.rdlc", MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J71_StudentLedgerShowsTheBillAndPrints()
+        Run(Sub()
+                ApplyTuition()
+                MyProject.Forms.frmMainForm.tsbStudentLedger.PerformClick()
+                Dim f As frmStudentGeneralLedger = MyProject.Forms.frmStudentGeneralLedger
+                Pick(f.cboSelectClass, "BILLING 1")
+                f.lsbStudent.Items(0).Selected = True
+                ClickOn(f.lsbStudent)
+                Assert.True(Shown(f.dgvGeneralLedger, "500.00"))
+                f.tsbPrint.PerformClick()
+                Assert.Contains(ReportRows(), Function(r) CStr(r("StudentID")) = student AndAlso r("Debit") IsNot DBNull.Value AndAlso CDec(r("Debit")) = 500D)
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J74_FeeSummaryTotalsTheClassAndPrints()
+        Run(Sub()
+                ApplyTuition()
+                MyProject.Forms.frmMainForm.mnuFeeSummary.PerformClick()
+                Dim f As frmTotalFeeSummary = MyProject.Forms.frmTotalFeeSummary
+                f.btnPrintReport.PerformClick()
+                Assert.Contains("Select Term", Messages)
+                Pick(f.cboTerm, "FIRST TERM")
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                Pick(f.cboClass, "BILLING 1")
+                f.btnPrintReport.PerformClick()
+                Assert.True(Shown(f.dgvFeeBreakDown, "TUITION"))
+                f.btnPrint.PerformClick()
+                Assert.Equal("elneTec.ReportFeeSummary.rdlc", MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Assert.NotEmpty(ReportRows())
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    Private Shared ReadOnly ThisMonth As String = MonthName(Month(Today))
+
+    ''' <summary>J60 then J59: a fee name added, then a monthly fee for this month set up and applied.</summary>
+    Private Shared Sub ApplyMonthlyFee()
+        ApplyTuition()
+        If Query("SELECT ID FROM tblStudentBill WHERE StudentID=@p0 AND BillMonth=@p1", student, ThisMonth).Rows.Count > 0 Then Return
+        OnForm(Of ListEditRecords)(Sub(l)
+                                       OnForm(Of frmFeeName)(Sub(n)
+                                                                 n.NumericUpDown1.Value = 1
+                                                                 n.stbSave.PerformClick()
+                                                                 n.Controls.OfType(Of TextBox)().First().Text = "FEEDING J59"
+                                                                 n.stbSave.PerformClick()
+                                                             End Sub)
+                                       l.ActAdd.PerformClick()
+                                       l.ActClose.PerformClick()
+                                   End Sub)
+        MyProject.Forms.ListEditRecords.ManageRecords(New frmFeeName)
+        Assert.Contains("Fee Name added sucessfully", Messages)
+        Dim f As frmMonthlyBillSetup = MyProject.Forms.frmMonthlyBillSetup
+        f.Show()
+        f.stbSave.PerformClick()
+        Assert.Contains("Please supply Fee name.", Messages)
+        Pick(f.cboFeeName, "FEEDING J59")
+        Pick(f.cboMonth, ThisMonth)
+        Pick(f.cboAcademicYear, CurrentAcademicYear)
+        f.chk2ndTerm.Checked = True
+        f.rtbAmount.Text = "200"
+        f.lsbClass.SetItemChecked(f.lsbClass.Items.Cast(Of Object).ToList.FindIndex(Function(i) i.ToString = "BILLING 1"), True)
+        f.stbSave.PerformClick()
+        Pick(f.cboFindAcademicYear, CurrentAcademicYear)
+        Pick(f.cboSearchMonth, ThisMonth)
+        f.rdoSecond.Checked = True
+        Answer(DialogResult.Yes)
+        f.tsbApplyBill.PerformClick()
+        Assert.Contains("Fee successfully applied to all student", Messages)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub J59_J60_MonthlyFeeIsNamedSetUpAndApplied()
+        Run(Sub()
+                ApplyMonthlyFee()
+                Dim bill = Query("SELECT ColName1, Col1 FROM tblStudentBill WHERE StudentID=@p0 AND BillMonth=@p1", student, ThisMonth)
+                Assert.Equal("FEEDING J59", bill.Rows(0)("ColName1"))
+                Assert.Equal(200D, CDec(bill.Rows(0)("Col1")))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J68_MonthlyFeeIsReceivedAndTheReceiptPrinted()
+        Run(Sub()
+                ApplyMonthlyFee()
+                Query("INSERT INTO ReceiptDescription (DescriptionText) VALUES ('Being payment of fees J68')")
+                MyProject.Forms.frmMainForm.mnuReceiveMonthlyFee.PerformClick()
+                Dim f As frmReceiveMonthlyFees = MyProject.Forms.frmReceiveMonthlyFees
+                f.chk2ndTerm.Checked = True
+                Pick(f.cboMonth, ThisMonth)
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                Pick(f.cboClass, "BILLING 1")
+                f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = student).Selected = True
+                Dim row = f.dgvFee.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colFeeName").Value) = "FEEDING J59")
+                f.dgvFee.CurrentCell = row.Cells("colAmtPaid")
+                f.dgvFee.BeginEdit(True)
+                f.dgvFee.EditingControl.Text = "200"
+                f.dgvFee.EndEdit()
+                Assert.Equal("200", f.rtbAmountPaid.Text)
+                f.btnPreview.PerformClick()
+                Assert.Contains("Please selected receipt description", Messages)
+                Pick(f.cboDescription, "Being payment of fees J68")
+                Dim report As Microsoft.Reporting.WinForms.LocalReport = Nothing
+                OnForm(Of frmMonthlyReceiptPreview)(Sub(p) p.btnPrint.PerformClick())
+                OnForm(Of ReportBuiltinViewer)(Sub(v)
+                                                   report = v.ReportContent.LocalReport
+                                                   v.Close()
+                                               End Sub)
+                f.btnPreview.PerformClick()
+                Assert.Contains("Fee Saved", Messages)
+                Assert.Equal("elneTec.ReportReceipt.rdlc", report.ReportEmbeddedResource)
+                Assert.Equal(200D, CDec(Query("SELECT unitprice FROM feesPaid WHERE StudentID=@p0", student).Rows(0)(0)))
+                Assert.Equal(200D, CDec(Query("SELECT AmtPaid FROM tblMonthlyFeeReceived WHERE StudentID=@p0", student).Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+End Class

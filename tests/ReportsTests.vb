@@ -1,0 +1,221 @@
+Imports System.IO
+Imports elneTec
+Imports elneTec.My
+Imports Microsoft.Reporting.WinForms
+
+''' <summary>Reports and printing: the report viewer, list printing and the PDF printer (J12, J13, J40, J46, J92).</summary>
+Public Class ReportsTests
+
+    ''' <summary>The next print dialog (Mono's CommonDialog form) is confirmed or cancelled.</summary>
+    Private Shared Sub AnswerPrintDialog(Optional ByVal ok As Boolean = True)
+        OnDialog(Function(f)
+                     If f.GetType().Name <> "DialogForm" OrElse f.Text <> "Print" Then Return False
+                     f.BeginInvoke(Sub() f.DialogResult = If(ok, DialogResult.OK, DialogResult.Cancel))
+                     Return True
+                 End Function)
+    End Sub
+
+    ''' <summary>The next print preview is closed; the flag tells whether one was shown.</summary>
+    Private Shared Function ClosePreview() As Func(Of Boolean)
+        Dim shown As Boolean
+        OnDialog(Function(d)
+                     If Not TypeOf d Is PrintPreviewDialog Then Return False
+                     shown = True
+                     d.BeginInvoke(Sub() d.Close())
+                     Return True
+                 End Function)
+        Return Function() shown
+    End Function
+
+    ''' <summary>The text of the first PDF the printer writes after <paramref name="since"/>; pages end with form feeds.</summary>
+    Private Shared Function Printed(ByVal since As Date) As String
+        Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        For i As Integer = 1 To 150
+            Dim pdf = If(Directory.Exists(folder), New DirectoryInfo(folder).GetFiles("*.pdf").Where(Function(p) p.LastWriteTime > since).OrderBy(Function(p) p.LastWriteTime).FirstOrDefault(), Nothing)
+            If pdf IsNot Nothing AndAlso pdf.Length > 0 Then
+                Threading.Thread.Sleep(500)
+                Dim run As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim text As String = run.StandardOutput.ReadToEnd()
+                run.WaitForExit()
+                Return text
+            End If
+            Pump(200)
+        Next
+        Throw New TimeoutException("Nothing was printed to " & folder & "; messages: " & String.Join(" | ", Messages))
+    End Function
+
+    ''' <summary>The report the viewer shows (closed afterwards): its name, parameters and first data source's rows.</summary>
+    Private Shared Function Shown(ByVal viewer As Form, ByVal content As ReportViewer) As Tuple(Of String, Dictionary(Of String, String), DataTable)
+        Pump()
+        Dim report = content.LocalReport
+        Dim result = Tuple.Create(report.ReportEmbeddedResource, report.Parameters.ToDictionary(Function(p) p.Name, Function(p) p.Values(0)),
+                                  If(report.DataSources.Count = 0, Nothing, DirectCast(report.DataSources(0).Value, DataTable)))
+        viewer.Close()
+        Return result
+    End Function
+
+    Private Shared Function Id(ByVal sql As String, ByVal value As String) As Integer
+        Return CInt(Query(sql, value).Rows(0)(0))
+    End Function
+
+    <Fact>
+    Public Sub J12_AllStudentsArePrinted()
+        Run(Sub()
+                SignedIn()
+                Query("INSERT INTO Student(student_ID,firstname,lastname) VALUES ('RPT-12','Ama','Reportson')")
+                MyProject.Forms.frmMainForm.mnuAllStudentReport.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmAllStudent
+                Assert.Contains(f.dgvStudents.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(1).Value) = "RPT-12")
+                Dim since As Date = Now
+                AnswerPrintDialog()
+                f.tsbPrint.PerformClick()
+                Dim text As String = Printed(since)
+                Assert.StartsWith(f.Text, text.Trim())
+                Assert.Contains("RPT-12", text)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GridPrintPagesRowsAndColumnsAndStartsAgainAfterThePreview()
+        Run(Sub()
+                SignedIn()
+                For i As Integer = 1 To 70
+                    Query("INSERT INTO Student(student_ID,firstname,lastname) VALUES (@p0,'Kofi','Pager')", "RPT-P" & i)
+                Next
+                MyProject.Forms.frmMainForm.mnuAllStudentReport.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmAllStudent
+                ' Cancelling the print dialog shows no preview.
+                AnswerPrintDialog(False)
+                Dim preview = ClosePreview()
+                f.tsbPrintPreview.PerformClick()
+                Assert.False(preview())
+                ' The preview draws every page once; printing then starts again at the first row.
+                AnswerPrintDialog()
+                f.tsbPrintPreview.PerformClick()
+                Assert.True(preview())
+                Dim since As Date = Now
+                AnswerPrintDialog()
+                f.tsbPrint.PerformClick()
+                Dim pages As String() = Printed(since).Split(ChrW(12))
+                Assert.StartsWith("Student Information", pages(0).Trim())
+                Assert.Contains("RPT-P1 ", pages(0))
+                Assert.Contains(pages, Function(p) p.Contains("RPT-P70"))
+                Assert.Contains(pages, Function(p) p.Contains("Page 3"))
+                ' The columns that do not fit across come on later pages, headed again.
+                Assert.Contains(pages, Function(p) p.Contains("Email") AndAlso Not p.Contains("Student ID"))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PlainTextPrintGoesOnOverPages()
+        Run(Sub()
+                Dim since As Date = Now
+                Dim p As New PCPrint With {.PrinterFont = New Font("Verdana", 8), .TextToPrint = String.Join(vbCrLf, Enumerable.Range(1, 150).Select(Function(i) "Receipt line " & i))}
+                p.Print()
+                Dim pages As String() = Printed(since).Split(ChrW(12))
+                Assert.Contains("Receipt line 1" & vbLf, pages(0))
+                Assert.Contains("Receipt line 150", pages(1) & pages(2))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J13_ClassListReportShowsTheClassPupils()
+        Run(Sub()
+                SignedIn()
+                Query("INSERT INTO CLASS(ClassName,ISSHOW) VALUES ('Rpt Class 13','Yes')")
+                Query("INSERT INTO tblGender(Gender) VALUES ('RptGender')")
+                Query("INSERT INTO tblResidenceType(ResidenceType) VALUES ('RptDay')")
+                Query("INSERT INTO Student(student_ID,firstname,lastname,class,sex,ResidenceType) VALUES ('RPT-13','Esi','Listed',@p0,@p1,@p2)",
+                      Id("SELECT ClassID FROM CLASS WHERE ClassName=@p0", "Rpt Class 13"), Id("SELECT ID FROM tblGender WHERE Gender=@p0", "RptGender"),
+                      Id("SELECT ID FROM tblResidenceType WHERE ResidenceType=@p0", "RptDay"))
+                MyProject.Forms.frmMainForm.mnuPrintClassList.PerformClick()
+                Dim f = MyProject.Forms.frmPrintClassList
+                f.cboSelectClass.SelectedIndex = f.cboSelectClass.FindStringExact("Rpt Class 13")
+                f.btnPrint.PerformClick()
+                Dim report = Shown(MyProject.Forms.ReportBuiltinViewer, MyProject.Forms.ReportBuiltinViewer.ReportContent)
+                Assert.Equal("elneTec.ReportClassList.rdlc", report.Item1)
+                Assert.Equal("Rpt Class 13", report.Item2("ClassName"))
+                Assert.Equal({"RPT-13"}, report.Item3.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("student_ID"))))
+                Assert.Equal("RptGender", report.Item3.Rows(0)("Gender"))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J40_ClassesListIsPrinted()
+        Run(Sub()
+                SignedIn()
+                Query("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES ('Rpt Class 40','Yes',7)")
+                Dim listed As Boolean, report As Tuple(Of String, Dictionary(Of String, String), DataTable) = Nothing
+                OnForm(Of ListEditRecords)(Sub(f)
+                                               listed = f.RecordsList.Items.Cast(Of Object).Any(Function(i) i.ToString() = "Rpt Class 40")
+                                               f.btnPrint.PerformClick()
+                                               report = Shown(MyProject.Forms.ReportBuiltinViewer, MyProject.Forms.ReportBuiltinViewer.ReportContent)
+                                               f.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.mnuClassForm.PerformClick()
+                Assert.True(listed)
+                Assert.Equal("elneTec.ReportClassInfo.rdlc", report.Item1)
+                Assert.Contains(report.Item3.Rows.Cast(Of DataRow), Function(r) CStr(r("Classname")) = "Rpt Class 40" AndAlso CInt(r("no_on_roll")) = 7)
+            End Sub)
+    End Sub
+
+    ''' <summary>Prints a set-up list from its list screen; returns the Description column frmPrintSetupData shows.</summary>
+    Private Shared Function PrintedList(ByVal open As Action, ByVal title As String) As List(Of String)
+        Dim report As Tuple(Of String, Dictionary(Of String, String), DataTable) = Nothing
+        OnForm(Of ListEditRecords)(Sub(f)
+                                       f.btnPrint.PerformClick()
+                                       report = Shown(MyProject.Forms.frmPrintSetupData, MyProject.Forms.frmPrintSetupData.ReportContent)
+                                       f.ActClose.PerformClick()
+                                   End Sub)
+        open()
+        Assert.Equal(title, report.Item2("Title"))
+        Return report.Item3.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Description"))).ToList()
+    End Function
+
+    <Fact>
+    Public Sub J46_DepartmentsListIsPrinted()
+        Run(Sub()
+                SignedIn()
+                Query("INSERT INTO Department(deptname) VALUES ('Rpt Science Dept')")
+                Assert.Contains("Rpt Science Dept", PrintedList(Sub() MyProject.Forms.frmMainForm.mnuDepartment.PerformClick(), "Department"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ListWithNoReportOfItsOwnPrintsThroughTheSetUpListReport()
+        Run(Sub()
+                SignedIn()
+                Query("INSERT INTO tblEducationLevel(edulevel) VALUES ('Rpt Tertiary')")
+                Assert.Contains("Rpt Tertiary", PrintedList(Sub() MyProject.Forms.ListEditRecords.ManageRecords(New frmEduLevel), "Edulevel"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J92_DailyCashBookReportShowsTheMoneyReceived()
+        Run(Sub()
+                SignedIn()
+                Query("INSERT INTO CLASS(ClassName,ISSHOW) VALUES ('Rpt Class 92','Yes')")
+                Query("INSERT INTO Student(student_ID,firstname,lastname,class) VALUES ('RPT-92','Yaw','Payer',@p0)", Id("SELECT ClassID FROM CLASS WHERE ClassName=@p0", "Rpt Class 92"))
+                Query("INSERT INTO feesPaid(StudentID,ReceiptNo,itemname,unitprice,totalprice,chequeamount,PaymentDate,ReceivedBy) VALUES ('RPT-92','RCPT-92','Tuition',250,250,0,@p0,'ADMIN')", Today)
+                MyProject.Forms.frmMainForm.mnuDailyCashBook.PerformClick()
+                Dim f = MyProject.Forms.frmDailyCashBook
+                f.dtpStartDate.Value = Today.AddDays(-1)
+                f.dtpEndDate.Value = Today
+                f.btnSearch.PerformClick()
+                Assert.Contains(f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(2).Value) = "RCPT-92")
+                f.btnPrint.PerformClick()
+                Dim report = Shown(MyProject.Forms.ReportBuiltinViewer, MyProject.Forms.ReportBuiltinViewer.ReportContent)
+                Assert.Equal("elneTec.ReportDailyCashBook.rdlc", report.Item1)
+                Dim row = report.Item3.Rows.Cast(Of DataRow).Single(Function(r) r("ReceiptNo").ToString() = "RCPT-92")
+                Assert.Equal("Payer Yaw", row("StudentName"))
+                Assert.Equal(250D, CDec(row("UnitPrice")))
+                f.Close()
+            End Sub)
+    End Sub
+
+End Class
