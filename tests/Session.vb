@@ -37,6 +37,7 @@ Public Module Session
         listener.Stop()
         Dim data As String = Path.Combine(Path.GetTempPath(), "elneTec-tests-" & Port)
         Directory.CreateDirectory(data)
+        MySettings.Default.PrintFolder = data & "/"
         Dim info As New ProcessStartInfo("dotnet", String.Join(" ",
             Quote(Path.Combine(Root, "stubs", "SqlServer", "bin", "Debug", "net10.0", "SqlServer.dll")),
             "--port", Port, "--db", Quote(Path.Combine(data, "elneTec.sqlite")), "--user sa --password", SqlPassword,
