@@ -314,11 +314,13 @@ Partial Public Class EditStudentInfo
     End Sub
 
 
-    Private Sub tsbCummulative_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCummulative.Click
+    Private Sub tsbCummulative_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
     End Sub
 
     Private Sub mnuGraphClassReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGraphClassReport.Click
-
+        frmSelectYearTerm.Tag = "Class Performance"
+        frmSelectYearTerm.Text = "Show Class Performance Graph"
+        frmSelectYearTerm.Show()
     End Sub
 
     Private Sub mnuGraphSubjectReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGraphSubjectReport.Click
@@ -327,7 +329,7 @@ Partial Public Class EditStudentInfo
         frmSelectSubjectTermYear.Text = "Show Subject Performance Graph"
         frmSelectSubjectTermYear.Show()
     End Sub
-    Private Sub tsbCummulativeRec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbCummulativeRec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCummulative.Click
         CummulativeRecordStudents.Tag = "Individual"
         CummulativeRecordStudents.Show()
     End Sub

@@ -133,7 +133,6 @@ Public Class frmCASummaryView
                     " AND Class=" & DBCombo(SelectCAOptions.cboClass)
                 Reader = CreateReader(strSQL)
             End If
-            Reader = CreateReader(strSQL)
             ' False here, including after a query failure, makes SaveFormData INSERT instead of
             ' UPDATE.
             CARead = Reader.HasRows

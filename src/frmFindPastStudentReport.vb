@@ -426,6 +426,8 @@ Public Class frmFindPastStudentReport
         objCollection = lsbStudent.SelectedItems
         If objCollection.Count > 0 Then
             For Each itmX In objCollection
+                lblStudentID.Text = itmX.Text
+                GetStudentDetails(itmX.Text)
             Next
         End If
         ClearDataGridViewContent()

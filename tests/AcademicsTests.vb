@@ -28,22 +28,22 @@ Public Class AcademicsTests
         If Query("SELECT * FROM school_Details").Rows.Count = 0 Then Exec("INSERT INTO school_Details(school_name,school_tel3,school_logo) VALUES('ACA SCHOOL','False',@p0)", New Byte() {0})
         Exec("UPDATE school_Details SET school_tel3='False' WHERE school_tel3 IS NULL OR school_tel3=''; UPDATE school_Details SET school_logo=@p0 WHERE school_logo IS NULL", New Byte() {0})
         General.GetSchoolDetails()
-        Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES('ACA 1','Yes',2); INSERT INTO SUBJECT(SubjectName,CATEGORY) VALUES('ACA Maths','CORE');" &
+        Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES('ACA 1','Yes',2); INSERT INTO SUBJECT(SubjectName,CATEGORY) VALUES('ACA Maths','CORE'),('ACA English','CORE'),('ACA Science','CORE');" &
              "INSERT INTO percentage(percentage1,percentage2,levels) VALUES(40,60,'JHS'); INSERT INTO grade(grade,lower_range,upper_range,comment) VALUES('A',50,100,'PASS'),('F',0,49.99,'FAIL')")
         classID = CInt(Query("SELECT ClassID FROM CLASS WHERE ClassName='ACA 1'").Rows(0)(0))
         subjectID = CInt(Query("SELECT SubjectID FROM SUBJECT WHERE SubjectName='ACA Maths'").Rows(0)(0))
         Exec("UPDATE SUBJECT SET stage=@p0 WHERE SubjectID=@p1", CStr(classID), subjectID)
         For Each id In {"ACA001", "ACA002"}
-            Exec("INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS) VALUES(@p0,'Ama',@p1,@p2,1,1,'0244000001'); INSERT INTO studentsubject VALUES(@p0,@p3)", id, "Pupil" & id, classID, subjectID)
+            Exec("INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS) VALUES(@p0,'Ama',@p1,@p2,1,1,'0244000001'); INSERT INTO studentsubject SELECT @p0,SubjectID FROM SUBJECT WHERE SubjectName LIKE 'ACA %'", id, "Pupil" & id, classID)
         Next
     End Sub
 
 
     ''' <summary>Picks class ACA 1 and ACA Maths on the CA options dialog in the given view.</summary>
-    Private Shared Sub ChooseCA(ByVal view As Func(Of SelectCAOptions, RadioButton))
+    Private Shared Sub ChooseCA(ByVal view As Func(Of SelectCAOptions, RadioButton), Optional ByVal subject As String = "ACA Maths")
         OnForm(Of SelectCAOptions)(Sub(f)
                                        f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 1")
-                                       CType(f.tlpSubject.Controls(subjectID.ToString()), RadioButton).Checked = True
+                                       f.tlpSubject.Controls.OfType(Of RadioButton)().First(Function(r) r.Text = subject).Checked = True
                                        view(f).Checked = True
                                        f.btnContinue.PerformClick()
                                        f.Close()
@@ -154,7 +154,7 @@ Public Class AcademicsTests
         Run(Sub()
                 Ready()
                 EnterMarks()
-                Dim total As Decimal = CDec(Query("SELECT overalltotalpercentage FROM ContinuousAssessment WHERE Student_ID='ACA001'").Rows(0)(0))
+                Dim total As Decimal = CDec(Query("SELECT overalltotalpercentage FROM ContinuousAssessment WHERE Student_ID='ACA001' AND Subject=@p0", subjectID).Rows(0)(0))
                 MyProject.Forms.frmMainForm.mnuClassReport.PerformClick()
                 Pump()
                 Dim cr = MyProject.Forms.frmClassTestReport
@@ -171,15 +171,14 @@ Public Class AcademicsTests
                 bs.cboTerm.Text = General.CurrentTerm
                 bs.cboClass.SelectedIndex = bs.cboClass.FindStringExact("ACA 1")
                 Assert.Equal("ACA001", bs.dgvBoardSheet.Rows(0).Cells(0).Value)
-                Assert.Equal(total, CDec(bs.dgvBoardSheet.Rows(0).Cells(3).Value))
+                Assert.Contains(total.ToString("0.00"), bs.dgvBoardSheet.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) CStr(c.Value)))
                 bs.Close()
                 MyProject.Forms.frmMainForm.mnuCummulative.PerformClick()
                 Pump()
                 Dim cu = MyProject.Forms.CummulativeRecordStudents
                 cu.cboClass.SelectedIndex = cu.cboClass.FindStringExact("ACA 1")
                 cu.lsbStudent.Items(0).Selected = True
-                Assert.Equal("ACA Maths", cu.dgvCummulative.Rows(0).Cells(0).Value)
-                Assert.Equal(total, CDec(cu.dgvCummulative.Rows(0).Cells(1).Value))
+                Assert.Equal(total, CDec(cu.dgvCummulative.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "ACA Maths").Cells(1).Value))
                 cu.Close()
             End Sub)
     End Sub
@@ -310,6 +309,126 @@ Public Class AcademicsTests
                 p.btnPrintReport.PerformClick()
                 Assert.Contains("Report Ready. Open the related word document and print", Messages)
                 Assert.Equal("Yes", Query("SELECT outstanding FROM tblPrintProgressReportNL WHERE studentid=@p0", id).Rows(0)(0))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J28_TerminalReportsArePrintedForAClass()
+        Run(Sub()
+                Ready()
+                EnterMarks()
+                MyProject.Forms.frmMainForm.mnuPrintReport.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmSelectReportToPrint
+                f.cboAcademicYear.Text = General.CurrentAcademicYear
+                f.cboTerm.Text = General.CurrentTerm
+                f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 1")
+                Dim layout As String = "", rows As DataTable = Nothing
+                OnForm(Of ReportBuiltinViewer)(Sub(v)
+                                                   layout = v.ReportContent.LocalReport.ReportEmbeddedResource
+                                                   rows = CType(v.ReportContent.LocalReport.DataSources(0).Value, DataTable)
+                                                   v.Close()
+                                               End Sub)
+                f.btnPrintReport.PerformClick()
+                Assert.Equal("elneTec.ReportAllStudentTerminalReport.rdlc", layout)
+                Assert.Contains(rows.Rows.Cast(Of DataRow)(), Function(r) r.ItemArray.Contains("ACA001") AndAlso r.ItemArray.Contains("ACA Maths"))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J29_PastStudentReportIsFoundAndPrinted()
+        Run(Sub()
+                Ready()
+                Exec("INSERT INTO OldStudents(student_ID,firstname,lastname,class) VALUES('ACA009','Esi','PupilACA009',@p0); INSERT INTO CAPastStudents(ID,Student_ID,Subject,Class,Term,AcademicYear,overalltotalpercentage,endoftermscorepercentage,TotalClassScorePercentage) VALUES(900,'ACA009',@p1,@p0,@p2,@p3,70,50,20)", classID, subjectID, General.CurrentTerm, General.CurrentAcademicYear)
+                MyProject.Forms.frmMainForm.frmPastStudentReport.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmFindPastStudentReport
+                f.rtbIndexNo.Text = "ACA000"
+                f.btnSearchID.PerformClick()
+                Assert.Contains("No Records found", Messages)
+                f.rtbIndexNo.Text = "ACA009"
+                f.btnSearchID.PerformClick()
+                f.lsbStudent.Items(0).Selected = True
+                Pump()
+                f.tsbPrint.PerformClick()
+                Pump()
+                Dim viewer = MyProject.Forms.ReportBuiltinViewer
+                Assert.Equal("elneTec.ReportTerminal.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Assert.Contains(CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)(), Function(r) r.ItemArray.Contains("ACA009") AndAlso r.ItemArray.Contains("ACA Maths"))
+                viewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J30_J31_SubjectAndClassPerformanceGraphs()
+        Run(Sub()
+                Ready()
+                EnterMarks()
+                MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.EditStudentInfo
+                f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 1")
+                f.mnuGraphSubjectReport.PerformClick()
+                Pump()
+                Dim s = MyProject.Forms.frmSelectSubjectTermYear
+                s.cboSubject.SelectedIndex = s.cboSubject.FindStringExact("ACA Maths")
+                s.cboAcademicYear.Text = General.CurrentAcademicYear
+                s.cboTerm.Text = General.CurrentTerm
+                s.btnSubmit.PerformClick()
+                Pump()
+                Dim viewer = MyProject.Forms.ReportBuiltinViewer
+                Assert.Equal("elneTec.ReportSubjectGraph.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Assert.Contains(CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)(), Function(r) r.ItemArray.Contains("PupilACA001 Ama "))
+                viewer.Close()
+                s.Close()
+                Dim names As New List(Of String)
+                OnForm(Of frmBroadSheetGraph)(Sub(g)
+                                                  names.AddRange(DirectCast(g.ClassReportGraph, DataSet).Tables("ClassReport").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("StudentName"))))
+                                                  g.Close()
+                                              End Sub)
+                f.mnuGraphClassReport.PerformClick()
+                Pump()
+                Dim y = MyProject.Forms.frmSelectYearTerm
+                y.cboAcademicYear.Text = General.CurrentAcademicYear
+                y.cboTerm.Text = General.CurrentTerm
+                y.btnSubmit.PerformClick()
+                Assert.Contains("PupilACA001 Ama ", names)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J20_SBAViewSavesClassTestAndExamScores()
+        Run(Sub()
+                Ready()
+                ChooseCA(Function(f) f.rdoSBA, "ACA English")
+                Dim s = MyProject.Forms.frmCASummaryView
+                s.tlpCA.Controls("ClassTest0").Text = "25"
+                s.tlpCA.Controls("EndOfTerm0").Text = "60"
+                s.tsbSave.PerformClick()
+                Dim row = Query("SELECT TotalClassScorePercentage,overalltotalpercentage,positions FROM ContinuousAssessment WHERE Student_ID='ACA001' AND Subject IN (SELECT SubjectID FROM SUBJECT WHERE SubjectName='ACA English')").Rows(0)
+                Assert.Equal(25D, CDec(row(0)))
+                Assert.Equal(85D, CDec(row(1)))
+                Assert.Equal(1, CInt(row(2)))
+                s.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J20_ConvertedViewSavesRawScores()
+        Run(Sub()
+                Ready()
+                ChooseCA(Function(f) f.rdoConverted, "ACA Science")
+                Dim c = MyProject.Forms.EnterCA
+                c.tlpCA.Controls("ClassTest10").Text = "8"
+                c.tlpCA.Controls("EndOfTerm0").Text = "70"
+                c.tsbSave.PerformClick()
+                Assert.Contains("Score saved", Messages)
+                Dim row = Query("SELECT endoftermscore,overalltotalpercentage FROM ContinuousAssessment WHERE Student_ID='ACA001' AND Subject IN (SELECT SubjectID FROM SUBJECT WHERE SubjectName='ACA Science')").Rows(0)
+                Assert.Equal(70D, CDec(row(0)))
+                Assert.Equal(45.2D, CDec(row(1)))
+                c.Close()
             End Sub)
     End Sub
 

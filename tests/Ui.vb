@@ -58,8 +58,9 @@ Public Module Ui
     ''' <summary>The next message box is answered with this button.</summary>
     Public Sub Answer(ByVal button As DialogResult)
         OnDialog(Function(f)
-                     If Not IsMessageBox(f) OrElse Not Buttons(f).Any(Function(b) b IsNot Nothing AndAlso b.DialogResult = button) Then Return False
-                     Close(f, button)
+                     Dim choice As Button = If(IsMessageBox(f), Buttons(f).FirstOrDefault(Function(b) b IsNot Nothing AndAlso b.Text = button.ToString()), Nothing)
+                     If choice Is Nothing Then Return False
+                     Close(f, choice)
                      Return True
                  End Function)
     End Sub
@@ -94,11 +95,11 @@ Public Module Ui
         Return CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
     End Function
 
-    ''' <summary>Answers a message box by clicking its button.</summary>
-    Private Sub Close(ByVal f As Form, ByVal button As DialogResult)
+    ''' <summary>Answers a message box by clicking its button (Mono's buttons are known by their text).</summary>
+    Private Sub Close(ByVal f As Form, ByVal choice As Button)
         Messages.Add(MessageText(f))
         pending.Add(f)
-        Buttons(f).First(Function(b) b IsNot Nothing AndAlso b.DialogResult = button).PerformClick()
+        choice.PerformClick()
     End Sub
 
     Private Function Buttons(ByVal f As Form) As Button()
@@ -112,7 +113,7 @@ Public Module Ui
             If handler IsNot Nothing Then
                 answers.Remove(handler)
             ElseIf IsMessageBox(f) Then
-                Close(f, Buttons(f)(0).DialogResult)
+                Close(f, Buttons(f)(0))
             End If
         Next
     End Sub
