@@ -361,7 +361,7 @@ Public Class AcademicsTests
     End Sub
 
     <Fact>
-    Public Sub J30_J31_SubjectAndClassPerformanceGraphs()
+    Public Sub J30_J31_J24_GraphsAndOneStudentsCumulativeRecord()
         Run(Sub()
                 Ready()
                 EnterMarks()
@@ -394,6 +394,16 @@ Public Class AcademicsTests
                 y.cboTerm.Text = General.CurrentTerm
                 y.btnSubmit.PerformClick()
                 Assert.Contains("PupilACA001 Ama ", names)
+                f.rtbIndexNo.Text = "ACA001"
+                f.btnSearchID.PerformClick()
+                f.lsbStudent.Items(0).Selected = True
+                Pump()
+                f.tsbCummulative.PerformClick()
+                Pump()
+                Dim cu = MyProject.Forms.CummulativeRecordStudents
+                Assert.Equal("ACA001", cu.lblStudentID.Text)
+                Assert.Contains(cu.dgvCummulative.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value) = "ACA Maths")
+                cu.Close()
                 f.Close()
             End Sub)
     End Sub

@@ -245,12 +245,13 @@ Public Class AdminTests
                 u.lsbStudent.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = student).Selected = True
                 u.Close()
                 Assert.Equal(ClassID, CInt(Query("SELECT Class FROM ContinuousAssessment WHERE ID=@p0", noClass).Rows(0)(0)))
+                Query("INSERT INTO Class (ClassName, ISSHOW) VALUES (@p0, 'Yes')", "Adm2 " & Tag)
+                Dim target As Integer = CInt(Query("SELECT ClassID FROM Class WHERE ClassName=@p0", "Adm2 " & Tag).Rows(0)(0))
                 Main.mnuChangeClass.PerformClick()
                 Pump()
                 Dim c As frmChangeCAClass = MyProject.Forms.frmChangeCAClass
                 c.cboFromClass.SelectedIndex = c.cboFromClass.Items.IndexOf(ClassID)
-                c.cboToClass.SelectedIndex = c.cboToClass.Items.IndexOf(MyProject.Forms.frmChangeCAClass.cboToClass.Items.Cast(Of ListItemData)().First(Function(i) i.ItemData <> ClassID).ItemData)
-                Dim target As Integer = DBCombo(c.cboToClass)
+                c.cboToClass.SelectedIndex = c.cboToClass.Items.IndexOf(target)
                 c.cboTerm.Text = "FIRST TERM"
                 c.cboAcademicYear.Text = Year
                 c.btnPromote.PerformClick()
@@ -319,7 +320,8 @@ Public Class AdminTests
                 SignedIn()
                 Dim id As String = NewStudent(145)
                 Query("UPDATE Student SET image=@p0 WHERE student_ID=@p1", Photo(), id)
-                Main.Button1.PerformClick()
+                ' The hidden button's click, as the code raises it.
+                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main.Button1, {EventArgs.Empty})
                 Pump()
                 MyProject.Forms.Form8.btnResize.PerformClick()
                 MyProject.Forms.Form8.Close()

@@ -250,4 +250,39 @@ Public Class BillingTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J82_BillingTotalIsFixedFromTheBills()
+        Run(Sub()
+                ApplyTuition()
+                Query("UPDATE Totalbill SET feedue=1 WHERE studentid=@p0", student)
+                MyProject.Forms.frmMainForm.mnuAdminTools.PerformClick()
+                Dim f As frmFixTotalFee = MyProject.Forms.frmFixTotalFee
+                Pick(f.cboClass, "BILLING 1")
+                f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = student).Selected = True
+                f.btnFix.PerformClick()
+                Assert.Contains("Issue Fixed", Messages)
+                Assert.Equal(CDec(f.rtbTotalBill.Text), CDec(Query("SELECT feedue FROM Totalbill WHERE studentid=@p0", student).Rows(0)(0)))
+                Assert.True(CDec(f.rtbTotalBill.Text) >= 500D)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J86_ExchangeRateIsSet()
+        Run(Sub()
+                Ready()
+                For Each value As String In {"", "12.5", "1"}
+                    OnForm(Of frmExchangeRate)(Sub(f)
+                                                   f.txtExchangeRate.Text = value
+                                                   f.btnEdit.PerformClick()
+                                                   If value = "12.5" Then Assert.Equal(12.5D, CDec(Query("SELECT ExchangeRate FROM tblExchangeRate").Rows(0)(0)))
+                                                   f.Close()
+                                               End Sub)
+                    MyProject.Forms.frmMainForm.mnuExchangeRate.PerformClick()
+                Next
+                Assert.Contains("Please enter exchange rate", Messages)
+                Assert.Contains("Exchange Rate updated", Messages)
+            End Sub)
+    End Sub
+
 End Class
