@@ -285,4 +285,48 @@ Public Class BillingTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J62_LateStudentIsBilledOnceOnly()
+        Run(Sub()
+                ApplyTuition()
+                Query("INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL062', 'Kofi', 'Late', 2, Nationality, class, house, 1 FROM Student WHERE student_ID=@p0", student)
+                MyProject.Forms.frmMainForm.mnuBillIndividual.PerformClick()
+                Dim f As frmBillIndividual = MyProject.Forms.frmBillIndividual
+                Pick(f.cboSelectAcademicYrs, CurrentAcademicYear)
+                Pick(f.cboAcademicYrs, CurrentAcademicYear)
+                f.chk1stTerm.Checked = True
+                Pick(f.cboTerm, "FIRST TERM")
+                f.rtbIndexNo.Text = "BIL062"
+                f.btnSearchID.PerformClick()
+                f.lsbStudent.Items(0).Selected = True
+                Answer(DialogResult.Yes)
+                f.btnApply.PerformClick()
+                Assert.Contains("Fee successfully applied.", Messages)
+                Assert.Equal("TUITION", Query("SELECT ColName1 FROM tblStudentBill WHERE StudentID='BIL062' AND Term='FIRST TERM'").Rows(0)(0))
+                f.btnApply.PerformClick()
+                Assert.Contains(Messages, Function(m) m.StartsWith("You are cannot bill this student twice"))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J65_MonthlyBillsOfAClassArePrinted()
+        Run(Sub()
+                ApplyMonthlyFee()
+                MyProject.Forms.frmMainForm.mnuPrintMonthlyBill.PerformClick()
+                Dim f As frmPrintMonthlyBill = MyProject.Forms.frmPrintMonthlyBill
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                Pick(f.cboTerm, "SECOND TERM")
+                Pick(f.cboMonth, ThisMonth)
+                Pick(f.cboClass, "BILLING 1")
+                Dim rows As DataTable = Nothing
+                OnForm(Of ReportBuiltinViewer)(Sub(v)
+                                                   rows = CType(v.ReportContent.LocalReport.DataSources(0).Value, DataTable)
+                                                   v.Close()
+                                               End Sub)
+                f.btnPrintReport.PerformClick()
+                Assert.Contains(rows.Rows.Cast(Of DataRow), Function(r) CStr(r("StudentID")) = student AndAlso CStr(r("ColName1")) = "FEEDING J59")
+            End Sub)
+    End Sub
+
 End Class
