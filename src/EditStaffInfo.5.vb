@@ -111,6 +111,7 @@ Partial Public Class EditStaffInfo
 
         ' The success path returns here, before the error label, so the rollback below only runs
         ' after an error.
+        TransactionCommit()
         Me.Cursor = Cursors.Default
         Return True
 EditStaffInfoError:

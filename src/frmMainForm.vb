@@ -53,7 +53,7 @@ Partial Public Class frmMainForm
         frmSchoolInfo.ShowDialog()
     End Sub
 
-    Private Sub mnuProgram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuProgram.Click
+    Private Sub mnuProgram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuProgram.Click, tsbProgrammes.Click
         If SecurityProfile(35) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub

@@ -85,8 +85,11 @@ Public Class AdminTests
                 Dim id As String = NewStudent(2)
                 Query("INSERT INTO tblStudentBill (StudentID, Term, AcademicYear, Col1) VALUES (@p0, 'FIRST TERM', @p1, 500)", id, Year)
                 Query("INSERT INTO feesPaid (StudentID, unitprice) VALUES (@p0, 120)", id)
+                Assert.True(MyProject.Forms.frmSystemTray.Visible)
+                ' Opened again as the sign-in opens it: its #Arrears lives on the connection of its opening, which other tests' starts replace.
+                MyProject.Forms.frmSystemTray.Close()
+                MyProject.Forms.frmSystemTray.Show()
                 Dim tray As frmSystemTray = MyProject.Forms.frmSystemTray
-                Assert.True(tray.Visible)
                 tray.GetType().GetMethod("notifyIcon1_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tray, {Nothing, EventArgs.Empty})
                 Dim row = tray.dgvArrears.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(1).Value) = id)
                 Assert.Equal(380D, CDec(row.Cells(4).Value))
