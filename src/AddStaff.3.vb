@@ -264,7 +264,7 @@ ErrorHandler:
             General.TransactionBegin()
             Dim cmdstaff As SqlCommand = _
                 New SqlCommand("INSERT INTO staff " & _
-                "(firstname,middlename,lastname,sex,maritalstatus,datebirth,dateemployed,department,physicaladdress,postaladdress,salary,email,position,phone,qualifications,staffID) " & _
+                "(firstname,middlename,lastname,sex,maritalstatus,datebirth,dateemployed,department,physicaladdress,postaladdress,salary,email,position,phone,qualifications,staffID,image) " & _
                 "VALUES (@txtFirstname," & _
                                 "@txtMiddleName," & _
                                 "@txtLastName," & _
@@ -280,7 +280,7 @@ ErrorHandler:
                                 "@txtPosition," & _
                                 "@txtPhone," & _
                                 "@rtbQualification," & _
-                                "@txtStaff_ID)", sqlconninsert)
+                                "@txtStaff_ID,@Image)", sqlconninsert)
 
             Dim par_txtFirstname As SqlParameter = New SqlParameter("@txtFirstname", SqlDbType.VarChar, 4000)
             par_txtFirstname.Value = txtFirstname.Text
@@ -352,8 +352,8 @@ ErrorHandler:
                 Dim photo_arr(photo_stream.Length) As Byte
                 photo_stream.Read(photo_arr, 0, fs.Length)
 
-                Dim photo_par As SqlParameter = New SqlParameter("@Image", SqlDbType.VarBinary)
-                photo_par.Value = photo_arr
+                Dim photo_par As SqlParameter = New SqlParameter("@Image", SqlDbType.VarChar, 400)
+                photo_par.Value = txtFilePath.Text
                 cmdstaff.Parameters.Add(photo_par)
             Else
                 Dim par_Image As SqlParameter = New SqlParameter("@Image", SqlDbType.VarBinary, -1)
