@@ -269,7 +269,7 @@ Partial Public Class frmSystemTray
         Me.notifyIcon1.Text = "Double click to  view fee arrears"
 
         Me.notifyIcon1.ShowBalloonTip(1000, "Fee Arrears", "Click to view fees in arrears", ToolTipIcon.Info)
-        DisableCloseButton(Me.Handle)
+        Me.ControlBox = False ' user32 (DisableCloseButton) is not to be had here; the window keeps no close box.
         ' Only the machine whose name matches, compared case-insensitively, polls for scores.
         If System.Environment.MachineName.ToLower = "USER-HP----".ToLower Then
             StartTimer()
