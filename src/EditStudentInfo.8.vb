@@ -258,6 +258,9 @@ Partial Public Class EditStudentInfo
 
 
         PrintDocument2.DocumentName = "Student Information"
+        ' Mono's printer Graphics places text in points (fonts sized for 96 dpi) whatever the page unit,
+        ' and clips to the box in 1/100 inch: in points scaled by 0.72, text and box meet.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.PageUnit = GraphicsUnit.Point : e.Graphics.Transform = New Matrix(0.72F, 0, 0, 0.72F, 0, 0)
         ' To make more than one page.
         '
         Dim printFont As Font

@@ -437,8 +437,10 @@ Public Class frmSendSMSFeeArrears
 
 
     Private Sub cboSelectClass_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSelectClass.SelectedIndexChanged
+        ArrayCount()
         GetStudentInfo(cboSelectClass.Text)
         GetArrears()
+        PopulateGrid()
     End Sub
 
     Private Sub dgvArrears_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvArrears.CellContentClick

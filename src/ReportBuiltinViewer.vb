@@ -1357,30 +1357,30 @@ Public Class ReportBuiltinViewer
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("LogoMimeType", "image/jpeg"))
 
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceiptNo", ReceiptNumber))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Class", frmReceiveMonthlyFees.cboClass.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Class", Receipt.cboClass.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Currency", "GHC"))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceivedFrom", frmMonthlyReceiptPreview.lblReceivedFrom.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceivedFrom", frmReceiptPreview.lblInsured.Text))
                     ' The four payment boxes are joined with "/" even when some are blank. A cash
                     ' entry of "100" with the other three empty prints "100///".
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("PaymentMode", frmReceiveMonthlyFees.txtCash.Text + "/" + frmReceiveMonthlyFees.txtCheque.Text + "/" + frmReceiveMonthlyFees.txtPostalOrder.Text + "/" + frmReceiveMonthlyFees.txtPayInSlip.Text))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("AmountReceived", frmReceiveMonthlyFees.rtbAmountPaid.Text))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("AmountInWords", frmMonthlyReceiptPreview.lblAmountWords.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("PaymentMode", Receipt.txtCash.Text + "/" + Receipt.txtCheque.Text + "/" + Receipt.txtPostalOrder.Text + "/" + Receipt.txtPayInSlip.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("AmountReceived", Receipt.rtbAmountPaid.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("AmountInWords", frmReceiptPreview.lblAmountWords.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Term", frmReceiveMonthlyFees.PaymentTerm))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Narration", frmReceiveMonthlyFees.cboDescription.Text))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("DateReceived", frmReceiveMonthlyFees.dtpReceivedDate.Value.ToShortDateString()))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Narration", Receipt.cboDescription.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("DateReceived", Receipt.dtpReceivedDate.Value.ToShortDateString()))
                     ' This uses the same Val arithmetic as the monthly receipt. A due of "800" and
                     ' a paid of "800" print a balance of 0.
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Balance", (Val(frmReceiveMonthlyFees.rtbAmountDue.Text) - Val(frmReceiveMonthlyFees.rtbAmountPaid.Text))))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("StudentID", frmReceiveMonthlyFees.lblStudentID.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Balance", (Val(Receipt.rtbAmountDue.Text) - Val(Receipt.rtbAmountPaid.Text))))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("StudentID", Receipt.lblStudentID.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("AcademicYear", CurrentAcademicYear))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceivedBy", LoggedInUserName))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("StudentName", frmReceiveMonthlyFees.lblName.Text))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("newclass", frmMonthlyReceiptPreview.lblClass.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("StudentName", Receipt.lblName.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("newclass", frmReceiptPreview.lblClass.Text))
 
                     ' This uses the same three-way layout choice as the ledger receipt, read from
-                    ' the frmMonthlyReceiptPreview check boxes.
-                    If frmMonthlyReceiptPreview.chkPOS.Checked = False Then
-                        If frmMonthlyReceiptPreview.chkDuplicate.Checked = False Then
+                    ' the frmReceiptPreview check boxes.
+                    If frmReceiptPreview.chkPOS.Checked = False Then
+                        If frmReceiptPreview.chkDuplicate.Checked = False Then
                             Lc.ReportEmbeddedResource = "elneTec.ReportReceiptSingle.rdlc"
                         Else
                             Lc.ReportEmbeddedResource = "elneTec.ReportReceipt.rdlc"
@@ -1516,9 +1516,9 @@ Public Class ReportBuiltinViewer
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("AcademicYear", frmChangeReceipt.cboAcademicYear.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceivedBy", LoggedInUserName))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("StudentName", frmChangeReceipt.lblStudentName.Text))
-                    ' This layout choice reads only the duplicate box on frmMonthlyReceiptPreview. The
+                    ' This layout choice reads only the duplicate box on frmReceiptPreview. The
                     ' POS layout is never chosen for an adjusted receipt.
-                    If frmMonthlyReceiptPreview.chkDuplicate.Checked = False Then
+                    If frmReceiptPreview.chkDuplicate.Checked = False Then
                         Lc.ReportEmbeddedResource = "elneTec.ReportReceiptSingle.rdlc"
                     Else
                         Lc.ReportEmbeddedResource = "elneTec.ReportReceipt.rdlc"

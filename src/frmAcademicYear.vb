@@ -503,7 +503,7 @@ L0:
         If dgvAcademicYear.CurrentRow.Cells("colID").Value <> Nothing Then
             lblID.Text = dgvAcademicYear.CurrentRow.Cells("colID").Value.ToString
             dtpFrom.Value = CDate(dgvAcademicYear.CurrentRow.Cells("colStartDate").Value.ToString)
-            dtpTo.Text = dgvAcademicYear.CurrentRow.Cells("colEndDate").Value.ToString
+            dtpTo.Value = CDate(dgvAcademicYear.CurrentRow.Cells("colEndDate").Value.ToString)
             cboTerm.Text = dgvAcademicYear.CurrentRow.Cells("colTerm").Value.ToString
             txtAcademicYear.Text = dgvAcademicYear.CurrentRow.Cells("colAcademicYear").Value.ToString
 
@@ -517,7 +517,7 @@ L0:
 
         lblID.Text = ""
         dtpFrom.Value = Today
-        dtpTo.Text = Today
+        dtpTo.Value = Today
         cboTerm.SelectedIndex = -1
         txtAcademicYear.Text = ""
     End Sub
@@ -526,7 +526,7 @@ L0:
         If dgvAcademicYear.CurrentRow.Cells("colID").Value <> Nothing Then
             lblID.Text = dgvAcademicYear.CurrentRow.Cells("colID").Value.ToString
             dtpFrom.Value = CDate(dgvAcademicYear.CurrentRow.Cells("colStartDate").Value.ToString)
-            dtpTo.Text = dgvAcademicYear.CurrentRow.Cells("colEndDate").Value.ToString
+            dtpTo.Value = CDate(dgvAcademicYear.CurrentRow.Cells("colEndDate").Value.ToString)
             cboTerm.Text = dgvAcademicYear.CurrentRow.Cells("colTerm").Value.ToString
             txtAcademicYear.Text = dgvAcademicYear.CurrentRow.Cells("colAcademicYear").Value.ToString
         End If

@@ -389,7 +389,7 @@ Public Class frmDailyCashBook
         End Try
     End Function
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles tsbPrint.Click
-
+        btnPrint.PerformClick()
     End Sub
 
     Private Sub cboCategory_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboCategory.SelectedIndexChanged

@@ -2,7 +2,7 @@ Imports System.Drawing.Printing
 
 Public Class frmFeedingFeeStatement
     Dim MyDataGridViewPrinter As DataGridViewPrinter
-    Dim el As ErrorLogger
+    Dim el As New ErrorLogger
     Private Sub frmFeedingStatement_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         GetClass()
         GetAcademicYear()
@@ -46,10 +46,10 @@ Public Class frmFeedingFeeStatement
         dgvFees.Rows.Clear()
         ' Sum(unitprice) is the amount paid so far and TotalBill, being grouped on, is the amount
         ' due per student. The inner join leaves out students with no row in tblFeedingfeesPaid.
-        sqlstatement = "SELECT FIRSTNAME,MIDDLENAMES,LASTNAME,tblFeedingfeesPaid.studentid,classname,sum(unitprice) as unitprice,TotalBill " &
+        sqlstatement = "SELECT FIRSTNAME,MIDDLENAMES,LASTNAME,tblFeedingfeesPaid.studentid,Class.classname,sum(unitprice) as unitprice,TotalBill " &
             "FROM tblFeedingfeesPaid INNER JOIN student on student.student_id=tblFeedingfeesPaid.studentid " &
             "INNER JOIN Class On student.Class = Class.classID WHERE classid=" & DBCombo(cboClass) &
-            "group by FIRSTNAME,MIDDLENAMES,LASTNAME,tblFeedingfeesPaid.studentid,classname,totalbill " &
+            "group by FIRSTNAME,MIDDLENAMES,LASTNAME,tblFeedingfeesPaid.studentid,Class.classname,totalbill " &
             "ORDER BY tblFeedingfeesPaid.studentid"
         rs = CreateReader(sqlstatement)
         Do While rs.Read

@@ -56,7 +56,10 @@ Public Class frmGradeSystem
 
     End Sub
     Private Sub frmGradeSystem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Filled while the grid is unbound: Mono's grid, bound during the fill, shows none of the rows.
+        Me.dgvGradeSystem.DataSource = Nothing
         Me.GradeTableAdapter.Fill(Me.GradeSysDataSet.grade)
+        Me.dgvGradeSystem.DataSource = Me.GradeBindingSource
 
     End Sub
 End Class

@@ -503,7 +503,7 @@ Partial Public Class frmMainForm
 
 
     Private Sub mnuReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReceipt.Click
-        frmReceiveMonthlyFees.Show()
+        Receipt.Show()
     End Sub
 
 
@@ -750,7 +750,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub tsbReceipt_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbReceipt.Click
-        frmReceiveMonthlyFees.Show()
+        Receipt.Show()
     End Sub
 
     Private Sub tsbPercentage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPercentage.Click

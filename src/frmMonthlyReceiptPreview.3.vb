@@ -246,7 +246,7 @@ Partial Public Class frmMonthlyReceiptPreview
             End If
 
             General.TransactionBegin()
-            If Not FindFeePaid() Then
+            If Me.Tag = "New" Then
                 strSql = "INSERT INTO feesPaid (" & _
                     "itemname,unitprice,TotalPrice,paymentdate,studentID" & _
                     ",receiptno,paymentType,receivedfrom,cashpayment,BankDraft,chequepayment,ChequeAmount,ChequeNo,DraftReceiptNo,BankDraftAmount" & _

@@ -27,9 +27,17 @@ Partial Public Class frmProduct
 
     Private Sub btnMovementPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMovementPrint.Click
         SaveFormDataForPrint()
-        'Here i pass the tile of the report to open window
-        ReportBuiltinViewer.Tag = "ProductMovement"
-        ReportBuiltinViewer.Show()
+        ' No report was made for this list: it is printed from its grid, as the other shop lists are.
+        PrintGrid(dgvMovementHistory, "Product Movement")
+    End Sub
+
+    ''' <summary>Prints the grid through DataGridViewPrinter once the print dialog is confirmed.</summary>
+    Private Sub PrintGrid(ByVal grid As DataGridView, ByVal title As String)
+        Dim dialog As New PrintDialog With {.Document = New Printing.PrintDocument With {.DocumentName = title}}
+        If dialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim printer As New DataGridViewPrinter(grid, dialog.Document, False, True, title, New Font("Tahoma", 12, FontStyle.Bold), Color.Black, True)
+        AddHandler dialog.Document.PrintPage, Sub(s, ev) ev.HasMorePages = printer.DrawDataGridView(ev.Graphics)
+        dialog.Document.Print()
     End Sub
 
     Private Function SaveFormDataForPrint() As Boolean
@@ -171,9 +179,7 @@ Partial Public Class frmProduct
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         SaveFormDataForPrintOrderHistory()
-        'Here i pass the tile of the report to open window
-        ReportBuiltinViewer.Tag = "ProductOrderHistory"
-        ReportBuiltinViewer.Show()
+        PrintGrid(dgvOrderHistory, "Product Order History")
     End Sub
 
     ''' <summary>

@@ -313,6 +313,9 @@ Public Class frmReceiveBusFee
 
             Loop
             dr0.Close() : dr0 = Nothing
+            ' The receipt preview texts the parent at this number, as frmReceiveMonthlyFees fills it.
+            Dim cmd As New SqlCommand("SELECT PhoneSMS FROM Student WHERE student_ID=@StudentID", HyperplusDB, HoldTransaction)
+            cmd.Parameters.AddWithValue("@StudentID", stud_ID) : lblPhoneSMS.Text = DBGetText(cmd.ExecuteScalar())
 
 
         Catch ex As Exception

@@ -165,7 +165,7 @@ Public Class frmReceiveFeeOldStudent
 
         sql = "SELECT parentid,firstname,lastname" & " " & _
               "FROM oldstudents" & " " & _
-              "WHERE studentid='" & DBNum(stud_ID) & "'" & " " & _
+              "WHERE student_id='" & DBNum(stud_ID) & "'" & " " & _
               "ORDER BY lastname asc"
 
         reader = CreateReader(sql)
@@ -231,7 +231,7 @@ L0:
 
         Try
 
-            sql = "SELECT studentid as student_id, firstname,lastname" & " " & _
+            sql = "SELECT student_id as student_id, firstname,lastname" & " " & _
                                 "FROM Oldstudents" & " " & _
                                 "WHERE parentID='" & DBNum(parentID) & "'" & " " & _
                                 "ORDER BY lastname asc"
@@ -466,31 +466,31 @@ L0:
         lsbStudent.Items.Clear()
 
         Try
-            sql = "SELECT studentid As student_id,firstname,middlenames,lastname" & " " & _
+            sql = "SELECT student_id As student_id,firstname,middlenames,lastname" & " " & _
                   "FROM oldstudents" & " " & _
-                  "WHERE studentid=" & DBText(rtbIndexNo.Text)
+                  "WHERE student_id=" & DBText(rtbIndexNo.Text)
 
             ' Any value other than "StudentID" takes the name branches, chosen by which name boxes
             ' are filled. With both boxes empty, the last-name branch runs with empty text.
             If StudentType = "StudentID" Then
-                sql = "SELECT studentid As student_id,firstname,middlenames,lastname" & " " & _
+                sql = "SELECT student_id As student_id,firstname,middlenames,lastname" & " " & _
                       "FROM oldstudents" & " " & _
-                      "WHERE studentid=" & DBText(rtbIndexNo.Text)
+                      "WHERE student_id=" & DBText(rtbIndexNo.Text)
             ElseIf rtbFirstName.Text <> "" And rtbLastName.Text <> "" Then
-                sql = "SELECT studentid As student_id,FirstName,LastName,middlenames" & " " & _
+                sql = "SELECT student_id As student_id,FirstName,LastName,middlenames" & " " & _
                       "FROM oldstudents" & " " & _
                       "WHERE FirstName like " & DBText(rtbFirstName.Text) & " AND LastName like " & DBText(rtbLastName.Text) & _
-                          "ORDER BY studentid"
+                          "ORDER BY student_id"
             ElseIf rtbFirstName.Text <> "" And rtbLastName.Text = "" Then
-                sql = "SELECT studentid As student_id,firstname,middlenames,lastname" & " " & _
+                sql = "SELECT student_id As student_id,firstname,middlenames,lastname" & " " & _
                       "FROM oldstudents" & " " & _
                       "WHERE FirstName like " & DBText(rtbFirstName.Text) & _
-                          " ORDER BY studentid"
+                          " ORDER BY student_id"
             Else
-                sql = "SELECT studentid As student_id,firstname,middlenames,lastname" & " " & _
+                sql = "SELECT student_id As student_id,firstname,middlenames,lastname" & " " & _
                       "FROM oldstudents" & " " & _
                       "WHERE LastName like " & DBText(rtbLastName.Text) & _
-                          " ORDER BY studentid"
+                          " ORDER BY student_id"
             End If
 
             reader = CreateReader(sql)

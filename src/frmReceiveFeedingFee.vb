@@ -225,6 +225,9 @@ Public Class frmReceiveFeedingFee
             Loop
             objReader.Close()
             objReader = Nothing
+            ' The receipt preview texts the parent at this number, as frmReceiveMonthlyFees fills it.
+            Dim cmd As New SqlCommand("SELECT PhoneSMS FROM Student WHERE student_ID=@StudentID", HyperplusDB, HoldTransaction)
+            cmd.Parameters.AddWithValue("@StudentID", stud_ID) : Me.lblPhoneSMS.Text = DBGetText(cmd.ExecuteScalar())
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim strMsg As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"

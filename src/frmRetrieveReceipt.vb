@@ -525,8 +525,8 @@ L0:
             Exit Sub
         Else
             ' The Tag is set before ShowDialog so it is already in place when the dialog opens.
-            frmMonthlyReceiptPreview.Tag = "Retrieve"
-            frmMonthlyReceiptPreview.ShowDialog()
+            frmReceiptPreview.Tag = "Retrieve"
+            frmReceiptPreview.ShowDialog()
         End If
     End Sub
 

@@ -271,7 +271,7 @@ Label0:
                 Dim oStream As Stream = fImage.OpenRead()
 
                 '...Read in the picture as a byte()
-                newImageData = New Byte(oStream.Length) {}
+                newImageData = New Byte(oStream.Length - 1) {}
                 oStream.Read(newImageData, 0, fImage.Length)
 
                 Dim paramImage As New SqlParameter("@Image", SqlDbType.VarBinary)

@@ -444,7 +444,7 @@ Partial Class frmStudentLedgerMonthlyPayment
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.dgvGeneralLedger.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
         Me.dgvGeneralLedger.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgvGeneralLedger.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colDate, Me.colReceiptNo, Me.colParticulars, Me.colDebit, Me.colCredit, Me.colBalance, Me.colID, Me.colOriginalAmount})
+        Me.dgvGeneralLedger.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colDate, Me.colReceiptNo, Me.colParticulars, Me.colDebit, Me.colCredit, Me.colBalance, Me.colID, Me.colOriginalAmount, Me.DataGridViewImageColumn1})
         DataGridViewCellStyle3.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

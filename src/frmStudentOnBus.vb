@@ -12,10 +12,10 @@ Public Class frmStudentOnBus
     End Sub
     Private Sub GetBus()
         cboBus.Items.Clear()
-        Dim strCboSQL As String = "SELECT make,regno,busname FROM tblVehicles ORDER BY model ASC"
+        Dim strCboSQL As String = "SELECT id,make,regno,busname FROM tblVehicles ORDER BY model ASC"
         Dim reader As SqlDataReader = CreateReader(strCboSQL)
         Do While reader.Read
-            cboBus.Items.Add(New ListItemData(reader("regno") & "  " & reader("busname"), reader("make")))
+            cboBus.Items.Add(New ListItemData(reader("regno") & "  " & reader("busname"), reader("id")))
         Loop
         reader.Close()
         reader = Nothing
@@ -33,10 +33,10 @@ Public Class frmStudentOnBus
 
         ' Payments are summed per student, but TotalBill is also grouped, so a student with two
         ' different TotalBill values shows as two rows.
-        Dim SQLString As String = "SELECT FIRSTNAME,MIDDLENAMES,LASTNAME,tblTransportfeesPaid.studentid,classname,sum(unitprice) as unitprice,TotalBill FROM tblTransportfeesPaid INNER JOIN student on student.student_id=tblTransportfeesPaid.studentid " & _
+        Dim SQLString As String = "SELECT FIRSTNAME,MIDDLENAMES,LASTNAME,tblTransportfeesPaid.studentid,Class.classname,sum(unitprice) as unitprice,TotalBill FROM tblTransportfeesPaid INNER JOIN student on student.student_id=tblTransportfeesPaid.studentid " & _
                                  "INNER JOIN Class On student.Class = Class.classID " & _
                                  "WHERE bus=" & DBCombo(cboBus) & _
-                                 "group by FIRSTNAME,MIDDLENAMES,LASTNAME,tblTransportfeesPaid.studentid,classname,totalbill " & _
+                                 "group by FIRSTNAME,MIDDLENAMES,LASTNAME,tblTransportfeesPaid.studentid,Class.classname,totalbill " & _
                                  "ORDER BY tblTransportfeesPaid.studentid"
 
 

@@ -100,6 +100,7 @@ L0:
         End If
 
         MsgBox("Update successful", vbOKOnly, "ElneTec")
+        Return True
 L0:
         Me.Cursor = Cursors.Default
         GeneralError("frmTotalAttendance.SaveFormEditedData", Err.GetException)

@@ -542,7 +542,7 @@ Partial Public Class frmUpdateDB
                 "                  tblStudentTransportBill.StudentID, Student.firstname, Student.middlenames, " & vbCrLf &
                 "				  Student.lastname, class.classname, tblStudentTransportBill.ID, class.classID, " & vbCrLf &
                 "				  tblStudentTransportBill.ColName1, tblStudentTransportBill.Col1, " & vbCrLf &
-                "                  tblStudentTransportBill.BillDate" & vbCrLf &
+                "                  tblStudentTransportBill.BillDate, tblStudentTransportBill.AmountPaid" & vbCrLf &
                 "                  FROM     tblStudentTransportBill INNER JOIN" & vbCrLf &
                 "                  Student ON tblStudentTransportBill.StudentID = Student.student_ID INNER JOIN" & vbCrLf &
                 "                  class ON Student.class = class.classID"

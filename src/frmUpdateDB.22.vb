@@ -19,7 +19,7 @@ Partial Public Class frmUpdateDB
                   tblStudentFeedingBill.StudentID, Student.firstname, Student.middlenames, 
 				  Student.lastname, class.classname, tblStudentFeedingBill.ID, class.classID, 
 				  tblStudentFeedingBill.ColName1, tblStudentFeedingBill.Col1, 
-                  tblStudentFeedingBill.BillDate
+                  tblStudentFeedingBill.BillDate, tblStudentFeedingBill.AmountPaid
                   FROM     tblStudentFeedingBill INNER JOIN
                   Student ON tblStudentFeedingBill.StudentID = Student.student_ID INNER JOIN
                   class ON Student.class = class.classID"

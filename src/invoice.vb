@@ -33,7 +33,7 @@ Public Class invoice
         sql = "SELECT classID, CLASSNAME FROM CLASS ORDER BY CLASSNAME asc"
         Dim rs As SqlDataReader = General.CreateReader(sql)
         While rs.Read
-            cboClass.Items.Add(rs("classname"))
+            cboClass.Items.Add(New ListItemData(rs("classname"), rs("classID")))
             cboClass.AutoCompleteCustomSource.Add(rs("classname"))
         End While
         rs.Close()
@@ -47,7 +47,7 @@ L0:
     End Sub
 
     Private Sub cboClass_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboClass.SelectedIndexChanged
-        GetStudentInClass(cboClass.Text)
+        GetStudentInClass(DBCombo(cboClass))
     End Sub
 
     Private Sub GetStudentInClass(ByVal classname)
@@ -593,7 +593,7 @@ L0:
             writedata.WriteLine("{0,5}", "Receipt #: " & ReceiptNo)
             writedata.WriteLine("{0,5}", "Date of Sale: " & FormatDateTime(Today, DateFormat.LongDate))
             writedata.WriteLine("{0,5}", "Time: " & FormatDateTime(Now, DateFormat.ShortTime))
-            writedata.WriteLine("{0,5}", "Customer: " & dgvFees.Item("colCustomerName", counter).Value)
+            writedata.WriteLine("{0,5}", "Customer: " & dgvFees.Item("colStudentID", counter).Value)
             writedata.WriteLine()
             ' A width such as {0,5} right-aligns within that many chars. Longer values are not
             ' cut.
@@ -602,7 +602,7 @@ L0:
             For counter = 0 To dgvFees.RowCount - 1
                 writedata.WriteLine()
                 writedata.WriteLine("{0,5}", dgvFees.Item("colItemName", counter).Value)
-                writedata.WriteLine("{0,10}{1,27}", dgvFees.Item("colQuantity", counter).Value, dgvFees.Item("coltotalprice", counter).Value)
+                writedata.WriteLine("{0,10}{1,27}", dgvFees.Item("ColQuantity", counter).Value, dgvFees.Item("colTotalPrice", counter).Value)
             Next
             writedata.WriteLine("{0,5}{1,31}", "Total", FormatNumber(txtAmountDue.Text, 2))
             writedata.WriteLine()

@@ -34,7 +34,7 @@ Public Class AcademicsTests
         subjectID = CInt(Query("SELECT SubjectID FROM SUBJECT WHERE SubjectName='ACA Maths'").Rows(0)(0))
         Exec("UPDATE SUBJECT SET stage=@p0 WHERE SubjectID=@p1", CStr(classID), subjectID)
         For Each id In {"ACA001", "ACA002"}
-            Exec("INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS) VALUES(@p0,'Ama',@p1,@p2,1,1,'0244000001'); INSERT INTO studentsubject SELECT @p0,SubjectID FROM SUBJECT WHERE SubjectName LIKE 'ACA %'", id, "Pupil" & id, classID)
+            Exec("INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS,ResidenceType,Nationality,House) VALUES(@p0,'Ama',@p1,@p2,1,1,'0244000001',1,1,1); INSERT INTO studentsubject SELECT @p0,SubjectID FROM SUBJECT WHERE SubjectName LIKE 'ACA %'", id, "Pupil" & id, classID)
         Next
     End Sub
 
@@ -256,7 +256,7 @@ Public Class AcademicsTests
     Public Sub J36_StudentsArePromotedOnlyIntoAnEmptyClass()
         Run(Sub()
                 Ready()
-                Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES('ACA 3','Yes',1),('ACA 4','Yes',0); INSERT INTO Student(student_ID,firstname,lastname,class) SELECT 'ACA003','Kofi','PupilACA003',ClassID FROM CLASS WHERE ClassName='ACA 3'")
+                Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES('ACA 3','Yes',1),('ACA 4','Yes',0); INSERT INTO Student(student_ID,firstname,lastname,class,sex,ResidenceType,Nationality,House) SELECT 'ACA003','Kofi','PupilACA003',ClassID,1,1,1,1 FROM CLASS WHERE ClassName='ACA 3'")
                 MyProject.Forms.frmMainForm.mnuPromoteStu.PerformClick()
                 Pump()
                 Dim f = MyProject.Forms.frmPromote
@@ -439,6 +439,61 @@ Public Class AcademicsTests
                 Assert.Equal(70D, CDec(row(0)))
                 Assert.Equal(45.2D, CDec(row(1)))
                 c.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J20_SummaryReportAndStudentViewsShowTheSavedMarks()
+        Run(Sub()
+                Ready()
+                EnterMarks()
+                ChooseCA(Function(f) f.rdoSummary)
+                Dim p = MyProject.Forms.frmCAPartialView
+                p.cboAcademicYear.Text = General.CurrentAcademicYear
+                p.cboTerm.Text = General.CurrentTerm
+                Assert.Equal(80D, CDec(p.dgvCA.Rows(0).Cells("colExam").Value))
+                p.Close()
+                ChooseCA(Function(f) f.rdoReport)
+                Dim r = MyProject.Forms.frmReportView
+                r.cboAcademicYear.Text = General.CurrentAcademicYear
+                r.cboTerm.Text = General.CurrentTerm
+                Assert.Equal(48D, CDec(r.dgvCA.Rows(0).Cells("colTotalExamPercentage").Value))
+                r.Close()
+                ChooseCA(Function(f) f.rdoStudentView)
+                Dim s = MyProject.Forms.frmCAClassView
+                s.cboAcademicYear.Text = General.CurrentAcademicYear
+                s.cboTerm.Text = General.CurrentTerm
+                s.lsbStudent.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "ACA001").Selected = True
+                Assert.Equal("ACA Maths", s.cboSubject1.Text)
+                Assert.Equal(48D, CDec(s.rtbExamScore1.Text))
+                s.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J26_TerminalReportIsPrintedFromTheStudentsScreen()
+        Run(Sub()
+                Ready()
+                EnterMarks()
+                MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.EditStudentInfo
+                f.rtbIndexNo.Text = "ACA001"
+                f.btnSearchID.PerformClick()
+                f.lsbStudent.Items(0).Selected = True
+                Pump()
+                f.tsbTerminalReports.PerformClick()
+                Pump()
+                Dim y = MyProject.Forms.frmSelectYearTerm
+                y.cboAcademicYear.Text = General.CurrentAcademicYear
+                y.cboTerm.Text = General.CurrentTerm
+                y.btnSubmit.PerformClick()
+                Pump()
+                Dim viewer = MyProject.Forms.ReportBuiltinViewer
+                Assert.Equal("elneTec.ReportTerminal.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Assert.Contains(CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)(), Function(row) row.ItemArray.Contains("ACA001") AndAlso row.ItemArray.Contains("ACA Maths"))
+                viewer.Close()
+                f.Close()
             End Sub)
     End Sub
 

@@ -77,7 +77,7 @@ Public Class AdminTests
         Return f
     End Function
 
-    <Fact(Skip:="Passes alone; in the full run it depends on which tests restart the program before it (the tray's list lives on the connection it opened with).")>
+    <Fact>
     Public Sub J2_TrayListsFeesInArrearsAndPrintsThem()
         Run(Sub()
                 SignedIn()
@@ -99,6 +99,9 @@ Public Class AdminTests
                 Assert.Equal("elneTec.ReportPrintArrears.rdlc", report.ReportEmbeddedResource)
                 Assert.Contains(DirectCast(report.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)(), Function(r) CStr(r("StudentID")) = id AndAlso CDec(r("Arrears")) = 380D)
                 MyProject.Forms.ReportBuiltinViewer.Close()
+                ' As the next sign-in shows it: the viewer prints a filled tray's list in place of the SMS screen's.
+                tray.Close()
+                MyProject.Forms.frmSystemTray.Show()
             End Sub)
     End Sub
 
@@ -270,6 +273,24 @@ Public Class AdminTests
                 t.btnPromote.PerformClick()
                 t.Close()
                 Assert.Equal({"THIRD TERM", "THIRD TERM"}, Query("SELECT Term FROM ContinuousAssessment WHERE ID IN (@p0, @p1)", moved, noClass).Rows.Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J142_CAWithNoClassIsGivenAClass()
+        Run(Sub()
+                SignedIn()
+                Dim ca As Integer = NewCA(NewStudent(1421), -1)
+                Main.mnuNoClass.PerformClick()
+                Pump()
+                Dim f As frmModifyCAClass = MyProject.Forms.frmModifyCAClass
+                Dim cell = f.dgvCAClass.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(1).Value) = CStr(ca)).Cells(6)
+                ' Under Mono the first entry into the class cell only makes the grid's binding context; the second starts the edit.
+                f.dgvCAClass.CurrentCell = cell
+                f.dgvCAClass.CurrentCell = cell
+                cell.Value = "Adm " & Tag
+                f.Close()
+                Assert.Equal(ClassID, CInt(Query("SELECT Class FROM ContinuousAssessment WHERE ID=@p0", ca).Rows(0)(0)))
             End Sub)
     End Sub
 

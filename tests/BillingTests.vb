@@ -8,7 +8,7 @@ Public Class BillingTests
     Private Shared applied As Boolean
 
     ''' <summary>Signed in, the database updated as System Setup > Update Database does, and a class with one student of this file's own.</summary>
-    Private Shared Sub Ready()
+    Friend Shared Sub Ready()
         SignedIn()
         If student IsNot Nothing Then Return
         If Query("SELECT OBJECT_ID('vwTotalStudentBill') AS v").Rows(0)(0) Is DBNull.Value Then
@@ -24,7 +24,7 @@ Public Class BillingTests
     End Sub
 
     ''' <summary>J58's steps: a tuition fee for the first term of this file's class, applied to all students.</summary>
-    Private Shared Sub ApplyTuition()
+    Friend Shared Sub ApplyTuition()
         Ready()
         If applied Then Return
         applied = True
@@ -215,38 +215,40 @@ Public Class BillingTests
     End Sub
 
     <Fact>
-    Public Sub J68_MonthlyFeeIsReceivedAndTheReceiptPrinted()
+    Public Sub J68_MonthlyFeeIsReceivedTwiceAndTheReceiptsPrinted()
         Run(Sub()
                 ApplyMonthlyFee()
                 Query("INSERT INTO ReceiptDescription (DescriptionText) VALUES ('Being payment of fees J68')")
-                MyProject.Forms.frmMainForm.mnuReceiveMonthlyFee.PerformClick()
-                Dim f As frmReceiveMonthlyFees = MyProject.Forms.frmReceiveMonthlyFees
-                f.chk2ndTerm.Checked = True
-                Pick(f.cboMonth, ThisMonth)
-                Pick(f.cboAcademicYear, CurrentAcademicYear)
-                Pick(f.cboClass, "BILLING 1")
-                f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = student).Selected = True
-                Dim row = f.dgvFee.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colFeeName").Value) = "FEEDING J59")
-                f.dgvFee.CurrentCell = row.Cells("colAmtPaid")
-                f.dgvFee.BeginEdit(True)
-                f.dgvFee.EditingControl.Text = "200"
-                f.dgvFee.EndEdit()
-                Assert.Equal("200", f.rtbAmountPaid.Text)
-                f.btnPreview.PerformClick()
-                Assert.Contains("Please selected receipt description", Messages)
-                Pick(f.cboDescription, "Being payment of fees J68")
-                Dim report As Microsoft.Reporting.WinForms.LocalReport = Nothing
-                OnForm(Of frmMonthlyReceiptPreview)(Sub(p) p.btnPrint.PerformClick())
-                OnForm(Of ReportBuiltinViewer)(Sub(v)
-                                                   report = v.ReportContent.LocalReport
-                                                   v.Close()
-                                               End Sub)
-                f.btnPreview.PerformClick()
-                Assert.Contains("Fee Saved", Messages)
-                Assert.Equal("elneTec.ReportReceipt.rdlc", report.ReportEmbeddedResource)
-                Assert.Equal(200D, CDec(Query("SELECT unitprice FROM feesPaid WHERE StudentID=@p0", student).Rows(0)(0)))
+                For Each amount As String In {"150", "50"}
+                    MyProject.Forms.frmMainForm.mnuReceiveMonthlyFee.PerformClick()
+                    Dim f As frmReceiveMonthlyFees = MyProject.Forms.frmReceiveMonthlyFees
+                    f.chk2ndTerm.Checked = True
+                    Pick(f.cboMonth, ThisMonth)
+                    Pick(f.cboAcademicYear, CurrentAcademicYear)
+                    Pick(f.cboClass, "BILLING 1")
+                    f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = student).Selected = True
+                    Dim row = f.dgvFee.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colFeeName").Value) = "FEEDING J59")
+                    f.dgvFee.CurrentCell = row.Cells("colAmtPaid")
+                    f.dgvFee.BeginEdit(True)
+                    f.dgvFee.EditingControl.Text = amount
+                    f.dgvFee.EndEdit()
+                    Assert.Equal(amount, f.rtbAmountPaid.Text)
+                    f.btnPreview.PerformClick()
+                    Assert.Contains("Please selected receipt description", Messages)
+                    Pick(f.cboDescription, "Being payment of fees J68")
+                    Dim report As Microsoft.Reporting.WinForms.LocalReport = Nothing
+                    OnForm(Of frmMonthlyReceiptPreview)(Sub(p) p.btnPrint.PerformClick())
+                    OnForm(Of ReportBuiltinViewer)(Sub(v)
+                                                       report = v.ReportContent.LocalReport
+                                                       v.Close()
+                                                   End Sub)
+                    f.btnPreview.PerformClick()
+                    Assert.Contains("Fee Saved", Messages)
+                    Assert.Equal("elneTec.ReportReceipt.rdlc", report.ReportEmbeddedResource)
+                    f.Close()
+                Next
+                Assert.Equal({150D, 50D}, Query("SELECT unitprice FROM feesPaid WHERE StudentID=@p0 ORDER BY ID", student).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))))
                 Assert.Equal(200D, CDec(Query("SELECT AmtPaid FROM tblMonthlyFeeReceived WHERE StudentID=@p0", student).Rows(0)(0)))
-                f.Close()
             End Sub)
     End Sub
 
@@ -326,6 +328,232 @@ Public Class BillingTests
                                                End Sub)
                 f.btnPrintReport.PerformClick()
                 Assert.Contains(rows.Rows.Cast(Of DataRow), Function(r) CStr(r("StudentID")) = student AndAlso CStr(r("ColName1")) = "FEEDING J59")
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J63_StudentsMonthlyBillIsShownAndPrinted()
+        Run(Sub()
+                ApplyMonthlyFee()
+                MyProject.Forms.frmMainForm.mnuMonthlyBill.PerformClick()
+                Dim f As frmMonthlyBill = MyProject.Forms.frmMonthlyBill
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                f.chk2ndTerm.Checked = True
+                Pick(f.cboSearchMonth, ThisMonth)
+                Pick(f.cboClass, "BILLING 1")
+                f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = student).Selected = True
+                Assert.True(Shown(f.dgvFees, "FEEDING J59"))
+                f.tsbPrint.PerformClick()
+                Assert.Equal("elneTec.ReportBill.rdlc", MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Assert.Contains(ReportRows(), Function(r) CStr(r("Details")) = "FEEDING J59")
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J66_BillNoteIsAddedAndEdited()
+        Run(Sub()
+                Ready()
+                OnForm(Of ListEditRecords)(Sub(l)
+                                               OnForm(Of frmBillNote)(Sub(n)
+                                                                          n.NumericUpDown1.Value = 1
+                                                                          n.stbSave.PerformClick()
+                                                                          n.Controls.OfType(Of TextBox)().First().Text = "Fees are due J66"
+                                                                          n.stbSave.PerformClick()
+                                                                      End Sub)
+                                               l.ActAdd.PerformClick()
+                                               OnForm(Of frmEditBillNote)(Sub(d)
+                                                                              d.txtName.Text = ""
+                                                                              d.btnSave.PerformClick()
+                                                                              d.txtName.Text = "Fees are due by Friday J66"
+                                                                              d.btnSave.PerformClick()
+                                                                          End Sub)
+                                               l.ActEdit.PerformClick()
+                                               l.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.mnuBillNote.PerformClick()
+                Assert.Contains("Please supply Note", Messages)
+                Assert.Contains("Please supply the bill note.", Messages)
+                Assert.Equal(1, Query("SELECT ID FROM tblBillNote WHERE Note='Fees are due by Friday J66'").Rows.Count)
+            End Sub)
+    End Sub
+
+    Private Shared payer As String
+
+    ''' <summary>
+    ''' A second student, in a class of his own, billed tuition (first term) and this month's feeding (second term):
+    ''' the payments of J67 and J72-J77 are his.
+    ''' </summary>
+    Private Shared Sub SecondStudent()
+        Ready()
+        If payer IsNot Nothing Then Return
+        payer = "BIL002"
+        Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 2', 'Yes'); " &
+              "INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT @p0, 'Kwame', 'Payer', 2, Nationality, (SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 2'), house, 1 FROM Student WHERE student_ID=@p1; " &
+              "INSERT INTO tblStudentBill (StudentID, Term, AcademicYear, ColName1, Col1, BillMonth, BillDate) VALUES (@p0, 'FIRST TERM', @p2, 'TUITION', 500, NULL, @p3), (@p0, 'SECOND TERM', @p2, 'FEEDING J59', 200, @p4, @p3); " &
+              "INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES (@p0, 700, 0)", payer, student, CurrentAcademicYear, Today, ThisMonth)
+    End Sub
+
+    ''' <summary>The payer's payment of this month's fee as frmMonthlyReceiptPreview records it: feesPaid and the history row.</summary>
+    Private Shared Sub Paid(ByVal receipt As String, ByVal amount As Decimal)
+        SecondStudent()
+        Query("INSERT INTO feesPaid (itemname,unitprice,totalprice,PaymentDate,StudentID,ReceiptNo,paymenttype,receivedfrom,cashpayment,bankdraft,chequepayment,payinslip) VALUES ('FEEDING J59',@p1,700,@p2,@p0,@p3,'Receipt','Kwame Payer','True','False','False','False'); " &
+              "INSERT INTO tblHistoryMonthlyFeeReceived (feename,feecurrency,AmtDue,AmtPaid,Balance,StudentID,PaymentDate,ReceiptNo,Term,BillMonth,AcademicYear) VALUES ('FEEDING J59','GHC',200,@p1,0,@p0,@p2,@p3,'SECOND TERM',@p4,@p5)",
+              payer, amount, Today, receipt, ThisMonth, CurrentAcademicYear)
+    End Sub
+
+    <Fact>
+    Public Sub J72_MonthlyLedgerShowsBillsAndPayments()
+        Run(Sub()
+                Paid("7201", 150D)
+                MyProject.Forms.frmMainForm.mnuMonthlyStudentLedger.PerformClick()
+                Dim f As frmStudentLedgerMonthlyPayment = MyProject.Forms.frmStudentLedgerMonthlyPayment
+                Pick(f.cboClassName, "BILLING 2")
+                f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = payer).Selected = True
+                ClickOn(f.lsbStudent)
+                Assert.True(Shown(f.dgvGeneralLedger, "7201"))
+                Assert.Contains(f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow), Function(r) Convert.ToString(r.Cells(2).Value).StartsWith("TOTAL FEE AMOUNT DUE FOR SECOND TERM"))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J73_MonthlyPaymentHistoryIsShown()
+        Run(Sub()
+                Paid("7301", 120D)
+                MyProject.Forms.frmMainForm.mnuMonthlyPaymentHistory.PerformClick()
+                Dim f As frmMonthlyPaymentHistory = MyProject.Forms.frmMonthlyPaymentHistory
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                f.chk2ndTerm.Checked = True
+                Pick(f.cboClass, "BILLING 2")
+                f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = payer).Selected = True
+                Assert.True(Shown(f.dgvGeneralLedger, "7301"))
+                f.Close()
+            End Sub)
+    End Sub
+
+    Private Shared Function Parameter(ByVal report As Microsoft.Reporting.WinForms.LocalReport, ByVal name As String) As String
+        Return report.Parameters.First(Function(p) p.Name = name).Values(0)
+    End Function
+
+    <Fact>
+    Public Sub J67_TermFeeIsReceivedAndTheReceiptPrinted()
+        Run(Sub()
+                SecondStudent()
+                Query("INSERT INTO ReceiptDescription (DescriptionText) VALUES ('Being payment of school fees J67')")
+                Dim paid As Decimal = CDec(Query("SELECT CASE WHEN amountpaid IS NULL THEN 0 ELSE amountpaid END FROM Totalbill WHERE studentid=@p0", payer).Rows(0)(0))
+                MyProject.Forms.frmMainForm.mnuReceipt.PerformClick()
+                Dim f As Receipt = MyProject.Forms.Receipt
+                Pick(f.cboClass, "BILLING 2")
+                f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = payer).Selected = True
+                f.btnPreview.PerformClick()
+                f.rtbAmountPaid.Text = "300"
+                f.btnPreview.PerformClick()
+                Assert.Contains("Please supply amount been paid", Messages)
+                Assert.Contains("Please selected receipt description", Messages)
+                Pick(f.cboDescription, "Being payment of school fees J67")
+                Dim report As Microsoft.Reporting.WinForms.LocalReport = Nothing
+                OnForm(Of frmReceiptPreview)(Sub(p) p.btnPrint.PerformClick())
+                OnForm(Of ReportBuiltinViewer)(Sub(v)
+                                                   report = v.ReportContent.LocalReport
+                                                   v.Close()
+                                               End Sub)
+                f.btnPreview.PerformClick()
+                Assert.Equal("elneTec.ReportReceipt.rdlc", report.ReportEmbeddedResource)
+                Assert.Equal("300", Parameter(report, "AmountReceived"))
+                Assert.Equal(payer, Parameter(report, "StudentID"))
+                Assert.Equal(300D, CDec(Query("SELECT unitprice FROM feesPaid WHERE StudentID=@p0 AND itemname='Being payment of school fees J67'", payer).Rows(0)(0)))
+                Assert.Equal(paid + 300D, CDec(Query("SELECT amountpaid FROM Totalbill WHERE studentid=@p0", payer).Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal row As DataGridViewRow, ByVal column As Integer)
+        grid.CurrentCell = row.Cells(column)
+        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(column, row.Index)})
+    End Sub
+
+    <Fact>
+    Public Sub J76_ReceiptIsAdjustedAndReprinted()
+        Run(Sub()
+                Paid("7601", 100D)
+                MyProject.Forms.frmMainForm.mnuAdjustReceipt.PerformClick()
+                Dim f As frmAdjustFeeReceived = MyProject.Forms.frmAdjustFeeReceived
+                Pick(f.cboSelectClass, "BILLING 2")
+                f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = payer).Selected = True
+                ClickOn(f.lsbStudent)
+                ClickCell(f.dgvGeneralLedger, f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells("colReceiptNo").Value) = "7601"), 8)
+                Dim c As frmChangeReceipt = MyProject.Forms.frmChangeReceipt
+                c.rtbAmountPaid.Text = "80"
+                c.btnSave.PerformClick()
+                Assert.Contains("Please select academic year", Messages)
+                Pick(c.cboAcademicYear, CurrentAcademicYear)
+                Pick(c.cboTerm, "SECOND TERM")
+                Dim report As Microsoft.Reporting.WinForms.LocalReport = Nothing
+                OnForm(Of ReportBuiltinViewer)(Sub(v)
+                                                   report = v.ReportContent.LocalReport
+                                                   v.Close()
+                                               End Sub)
+                c.btnSave.PerformClick()
+                Assert.Contains("Changes Applied Successfully", Messages)
+                Assert.Equal("elneTec.ReportReceipt.rdlc", report.ReportEmbeddedResource)
+                Assert.Equal(80D, CDec(Query("SELECT unitprice FROM feesPaid WHERE ReceiptNo='7601'").Rows(0)(0)))
+                c.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J77_ReceiptIsRetrievedAndCorrected()
+        Run(Sub()
+                Paid("7701", 100D)
+                Dim before As Decimal = CDec(Query("SELECT CASE WHEN amountpaid IS NULL THEN 0 ELSE amountpaid END FROM Totalbill WHERE studentid=@p0", payer).Rows(0)(0))
+                MyProject.Forms.frmMainForm.mnuRetrieveReceipt.PerformClick()
+                Dim f As frmRetrieveReceipt = MyProject.Forms.frmRetrieveReceipt
+                f.rtbIndexNo.Text = payer
+                f.btnSearchID.PerformClick()
+                f.lsbReceipts.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "7701").Selected = True
+                Assert.Equal("100.00", f.rtbAmountPaid.Text)
+                f.rtbAmountPaid.Text = ""
+                f.btnPreview.PerformClick()
+                Assert.Contains("Please supply amount been paid", Messages)
+                f.rtbAmountPaid.Text = "90"
+                OnForm(Of frmReceiptPreview)(Sub(p) p.btnPrint.PerformClick())
+                f.btnPreview.PerformClick()
+                Assert.Equal(90D, CDec(Query("SELECT unitprice FROM feesPaid WHERE ReceiptNo='7701'").Rows(0)(0)))
+                Assert.Equal(before - 10D, CDec(Query("SELECT amountpaid FROM Totalbill WHERE studentid=@p0", payer).Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J69_PastStudentsFeeIsReceivedAndTheReceiptPrinted()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO Student (student_ID, firstname, lastname, parentid) VALUES ('BIL069', 'Esi', 'Past', '69'); INSERT oldstudents SELECT * FROM student WHERE student_id='BIL069'; " &
+                      "DELETE FROM student WHERE student_id='BIL069'; INSERT INTO tblStudentBill (StudentID, Term, AcademicYear, ColName1, Col1) VALUES ('BIL069', 'FIRST TERM', @p0, 'TUITION', 400); " &
+                      "INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL069', 400, 0)", CurrentAcademicYear)
+                MyProject.Forms.frmReceiveFeeOldStudent.Show()
+                Dim f As frmReceiveFeeOldStudent = MyProject.Forms.frmReceiveFeeOldStudent
+                f.btnPreview.PerformClick()
+                Assert.Contains(Messages, Function(m) m.StartsWith("Student does not have any outstanding amount to pay"))
+                f.rtbIndexNo.Text = "BIL069"
+                f.btnSearchID.PerformClick()
+                f.lsbStudent.Items(0).Selected = True
+                Assert.Equal("Esi Past", f.rtbReceivedFrom.Text)
+                Assert.Equal(400D, CDec(f.rtbAmountDue.Text))
+                f.rtbAmountPaid.Text = "150"
+                OnForm(Of frmReceiptPreviewOldStudent)(Sub(p)
+                                                           Assert.Equal("BIL069", p.lblCustomerCode.Text)
+                                                           Pump(500)
+                                                           p.btnPrint.PerformClick()
+                                                       End Sub)
+                f.btnPreview.PerformClick()
+                Assert.Equal(150D, CDec(Query("SELECT unitprice FROM feesPaid WHERE StudentID='BIL069'").Rows(0)(0)))
+                Assert.Equal(150D, CDec(Query("SELECT AmountPaid FROM tblStudentBill WHERE StudentID='BIL069'").Rows(0)(0)))
+                Assert.Equal(150D, CDec(Query("SELECT amountpaid FROM Totalbill WHERE studentid='BIL069'").Rows(0)(0)))
+                f.Close()
             End Sub)
     End Sub
 

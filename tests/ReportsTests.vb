@@ -27,21 +27,27 @@ Public Class ReportsTests
         Return Function() shown
     End Function
 
-    ''' <summary>The text of the first PDF the printer writes after <paramref name="since"/>; pages end with form feeds.</summary>
-    Private Shared Function Printed(ByVal since As Date) As String
+    ''' <summary>The text of the PDF written after <paramref name="since"/> that holds <paramref name="mark"/> (others print to
+    ''' the same folder); pages end with form feeds. With <paramref name="bbox"/>, each word with its box in points.</summary>
+    Friend Shared Function Printed(ByVal since As Date, ByVal mark As String, Optional ByVal bbox As Boolean = False) As String
         Dim folder As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         For i As Integer = 1 To 150
-            Dim pdf = If(Directory.Exists(folder), New DirectoryInfo(folder).GetFiles("*.pdf").Where(Function(p) p.LastWriteTime > since).OrderBy(Function(p) p.LastWriteTime).FirstOrDefault(), Nothing)
-            If pdf IsNot Nothing AndAlso pdf.Length > 0 Then
-                Threading.Thread.Sleep(500)
-                Dim run As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            For Each pdf In If(Directory.Exists(folder), New DirectoryInfo(folder).GetFiles("*.pdf"), {}).Where(Function(p) p.LastWriteTime > since AndAlso p.Length > 0)
+                Threading.Thread.Sleep(300)
+                Dim run As Process = Process.Start(New ProcessStartInfo("pdftotext", If(bbox, "-bbox", "-layout") & " """ & pdf.FullName & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
                 Dim text As String = run.StandardOutput.ReadToEnd()
                 run.WaitForExit()
-                Return text
-            End If
+                If text.Contains(mark) Then Return text
+            Next
             Pump(200)
         Next
         Throw New TimeoutException("Nothing was printed to " & folder & "; messages: " & String.Join(" | ", Messages))
+    End Function
+
+    ''' <summary>The top left corner of the printed word, in points from the page's.</summary>
+    Private Shared Function Corner(ByVal bbox As String, ByVal word As String) As PointF
+        Dim m = Text.RegularExpressions.Regex.Match(bbox, "xMin=""([\d.]+)"" yMin=""([\d.]+)""[^>]*>" & word & "<")
+        Return New PointF(CSng(Val(m.Groups(1).Value)), CSng(Val(m.Groups(2).Value)))
     End Function
 
     ''' <summary>The report the viewer shows (closed afterwards): its name, parameters and first data source's rows.</summary>
@@ -70,7 +76,7 @@ Public Class ReportsTests
                 Dim since As Date = Now
                 AnswerPrintDialog()
                 f.tsbPrint.PerformClick()
-                Dim text As String = Printed(since)
+                Dim text As String = Printed(since, "RPT-12")
                 Assert.StartsWith(f.Text, text.Trim())
                 Assert.Contains("RPT-12", text)
                 f.Close()
@@ -99,7 +105,7 @@ Public Class ReportsTests
                 Dim since As Date = Now
                 AnswerPrintDialog()
                 f.tsbPrint.PerformClick()
-                Dim pages As String() = Printed(since).Split(ChrW(12))
+                Dim pages As String() = Printed(since, "RPT-P70").Split(ChrW(12))
                 Assert.StartsWith("Student Information", pages(0).Trim())
                 Assert.Contains("RPT-P1 ", pages(0))
                 Assert.Contains(pages, Function(p) p.Contains("RPT-P70"))
@@ -116,9 +122,28 @@ Public Class ReportsTests
                 Dim since As Date = Now
                 Dim p As New PCPrint With {.PrinterFont = New Font("Verdana", 8), .TextToPrint = String.Join(vbCrLf, Enumerable.Range(1, 150).Select(Function(i) "Receipt line " & i))}
                 p.Print()
-                Dim pages As String() = Printed(since).Split(ChrW(12))
+                Dim pages As String() = Printed(since, "Receipt line 150").Split(ChrW(12))
                 Assert.Contains("Receipt line 1" & vbLf, pages(0))
                 Assert.Contains("Receipt line 150", pages(1) & pages(2))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HandDrawnStudentSheetStartsAtTheMarginsAndIsWhole()
+        Run(Sub()
+                SignedIn()
+                MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
+                Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
+                f.txtStudent_ID.Text = "RPT-SHEET"
+                Dim since As Date = Now
+                f.tsbPrint.PerformClick()
+                Dim page As String = Printed(since, "RPT-SHEET", True)
+                ' Margins of 1 inch (72 points); the heading is tabbed in by 4/10 of the 6.27 inch wide box.
+                Assert.InRange(Corner(page, "Student").X, 71, 74)
+                Assert.InRange(Corner(page, "Northwood").Y, 71, 74)
+                Assert.InRange(Corner(page, "Northwood").X, 250, 255)
+                Assert.Contains(">Duration:<", page)
+                f.Close()
             End Sub)
     End Sub
 
@@ -129,7 +154,7 @@ Public Class ReportsTests
                 Query("INSERT INTO CLASS(ClassName,ISSHOW) VALUES ('Rpt Class 13','Yes')")
                 Query("INSERT INTO tblGender(Gender) VALUES ('RptGender')")
                 Query("INSERT INTO tblResidenceType(ResidenceType) VALUES ('RptDay')")
-                Query("INSERT INTO Student(student_ID,firstname,lastname,class,sex,ResidenceType) VALUES ('RPT-13','Esi','Listed',@p0,@p1,@p2)",
+                Query("INSERT INTO Student(student_ID,firstname,lastname,class,sex,ResidenceType,Nationality,House) VALUES ('RPT-13','Esi','Listed',@p0,@p1,@p2,1,1)",
                       Id("SELECT ClassID FROM CLASS WHERE ClassName=@p0", "Rpt Class 13"), Id("SELECT ID FROM tblGender WHERE Gender=@p0", "RptGender"),
                       Id("SELECT ID FROM tblResidenceType WHERE ResidenceType=@p0", "RptDay"))
                 MyProject.Forms.frmMainForm.mnuPrintClassList.PerformClick()
@@ -196,11 +221,28 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub ProductMovementWithNoReportIsPrintedFromItsGrid()
+        Run(Sub()
+                SignedIn()
+                MyProject.Forms.frmMainForm.mnuProductDetails.PerformClick()
+                Dim f = MyProject.Forms.frmProduct
+                f.TabControl1.SelectedTab = f.TabPage2
+                f.dgvMovementHistory.Rows.Add(1, Today.ToShortDateString(), "Main Store", "RPT-MOVED", 3, 10, 7)
+                Dim since As Date = Now
+                AnswerPrintDialog()
+                f.btnMovementPrint.PerformClick()
+                Dim text As String = Printed(since, "RPT-MOVED")
+                Assert.StartsWith("Product Movement", text.Trim())
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J92_DailyCashBookReportShowsTheMoneyReceived()
         Run(Sub()
                 SignedIn()
                 Query("INSERT INTO CLASS(ClassName,ISSHOW) VALUES ('Rpt Class 92','Yes')")
-                Query("INSERT INTO Student(student_ID,firstname,lastname,class) VALUES ('RPT-92','Yaw','Payer',@p0)", Id("SELECT ClassID FROM CLASS WHERE ClassName=@p0", "Rpt Class 92"))
+                Query("INSERT INTO Student(student_ID,firstname,lastname,class,sex,ResidenceType,Nationality,House) VALUES ('RPT-92','Yaw','Payer',@p0,1,1,1,1)", Id("SELECT ClassID FROM CLASS WHERE ClassName=@p0", "Rpt Class 92"))
                 Query("INSERT INTO feesPaid(StudentID,ReceiptNo,itemname,unitprice,totalprice,chequeamount,PaymentDate,ReceivedBy) VALUES ('RPT-92','RCPT-92','Tuition',250,250,0,@p0,'ADMIN')", Today)
                 MyProject.Forms.frmMainForm.mnuDailyCashBook.PerformClick()
                 Dim f = MyProject.Forms.frmDailyCashBook

@@ -127,4 +127,162 @@ Public Class SetupTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J38_ExtendTheCurrentTerm()
+        Run(Sub()
+                SignedIn()
+                MyProject.Forms.frmMainForm.mnuAcademicYear.PerformClick()
+                Dim f As frmAcademicYear = MyProject.Forms.frmAcademicYear
+                f.btnShow.PerformClick()
+                Dim row As DataGridViewRow = f.dgvAcademicYear.Rows.Cast(Of DataGridViewRow)().First(Function(r) CDate(r.Cells(1).Value) <= Today AndAlso CDate(r.Cells(2).Value) >= Today)
+                f.dgvAcademicYear.CurrentCell = row.Cells(1)
+                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvAcademicYear, {New DataGridViewCellEventArgs(1, row.Index)})
+                Dim ends As Date = f.dtpTo.Value.Date.AddDays(7)
+                f.dtpTo.Value = ends
+                f.tsbSave.PerformClick()
+                Assert.Contains("Academic Year updated", Messages)
+                Assert.Equal(ends, CDate(Query("SELECT enddate FROM year WHERE id=@p0", CInt(row.Cells(0).Value)).Rows(0)(0)).Date)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J39_SaveTheSchoolDetailsWithALogoThatReportsShow()
+        Run(Sub()
+                SignedIn()
+                Dim logo As String = IO.Path.Combine(IO.Path.GetTempPath(), "logo" & Guid.NewGuid().ToString("N") & ".jpg")
+                Using b As New Bitmap(4, 4)
+                    b.Save(logo, Imaging.ImageFormat.Jpeg)
+                End Using
+                OnForm(Of frmSchoolInfo)(Sub(f)
+                                             f.txtSchoolName.Text = "SETUP SCHOOL"
+                                             f.txtLocation.Text = "Accra"
+                                             f.txtTel.Text = "0302000000"
+                                             f.txtPostal.Text = "Box 39"
+                                             f.txtFilePath.Text = logo
+                                             f.cmdModify.PerformClick()
+                                             f.Close()
+                                         End Sub)
+                MyProject.Forms.frmMainForm.mnuSchoolDetails.PerformClick()
+                Assert.Contains("School details update was successful", Messages)
+                Dim bytes As Byte() = IO.File.ReadAllBytes(logo)
+                Assert.Equal(bytes, CType(Query("SELECT school_logo FROM school_Details WHERE school_postal='Box 39'").Rows(0)(0), Byte()))
+                OnForm(Of ListEditRecords)(Sub(l)
+                                               l.btnPrint.PerformClick()
+                                               l.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.mnuSubjects.PerformClick()
+                Dim viewer = MyProject.Forms.ReportBuiltinViewer
+                Assert.Equal(Convert.ToBase64String(bytes), viewer.ReportContent.LocalReport.Parameters.First(Function(p) p.Name = "SchoolLogo").Values(0))
+                viewer.Close()
+                IO.File.Delete(logo)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J41_AddAndEditASubject()
+        Run(Sub()
+                SignedIn()
+                Dim name As String = "Subj" & Guid.NewGuid().ToString("N").Substring(0, 6)
+                OnForm(Of ListEditRecords)(Sub(l)
+                                               OnForm(Of frmSubject)(Sub(d)
+                                                                         d.NumericUpDown1.Value = 1
+                                                                         d.Controls.OfType(Of TextBox)().First().Text = name
+                                                                         d.Controls.OfType(Of ComboBox)().First().SelectedIndex = 1
+                                                                         d.cmdCreate.PerformClick()
+                                                                     End Sub)
+                                               l.ActAdd.PerformClick()
+                                               OnForm(Of frmEditSubject)(Sub(d)
+                                                                             d.rtbSubject.Text = name & "x"
+                                                                             d.cboCategory.Text = "Core"
+                                                                             d.cmdSave.PerformClick()
+                                                                         End Sub)
+                                               l.RecordsList.SelectedIndex = l.RecordsList.FindStringExact(name)
+                                               l.ActEdit.PerformClick()
+                                               l.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.mnuSubjects.PerformClick()
+                Assert.Equal("Core", Query("SELECT category FROM SUBJECT WHERE subjectname=@p0", name & "x").Rows(0)(0))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J42_AddAGradeBand()
+        Run(Sub()
+                SignedIn()
+                Dim grade As String = "G" & Guid.NewGuid().ToString("N").Substring(0, 6)
+                ' A band of its own first: with no rows, Mono's grid throws on Add (its new-row line is current).
+                Query("INSERT INTO grade(grade,lower_range,upper_range,comment) VALUES(@p0,101,102,'BEYOND')", grade & "a")
+                MyProject.Forms.frmMainForm.mnuGradeSystem.PerformClick()
+                Dim f As frmGradeSystem = MyProject.Forms.frmGradeSystem
+                f.BindingNavigatorAddNewItem.PerformClick()
+                Dim row As DataGridViewRow = f.dgvGradeSystem.Rows(f.dgvGradeSystem.NewRowIndex - 1)
+                f.dgvGradeSystem.CurrentCell = row.Cells("colGrade")
+                row.Cells("colGrade").Value = grade
+                row.Cells("colLowerLimit").Value = 103
+                row.Cells("colUpperLimit").Value = 104
+                row.Cells("colRemarks").Value = "BEYOND"
+                f.GradeBindingNavigatorSaveItem.PerformClick()
+                Assert.Contains("Grade System saved", Messages)
+                Assert.Equal(104.0, CDbl(Query("SELECT upper_range FROM grade WHERE grade=@p0", grade).Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J43_AddCAAndExamWeights()
+        Run(Sub()
+                SignedIn()
+                Dim count = Function() Query("SELECT * FROM percentage WHERE percentage1=40 AND percentage2=60").Rows.Count
+                Dim before As Integer = count()
+                MyProject.Forms.frmMainForm.mnuPercentage.PerformClick()
+                Dim f As frmPercentage = MyProject.Forms.frmPercentage
+                f.txtCAPercentage.Text = "40"
+                f.txtExamPercentage.Text = "60"
+                f.btnSave.PerformClick()
+                Assert.Contains("Percentage Added", Messages)
+                Assert.Equal(before + 1, count())
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SetUpScreensRefuseAShortTermABlankNameAndWeightsNotMaking100()
+        Run(Sub()
+                SignedIn()
+                MyProject.Forms.frmMainForm.tsbAcademicYear.PerformClick()
+                Dim y As frmAcademicYear = MyProject.Forms.frmAcademicYear
+                y.dtpTo.Value = y.dtpFrom.Value.AddDays(10)
+                y.cboTerm.SelectedIndex = 0
+                y.txtAcademicYear.Text = "2040/2041"
+                y.tsbSave.PerformClick()
+                y.Close()
+                OnForm(Of frmSchoolInfo)(Sub(f)
+                                             f.txtSchoolName.Text = ""
+                                             f.cmdModify.PerformClick()
+                                             f.Close()
+                                         End Sub)
+                MyProject.Forms.frmMainForm.tsbSchoolDetails.PerformClick()
+                OnForm(Of ListEditRecords)(Sub(l)
+                                               OnForm(Of frmSubject)(Sub(d)
+                                                                         d.NumericUpDown1.Value = 1
+                                                                         d.cmdCreate.PerformClick()
+                                                                         d.Close()
+                                                                     End Sub)
+                                               l.ActAdd.PerformClick()
+                                               l.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.tsbSubject.PerformClick()
+                MyProject.Forms.frmMainForm.tsbPercentage.PerformClick()
+                Dim p As frmPercentage = MyProject.Forms.frmPercentage
+                p.txtCAPercentage.Text = "30"
+                p.txtExamPercentage.Text = "60"
+                p.btnSave.PerformClick()
+                p.Close()
+                For Each m In {"End date is incorrect. The number of days between the start and end date should be at least 100", "Please supply a School name", "Please supply the name for Subject", "The summation of Percentage 1 and Percentage 2 must alway be equal to 100"}
+                    Assert.Contains(m, Messages)
+                Next
+            End Sub)
+    End Sub
+
 End Class

@@ -9,7 +9,7 @@ Public Class SmsTests
     Private Const Password As String = "sms-secret"
 
     ''' <summary>Starts the gateway and SMTP stand-ins once and points the program's settings at them.</summary>
-    Private Shared Sub StandIns()
+    Friend Shared Sub StandIns()
         SignedIn()
         If dir IsNot Nothing Then Return
         If Query("SELECT OBJECT_ID('tblFeedingfeesPaid') AS v").Rows(0)(0) Is DBNull.Value Then
@@ -51,7 +51,7 @@ Public Class SmsTests
     End Sub
 
     ''' <summary>SMS > SMS Configuration, as a user fills it.</summary>
-    Private Shared Sub Configure()
+    Friend Shared Sub Configure()
         MyProject.Forms.frmMainForm.mnuSMSConfig.PerformClick()
         Dim f As frmSMSConfig = MyProject.Forms.frmSMSConfig
         f.txtUserName.Text = "school"

@@ -52,6 +52,54 @@ Public Class TransportTests
         Ctl(Of ComboBox)(f, "cboRegNo").SelectedIndex = 0
     End Sub
 
+    ''' <summary>Clicks a control as a user does (the ListViews load on Click).</summary>
+    Private Shared Sub ClickOn(ByVal c As Control, Optional ByVal method As String = "OnClick", Optional ByVal e As EventArgs = Nothing)
+        c.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Types a value into a grid cell; False when the form refused it.</summary>
+    Private Shared Function Typed(ByVal g As DataGridView, ByVal cell As DataGridViewCell, ByVal value As String) As Boolean
+        g.CurrentCell = cell
+        g.BeginEdit(True)
+        g.EditingControl.Text = value
+        If g.EndEdit() Then Return True
+        g.CancelEdit()
+        g.EndEdit()
+        Return False
+    End Function
+
+    ''' <summary>The value the ledgers write into the grid's new-row line (Mono shows that line's defaults instead).</summary>
+    Private Shared Function Held(ByVal cell As DataGridViewCell) As Decimal
+        Return CDec(GetType(DataGridViewCell).GetField("valuex", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(cell))
+    End Function
+
+    ''' <summary>Picks the class and its first pupil on a weekly fee or ledger screen.</summary>
+    Private Shared Sub PickPupil(ByVal f As Form, ByVal combo As String, ByVal className As String)
+        Dim cbo As ComboBox = Ctl(Of ComboBox)(f, combo)
+        cbo.SelectedIndex = cbo.FindStringExact(className)
+        Dim list As ListView = Ctl(Of ListView)(f, "lsbStudent")
+        list.Items(0).Selected = True
+        ClickOn(list)
+    End Sub
+
+    ''' <summary>The next print dialog is confirmed or cancelled and the preview closed; True if one was shown.</summary>
+    Private Shared Function PrintPreviewed(ByVal print As Button, ByVal ok As Boolean) As Boolean
+        Dim shown As Boolean
+        OnDialog(Function(d)
+                     If d.GetType().Name <> "DialogForm" OrElse d.Text <> "Print" Then Return False
+                     d.BeginInvoke(Sub() d.DialogResult = If(ok, DialogResult.OK, DialogResult.Cancel))
+                     Return True
+                 End Function)
+        OnDialog(Function(d)
+                     If Not TypeOf d Is PrintPreviewDialog Then Return False
+                     shown = True
+                     d.BeginInvoke(Sub() d.Close())
+                     Return True
+                 End Function)
+        print.PerformClick()
+        Return shown
+    End Function
+
     <Fact>
     Public Sub J96_J113_WeeksAndResidentialAreasAreAdded()
         Run(Sub()
@@ -200,6 +248,10 @@ Public Class TransportTests
                 t.nudAmount.Value = 15
                 t.btnSave.PerformClick()
                 Assert.Equal(15D, CDec(Query("SELECT Amt FROM tblTransportationFeeSetupBK WHERE WeekName='Wk J97' AND LocationName='Area J110'").Rows(0)(0)))
+                t.dgvSetup.CurrentCell = t.dgvSetup.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = "Area J110").Cells(0)
+                Answer(DialogResult.Yes)
+                t.btnDelete.PerformClick()
+                Assert.Equal(0, Query("SELECT * FROM tblTransportationFeeSetupBK WHERE LocationName='Area J110'").Rows.Count)
                 t.Close()
             End Sub)
     End Sub
@@ -312,7 +364,7 @@ Public Class TransportTests
             End Sub)
     End Sub
 
-    <Fact(Skip:="Passes alone; in the full run it depends on the order of the other tests (not yet found which).")>
+    <Fact>
     Public Sub J99_TermlyFeedingFeeIsSetUpAndBilledToTheClass()
         Run(Sub()
                 AccountsTests.Ready()
@@ -331,6 +383,120 @@ Public Class TransportTests
                 Assert.Contains("Fee successfully applied to all student", Messages)
                 Assert.Equal(45D, CDec(Query("SELECT feedue FROM tblTotalFeedingBill WHERE studentid='S99'").Rows(0)(0)))
                 f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J98_J111_WeeklyFeedingAndTransportFeesAreReceivedAndPrinted()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewStudent("S98", "Class J98")
+                Query("INSERT INTO tblResidentialArea (AreaName) VALUES ('Area J111')")
+                Query("UPDATE Student SET ResidentialArea=(SELECT ID FROM tblResidentialArea WHERE AreaName='Area J111') WHERE student_ID='S98'")
+                Query("INSERT INTO tblFeedingFeeSetup (Term,AcademicYear,WeekID,WeekName,Amt,ClassID) SELECT @p0,@p1,98,'Wk J98',25,','+CAST(ClassID AS varchar) FROM CLASS WHERE ClassName='Class J98'", General.CurrentTerm, General.CurrentAcademicYear)
+                Query("INSERT INTO tblTransportationFeeSetupBK (Term,AcademicYear,WeekID,WeekName,Amt,LocationID) SELECT @p0,@p1,111,'Wk J111',20,ID FROM tblResidentialArea WHERE AreaName='Area J111'", General.CurrentTerm, General.CurrentAcademicYear)
+                Main.mnuReceiveFeedingFeeWeekly.PerformClick()
+                Dim f As frmFeedingFee = MyProject.Forms.frmFeedingFee
+                PickPupil(f, "cboClass", "Class J98")
+                Assert.Equal("Wk J98", f.dgvFees.Rows(0).Cells("colWeek").Value)
+                OnForm(Of frmConfirmDate)(Sub(d) d.btnOK.PerformClick())
+                Assert.False(Typed(f.dgvFees, f.dgvFees.Rows(0).Cells("colMonday"), "30"))
+                Assert.Contains("Daily Feeding Fee cannot be greater", Messages.Last())
+                Assert.True(Typed(f.dgvFees, f.dgvFees.Rows(0).Cells("colMonday"), "10"))
+                Assert.Contains("Feeding Fee Save", Messages)
+                Assert.Equal(10D, CDec(Query("SELECT FeeAmt FROM tblFeedingFeePaid WHERE StudentID='S98' AND PaidDate=@p0", Today).Rows(0)(0)))
+                Assert.Equal(15D, CDec(Query("SELECT Balance FROM tblFeedingFee WHERE StudentID='S98'").Rows(0)(0)))
+                f.btnPrint.PerformClick()
+                Dim report As Microsoft.Reporting.WinForms.LocalReport = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
+                Assert.Equal("elneTec.ReportFeedingFee.rdlc", report.ReportEmbeddedResource)
+                Assert.Equal("Wk J98", CType(report.DataSources(0).Value, DataTable).Rows(0)("WeekName"))
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                f.Close()
+                Main.ReceiveBusFeeToolStripMenuItem.PerformClick()
+                Dim t As frmTransportationFee = MyProject.Forms.frmTransportationFee
+                PickPupil(t, "cboClass", "Class J98")
+                OnForm(Of frmConfirmDate)(Sub(d) d.btnOK.PerformClick())
+                Assert.True(Typed(t.dgvFees, t.dgvFees.Rows(0).Cells("colMonday"), "5"))
+                t.btnSave.PerformClick()
+                Assert.Contains("Transportation fee Save", Messages)
+                Assert.Equal(5D, CDec(Query("SELECT FeeAmt FROM tblTransportationFeePaid WHERE StudentID='S98'").Rows(0)(0)))
+                t.btnPrint.PerformClick()
+                report = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
+                Assert.Equal("elneTec.ReportTransportationFee.rdlc", report.ReportEmbeddedResource)
+                Assert.Equal("Wk J111", CType(report.DataSources(0).Value, DataTable).Rows(0)("WeekName"))
+                MyProject.Forms.ReportBuiltinViewer.Close()
+                t.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J101_J108_LedgersShowBillsAndPaymentsAndTakeAnEditedPayment()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewStudent("S101", "Class J101")
+                For Each fee In {"Feeding", "Transport"}
+                    Query("INSERT INTO tblStudent" & fee & "Bill (StudentID,Term,AcademicYear,Col1,BillDate,AmountPaid) VALUES ('S101','FIRST TERM','2026/2027',100,@p0,40)", Today)
+                    Query("INSERT INTO tbl" & fee & "feesPaid (itemname,unitprice,PaymentDate,StudentID,ReceiptNo) VALUES ('Paid J101',40,@p0,'S101','R101')", Today)
+                Next
+                For Each f As Form In {MyProject.Forms.frmFeedingLedger, MyProject.Forms.frmTransportLedger}
+                    If TypeOf f Is frmFeedingLedger Then Main.mnuFeedingLedger.PerformClick() Else Main.mnuLedger.PerformClick()
+                    PickPupil(f, "cboSelectClass", "Class J101")
+                    Dim g As DataGridView = Ctl(Of DataGridView)(f, "dgvGeneralLedger")
+                    Assert.Equal(100D, CDec(g.Rows(0).Cells("colDebit").Value))
+                    Assert.Equal("PAID J101", g.Rows(1).Cells("colParticulars").Value)
+                    Assert.Equal(60D, Held(g.Rows(g.RowCount - 1).Cells("colBalance")))
+                    Assert.True(Typed(g, g.Rows(1).Cells("colCredit"), "50"))
+                    g.CurrentCell = g.Rows(1).Cells("colSave")
+                    ClickOn(g, "OnCellClick", New DataGridViewCellEventArgs(8, 1))
+                    Assert.Equal(50D, CDec(g.Rows(1).Cells("colCredit").Value))
+                    Assert.Equal(50D, Held(g.Rows(g.RowCount - 1).Cells("colBalance")))
+                    MyProject.Forms.frmPrintReceiptForStudentLedger.Close()
+                    f.Close()
+                Next
+                Assert.Equal(50D, CDec(Query("SELECT unitprice FROM tblFeedingfeesPaid WHERE StudentID='S101'").Rows(0)(0)))
+                Assert.Equal(50D, CDec(Query("SELECT AmountPaid FROM tblStudentTransportBill WHERE StudentID='S101'").Rows(0)(0)))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J102_J109_FeeStatementsShowWhatEachPupilOwesAndPrint()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewStudent("S102", "Class J102")
+                NewBus("Make J109", "GR 109-J")
+                Query("INSERT INTO tblFeedingfeesPaid (itemname,unitprice,PaymentDate,StudentID,TotalBill) VALUES ('Feeding',30,@p0,'S102',80)", Today)
+                Query("INSERT INTO tblTransportfeesPaid (itemname,unitprice,PaymentDate,StudentID,TotalBill,bus) SELECT 'Bus',35,@p0,'S102',90,id FROM tblVehicles WHERE regno='GR 109-J'", Today)
+                Main.mnuFeedingStatement.PerformClick()
+                Dim f As frmFeedingFeeStatement = MyProject.Forms.frmFeedingFeeStatement
+                f.cboClass.SelectedIndex = f.cboClass.FindStringExact("Class J102")
+                Assert.Equal({"S102", "Class J102", "80.00", "30.00", "50.00"}, {0, 2, 3, 4, 5}.Select(Function(i) CStr(f.dgvFees.Rows(0).Cells(i).Value)))
+                Assert.True(PrintPreviewed(f.btnPrint, True))
+                f.Close()
+                Main.mnuFeeStatement.PerformClick()
+                Dim b As frmStudentOnBus = MyProject.Forms.frmStudentOnBus
+                b.cboBus.SelectedIndex = b.cboBus.FindString("GR 109-J")
+                Assert.Equal({"S102", "90.00", "35.00", "55.00"}, {0, 3, 4, 5}.Select(Function(i) CStr(b.dgvFees.Rows(0).Cells(i).Value)))
+                Assert.True(PrintPreviewed(b.btnPrint, True))
+                Assert.False(PrintPreviewed(b.btnPrint, False))
+                b.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J100_J107_TermlyReceiveFormsTakeTheParentsNumberFromThePupil()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewStudent("S100", "Class J100")
+                Query("UPDATE Student SET PhoneSMS='0244000100' WHERE student_ID='S100'")
+                Main.mnuReceiveFeedingFeeTermly.PerformClick()
+                Main.mnuReceiveBusFee.PerformClick()
+                For Each f As Form In {MyProject.Forms.frmReceiveFeedingFee, MyProject.Forms.frmReceiveBusFee}
+                    Dim cbo As ComboBox = Ctl(Of ComboBox)(f, "cboClass")
+                    cbo.SelectedIndex = cbo.FindStringExact("Class J100")
+                    Ctl(Of ListView)(f, "lsbStudent").Items(0).Selected = True
+                    Assert.Equal("0244000100", Ctl(Of Label)(f, "lblPhoneSMS").Text)
+                    f.Close()
+                Next
             End Sub)
     End Sub
 

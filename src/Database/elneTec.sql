@@ -244,6 +244,27 @@ CREATE TABLE [dbo].[other_instru_info] (
     [otherinfo] [varchar](250)
 )
 GO
+-- Made by frmUpdateDB (medicalinfo, tblTotalAttendance + AlterTotalAttendance, the report value lists).
+CREATE TABLE [dbo].[medicalinfo] (
+    [ID] [int] IDENTITY(1,1) NOT NULL,
+    [otherinfo] [varchar](4000)
+)
+GO
+CREATE TABLE [dbo].[tblTotalAttendance] (
+    [ID] [int] IDENTITY(1,1) NOT NULL,
+    [Attendance] [int],
+    [Term] [varchar](20),
+    [AcademicYear] [varchar](9)
+)
+GO
+CREATE TABLE [dbo].[tblConductValues] ([ID] [int] IDENTITY(1,1) NOT NULL, [Conduct_Data] [varchar](250))
+GO
+CREATE TABLE [dbo].[tblInterestValues] ([ID] [int] IDENTITY(1,1) NOT NULL, [Interest_Data] [varchar](250))
+GO
+CREATE TABLE [dbo].[tblRemarkValues] ([ID] [int] IDENTITY(1,1) NOT NULL, [Remark_Data] [varchar](250))
+GO
+CREATE TABLE [dbo].[tblAttitudeValues] ([ID] [int] IDENTITY(1,1) NOT NULL, [Attitude_Data] [varchar](250))
+GO
 CREATE TABLE [dbo].[tblAcademicYear] (
     [ID] [int] IDENTITY(1,1) NOT NULL,
     [AcademicYear] [varchar](15)
@@ -1157,10 +1178,17 @@ GO
 -- frmAddVendor builds supplier IDs as "C" & IDPrefix & AutoID; nothing inserts the prefix row.
 INSERT INTO tblClientIDPrefix ([IDPrefix]) VALUES ('')
 GO
--- Single-row settings the screens only UPDATE (frmExchangeRate, frmReOpeningDate).
+-- Single-row settings the screens only UPDATE (frmExchangeRate, frmReOpeningDate, StudentIDPrefix).
 INSERT INTO tblExchangeRate ([ExchangeRate]) VALUES (1)
 GO
+-- StudentIDPrefix updates WHERE prefix = the one shown; an empty one goes as NULL and matches nothing.
+INSERT INTO studentIDPrefix ([prefix]) VALUES ('S')
+GO
 INSERT INTO tblReOpeningDate ([OpeningDate]) VALUES ('1-Jan-2024')
+GO
+-- The school profile frmSchoolInfo only UPDATEs; it and the reports read school_logo as image bytes (here a 1x1 JPEG)
+-- and the level boxes as 'True'/'False' text, as the form saves them.
+INSERT INTO school_Details ([school_name], [school_tel3], [school_tel4], [school_fax2], [school_logo]) VALUES ('', 'False', 'False', 'False', 0xffd8ffe000104a46494600010100000100010000ffdb004300100b0c0e0c0a100e0d0e1211101318281a181616183123251d283a333d3c3933383740485c4e404457453738506d51575f626768673e4d71797064785c656763ffc0000b080001000101011100ffc40014000100000000000000000000000000000007ffc40014100100000000000000000000000000000000ffda0008010100003f00407fffd9)
 GO
 -- Lookups read by ID but never inserted: sex 1 = Female, 2 = Male and residence 1 = Day, 2 = Boarding (AddStudent2.5.vb);
 -- Nationality 1 = 'Ghanaian' (AddStudent2.5.vb, AddStudent2.7.vb); Location 1 (frmProduct.3.vb inserts Location 1);
