@@ -114,6 +114,24 @@ Public Class AcademicsTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J27_ReportSmsReachesTheGatewayAsTheCodeBuildsIt()
+        Run(Sub()
+                Ready()
+                SmsTests.StandIns()
+                SmsTests.Configure()
+                Dim before As Integer = SmsTests.Recorded("sms").Length
+                Dim f = OpenReport(MyProject.Forms.frmMainForm.mnuStudentReport)
+                f.tsbSMS.PerformClick()
+                ' The code's text is empty and picking a student clears PhoneNum; no file builds either (README).
+                Assert.Equal(before + 1, SmsTests.Recorded("sms").Length)
+                Assert.Contains("""message"":""""", SmsTests.Recorded("sms").Last())
+                Assert.Contains("""username"":""school""", SmsTests.Recorded("sms").Last())
+                Assert.Contains(Messages, Function(m) m.StartsWith("Message(s) send to recepient"))
+                f.Close()
+            End Sub)
+    End Sub
+
     ''' <summary>Saves an exam mark of 80 for ACA001 through the Full view, as J20 does.</summary>
     Private Shared Sub EnterMarks()
         ChooseCA(Function(f) f.rdoFull)
