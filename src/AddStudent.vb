@@ -656,7 +656,7 @@ Public Class AddStudent
         ' If the parent ID is not in any parent table yet, a parent-entry dialog opens. The school
         ' name decides which of two forms is used. Otherwise only a confirmation is shown.
         If FindParentID(txtParentID.Text) = False Then
-            If UCase(SchoolName) = "DORLEVEX MONTESSORI SCHOOL" Then
+            If SchoolName.ToUpper() = "DORLEVEX MONTESSORI SCHOOL" Then
                 frmAddStudent2Monthly.ShowDialog()
             Else
                 AddStudent2.ShowDialog()

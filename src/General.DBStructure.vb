@@ -27,7 +27,6 @@ Partial Module General
             client.Credentials = New NetworkCredential("support@vendor.example", "YOUR_SMTP_PASSWORD")
             client.Port = My.Settings.SmtpPort
             client.Host = My.Settings.SmtpHost
-            client.Timeout = 5000
             message = New MailMessage
             message.From = New MailAddress("support@vendor.example", "ElneTec Error From " & SchoolName & ": " & My.Computer.Name & " Tel: " & SchoolTel1)
             message.To.Add("developer@mail.example,support@vendor.example")

@@ -1309,7 +1309,7 @@ Public Class ReportBuiltinViewer
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("LogoMimeType", "image/jpeg"))
 
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceiptNo", ReceiptNumber))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Class", frmReceiveMonthlyFees.cboClass.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Class", Receipt.cboClass.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Currency", "GHC"))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceivedFrom", frmPrintReceiptForStudentLedger.lblReceivedForm.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("PaymentMode", frmPrintReceiptForStudentLedger.lblPaymentMode.Text))

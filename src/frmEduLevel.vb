@@ -404,7 +404,7 @@ ValidateFormData_Error:
     End Sub
 
     Public Overrides Function PrintRecord() As Integer
-        ' The Tag tells the shared report viewer which report to show. The function sets no return
+        ' The Tag tells frmPrintSetupData which list to print. The function sets no return
         ' value, so it returns 0.
         frmPrintSetupData.Tag = "Edulevel"
         frmPrintSetupData.Show()

@@ -68,9 +68,6 @@ Partial Public Class frmMainForm
     Private Sub mnuEditExpense_Click(sender As System.Object, e As System.EventArgs) Handles mnuEditExpense.Click
 
     End Sub
-    ''' <summary>
-    ''' ShowDialog blocks input to this window until the key screen closes.
-    ''' </summary>
     Private Sub mnuActivationCode_Click(sender As System.Object, e As System.EventArgs) Handles mnuActivationCode.Click
         'KEY GENERATION
         ' frmGenerateKey is left out of the build: it needs key routines that are not written (README).

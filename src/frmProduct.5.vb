@@ -44,7 +44,7 @@ Partial Public Class frmProduct
         'save data to tblProductMovement
         Dim xSql As String
         Try
-            ' The table is emptied first so the report shows only the rows from this save.
+            ' The table is emptied first so it holds only the rows from this save.
             General.ExecuteSQL("Delete FROM tblProductMovement")
             Dim i As Integer
             Dim tempCount As Integer
@@ -94,7 +94,7 @@ Partial Public Class frmProduct
         'save data to tblPrintOrderHistory
         Dim xSql As String
         Try
-            ' The table is emptied first so the report shows only the rows from this save.
+            ' The table is emptied first so it holds only the rows from this save.
             General.ExecuteSQL("Delete FROM tblPrintOrderHistory")
             Dim i As Integer
             Dim tempCount As Integer

@@ -21,8 +21,7 @@ Public Class frmReceiptPreviewOldStudent
     Dim TotalBillDue As Decimal
 
     ''' <summary>
-    ''' Copies pixels between two device contexts; GetFormImage uses it to capture the form for
-    ''' printing.
+    ''' Copies pixels between two device contexts.
     ''' </summary>
     Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr,
                                                     ByVal nXDest As Integer,

@@ -53,7 +53,7 @@ L0:
     Private Sub GetStudentInClass(ByVal classname)
         lsbStudent.Items.Clear()
         On Error GoTo L0
-        ' Single quotes are doubled so a class name containing one stays inside the SQL literal.
+        ' Single quotes are doubled so a value containing one stays inside the SQL literal.
         Dim sql As String = "SELECT student_id, firstname,middlenames,lastname FROM student WHERE class='" & Replace(Trim(classname), "'", "''") & "'" & " ORDER BY lastname asc"
         Dim rs As SqlDataReader = General.CreateReader(sql)
         While rs.Read
@@ -588,8 +588,8 @@ L0:
             writedata.WriteLine()
             writedata.WriteLine()
             writedata.WriteLine("{0,5}", "Served By: " & General.LoggedInUserName)
-            ' The receipt text is written to C:\MyFile1.txt and read back into txtDisplay, which
-            ' PrintDocument sends to the printer.
+            ' The receipt text is written to MyFile1.txt in PrintFolder and read back into txtDisplay,
+            ' which PrintDocument sends to the printer.
             writedata.WriteLine("{0,5}", "Receipt #: " & ReceiptNo)
             writedata.WriteLine("{0,5}", "Date of Sale: " & FormatDateTime(Today, DateFormat.LongDate))
             writedata.WriteLine("{0,5}", "Time: " & FormatDateTime(Now, DateFormat.ShortTime))
