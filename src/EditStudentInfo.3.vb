@@ -284,8 +284,10 @@ Partial Public Class EditStudentInfo
 
             ' DateTimePickers are bound through Text, so the column value is converted to and from
             ' the picker's text form.
-            dtpDOB.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "datebirth", True))
-            dtpDOA.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "DateCommenced", True))
+            ' Mono's Binding drops the formattingEnabled argument, so it is set again: a value the control
+            ' cannot take (a date as text, no photo) is then skipped as on .NET instead of raising an error.
+            dtpDOB.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "datebirth", True) With {.FormattingEnabled = True})
+            dtpDOA.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "DateCommenced", True) With {.FormattingEnabled = True})
 
 
             ''Combo Box Data Binding
@@ -309,7 +311,7 @@ Partial Public Class EditStudentInfo
             txtOldParentID.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "parentid", True))
 
             ' dtpDAC and dtpDOA are both bound to the same commencement date column.
-            dtpDAC.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "datecommenced", True))
+            dtpDAC.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "datecommenced", True) With {.FormattingEnabled = True})
             ' noofyears is bound through Text, and cboClass_SelectedIndexChanged also sets this
             ' control's Value.
             nudCourseDuration.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "noofyears", True))
@@ -321,7 +323,7 @@ Partial Public Class EditStudentInfo
 
             ' The Image column is bound to the picture box with formatting enabled, so the stored
             ' value is shown as an Image.
-            picPhoto.DataBindings.Add(New System.Windows.Forms.Binding("Image", StudentBindingSource, "Image", True))
+            picPhoto.DataBindings.Add(New System.Windows.Forms.Binding("Image", StudentBindingSource, "Image", True) With {.FormattingEnabled = True})
 
 
             ''Call Other Functions

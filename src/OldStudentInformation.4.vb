@@ -209,10 +209,11 @@ Partial Public Class OldStudentInformation
             txtStudent_ID.DataBindings.Add(New Binding("Text", StudentBindingSource, "student_id", True))
             txtMiddlename.DataBindings.Add(New Binding("Text", StudentBindingSource, "Middlenames", True))
             txtLastName.DataBindings.Add(New Binding("Text", StudentBindingSource, "lastname", True))
-            dtpDOB.DataBindings.Add(New Binding("Text", StudentBindingSource, "datebirth", True))
+            ' Mono's Binding drops the formattingEnabled argument, so it is set again (as in EditStudentInfo).
+            dtpDOB.DataBindings.Add(New Binding("Text", StudentBindingSource, "datebirth", True) With {.FormattingEnabled = True})
             ' dtpDOA and dtpDAC both bind to the same commencement column; DataTable column names
             ' match regardless of case.
-            dtpDOA.DataBindings.Add(New Binding("Text", StudentBindingSource, "DateCommenced", True))
+            dtpDOA.DataBindings.Add(New Binding("Text", StudentBindingSource, "DateCommenced", True) With {.FormattingEnabled = True})
             ' SelectedValue bindings work only because each combo already has its DataSource and
             ' ValueMember set above; moving these bindings before the lookup fills leaves the
             ' combos with nothing to match against.
@@ -228,14 +229,14 @@ Partial Public Class OldStudentInformation
             txtParentID.DataBindings.Add(New Binding("Text", StudentBindingSource, "parentid", True))
             ' Both parent ID boxes read and write the same parentid column.
             txtOldParentID.DataBindings.Add(New Binding("Text", StudentBindingSource, "parentid", True))
-            dtpDAC.DataBindings.Add(New Binding("Text", StudentBindingSource, "datecommenced", True))
+            dtpDAC.DataBindings.Add(New Binding("Text", StudentBindingSource, "datecommenced", True) With {.FormattingEnabled = True})
             nudCourseDuration.DataBindings.Add(New Binding("Text", StudentBindingSource, "noofyears", True))
             txtEmailAddress.DataBindings.Add(New Binding("Text", StudentBindingSource, "EmailAddress", True))
             cboEducationLevel.DataBindings.Add(New Binding("SelectedValue", StudentBindingSource, "educationLevel", True))
             cboStatus.DataBindings.Add(New Binding("SelectedValue", StudentBindingSource, "status", True))
             cboAcademicYear.DataBindings.Add(New Binding("SelectedValue", StudentBindingSource, "AdmissionYear", True))
 
-            picPhoto.DataBindings.Add(New Binding("Image", StudentBindingSource, "image", True))
+            picPhoto.DataBindings.Add(New Binding("Image", StudentBindingSource, "image", True) With {.FormattingEnabled = True})
             GetFatherDetails()
             GetMotherDetails()
             GetGuardianDetails()

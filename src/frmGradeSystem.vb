@@ -3,6 +3,8 @@ Public Class frmGradeSystem
     Private Sub GradeBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles GradeBindingNavigatorSaveItem.Click
         Me.Validate()
         Me.GradeBindingSource.EndEdit()
+        ' Mono's DataView reports the committed new row as added again, which leaves a blank extra row in the grid.
+        Me.GradeBindingSource.ResetBindings(False)
         Me.TableAdapterManager.UpdateAll(Me.GradeSysDataSet)
         MsgBox("Grade System saved")
         ' Runs after the save and reads the grid.
@@ -54,6 +56,10 @@ Public Class frmGradeSystem
             Call TransactionRollback()
         End Try
 
+    End Sub
+    ' Mono's grid, given a first row while its new-row line is current, starts a second add and fails: no new-row line while empty.
+    Private Sub GradeBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles GradeBindingSource.ListChanged
+        Me.dgvGradeSystem.AllowUserToAddRows = Me.GradeBindingSource.Count > 0
     End Sub
     Private Sub frmGradeSystem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Filled while the grid is unbound: Mono's grid, bound during the fill, shows none of the rows.

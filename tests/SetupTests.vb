@@ -211,21 +211,30 @@ Public Class SetupTests
         Run(Sub()
                 SignedIn()
                 Dim grade As String = "G" & Guid.NewGuid().ToString("N").Substring(0, 6)
-                ' A band of its own first: with no rows, Mono's grid throws on Add (its new-row line is current).
-                Query("INSERT INTO grade(grade,lower_range,upper_range,comment) VALUES(@p0,101,102,'BEYOND')", grade & "a")
-                MyProject.Forms.frmMainForm.mnuGradeSystem.PerformClick()
-                Dim f As frmGradeSystem = MyProject.Forms.frmGradeSystem
-                f.BindingNavigatorAddNewItem.PerformClick()
-                Dim row As DataGridViewRow = f.dgvGradeSystem.Rows(f.dgvGradeSystem.NewRowIndex - 1)
-                f.dgvGradeSystem.CurrentCell = row.Cells("colGrade")
-                row.Cells("colGrade").Value = grade
-                row.Cells("colLowerLimit").Value = 103
-                row.Cells("colUpperLimit").Value = 104
-                row.Cells("colRemarks").Value = "BEYOND"
-                f.GradeBindingNavigatorSaveItem.PerformClick()
-                Assert.Contains("Grade System saved", Messages)
-                Assert.Equal(104.0, CDbl(Query("SELECT upper_range FROM grade WHERE grade=@p0", grade).Rows(0)(0)))
-                f.Close()
+                ' A new school's first band: the table is emptied for the test and its bands put back after.
+                Dim bands As DataTable = Query("SELECT grade,lower_range,upper_range,comment FROM grade")
+                Query("DELETE FROM grade")
+                Try
+                    MyProject.Forms.frmMainForm.mnuGradeSystem.PerformClick()
+                    Dim f As frmGradeSystem = MyProject.Forms.frmGradeSystem
+                    f.BindingNavigatorAddNewItem.PerformClick()
+                    Dim row As DataGridViewRow = f.dgvGradeSystem.Rows(0)
+                    f.dgvGradeSystem.CurrentCell = row.Cells("colGrade")
+                    row.Cells("colGrade").Value = grade
+                    row.Cells("colLowerLimit").Value = 103
+                    row.Cells("colUpperLimit").Value = 104
+                    row.Cells("colRemarks").Value = "BEYOND"
+                    f.GradeBindingNavigatorSaveItem.PerformClick()
+                    Assert.Contains("Grade System saved", Messages)
+                    Assert.Equal(104.0, CDbl(Query("SELECT upper_range FROM grade WHERE grade=@p0", grade).Rows(0)(0)))
+                    ' The band and the new-row line, no blank row left over.
+                    Assert.Equal(2, f.dgvGradeSystem.Rows.Count)
+                    f.Close()
+                Finally
+                    For Each band As DataRow In bands.Rows
+                        Query("INSERT INTO grade(grade,lower_range,upper_range,comment) VALUES(@p0,@p1,@p2,@p3)", band.ItemArray)
+                    Next
+                End Try
             End Sub)
     End Sub
 

@@ -182,6 +182,8 @@ Public Class StudentsTests
                 Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
                 Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
                 Assert.Equal("Esi" & Tag, f.txtFirstname.Text)
+                ' Esi, still without a photo, is shown with no error message.
+                Assert.DoesNotContain(Messages, Function(m) m.Contains("error occurred"))
                 f.txtLastName.Text = "Owusu"
                 ClickHidden(f.btnStartCam)
                 ClickHidden(f.camSigCapture)
@@ -221,6 +223,7 @@ Public Class StudentsTests
                 MyProject.Forms.frmMainForm.ViewStudentsPast.PerformClick()
                 Dim o As OldStudentInformation = MyProject.Forms.OldStudentInformation
                 Find(o.rtbIndexNo, o.btnSearchID, o.lsbStudent, id)
+                Assert.DoesNotContain(Messages, Function(m) m.Contains("error occurred"))
                 OnForm(Of frmSelectMoveType)(Sub(m) m.btnMove.PerformClick())
                 o.tsbMoveTo.PerformClick()
                 Assert.Equal(0, Query("SELECT * FROM oldstudents WHERE student_ID=@p0", id).Rows.Count)
