@@ -1,142 +1,19 @@
-Option Compare Text
-
-Imports System.Data.SqlClient
-
 ''' <summary>
-''' Maintenance records per vehicle (tblMaintenance), laid out like frmDisplayMileage: choose make,
-''' model and registration to list one vehicle, Show All for every record, or Filter by maintenance
+''' Maintenance records per vehicle (tblMaintenance): frmdisplayDLVA's list, filtered by maintenance
 ''' date. Add New and Edit open frmMaintenance.
 ''' </summary>
 Public Class frmDisplayMaintenance
-    Dim el As New ErrorLogger
-    ''' <summary>
-    ''' The condition of the listing on screen, so it is shown again after an edit or a delete.
-    ''' </summary>
-    Private LastWhere As String = ""
+    Inherits frmdisplayDLVA
 
-    Private Sub frmDisplayMaintenance_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Icon = My.Resources.elnetec
-        Me.BackColor = General.Theme
-        ' only admin can delete
-        colDelete.Visible = (LoggedInGroupID = 1)
-        GetMake()
+    Public Sub New()
+        MyBase.New("Vehicle Maintenance", "tblMaintenance", "maintdate", "repdetails", "Repair Details", "cost", "Cost", "maintdate", "Date")
     End Sub
 
-    ''' <summary>
-    ''' Picking a make fills the models, picking a model fills the registrations, and picking a
-    ''' registration lists that vehicle's records.
-    ''' </summary>
-    Private Sub GetMake()
-        Dim dr As SqlDataReader = CreateReader("SELECT id,make FROM tblVehicleMake ORDER BY make asc")
-        While dr.Read
-            cboMake.Items.Add(New ListItemData(dr("make"), dr("id")))
-        End While
-        dr.Close()
-    End Sub
-
-    Private Sub cboMake_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboMake.SelectedIndexChanged
-        cboModel.Items.Clear()
-        cboRegNo.Items.Clear()
-        Dim cmd As New SqlCommand("SELECT DISTINCT model FROM tblVehicles WHERE make=@Make ORDER BY model", HyperplusDB, HoldTransaction)
-        cmd.Parameters.AddWithValue("@Make", CType(cboMake.SelectedItem, ListItemData).ItemData)
-        Dim dr As SqlDataReader = cmd.ExecuteReader()
-        While dr.Read
-            cboModel.Items.Add(DBGetText(dr("model")))
-        End While
-        dr.Close()
-    End Sub
-
-    Private Sub cboModel_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboModel.SelectedIndexChanged
-        cboRegNo.Items.Clear()
-        Dim cmd As New SqlCommand("SELECT regno FROM tblVehicles WHERE make=@Make AND model=@Model ORDER BY regno", HyperplusDB, HoldTransaction)
-        cmd.Parameters.AddWithValue("@Make", CType(cboMake.SelectedItem, ListItemData).ItemData)
-        cmd.Parameters.AddWithValue("@Model", cboModel.Text)
-        Dim dr As SqlDataReader = cmd.ExecuteReader()
-        While dr.Read
-            cboRegNo.Items.Add(DBGetText(dr("regno")))
-        End While
-        dr.Close()
-    End Sub
-
-    Private Sub DisplayRecords(ByVal where As String)
-        Dim dr As SqlDataReader = Nothing
-        Dim i As Integer = 1
-        LastWhere = where
-        dgvDisplay.Rows.Clear()
-        Try
-            Dim cmd As New SqlCommand("SELECT tblVehicleMake.make,tblVehicles.model,tblMaintenance.regno,tblMaintenance.repdetails,tblMaintenance.cost,tblMaintenance.maintdate,tblMaintenance.id FROM tblMaintenance INNER JOIN tblVehicleMake ON tblVehicleMake.id=tblMaintenance.make INNER JOIN tblVehicles ON tblVehicles.regno=tblMaintenance.regno " & where & " ORDER BY tblMaintenance.maintdate", HyperplusDB, HoldTransaction)
-            If where.Contains("@RegNo") Then cmd.Parameters.AddWithValue("@RegNo", cboRegNo.Text)
-            If where.Contains("@Start") Then
-                cmd.Parameters.AddWithValue("@Start", dtpStart.Value.Date)
-                cmd.Parameters.AddWithValue("@End", dtpEnd.Value.Date)
-            End If
-            dr = cmd.ExecuteReader()
-            ' The fields come in grid column order after the serial number; the last one is the ID.
-            While dr.Read
-                Dim row As New DataGridViewRow
-                row.CreateCells(dgvDisplay)
-                row.Cells(0).Value = i
-                For f As Integer = 0 To dr.FieldCount - 1
-                    If TypeOf dr(f) Is Date Then
-                        row.Cells(f + 1).Value = CDate(dr(f)).ToString("dd-MMM-yyyy")
-                    Else
-                        row.Cells(f + 1).Value = DBGetText(dr(f))
-                    End If
-                Next
-                dgvDisplay.Rows.Add(row)
-                i += 1
-            End While
-            dr.Close()
-        Catch ex As Exception
-            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
-            If dr IsNot Nothing Then dr.Close()
-        End Try
-    End Sub
-
-    Private Sub cboRegNo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboRegNo.SelectedIndexChanged
-        If cboRegNo.SelectedIndex = -1 Then Exit Sub
-        DisplayRecords("WHERE tblMaintenance.regno=@RegNo")
-    End Sub
-
-    Private Sub btnShow_Click(sender As Object, e As EventArgs) Handles btnShow.Click
-        DisplayRecords("")
-    End Sub
-
-    Private Sub btnFilter_Click(sender As Object, e As EventArgs) Handles btnFilter.Click
-        ' With a registration chosen only that vehicle is listed.
-        Dim where As String = "WHERE tblMaintenance.maintdate BETWEEN @Start AND @End"
-        If cboRegNo.SelectedIndex <> -1 Then where &= " AND tblMaintenance.regno=@RegNo"
-        DisplayRecords(where)
-    End Sub
-
-    Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
-        frmMaintenance.Show()
-    End Sub
-
-    Private Sub dgvDisplay_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvDisplay.CellContentClick
-        If e.RowIndex < 0 Then Exit Sub
-        Dim id As String = dgvDisplay.Rows(e.RowIndex).Cells("colID").Value.ToString
-        If e.ColumnIndex = colEdit.Index Then
-            ' A separate instance, so the Add New form (the default instance) never opens in edit mode.
-            Dim frm As New frmMaintenance
-            frm.lblID.Text = id
-            frm.Tag = "Edit"
-            frm.ShowDialog()
-            frm.Dispose()
-            DisplayRecords(LastWhere)
-        ElseIf e.ColumnIndex = colDelete.Index Then
-            If MsgBox("Do you want to delete the item selected", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "ElneTec") <> MsgBoxResult.Yes Then Exit Sub
-            Try
-                Dim cmd As New SqlCommand("DELETE FROM tblMaintenance WHERE id=@ID", HyperplusDB, HoldTransaction)
-                cmd.Parameters.AddWithValue("@ID", CInt(id))
-                cmd.ExecuteNonQuery()
-                MsgBox("Delete successful", MsgBoxStyle.Information, "ElneTec")
-            Catch ex As Exception
-                el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
-                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "ElneTec")
-            End Try
-            DisplayRecords(LastWhere)
-        End If
-    End Sub
+    Protected Overrides Function EntryForm(ByVal id As String) As Form
+        If id = "" Then Return frmMaintenance
+        Dim frm As New frmMaintenance
+        frm.lblID.Text = id
+        Return frm
+    End Function
 
 End Class

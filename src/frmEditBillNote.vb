@@ -1,49 +1,11 @@
-Option Compare Text
-
 ''' <summary>
-''' Edits the Bill Note selected in ListEditRecords.RecordsList: ItemText is the text to edit and
-''' ItemData the record ID.
+''' Edits the Bill Note selected in ListEditRecords.RecordsList (frmEditExpense's dialog).
 ''' </summary>
 Public Class frmEditBillNote
+    Inherits frmEditExpense
 
-    Private Sub frmEditBillNote_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Icon = My.Resources.elnetec
-        Me.BackColor = Theme
-        With CType(ListEditRecords.RecordsList.SelectedItem, ListItemData)
-            txtName.Text = .ItemText
-            txtID.Text = CStr(.ItemData)
-        End With
+    Public Sub New()
+        MyBase.New("Bill Note", "Please supply the bill note.", "UPDATE tblBillNote SET Note = @Name WHERE ID = @ID")
     End Sub
 
-    Private Function SaveFormData() As Boolean
-        Try
-            Cursor = Cursors.WaitCursor
-            Using cmd As New SqlClient.SqlCommand("UPDATE tblBillNote SET Note = @Name WHERE ID = @ID", HyperplusDB)
-                cmd.Transaction = HoldTransaction
-                cmd.Parameters.AddWithValue("@Name", Trim(txtName.Text))
-                cmd.Parameters.AddWithValue("@ID", CInt(txtID.Text))
-                cmd.ExecuteNonQuery()
-            End Using
-            Cursor = Cursors.Default
-            Return True
-        Catch ex As Exception
-            Cursor = Cursors.Default
-            GeneralError("frmEditBillNote.SaveFormData", ex)
-            Return False
-        End Try
-    End Function
-
-    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        If Trim(txtName.Text) = "" Then
-            MsgBox("Please supply the bill note.", MsgBoxStyle.Exclamation, "ElneTec")
-            txtName.Focus()
-            Exit Sub
-        End If
-        If SaveFormData() = False Then Exit Sub
-        Me.Close()
-    End Sub
-
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
-        Me.Close()
-    End Sub
 End Class

@@ -2,9 +2,29 @@ Option Compare Text
 
 ''' <summary>
 ''' Edits the Expense Type selected in ListEditRecords.RecordsList: ItemText is the text to edit and
-''' ItemData the record ID.
+''' ItemData the record ID. frmEditBillNote is this dialog for the bill notes.
 ''' </summary>
 Public Class frmEditExpense
+    ''' <summary>The message when the box is empty, and the UPDATE that saves the text.</summary>
+    Private Missing As String = "Please supply Expense Type.", UpdateSql As String = "UPDATE ExpenseType SET CategoryName = @Name WHERE ID = @ID"
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>The dialog for another list, with a box three lines high.</summary>
+    Protected Sub New(ByVal what As String, ByVal missing As String, ByVal updateSql As String)
+        Me.New()
+        Me.Missing = missing
+        Me.UpdateSql = updateSql
+        Label1.Text = what
+        Text = "Edit " & what
+        txtName.Multiline = True
+        txtName.Height = 60
+        btnSave.Top += 40
+        btnCancel.Top += 40
+        Height += 40
+    End Sub
 
     Private Sub frmEditExpense_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
@@ -18,7 +38,7 @@ Public Class frmEditExpense
     Private Function SaveFormData() As Boolean
         Try
             Cursor = Cursors.WaitCursor
-            Using cmd As New SqlClient.SqlCommand("UPDATE ExpenseType SET CategoryName = @Name WHERE ID = @ID", HyperplusDB)
+            Using cmd As New SqlClient.SqlCommand(UpdateSql, HyperplusDB)
                 cmd.Transaction = HoldTransaction
                 cmd.Parameters.AddWithValue("@Name", Trim(txtName.Text))
                 cmd.Parameters.AddWithValue("@ID", CInt(txtID.Text))
@@ -28,14 +48,14 @@ Public Class frmEditExpense
             Return True
         Catch ex As Exception
             Cursor = Cursors.Default
-            GeneralError("frmEditExpense.SaveFormData", ex)
+            GeneralError(Me.GetType().Name & ".SaveFormData", ex)
             Return False
         End Try
     End Function
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         If Trim(txtName.Text) = "" Then
-            MsgBox("Please supply Expense Type.", MsgBoxStyle.Exclamation, "ElneTec")
+            MsgBox(Missing, MsgBoxStyle.Exclamation, "ElneTec")
             txtName.Focus()
             Exit Sub
         End If

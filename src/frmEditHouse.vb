@@ -2,8 +2,32 @@ Option Compare Text
 
 ''' <summary>
 ''' Edit dialog for the house selected in ListEditRecords: ItemText is the name and ItemData the ID.
+''' frmEditNationality, frmEditResidentialArea, frmEditVehicleMake and frmEditProgressReport are this
+''' dialog for their own list.
 ''' </summary>
 Public Class frmEditHouse
+    ''' <summary>What the list holds (the label, the title and the message) and the UPDATE that saves it.</summary>
+    Private What As String = "House", UpdateSql As String = "UPDATE HOUSE SET housename = @Name WHERE ID = @ID"
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>The dialog for another list; a multiline one has a box three lines high.</summary>
+    Protected Sub New(ByVal what As String, ByVal updateSql As String, Optional ByVal multiline As Boolean = False)
+        Me.New()
+        Me.What = what
+        Me.UpdateSql = updateSql
+        Label1.Text = what
+        Text = "Edit " & what
+        If multiline Then
+            txtName.Multiline = True
+            txtName.Height = 60
+            txtID.Top += 40
+            btnSave.Top += 40
+            Height += 40
+        End If
+    End Sub
 
     Private Sub frmEditHouse_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
@@ -16,7 +40,7 @@ Public Class frmEditHouse
 
     Private Function ValidateFormData() As Boolean
         If Trim(txtName.Text) = "" Then
-            MsgBox("Please supply House.", MsgBoxStyle.Exclamation, "ElneTec")
+            MsgBox("Please supply " & What & ".", MsgBoxStyle.Exclamation, "ElneTec")
             txtName.Focus()
             Return False
         End If
@@ -26,7 +50,7 @@ Public Class frmEditHouse
     Private Function SaveFormData() As Boolean
         On Error GoTo ErrHandler
         Me.Cursor = Cursors.WaitCursor
-        Dim cmd As New SqlClient.SqlCommand("UPDATE HOUSE SET housename = @Name WHERE ID = @ID", HyperplusDB, HoldTransaction)
+        Dim cmd As New SqlClient.SqlCommand(UpdateSql, HyperplusDB, HoldTransaction)
         cmd.Parameters.AddWithValue("@Name", Trim(txtName.Text))
         cmd.Parameters.AddWithValue("@ID", CInt(txtID.Text))
         cmd.ExecuteNonQuery()
@@ -34,7 +58,7 @@ Public Class frmEditHouse
         Return True
 ErrHandler:
         Me.Cursor = Cursors.Default
-        GeneralError("frmEditHouse.SaveFormData", Err.GetException)
+        GeneralError(Me.GetType().Name & ".SaveFormData", Err.GetException)
         Return False
     End Function
 

@@ -1,48 +1,11 @@
-Option Compare Text
-
 ''' <summary>
-''' Edit dialog for the remark selected in ListEditRecords: ItemText is the name and ItemData the ID.
+''' Edit dialog for the progress-report remark selected in ListEditRecords (frmEditHouse's dialog).
 ''' </summary>
 Public Class frmEditProgressReport
+    Inherits frmEditHouse
 
-    Private Sub frmEditProgressReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Icon = My.Resources.elnetec
-        Me.BackColor = Theme
-        With CType(ListEditRecords.RecordsList.SelectedItem, ListItemData)
-            txtName.Text = .ItemText
-            txtID.Text = CStr(.ItemData)
-        End With
-    End Sub
-
-    Private Function ValidateFormData() As Boolean
-        If Trim(txtName.Text) = "" Then
-            MsgBox("Please supply Remark.", MsgBoxStyle.Exclamation, "ElneTec")
-            txtName.Focus()
-            Return False
-        End If
-        Return True
-    End Function
-
-    Private Function SaveFormData() As Boolean
-        On Error GoTo ErrHandler
-        Me.Cursor = Cursors.WaitCursor
-        Dim cmd As New SqlClient.SqlCommand("UPDATE tblProgressReport SET Remark_Data = @Name WHERE ID = @ID", HyperplusDB, HoldTransaction)
-        cmd.Parameters.AddWithValue("@Name", Trim(txtName.Text))
-        cmd.Parameters.AddWithValue("@ID", CInt(txtID.Text))
-        cmd.ExecuteNonQuery()
-        Me.Cursor = Cursors.Default
-        Return True
-ErrHandler:
-        Me.Cursor = Cursors.Default
-        GeneralError("frmEditProgressReport.SaveFormData", Err.GetException)
-        Return False
-    End Function
-
-    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        If Not ValidateFormData() Then Exit Sub
-        If Not SaveFormData() Then Exit Sub
-        ' The list reads the saved name back through FormatRecordName.
-        Me.DialogResult = DialogResult.OK
+    Public Sub New()
+        MyBase.New("Remark", "UPDATE tblProgressReport SET Remark_Data = @Name WHERE ID = @ID", True)
     End Sub
 
 End Class

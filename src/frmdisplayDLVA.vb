@@ -5,7 +5,8 @@ Imports System.Data.SqlClient
 ''' <summary>
 ''' Insurance and DVLA renewal dates per vehicle (tblInsuranceDVLA), laid out like frmDisplayMileage:
 ''' choose make, model and registration to list one vehicle, Show All for every record, or Filter
-''' for renewals falling between two dates. Add New and Edit open frmDVLA.
+''' for renewals falling between two dates. Add New and Edit open frmDVLA. frmDisplayMaintenance and
+''' frmDisplayFuelAllocation are this list over their own table.
 ''' </summary>
 Public Class frmdisplayDLVA
     Dim el As New ErrorLogger
@@ -13,6 +14,47 @@ Public Class frmdisplayDLVA
     ''' The condition of the listing on screen, so it is shown again after an edit or a delete.
     ''' </summary>
     Private LastWhere As String = ""
+    ''' <summary>
+    ''' The list's table, the fields shown between the registration and the ID (in grid column order),
+    ''' the field it is sorted by and the condition of Filter.
+    ''' </summary>
+    Private Table As String = "tblInsuranceDVLA", Fields As String = "tblInsuranceDVLA.insurance,tblInsuranceDVLA.dvla", OrderBy As String = "insurance"
+    Private DateFilter As String = "(tblInsuranceDVLA.insurance BETWEEN @Start AND @End OR tblInsuranceDVLA.dvla BETWEEN @Start AND @End)"
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' The same list over another table: its title, the date field it is sorted and filtered by, and the
+    ''' fields shown with their column headers, in pairs.
+    ''' </summary>
+    Protected Sub New(ByVal title As String, ByVal table As String, ByVal dateField As String, ByVal ParamArray fieldsAndHeaders() As String)
+        Me.New()
+        Text = title
+        Me.Table = table
+        OrderBy = dateField
+        DateFilter = table & "." & dateField & " BETWEEN @Start AND @End"
+        dgvDisplay.Columns.Remove(colInsurance)
+        dgvDisplay.Columns.Remove(colDVLA)
+        Dim shown As New List(Of String)
+        For i As Integer = 0 To fieldsAndHeaders.Length - 1 Step 2
+            shown.Add(table & "." & fieldsAndHeaders(i))
+            dgvDisplay.Columns.Insert(4 + i \ 2, New DataGridViewTextBoxColumn With {.HeaderText = fieldsAndHeaders(i + 1), .Width = 120})
+        Next
+        Fields = String.Join(",", shown)
+    End Sub
+
+    ''' <summary>
+    ''' The entry form of the list: for Add New (no ID) its default instance; for Edit a separate instance
+    ''' holding the record's ID, so the Add New form never opens in edit mode.
+    ''' </summary>
+    Protected Overridable Function EntryForm(ByVal id As String) As Form
+        If id = "" Then Return frmDVLA
+        Dim frm As New frmDVLA
+        frm.lblID.Text = id
+        Return frm
+    End Function
 
     Private Sub frmdisplayDLVA_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
@@ -64,7 +106,7 @@ Public Class frmdisplayDLVA
         LastWhere = where
         dgvDisplay.Rows.Clear()
         Try
-            Dim cmd As New SqlCommand("SELECT tblVehicleMake.make,tblVehicles.model,tblInsuranceDVLA.regno,tblInsuranceDVLA.insurance,tblInsuranceDVLA.dvla,tblInsuranceDVLA.id FROM tblInsuranceDVLA INNER JOIN tblVehicleMake ON tblVehicleMake.id=tblInsuranceDVLA.make INNER JOIN tblVehicles ON tblVehicles.regno=tblInsuranceDVLA.regno " & where & " ORDER BY tblInsuranceDVLA.insurance", HyperplusDB, HoldTransaction)
+            Dim cmd As New SqlCommand("SELECT tblVehicleMake.make,tblVehicles.model," & Table & ".regno," & Fields & "," & Table & ".id FROM " & Table & " INNER JOIN tblVehicleMake ON tblVehicleMake.id=" & Table & ".make INNER JOIN tblVehicles ON tblVehicles.regno=" & Table & ".regno " & where & " ORDER BY " & Table & "." & OrderBy, HyperplusDB, HoldTransaction)
             If where.Contains("@RegNo") Then cmd.Parameters.AddWithValue("@RegNo", cboRegNo.Text)
             If where.Contains("@Start") Then
                 cmd.Parameters.AddWithValue("@Start", dtpStart.Value.Date)
@@ -95,7 +137,7 @@ Public Class frmdisplayDLVA
 
     Private Sub cboRegNo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboRegNo.SelectedIndexChanged
         If cboRegNo.SelectedIndex = -1 Then Exit Sub
-        DisplayRecords("WHERE tblInsuranceDVLA.regno=@RegNo")
+        DisplayRecords("WHERE " & Table & ".regno=@RegNo")
     End Sub
 
     Private Sub btnShow_Click(sender As Object, e As EventArgs) Handles btnShow.Click
@@ -104,22 +146,20 @@ Public Class frmdisplayDLVA
 
     Private Sub btnFilter_Click(sender As Object, e As EventArgs) Handles btnFilter.Click
         ' With a registration chosen only that vehicle is listed.
-        Dim where As String = "WHERE (tblInsuranceDVLA.insurance BETWEEN @Start AND @End OR tblInsuranceDVLA.dvla BETWEEN @Start AND @End)"
-        If cboRegNo.SelectedIndex <> -1 Then where &= " AND tblInsuranceDVLA.regno=@RegNo"
+        Dim where As String = "WHERE " & DateFilter
+        If cboRegNo.SelectedIndex <> -1 Then where &= " AND " & Table & ".regno=@RegNo"
         DisplayRecords(where)
     End Sub
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
-        frmDVLA.Show()
+        EntryForm("").Show()
     End Sub
 
     Private Sub dgvDisplay_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvDisplay.CellContentClick
         If e.RowIndex < 0 Then Exit Sub
         Dim id As String = dgvDisplay.Rows(e.RowIndex).Cells("colID").Value.ToString
         If e.ColumnIndex = colEdit.Index Then
-            ' A separate instance, so the Add New form (the default instance) never opens in edit mode.
-            Dim frm As New frmDVLA
-            frm.lblID.Text = id
+            Dim frm As Form = EntryForm(id)
             frm.Tag = "Edit"
             frm.ShowDialog()
             frm.Dispose()
@@ -127,7 +167,7 @@ Public Class frmdisplayDLVA
         ElseIf e.ColumnIndex = colDelete.Index Then
             If MsgBox("Do you want to delete the item selected", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "ElneTec") <> MsgBoxResult.Yes Then Exit Sub
             Try
-                Dim cmd As New SqlCommand("DELETE FROM tblInsuranceDVLA WHERE id=@ID", HyperplusDB, HoldTransaction)
+                Dim cmd As New SqlCommand("DELETE FROM " & Table & " WHERE id=@ID", HyperplusDB, HoldTransaction)
                 cmd.Parameters.AddWithValue("@ID", CInt(id))
                 cmd.ExecuteNonQuery()
                 MsgBox("Delete successful", MsgBoxStyle.Information, "ElneTec")

@@ -208,7 +208,7 @@ Public Class TransportTests
                 Query("INSERT INTO tblFuelAllocation (make,regno,datereceived,gallons,cost) SELECT make,regno,@p0,10,70 FROM tblVehicles WHERE regno='GR 118-J'", Today)
                 Main.mnuVehicleMaint.PerformClick()
                 MyProject.Forms.frmDisplayMaintenance.btnShow.PerformClick()
-                Assert.Contains(MyProject.Forms.frmDisplayMaintenance.dgvDisplay.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(3).Value) = "GR 118-J")
+                Assert.Contains(MyProject.Forms.frmDisplayMaintenance.dgvDisplay.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(3).Value) = "GR 118-J" AndAlso CDec(r.Cells(5).Value) = 50D)
                 MyProject.Forms.frmDisplayMaintenance.Close()
                 Main.mnuFuelAllocation.PerformClick()
                 MyProject.Forms.frmDisplayFuelAllocation.btnShow.PerformClick()
