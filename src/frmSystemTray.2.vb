@@ -10,30 +10,9 @@ Partial Public Class frmSystemTray
     ''' #Arrears, which the printed arrears report reads through lblSqlText.
     ''' </summary>
     Private Sub PopulateGrid()
-        Dim TotalArrears As Decimal
-        Dim counter As Integer = 1
         Try
             Me.Cursor = Cursors.WaitCursor
-            dgvArrears.Rows.Clear()
-            ExecuteSQL("DELETE FROM #Arrears")
-            For i As Integer = 0 To StudentArray.GetUpperBound(0) - 1
-                If CStr(StudentArray(i, 1)) <> "" AndAlso CDec(StudentArray(i, 4)) > 0 Then
-                    dgvArrears.Rows.Add(counter, StudentArray(i, 1), StudentArray(i, 2), StudentArray(i, 3), CDec(StudentArray(i, 4)))
-                    TotalArrears += CDec(StudentArray(i, 4))
-
-                    Dim cmd As New SqlCommand("INSERT INTO #Arrears (VID,StudentID,FirstName,MiddleNames,LastName,Arrears,ClassName) VALUES (@vid,@student,@first,@middle,@last,@arrears,@class)", HyperplusDB, HoldTransaction)
-                    cmd.Parameters.AddWithValue("@vid", CStr(counter))
-                    cmd.Parameters.AddWithValue("@student", StudentArray(i, 1))
-                    cmd.Parameters.AddWithValue("@first", StudentArray(i, 6))
-                    cmd.Parameters.AddWithValue("@middle", StudentArray(i, 7))
-                    cmd.Parameters.AddWithValue("@last", StudentArray(i, 8))
-                    cmd.Parameters.AddWithValue("@arrears", CDec(StudentArray(i, 4)))
-                    cmd.Parameters.AddWithValue("@class", StudentArray(i, 3))
-                    cmd.ExecuteNonQuery()
-                    counter += 1
-                End If
-            Next
-            btnTotalArrears.Text = "GHC " & FormatNumber(TotalArrears, 2)
+            btnTotalArrears.Text = "GHC " & FormatNumber(ListArrears(StudentArray, dgvArrears, "#Arrears"), 2)
             lblSqlText.Text = "SELECT * FROM #Arrears ORDER BY CAST(VID AS int)"
             Me.Cursor = Cursors.Default
         Catch ex As Exception
@@ -44,5 +23,37 @@ Partial Public Class frmSystemTray
             SendEmail(errmsg)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The arrears list of the tray and of frmSendSMSFeeArrears: each student of students (ID, name,
+    ''' class, balance, phone, first, middle and last name in columns 1 to 8) whose balance is above
+    ''' zero goes, numbered from 1, into grid (the phone too when grid has a sixth column) and into the
+    ''' temporary table. Returns the total of the balances.
+    ''' </summary>
+    Friend Shared Function ListArrears(ByVal students(,) As Object, ByVal grid As DataGridView, ByVal table As String) As Decimal
+        Dim total As Decimal
+        Dim counter As Integer = 1
+        grid.Rows.Clear()
+        ExecuteSQL("DELETE FROM " & table)
+        For i As Integer = 0 To students.GetUpperBound(0) - 1
+            If CStr(students(i, 1)) <> "" AndAlso CDec(students(i, 4)) > 0 Then
+                Dim row As Integer = grid.Rows.Add(counter, students(i, 1), students(i, 2), students(i, 3), CDec(students(i, 4)))
+                If grid.ColumnCount > 5 Then grid.Rows(row).Cells(5).Value = students(i, 5)
+                total += CDec(students(i, 4))
+
+                Dim cmd As New SqlCommand("INSERT INTO " & table & " (VID,StudentID,FirstName,MiddleNames,LastName,Arrears,ClassName) VALUES (@vid,@student,@first,@middle,@last,@arrears,@class)", HyperplusDB, HoldTransaction)
+                cmd.Parameters.AddWithValue("@vid", CStr(counter))
+                cmd.Parameters.AddWithValue("@student", students(i, 1))
+                cmd.Parameters.AddWithValue("@first", students(i, 6))
+                cmd.Parameters.AddWithValue("@middle", students(i, 7))
+                cmd.Parameters.AddWithValue("@last", students(i, 8))
+                cmd.Parameters.AddWithValue("@arrears", CDec(students(i, 4)))
+                cmd.Parameters.AddWithValue("@class", students(i, 3))
+                cmd.ExecuteNonQuery()
+                counter += 1
+            End If
+        Next
+        Return total
+    End Function
 
 End Class
