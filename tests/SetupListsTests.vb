@@ -9,7 +9,7 @@ Public Class SetupListsTests
     End Function
 
     ''' <summary>Types one entry in the list's add form and saves it (a form left open is closed), then closes the list.</summary>
-    Private Shared Sub AddToList(ByVal open As ToolStripItem, ByVal text As String)
+    Friend Shared Sub AddToList(ByVal open As ToolStripItem, ByVal text As String)
         OnForm(Of ListEditRecords)(Sub(l)
                                        OnForm(Of BaseCodeForm)(Sub(d)
                                                                    d.Controls.Find("NumericUpDown1", True).OfType(Of NumericUpDown)().First().Value = 1

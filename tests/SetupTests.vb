@@ -4,27 +4,12 @@ Imports elneTec.My
 ''' <summary>School set-up lists and values (J38-J57).</summary>
 Public Class SetupTests
 
-    ''' <summary>Adds one entry through the list's Add button and its add form, then closes the list.</summary>
-    Private Shared Sub AddToList(Of T As Form)(ByVal open As ToolStripItem, ByVal text As String)
-        OnForm(Of ListEditRecords)(Sub(l)
-                                       OnForm(Of T)(Sub(d)
-                                                        Dim n As NumericUpDown = d.Controls.Find("NumericUpDown1", True).OfType(Of NumericUpDown)().First()
-                                                        n.Value = 1
-                                                        d.Controls.OfType(Of TextBox)().First().Text = text
-                                                        DirectCast(d.GetType().GetProperty("stbSave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d), ToolStripButton).PerformClick()
-                                                    End Sub)
-                                       l.ActAdd.PerformClick()
-                                       l.ActClose.PerformClick()
-                                   End Sub)
-        open.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub J46_AddADepartment()
         Run(Sub()
                 SignedIn()
                 Dim name As String = "Dept" & Guid.NewGuid().ToString("N").Substring(0, 6)
-                AddToList(Of frmDepartment)(MyProject.Forms.frmMainForm.mnuDepartment, name)
+                SetupListsTests.AddToList(MyProject.Forms.frmMainForm.mnuDepartment, name)
                 Assert.Equal(1, Query("SELECT * FROM Department WHERE deptname=@p0", name).Rows.Count)
             End Sub)
     End Sub
@@ -34,7 +19,7 @@ Public Class SetupTests
         Run(Sub()
                 SignedIn()
                 Dim name As String = "Prog" & Guid.NewGuid().ToString("N").Substring(0, 6)
-                AddToList(Of frmPrograms)(MyProject.Forms.frmMainForm.tsbProgrammes, name)
+                SetupListsTests.AddToList(MyProject.Forms.frmMainForm.tsbProgrammes, name)
                 Assert.Equal(1, Query("SELECT * FROM programs WHERE program_name=@p0", name).Rows.Count)
             End Sub)
     End Sub
@@ -89,7 +74,7 @@ Public Class SetupTests
         Run(Sub()
                 SignedIn()
                 Dim name As String = "House" & Guid.NewGuid().ToString("N").Substring(0, 6)
-                AddToList(Of frmHouses)(MyProject.Forms.frmMainForm.mnuHouses, name)
+                SetupListsTests.AddToList(MyProject.Forms.frmMainForm.mnuHouses, name)
                 OnForm(Of ListEditRecords)(Sub(l)
                                                OnForm(Of frmEditHouse)(Sub(d)
                                                                            d.txtName.Text = name & "x"
@@ -109,7 +94,7 @@ Public Class SetupTests
         Run(Sub()
                 SignedIn()
                 Dim name As String = "Y" & Guid.NewGuid().ToString("N").Substring(0, 6)
-                AddToList(Of frmEditAdmissionYr)(MyProject.Forms.frmMainForm.mnuAdmissionYear, name)
+                SetupListsTests.AddToList(MyProject.Forms.frmMainForm.mnuAdmissionYear, name)
                 OnForm(Of ListEditRecords)(Sub(l)
                                                OnForm(Of frmModifyAdmissionYr)(Sub(d)
                                                                                    d.txtName.Text = ""
