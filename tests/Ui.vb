@@ -87,6 +87,12 @@ Public Module Ui
         Loop While Now < until
     End Sub
 
+    ''' <summary>Clicks a button, menu or toolbar item as a user can: only when it is shown and enabled.</summary>
+    Public Sub Click(ByVal item As Object)
+        Assert.True(item.Visible AndAlso item.Enabled, "not shown and enabled: " & CStr(item.Name))
+        item.PerformClick()
+    End Sub
+
     Public Function IsMessageBox(ByVal f As Form) As Boolean
         Return f.GetType().Name = "MessageBoxForm"
     End Function
