@@ -656,6 +656,7 @@ Partial Public Class frmCAProgressReport
     End Sub
 
     Private Sub cboStageType_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboStageType.SelectedIndexChanged
+        GetRemarks()
     End Sub
 
     Private Sub cboSelectClass_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboSelectClass.SelectedIndexChanged

@@ -33,7 +33,7 @@ Partial Public Class frmCAProgressReport
         Select Case StageTable()
             Case "NL" : ids = {1, 9, 18, 21, 25, 29} : slots = {0, 14, 29, 44, 57, 71, 101}
             Case "NU" : ids = {281, 289, 300, 303, 307, 313} : slots = {0, 14, 29, 44, 57, 71, 101}
-            Case "KG1" : ids = {35, 43, 58, 69, 76, 88, 93, 101, 108, 113, 118} : slots = {0, 14, 29, 44, 57, 71, 78, 85, 92, 101, 108, 121}
+            Case "KG1" : ids = {35, 43, 58, 69, 76, 88, 93, 101, 108, 113, 118} : slots = {0, 14, 29, 44, 57, 71, 77, 85, 92, 101, 108, 121}
             Case "KG2" : ids = {122, 130, 145, 156, 164, 177, 184, 187, 196, 201, 207} : slots = {0, 10, 31, 44, 56, 73, 82, 87, 98, 106, 114, 137}
             Case "PR" : ids = {209, 217, 224, 228, 250, 256, 260, 262, 264, 266, 268} : slots = {0, 10, 18, 24, 49, 58, 71, 76, 80, 85, 89, 121}
             Case "PK" : ids = {321, 329, 344, 355, 363, 375, 380, 385, 391} : slots = {0, 10, 29, 44, 57, 71, 78, 85, 92, 101}
@@ -120,7 +120,7 @@ Partial Public Class frmCAProgressReport
     ''' <summary>
     ''' Writes the grid into the slots of the chosen remark type, adding the student's row for the
     ''' year, term and month first when there is none. Primary keeps its rating in outstandingN;
-    ''' the other stages keep Yes/No per tick box. Rows beyond the type's slots are not stored.
+    ''' the other stages keep Yes/No per tick box. Rows beyond the type's slots are not stored, and the user is told.
     ''' </summary>
     Private Sub SaveReport()
         Dim first, last As Integer
@@ -182,6 +182,7 @@ Partial Public Class frmCAProgressReport
             TransactionCommit()
             Me.Cursor = Cursors.Default
             MsgBox("Progress report saved", MsgBoxStyle.Information, "ElneTec")
+            If dgvProgressReport.Rows.Count > last - first + 1 Then MsgBox("The print table has no place for the last " & dgvProgressReport.Rows.Count - (last - first + 1) & " item(s) of " & cboType.Text, MsgBoxStyle.Exclamation, "ElneTec")
         Catch ex As Exception
             TransactionRollback()
             Me.Cursor = Cursors.Default

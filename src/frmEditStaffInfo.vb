@@ -2,6 +2,9 @@ Option Compare Text
 
 Imports VB = Microsoft.VisualBasic
 Public Class frmEditStaffInfo
+    ' The table of the list that opened this form: each list's EditRecord sets it.
+    Public InfoTable As String = "other_instru_info"
+
     Private Sub frmEditStaffInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Icon = My.Resources.elnetec
@@ -64,7 +67,7 @@ ValidateFormData_Error:
 
         ' The trimmed text is stored. Val reads the leading number of the ID text, so "42" gives
         ' 42.
-        strSQL = "UPDATE other_instru_info SET otherinfo = " & DBText(VB.Trim(rtbStaffInfo.Text)) & " WHERE ID = " & CLng(Val(txtStaffInfoID.Text))
+        strSQL = "UPDATE " & InfoTable & " SET otherinfo = " & DBText(VB.Trim(rtbStaffInfo.Text)) & " WHERE ID = " & CLng(Val(txtStaffInfoID.Text))
 
         ExecuteSQL(strSQL)
 

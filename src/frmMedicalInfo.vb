@@ -94,6 +94,7 @@ Error_Renamed:
     Public Overrides Function EditRecord(ByVal recordID As Integer) As Integer
         'Show the edit form
         Me.EditActiveID = recordID
+        frmEditStaffInfo.InfoTable = "medicalinfo"
         frmEditStaffInfo.ShowDialog()
         Return Me.EditActiveID
     End Function

@@ -159,6 +159,7 @@ DbError:
 
     Public Overrides Function EditRecord(ByVal recordID As Integer) As Integer
         EditActiveID = recordID
+        frmEditStaffInfo.InfoTable = "other_instru_info"
         frmEditStaffInfo.ShowDialog()
 
         Return EditActiveID

@@ -157,6 +157,7 @@ DeleteFailed:
     Public Overrides Function EditRecord(ByVal recordID As Integer) As Integer
         EditActiveID = recordID
 
+        frmEditStaffInfo.InfoTable = "other_stu_info"
         frmEditStaffInfo.ShowDialog()
 
         EditRecord = EditActiveID

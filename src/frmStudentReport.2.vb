@@ -51,7 +51,6 @@ Partial Public Class frmStudentReport
         If lsbStudent.SelectedItems.Count > 0 Then
             For Each lsbitem As ListViewItem In lsbStudent.SelectedItems
                 GetStudentDetails(lsbitem.Text)
-                PhoneNum = ""
                 GetImage(lsbitem.Text)
             Next lsbitem
         End If

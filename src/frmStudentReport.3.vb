@@ -461,6 +461,12 @@ Err_Handler:
         Dim messageBody As String = ""
         Dim destinationNumber As String = PhoneNum
 
+        messageBody = "REPORT OF:" & lblStudentName.Text & vbNewLine
+        For Each row As DataGridViewRow In dgvStudentReport.Rows
+            If Not row.IsNewRow Then messageBody = messageBody & row.Cells("colSubject").Value & ": " & row.Cells("colTotalScore").Value & " " & row.Cells("colGrade").Value & vbNewLine
+        Next
+        messageBody = messageBody & "AVERAGE: " & lblAverageScore.Text & vbNewLine
+        messageBody = messageBody & "POSITION: " & lblPosition.Text
         messageBody = HttpUtility.UrlEncode(messageBody)
         If messageType = 2 Or messageType = 6 Then
             messageBody = ConvertToUnicode(messageBody)

@@ -70,6 +70,7 @@ Partial Public Class frmStudentReport
                 lblClassSize.Text = General.DBGetText(objDataReader("no_on_roll"))
                 lblProgramme.Text = General.DBGetText(objDataReader("Program_name"))
                 lblParentID.Text = General.DBGetText(objDataReader("ParentID"))
+                PhoneNum = "233" & Replace(General.DBGetText(objDataReader("PhoneSMS")), 0, "", 1, 1)
             Loop
             objDataReader.Close()
             objDataReader = Nothing

@@ -115,19 +115,20 @@ Public Class AcademicsTests
     End Sub
 
     <Fact>
-    Public Sub J27_ReportSmsReachesTheGatewayAsTheCodeBuildsIt()
+    Public Sub J27_ReportIsTextedToTheStudentsPhone()
         Run(Sub()
                 Ready()
+                EnterMarks()
                 SmsTests.StandIns()
                 SmsTests.Configure()
-                Dim before As Integer = SmsTests.Recorded("sms").Length
                 Dim f = OpenReport(MyProject.Forms.frmMainForm.mnuStudentReport)
-                f.tsbSMS.PerformClick()
-                ' The code's text is empty and picking a student clears PhoneNum; no file builds either (README).
-                Assert.Equal(before + 1, SmsTests.Recorded("sms").Length)
-                Assert.Contains("""message"":""""", SmsTests.Recorded("sms").Last())
-                Assert.Contains("""username"":""school""", SmsTests.Recorded("sms").Last())
-                Assert.Contains(Messages, Function(m) m.StartsWith("Message(s) send to recepient"))
+                Dim maths = f.dgvStudentReport.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colSubject").Value) = "ACA Maths")
+                Click(f.tsbSMS)
+                Dim sent As String = SmsTests.Recorded("sms").Last()
+                Assert.Contains("""destination"":""233244000001""", sent)
+                Assert.Contains("ACA Maths: " & CStr(maths.Cells("colTotalScore").Value) & " " & CStr(maths.Cells("colGrade").Value), sent)
+                Assert.Contains("AVERAGE: " & f.lblAverageScore.Text, sent)
+                Assert.Contains("POSITION: " & f.lblPosition.Text, sent)
                 f.Close()
             End Sub)
     End Sub
@@ -301,17 +302,19 @@ Public Class AcademicsTests
                 f.cboAcademicYear.Text = General.CurrentAcademicYear
                 f.cboTerm.Text = General.CurrentTerm
                 f.cboMonth.Text = "March"
-                f.cboStageType.Text = "Nursery Lower"
                 f.cboSelectClass.SelectedIndex = f.cboSelectClass.FindStringExact("ACA 1")
                 f.lsbStudent.Items(0).Selected = True
                 Pump()
-                f.cboType.SelectedIndex = 0
-                f.dgvProgressReport.Rows(0).Cells(2).Value = True
-                f.btnSave.PerformClick()
+                ' The stage picked after the pupil fills its remark types; all eight Numeracy items of KG 1 are stored.
+                f.cboStageType.SelectedIndex = f.cboStageType.FindStringExact("KG 1")
+                f.cboType.SelectedIndex = f.cboType.FindStringExact("Numeracy")
+                Assert.Equal(8, f.dgvProgressReport.Rows.Count)
+                f.dgvProgressReport.Rows(7).Cells(2).Value = True
+                Click(f.btnSave)
                 Assert.Contains("Select the student, academic year, term, month, stage and remark type first", Messages)
                 Assert.Contains("Progress report saved", Messages)
-                Dim row = Query("SELECT remarkdata,outstanding,achieved FROM tblPrintProgressReport_NL WHERE studentid=@p0 AND types100='March'", f.lblStudentID.Text).Rows(0)
-                Assert.Equal(f.dgvProgressReport.Rows(0).Cells(1).Value, row(0))
+                Dim row = Query("SELECT remarkdata84,outstanding84,achieved84 FROM tblPrintProgressReport_KG1 WHERE studentid=@p0 AND types100='March'", f.lblStudentID.Text).Rows(0)
+                Assert.Equal(f.dgvProgressReport.Rows(7).Cells(1).Value, row(0))
                 Assert.Equal("Yes", row(1))
                 Assert.Equal("No", row(2))
                 Dim id As String = f.lblStudentID.Text
@@ -322,11 +325,11 @@ Public Class AcademicsTests
                 p.cboAcademicYear.Text = General.CurrentAcademicYear
                 p.cboTerm.Text = General.CurrentTerm
                 p.cboMonth.Text = "March"
-                p.cboStageType.Text = "Nursery Lower"
+                p.cboStageType.Text = "KG 1"
                 p.cboClass.SelectedIndex = p.cboClass.FindStringExact("ACA 1")
                 p.btnPrintReport.PerformClick()
                 Assert.Contains("Report Ready. Open the related word document and print", Messages)
-                Assert.Equal("Yes", Query("SELECT outstanding FROM tblPrintProgressReportNL WHERE studentid=@p0", id).Rows(0)(0))
+                Assert.Equal("Yes", Query("SELECT outstanding84 FROM tblPrintProgressReportKG1 WHERE studentid=@p0", id).Rows(0)(0))
             End Sub)
     End Sub
 

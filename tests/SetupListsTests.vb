@@ -74,7 +74,13 @@ Public Class SetupListsTests
                 SignedIn()
                 Dim name As String = Unique("Asthma")
                 AddToList(MyProject.Forms.frmMainForm.mnuMedicalInfo, name)
-                Assert.Equal(1, Query("SELECT * FROM medicalinfo WHERE otherinfo=@p0", name).Rows.Count)
+                AddToList(MyProject.Forms.frmMainForm.mnuStaffInfo, name)
+                EditInList(Of frmEditStaffInfo)(MyProject.Forms.frmMainForm.mnuMedicalInfo, name, Sub(d)
+                                                                                                     d.rtbStaffInfo.Text = name & "x"
+                                                                                                     Click(d.stbSave)
+                                                                                                 End Sub)
+                Assert.Equal(1, Query("SELECT * FROM medicalinfo WHERE otherinfo=@p0", name & "x").Rows.Count)
+                Assert.Equal(1, Query("SELECT * FROM other_instru_info WHERE otherinfo=@p0", name).Rows.Count)
             End Sub)
     End Sub
 
@@ -97,6 +103,12 @@ Public Class SetupListsTests
                                            End Sub)
                 MyProject.Forms.frmMainForm.mnuStudentInfo.PerformClick()
                 Assert.Contains("Please supply Staff Info.", Messages)
+                Assert.Equal(1, Query("SELECT * FROM other_instru_info WHERE otherinfo=@p0", name & "x").Rows.Count)
+                EditInList(Of frmEditStaffInfo)(MyProject.Forms.frmMainForm.tsbOtherStudentInfo, name, Sub(d)
+                                                                                                           d.rtbStaffInfo.Text = name & "y"
+                                                                                                           Click(d.stbSave)
+                                                                                                       End Sub)
+                Assert.Equal(1, Query("SELECT * FROM other_stu_info WHERE otherinfo=@p0", name & "y").Rows.Count)
                 Assert.Equal(1, Query("SELECT * FROM other_instru_info WHERE otherinfo=@p0", name & "x").Rows.Count)
                 Dim viewer As ReportBuiltinViewer = MyProject.Forms.ReportBuiltinViewer
                 Assert.Equal("elneTec.ReportOtherStudentInfo.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
