@@ -7,6 +7,8 @@ Public Class frmSale
     Dim el As ErrorLogger
 
     Private Sub frmSale_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
+        ' An amount or quantity typed into its own box stays there; other keys go to the barcode box.
+        If txtAmtReceived.Focused OrElse tlp.ContainsFocus Then Exit Sub
         Timer1.Enabled = True
 
         If txtBarcode.Focused = False Then
@@ -159,7 +161,7 @@ Public Class frmSale
         Next
         lblTotalCost.Text = TotalCost
 
-        If CDbl(txtAmtReceived.Text) = 0.0 Then
+        If Val(txtAmtReceived.Text) = 0.0 Then
 
         Else
             lblBalance.Text = Val(txtAmtReceived.Text) - Val(lblTotalCost.Text)
@@ -302,7 +304,7 @@ L0:
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
-        If tlp.RowCount > 0 Then
+        If tlp.RowCount > 1 Then
             If SaveFormData() = False Then Exit Sub
 
         Else
@@ -344,9 +346,9 @@ L0:
                 DBDate(Now) & ")"
                 Call ExecuteSQL(Sql)
                 Call UpdateStock(tlp.Controls.Item("itemcode" & i).Text, CInt(tlp.Controls.Item("Qty" & i).Text), "Add", 0)
-                Call UpdateReceiptNo(ReceiptNo)
             End If
         Next
+        Call UpdateReceiptNo(ReceiptNo)
 
         Call TransactionCommit()
         Call ClearControlContent()
@@ -489,7 +491,7 @@ L0:
     End Sub
 
     Private Sub lblItemCode_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblItemCode.TextChanged
-        Call GetItemsByItemCode()
+        If lblItemCode.Text <> "" Then Call GetItemsByItemCode()
     End Sub
 
     Private Sub cboCustomerName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboCustomerName.SelectedIndexChanged

@@ -70,23 +70,49 @@ Public Class ShopTests
             End Sub)
     End Sub
 
+    ''' <summary>Types into the box as Mono delivers a typed key: WM_CHAR to the focused window, which the form sees first (KeyPreview).</summary>
+    Private Shared Sub Type(ByVal box As Object, ByVal text As String)
+        box.Focus()
+        box.Select(0, box.Text.Length)
+        Dim xplat As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic
+        Dim focused As IntPtr = xplat.GetMethod("GetFocus", flags).Invoke(Nothing, Nothing)
+        Dim send As Reflection.MethodInfo = xplat.GetMethod("SendMessage", flags, Nothing, {GetType(Message).MakeByRefType()}, Nothing)
+        For Each c As Char In text
+            send.Invoke(Nothing, {Message.Create(focused, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+        ' Long enough for frmSale's one-second barcode timer.
+        Pump(1500)
+    End Sub
+
     <Fact>
-    Public Sub J120_ItemPickedFromTheProductListIsSoldAndLeavesStock()
+    Public Sub J120_TwoSalesInARowGetOneReceiptEachWithTypedQuantityAndAmount()
         Run(Sub()
                 Ready()
                 Stock("SHOP-J120", "Exercise Book J120", 2.5D, 40)
+                Stock("SHOP-J120R", "Ruler J120", 1D, 40)
+                Messages.Clear()
                 MyProject.Forms.frmMainForm.SellToolStripMenuItem.PerformClick()
                 Dim sale As frmSale = MyProject.Forms.frmSale
-                sale.btnSearch.PerformClick()
-                Dim picker As frmViewProducts = MyProject.Forms.frmViewProducts
-                picker.txtSearch.Text = "Exercise Book J120"
-                picker.dgvProducts.CurrentCell = picker.dgvProducts.Rows(0).Cells(0)
-                picker.btnSelect.PerformClick()
-                Assert.Equal("2.5", sale.lblTotalCost.Text)
-                sale.btnSave.PerformClick()
-                Assert.Contains("Sale Complete", Messages)
-                Assert.Equal(1, Query("SELECT * FROM tblIssues WHERE ItemCode='SHOP-J120' AND Qty=1").Rows.Count)
-                Assert.Equal(39D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode='SHOP-J120'").Rows(0)(0)))
+                Click(sale.btnSave)
+                For Each qty As String In {"2", "3"}
+                    For Each name As String In {"Exercise Book J120", "Ruler J120"}
+                        Click(sale.btnSearch)
+                        Dim picker As frmViewProducts = MyProject.Forms.frmViewProducts
+                        picker.txtSearch.Text = name
+                        picker.dgvProducts.CurrentCell = picker.dgvProducts.Rows(0).Cells(0)
+                        Click(picker.btnSelect)
+                    Next
+                    Type(sale.tlp.Controls("Qty0"), qty)
+                    Type(sale.txtAmtReceived, "20")
+                    Assert.Equal(CStr(qty * 2.5 + 1), sale.lblTotalCost.Text)
+                    Assert.Equal("20", sale.txtAmtReceived.Text)
+                    Click(sale.btnSave)
+                Next
+                Assert.Equal({"Select Items to sell", "Sale Complete", "Sale Complete"}, Messages)
+                Dim receipts As DataTable = Query("SELECT ReceiptNo, COUNT(*) FROM tblIssues WHERE ItemCode LIKE 'SHOP-J120%' GROUP BY ReceiptNo")
+                Assert.Equal({2, 2}, receipts.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(1))))
+                Assert.Equal(35D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode='SHOP-J120'").Rows(0)(0)))
                 sale.Close()
             End Sub)
     End Sub
