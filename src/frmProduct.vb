@@ -39,11 +39,7 @@ Partial Public Class frmProduct
 
     'Private Declaration
     Dim connectionString As String = My.Settings.DBConnection
-    ''' <summary>
-    ''' This field stays Nothing until a collection is assigned. A TextBox or grid editor given it
-    ''' as AutoCompleteCustomSource needs it created first.
-    ''' </summary>
-    Dim LocationAutoComplete As AutoCompleteStringCollection
+    Dim LocationAutoComplete As New AutoCompleteStringCollection
     ''' <summary>
     ''' This is a two-dimensional array of Object, Nothing until ReDim gives it bounds. Reading an
     ''' element before that throws NullReferenceException, and elements can hold any type, so they

@@ -143,7 +143,7 @@ Partial Public Class frmUpdateDB
         ' item with two storage rows appears twice.
         sql = "CREATE VIEW [dbo].[vwProductDetails] " &
                   "AS " &
-                  "SELECT dbo.tblStorageInfo.Location, dbo.tblStorageInfo.ReorderQty,dbo.tblStorageInfo.reorderPoint,dbo.tblItemCategory.CategoryName, dbo.tblItems.ItemName, dbo.tblItems.Description, dbo.tblItems.ID,dbo.tblItems.ReceivedDate, dbo.tblItems.CategoryID, dbo.tblItems.Cost, dbo.tblItems.Picture, dbo.tblItems.Type,dbo.tblItemUoM.ReceiveUoM, dbo.tblItemUoM.ShipUoM, dbo.tblItemUoM.StandardUoM,dbo.tblItems.ItemCode, dbo.tblItems.Remarks, dbo.tblItems.SellingPrice " &
+                  "SELECT dbo.tblStorageInfo.Location, dbo.tblStorageInfo.ReorderQty,dbo.tblStorageInfo.reorderPoint,dbo.tblItemCategory.CategoryName, dbo.tblItems.ItemName, dbo.tblItems.Description, dbo.tblItems.ID,dbo.tblItems.ReceivedDate, dbo.tblItems.CategoryID, dbo.tblItems.Cost, dbo.tblItems.Picture, dbo.tblItems.Type,dbo.tblItemUoM.ReceiveUoM, dbo.tblItemUoM.ShipUoM, dbo.tblItemUoM.StandardUoM,dbo.tblItems.ItemCode, dbo.tblItems.Remarks, dbo.tblItems.SellingPrice, dbo.tblItems.barcodeval " &
                   "FROM dbo.tblItems INNER JOIN dbo.tblStorageInfo ON dbo.tblItems.ItemCode = dbo.tblStorageInfo.ItemCode INNER JOIN dbo.tblItemCategory ON dbo.tblItems.CategoryID = dbo.tblItemCategory.ID INNER JOIN dbo.tblItemUoM ON dbo.tblItems.ItemCode = dbo.tblItemUoM.ItemCode"
 
         ExecuteSQLStmt(sql)

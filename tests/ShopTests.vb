@@ -34,6 +34,11 @@ Public Class ShopTests
         Return items.Cast(Of Object).ToList().FindIndex(Function(i) i.ToString() = text)
     End Function
 
+    ''' <summary>Clicks a control as a user does (the product list loads on Click).</summary>
+    Private Shared Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
     Private Shared Function Report() As Microsoft.Reporting.WinForms.LocalReport
         Pump()
         Return MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
@@ -146,9 +151,11 @@ Public Class ShopTests
     End Sub
 
     <Fact>
-    Public Sub J122_ProductWithAPictureIsCreatedAndOneWithoutANameIsRefused()
+    Public Sub J122_ProductWithAPictureIsCreatedThenPickedChangedAndSavedAndOneWithoutANameIsRefused()
         Run(Sub()
                 Ready()
+                Query("INSERT INTO tblClient (BusinessName) VALUES ('SHOP VENDOR J122')")
+                Messages.Clear()
                 MySettings.Default.ProductPictureFile = IO.Path.Combine(IO.Path.GetTempPath(), "elneTec-pix-" & Port & ".jpg")
                 MyProject.Forms.frmMainForm.mnuProductDetails.PerformClick()
                 Dim f As frmProduct = MyProject.Forms.frmProduct
@@ -169,6 +176,20 @@ Public Class ShopTests
                 Assert.Equal(4D, CDec(item(0)))
                 Dim picture As Byte() = IO.File.ReadAllBytes(MySettings.Default.ProductPictureFile)
                 Assert.Equal(picture, CType(item(1), Byte()).Take(picture.Length))
+                Click(f.btnSearchID)
+                f.lsbProducts.Items.Cast(Of ListViewItem).First(Function(i) i.Text = code).Selected = True
+                ClickOn(f.lsbProducts)
+                Assert.Equal("Map J122", f.txtItemName.Text)
+                f.nudUnitSellingPrice.Value = 5
+                f.nudCostPrice.Value = 3
+                f.lsbVendor.SetItemChecked(Pick(f.lsbVendor, "SHOP VENDOR J122"), True)
+                f.lsbClass.SetItemChecked(Pick(f.lsbClass, "SHOP CLASS"), True)
+                Click(f.btnSave)
+                Assert.Equal({"Please enter Item name", "Product Added", "Product Information was updated"}, Messages)
+                item = Query("SELECT SellingPrice, Cost FROM tblItems WHERE ItemCode=@p0", code).Rows(0)
+                Assert.Equal({5D, 3D}, {CDec(item(0)), CDec(item(1))})
+                Assert.Equal(1, Query("SELECT * FROM tblVendorItems v JOIN tblClient c ON c.ClientID=v.VendorID WHERE v.ItemCode=@p0 AND c.BusinessName='SHOP VENDOR J122'", code).Rows.Count)
+                Assert.Equal(1, Query("SELECT * FROM tblClassItems WHERE ItemCode=@p0 AND ClassID=@p1", code, classID).Rows.Count)
                 f.Close()
             End Sub)
     End Sub
