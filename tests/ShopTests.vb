@@ -34,6 +34,11 @@ Public Class ShopTests
         Return items.Cast(Of Object).ToList().FindIndex(Function(i) i.ToString() = text)
     End Function
 
+    ''' <summary>Clicks a control as a user does (the product list loads on Click).</summary>
+    Private Shared Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
     Private Shared Function Report() As Microsoft.Reporting.WinForms.LocalReport
         Pump()
         Return MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
@@ -70,23 +75,49 @@ Public Class ShopTests
             End Sub)
     End Sub
 
+    ''' <summary>Types into the box as Mono delivers a typed key: WM_CHAR to the focused window, which the form sees first (KeyPreview).</summary>
+    Private Shared Sub Type(ByVal box As Object, ByVal text As String)
+        box.Focus()
+        box.Select(0, box.Text.Length)
+        Dim xplat As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic
+        Dim focused As IntPtr = xplat.GetMethod("GetFocus", flags).Invoke(Nothing, Nothing)
+        Dim send As Reflection.MethodInfo = xplat.GetMethod("SendMessage", flags, Nothing, {GetType(Message).MakeByRefType()}, Nothing)
+        For Each c As Char In text
+            send.Invoke(Nothing, {Message.Create(focused, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+        ' Long enough for frmSale's one-second barcode timer.
+        Pump(1500)
+    End Sub
+
     <Fact>
-    Public Sub J120_ItemPickedFromTheProductListIsSoldAndLeavesStock()
+    Public Sub J120_TwoSalesInARowGetOneReceiptEachWithTypedQuantityAndAmount()
         Run(Sub()
                 Ready()
                 Stock("SHOP-J120", "Exercise Book J120", 2.5D, 40)
+                Stock("SHOP-J120R", "Ruler J120", 1D, 40)
+                Messages.Clear()
                 MyProject.Forms.frmMainForm.SellToolStripMenuItem.PerformClick()
                 Dim sale As frmSale = MyProject.Forms.frmSale
-                sale.btnSearch.PerformClick()
-                Dim picker As frmViewProducts = MyProject.Forms.frmViewProducts
-                picker.txtSearch.Text = "Exercise Book J120"
-                picker.dgvProducts.CurrentCell = picker.dgvProducts.Rows(0).Cells(0)
-                picker.btnSelect.PerformClick()
-                Assert.Equal("2.5", sale.lblTotalCost.Text)
-                sale.btnSave.PerformClick()
-                Assert.Contains("Sale Complete", Messages)
-                Assert.Equal(1, Query("SELECT * FROM tblIssues WHERE ItemCode='SHOP-J120' AND Qty=1").Rows.Count)
-                Assert.Equal(39D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode='SHOP-J120'").Rows(0)(0)))
+                Click(sale.btnSave)
+                For Each qty As String In {"2", "3"}
+                    For Each name As String In {"Exercise Book J120", "Ruler J120"}
+                        Click(sale.btnSearch)
+                        Dim picker As frmViewProducts = MyProject.Forms.frmViewProducts
+                        picker.txtSearch.Text = name
+                        picker.dgvProducts.CurrentCell = picker.dgvProducts.Rows(0).Cells(0)
+                        Click(picker.btnSelect)
+                    Next
+                    Type(sale.tlp.Controls("Qty0"), qty)
+                    Type(sale.txtAmtReceived, "20")
+                    Assert.Equal(CStr(qty * 2.5 + 1), sale.lblTotalCost.Text)
+                    Assert.Equal("20", sale.txtAmtReceived.Text)
+                    Click(sale.btnSave)
+                Next
+                Assert.Equal({"Select Items to sell", "Sale Complete", "Sale Complete"}, Messages)
+                Dim receipts As DataTable = Query("SELECT ReceiptNo, COUNT(*) FROM tblIssues WHERE ItemCode LIKE 'SHOP-J120%' GROUP BY ReceiptNo")
+                Assert.Equal({2, 2}, receipts.Rows.Cast(Of DataRow).Select(Function(r) CInt(r(1))))
+                Assert.Equal(35D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode='SHOP-J120'").Rows(0)(0)))
                 sale.Close()
             End Sub)
     End Sub
@@ -120,9 +151,11 @@ Public Class ShopTests
     End Sub
 
     <Fact>
-    Public Sub J122_ProductWithAPictureIsCreatedAndOneWithoutANameIsRefused()
+    Public Sub J122_ProductWithAPictureIsCreatedThenPickedChangedAndSavedAndOneWithoutANameIsRefused()
         Run(Sub()
                 Ready()
+                Query("INSERT INTO tblClient (BusinessName) VALUES ('SHOP VENDOR J122')")
+                Messages.Clear()
                 MySettings.Default.ProductPictureFile = IO.Path.Combine(IO.Path.GetTempPath(), "elneTec-pix-" & Port & ".jpg")
                 MyProject.Forms.frmMainForm.mnuProductDetails.PerformClick()
                 Dim f As frmProduct = MyProject.Forms.frmProduct
@@ -143,6 +176,20 @@ Public Class ShopTests
                 Assert.Equal(4D, CDec(item(0)))
                 Dim picture As Byte() = IO.File.ReadAllBytes(MySettings.Default.ProductPictureFile)
                 Assert.Equal(picture, CType(item(1), Byte()).Take(picture.Length))
+                Click(f.btnSearchID)
+                f.lsbProducts.Items.Cast(Of ListViewItem).First(Function(i) i.Text = code).Selected = True
+                ClickOn(f.lsbProducts)
+                Assert.Equal("Map J122", f.txtItemName.Text)
+                f.nudUnitSellingPrice.Value = 5
+                f.nudCostPrice.Value = 3
+                f.lsbVendor.SetItemChecked(Pick(f.lsbVendor, "SHOP VENDOR J122"), True)
+                f.lsbClass.SetItemChecked(Pick(f.lsbClass, "SHOP CLASS"), True)
+                Click(f.btnSave)
+                Assert.Equal({"Please enter Item name", "Product Added", "Product Information was updated"}, Messages)
+                item = Query("SELECT SellingPrice, Cost FROM tblItems WHERE ItemCode=@p0", code).Rows(0)
+                Assert.Equal({5D, 3D}, {CDec(item(0)), CDec(item(1))})
+                Assert.Equal(1, Query("SELECT * FROM tblVendorItems v JOIN tblClient c ON c.ClientID=v.VendorID WHERE v.ItemCode=@p0 AND c.BusinessName='SHOP VENDOR J122'", code).Rows.Count)
+                Assert.Equal(1, Query("SELECT * FROM tblClassItems WHERE ItemCode=@p0 AND ClassID=@p1", code, classID).Rows.Count)
                 f.Close()
             End Sub)
     End Sub
