@@ -71,6 +71,12 @@ Public Class AccountsTests
                                                    End Sub)
                 f.cboSearch.SelectedIndex = 0
                 Assert.Equal(1, f.dgvExpenses.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                OnForm(Of frmExpenseSearchDate)(Sub(d)
+                                                    d.dtpStartDate.Value = Today.AddDays(-1)
+                                                    Click(d.btnDateSearch)
+                                                End Sub)
+                f.cboSearch.SelectedIndex = 1
+                Assert.Contains(f.dgvExpenses.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(2).Value) = "Diesel for the bus")
                 f.Close()
             End Sub)
     End Sub

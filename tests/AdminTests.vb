@@ -374,7 +374,12 @@ Public Class AdminTests
                 Dim about As AboutProgram = MyProject.Forms.AboutProgram
                 Assert.Equal("Version : 9.1.1", about.ProgramVersion.Text)
                 Assert.DoesNotContain("Licensed to", about.LabelLicensed.Text)
-                about.Close()
+                Click(about.ActClose)
+                Pump()
+                Assert.False(about.Visible)
+                Main.mnuAbout.PerformClick()
+                Assert.NotSame(about, MyProject.Forms.AboutProgram)
+                MyProject.Forms.AboutProgram.Close()
                 ' No browser command (xdg-open) here: the click fails as the code leaves it, to the application's error handler.
                 Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Main.mnuOnlineHelp.PerformClick())
             End Sub)

@@ -158,8 +158,12 @@ Public Class BillingTests
                 Pick(f.cboClass, "BILLING 1")
                 f.btnPrintReport.PerformClick()
                 Assert.True(Shown(f.dgvFeeBreakDown, "TUITION"))
+                ' A receipt shown before in the viewer (modal, so the viewer is kept) left its parameters on it.
+                MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.SetParameters({New Microsoft.Reporting.WinForms.ReportParameter("ReceiptNo", "7401")})
                 f.btnPrint.PerformClick()
-                Assert.Equal("elneTec.ReportFeeSummary.rdlc", MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Dim report = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
+                Assert.Equal("elneTec.ReportFeeSummary.rdlc", report.ReportEmbeddedResource)
+                Assert.DoesNotContain(report.Parameters, Function(p) p.Name = "ReceiptNo")
                 Assert.NotEmpty(ReportRows())
                 MyProject.Forms.ReportBuiltinViewer.Close()
                 f.Close()

@@ -27,6 +27,27 @@ Public Class ReportsTests
         Return Function() shown
     End Function
 
+    ''' <summary>Prints through the preview that <paramref name="print"/> opens: the print dialog confirmed, then the
+    ''' preview's own Print button (Mono's toolbar button "Print") clicked. The printed text holding <paramref name="mark"/>.</summary>
+    Friend Shared Function PrintedFromPreview(ByVal print As Object, ByVal mark As String) As String
+        Dim since As Date = Now
+        AnswerPrintDialog()
+        OnDialog(Function(d)
+                     If Not TypeOf d Is PrintPreviewDialog Then Return False
+                     d.BeginInvoke(Sub()
+                                       Dim bar As ToolBar = d.Controls.OfType(Of ToolBar)().First()
+                                       Dim button As ToolBarButton = bar.Buttons.Cast(Of ToolBarButton)().First(Function(b) b.ToolTipText = "Print")
+                                       If bar.Visible AndAlso button.Visible AndAlso button.Enabled Then
+                                           GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ToolBarButtonClickEventArgs(button)})
+                                       End If
+                                       d.Close()
+                                   End Sub)
+                     Return True
+                 End Function)
+        Click(print)
+        Return Printed(since, mark)
+    End Function
+
     ''' <summary>The text of the PDF written after <paramref name="since"/> that holds <paramref name="mark"/> (others print to
     ''' the same folder); pages end with form feeds. With <paramref name="bbox"/>, each word with its box in points.</summary>
     Friend Shared Function Printed(ByVal since As Date, ByVal mark As String, Optional ByVal bbox As Boolean = False) As String
@@ -98,14 +119,11 @@ Public Class ReportsTests
                 Dim preview = ClosePreview()
                 f.tsbPrintPreview.PerformClick()
                 Assert.False(preview())
-                ' The preview draws every page once; printing then starts again at the first row.
+                ' The preview draws every page once; printing, from the preview's own Print, then starts again at the first row.
                 AnswerPrintDialog()
                 f.tsbPrintPreview.PerformClick()
                 Assert.True(preview())
-                Dim since As Date = Now
-                AnswerPrintDialog()
-                f.tsbPrint.PerformClick()
-                Dim pages As String() = Printed(since, "RPT-P70").Split(ChrW(12))
+                Dim pages As String() = PrintedFromPreview(f.tsbPrintPreview, "RPT-P70").Split(ChrW(12))
                 Assert.StartsWith("Student Information", pages(0).Trim())
                 Assert.Contains("RPT-P1 ", pages(0))
                 Assert.Contains(pages, Function(p) p.Contains("RPT-P70"))

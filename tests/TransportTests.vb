@@ -470,13 +470,13 @@ Public Class TransportTests
                 Dim f As frmFeedingFeeStatement = MyProject.Forms.frmFeedingFeeStatement
                 f.cboClass.SelectedIndex = f.cboClass.FindStringExact("Class J102")
                 Assert.Equal({"S102", "Class J102", "80.00", "30.00", "50.00"}, {0, 2, 3, 4, 5}.Select(Function(i) CStr(f.dgvFees.Rows(0).Cells(i).Value)))
-                Assert.True(PrintPreviewed(f.btnPrint, True))
+                Assert.Contains("50.00", ReportsTests.PrintedFromPreview(f.btnPrint, "Class J102"))
                 f.Close()
                 Main.mnuFeeStatement.PerformClick()
                 Dim b As frmStudentOnBus = MyProject.Forms.frmStudentOnBus
                 b.cboBus.SelectedIndex = b.cboBus.FindString("GR 109-J")
                 Assert.Equal({"S102", "90.00", "35.00", "55.00"}, {0, 3, 4, 5}.Select(Function(i) CStr(b.dgvFees.Rows(0).Cells(i).Value)))
-                Assert.True(PrintPreviewed(b.btnPrint, True))
+                Assert.Contains("55.00", ReportsTests.PrintedFromPreview(b.btnPrint, "S102"))
                 Assert.False(PrintPreviewed(b.btnPrint, False))
                 b.Close()
             End Sub)
