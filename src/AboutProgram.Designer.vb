@@ -4,7 +4,8 @@ Partial Class AboutProgram
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        
+        ' Mono closes a modeless form by disposing it: without the base Dispose the window stays on screen.
+        MyBase.Dispose(disposing)
     End Sub
 
     'Required by the Windows Form Designer

@@ -535,7 +535,7 @@ Err_Renamed:
 
     Private Sub tsbPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrintPreview.Click
         If SetupThePrinting() Then
-            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
+            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog()
 
             ' The preview raises the same PrintPage handler, so it shows what Print would send.
             MyPrintPreviewDialog.Document = MyPrintDocument

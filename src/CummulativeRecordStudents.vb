@@ -568,7 +568,7 @@ Public Class CummulativeRecordStudents
     ''' </summary>
     Private Sub btnPrintPreview_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbPrintPreview.Click
         If SetupThePrinting() Then
-            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
+            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog()
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
         End If

@@ -257,7 +257,7 @@ Partial Class EditStudentInfo
         Me.Label73 = New Label()
         Me.DOBErrorProvider = New ErrorProvider(Me.components)
         Me.PrintDocument1 = New Printing.PrintDocument()
-        Me.PrintPreviewDialog1 = New PrintPreviewDialog()
+        Me.PrintPreviewDialog1 = New PrintingPreviewDialog()
         Me.PrintDocument2 = New Printing.PrintDocument()
         Me.GroupBox8 = New GroupBox()
         Me.btnSearchName = New Button()

@@ -539,7 +539,8 @@ L0:
         Dim reader As SqlDataReader = Nothing
         Try
             Cursor = Cursors.WaitCursor
-            sql = "SELECT * FROM vwExpenditure WHERE dateofexpense BETWEEN " & DBDate(frmExpenseSearchDate.dtpStartDate.Text) & " AND " & DBDate(frmExpenseSearchDate.dtpEndDate.Text) & " ORDER BY ID DESC"
+            ' Mono's DateTimePicker on a closed dialog gives "" as its Text, so the range is read from Value.
+            sql = "SELECT * FROM vwExpenditure WHERE dateofexpense BETWEEN " & DBDate(frmExpenseSearchDate.dtpStartDate.Value) & " AND " & DBDate(frmExpenseSearchDate.dtpEndDate.Value) & " ORDER BY ID DESC"
             reader = CreateReader(sql)
             While reader.Read
                 Dim row As New DataGridViewRow()

@@ -129,7 +129,7 @@ Public Class frmAllStudent
         ' title. Print does not set it, so it prints whatever the caption is at that time.
         Me.Text = "Student Information"
         If SetupThePrinting() = True Then
-            Dim MyPrintPreviewDialog As New PrintPreviewDialog
+            Dim MyPrintPreviewDialog As New PrintingPreviewDialog
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
         End If

@@ -419,7 +419,7 @@ Partial Public Class frmCAFullview
     Private Sub btnPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintPreview.Click
 
         If SetupThePrinting() Then
-            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
+            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog()
             MyPrintPreviewDialog.Document = MyPrintDocument
             ' The preview raises PrintPage to draw the pages but sends nothing to the printer.
             MyPrintPreviewDialog.ShowDialog()

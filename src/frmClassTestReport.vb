@@ -553,7 +553,7 @@ Public Class frmClassTestReport
         ' Here we initiate the Print Preview of MyPrintDocument (declared earlier)
         If SetupThePrinting() Then
 
-            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
+            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog()
 
             ' The preview renders pages through MyPrintDocument_PrintPage, the same path as a real
             ' print.

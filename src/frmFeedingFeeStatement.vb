@@ -86,7 +86,7 @@ Public Class frmFeedingFeeStatement
 
         ' A cancelled print dialog returns False, so no preview is shown.
         If SetupThePrinting() Then
-            Dim PPVDialog As PrintPreviewDialog = New PrintPreviewDialog
+            Dim PPVDialog As PrintPreviewDialog = New PrintingPreviewDialog
             PPVDialog.Document = MyPrintDocument
             PPVDialog.ShowDialog()
         End If

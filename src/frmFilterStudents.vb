@@ -70,7 +70,7 @@ Public Class frmFilterStudents
         ' the printer as the page title.
         Me.Text = "Student Information"
         If SetupThePrinting() = False Then Exit Sub
-        Dim MyPrintPreviewDialog As New PrintPreviewDialog()
+        Dim MyPrintPreviewDialog As New PrintingPreviewDialog()
         MyPrintPreviewDialog.Document = MyPrintDocument
         MyPrintPreviewDialog.ShowDialog()
     End Sub

@@ -577,7 +577,7 @@ Public Class frmIncomeExpenditure
         ' MyDataGridViewPrinter is only created by SetupThePrinting, so this must succeed before
         ' the preview raises PrintPage.
         If SetupThePrinting() Then
-            Dim MyPrintPreviewDialog As New PrintPreviewDialog()
+            Dim MyPrintPreviewDialog As New PrintingPreviewDialog()
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
         End If

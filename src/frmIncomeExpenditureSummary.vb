@@ -622,7 +622,7 @@ Public Class frmIncomeExpenditureSummary
 
     Private Sub btnPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrintPreview.Click
         If (SetupThePrinting()) Then
-            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog
+            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
         End If

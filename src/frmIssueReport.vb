@@ -132,7 +132,7 @@ Public Class frmIssueReport
     Private Sub btnPrintPreview_Click(sender As Object, e As EventArgs) Handles tsbPrintPreview.Click
         If SetupThePrinting() Then
             Dim MyPrintPreviewDialog As PrintPreviewDialog
-            MyPrintPreviewDialog = New PrintPreviewDialog()
+            MyPrintPreviewDialog = New PrintingPreviewDialog()
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
         End If

@@ -104,7 +104,7 @@ Public Class frmIssuedStockLeft
 
     Private Sub btnPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrintPreview.Click
         If SetupThePrinting() Then
-            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
+            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog()
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
         End If

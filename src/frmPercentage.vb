@@ -145,7 +145,7 @@ Public Class frmPercentage
 
     Private Sub tsbPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPreview.Click
         If (SetupThePrinting()) Then
-            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
+            Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog()
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
         End If

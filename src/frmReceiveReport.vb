@@ -157,7 +157,7 @@ Public Class frmReceiveReport
             Return
         End If
 
-        Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
+        Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog()
         MyPrintPreviewDialog.Document = MyPrintDocument
         MyPrintPreviewDialog.ShowDialog()
     End Sub

@@ -123,7 +123,7 @@ Public Class frmReportFeedingFee
         ' The preview opens only after the print dialog is confirmed; Cancel returns False and
         ' nothing is shown.
         If SetupThePrinting() Then
-            Dim MyPrintDialog As PrintPreviewDialog = New PrintPreviewDialog()
+            Dim MyPrintDialog As PrintPreviewDialog = New PrintingPreviewDialog()
             MyPrintDialog.Document = MyPrintDocument
             MyPrintDialog.ShowDialog()
         End If

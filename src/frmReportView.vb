@@ -753,7 +753,7 @@ GetError:
     Private Sub btnPrintPreview_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnPrintPreview.Click
         If SetupThePrinting() Then
             Dim MyPrintPreviewDialog As PrintPreviewDialog
-            MyPrintPreviewDialog = New PrintPreviewDialog
+            MyPrintPreviewDialog = New PrintingPreviewDialog
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
         End If
@@ -824,7 +824,7 @@ GetError:
         'print preview 
         If SetupThePrinting() Then
             Dim MyPrintPreviewDialog As PrintPreviewDialog
-            MyPrintPreviewDialog = New PrintPreviewDialog
+            MyPrintPreviewDialog = New PrintingPreviewDialog
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
         End If

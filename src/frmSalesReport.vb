@@ -146,7 +146,7 @@ Public Class frmSalesReport
         ' The grid printer is created only when the print dialog returns OK, and PrintPage depends
         ' on it.
         If Not SetupThePrinting() Then Return
-        Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
+        Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog()
         MyPrintPreviewDialog.Document = MyPrintDocument
         MyPrintPreviewDialog.ShowDialog()
 

@@ -81,7 +81,7 @@ Public Class frmStudentOnBus
     Private Sub btnPrint_Click(sender As System.Object, e As System.EventArgs) Handles btnPrint.Click
         If SetupThePrinting() = True Then
 
-            Dim MyPrintPreviewDialog As New PrintPreviewDialog()
+            Dim MyPrintPreviewDialog As New PrintingPreviewDialog()
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
         End If

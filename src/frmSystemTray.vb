@@ -313,7 +313,7 @@ Partial Public Class frmSystemTray
         Dim PrintPreviewDialog1 As PrintPreviewDialog
 
         If Me.SetupThePrinting() = True Then
-            PrintPreviewDialog1 = New PrintPreviewDialog()
+            PrintPreviewDialog1 = New PrintingPreviewDialog()
             PrintPreviewDialog1.Document = MyPrintDocument
             PrintPreviewDialog1.ShowDialog()
         End If

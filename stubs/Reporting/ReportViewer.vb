@@ -40,9 +40,20 @@ Namespace Microsoft.Reporting.WinForms
     End Class
 
     Public Class LocalReport
-        Public Property ReportEmbeddedResource As String
+        Private embeddedResource As String
         Public ReadOnly Property DataSources As New List(Of ReportDataSource)
         Public ReadOnly Property Parameters As New List(Of ReportParameter)
+
+        ''' <summary>A report set here starts without the parameters given to the one shown before.</summary>
+        Public Property ReportEmbeddedResource As String
+            Get
+                Return embeddedResource
+            End Get
+            Set(value As String)
+                embeddedResource = value
+                Parameters.Clear()
+            End Set
+        End Property
 
         Public Sub SetParameters(parameters As IEnumerable(Of ReportParameter))
             For Each p In parameters
