@@ -261,7 +261,6 @@ Partial Public Class BillSetup
         GetAcademicYear()
         GetClass()
         GetNationality()
-        BillSetupDataGridView.DataSource = bindingSource1
         cboShow.SelectedIndex = 1
         ' All six filters start checked, so the first listing includes every student category.
         chkBoarding.Checked = True
@@ -288,6 +287,8 @@ Partial Public Class BillSetup
             dataAdapter.Fill(table)
 
             bindingSource1.DataSource = table
+            ' Mono's grid makes no columns when the DataSource of the BindingSource it is bound to changes: it is bound after the fill.
+            BillSetupDataGridView.DataSource = bindingSource1
 
             FormatDataGridViewCell()
             BillSetupDataGridView.ClearSelection()
@@ -318,7 +319,7 @@ Partial Public Class BillSetup
     ''' and throw, which lands in GetData's Catch block.
     ''' </summary>
     Private Sub FormatDataGridViewCell()
-
+        ' Mono's Columns(name) is case-sensitive, so each name is written as the select returns it.
         BillSetupDataGridView.Columns("feecode").Frozen = True
         BillSetupDataGridView.Columns("fee_name").Frozen = True
 
@@ -336,7 +337,7 @@ Partial Public Class BillSetup
 
         'change the column header
         BillSetupDataGridView.Columns("isshow").HeaderText = "26"
-        BillSetupDataGridView.Columns("form").HeaderText = "Form/Class"
+        BillSetupDataGridView.Columns("Form").HeaderText = "Form/Class"
         BillSetupDataGridView.Columns("feecode").HeaderText = "Code"
         BillSetupDataGridView.Columns("fee_name").HeaderText = "Fee"
         BillSetupDataGridView.Columns("amount").HeaderText = "Amount"
@@ -351,7 +352,7 @@ Partial Public Class BillSetup
         BillSetupDataGridView.Columns("LocalStudent").HeaderText = "Local Student"
         BillSetupDataGridView.Columns("isshow").HeaderText = "Active"
         BillSetupDataGridView.Columns("feetype").HeaderText = "Fee Type"
-        BillSetupDataGridView.Columns("Academicyear").HeaderText = "Academic Year"
+        BillSetupDataGridView.Columns("academicyear").HeaderText = "Academic Year"
 
         'hide columns not to be shown to the user 
         BillSetupDataGridView.Columns("FormID").Visible = False

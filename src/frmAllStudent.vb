@@ -155,19 +155,18 @@ Public Class frmAllStudent
         ' and Checked is also True in the Indeterminate state, so that middle state hides the
         ' column too.
         If chkStudentID.Checked = True Then
-            ' Lookup of a column by name ignores case, so "ColStudentid" finds colStudentID. Only
-            ' the Name property counts here, not the header text.
-            dgvStudents.Columns("ColStudentid").Visible = False
+            ' Mono's Columns(name) is case-sensitive, so each name is written as the designer's.
+            dgvStudents.Columns("colStudentID").Visible = False
         Else
-            dgvStudents.Columns("ColStudentid").Visible = True
+            dgvStudents.Columns("colStudentID").Visible = True
         End If
     End Sub
 
     Private Sub chkFirstName_CheckedChanged(sender As Object, e As EventArgs) Handles chkFirstName.CheckedChanged
         If chkFirstName.Checked = True Then
-            dgvStudents.Columns("colFirstName").Visible = False
+            dgvStudents.Columns("colfirstname").Visible = False
         Else
-            dgvStudents.Columns("colFirstName").Visible = True
+            dgvStudents.Columns("colfirstname").Visible = True
         End If
     End Sub
 
@@ -189,9 +188,9 @@ Public Class frmAllStudent
 
     Private Sub chkGender_CheckedChanged(sender As Object, e As EventArgs) Handles chkGender.CheckedChanged
         If chkGender.Checked = True Then
-            dgvStudents.Columns("ColGender").Visible = False
+            dgvStudents.Columns("colGender").Visible = False
         Else
-            dgvStudents.Columns("ColGender").Visible = True
+            dgvStudents.Columns("colGender").Visible = True
         End If
     End Sub
 
@@ -235,9 +234,9 @@ Public Class frmAllStudent
 
     Private Sub chkHouse_CheckedChanged(sender As Object, e As EventArgs) Handles chkHouse.CheckedChanged
         If chkHouse.Checked = True Then
-            dgvStudents.Columns("colhouse").Visible = False
+            dgvStudents.Columns("colHouse").Visible = False
         Else
-            dgvStudents.Columns("colhouse").Visible = True
+            dgvStudents.Columns("colHouse").Visible = True
         End If
     End Sub
 

@@ -741,8 +741,6 @@ Public Class frmBusFeeSetup
         ' "Round Trip" as the default.
         cboJourneyType.SelectedIndex = 1
 
-        dgvBusFee.DataSource = bindingSource1
-
     End Sub
 
     ''' <summary>
@@ -774,6 +772,8 @@ Public Class frmBusFeeSetup
             dataAdapter.Fill(table)
 
             bindingSource1.DataSource = table
+            ' Mono's grid makes no columns when the DataSource of the BindingSource it is bound to changes: it is bound after the fill.
+            dgvBusFee.DataSource = bindingSource1
 
             FormatDataGridViewCell()
 
@@ -812,16 +812,17 @@ Public Class frmBusFeeSetup
     ''' the indexer throw. LocationID, BusID and id are hidden but still read by the click handlers.
     ''' </summary>
     Private Sub FormatDataGridViewCell()
+        ' Mono's Columns(name) is case-sensitive, so each name is written as the select returns it.
         dgvBusFee.Columns("LocationName").Width = 400
         dgvBusFee.Columns("Trip").HeaderText = "Trip"
         dgvBusFee.Columns("BusName").HeaderText = "Bus"
         dgvBusFee.Columns("LocationName").HeaderText = "Location"
         dgvBusFee.Columns("amount").HeaderText = "Amount"
         dgvBusFee.Columns("term").HeaderText = "Term"
-        dgvBusFee.Columns("Academicyear").HeaderText = "Academic Year"
+        dgvBusFee.Columns("academicyear").HeaderText = "Academic Year"
 
-        dgvBusFee.Columns("LocationID").Visible = False
-        dgvBusFee.Columns("BusID").Visible = False
+        dgvBusFee.Columns("locationid").Visible = False
+        dgvBusFee.Columns("busid").Visible = False
 
         dgvBusFee.Columns("id").Visible = False
 

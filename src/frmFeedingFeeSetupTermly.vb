@@ -352,7 +352,6 @@ Public Class frmFeedingFeeSetupTermly
         BackColor = Theme
         Call GetAcademicYear()
         Call GetClass()
-        dgvFeedingFee.DataSource = bindingSource1
     End Sub
 
     Private Sub GetData(ByVal selectCommand As String)
@@ -375,6 +374,8 @@ Public Class frmFeedingFeeSetupTermly
             table.Locale = CultureInfo.InvariantCulture
             dataAdapter.Fill(table)
             bindingSource1.DataSource = table
+            ' Mono's grid makes no columns when the DataSource of the BindingSource it is bound to changes: it is bound after the fill.
+            dgvFeedingFee.DataSource = bindingSource1
 
             Call FormatDataGridViewCell()
             dgvFeedingFee.ClearSelection()
@@ -398,13 +399,14 @@ Public Class frmFeedingFeeSetupTermly
         End Try
     End Sub
     Private Sub FormatDataGridViewCell()
-        ' Assumes the select returns the columns ClassName, amount, term, Academicyear, ClassID
+        ' Assumes the select returns the columns ClassName, Amount, term, AcademicYear, ClassID
         ' and id. A missing one throws, which GetData catches and logs.
+        ' Mono's Columns(name) is case-sensitive, so each name is written as the select returns it.
         dgvFeedingFee.Columns("ClassName").Width = 400
         dgvFeedingFee.Columns("ClassName").HeaderText = "Location"
-        dgvFeedingFee.Columns("amount").HeaderText = "Amount"
+        dgvFeedingFee.Columns("Amount").HeaderText = "Amount"
         dgvFeedingFee.Columns("term").HeaderText = "Term"
-        dgvFeedingFee.Columns("Academicyear").HeaderText = "Academic Year"
+        dgvFeedingFee.Columns("AcademicYear").HeaderText = "Academic Year"
         dgvFeedingFee.Columns("ClassID").Visible = False
         dgvFeedingFee.Columns("id").Visible = False
 

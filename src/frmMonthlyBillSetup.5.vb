@@ -272,9 +272,6 @@ Partial Public Class frmMonthlyBillSetup
 
         GetFeeNames()
 
-        'Add the wholePayments grid to the bindingSource
-        BillSetupDataGridView.DataSource = bindingSource1
-
         cboShow.SelectedIndex = 1
         chkBoarding.Checked = True
         chkDay.Checked = True
@@ -301,6 +298,8 @@ Partial Public Class frmMonthlyBillSetup
             dataTable.Locale = System.Globalization.CultureInfo.InvariantCulture
             dataAdapter.Fill(dataTable)
             bindingSource1.DataSource = dataTable
+            ' Mono's grid makes no columns when the DataSource of the BindingSource it is bound to changes: it is bound after the fill.
+            BillSetupDataGridView.DataSource = bindingSource1
 
             'Format Datagrid		
             '*********************
@@ -334,6 +333,7 @@ Partial Public Class frmMonthlyBillSetup
         'Purpose: Format the datagridview column to proper column
         '**************************************************************************************
 
+        ' Mono's Columns(name) is case-sensitive, so each name is written as the select returns it.
         'freeze the fee name column
         BillSetupDataGridView.Columns("fee_name").Frozen = True
 
@@ -356,7 +356,7 @@ Partial Public Class frmMonthlyBillSetup
 
 
         BillSetupDataGridView.Columns("isshow").HeaderText = 26
-        BillSetupDataGridView.Columns("form").HeaderText = "Form/Class"
+        BillSetupDataGridView.Columns("Form").HeaderText = "Form/Class"
         BillSetupDataGridView.Columns("fee_name").HeaderText = "Fee"
         BillSetupDataGridView.Columns("amount").HeaderText = "Amount"
 
@@ -375,7 +375,7 @@ Partial Public Class frmMonthlyBillSetup
 
         BillSetupDataGridView.Columns("isshow").HeaderText = "Active"
         BillSetupDataGridView.Columns("feetype").HeaderText = "Fee Type"
-        BillSetupDataGridView.Columns("Academicyear").HeaderText = "Academic Year"
+        BillSetupDataGridView.Columns("academicyear").HeaderText = "Academic Year"
         BillSetupDataGridView.Columns("BillMonth").HeaderText = "Month"
 
         BillSetupDataGridView.Columns("FormID").Visible = False
