@@ -305,6 +305,9 @@ Public Class frmFeedingLedger
             End If
 
             intbalance = Val(TotalDebit) - Val(TotalCredit)
+            ' Mono drops values set on the new-row line, so the balance gets a row of its own.
+            dgvGeneralLedger.AllowUserToAddRows = False
+            dgvGeneralLedger.Rows.Add("")
 
             ' A negative result is shown as a credit. For example, bills of 300 and payments of
             ' 450 give -150, which is shown as "150 CR".
@@ -444,8 +447,6 @@ Public Class frmFeedingLedger
 
             myReader.Close()
             myReader = Nothing
-            ' This leaves the new-row placeholder on, so the grid has a last row for
-            ' CalculateBalance to write into.
             dgvGeneralLedger.AllowUserToAddRows = True
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")

@@ -999,7 +999,8 @@ Public Class frmFullPayment
     ''' The double-clicked ID is stored in the hidden txtStudent_ID before frmStudentGeneralLedger
     ''' is shown with Tag "FullPayment". A cell without an ID does nothing.
     ''' </summary>
-    Private Sub dgvArrears_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvArrears.CellContentDoubleClick
+    Private Sub dgvArrears_CellMouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgvArrears.CellMouseDoubleClick
+        ' Mono never raises CellContentDoubleClick; it raises CellMouseDoubleClick as .NET does.
         If dgvArrears.CurrentRow.Cells("colStudentID").Value IsNot Nothing Then
             txtStudent_ID.Text = dgvArrears.CurrentRow.Cells("colStudentID").Value
             frmStudentGeneralLedger.Tag = "FullPayment"

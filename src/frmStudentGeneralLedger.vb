@@ -409,6 +409,9 @@ Public Class frmStudentGeneralLedger
             ' Val reads the leading number of each text total. An empty total was set to 0 just
             ' above.
             Dim CalBalance As Decimal = Val(Me.TotalDebit) - Val(Me.TotalCredit)
+            ' Mono drops values set on the new-row line, so the balance gets a row of its own.
+            Me.dgvGeneralLedger.AllowUserToAddRows = False
+            Me.dgvGeneralLedger.Rows.Add("")
 
             If CalBalance < 0 Then
                 Me.dgvGeneralLedger.Rows(Me.dgvGeneralLedger.RowCount - 1).Cells(5).Value = Math.Abs(CalBalance) & " CR"
@@ -545,7 +548,6 @@ Public Class frmStudentGeneralLedger
 
             dr.Close()
             dr = Nothing
-            ' This keeps the trailing new row, which CalculateBalance writes the balance into.
             Me.dgvGeneralLedger.AllowUserToAddRows = True
 
         Catch ex As Exception
@@ -609,8 +611,6 @@ Public Class frmStudentGeneralLedger
             Me.dgvGeneralLedger.Visible = True
             If Me.dgvGeneralLedger.RowCount > 0 Then
                 Me.dgvGeneralLedger.Rows.Clear()
-                ' Rows.Clear leaves the new row in place when AllowUserToAddRows is on. It is set
-                ' on here so CalculateBalance always finds a last row.
                 Me.dgvGeneralLedger.AllowUserToAddRows = True
             End If
 

@@ -295,6 +295,9 @@ Public Class frmStudentLedgerMonthlyPayment
             ' Debits minus credits. Example: bills of 1500 and payments of 1800 give -300, which
             ' is shown as "300 CR".
             Balance = Val(TotalDebit) - Val(TotalCredit)
+            ' Mono drops values set on the new-row line, so the balance gets a row of its own.
+            dgvGeneralLedger.AllowUserToAddRows = False
+            dgvGeneralLedger.Rows.Add("")
             If Balance < 0 Then
                 dgvGeneralLedger.Rows(dgvGeneralLedger.RowCount - 1).Cells(5).Value = Math.Abs(Balance) & " CR"
                 '''CREDIT BALANCE

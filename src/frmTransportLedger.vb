@@ -282,6 +282,9 @@ Public Class frmTransportLedger
             End If
             Dim MyAmount, TotalAmt As Decimal
             TotalAmt = Val(TotalDebit) - Val(TotalCredit)
+            ' Mono drops values set on the new-row line, so the balance gets a row of its own.
+            dgvGeneralLedger.AllowUserToAddRows = False
+            dgvGeneralLedger.Rows.Add("")
             If TotalAmt < 0 Then
                 dgvGeneralLedger.Rows(dgvGeneralLedger.RowCount - 1).Cells(5).Value = CType(System.Math.Abs(TotalAmt), String) & " CR"
                 intCounter = 0

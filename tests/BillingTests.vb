@@ -40,8 +40,9 @@ Public Class BillingTests
         f.stbSave.PerformClick()
         Pick(f.cboFindAcademicYear, CurrentAcademicYear)
         f.rdoFirst.Checked = True
+        Assert.True(Shown(f.BillSetupDataGridView, "TUITION"))
         Answer(DialogResult.Yes)
-        f.tsbApplyBill.PerformClick()
+        Click(f.tsbApplyBill)
         Assert.Contains("Fee successfully applied to all student", Messages)
         f.Close()
     End Sub
@@ -112,6 +113,15 @@ Public Class BillingTests
         Return CType(MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).ToList
     End Function
 
+    ''' <summary>Double-clicks a grid cell as Mono passes on a user's double-click: a click on the cell, then the grid's OnMouseDoubleClick.</summary>
+    Private Shared Sub DoubleClickOn(ByVal grid As DataGridView, ByVal cell As DataGridViewCell)
+        Dim box As Rectangle = grid.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 2, box.X + 5, box.Y + 5, 0)
+        For Each method In {"OnMouseDown", "OnMouseUp", "OnMouseDoubleClick"}
+            GetType(DataGridView).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {e})
+        Next
+    End Sub
+
     <Fact>
     Public Sub J70_PaymentStatusListsTheBilledStudentAndPrints()
         Run(Sub()
@@ -124,9 +134,22 @@ Public Class BillingTests
                 f.tsbPrint.PerformClick()
                 Assert.Equal("elneTec.ReportFeeStatus.rdlc", MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.ReportEmbeddedResource)
                 MyProject.Forms.ReportBuiltinViewer.Close()
+                DoubleClickOn(f.dgvArrears, f.dgvArrears.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colStudentID").Value) = student).Cells("colStudentID"))
+                Assert.True(MyProject.Forms.frmStudentGeneralLedger.Visible)
+                Assert.Equal("FullPayment", MyProject.Forms.frmStudentGeneralLedger.Tag)
+                Assert.Equal(student, MyProject.Forms.frmStudentGeneralLedger.lblStudentID.Text)
+                MyProject.Forms.frmStudentGeneralLedger.Close()
                 f.Close()
             End Sub)
     End Sub
+
+    ''' <summary>The closing balance the user reads in a ledger's last row: the debits less the credits listed above it.</summary>
+    Private Shared Function ClosingBalance(ByVal g As DataGridView) As Decimal
+        Dim owed As Decimal = g.Rows.Cast(Of DataGridViewRow).Sum(Function(r) CDec(Val(Convert.ToString(r.Cells(3).Value)) - Val(Convert.ToString(r.Cells(4).Value))))
+        Assert.Equal(owed, CDec(Val(Convert.ToString(g.Rows(g.RowCount - 1).Cells(5).Value))))
+        Assert.NotEqual(0D, owed)
+        Return owed
+    End Function
 
     <Fact>
     Public Sub J71_StudentLedgerShowsTheBillAndPrints()
@@ -138,8 +161,10 @@ Public Class BillingTests
                 f.lsbStudent.Items(0).Selected = True
                 ClickOn(f.lsbStudent)
                 Assert.True(Shown(f.dgvGeneralLedger, "500.00"))
+                Dim balance As Decimal = ClosingBalance(f.dgvGeneralLedger)
                 f.tsbPrint.PerformClick()
                 Assert.Contains(ReportRows(), Function(r) CStr(r("StudentID")) = student AndAlso r("Debit") IsNot DBNull.Value AndAlso CDec(r("Debit")) = 500D)
+                Assert.Contains(ReportRows(), Function(r) r("Balance") IsNot DBNull.Value AndAlso CDec(r("Balance")) = balance)
                 MyProject.Forms.ReportBuiltinViewer.Close()
                 f.Close()
             End Sub)
@@ -198,8 +223,9 @@ Public Class BillingTests
         Pick(f.cboFindAcademicYear, CurrentAcademicYear)
         Pick(f.cboSearchMonth, ThisMonth)
         f.rdoSecond.Checked = True
+        Assert.True(Shown(f.BillSetupDataGridView, "FEEDING J59"))
         Answer(DialogResult.Yes)
-        f.tsbApplyBill.PerformClick()
+        Click(f.tsbApplyBill)
         Assert.Contains("Fee successfully applied to all student", Messages)
         f.Close()
     End Sub
@@ -414,6 +440,7 @@ Public Class BillingTests
                 ClickOn(f.lsbStudent)
                 Assert.True(Shown(f.dgvGeneralLedger, "7201"))
                 Assert.Contains(f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow), Function(r) Convert.ToString(r.Cells(2).Value).StartsWith("TOTAL FEE AMOUNT DUE FOR SECOND TERM"))
+                ClosingBalance(f.dgvGeneralLedger)
                 f.Close()
             End Sub)
     End Sub

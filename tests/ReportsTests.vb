@@ -73,12 +73,15 @@ Public Class ReportsTests
                 Pump()
                 Dim f = MyProject.Forms.frmAllStudent
                 Assert.Contains(f.dgvStudents.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(1).Value) = "RPT-12")
+                f.chkHouse.Checked = True
+                Assert.False(f.colHouse.Visible)
                 Dim since As Date = Now
                 AnswerPrintDialog()
                 f.tsbPrint.PerformClick()
                 Dim text As String = Printed(since, "RPT-12")
                 Assert.StartsWith(f.Text, text.Trim())
                 Assert.Contains("RPT-12", text)
+                Assert.DoesNotContain("House", text)
                 f.Close()
             End Sub)
     End Sub

@@ -68,10 +68,12 @@ Public Class TransportTests
         Return False
     End Function
 
-    ''' <summary>The value the ledgers write into the grid's new-row line (Mono shows that line's defaults instead).</summary>
-    Private Shared Function Held(ByVal cell As DataGridViewCell) As Decimal
-        Return CDec(GetType(DataGridViewCell).GetField("valuex", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(cell))
-    End Function
+    ''' <summary>Lists the current term's fees in a fee set-up's Find panel: the year picked, then the term's button.</summary>
+    Private Shared Sub FindFees(ByVal f As Form)
+        Dim year As ComboBox = Ctl(Of ComboBox)(f, "cboFindAcademicYear")
+        year.SelectedIndex = year.FindStringExact(General.CurrentAcademicYear)
+        Ctl(Of RadioButton)(f, {"rdoFirst", "rdoSecond", "rdoThird"}(Array.IndexOf({"FIRST TERM", "SECOND TERM", "THIRD TERM"}, General.CurrentTerm))).Checked = True
+    End Sub
 
     ''' <summary>Picks the class and its first pupil on a weekly fee or ledger screen.</summary>
     Private Shared Sub PickPupil(ByVal f As Form, ByVal combo As String, ByVal className As String)
@@ -357,7 +359,9 @@ Public Class TransportTests
                 f.stbSave.PerformClick()
                 Assert.Equal(60D, CDec(Query("SELECT amount FROM tblBusFeeSetup WHERE LocationName=',Area J106'").Rows(0)(0)))
                 f.cboBus.SelectedIndex = f.cboBus.FindString("GR 106-J")
-                f.tsbApplyBill.PerformClick()
+                FindFees(f)
+                Assert.Equal(",Area J106", f.dgvBusFee.Rows(0).Cells("LocationName").Value)
+                Click(f.tsbApplyBill)
                 Assert.Contains("Fee successfully applied to all student", Messages)
                 Assert.Equal(60D, CDec(Query("SELECT feedue FROM tblTotalTransportBill WHERE studentid='S106'").Rows(0)(0)))
                 f.Close()
@@ -379,7 +383,9 @@ Public Class TransportTests
                 f.cboAcademicYear.Text = General.CurrentAcademicYear
                 f.stbSave.PerformClick()
                 Assert.Equal(45D, CDec(Query("SELECT amount FROM tblFeedingFeeSetupTermly WHERE ClassName LIKE '%Class J99%'").Rows(0)(0)))
-                f.tsbApplyBill.PerformClick()
+                FindFees(f)
+                Assert.Contains(f.dgvFeedingFee.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("ClassName").Value).Contains("Class J99"))
+                Click(f.tsbApplyBill)
                 Assert.Contains("Fee successfully applied to all student", Messages)
                 Assert.Equal(45D, CDec(Query("SELECT feedue FROM tblTotalFeedingBill WHERE studentid='S99'").Rows(0)(0)))
                 f.Close()
@@ -444,12 +450,12 @@ Public Class TransportTests
                     Dim g As DataGridView = Ctl(Of DataGridView)(f, "dgvGeneralLedger")
                     Assert.Equal(100D, CDec(g.Rows(0).Cells("colDebit").Value))
                     Assert.Equal("PAID J101", g.Rows(1).Cells("colParticulars").Value)
-                    Assert.Equal(60D, Held(g.Rows(g.RowCount - 1).Cells("colBalance")))
+                    Assert.Equal(60D, CDec(g.Rows(g.RowCount - 1).Cells("colBalance").Value))
                     Assert.True(Typed(g, g.Rows(1).Cells("colCredit"), "50"))
                     g.CurrentCell = g.Rows(1).Cells("colSave")
                     ClickOn(g, "OnCellClick", New DataGridViewCellEventArgs(8, 1))
                     Assert.Equal(50D, CDec(g.Rows(1).Cells("colCredit").Value))
-                    Assert.Equal(50D, Held(g.Rows(g.RowCount - 1).Cells("colBalance")))
+                    Assert.Equal(50D, CDec(g.Rows(g.RowCount - 1).Cells("colBalance").Value))
                     MyProject.Forms.frmPrintReceiptForStudentLedger.Close()
                     f.Close()
                 Next
