@@ -20,14 +20,13 @@ Partial Public Class EditStaffInfo
         strSQL = "UPDATE staff SET firstname = " & DBText(txtFirstname.Text) _
             & ",middlename = " & DBText(txtMiddleName.Text) _
             & ",lastname = " & DBText(txtLastName.Text) _
-            & ",sex = " & DBText(cboSex.Text) _
-            & ",maritalstatus = " & DBText(cboMaritalStatus.Text) _
+            & ",sex = " & DBNum(cboSex.SelectedIndex) _
+            & ",maritalstatus = " & DBNum(CStr(cboMaritalStatus.SelectedIndex)) _
             & ",datebirth = " & DBDate(dtpDOB.Text) _
             & ",dateemployed = " & DBDate(dtpDOE.Text) _
-            & ",department = " & DBText(cboDepartment.Text) _
+            & ",department = " & DBCombo(cboDepartment) _
             & ",physicaladdress = " & DBText(txtResidentialAddress.Text) _
             & ",postaladdress = " & DBText(txtPostalAddress.Text) _
-            & ",image = " & DBText(txtFilePath.Text) _
             & ",salary = " & DBText(txtSalary.Text) _
             & ",email = " & DBText(txtEmail.Text) _
             & ",position = " & DBText(txtPosition.Text) _
@@ -85,7 +84,7 @@ Partial Public Class EditStaffInfo
                 & DBText(txtStaff_ID.Text) & ")"
             ExecuteSQLReturn(strSQL)
         Else
-            strSQL = "UPDATE staffotherinfo SET specify1 = " & DBText(cboSpecify1.Text) _
+            strSQL = "UPDATE staffotherinfo SET specify1 = " & DBCombo(cboSpecify1) _
                 & ",otherinfo1 = " & DBText(txtSpecify1.Text) _
                 & ",specify2 = " & DBCombo(cboSpecify2) _
                  & ",otherinfo2 = " & DBText(txtSpecify2.Text) _

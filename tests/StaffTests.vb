@@ -102,7 +102,8 @@ Public Class StaffTests
         Run(Sub()
                 SignedIn()
                 Dim name As String = Lists("Edit")
-                Dim id As String = AddStaffMember(name)
+                Dim photoFile As String = Photo()
+                Dim id As String = AddStaffMember(name, photoFile)
                 MyProject.Forms.frmMainForm.mnuEditStaffInfo.PerformClick()
                 Pump()
                 Dim f As EditStaffInfo = MyProject.Forms.EditStaffInfo
@@ -116,6 +117,13 @@ Public Class StaffTests
                 f.tsbModify.PerformClick()
                 Assert.Contains("Staff Information updated", Messages)
                 Assert.Equal("Bursar", Query("SELECT position FROM staff WHERE staffID=@p0", id).Rows(0)(0))
+                f.txtSalary.Text = "1800"
+                Click(f.tsbEdit)
+                Assert.Equal({"1", "0", photoFile}, Query("SELECT sex, maritalstatus, image FROM staff WHERE staffID=@p0", id).Rows(0).ItemArray.Select(Function(v) v.ToString()))
+                Click(f.btnSearchID)
+                f.lsbStaff.Items(0).Selected = True
+                Pump()
+                Assert.Equal(name, f.cboDepartment.Text)
                 f.tsbPrintDetails.PerformClick()
                 Dim viewer As ReportBuiltinViewer = MyProject.Forms.ReportBuiltinViewer
                 Assert.Equal("elneTec.ReportTeachingStaff.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
