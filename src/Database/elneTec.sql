@@ -372,7 +372,7 @@ CREATE TABLE [dbo].[SystemValue] (
 GO
 CREATE TABLE [dbo].[UserName] (
     [ID] [int] IDENTITY(1,1) NOT NULL, [FullName] [varchar](100), [LoginID] [varchar](50), [Password] [varchar](50),
-    [Active] [bit], [GroupID] [int], [Staff_StudentID] [varchar](50), [FirstName] [varchar](50), [LastName] [varchar](50)
+    [Active] [bit] DEFAULT 0, [GroupID] [int] DEFAULT 0, [Staff_StudentID] [varchar](50), [FirstName] [varchar](50), [LastName] [varchar](50)
 )
 GO
 CREATE TABLE [dbo].[GroupName] (
