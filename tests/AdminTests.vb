@@ -73,9 +73,15 @@ Public Class AdminTests
         f.rtbConfirm.Text = password
         f.SecurityGroup.SelectedIndex = f.SecurityGroup.Items.IndexOf(group)
         f.RecordActive.Checked = True
-        f.btnAddUser.PerformClick()
+        Click(f.btnAddUser)
         Return f
     End Function
+
+    ''' <summary>Opens the item's menu and clicks the item, as a user does.</summary>
+    Private Shared Sub ClickMenu(ByVal item As ToolStripMenuItem)
+        CType(item.OwnerItem, ToolStripMenuItem).ShowDropDown()
+        Click(item)
+    End Sub
 
     <Fact>
     Public Sub J2_TrayListsFeesInArrearsAndPrintsThem()
@@ -141,11 +147,12 @@ Public Class AdminTests
     Public Sub J137_GiveAStaffMemberALogin()
         Run(Sub()
                 SignedIn()
+                Dim before As Integer = Messages.Count
                 Dim f As frmUserName = CreateUser("u137" & Tag, "pw137", 4)
                 Dim row As DataRow = Query("SELECT * FROM UserName WHERE LoginID=@p0", "u137" & Tag).Rows(0)
                 Assert.Equal(4, CInt(row("GroupID")))
                 Assert.Equal(General.EncryptPassword("u137" & Tag, "pw137"), CStr(row("Password")))
-                Assert.Contains("User Information added", Messages)
+                Assert.Equal({"User Information added"}, Messages.Skip(before))
                 f.Close()
             End Sub)
     End Sub
@@ -356,17 +363,30 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub J146_CheckForUpdatesWhenNotNetworkDeployed()
+    Public Sub J146_CheckForUpdatesInTheUpdateFolder()
         Run(Sub()
                 SignedIn()
-                Dim before As Integer = Messages.Count
-                Main.mnuUpdate.PerformClick()
-                Assert.Equal(before, Messages.Count)
+                ' The update folder as the start command names it, with a newer version published in it.
+                Dim folder As String = Path.Combine(Path.GetTempPath(), "elneTec-updates-" & Tag)
+                Directory.CreateDirectory(folder)
+                Dim running As Version = GetType(frmMainForm).Assembly.GetName().Version
+                File.WriteAllText(Path.Combine(folder, "version.txt"), "version=" & New Version(running.Major, running.Minor, running.Build + 1).ToString() & vbLf)
+                Try
+                    Environment.SetEnvironmentVariable("CLICKONCE_UPDATE_FOLDER", folder)
+                    Answer(DialogResult.Cancel)
+                    ClickMenu(Main.mnuUpdate)
+                    Assert.Equal("An update is available. Would you like to update the application now?", Messages.Last())
+                    Environment.SetEnvironmentVariable("CLICKONCE_UPDATE_FOLDER", Path.Combine(folder, "gone"))
+                    ClickMenu(Main.mnuUpdate)
+                    Assert.StartsWith("The new version of the application cannot be downloaded at this time.", Messages.Last())
+                Finally
+                    Environment.SetEnvironmentVariable("CLICKONCE_UPDATE_FOLDER", Nothing)
+                End Try
             End Sub)
     End Sub
 
     <Fact>
-    Public Sub J147_AboutSaysUnlicensedAndHelpNeedsABrowser()
+    Public Sub J147_AboutAndOnlineHelpOpenTheBrowser()
         Run(Sub()
                 SignedIn()
                 Main.mnuAbout.PerformClick()
@@ -375,8 +395,20 @@ Public Class AdminTests
                 Assert.Equal("Version : 9.1.1", about.ProgramVersion.Text)
                 Assert.DoesNotContain("Licensed to", about.LabelLicensed.Text)
                 about.Close()
-                ' No browser command (xdg-open) here: the click fails as the code leaves it, to the application's error handler.
-                Assert.Throws(Of ComponentModel.Win32Exception)(Sub() Main.mnuOnlineHelp.PerformClick())
+                ' The system's opener (xdg-open) hands the address to the browser named in BROWSER, here one that writes it down.
+                Dim opened As String = Path.Combine(Path.GetTempPath(), "elneTec-browser-" & Tag)
+                File.WriteAllText(opened & ".sh", "echo ""$1"" > " & opened & vbLf)
+                Environment.SetEnvironmentVariable("BROWSER", "sh " & opened & ".sh")
+                Try
+                    ClickMenu(Main.mnuOnlineHelp)
+                    Dim until As Date = Now.AddSeconds(10)
+                    Do Until File.Exists(opened) OrElse Now > until
+                        Pump()
+                    Loop
+                    Assert.Equal("http://www.schoolhelpdesk.example/", File.ReadAllText(opened).Trim())
+                Finally
+                    Environment.SetEnvironmentVariable("BROWSER", Nothing)
+                End Try
             End Sub)
     End Sub
 
