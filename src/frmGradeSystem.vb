@@ -2,13 +2,19 @@ Public Class frmGradeSystem
 
     Private Sub GradeBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles GradeBindingNavigatorSaveItem.Click
         Me.Validate()
-        Me.GradeBindingSource.EndEdit()
-        ' Mono's DataView reports the committed new row as added again, which leaves a blank extra row in the grid.
-        Me.GradeBindingSource.ResetBindings(False)
+        CommitRows(sender, e)
         Me.TableAdapterManager.UpdateAll(Me.GradeSysDataSet)
         MsgBox("Grade System saved")
         ' Runs after the save and reads the grid.
         Call InsertGradeSystem()
+    End Sub
+
+    ' Mono's DataView reports a committed new row as added again and Mono's grid then shows it twice, so the rows are
+    ' rebuilt after each commit: before Add new (this runs before the navigator's own handler) and on Save.
+    Private Sub CommitRows(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
+        Me.dgvGradeSystem.CurrentCell = Nothing
+        Me.GradeBindingSource.EndEdit()
+        Me.GradeBindingSource.ResetBindings(False)
     End Sub
 
     Private Sub InsertGradeSystem()
@@ -24,9 +30,9 @@ Public Class frmGradeSystem
             Call ExecuteSQL(strSQL)
 
 
-            ' Count - 2 stops before the grid's blank new-row line. Each band becomes four rows in
-            ' the order grade, lower, upper, remark, so three bands give twelve rows.
-            For rowIndex = 0 To dgvGradeSystem.Rows.Count - 2
+            ' The grid has no new-row line (see Load), so every row is a band. Each band becomes four
+            ' rows in the order grade, lower, upper, remark, so three bands give twelve rows.
+            For rowIndex = 0 To dgvGradeSystem.Rows.Count - 1
 
                 strSQL = "INSERT INTO tblDestinyGradeSystem(column_2) VALUES (" & _
                       DBText(dgvGradeSystem.Rows(rowIndex).Cells("colGrade").Value.ToString) & ")"
@@ -57,15 +63,13 @@ Public Class frmGradeSystem
         End Try
 
     End Sub
-    ' Mono's grid, given a first row while its new-row line is current, starts a second add and fails: no new-row line while empty.
-    Private Sub GradeBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles GradeBindingSource.ListChanged
-        Me.dgvGradeSystem.AllowUserToAddRows = Me.GradeBindingSource.Count > 0
-    End Sub
     Private Sub frmGradeSystem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Filled while the grid is unbound: Mono's grid, bound during the fill, shows none of the rows.
         Me.dgvGradeSystem.DataSource = Nothing
         Me.GradeTableAdapter.Fill(Me.GradeSysDataSet.grade)
         Me.dgvGradeSystem.DataSource = Me.GradeBindingSource
+        ' Mono's grid adds a row to the list on merely entering its new-row line, so bands are added with Add new only.
+        Me.dgvGradeSystem.AllowUserToAddRows = False
 
     End Sub
 End Class

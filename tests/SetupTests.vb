@@ -192,30 +192,36 @@ Public Class SetupTests
     End Sub
 
     <Fact>
-    Public Sub J42_AddAGradeBand()
+    Public Sub J42_GradeBandsAreTypedIntoAnEmptyTable()
         Run(Sub()
-                SignedIn()
-                Dim grade As String = "G" & Guid.NewGuid().ToString("N").Substring(0, 6)
-                ' A new school's first band: the table is emptied for the test and its bands put back after.
+                AccountsTests.Ready()
+                ' A new school's bands: the table is emptied for the test and its bands put back after.
                 Dim bands As DataTable = Query("SELECT grade,lower_range,upper_range,comment FROM grade")
                 Query("DELETE FROM grade")
                 Try
                     MyProject.Forms.frmMainForm.mnuGradeSystem.PerformClick()
                     Dim f As frmGradeSystem = MyProject.Forms.frmGradeSystem
-                    f.BindingNavigatorAddNewItem.PerformClick()
-                    Dim row As DataGridViewRow = f.dgvGradeSystem.Rows(0)
-                    f.dgvGradeSystem.CurrentCell = row.Cells("colGrade")
-                    row.Cells("colGrade").Value = grade
-                    row.Cells("colLowerLimit").Value = 103
-                    row.Cells("colUpperLimit").Value = 104
-                    row.Cells("colRemarks").Value = "BEYOND"
-                    f.GradeBindingNavigatorSaveItem.PerformClick()
+                    Dim g As DataGridView = f.dgvGradeSystem
+                    ' Each band on a row of its own from Add new, typed cell by cell.
+                    For Each band In {({"A1", "80", "100", "Excellent"}), ({"B2", "70", "79", "Very Good"}), ({"C3", "60", "69", "Good"})}
+                        Click(f.BindingNavigatorAddNewItem)
+                        Dim row As DataGridViewRow = g.Rows(g.Rows.Count - 1)
+                        For c As Integer = 0 To 3
+                            g.CurrentCell = row.Cells({"colGrade", "colLowerLimit", "colUpperLimit", "colRemarks"}(c))
+                            g.BeginEdit(True)
+                            g.EditingControl.Text = band(c)
+                            g.EndEdit()
+                        Next
+                    Next
+                    Click(f.GradeBindingNavigatorSaveItem)
                     Assert.Contains("Grade System saved", Messages)
-                    Assert.Equal(104.0, CDbl(Query("SELECT upper_range FROM grade WHERE grade=@p0", grade).Rows(0)(0)))
-                    ' The band and the new-row line, no blank row left over.
-                    Assert.Equal(2, f.dgvGradeSystem.Rows.Count)
+                    Assert.Equal(3, g.Rows.Count)
+                    Dim saved = Query("SELECT grade, lower_range, upper_range, comment FROM grade ORDER BY lower_range DESC")
+                    Assert.Equal({"A1", "B2", "C3"}, saved.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+                    Assert.Equal("A1,80,100,Excellent,B2,70,79,Very Good,C3,60,69,Good", String.Join(",", Query("SELECT column_2 FROM tblDestinyGradeSystem").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0)))))
                     f.Close()
                 Finally
+                    Query("DELETE FROM grade")
                     For Each band As DataRow In bands.Rows
                         Query("INSERT INTO grade(grade,lower_range,upper_range,comment) VALUES(@p0,@p1,@p2,@p3)", band.ItemArray)
                     Next
