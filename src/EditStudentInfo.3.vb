@@ -282,12 +282,11 @@ Partial Public Class EditStudentInfo
             txtMiddlename.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "Middlenames", True))
             txtLastName.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "lastname", True))
 
-            ' DateTimePickers are bound through Text, so the column value is converted to and from
-            ' the picker's text form.
+            ' Mono's DateTimePicker keeps today when given a date through Text, so the pickers are bound through Value.
             ' Mono's Binding drops the formattingEnabled argument, so it is set again: a value the control
             ' cannot take (a date as text, no photo) is then skipped as on .NET instead of raising an error.
-            dtpDOB.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "datebirth", True) With {.FormattingEnabled = True})
-            dtpDOA.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "DateCommenced", True) With {.FormattingEnabled = True})
+            dtpDOB.DataBindings.Add(New System.Windows.Forms.Binding("Value", StudentBindingSource, "datebirth", True) With {.FormattingEnabled = True})
+            dtpDOA.DataBindings.Add(New System.Windows.Forms.Binding("Value", StudentBindingSource, "dateadmitted", True) With {.FormattingEnabled = True})
 
 
             ''Combo Box Data Binding
@@ -310,8 +309,7 @@ Partial Public Class EditStudentInfo
 
             txtOldParentID.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "parentid", True))
 
-            ' dtpDAC and dtpDOA are both bound to the same commencement date column.
-            dtpDAC.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "datecommenced", True) With {.FormattingEnabled = True})
+            dtpDAC.DataBindings.Add(New System.Windows.Forms.Binding("Value", StudentBindingSource, "datecommenced", True) With {.FormattingEnabled = True})
             ' noofyears is bound through Text, and cboClass_SelectedIndexChanged also sets this
             ' control's Value.
             nudCourseDuration.DataBindings.Add(New System.Windows.Forms.Binding("Text", StudentBindingSource, "noofyears", True))
@@ -332,6 +330,7 @@ Partial Public Class EditStudentInfo
             GetGuardianDetails()
             GetOtherStudentInfo()
             GetindividualStudentDetail()
+            GetSubjectStudentOffers()
 
         Finally
 

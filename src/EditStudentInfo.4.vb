@@ -467,11 +467,11 @@ Partial Public Class EditStudentInfo
                     General.DBDate(dtpDOA.Value) & "," & _
                     General.DBText(cboSex.Text) & "," & _
                     General.DBText(cboClass.Text) & "," & _
-                    General.DBText(cboResidenceType.Text) & "," & _
+                    General.DBText(txtResidentialAddress.Text) & "," & _
                     General.DBText(txtPostalAddress.Text) & "," & _
                     General.DBText(cboProgramme.Text) & "," & _
                     General.DBText(txtParentID.Text) & "," & _
-                    General.DBText(cboAcademicYear.Text) & "," & _
+                    General.DBText(cboEducationLevel.Text) & "," & _
                     General.DBText(cboHouse.Text) & "," & _
                      General.DBText(txtPlaceOfBirth.Text) & "," & _
                      General.DBText(cboFatherTitle.Text) & "," & _

@@ -527,6 +527,9 @@ ErrorHandler:
     End Sub
 
     Private Sub BindingNavigatorPositionItem1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorPositionItem1.TextChanged
+        ' Mono moves the navigator before the bound boxes, so the new record's IDs are read in first.
+        For Each b As Binding In txtStudent_ID.DataBindings : b.ReadValue() : Next
+        For Each b As Binding In txtParentID.DataBindings : b.ReadValue() : Next
         GetindividualStudentDetail()
         GetFatherDetails()
         GetMotherDetails()

@@ -209,11 +209,10 @@ Partial Public Class OldStudentInformation
             txtStudent_ID.DataBindings.Add(New Binding("Text", StudentBindingSource, "student_id", True))
             txtMiddlename.DataBindings.Add(New Binding("Text", StudentBindingSource, "Middlenames", True))
             txtLastName.DataBindings.Add(New Binding("Text", StudentBindingSource, "lastname", True))
+            ' Mono's DateTimePicker keeps today when given a date through Text, so the pickers are bound through Value;
             ' Mono's Binding drops the formattingEnabled argument, so it is set again (as in EditStudentInfo).
-            dtpDOB.DataBindings.Add(New Binding("Text", StudentBindingSource, "datebirth", True) With {.FormattingEnabled = True})
-            ' dtpDOA and dtpDAC both bind to the same commencement column; DataTable column names
-            ' match regardless of case.
-            dtpDOA.DataBindings.Add(New Binding("Text", StudentBindingSource, "DateCommenced", True) With {.FormattingEnabled = True})
+            dtpDOB.DataBindings.Add(New Binding("Value", StudentBindingSource, "datebirth", True) With {.FormattingEnabled = True})
+            dtpDOA.DataBindings.Add(New Binding("Value", StudentBindingSource, "dateadmitted", True) With {.FormattingEnabled = True})
             ' SelectedValue bindings work only because each combo already has its DataSource and
             ' ValueMember set above; moving these bindings before the lookup fills leaves the
             ' combos with nothing to match against.
@@ -229,7 +228,7 @@ Partial Public Class OldStudentInformation
             txtParentID.DataBindings.Add(New Binding("Text", StudentBindingSource, "parentid", True))
             ' Both parent ID boxes read and write the same parentid column.
             txtOldParentID.DataBindings.Add(New Binding("Text", StudentBindingSource, "parentid", True))
-            dtpDAC.DataBindings.Add(New Binding("Text", StudentBindingSource, "datecommenced", True) With {.FormattingEnabled = True})
+            dtpDAC.DataBindings.Add(New Binding("Value", StudentBindingSource, "datecommenced", True) With {.FormattingEnabled = True})
             nudCourseDuration.DataBindings.Add(New Binding("Text", StudentBindingSource, "noofyears", True))
             txtEmailAddress.DataBindings.Add(New Binding("Text", StudentBindingSource, "EmailAddress", True))
             cboEducationLevel.DataBindings.Add(New Binding("SelectedValue", StudentBindingSource, "educationLevel", True))

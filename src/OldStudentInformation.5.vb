@@ -447,6 +447,9 @@ Partial Public Class OldStudentInformation
     End Sub
 
     Private Sub BindingNavigatorPositionItem_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorPositionItem.TextChanged
+        ' Mono moves the navigator before the bound boxes, so the new record's IDs are read in first.
+        For Each b As Binding In txtStudent_ID.DataBindings : b.ReadValue() : Next
+        For Each b As Binding In txtParentID.DataBindings : b.ReadValue() : Next
         GetFatherDetails()
         GetMotherDetails()
         GetGuardianDetails()

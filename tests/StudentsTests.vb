@@ -89,6 +89,12 @@ Public Class StudentsTests
         Pump()
     End Sub
 
+    ''' <summary>The student takes this run's subject, as Add Student's subject lists would record it.</summary>
+    Private Shared Sub TakesMaths(ByVal id As String)
+        If Query("SELECT * FROM SUBJECT WHERE SubjectName=@p0", "Maths" & Tag).Rows.Count = 0 Then Query("INSERT INTO SUBJECT (SubjectName, CATEGORY) VALUES (@p0, 'Core')", "Maths" & Tag)
+        Query("INSERT INTO studentsubject (student_id, subject) SELECT @p0, SubjectID FROM SUBJECT WHERE SubjectName=@p1", id, "Maths" & Tag)
+    End Sub
+
     Private Shared listed As String
 
     ''' <summary>One student of this run's class, admitted once, for the lists.</summary>
@@ -172,30 +178,40 @@ Public Class StudentsTests
     End Sub
 
     <Fact>
-    Public Sub J7_J8_FindEditWithACameraPhotoAndPrintDetails()
+    Public Sub J7_J8_ReachWithTheNavigatorEditWithACameraPhotoAndPrintDetails()
         Run(Sub()
-                AccountsTests.Ready()
+                Student()
                 Dim id As String = Admit("Esi" & Tag)
                 MyProject.Forms.AddStudent.Close()
+                TakesMaths(id)
                 MySettings.Default.PhotoFolder = Path.GetTempPath()
                 MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
                 Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
-                Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
-                Assert.Equal("Esi" & Tag, f.txtFirstname.Text)
+                ' Esi, admitted last, is the navigator's last record; shown with his own date of birth and subject.
+                Click(f.BindingNavigatorMoveLastItem1)
+                Assert.Equal(id, f.txtStudent_ID.Text)
+                Assert.Equal(New Date(2012, 3, 4), f.dtpDOB.Value.Date)
+                Assert.Equal({"Maths" & Tag}, f.lvwSubStudOffered.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
                 ' Esi, still without a photo, is shown with no error message.
                 Assert.DoesNotContain(Messages, Function(m) m.Contains("error occurred"))
                 f.txtLastName.Text = "Owusu"
+                f.txtResidentialAddress.Text = "H/No 5 Adenta"
                 ClickHidden(f.btnStartCam)
                 ClickHidden(f.camSigCapture)
                 Assert.True(File.Exists(Path.Combine(Path.GetTempPath(), id & ".jpg")))
-                f.tsbSaveDetail.PerformClick()
+                Click(f.tsbSaveDetail)
                 Assert.Equal("Student Information updated", Messages.Last())
-                Dim row As DataRow = Query("SELECT lastname, image FROM student WHERE student_ID=@p0", id).Rows(0)
+                Dim row As DataRow = Query("SELECT lastname, image, datebirth FROM student WHERE student_ID=@p0", id).Rows(0)
                 Assert.Equal("Owusu", row("lastname"))
+                Assert.Equal(New Date(2012, 3, 4), CDate(row("datebirth")).Date)
+                Assert.Equal(1, Query("SELECT * FROM studentsubject WHERE student_id=@p0", id).Rows.Count)
                 Assert.Equal(100, Image.FromStream(New MemoryStream(DirectCast(row("image"), Byte()))).Height)
-                f.tsbPrintDetails.PerformClick()
+                Click(f.tsbPrintDetails)
                 Dim r = Report()
                 Assert.Equal("elneTec.ReportStudentDetails.rdlc", r.ReportEmbeddedResource)
+                Dim sheet As DataRow = CType(r.DataSources(0).Value, DataTable).Rows(0)
+                Assert.Equal("H/No 5 Adenta", sheet("physicaladdress"))
+                Assert.Equal("JHS", sheet("educationlevel"))
                 MyProject.Forms.ReportBuiltinViewer.Close()
                 f.Close()
             End Sub)
@@ -207,6 +223,9 @@ Public Class StudentsTests
                 AccountsTests.Ready()
                 Dim id As String = Admit("Yaw" & Tag)
                 MyProject.Forms.AddStudent.Close()
+                TakesMaths(id)
+                ' A past student before him, so the navigator has somewhere to move from.
+                Query("INSERT INTO oldstudents (student_ID, firstname, lastname) VALUES (@p0, 'Past', 'Mensah')", "P" & Tag)
                 MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
                 Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
                 Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
@@ -222,6 +241,11 @@ Public Class StudentsTests
                 f.Close()
                 MyProject.Forms.frmMainForm.ViewStudentsPast.PerformClick()
                 Dim o As OldStudentInformation = MyProject.Forms.OldStudentInformation
+                ' Yaw, moved last, is the navigator's last record: his own date of birth and subject are shown.
+                Click(o.BindingNavigatorMoveLastItem)
+                Assert.Equal(id, o.txtStudent_ID.Text)
+                Assert.Equal(New Date(2012, 3, 4), o.dtpDOB.Value.Date)
+                Assert.Equal({"Maths" & Tag}, o.lvwSubStudOffered.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
                 Find(o.rtbIndexNo, o.btnSearchID, o.lsbStudent, id)
                 Assert.DoesNotContain(Messages, Function(m) m.Contains("error occurred"))
                 OnForm(Of frmSelectMoveType)(Sub(m) m.btnMove.PerformClick())
