@@ -65,13 +65,15 @@ Partial Public Class EditStudentInfo
                                     updateText = "UPDATE tblStudentBill SET Credit" & creditCounter & "=" + General.DBText(dgvCredit.Rows(traverseCredit).Cells("colCreditType").Value.ToString) + ",Credit" & creditCounter & "Amount=" + General.DBNum(dgvCredit.Rows(traverseCredit).Cells("colAmount").Value.ToString) + " WHERE StudentID=" + General.DBText(txtStudent_ID.Text) + " AND term=" + General.DBText(dgvCredit.Rows(traverseCredit).Cells("colCreditTerm").Value.ToString) + " AND academicyear=" + General.DBText(dgvCredit.Rows(traverseCredit).Cells("colCreditAcademicYear").Value.ToString)
                                     dbcl = General.CreateReader(TextTest)
                                     Dim creditSlotFree As Boolean = False
-                                    If Not dbcl.HasRows Then creditSlotFree = False
+                                    ' A slot is free when empty or when it already holds this credit (saved again).
+                                    If Not dbcl.Read() OrElse dbcl(0).ToString = dgvCredit.Rows(traverseCredit).Cells("colCreditType").Value.ToString Then creditSlotFree = True
                                     dbcl.Close()
                                     dbcl = Nothing
-                                    If Not creditSlotFree Then
+                                    If creditSlotFree Then
                                         General.ExecuteSQL(updateText)
                                         Exit For
                                     End If
+                                    creditCounter += 1
                                 Next
                                 ' An empty amount counts as 0. Any other text is converted to
                                 ' Decimal implicitly, so a non-numeric amount throws and the

@@ -309,9 +309,7 @@ Public Class frmSelectBillToPrint
                 StudentBillArray(PupilCounter, 65) = General.DBGetText(dr.Item("LastName"))
                 StudentBillArray(PupilCounter, 66) = General.DBGetText(dr.Item("ClassName"))
                 StudentBillArray(PupilCounter, 67) = General.DBGetText(dr.Item("TotalBill"))
-                ' Slot 68 is written to the Credit1 column of tblBillsMerge, so the first credit
-                ' label is always blank. The first credit's amount sits in slot 69.
-                StudentBillArray(PupilCounter, 68) = ""
+                StudentBillArray(PupilCounter, 68) = General.DBGetText(dr.Item("Credit1")) 'Credit1
 
                 StudentBillArray(PupilCounter, 69) = IIf(General.DBGetDecimal(dr.Item("Credit1Amount")) = 0, "", General.DBGetDecimal(dr.Item("Credit1Amount"))) 'Credit1Amount
                 StudentBillArray(PupilCounter, 70) = General.DBGetText(dr.Item("Credit2")) 'Credit2

@@ -275,22 +275,41 @@ Public Class StudentsTests
     End Sub
 
     <Fact>
-    Public Sub J9_GiveAStudentABursary()
+    Public Sub J9_GiveAStudentABursaryAndADiscountBothOnTheBill()
         Run(Sub()
                 Dim id As String = Student()
-                If Query("SELECT * FROM tblCreditType WHERE CreditName='Bursary'").Rows.Count = 0 Then Query("INSERT INTO tblCreditType (CreditName, Isshow) VALUES ('Bursary', 'Yes')")
+                For Each credit In {"Bursary", "Staff Discount"}
+                    If Query("SELECT * FROM tblCreditType WHERE CreditName=@p0", credit).Rows.Count = 0 Then Query("INSERT INTO tblCreditType (CreditName, Isshow) VALUES (@p0, 'Yes')", credit)
+                Next
                 MyProject.Forms.frmMainForm.mnuScholarship.PerformClick()
                 Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
                 Assert.Equal(7, f.tabStudentInfo.SelectedIndex)
                 Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
-                Dim r As DataGridViewRow = f.dgvCredit.Rows(f.dgvCredit.Rows.Add())
-                r.Cells("colCreditType").Value = "Bursary"
-                r.Cells("colAmount").Value = "50"
-                r.Cells("colCreditTerm").Value = "FIRST TERM"
-                r.Cells("colCreditAcademicYear").Value = CurrentAcademicYear
-                f.tsbSaveDetail.PerformClick()
+                For Each credit In {({"Bursary", "50"}), ({"Staff Discount", "30"})}
+                    Dim r As DataGridViewRow = f.dgvCredit.Rows(f.dgvCredit.Rows.Add())
+                    r.Cells("colCreditType").Value = credit(0)
+                    r.Cells("colAmount").Value = credit(1)
+                    r.Cells("colCreditTerm").Value = CurrentTerm
+                    r.Cells("colCreditAcademicYear").Value = CurrentAcademicYear
+                Next
+                Click(f.tsbSaveDetail)
                 Assert.Equal(50D, CDec(Query("SELECT Amount FROM tblStudentCredit WHERE StudentID=@p0 AND CreditType='Bursary'", id).Rows(0)(0)))
                 f.Close()
+                ' The class's term bills, as Billing prints them.
+                MyProject.Forms.frmMainForm.mnuTermlyBill.PerformClick()
+                Dim p As frmSelectBillToPrint = MyProject.Forms.frmSelectBillToPrint
+                Pick(p.cboAcademicYear, CurrentAcademicYear)
+                Pick(p.cboTerm, CurrentTerm)
+                Pick(p.cboClass, "Class " & Tag)
+                Dim bills As DataTable = Nothing
+                OnForm(Of ReportBuiltinViewer)(Sub(v)
+                                                   bills = CType(v.ReportContent.LocalReport.DataSources(0).Value, DataTable)
+                                                   v.Close()
+                                               End Sub)
+                Click(p.btnPrintReport)
+                Dim bill As DataRow = bills.Rows.Cast(Of DataRow).First(Function(r) CStr(r("StudentID")) = id)
+                Assert.Equal("Bursary 50.00 Staff Discount 30.00", String.Join(" ", {"Credit1", "Credit1Amount", "Credit2", "Credit2Amount"}.Select(Function(c) Convert.ToString(bill(c)))))
+                p.Close()
             End Sub)
     End Sub
 
