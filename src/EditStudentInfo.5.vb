@@ -607,7 +607,7 @@ ErrorHandler:
             strItemList = rdr("subjectname").ToString()
             lvwSubStudOffered.Items.Add(strItemList)
 
-            For i = 0 To lvwSubAvaliable.Items.Count - 2
+            For i = lvwSubAvaliable.Items.Count - 1 To 0 Step -1
                 ' Option Compare Text makes this = comparison case-insensitive, so "maths" matches
                 ' "Maths".
                 If lvwSubAvaliable.Items(i).Text = strItemList Then

@@ -192,6 +192,7 @@ Public Class StudentsTests
                 Assert.Equal(id, f.txtStudent_ID.Text)
                 Assert.Equal(New Date(2012, 3, 4), f.dtpDOB.Value.Date)
                 Assert.Equal({"Maths" & Tag}, f.lvwSubStudOffered.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
+                Assert.DoesNotContain(f.lvwSubAvaliable.Items.Cast(Of ListViewItem), Function(i) i.Text = "Maths" & Tag)
                 ' Esi, still without a photo, is shown with no error message.
                 Assert.DoesNotContain(Messages, Function(m) m.Contains("error occurred"))
                 f.txtLastName.Text = "Owusu"
