@@ -328,24 +328,28 @@ Partial Public Class OldStudentInformation
     End Sub
 
     Private Sub mnuGraphClassReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGraphClassReport.Click
+        frmSelectYearTerm.PastStudent = True
         frmSelectYearTerm.Tag = "Class Performance"
         frmSelectYearTerm.Text = "Show Class Performance Graph"
         frmSelectYearTerm.Show()
     End Sub
 
     Private Sub mnuGraphSubjectReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGraphSubjectReport.Click
+        frmSelectSubjectTermYear.PastStudent = True
         frmSelectSubjectTermYear.Tag = "Subject Performance"
         frmSelectSubjectTermYear.Text = "Show Subject Performance Graph"
         frmSelectSubjectTermYear.Show()
     End Sub
 
     Private Sub tsbCummulativeRec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCummulativeRec.Click
+        frmSelectYearTerm.PastStudent = True
         frmSelectYearTerm.Tag = "Cummulative"
         frmSelectYearTerm.Text = "Find Cummulative Record"
         frmSelectYearTerm.Show()
     End Sub
 
     Private Sub tsbTerminalReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbTerminalReports.Click
+        frmSelectYearTerm.PastStudent = True
         frmSelectYearTerm.Tag = "Terminal Report"
         frmSelectYearTerm.Show()
     End Sub

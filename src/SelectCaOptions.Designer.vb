@@ -259,11 +259,11 @@ Partial Class SelectCAOptions
     End Sub
     Friend WithEvents tlpSubjects As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents lsbSubjectSelected As System.Windows.Forms.ListBox
-    Friend WithEvents cboClass As System.Windows.Forms.ComboBox
+    Public WithEvents cboClass As System.Windows.Forms.ComboBox
     Friend WithEvents tlpSubject As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents btnContinue As System.Windows.Forms.Button
-    Friend WithEvents txtSubject As System.Windows.Forms.TextBox
-    Friend WithEvents txtSubjectID As System.Windows.Forms.TextBox
+    Public WithEvents txtSubject As System.Windows.Forms.TextBox
+    Public WithEvents txtSubjectID As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents txtRoll As System.Windows.Forms.TextBox
     Friend WithEvents rdoReport As System.Windows.Forms.RadioButton
@@ -272,5 +272,5 @@ Partial Class SelectCAOptions
     Friend WithEvents rdoConverted As System.Windows.Forms.RadioButton
     Friend WithEvents rdoStudentView As System.Windows.Forms.RadioButton
     Friend WithEvents rdoSBA As System.Windows.Forms.RadioButton
-    Friend WithEvents lblsubjecttype As System.Windows.Forms.Label
+    Public WithEvents lblsubjecttype As System.Windows.Forms.Label
 End Class

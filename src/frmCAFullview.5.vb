@@ -211,7 +211,7 @@ Partial Public Class frmCAFullview
                     ' housename and programme.
                     Do While readerObject.Read
                         housename = DBGetText(readerObject.Item("housename"))
-                        programme = CStr(DBGetInteger(readerObject.Item("program_name")))
+                        programme = DBGetText(readerObject.Item("program_name"))
                     Loop
 
                     readerObject.Close()

@@ -450,7 +450,7 @@ Partial Public Class frmCAFullview
         Dim PercentageID As Integer
         Try
             ' Reads the weighting scheme ID stored with this subject's saved scores for the chosen
-            ' term, year and class. The subject and class come from the SelectCAOptions form.
+            ' term, year and class. The subject and class come from the dialog that opened the view.
             strSQL = "SELECT TOP(1) Program As Percentage from ContinuousAssessment where subject=" & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass)
             dtrResults = CreateReader(strSQL)
             ' If no row matches, PercentageID stays 0.

@@ -2,6 +2,12 @@ Option Compare Text
 Imports System.Data.SqlClient
 Partial Public Class frmCAFullview
     Inherits System.Windows.Forms.Form
+    ''' <summary>
+    ''' The dialog that opened this view: SelectCAOptions, or frmFindCA, which sets itself here for
+    ''' Find. The class and subject read through this name are the ones picked there (late bound,
+    ''' so those controls are Public on both dialogs).
+    ''' </summary>
+    Friend SelectCAOptions As Object = My.Forms.SelectCAOptions
 
     Private Sub frmCAFullview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

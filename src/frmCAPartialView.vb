@@ -3,12 +3,18 @@ Option Compare Text
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Score entry form for the class, subject, term and year chosen on SelectCAOptions. When Tag is
+''' Score entry form for the class, subject, term and year chosen on SelectCAOptions (or frmFindCA). When Tag is
 ''' "ReadOnly" it reads CAPastStudents and the past-student views instead of Continuousassessment
 ''' and the current views, and Load disables Save.
 ''' </summary>
 Public Class frmCAPartialView
     Dim el As New ErrorLogger
+    ''' <summary>
+    ''' The dialog that opened this view: SelectCAOptions, or frmFindCA, which sets itself here for
+    ''' Find. The class and subject read through this name are the ones picked there (late bound,
+    ''' so those controls are Public on both dialogs).
+    ''' </summary>
+    Friend SelectCAOptions As Object = My.Forms.SelectCAOptions
 
     'GETTING CONTINUOUS ASSESSMENT PERCENTAGES
     Dim Percentage1 As Decimal
@@ -139,6 +145,11 @@ Public Class frmCAPartialView
         ' Must run before the queries below, since they all filter on cboAcademicYear.Text.
         GetAcademicYear()
         GetCAPercentage()
+        ' From the find screen, the term and year are the ones picked there.
+        If Me.Tag = "Find" Then
+            cboAcademicYear.Text = frmFindCA.cboAcademicYear.Text
+            cboTerm.Text = frmFindCA.cboTerm.Text
+        End If
 
         lblClass.Text = SelectCAOptions.cboClass.Text
         lblTeacher.Text = General.LoggedInUserName

@@ -245,9 +245,9 @@ Partial Class frmFindCA
     Friend WithEvents rdoFull As System.Windows.Forms.RadioButton
     Friend WithEvents txtRoll As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents txtSubjectID As System.Windows.Forms.TextBox
-    Friend WithEvents cboClass As System.Windows.Forms.ComboBox
-    Friend WithEvents txtSubject As System.Windows.Forms.TextBox
+    Public WithEvents txtSubjectID As System.Windows.Forms.TextBox
+    Public WithEvents cboClass As System.Windows.Forms.ComboBox
+    Public WithEvents txtSubject As System.Windows.Forms.TextBox
     Friend WithEvents btnContinue As System.Windows.Forms.Button
     Friend WithEvents tlpSubject As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Label3 As System.Windows.Forms.Label

@@ -144,14 +144,19 @@ ErrorHandler:
         If rdoFull.Checked = True Then
             frmCAFullview.Text = "Find Continuous Assessment"
             frmCAFullview.Tag = "Find"
+            frmCAFullview.SelectCAOptions = Me
             frmCAFullview.Show()
         End If
 
-        If rdoReport.Checked = True Then frmReportView.Show()
+        If rdoReport.Checked = True Then
+            frmReportView.SelectCAOptions = Me
+            frmReportView.Show()
+        End If
 
         If rdoSummary.Checked = True Then
             frmCAPartialView.Text = "Find Continuous Assessment"
             frmCAPartialView.Tag = "Find"
+            frmCAPartialView.SelectCAOptions = Me
             frmCAPartialView.Show()
         End If
     End Sub

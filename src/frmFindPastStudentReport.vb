@@ -231,8 +231,11 @@ Public Class frmFindPastStudentReport
         Dim rr3 As Boolean
         Dim objvalue As Object
         Try
-            strsql = "SELECT * FROM vwStudentClass WHERE studentid=" & General.DBText(StudentID)
-            objDataReader = General.CreateReader(strsql)
+            ' A past student is in OldStudents, with the class and programme the student left with.
+            Dim cmd As New SqlClient.SqlCommand("SELECT student_ID AS studentid,LastName,FirstName,middlenames,ClassName,no_on_roll,Program_name,ParentID FROM OldStudents" &
+                " INNER JOIN class ON OldStudents.class=class.classID LEFT OUTER JOIN programs ON OldStudents.program=programs.id WHERE student_ID=@id", General.HyperplusDB, General.HoldTransaction)
+            cmd.Parameters.AddWithValue("@id", StudentID)
+            objDataReader = cmd.ExecuteReader()
 
             Do Until objDataReader.Read = False
 
@@ -251,13 +254,13 @@ Public Class frmFindPastStudentReport
             objDataReader.Close()
             objDataReader = Nothing
 
-            strsql = "SELECT Stu_ParentID FROM vwStudentFather WHERE Stu_ParentID=" & General.DBText(lblParentID.Text)
+            strsql = "SELECT Stu_ParentID FROM tblFather WHERE Stu_ParentID=" & General.DBText(lblParentID.Text)
             objDataReader = General.CreateReader(strsql)
             rr1 = objDataReader.HasRows
             objDataReader.Close()
             objDataReader = Nothing
 
-            strsql = "SELECT Stu_ParentID FROM vwStudentMother WHERE Stu_ParentID=" & General.DBText(lblParentID.Text)
+            strsql = "SELECT Stu_ParentID FROM tblMother WHERE Stu_ParentID=" & General.DBText(lblParentID.Text)
             objDataReader = General.CreateReader(strsql)
             rr2 = objDataReader.HasRows
             objDataReader.Close()
@@ -270,7 +273,7 @@ Public Class frmFindPastStudentReport
             objDataReader = Nothing
 
             If rr1 Then
-                strsql = "SELECT F_Title,FatherFirstName,FatherLastName,F_PostalAddress FROM vwStudentFather WHERE Stu_ParentID=" & General.DBText(lblParentID.Text)
+                strsql = "SELECT F_Title,FatherFirstName,FatherLastName,F_PostalAddress FROM tblFather WHERE Stu_ParentID=" & General.DBText(lblParentID.Text)
                 objDataReader = General.CreateReader(strsql)
                 Do Until objDataReader.Read = False
 
@@ -283,7 +286,7 @@ Public Class frmFindPastStudentReport
                 objDataReader.Close()
                 objDataReader = Nothing
             ElseIf rr2 Then
-                strsql = "SELECT M_Title,MotherFirstName,MotherLastName,M_PostalAddress FROM vwStudentMother WHERE Stu_ParentID=" & General.DBText(lblParentID.Text)
+                strsql = "SELECT M_Title,MotherFirstName,MotherLastName,M_PostalAddress FROM tblMother WHERE Stu_ParentID=" & General.DBText(lblParentID.Text)
                 objDataReader = General.CreateReader(strsql)
                 Do Until objDataReader.Read = False
 

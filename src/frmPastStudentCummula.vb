@@ -36,6 +36,9 @@ Public Class frmPastStudentCummula
         ' Only the "Individual" mode loads a student when the form opens, using the ID shown on
         ' frmSelectYearTerm. Otherwise the form waits for a search.
         If Me.Tag = "Individual" Then
+            lblStudentID.Text = frmSelectYearTerm.lblStudentID.Text
+            lblStudentName.Text = OldStudentInformation.txtLastName.Text & " " & OldStudentInformation.txtFirstname.Text
+            lblClass.Text = frmSelectYearTerm.lblClass.Text
             StudentSubjectCount(frmSelectYearTerm.lblStudentID.Text)
             StudentSubject(frmSelectYearTerm.lblStudentID.Text)
             GetDistinctAcademicYear(frmSelectYearTerm.lblStudentID.Text)

@@ -5,6 +5,12 @@ Imports System.Data.SqlClient
 Public Class frmReportView
     'Error logging 
     Private el As New ErrorLogger
+    ''' <summary>
+    ''' The dialog that opened this view: SelectCAOptions, or frmFindCA, which sets itself here for
+    ''' Find. The class and subject read through this name are the ones picked there (late bound,
+    ''' so those controls are Public on both dialogs).
+    ''' </summary>
+    Friend SelectCAOptions As Object = My.Forms.SelectCAOptions
     'Variables to store the different percentage weights used in continuous assessment 
     Private Percentage1 As Decimal
     Private Percentage2 As Decimal

@@ -7,6 +7,8 @@ Public Class frmSelectSubjectTermYear
     Dim ReportArray(,) As Object = New Object(0, 0) {}
     Dim IntCounter As Integer
     Dim intPercentage As Integer = 30
+    ''' <summary>Set by OldStudentInformation: its past student's class, with the marks archived in CAPastStudents.</summary>
+    Friend PastStudent As Boolean
 
     Dim grade1 As String
     Dim grade2 As String
@@ -77,7 +79,7 @@ Public Class frmSelectSubjectTermYear
         Me.Icon = My.Resources.elnetec
         Call GetSubject()
         Call GetAcademicYear()
-        lblClass.Text = EditStudentInfo.cboClass.Text
+        lblClass.Text = If(PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).Text
     End Sub
     Private Sub GetAcademicYear()
         Dim ssql As String
@@ -145,9 +147,9 @@ L0:
         Dim srdr As SqlDataReader
 
         Try
-            ' Class comes from EditStudentInfo's selection, so that form must still be loaded with
-            ' a class chosen.
-            ssql = "SELECT Overalltotalpercentage,FirstName,MiddleNames,LastName FROM vwStudentCA WHERE Class = " & DBNum(EditStudentInfo.cboClass.SelectedValue) & " AND Subject = " & DBCombo(cboSubject) & " AND Academicyear = " & DBText(cboAcademicYear.Text) & " AND Term = " & DBText(cboTerm.Text)
+            ' Class comes from the selection of the student screen that opened this form, so that
+            ' form must still be loaded with a class chosen.
+            ssql = "SELECT Overalltotalpercentage,FirstName,MiddleNames,LastName FROM " & If(PastStudent, "vwPastStudentCA", "vwStudentCA") & " WHERE Class = " & DBNum(If(PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).SelectedValue) & " AND Subject = " & DBCombo(cboSubject) & " AND Academicyear = " & DBText(cboAcademicYear.Text) & " AND Term = " & DBText(cboTerm.Text)
             srdr = CreateReader(ssql)
             Dim i As Integer
             While srdr.Read = True
@@ -218,7 +220,7 @@ L0:
         Try
             Dim ssql As String
             Dim srdr As SqlDataReader
-            ssql = "SELECT Count(*) As IntCounter from Continuousassessment WHERE Subject=" & DBCombo(cboSubject) & " AND Term=" & DBText(cboTerm.Text) & " AND Class=" & DBNum(EditStudentInfo.cboClass.SelectedValue) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & ""
+            ssql = "SELECT Count(*) As IntCounter from " & If(PastStudent, "CAPastStudents", "Continuousassessment") & " WHERE Subject=" & DBCombo(cboSubject) & " AND Term=" & DBText(cboTerm.Text) & " AND Class=" & DBNum(If(PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).SelectedValue) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & ""
             srdr = CreateReader(ssql)
             Do While srdr.Read
                 IntCounter = srdr("IntCounter").ToString()

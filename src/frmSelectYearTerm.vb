@@ -111,19 +111,24 @@ Public Class frmSelectYearTerm
     ''' This comes from no_on_roll in GetStudentDetails and is saved as text with every print row.
     ''' </summary>
     Private ClassSize As Integer
+    ''' <summary>
+    ''' Set by OldStudentInformation: the student and class are its past student's, and the marks
+    ''' are those archived in CAPastStudents.
+    ''' </summary>
+    Friend PastStudent As Boolean
 
 
     ''' <summary>
-    ''' The student ID and class come from the EditStudentInfo default instance, so that form must
-    ''' already hold the chosen student. The year list is made distinct and sorted in ascending
+    ''' The student ID and class come from the student screen that opened this form (EditStudentInfo,
+    ''' or OldStudentInformation for a past student). The year list is made distinct and sorted in ascending
     ''' order.
     ''' </summary>
     Private Sub selectclass_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = Theme
         On Error GoTo L0
-        lblStudentID.Text = EditStudentInfo.txtStudent_ID.Text
-        lblClass.Text = EditStudentInfo.cboClass.Text
+        lblStudentID.Text = If(PastStudent, OldStudentInformation.txtStudent_ID, EditStudentInfo.txtStudent_ID).Text
+        lblClass.Text = If(PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).Text
         Dim sq1U As String = "SELECT distinct academicyear FROM year ORDER BY academicyear asc"
         Dim dr1U As SqlDataReader = CreateReader(sq1U)
         While dr1U.Read
@@ -145,7 +150,7 @@ L0:
         ' the form just closes.
         If Me.Tag = "Terminal Report" Then
             ClearDataGridViewContent()
-            GetStudentDetails(EditStudentInfo.txtStudent_ID.Text)
+            GetStudentDetails(lblStudentID.Text)
             GetGradeSystem("")
             If General.SHS Then
                 CreateCoreEntry()
@@ -166,8 +171,9 @@ L0:
             ReportBuiltinViewer.Tag = "StudentTerminalReport"
             ReportBuiltinViewer.Show()
         ElseIf Me.Tag = "Cummulative" Then
-            CummulativeRecordStudents.Tag = "Individual"
-            CummulativeRecordStudents.Show()
+            ' Only OldStudentInformation asks for this: the past student's record, which reads lblStudentID.
+            frmPastStudentCummula.Tag = "Individual"
+            frmPastStudentCummula.Show()
         ElseIf Me.Tag = "Class Performance" Then
             frmBroadSheetGraph.ShowDialog()
         End If
@@ -204,7 +210,7 @@ L0:
                 ' Attendance and OutOf come from the hidden labels filled by GetAttendance.
                 ' Conduct, interest and remarks keep their designer text "." when GetConduct finds
                 ' no row.
-                strSQL = "INSERT INTO PrintStudentReport (StudentName,StudentID,StudentClass,Term,AcademicYear,Subject,ClassScore,ExamSource,TotalScore,Grade,Position,Remark,Programme,ClassSize,PostalAddress,Attendance,OutOf,Conduct,Interest,TeacherRemarks,HeadMasterRemarks,ParentName) VALUES (" & DBText(StudentName) & "," & DBText(lblStudentID.Text) & "," & DBText(lblClass.Text) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBText(strSubject) & "," & DBText(classts) & "," & DBText(exam) & "," & DBText(totalscore) & "," & DBText(grade) & "," & DBText(position) & "," & DBText(strRemark) & "," & DBText(EditStudentInfo.cboProgramme.Text) & "," & DBText(CStr(ClassSize)) & "," & DBText(EditStudentInfo.txtPostalAddress.Text) & "," & DBNum(lblAttendance.Text) & "," & DBNum(lblOutOf.Text) & "," & DBText(lblConduct.Text) & "," & DBText(lblInterest.Text) & "," & DBText(lblClassTeacherRemark.Text) & "," & DBText(lblHeadMasterRemarks.Text) & "," & DBText(ParentName) & ")"
+                strSQL = "INSERT INTO PrintStudentReport (StudentName,StudentID,StudentClass,Term,AcademicYear,Subject,ClassScore,ExamSource,TotalScore,Grade,Position,Remark,Programme,ClassSize,PostalAddress,Attendance,OutOf,Conduct,Interest,TeacherRemarks,HeadMasterRemarks,ParentName) VALUES (" & DBText(StudentName) & "," & DBText(lblStudentID.Text) & "," & DBText(lblClass.Text) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBText(strSubject) & "," & DBText(classts) & "," & DBText(exam) & "," & DBText(totalscore) & "," & DBText(grade) & "," & DBText(position) & "," & DBText(strRemark) & "," & DBText(If(PastStudent, OldStudentInformation.cboProgramme, EditStudentInfo.cboProgramme).Text) & "," & DBText(CStr(ClassSize)) & "," & DBText(If(PastStudent, OldStudentInformation.txtPostalAddress, EditStudentInfo.txtPostalAddress).Text) & "," & DBNum(lblAttendance.Text) & "," & DBNum(lblOutOf.Text) & "," & DBText(lblConduct.Text) & "," & DBText(lblInterest.Text) & "," & DBText(lblClassTeacherRemark.Text) & "," & DBText(lblHeadMasterRemarks.Text) & "," & DBText(ParentName) & ")"
                 ExecuteSQLReturn(strSQL)
             Next
             Cursor = Cursors.Default
@@ -229,7 +235,7 @@ L0:
         Dim dr As SqlDataReader = Nothing
         Try
             'get student details
-            Dim strSQL As String = "SELECT LastName,FirstName,middlenames,ParentID,no_on_roll FROM vwStudentClass WHERE student_id=" & DBText(StudentID)
+            Dim strSQL As String = "SELECT LastName,FirstName,middlenames,ParentID,no_on_roll FROM " & If(PastStudent, "OldStudents INNER JOIN class ON OldStudents.class=class.classID", "vwStudentClass") & " WHERE student_id=" & DBText(StudentID)
 
             dr = CreateReader(strSQL)
             While dr.Read
@@ -245,7 +251,7 @@ L0:
             dr.Close()
             dr = Nothing
             'get student's class
-            strSQL = "SELECT className FROM vwStudentCA WHERE student_id=" & DBText(StudentID) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text)
+            strSQL = "SELECT className FROM " & If(PastStudent, "vwPastStudentCA", "vwStudentCA") & " WHERE student_id=" & DBText(StudentID) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text)
             dr = CreateReader(strSQL)
             While dr.Read
                 lblClass.Text = DBGetText(dr.Item("ClassName"))
@@ -254,13 +260,13 @@ L0:
             dr = Nothing
 
             'check table
-            strSQL = "SELECT Stu_ParentID FROM vwStudentFather WHERE Stu_ParentID=" & DBText(ParentID)
+            strSQL = "SELECT Stu_ParentID FROM tblFather WHERE Stu_ParentID=" & DBText(ParentID)
             dr = CreateReader(strSQL)
             Dim test As Boolean = dr.HasRows
             dr.Close()
             dr = Nothing
 
-            strSQL = "SELECT Stu_ParentID FROM vwStudentMother WHERE Stu_ParentID=" & DBText(ParentID)
+            strSQL = "SELECT Stu_ParentID FROM tblMother WHERE Stu_ParentID=" & DBText(ParentID)
             dr = CreateReader(strSQL)
             Dim test1 As Boolean = dr.HasRows
             dr.Close()
@@ -274,7 +280,7 @@ L0:
 
             'get ParentName
             If test = True Then
-                strSQL = "SELECT F_Title,FatherFirstName,FatherLastName,F_PostalAddress FROM vwStudentFather WHERE Stu_ParentID=" & DBText(ParentID)
+                strSQL = "SELECT F_Title,FatherFirstName,FatherLastName,F_PostalAddress FROM tblFather WHERE Stu_ParentID=" & DBText(ParentID)
                 dr = CreateReader(strSQL)
                 While dr.Read
                     ParentName = DBGetText(dr.Item("FatherFirstName")) & " " & DBGetText(dr.Item("FatherLastName"))
@@ -283,7 +289,7 @@ L0:
                 dr.Close()
                 dr = Nothing
             ElseIf test1 = True Then
-                strSQL = "SELECT M_Title,MotherFirstName,MotherLastName,M_PostalAddress FROM vwStudentMother WHERE Stu_ParentID=" & DBText(ParentID)
+                strSQL = "SELECT M_Title,MotherFirstName,MotherLastName,M_PostalAddress FROM tblMother WHERE Stu_ParentID=" & DBText(ParentID)
                 dr = CreateReader(strSQL)
                 While dr.Read
                     ParentName = DBGetText(dr.Item("MotherFirstName")) & " " & DBGetText(dr.Item("MOtherLastName"))
@@ -476,6 +482,7 @@ L0:
            "dbo.continuousassessment.Totalclassscore,dbo.continuousassessment.ID,dbo.continuousassessment.overalltotalpercentage,dbo.continuousassessment.endoftermscorepercentage,dbo.continuousassessment.TotalClassScorePercentage,dbo.continuousassessment.Program,dbo.continuousassessment.positions,dbo.subject.subjectname,dbo.subject.category,dbo.Student.student_ID FROM dbo.continuousassessment " & _
             "INNER JOIN dbo.Student ON dbo.continuousassessment.Student_ID = dbo.Student.student_ID " & _
             "INNER JOIN dbo.subject ON dbo.continuousassessment.Subject = dbo.subject.subjectID WHERE dbo.Student.student_id = " & DBText(lblStudentID.Text) & " AND academicyear = " & DBText(cboAcademicYear.Text) & " AND term = " & DBText(cboTerm.Text) & " order by category asc"
+            If PastStudent Then strSQL = strSQL.Replace("dbo.continuousassessment", "dbo.CAPastStudents").Replace("dbo.Student", "dbo.OldStudents")
             dr = CreateReader(strSQL)
             While dr.Read
 
