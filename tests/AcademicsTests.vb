@@ -16,7 +16,8 @@ Public Class AcademicsTests
         End Using
     End Sub
 
-    ''' <summary>Signed in, the database updated as System Setup > Update Database does, and a class ACA 1 of two pupils taking ACA Maths.</summary>
+    ''' <summary>Signed in, the database updated as System Setup > Update Database does, a class ACA 1 of two pupils taking ACA Maths in
+    ''' programme ACA GENERAL, and past student ACA009 of ACA 1 with a father and an archived ACA Maths mark of 70, as a graduation leaves them.</summary>
     Private Shared Sub Ready()
         SignedIn()
         If classID <> 0 Then Return
@@ -33,9 +34,12 @@ Public Class AcademicsTests
         classID = CInt(Query("SELECT ClassID FROM CLASS WHERE ClassName='ACA 1'").Rows(0)(0))
         subjectID = CInt(Query("SELECT SubjectID FROM SUBJECT WHERE SubjectName='ACA Maths'").Rows(0)(0))
         Exec("UPDATE SUBJECT SET stage=@p0 WHERE SubjectID=@p1", CStr(classID), subjectID)
+        Exec("INSERT INTO programs(program_name) VALUES('ACA GENERAL')")
         For Each id In {"ACA001", "ACA002"}
-            Exec("INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS,ResidenceType,Nationality,House) VALUES(@p0,'Ama',@p1,@p2,1,1,'0244000001',1,1,1); INSERT INTO studentsubject SELECT @p0,SubjectID FROM SUBJECT WHERE SubjectName LIKE 'ACA %'", id, "Pupil" & id, classID)
+            Exec("INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS,ResidenceType,Nationality,House,program) SELECT @p0,'Ama',@p1,@p2,1,1,'0244000001',1,1,1,id FROM programs WHERE program_name='ACA GENERAL'; INSERT INTO studentsubject SELECT @p0,SubjectID FROM SUBJECT WHERE SubjectName LIKE 'ACA %'", id, "Pupil" & id, classID)
         Next
+        Exec("INSERT INTO OldStudents(student_ID,firstname,lastname,class,parentid,noofyears,program) SELECT 'ACA009','Esi','PupilACA009',@p0,'PACA009',3,id FROM programs WHERE program_name='ACA GENERAL'; INSERT INTO oldstudentsubject VALUES('ACA009',@p1); INSERT INTO tblFather(stu_ParentID,fatherfirstname,fatherlastname) VALUES('PACA009','Kwame','PupilACA009');" &
+             "INSERT INTO CAPastStudents(ID,Student_ID,Subject,Class,Term,AcademicYear,overalltotalpercentage,endoftermscorepercentage,TotalClassScorePercentage) VALUES(900,'ACA009',@p1,@p0,@p2,@p3,70,50,20)", classID, subjectID, General.CurrentTerm, General.CurrentAcademicYear)
     End Sub
 
 
@@ -66,12 +70,13 @@ Public Class AcademicsTests
                 v.cboPercentageType.SelectedIndex = 0
                 v.dgvCAs.Rows(0).Cells("colClassTest1").Value = "9"
                 v.dgvCAs.Rows(0).Cells("colExamination").Value = "80"
-                v.btnSave.PerformClick()
+                Click(v.btnSave)
                 Assert.Contains("Scores saved", Messages)
-                Dim row = Query("SELECT endoftermscorepercentage,overalltotalpercentage,positions FROM ContinuousAssessment WHERE Student_ID='ACA001' AND Subject=@p0", subjectID).Rows(0)
+                Dim row = Query("SELECT endoftermscorepercentage,overalltotalpercentage,positions,Programme FROM ContinuousAssessment WHERE Student_ID='ACA001' AND Subject=@p0", subjectID).Rows(0)
                 Assert.Equal(48D, CDec(row(0)))
                 Assert.Equal(51D, CDec(row(1)))
                 Assert.Equal(1, CInt(row(2)))
+                Assert.Equal("ACA GENERAL", row(3))
                 v.Close()
             End Sub)
     End Sub
@@ -149,6 +154,9 @@ Public Class AcademicsTests
         Run(Sub()
                 Ready()
                 EnterMarks()
+                ' The CA entry dialog is left at ACA English; Find picks ACA Maths.
+                ChooseCA(Function(c) c.rdoFull, "ACA English")
+                MyProject.Forms.frmCAFullview.Close()
                 MyProject.Forms.frmMainForm.mnuFindCA.PerformClick()
                 Pump()
                 Dim f = MyProject.Forms.frmFindCA
@@ -157,12 +165,21 @@ Public Class AcademicsTests
                 f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 1")
                 CType(f.tlpSubject.Controls(subjectID.ToString()), RadioButton).Checked = True
                 f.rdoFull.Checked = True
-                f.btnContinue.PerformClick()
+                Click(f.btnContinue)
                 Pump()
                 Dim v = MyProject.Forms.frmCAFullview
+                Assert.Equal("ACA Maths", v.lblSub.Text)
                 Assert.Equal(80D, CDec(v.dgvCAs.Rows(0).Cells("colExamination").Value))
                 Assert.False(v.tsbSave.Enabled)
                 v.Close()
+                f.rdoSummary.Checked = True
+                Click(f.btnContinue)
+                Pump()
+                Dim p = MyProject.Forms.frmCAPartialView
+                Assert.Equal(General.CurrentTerm, p.cboTerm.Text)
+                Assert.Equal("ACA Maths", p.lblSubject.Text)
+                Assert.Equal(80D, CDec(p.dgvCA.Rows(0).Cells("colExam").Value))
+                p.Close()
                 f.Close()
             End Sub)
     End Sub
@@ -357,7 +374,6 @@ Public Class AcademicsTests
     Public Sub J29_PastStudentReportIsFoundAndPrinted()
         Run(Sub()
                 Ready()
-                Exec("INSERT INTO OldStudents(student_ID,firstname,lastname,class) VALUES('ACA009','Esi','PupilACA009',@p0); INSERT INTO CAPastStudents(ID,Student_ID,Subject,Class,Term,AcademicYear,overalltotalpercentage,endoftermscorepercentage,TotalClassScorePercentage) VALUES(900,'ACA009',@p1,@p0,@p2,@p3,70,50,20)", classID, subjectID, General.CurrentTerm, General.CurrentAcademicYear)
                 MyProject.Forms.frmMainForm.frmPastStudentReport.PerformClick()
                 Pump()
                 Dim f = MyProject.Forms.frmFindPastStudentReport
@@ -368,36 +384,45 @@ Public Class AcademicsTests
                 f.btnSearchID.PerformClick()
                 f.lsbStudent.Items(0).Selected = True
                 Pump()
-                f.tsbPrint.PerformClick()
+                Click(f.tsbPrint)
                 Pump()
                 Dim viewer = MyProject.Forms.ReportBuiltinViewer
                 Assert.Equal("elneTec.ReportTerminal.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
-                Assert.Contains(CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)(), Function(r) r.ItemArray.Contains("ACA009") AndAlso r.ItemArray.Contains("ACA Maths"))
+                Dim row = CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)().First(Function(r) r.ItemArray.Contains("ACA Maths"))
+                Assert.Equal({"PupilACA009 Esi ", "ACA 1", "ACA GENERAL", "Kwame PupilACA009"}, {row("StudentName"), row("StudentClass"), row("Programme"), row("ParentName")})
                 viewer.Close()
                 f.Close()
             End Sub)
     End Sub
 
+    ''' <summary>Opens Students > Student Info > Past Students and loads past student ACA009.</summary>
+    Private Shared Function PastStudentScreen() As OldStudentInformation
+        MyProject.Forms.frmMainForm.ViewStudentsPast.PerformClick()
+        Pump()
+        Dim o = MyProject.Forms.OldStudentInformation
+        o.rtbIndexNo.Text = "ACA009"
+        Click(o.btnSearchID)
+        o.lsbStudent.Items(0).Selected = True
+        Pump()
+        Return o
+    End Function
+
     <Fact>
-    Public Sub J30_J31_J24_GraphsAndOneStudentsCumulativeRecord()
+    Public Sub J30_J31_J24_PastStudentsGraphsAndCumulativeRecord()
         Run(Sub()
                 Ready()
-                EnterMarks()
-                MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
-                Pump()
-                Dim f = MyProject.Forms.EditStudentInfo
-                f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 1")
-                f.mnuGraphSubjectReport.PerformClick()
+                Dim o = PastStudentScreen()
+                o.mnuGraphSubjectReport.PerformClick()
                 Pump()
                 Dim s = MyProject.Forms.frmSelectSubjectTermYear
                 s.cboSubject.SelectedIndex = s.cboSubject.FindStringExact("ACA Maths")
                 s.cboAcademicYear.Text = General.CurrentAcademicYear
                 s.cboTerm.Text = General.CurrentTerm
-                s.btnSubmit.PerformClick()
+                Click(s.btnSubmit)
                 Pump()
                 Dim viewer = MyProject.Forms.ReportBuiltinViewer
                 Assert.Equal("elneTec.ReportSubjectGraph.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
-                Assert.Contains(CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)(), Function(r) r.ItemArray.Contains("PupilACA001 Ama "))
+                Assert.Contains(CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)(), Function(r) r.ItemArray.Contains("PupilACA009 Esi "))
                 viewer.Close()
                 s.Close()
                 Dim names As New List(Of String)
@@ -405,24 +430,25 @@ Public Class AcademicsTests
                                                   names.AddRange(DirectCast(g.ClassReportGraph, DataSet).Tables("ClassReport").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("StudentName"))))
                                                   g.Close()
                                               End Sub)
-                f.mnuGraphClassReport.PerformClick()
+                o.mnuGraphClassReport.PerformClick()
                 Pump()
                 Dim y = MyProject.Forms.frmSelectYearTerm
                 y.cboAcademicYear.Text = General.CurrentAcademicYear
                 y.cboTerm.Text = General.CurrentTerm
-                y.btnSubmit.PerformClick()
-                Assert.Contains("PupilACA001 Ama ", names)
-                f.rtbIndexNo.Text = "ACA001"
-                f.btnSearchID.PerformClick()
-                f.lsbStudent.Items(0).Selected = True
+                Click(y.btnSubmit)
+                Assert.Contains("PupilACA009 Esi ", names)
+                Click(o.tsbCummulativeRec)
                 Pump()
-                f.tsbCummulative.PerformClick()
+                y = MyProject.Forms.frmSelectYearTerm
+                y.cboAcademicYear.Text = General.CurrentAcademicYear
+                y.cboTerm.Text = General.CurrentTerm
+                Click(y.btnSubmit)
                 Pump()
-                Dim cu = MyProject.Forms.CummulativeRecordStudents
-                Assert.Equal("ACA001", cu.lblStudentID.Text)
-                Assert.Contains(cu.dgvCummulative.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value) = "ACA Maths")
+                Dim cu = MyProject.Forms.frmPastStudentCummula
+                Assert.Equal("ACA009", cu.lblStudentID.Text)
+                Assert.Equal(70D, CDec(cu.dgvCummulative.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "ACA Maths").Cells(1).Value))
                 cu.Close()
-                f.Close()
+                o.Close()
             End Sub)
     End Sub
 
@@ -482,36 +508,31 @@ Public Class AcademicsTests
                 s.cboAcademicYear.Text = General.CurrentAcademicYear
                 s.cboTerm.Text = General.CurrentTerm
                 s.lsbStudent.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "ACA001").Selected = True
-                Assert.Equal("ACA Maths", s.cboSubject1.Text)
-                Assert.Equal(48D, CDec(s.rtbExamScore1.Text))
+                ' The subjects take the slots in the order their marks were saved.
+                Dim slot As Integer = Enumerable.Range(1, 9).First(Function(i) s.Controls.Find("cboSubject" & i, True)(0).Text = "ACA Maths")
+                Assert.Equal(48D, CDec(s.Controls.Find("rtbExamScore" & slot, True)(0).Text))
                 s.Close()
             End Sub)
     End Sub
 
     <Fact>
-    Public Sub J26_TerminalReportIsPrintedFromTheStudentsScreen()
+    Public Sub J26_PastStudentsTerminalReportIsPrintedFromTheStudentsScreen()
         Run(Sub()
                 Ready()
-                EnterMarks()
-                MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
-                Pump()
-                Dim f = MyProject.Forms.EditStudentInfo
-                f.rtbIndexNo.Text = "ACA001"
-                f.btnSearchID.PerformClick()
-                f.lsbStudent.Items(0).Selected = True
-                Pump()
-                f.tsbTerminalReports.PerformClick()
+                Dim o = PastStudentScreen()
+                Click(o.tsbTerminalReports)
                 Pump()
                 Dim y = MyProject.Forms.frmSelectYearTerm
                 y.cboAcademicYear.Text = General.CurrentAcademicYear
                 y.cboTerm.Text = General.CurrentTerm
-                y.btnSubmit.PerformClick()
+                Click(y.btnSubmit)
                 Pump()
                 Dim viewer = MyProject.Forms.ReportBuiltinViewer
                 Assert.Equal("elneTec.ReportTerminal.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
-                Assert.Contains(CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)(), Function(row) row.ItemArray.Contains("ACA001") AndAlso row.ItemArray.Contains("ACA Maths"))
+                Dim row = CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)().First(Function(r) r.ItemArray.Contains("ACA Maths"))
+                Assert.Equal({"ACA009", "PupilACA009 Esi ", "70", "Kwame PupilACA009"}, {row("StudentID"), row("StudentName"), row("TotalScore"), row("ParentName")})
                 viewer.Close()
-                f.Close()
+                o.Close()
             End Sub)
     End Sub
 
