@@ -3,9 +3,9 @@ Option Compare Text
 Imports System.Data.SqlClient
 
 ''' <summary>
-''' Score entry form for the class, subject, term and year chosen on SelectCAOptions (or frmFindCA). When Tag is
-''' "ReadOnly" it reads CAPastStudents and the past-student views instead of Continuousassessment
-''' and the current views, and Load disables Save.
+''' Score entry form for the class, subject, term and year chosen on SelectCAOptions (or
+''' frmFindCA). When Tag is "ReadOnly" it reads CAPastStudents and the past-student views instead
+''' of Continuousassessment and the current views, and Load disables Save.
 ''' </summary>
 Public Class frmCAPartialView
     Dim el As New ErrorLogger

@@ -120,8 +120,8 @@ Public Class frmSelectYearTerm
 
     ''' <summary>
     ''' The student ID and class come from the student screen that opened this form (EditStudentInfo,
-    ''' or OldStudentInformation for a past student). The year list is made distinct and sorted in ascending
-    ''' order.
+    ''' or OldStudentInformation for a past student). The year list is made distinct and sorted in
+    ''' ascending order.
     ''' </summary>
     Private Sub selectclass_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
