@@ -24,7 +24,8 @@ Public Class Receipt
         lsbStudent.Columns.Add("Name", 200)
         Dim panel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown}
         panel.Controls.AddRange(New Control() {cboClass, lsbStudent, lblStudentID, lblName, New Label With {.Text = "Amount due"}, rtbAmountDue,
-            New Label With {.Text = "Amount paid"}, rtbAmountPaid, cboDescription, dtpReceivedDate, btnPreview})
+            New Label With {.Text = "Amount paid"}, rtbAmountPaid, cboDescription, dtpReceivedDate,
+            New Label With {.Text = "Payment mode: cash / cheque / postal order / pay-in slip", .AutoSize = True}, txtCash, txtCheque, txtPostalOrder, txtPayInSlip, btnPreview})
         Controls.Add(panel)
     End Sub
 
@@ -80,6 +81,8 @@ Public Class Receipt
         Else
             frmReceiptPreview.Tag = "New"
             frmReceiptPreview.ShowDialog()
+            ' What is due after the payment, as when the student is picked again.
+            lsbStudent_SelectedIndexChanged(lsbStudent, EventArgs.Empty)
         End If
     End Sub
 End Class

@@ -164,10 +164,10 @@ Public Class frmAddToStudentBill
 
             Bill.EditBillAccepted = True
 
-            ' Cells 4 and 5 hold the table column names for this fee's name and amount, so the
+            ' Cells 3 and 4 hold the table column names for this fee's name and amount, so the
             ' edit writes back to the same slot.
-            FName = Bill.dgvFees.CurrentRow.Cells(4).Value
-            Famount = Bill.dgvFees.CurrentRow.Cells(5).Value
+            FName = Bill.dgvFees.CurrentRow.Cells(3).Value
+            Famount = Bill.dgvFees.CurrentRow.Cells(4).Value
 
             ' The amount is written as typed, and no negation is applied here.
             SQL = "UPDATE tblStudentBill SET " & FName & "=" & DBText(txtFeeName.Text) & ", " & Famount & "=" _

@@ -569,6 +569,8 @@ Public Class frmFeedingLedger
                     GetCredit(lblStudentID.Text)
                     CalculateBalance(lblStudentID.Text)
                 End If
+                frmPrintReceiptForStudentLedger.Ledger = Me
+                frmPrintReceiptForStudentLedger.PaymentTable = "tblFeedingfeesPaid"
                 frmPrintReceiptForStudentLedger.Show()
                 TransactionCommit()
             Catch ex As Exception

@@ -77,8 +77,8 @@ Public Class frmFullPayment
 
     ''' <summary>
     ''' Lists students whose view balance is exactly 0. Any non-empty FilterType adds the class
-    ''' filter from cboSelectClass. Rows are numbered from 1 by a local counter. Totals are not
-    ''' accumulated here, so the buttons show the zeros set by the caller.
+    ''' filter from cboSelectClass. Rows are numbered from 1 by a local counter. The totals are
+    ''' accumulated here and shown by the caller.
     ''' </summary>
     Private Sub GetFullPayment(ByVal FilterType As String)
         Dim strSQL As String
@@ -123,6 +123,10 @@ Public Class frmFullPayment
                     .Cells(5).Value = DBGetDecimal(rstList("AmountPaid"))
                     .Cells(6).Value = DBGetDecimal(rstList("bursary"))
                     .Cells(7).Value = DBGetDecimal(rstList("balance"))
+                    _TotalBill += DBGetDecimal(rstList("feedue"))
+                    _TotalPaid += DBGetDecimal(rstList("AmountPaid"))
+                    _TotalBursary += DBGetDecimal(rstList("bursary"))
+                    _TotalBalance += DBGetDecimal(rstList("balance"))
                 End With
 
                 dgvArrears.Rows.Add(DGVRows)
@@ -1231,6 +1235,7 @@ Public Class frmFullPayment
                     _TotalBill += DBGetDecimal(rst("feedue"))
                     _TotalPaid += DBGetDecimal(rst("AmountPaid"))
                     _TotalBursary += DBGetDecimal(rst("bursary"))
+                    _TotalBalance += .Cells(7).Value
                 End With
                 dgvArrears.Rows.Add(DgvRows)
                 cnt = cnt + 1
@@ -1252,8 +1257,7 @@ Public Class frmFullPayment
             Exit Sub
         End Try
         ' Runs only when the Try finished, since the Catch exits the sub. colBalance already holds
-        ' absolute values here. _TotalBalance is not added to in this method, so btnTotalBalance
-        ' shows the 0 set at the top.
+        ' absolute values here, and _TotalBalance is their sum.
         notworking.Text = FormatNumber(CalculateTotalBalance, -1)
         AmountFee = CalculateTotalBill()
         btnTotalBill.Text = FormatNumber(_TotalBill, 2, , , TriState.True)

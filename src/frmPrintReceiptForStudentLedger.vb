@@ -3,15 +3,20 @@ Public Class frmPrintReceiptForStudentLedger
     Dim el As New ErrorLogger
     Dim bytBLOBData() As Byte
     Dim imgDataNew As Byte
+    ' Set by the ledger that opens this form: the ledger itself, whose lblFeeID names the payment, and
+    ' that ledger's payments table.
+    Friend Ledger As Form, PaymentTable As String
 
 
     Private Sub GetPaymentDetails()
         Dim strSQL As String
         Dim strData As SqlClient.SqlDataReader
+        ' Each ledger is a form of its own type, so its labels are found by name.
+        Dim ledgerText = Function(name As String) Ledger.Controls.Find(name, True)(0).Text
         Try
             ' CLng throws if the ledger's fee ID is not numeric; the catch logs it and the labels
             ' keep their designer text.
-            strSQL = "SELECT * FROM feesPaid WHERE ID=" & CLng(frmStudentGeneralLedger.lblFeeID.Text)
+            strSQL = "SELECT * FROM " & PaymentTable & " WHERE ID=" & CLng(ledgerText("lblFeeID"))
             strData = CreateReader(strSQL)
 
             ' If several rows match, the last row's values stay; if none match, nothing is filled.
@@ -25,18 +30,18 @@ Public Class frmPrintReceiptForStudentLedger
                 lblCurrency.Text = "GHANA CEDIS"
                 lblDate.Text = DBGetText(strData("PaymentDate"))
                 lblNarration.Text = DBGetText(strData("ItemName"))
-                lblPaymentMode.Text = DBGetText(strData("ReceiptNo"))
+                lblPaymentMode.Text = DBGetText(strData("paymentType"))
                 lblPayTo.Text = LoggedInUserName
-                lblTerm.Text = DBGetText(strData("ReceiptNo"))
+                lblTerm.Text = CurrentTerm
                 lblCustomerCode.Text = DBGetText(strData("StudentID"))
             Loop
             strData.Close()
             strData = Nothing
             ' These come from the open ledger form, not the query, and are skipped if the read
             ' fails.
-            lblReceivedForm.Text = frmStudentGeneralLedger.lblStudentName.Text
-            lblStudentName.Text = frmStudentGeneralLedger.lblStudentName.Text
-            lblClass.Text = frmStudentGeneralLedger.lblClass.Text
+            lblReceivedForm.Text = ledgerText("lblStudentName")
+            lblStudentName.Text = ledgerText("lblStudentName")
+            lblClass.Text = ledgerText("lblClass")
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim str As String

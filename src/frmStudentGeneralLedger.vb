@@ -767,6 +767,8 @@ Public Class frmStudentGeneralLedger
                     CalculateBalance(lblStudentID.Text)
                 End If
 
+                frmPrintReceiptForStudentLedger.Ledger = Me
+                frmPrintReceiptForStudentLedger.PaymentTable = "feesPaid"
                 frmPrintReceiptForStudentLedger.Show()
 
                 General.TransactionCommit()

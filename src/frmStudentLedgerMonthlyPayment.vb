@@ -486,13 +486,16 @@ Public Class frmStudentLedgerMonthlyPayment
     ''' </summary>
     Private Sub dgvGeneralLedger_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvGeneralLedger.CellClick
         If dgvGeneralLedger.CurrentCell.ColumnIndex = 8 Then
+            Dim paidOn As Date
             If (dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value) IsNot Nothing Then
-                UpdateFeePaidDate(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value, dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colDate").Value)
+                ' The date is the ledger's dd-mm-yyyy text (CONVERT style 105), read as the other ledgers read it, not in the machine's culture.
+                paidOn = DateTime.ParseExact(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colDate").Value, {"dd/MM/yyyy", "d/M/yyyy", "dd-MM-yyyy"}, System.Globalization.DateTimeFormatInfo.InvariantInfo, System.Globalization.DateTimeStyles.None)
+                UpdateFeePaidDate(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value, paidOn)
             End If
             If (dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value) IsNot Nothing Then
                 ' UpdateFeePaid commits its own transaction before the bill adjustments below run,
                 ' so those adjustments are not part of it.
-                UpdateFeePaid(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value, dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colCredit").Value, dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colDate").Value)
+                UpdateFeePaid(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value, dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colCredit").Value, paidOn)
                 ' colCredit holds the edited amount and colOriginalAmount holds the amount as
                 ' loaded. Swapping them reverses the sign of the adjustment.
                 UpdateBillIntblStudentBill(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colCredit").Value, dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colOriginalAmount").Value)
@@ -502,6 +505,8 @@ Public Class frmStudentLedgerMonthlyPayment
                 GetCredit(lblStudentID.Text)
                 CalculateBalance(lblStudentID.Text)
             End If
+            frmPrintReceiptForStudentLedger.Ledger = Me
+            frmPrintReceiptForStudentLedger.PaymentTable = "feesPaid"
             frmPrintReceiptForStudentLedger.Show()
         End If
     End Sub

@@ -543,6 +543,8 @@ Public Class frmTransportLedger
 
                 End If
 
+                frmPrintReceiptForStudentLedger.Ledger = Me
+                frmPrintReceiptForStudentLedger.PaymentTable = "tblTransportfeesPaid"
                 frmPrintReceiptForStudentLedger.Show()
 
                 TransactionCommit()

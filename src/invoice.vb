@@ -57,7 +57,7 @@ L0:
         Dim sql As String = "SELECT student_id, firstname,middlenames,lastname FROM student WHERE class='" & Replace(Trim(classname), "'", "''") & "'" & " ORDER BY lastname asc"
         Dim rs As SqlDataReader = General.CreateReader(sql)
         While rs.Read
-            Dim Student_ID As Integer = rs("student_id")
+            Dim Student_ID As String = rs("student_id")
             Dim FName As String = rs("firstname")
             Dim LName As String = rs("lastname")
 
@@ -308,7 +308,7 @@ L0:
             ' FirstTerm, SecondTerm and ThirdTerm are never set in this method, so they go in as
             ' the Integer default 0.
             SQL = "INSERT INTO feesPaid (itemname,unitprice,quantity, TotalPrice,paymentdate,studentID,receiptno,itemcode,FirstTerm,SecondTerm, ThirdTerm, PaymentType) VALUES (" & General.DBText(itemName) & "," & General.DBNum(CStr(unitPrice)) & "," & General.DBNum(CStr(Quantity)) & _
-                "," & General.DBNum(CStr(currentTotalPrice)) & "," & General.DBDate(dateofSale) & "," & General.DBNum(studentID) & "," & General.DBNum(receiptnumber) & "," & General.DBText(itemcode) & "," & General.DBNum(CStr(FirstTerm)) & "," & General.DBNum(CStr(SecondTerm)) & "," & General.DBNum(CStr(ThirdTerm)) & "," & General.DBText("Invoice") & ")"
+                "," & General.DBNum(CStr(currentTotalPrice)) & "," & General.DBDate(dateofSale) & "," & General.DBText(studentID) & "," & General.DBNum(receiptnumber) & "," & General.DBText(itemcode) & "," & General.DBNum(CStr(FirstTerm)) & "," & General.DBNum(CStr(SecondTerm)) & "," & General.DBNum(CStr(ThirdTerm)) & "," & General.DBText("Invoice") & ")"
             ' Each row is its own statement. An error jumps to L0, leaving rows already inserted
             ' in place and skipping UpdateBill and UpdateReceiptNo.
             General.ExecuteSQLReturn(SQL)
@@ -338,7 +338,7 @@ L0:
     Private Function UpdateBill() As Boolean
         On Error GoTo L0
         Dim amountDue As Integer
-        Dim RSql As String = "SELECT amountpaid FROM Totalbill where studentid=" & General.DBNum(txtStudentID.Text)
+        Dim RSql As String = "SELECT amountpaid FROM Totalbill where studentid=" & General.DBText(txtStudentID.Text)
         Dim rs As SqlDataReader = General.CreateReader(RSql)
         ' If the student has no Totalbill row, amountDue stays 0 and the UPDATE below changes
         ' nothing.
@@ -353,7 +353,7 @@ L0:
         Dim sales As Decimal = amountDue + General.DBNum(txtAmountDue.Text)
         On Error GoTo L0
         Me.Cursor = Cursors.WaitCursor
-        SQL = "UPDATE Totalbill SET amountpaid =" & General.DBNum(CStr(sales)) & " where studentid=" & General.DBNum(txtStudentID.Text)
+        SQL = "UPDATE Totalbill SET amountpaid =" & General.DBNum(CStr(sales)) & " where studentid=" & General.DBText(txtStudentID.Text)
         General.ExecuteSQL(SQL)
         Me.Cursor = Cursors.Default
         Return True

@@ -64,14 +64,26 @@ Public Class BillingTests
     <Fact>
     Public Sub J61_StudentsTermBillIsShownAndPrinted()
         Run(Sub()
-                ApplyTuition()
+                Ready()
+                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 61', 'Yes'); " &
+                      "INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL061', 'Efua', 'Edit', 2, Nationality, (SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 61'), house, 1 FROM Student WHERE student_ID=@p0; " &
+                      "INSERT INTO tblStudentBill (StudentID, Term, AcademicYear, ColName1, Col1) VALUES ('BIL061', 'FIRST TERM', @p1, 'TUITION', 500); INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL061', 500, 0)", student, CurrentAcademicYear)
                 MyProject.Forms.frmMainForm.tsbBill.PerformClick()
                 Dim f As Bill = MyProject.Forms.Bill
                 Pick(f.cboAcademicYear, CurrentAcademicYear)
                 Pick(f.cboTerm, "FIRST TERM")
-                Pick(f.cboClass, "BILLING 1")
+                Pick(f.cboClass, "BILLING 61")
                 f.lsbStudent.Items(0).Selected = True
-                Assert.Contains(f.dgvFees.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("colFeeName").Value) = "TUITION")
+                Dim tuition = f.dgvFees.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colFeeName").Value) = "TUITION")
+                OnForm(Of frmAddToStudentBill)(Sub(a)
+                                                   a.cboScholarship.SelectedIndex = 0
+                                                   a.txtAmount.Text = "450"
+                                                   Click(a.tsbSave)
+                                               End Sub)
+                f.dgvFees.CurrentCell = tuition.Cells(8)
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(8, tuition.Index)})
+                Assert.Equal(450D, CDec(Query("SELECT Col1 FROM tblStudentBill WHERE StudentID='BIL061'").Rows(0)(0)))
+                Assert.Equal(450D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL061'").Rows(0)(0)))
                 f.tsbPrint.PerformClick()
                 Dim report = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
                 Assert.Equal("elneTec.ReportBill.rdlc", report.ReportEmbeddedResource)
@@ -112,6 +124,10 @@ Public Class BillingTests
         Return CType(MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).ToList
     End Function
 
+    Private Shared Function Total(ByVal grid As DataGridView, ByVal column As Integer) As Decimal
+        Return grid.Rows.Cast(Of DataGridViewRow).Sum(Function(r) CDec(If(r.Cells(column).Value, 0D)))
+    End Function
+
     <Fact>
     Public Sub J70_PaymentStatusListsTheBilledStudentAndPrints()
         Run(Sub()
@@ -121,26 +137,50 @@ Public Class BillingTests
                 Pick(f.cboacadyear, CurrentAcademicYear)
                 Pick(f.cboterm, "FIRST TERM")
                 Assert.True(Shown(f.dgvArrears, student))
+                Assert.Equal(Total(f.dgvArrears, 7), CDec(f.btnTotalBalance.Text))
                 f.tsbPrint.PerformClick()
                 Assert.Equal("elneTec.ReportFeeStatus.rdlc", MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.ReportEmbeddedResource)
                 MyProject.Forms.ReportBuiltinViewer.Close()
+                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 70', 'Yes'); INSERT INTO Student (student_ID, firstname, lastname, class) SELECT 'BIL070', 'Esi', 'Paid', MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 70'; " &
+                      "INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL070', 70, 70)")
+                f.rdbStatus.Checked = True
+                Pick(f.cboStatus, "Full Payment")
+                Assert.True(Shown(f.dgvArrears, "BIL070"))
+                Assert.Equal(Total(f.dgvArrears, 4), CDec(f.btnTotalBill.Text))
+                Assert.Equal(Total(f.dgvArrears, 5), CDec(f.btnTotalPaid.Text))
                 f.Close()
             End Sub)
     End Sub
 
+    ''' <summary>Clicks the save icon (column 8) of a ledger's payment row, which opens that payment's receipt for reprinting.</summary>
+    Private Shared Function Reprint(ByVal grid As DataGridView, ByVal receipt As String) As frmPrintReceiptForStudentLedger
+        ClickCell(grid, grid.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells("colReceiptNo").Value) = receipt), 8)
+        Return MyProject.Forms.frmPrintReceiptForStudentLedger
+    End Function
+
     <Fact>
     Public Sub J71_StudentLedgerShowsTheBillAndPrints()
         Run(Sub()
-                ApplyTuition()
+                Paid("7101", 100D)
                 MyProject.Forms.frmMainForm.tsbStudentLedger.PerformClick()
                 Dim f As frmStudentGeneralLedger = MyProject.Forms.frmStudentGeneralLedger
-                Pick(f.cboSelectClass, "BILLING 1")
-                f.lsbStudent.Items(0).Selected = True
+                Pick(f.cboSelectClass, "BILLING 2")
+                f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = payer).Selected = True
                 ClickOn(f.lsbStudent)
                 Assert.True(Shown(f.dgvGeneralLedger, "500.00"))
                 f.tsbPrint.PerformClick()
-                Assert.Contains(ReportRows(), Function(r) CStr(r("StudentID")) = student AndAlso r("Debit") IsNot DBNull.Value AndAlso CDec(r("Debit")) = 500D)
+                Assert.Contains(ReportRows(), Function(r) CStr(r("StudentID")) = payer AndAlso r("Debit") IsNot DBNull.Value AndAlso CDec(r("Debit")) = 500D)
                 MyProject.Forms.ReportBuiltinViewer.Close()
+                Dim copy = Reprint(f.dgvGeneralLedger, "7101")
+                Dim report As Microsoft.Reporting.WinForms.LocalReport = Nothing
+                OnForm(Of ReportBuiltinViewer)(Sub(v)
+                                                   report = v.ReportContent.LocalReport
+                                                   v.Close()
+                                               End Sub)
+                Click(copy.btnPrint)
+                Assert.Equal("7101", Parameter(report, "ReceiptNo"))
+                Assert.Equal("BILLING 2", Parameter(report, "Class"))
+                copy.Close()
                 f.Close()
             End Sub)
     End Sub
@@ -245,6 +285,7 @@ Public Class BillingTests
                     f.btnPreview.PerformClick()
                     Assert.Contains("Fee Saved", Messages)
                     Assert.Equal("elneTec.ReportReceipt.rdlc", report.ReportEmbeddedResource)
+                    Assert.Equal("Cash///", Parameter(report, "PaymentMode"))
                     f.Close()
                 Next
                 Assert.Equal({150D, 50D}, Query("SELECT unitprice FROM feesPaid WHERE StudentID=@p0 ORDER BY ID", student).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))))
@@ -414,6 +455,10 @@ Public Class BillingTests
                 ClickOn(f.lsbStudent)
                 Assert.True(Shown(f.dgvGeneralLedger, "7201"))
                 Assert.Contains(f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow), Function(r) Convert.ToString(r.Cells(2).Value).StartsWith("TOTAL FEE AMOUNT DUE FOR SECOND TERM"))
+                Dim copy = Reprint(f.dgvGeneralLedger, "7201")
+                Assert.Equal("7201", copy.lblReceiptNumber.Text)
+                Assert.Equal("150.00", copy.lblAmount.Text)
+                copy.Close()
                 f.Close()
             End Sub)
     End Sub
@@ -447,12 +492,15 @@ Public Class BillingTests
                 Dim f As Receipt = MyProject.Forms.Receipt
                 Pick(f.cboClass, "BILLING 2")
                 f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = payer).Selected = True
+                Dim due As Decimal = CDec(f.rtbAmountDue.Text)
                 f.btnPreview.PerformClick()
                 f.rtbAmountPaid.Text = "300"
                 f.btnPreview.PerformClick()
                 Assert.Contains("Please supply amount been paid", Messages)
                 Assert.Contains("Please selected receipt description", Messages)
                 Pick(f.cboDescription, "Being payment of school fees J67")
+                Assert.Same(f, f.txtCheque.FindForm())
+                f.txtCheque.Text = "Cheque"
                 Dim report As Microsoft.Reporting.WinForms.LocalReport = Nothing
                 OnForm(Of frmReceiptPreview)(Sub(p) p.btnPrint.PerformClick())
                 OnForm(Of ReportBuiltinViewer)(Sub(v)
@@ -463,8 +511,12 @@ Public Class BillingTests
                 Assert.Equal("elneTec.ReportReceipt.rdlc", report.ReportEmbeddedResource)
                 Assert.Equal("300", Parameter(report, "AmountReceived"))
                 Assert.Equal(payer, Parameter(report, "StudentID"))
+                Assert.Equal(CurrentTerm, Parameter(report, "Term"))
+                Assert.Equal("Cash/Cheque//", Parameter(report, "PaymentMode"))
                 Assert.Equal(300D, CDec(Query("SELECT unitprice FROM feesPaid WHERE StudentID=@p0 AND itemname='Being payment of school fees J67'", payer).Rows(0)(0)))
                 Assert.Equal(paid + 300D, CDec(Query("SELECT amountpaid FROM Totalbill WHERE studentid=@p0", payer).Rows(0)(0)))
+                Assert.Equal(due - 300D, CDec(f.rtbAmountDue.Text))
+                Assert.Equal("", f.rtbAmountPaid.Text)
                 f.Close()
             End Sub)
     End Sub

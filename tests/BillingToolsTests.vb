@@ -209,7 +209,7 @@ Public Class BillingToolsTests
     <Fact>
     Public Sub J85_ItemsAreInvoicedToAStudent()
         Run(Sub()
-                Student("8585", "", 0D, "BILL TOOLS 85")
+                Student("S85", "", 0D, "BILL TOOLS 85")
                 Query("INSERT INTO otherfees (feecode, fee_name, amount, feetype) VALUES ('B85', 'UNIFORM J85', 45, 'ITEMS')")
                 Dim receipt As Integer = CInt(Query("SELECT MAX(receiptno) FROM receipt").Rows(0)(0))
                 Dim f As invoice = MyProject.Forms.invoice
@@ -226,13 +226,13 @@ Public Class BillingToolsTests
                 Dim since As Date = Now
                 f.tsbPrint.PerformClick()
                 Dim page As String = ReportsTests.Printed(since, "UNIFORM J85")
-                Assert.Contains("Customer: 8585", page)
+                Assert.Contains("Customer: S85", page)
                 Assert.Contains("Receipt #: " & receipt, page)
                 Assert.Equal(receipt + 1, CInt(Query("SELECT MAX(receiptno) FROM receipt").Rows(0)(0)))
-                Dim paid = Query("SELECT totalprice, paymenttype FROM feesPaid WHERE StudentID='8585'")
+                Dim paid = Query("SELECT totalprice, paymenttype FROM feesPaid WHERE StudentID='S85'")
                 Assert.Equal("Invoice", paid.Rows(0)("paymenttype"))
                 Assert.Equal(90D, CDec(paid.Rows(0)("totalprice")))
-                Assert.Equal(90D, CDec(Query("SELECT amountpaid FROM Totalbill WHERE studentid='8585'").Rows(0)(0)))
+                Assert.Equal(90D, CDec(Query("SELECT amountpaid FROM Totalbill WHERE studentid='S85'").Rows(0)(0)))
                 f.Close()
             End Sub)
     End Sub

@@ -243,18 +243,29 @@ Public Class ReportsTests
                 SignedIn()
                 Query("INSERT INTO CLASS(ClassName,ISSHOW) VALUES ('Rpt Class 92','Yes')")
                 Query("INSERT INTO Student(student_ID,firstname,lastname,class,sex,ResidenceType,Nationality,House) VALUES ('RPT-92','Yaw','Payer',@p0,1,1,1,1)", Id("SELECT ClassID FROM CLASS WHERE ClassName=@p0", "Rpt Class 92"))
-                Query("INSERT INTO feesPaid(StudentID,ReceiptNo,itemname,unitprice,totalprice,chequeamount,PaymentDate,ReceivedBy) VALUES ('RPT-92','RCPT-92','Tuition',250,250,0,@p0,'ADMIN')", Today)
+                Query("INSERT INTO ReceiptDescription (DescriptionText) VALUES ('Tuition J92')")
+                ' Today's fee taken at Accounts > Receive Fees, then today's cash book.
+                MyProject.Forms.frmMainForm.mnuReceipt.PerformClick()
+                Dim r92 = MyProject.Forms.Receipt
+                r92.cboClass.SelectedIndex = r92.cboClass.FindStringExact("Rpt Class 92")
+                r92.lsbStudent.Items(0).Selected = True
+                r92.rtbAmountPaid.Text = "250"
+                r92.cboDescription.SelectedIndex = r92.cboDescription.FindStringExact("Tuition J92")
+                OnForm(Of frmReceiptPreview)(Sub(p) Click(p.btnPrint))
+                OnForm(Of ReportBuiltinViewer)(Sub(v) v.Close())
+                Click(r92.btnPreview)
+                r92.Close()
+                Dim receipt As String = CStr(Query("SELECT ReceiptNo FROM feesPaid WHERE StudentID='RPT-92'").Rows(0)(0))
                 MyProject.Forms.frmMainForm.mnuDailyCashBook.PerformClick()
                 Dim f = MyProject.Forms.frmDailyCashBook
-                f.dtpStartDate.Value = Today.AddDays(-1)
+                f.dtpStartDate.Value = Today
                 f.dtpEndDate.Value = Today
                 f.btnSearch.PerformClick()
-                Assert.Contains(f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(2).Value) = "RCPT-92")
+                Assert.Contains(f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(2).Value) = receipt)
                 f.btnPrint.PerformClick()
                 Dim report = Shown(MyProject.Forms.ReportBuiltinViewer, MyProject.Forms.ReportBuiltinViewer.ReportContent)
                 Assert.Equal("elneTec.ReportDailyCashBook.rdlc", report.Item1)
-                Dim row = report.Item3.Rows.Cast(Of DataRow).Single(Function(r) r("ReceiptNo").ToString() = "RCPT-92")
-                Assert.Equal("Payer Yaw", row("StudentName"))
+                Dim row = report.Item3.Rows.Cast(Of DataRow).Single(Function(r) r("ReceiptNo").ToString() = receipt AndAlso r("StudentName").ToString() = "Payer Yaw")
                 Assert.Equal(250D, CDec(row("UnitPrice")))
                 f.Close()
             End Sub)

@@ -450,6 +450,7 @@ Public Class TransportTests
                     ClickOn(g, "OnCellClick", New DataGridViewCellEventArgs(8, 1))
                     Assert.Equal(50D, CDec(g.Rows(1).Cells("colCredit").Value))
                     Assert.Equal(50D, Held(g.Rows(g.RowCount - 1).Cells("colBalance")))
+                    Assert.Equal("R101", MyProject.Forms.frmPrintReceiptForStudentLedger.lblReceiptNumber.Text)
                     MyProject.Forms.frmPrintReceiptForStudentLedger.Close()
                     f.Close()
                 Next
