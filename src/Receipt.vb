@@ -19,7 +19,7 @@ Public Class Receipt
 
     Public Sub New()
         Text = "Receive Fees"
-        Size = New Size(640, 560)
+        Size = New Size(640, 640)
         lsbStudent.Columns.Add("Student ID", 90)
         lsbStudent.Columns.Add("Name", 200)
         Dim panel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown}
