@@ -518,8 +518,8 @@ Public Class ReportBuiltinViewer
                     Lc.DataSources.Add(ReportSource)
                 Case "FeedingFeeReceived"
 
-                    ' BETWEEN includes both the start and the end dates.
-                    Dim stmt As String = "Select * From tblFeedingFeePaid WHERE  (PaidDate BETWEEN " & DBDate(frmReportFeedingFee.dtpStartDate.Value) & " AND " & DBDate(frmReportFeedingFee.dtpEndDate.Value) & ") ORDER BY PaidDate ASC"
+                    ' The termly receipts of the range frmReportFeedingFeeTermly searched, as its grid lists them.
+                    Dim stmt As String = frmReportFeedingFeeTermly.lblSqlText.Text
 
                     Me.ReportContent.ProcessingMode = ProcessingMode.Local
                     Dim Lc As LocalReport = Me.ReportContent.LocalReport
@@ -535,8 +535,8 @@ Public Class ReportBuiltinViewer
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReportType", "Feeding Fee"))
                     ' ToShortDateString keeps only the date part, in the current culture's short
                     ' format.
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("StartDate", frmReportFeedingFee.dtpStartDate.Value.ToShortDateString()))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("EndDate", frmReportFeedingFee.dtpEndDate.Value.ToShortDateString()))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("StartDate", frmReportFeedingFeeTermly.dtpStartDate.Value.ToShortDateString()))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("EndDate", frmReportFeedingFeeTermly.dtpEndDate.Value.ToShortDateString()))
                     Lc.SetParameters(SchoolInfo)
 
                     Dim ReportSource As New ReportDataSource
@@ -572,7 +572,7 @@ Public Class ReportBuiltinViewer
                     Lc.DataSources.Add(ReportSource)
                 Case "TransportationFeeReceived"
 
-                    Dim stmt As String = "Select * From tblTransportationFeePaid WHERE  (PaidDate BETWEEN " & DBDate(frmReportFeedingFee.dtpStartDate.Value) & " AND " & DBDate(frmReportFeedingFee.dtpEndDate.Value) & ") ORDER BY PaidDate ASC"
+                    Dim stmt As String = frmReportFeedingFeeTermly.lblSqlText.Text
 
 
                     Me.ReportContent.ProcessingMode = ProcessingMode.Local
@@ -580,9 +580,8 @@ Public Class ReportBuiltinViewer
 
 
                     ' This case shares the feeding-fee-received layout and data source name. Only
-                    ' the table and the ReportType text differ, so tblTransportationFeePaid must
-                    ' expose the columns that layout expects. The date range is read from
-                    ' frmReportFeedingFee as well.
+                    ' the table and the ReportType text differ, so tblTransportFeesPaid must
+                    ' expose the columns that layout expects.
                     Lc.ReportEmbeddedResource = "elneTec.ReportFeedingFeeReceived.rdlc"
 
                     Dim SchoolInfo As New List(Of Microsoft.Reporting.WinForms.ReportParameter)()
@@ -591,8 +590,8 @@ Public Class ReportBuiltinViewer
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("SchoolLogo", Base64Logo))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("LogoMimeType", "image/jpeg"))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReportType", "Transportation Fee"))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("StartDate", frmReportFeedingFee.dtpStartDate.Value.ToShortDateString()))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("EndDate", frmReportFeedingFee.dtpEndDate.Value.ToShortDateString()))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("StartDate", frmReportFeedingFeeTermly.dtpStartDate.Value.ToShortDateString()))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("EndDate", frmReportFeedingFeeTermly.dtpEndDate.Value.ToShortDateString()))
                     Lc.SetParameters(SchoolInfo)
 
                     Dim ReportSource As New ReportDataSource
@@ -1406,14 +1405,14 @@ Public Class ReportBuiltinViewer
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("SchoolLogo", Base64Logo))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("LogoMimeType", "image/jpeg"))
 
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceiptNo", frmBusFeeReceiptPreview.lblReceivedForm.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceiptNo", ReceiptNumber))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Class", frmBusFeeReceiptPreview.lblClass.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Currency", "GHC"))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceivedFrom", frmBusFeeReceiptPreview.lblReceivedForm.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("PaymentMode", frmBusFeeReceiptPreview.lblPaymentMode.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("AmountReceived", frmBusFeeReceiptPreview.lblAmount.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("AmountInWords", frmBusFeeReceiptPreview.lblAmountWords.Text))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Term", frmBusFeeReceiptPreview.lblTerm.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Term", CurrentTerm))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Narration", frmBusFeeReceiptPreview.lblNarration.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("DateReceived", frmBusFeeReceiptPreview.lblDate.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Balance", frmBusFeeReceiptPreview.lblBalance.Text))
@@ -1452,14 +1451,14 @@ Public Class ReportBuiltinViewer
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("SchoolLogo", Base64Logo))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("LogoMimeType", "image/jpeg"))
 
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceiptNo", frmFeedingReceiptPreview.lblReceivedForm.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceiptNo", ReceiptNumber))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Class", frmFeedingReceiptPreview.lblClass.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Currency", "GHC"))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReceivedFrom", frmFeedingReceiptPreview.lblReceivedForm.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("PaymentMode", frmFeedingReceiptPreview.lblPaymentMode.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("AmountReceived", frmFeedingReceiptPreview.lblAmount.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("AmountInWords", frmFeedingReceiptPreview.lblAmountWords.Text))
-                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Term", frmFeedingReceiptPreview.lblTerm.Text))
+                    SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Term", CurrentTerm))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Narration", frmFeedingReceiptPreview.lblNarration.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("DateReceived", frmFeedingReceiptPreview.lblDate.Text))
                     SchoolInfo.Add(New Microsoft.Reporting.WinForms.ReportParameter("Balance", frmFeedingReceiptPreview.lblBalance.Text))

@@ -589,40 +589,6 @@ Public Class frmFeedingFee
     End Sub
 #End Region
 
-    ''' <summary>
-    ''' Clicking a day cell always asks for the date and overwrites the hidden date for that day.
-    ''' The date picker's value is taken whatever way the dialog was closed.
-    ''' </summary>
-    Private Sub dgvFees_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFees.CellClick
-
-        If dgvFees.CurrentCell.ColumnIndex = 1 Then
-            frmConfirmDate.ShowDialog()
-            ' The date is stored as a DateTime. ConvertToDate later receives it as a String
-            ' through implicit conversion.
-            dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colMonDate").Value = frmConfirmDate.dtpTodayDate.Value
-        End If
-
-        If dgvFees.CurrentCell.ColumnIndex = 2 Then
-            frmConfirmDate.ShowDialog()
-            dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colTuesDate").Value = frmConfirmDate.dtpTodayDate.Value
-        End If
-
-        If dgvFees.CurrentCell.ColumnIndex = 3 Then
-            frmConfirmDate.ShowDialog()
-            dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colWedDate").Value = frmConfirmDate.dtpTodayDate.Value
-        End If
-
-        If dgvFees.CurrentCell.ColumnIndex = 4 Then
-            frmConfirmDate.ShowDialog()
-            dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colThurDate").Value = frmConfirmDate.dtpTodayDate.Value
-        End If
-
-        If dgvFees.CurrentCell.ColumnIndex = 5 Then
-            frmConfirmDate.ShowDialog()
-            dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colFriDate").Value = frmConfirmDate.dtpTodayDate.Value
-        End If
-    End Sub
-
     Private Sub dgvGeneralLedger_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFees.CellEndEdit
 
         If dgvFees.CurrentCell.ColumnIndex <> 0 Then
@@ -851,9 +817,9 @@ Public Class frmFeedingFee
     End Function
 
     ''' <summary>
-    ''' Writes every grid row inside one transaction: a row with an empty colID is inserted, any
-    ''' other row is updated by ID. A day's date is stored only when that day has an amount;
-    ''' otherwise an empty string is stored.
+    ''' Writes every grid row inside one transaction: a row with an empty colID is inserted and
+    ''' takes its new ID, any other row is updated by ID. A day's date is stored only when that
+    ''' day has an amount; otherwise an empty string is stored.
     ''' </summary>
     Private Sub SaveFormData()
         Dim strsql As String
@@ -895,9 +861,9 @@ Public Class frmFeedingFee
 
             If (dgvFees.Rows(R).Cells("colID").Value.ToString() = String.Empty) Then
                 strsql = "INSERT INTO tblFeedingFee (StudentID,StudentName,Term,AcademicYear,Mon,Tue,Wed,Thur,Fri,Date1,Date2,Date3,Date4,Date5," &
-                "TotalFee,AmtPaid,WeekName,Balance,WeekID,EnteredBy) " &
+                "TotalFee,AmtPaid,WeekName,Balance,WeekID,EnteredBy) OUTPUT INSERTED.ID " &
                 "VALUES (" & DBText(lblStudentID.Text) & "," & DBText(lblStudentName.Text) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBNum(dgvFees.Rows(R).Cells("colMonday").Value) & "," & DBNum(dgvFees.Rows(R).Cells("colTuesday").Value) & "," & DBNum(dgvFees.Rows(R).Cells("colWednesday").Value) & "," & DBNum(dgvFees.Rows(R).Cells("colThursday").Value) & "," & DBNum(dgvFees.Rows(R).Cells("colFriday").Value) & "," & DBText(dateMon) & "," & DBText(dateTue) & "," & DBText(dateWed) & "," & DBText(dateThur) & "," & DBText(dateFri) & "," & DBNum(dgvFees.Rows(R).Cells("colTotal").Value) & "," & DBNum(dgvFees.Rows(R).Cells("colAmtPaid").Value) & "," & DBText(dgvFees.Rows(R).Cells("colWeek").Value) & "," & DBText(dgvFees.Rows(R).Cells("colBalance").Value) & "," & DBText(dgvFees.Rows(R).Cells("colWeekID").Value) & "," & DBText(LoggedInUserName) & ")"
-                ExecuteSQL(strsql)
+                dgvFees.Rows(R).Cells("colID").Value = ExecuteSQLReturn(strsql)
 
             Else
                 strsql = "UPDATE tblFeedingFee SET " &

@@ -269,7 +269,7 @@ Public Class frmFeedingReceiptPreview
         Dim Sql As String
         Dim rdr As SqlDataReader
         Try
-            Sql = "SELECT (feedue - amountpaid) AS Balance FROM tblTotalTransportBill WHERE StudentID=" & General.DBText(frmReceiveFeedingFee.lblStudentID.Text)
+            Sql = "SELECT (feedue - amountpaid) AS Balance FROM tblTotalFeedingBill WHERE StudentID=" & General.DBText(frmReceiveFeedingFee.lblStudentID.Text)
             rdr = General.CreateReader(Sql)
             ' The last matching row wins. With no bill row, Balance keeps what it held before, 0
             ' on a fresh form. For example, feedue 500 and amountpaid 350 give 150.
@@ -393,7 +393,7 @@ Public Class frmFeedingReceiptPreview
     End Function
 
     ''' <summary>
-    ''' Adds this payment to the student's row in tblTotalTransportbill, creating the row when none
+    ''' Adds this payment to the student's row in tblTotalFeedingBill, creating the row when none
     ''' exists. On error it rolls back and returns False.
     ''' </summary>
     Private Function UpdateBill() As Boolean
@@ -404,7 +404,7 @@ Public Class frmFeedingReceiptPreview
         Dim strSQLBill As String
 
         Try
-            Sql = "SELECT count(*) as counter FROM tblTotalTransportbill where studentid=" & General.DBText(frmReceiveFeedingFee.lblStudentID.Text)
+            Sql = "SELECT count(*) as counter FROM tblTotalFeedingBill where studentid=" & General.DBText(frmReceiveFeedingFee.lblStudentID.Text)
             rdrPreviousBill = General.CreateReader(Sql)
             ' If several rows match, the last one read wins; with no row the count stays 0.
             While rdrPreviousBill.Read
@@ -414,7 +414,7 @@ Public Class frmFeedingReceiptPreview
             rdrPreviousBill = Nothing
 
             If CheckBillExists > 0 Then
-                Sql = "SELECT amountpaid FROM tblTotalTransportbill where studentid=" & General.DBText(frmReceiveFeedingFee.lblStudentID.Text)
+                Sql = "SELECT amountpaid FROM tblTotalFeedingBill where studentid=" & General.DBText(frmReceiveFeedingFee.lblStudentID.Text)
                 rdrPreviousBill = General.CreateReader(Sql)
                 While rdrPreviousBill.Read
                     PreviousPaid = General.DBGetDecimal(rdrPreviousBill.Item("amountpaid"))
@@ -428,14 +428,14 @@ Public Class frmFeedingReceiptPreview
                 ' A previous 300 plus a payment of 100 stores 400.
                 Dim Val3 As Decimal = System.Convert.ToDouble(PreviousPaid) + Val(frmReceiveFeedingFee.rtbAmountPaid.Text)
                 Me.Cursor = Cursors.WaitCursor
-                strSQLBill = "UPDATE tblTotalTransportbill SET amountpaid =" & General.DBNum(Val3) & " where studentid=" & General.DBText(frmReceiveFeedingFee.lblStudentID.Text)
+                strSQLBill = "UPDATE tblTotalFeedingBill SET amountpaid =" & General.DBNum(Val3) & " where studentid=" & General.DBText(frmReceiveFeedingFee.lblStudentID.Text)
                 General.ExecuteSQL(strSQLBill)
 
             Else 'insert if bill doesnt exist
 
                 ' Runs only when the count above was 0; the first payment creates the bill with
                 ' the amount due as feedue.
-                Sql = "INSERT INTO tblTotalTransportbill (feedue,amountpaid,studentid) " _
+                Sql = "INSERT INTO tblTotalFeedingBill (feedue,amountpaid,studentid) " _
                 & "VALUES (" & General.DBText(frmReceiveFeedingFee.rtbAmountDue.Text) _
                 & "," & General.DBText(frmReceiveFeedingFee.rtbAmountPaid.Text) _
                 & "," & General.DBText(frmReceiveFeedingFee.lblStudentID.Text) & ")"

@@ -117,7 +117,7 @@ Public Class frmReportFeedingFee
     End Sub
 
     Private Sub MyPrintDocument_PrintPage(sender As Object, e As PrintPageEventArgs) Handles MyPrintDocument.PrintPage
-
+        e.HasMorePages = MyDataGridViewPrinter.DrawDataGridView(e.Graphics)
     End Sub
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         ' The preview opens only after the print dialog is confirmed; Cancel returns False and

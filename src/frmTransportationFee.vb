@@ -440,30 +440,6 @@ Public Class frmTransportationFee
     End Sub
 #End Region
 #Region "DataGrid Functions"
-    Private Sub dgvFees_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFees.CellClick
-
-        If dgvFees.CurrentCell.ColumnIndex = 1 Then
-            frmConfirmDate.ShowDialog()
-            dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colMonDate").Value = frmConfirmDate.dtpTodayDate.Value
-        End If
-        If dgvFees.CurrentCell.ColumnIndex = 2 Then
-            frmConfirmDate.ShowDialog()
-            dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colTuesDate").Value = frmConfirmDate.dtpTodayDate.Value
-        End If
-        If dgvFees.CurrentCell.ColumnIndex = 3 Then
-            frmConfirmDate.ShowDialog()
-            dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colWedDate").Value = frmConfirmDate.dtpTodayDate.Value
-        End If
-        If dgvFees.CurrentCell.ColumnIndex = 4 Then
-            frmConfirmDate.ShowDialog()
-            dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colThurDate").Value = frmConfirmDate.dtpTodayDate.Value
-        End If
-        If dgvFees.CurrentCell.ColumnIndex = 5 Then
-            frmConfirmDate.ShowDialog()
-            dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colFriDate").Value = frmConfirmDate.dtpTodayDate.Value
-        End If
-
-    End Sub
     Private Sub dgvGeneralLedger_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFees.CellEndEdit
 
         If dgvFees.CurrentCell.ColumnIndex <> 0 Then
@@ -696,7 +672,7 @@ Public Class frmTransportationFee
             If dgvFees.Rows(i).Cells("colID").Value.ToString = String.Empty Then
                 StrSQL = "INSERT INTO tblTransportationFee (StudentID,StudentName,Term,AcademicYear,Mon,Tue,Wed,Thur," & _
                          "Fri,Date1,Date2,Date3,Date4,Date5,TotalFee,AmtPaid,WeekName,Balance,WeekID,EnteredBy)" & _
-                         " VALUES (" & _
+                         " OUTPUT INSERTED.ID VALUES (" & _
                                   General.DBText(lblStudentID.Text) & "," & _
                                   General.DBText(lblStudentName.Text) & "," & _
                                   General.DBText(cboTerm.Text) & "," & _
@@ -717,7 +693,7 @@ Public Class frmTransportationFee
                                   General.DBText(dgvFees.Rows(i).Cells("colBalance").Value) & "," &
                                   General.DBText(dgvFees.Rows(i).Cells("colWeekID").Value) & "," &
                                   General.DBText(LoggedInUserName) & ")"
-                General.ExecuteSQL(StrSQL)
+                dgvFees.Rows(i).Cells("colID").Value = General.ExecuteSQLReturn(StrSQL)
             Else
                 StrSQL = "UPDATE tblTransportationFee SET WeekID=" & DBText(dgvFees.Rows(i).Cells("colWeekID").Value) & "," & _
                          "StudentID=" & General.DBText(lblStudentID.Text) & "," & _

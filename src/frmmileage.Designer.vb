@@ -121,6 +121,7 @@ Partial Class frmmileage
         'nudMileage
         '
         Me.nudMileage.Location = New System.Drawing.Point(529, 86)
+        Me.nudMileage.Maximum = New Decimal(New Integer() {9999999, 0, 0, 0})
         Me.nudMileage.Name = "nudMileage"
         Me.nudMileage.Size = New System.Drawing.Size(221, 22)
         Me.nudMileage.TabIndex = 9
