@@ -68,6 +68,23 @@ Public Class TransportTests
         Return False
     End Function
 
+    ''' <summary>Clicks a day cell as a user does, confirming each date the form asks for; how many times it asked.</summary>
+    Private Shared Function DatesAsked(ByVal g As DataGridView, ByVal cell As DataGridViewCell) As Integer
+        Dim asked As Integer, open As Boolean = True
+        For i As Integer = 1 To 2
+            OnDialog(Function(d)
+                         If Not open OrElse Not TypeOf d Is frmConfirmDate Then Return False
+                         asked += 1
+                         CType(d, frmConfirmDate).btnOK.PerformClick()
+                         Return True
+                     End Function)
+        Next
+        g.CurrentCell = cell
+        ClickOn(g, "OnCellClick", New DataGridViewCellEventArgs(cell.ColumnIndex, cell.RowIndex))
+        open = False
+        Return asked
+    End Function
+
     ''' <summary>The value the ledgers write into the grid's new-row line (Mono shows that line's defaults instead).</summary>
     Private Shared Function Held(ByVal cell As DataGridViewCell) As Decimal
         Return CDec(GetType(DataGridViewCell).GetField("valuex", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(cell))
@@ -168,10 +185,13 @@ Public Class TransportTests
                 MyProject.Forms.frmDisplayMileage.btnAdd.PerformClick()
                 Dim m As frmmileage = MyProject.Forms.frmmileage
                 FillVehicle(m, "Make J116")
-                Ctl(Of NumericUpDown)(m, "nudMileage").Value = 16
-                Ctl(Of Button)(m, "btnSave").PerformClick()
+                ' Typed key by key into the box (Mono takes its first change for the program's own).
+                For i As Integer = 1 To 5
+                    Ctl(Of NumericUpDown)(m, "nudMileage").Controls.OfType(Of TextBox)().Single().Text = "15200".Substring(0, i)
+                Next
+                Click(Ctl(Of Button)(m, "btnSave"))
                 m.Close()
-                Assert.Equal(16, CInt(Query("SELECT mileage FROM tblMileage WHERE regno='GR 116-J'").Rows(0)(0)))
+                Assert.Equal(15200, CInt(Query("SELECT mileage FROM tblMileage WHERE regno='GR 116-J'").Rows(0)(0)))
                 MyProject.Forms.frmDisplayMileage.Close()
                 Main.mnuDowntime.PerformClick()
                 MyProject.Forms.frmDisplayDownTime.btnAdd.PerformClick()
@@ -271,8 +291,11 @@ Public Class TransportTests
                 Assert.Equal("Feeding Fee Report", f.Text)
                 Assert.Contains("Feeder J103", names(f.dgvGeneralLedger))
                 Assert.DoesNotContain("Rider J112", names(f.dgvGeneralLedger))
-                f.btnPrint.PerformClick()
-                Assert.Equal("elneTec.ReportFeedingFeeReceived.rdlc", MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.ReportEmbeddedResource)
+                Click(f.btnPrint)
+                Dim report As Microsoft.Reporting.WinForms.LocalReport = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
+                Assert.Equal("elneTec.ReportFeedingFeeReceived.rdlc", report.ReportEmbeddedResource)
+                Assert.Equal(Today.AddDays(-1).ToShortDateString(), report.Parameters.First(Function(p) p.Name = "StartDate").Values(0))
+                Assert.Contains("Feeder J103", CType(report.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("receivedfrom"))))
                 MyProject.Forms.ReportBuiltinViewer.Close()
                 f.Close()
                 Main.munTransportTermly.PerformClick()
@@ -287,6 +310,22 @@ Public Class TransportTests
                 w.dtpStartDate.Value = Today.AddDays(-1)
                 w.btnSearch.PerformClick()
                 Assert.Contains(w.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.Value) = "Weekly J103"))
+                Dim since As Date = Now
+                OnDialog(Function(d)
+                             If Not TypeOf d Is PrintPreviewDialog Then Return False
+                             d.BeginInvoke(Sub()
+                                               CType(d, PrintPreviewDialog).Document.Print()
+                                               d.Close()
+                                           End Sub)
+                             Return True
+                         End Function)
+                OnDialog(Function(d)
+                             If d.GetType().Name <> "DialogForm" OrElse d.Text <> "Print" Then Return False
+                             d.BeginInvoke(Sub() d.DialogResult = DialogResult.OK)
+                             Return True
+                         End Function)
+                Click(w.btnPrint)
+                Assert.StartsWith("Feeding Fee Report", ReportsTests.Printed(since, "Weekly J103").Trim())
                 w.Close()
             End Sub)
     End Sub
@@ -399,31 +438,35 @@ Public Class TransportTests
                 Dim f As frmFeedingFee = MyProject.Forms.frmFeedingFee
                 PickPupil(f, "cboClass", "Class J98")
                 Assert.Equal("Wk J98", f.dgvFees.Rows(0).Cells("colWeek").Value)
-                OnForm(Of frmConfirmDate)(Sub(d) d.btnOK.PerformClick())
+                Assert.Equal(1, DatesAsked(f.dgvFees, f.dgvFees.Rows(0).Cells("colMonday")))
                 Assert.False(Typed(f.dgvFees, f.dgvFees.Rows(0).Cells("colMonday"), "30"))
                 Assert.Contains("Daily Feeding Fee cannot be greater", Messages.Last())
                 Assert.True(Typed(f.dgvFees, f.dgvFees.Rows(0).Cells("colMonday"), "10"))
                 Assert.Contains("Feeding Fee Save", Messages)
-                Assert.Equal(10D, CDec(Query("SELECT FeeAmt FROM tblFeedingFeePaid WHERE StudentID='S98' AND PaidDate=@p0", Today).Rows(0)(0)))
-                Assert.Equal(15D, CDec(Query("SELECT Balance FROM tblFeedingFee WHERE StudentID='S98'").Rows(0)(0)))
-                f.btnPrint.PerformClick()
+                Assert.Equal(1, DatesAsked(f.dgvFees, f.dgvFees.Rows(0).Cells("colTuesday")))
+                Assert.True(Typed(f.dgvFees, f.dgvFees.Rows(0).Cells("colTuesday"), "5"))
+                Assert.Equal(15D, CDec(Query("SELECT SUM(FeeAmt) FROM tblFeedingFeePaid WHERE StudentID='S98' AND PaidDate=@p0", Today).Rows(0)(0)))
+                Assert.Equal(10D, CDec(Query("SELECT Balance FROM tblFeedingFee WHERE StudentID='S98'").Rows.Cast(Of DataRow).Single()(0)))
+                Click(f.btnPrint)
                 Dim report As Microsoft.Reporting.WinForms.LocalReport = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
                 Assert.Equal("elneTec.ReportFeedingFee.rdlc", report.ReportEmbeddedResource)
-                Assert.Equal("Wk J98", CType(report.DataSources(0).Value, DataTable).Rows(0)("WeekName"))
+                Assert.Equal("Wk J98", CType(report.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).Single()("WeekName"))
                 MyProject.Forms.ReportBuiltinViewer.Close()
                 f.Close()
                 Main.ReceiveBusFeeToolStripMenuItem.PerformClick()
                 Dim t As frmTransportationFee = MyProject.Forms.frmTransportationFee
                 PickPupil(t, "cboClass", "Class J98")
-                OnForm(Of frmConfirmDate)(Sub(d) d.btnOK.PerformClick())
+                Assert.Equal(1, DatesAsked(t.dgvFees, t.dgvFees.Rows(0).Cells("colMonday")))
                 Assert.True(Typed(t.dgvFees, t.dgvFees.Rows(0).Cells("colMonday"), "5"))
-                t.btnSave.PerformClick()
+                Click(t.btnSave)
                 Assert.Contains("Transportation fee Save", Messages)
+                Click(t.btnSave)
                 Assert.Equal(5D, CDec(Query("SELECT FeeAmt FROM tblTransportationFeePaid WHERE StudentID='S98'").Rows(0)(0)))
-                t.btnPrint.PerformClick()
+                Assert.Equal(1, Query("SELECT * FROM tblTransportationFee WHERE StudentID='S98'").Rows.Count)
+                Click(t.btnPrint)
                 report = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
                 Assert.Equal("elneTec.ReportTransportationFee.rdlc", report.ReportEmbeddedResource)
-                Assert.Equal("Wk J111", CType(report.DataSources(0).Value, DataTable).Rows(0)("WeekName"))
+                Assert.Equal("Wk J111", CType(report.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).Single()("WeekName"))
                 MyProject.Forms.ReportBuiltinViewer.Close()
                 t.Close()
             End Sub)
@@ -483,11 +526,15 @@ Public Class TransportTests
     End Sub
 
     <Fact>
-    Public Sub J100_J107_TermlyReceiveFormsTakeTheParentsNumberFromThePupil()
+    Public Sub J100_J107_TermlyFeedingAndBusFeesAreReceivedOnTheirOwnBillsAndTheReceiptsPrinted()
         Run(Sub()
                 AccountsTests.Ready()
                 NewStudent("S100", "Class J100")
                 Query("UPDATE Student SET PhoneSMS='0244000100' WHERE student_ID='S100'")
+                For Each fee In {"Feeding", "Transport"}
+                    Query("INSERT INTO tblStudent" & fee & "Bill (StudentID,Term,AcademicYear,Col1,BillDate) VALUES ('S100',@p0,@p1,100,@p2)", General.CurrentTerm, General.CurrentAcademicYear, Today)
+                    Query("INSERT INTO tblTotal" & fee & "Bill (studentid,feedue) VALUES ('S100',100)")
+                Next
                 Main.mnuReceiveFeedingFeeTermly.PerformClick()
                 Main.mnuReceiveBusFee.PerformClick()
                 For Each f As Form In {MyProject.Forms.frmReceiveFeedingFee, MyProject.Forms.frmReceiveBusFee}
@@ -495,7 +542,28 @@ Public Class TransportTests
                     cbo.SelectedIndex = cbo.FindStringExact("Class J100")
                     Ctl(Of ListView)(f, "lsbStudent").Items(0).Selected = True
                     Assert.Equal("0244000100", Ctl(Of Label)(f, "lblPhoneSMS").Text)
+                    Ctl(Of ComboBox)(f, "cboDescription").SelectedIndex = 0
+                    Ctl(Of RichTextBox)(f, "rtbAmountPaid").Text = "100"
+                    Dim report As Microsoft.Reporting.WinForms.LocalReport = Nothing
+                    OnDialog(Function(p)
+                                 If Not p.Name.EndsWith("ReceiptPreview") Then Return False
+                                 Ctl(Of CheckBox)(p, "chkSendText").Checked = False
+                                 p.BeginInvoke(Sub() Click(Ctl(Of Button)(p, "btnPrint")))
+                                 Return True
+                             End Function)
+                    OnForm(Of ReportBuiltinViewer)(Sub(v)
+                                                       report = v.ReportContent.LocalReport
+                                                       v.Close()
+                                                   End Sub)
+                    Click(Ctl(Of Button)(f, "btnPreview"))
+                    Assert.True(report IsNot Nothing, String.Join(" | ", Messages))
+                    Dim paid As String = If(TypeOf f Is frmReceiveFeedingFee, "tblFeedingfeesPaid", "tblTransportfeesPaid")
+                    Assert.Equal(Query("SELECT receiptno FROM " & paid & " WHERE StudentID='S100'").Rows(0)(0), report.Parameters.First(Function(r) r.Name = "ReceiptNo").Values(0))
+                    Assert.Equal(General.CurrentTerm, report.Parameters.First(Function(r) r.Name = "Term").Values(0))
                     f.Close()
+                Next
+                For Each fee In {"Feeding", "Transport"}
+                    Assert.Equal(100D, CDec(Query("SELECT amountpaid FROM tblTotal" & fee & "Bill WHERE studentid='S100'").Rows(0)(0)))
                 Next
             End Sub)
     End Sub
