@@ -295,7 +295,7 @@ Public Class TransportTests
                 Dim report As Microsoft.Reporting.WinForms.LocalReport = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
                 Assert.Equal("elneTec.ReportFeedingFeeReceived.rdlc", report.ReportEmbeddedResource)
                 Assert.Equal(Today.AddDays(-1).ToShortDateString(), report.Parameters.First(Function(p) p.Name = "StartDate").Values(0))
-                Assert.Contains("Feeder J103", CType(report.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("receivedfrom"))))
+                Assert.Contains("Feeder J103", CType(report.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).Select(Function(r) r("receivedfrom").ToString()))
                 MyProject.Forms.ReportBuiltinViewer.Close()
                 f.Close()
                 Main.munTransportTermly.PerformClick()
