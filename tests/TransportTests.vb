@@ -99,8 +99,8 @@ Public Class TransportTests
         ClickOn(list)
     End Sub
 
-    ''' <summary>The next print dialog is confirmed or cancelled and the preview closed; True if one was shown.</summary>
-    Private Shared Function PrintPreviewed(ByVal print As Button, ByVal ok As Boolean) As Boolean
+    ''' <summary>The next print dialog is confirmed or cancelled and the preview closed, its pages printed first if asked; True if one was shown.</summary>
+    Private Shared Function PrintPreviewed(ByVal print As Button, ByVal ok As Boolean, Optional ByVal printPages As Boolean = False) As Boolean
         Dim shown As Boolean
         OnDialog(Function(d)
                      If d.GetType().Name <> "DialogForm" OrElse d.Text <> "Print" Then Return False
@@ -110,10 +110,19 @@ Public Class TransportTests
         OnDialog(Function(d)
                      If Not TypeOf d Is PrintPreviewDialog Then Return False
                      shown = True
-                     d.BeginInvoke(Sub() d.Close())
+                     d.BeginInvoke(Sub()
+                                       If printPages Then
+                                           ' As the preview's Print button would (Mono's does not print yet), without Mono's
+                                           ' status dialog, which prints nothing once another preview has been shown.
+                                           Dim doc As Drawing.Printing.PrintDocument = CType(d, PrintPreviewDialog).Document
+                                           doc.PrintController = New Drawing.Printing.StandardPrintController()
+                                           doc.Print()
+                                       End If
+                                       d.Close()
+                                   End Sub)
                      Return True
                  End Function)
-        print.PerformClick()
+        Click(print)
         Return shown
     End Function
 
@@ -311,20 +320,7 @@ Public Class TransportTests
                 w.btnSearch.PerformClick()
                 Assert.Contains(w.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.Value) = "Weekly J103"))
                 Dim since As Date = Now
-                OnDialog(Function(d)
-                             If Not TypeOf d Is PrintPreviewDialog Then Return False
-                             d.BeginInvoke(Sub()
-                                               CType(d, PrintPreviewDialog).Document.Print()
-                                               d.Close()
-                                           End Sub)
-                             Return True
-                         End Function)
-                OnDialog(Function(d)
-                             If d.GetType().Name <> "DialogForm" OrElse d.Text <> "Print" Then Return False
-                             d.BeginInvoke(Sub() d.DialogResult = DialogResult.OK)
-                             Return True
-                         End Function)
-                Click(w.btnPrint)
+                Assert.True(PrintPreviewed(w.btnPrint, True, True))
                 Assert.StartsWith("Feeding Fee Report", ReportsTests.Printed(since, "Weekly J103").Trim())
                 w.Close()
             End Sub)
