@@ -156,7 +156,8 @@ Public Class BillingTests
                 Assert.Equal("FullPayment", MyProject.Forms.frmStudentGeneralLedger.Tag)
                 Assert.Equal(student, MyProject.Forms.frmStudentGeneralLedger.lblStudentID.Text)
                 MyProject.Forms.frmStudentGeneralLedger.Close()
-                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 70', 'Yes'); INSERT INTO Student (student_ID, firstname, lastname, class) SELECT 'BIL070', 'Esi', 'Paid', MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 70'; " &
+                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 70', 'Yes'); INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL070', 'Esi', 'Paid', 1, " &
+                      "(SELECT MAX(id) FROM tblNationality), MAX(ClassID), (SELECT MAX(id) FROM HOUSE), 1 FROM CLASS WHERE ClassName='BILLING 70'; " &
                       "INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL070', 70, 70)")
                 f.rdbStatus.Checked = True
                 Pick(f.cboStatus, "Full Payment")
