@@ -101,8 +101,8 @@ Public Class TransportTests
         ClickOn(list)
     End Sub
 
-    ''' <summary>The next print dialog is confirmed or cancelled and the preview closed, its pages printed first if asked; True if one was shown.</summary>
-    Private Shared Function PrintPreviewed(ByVal print As Button, ByVal ok As Boolean, Optional ByVal printPages As Boolean = False) As Boolean
+    ''' <summary>The next print dialog is confirmed or cancelled and the preview closed; True if one was shown.</summary>
+    Private Shared Function PrintPreviewed(ByVal print As Button, ByVal ok As Boolean) As Boolean
         Dim shown As Boolean
         OnDialog(Function(d)
                      If d.GetType().Name <> "DialogForm" OrElse d.Text <> "Print" Then Return False
@@ -112,16 +112,7 @@ Public Class TransportTests
         OnDialog(Function(d)
                      If Not TypeOf d Is PrintPreviewDialog Then Return False
                      shown = True
-                     d.BeginInvoke(Sub()
-                                       If printPages Then
-                                           ' As the preview's Print button would (Mono's does not print yet), without Mono's
-                                           ' status dialog, which prints nothing once another preview has been shown.
-                                           Dim doc As Drawing.Printing.PrintDocument = CType(d, PrintPreviewDialog).Document
-                                           doc.PrintController = New Drawing.Printing.StandardPrintController()
-                                           doc.Print()
-                                       End If
-                                       d.Close()
-                                   End Sub)
+                     d.BeginInvoke(Sub() d.Close())
                      Return True
                  End Function)
         Click(print)
@@ -321,9 +312,7 @@ Public Class TransportTests
                 w.dtpStartDate.Value = Today.AddDays(-1)
                 w.btnSearch.PerformClick()
                 Assert.Contains(w.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow), Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) CStr(c.Value) = "Weekly J103"))
-                Dim since As Date = Now
-                Assert.True(PrintPreviewed(w.btnPrint, True, True))
-                Assert.StartsWith("Feeding Fee Report", ReportsTests.Printed(since, "Weekly J103").Trim())
+                Assert.StartsWith("Feeding Fee Report", ReportsTests.PrintedFromPreview(w.btnPrint, "Weekly J103").Trim())
                 w.Close()
             End Sub)
     End Sub
