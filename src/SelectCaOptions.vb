@@ -188,6 +188,7 @@ L0:     'Error Handle
                 frmCAFullview.Tag = "Modify"
             End If
 
+            frmCAFullview.SelectCAOptions = Me
             frmCAFullview.Show()
         End If
         ' For SBA, Text and Tag are set only for past students; otherwise they are left as they
@@ -206,6 +207,7 @@ L0:     'Error Handle
         If rdoReport.Checked Then
             ' The report view always opens as Modify, whatever this form's Tag holds.
             frmReportView.Tag = "Modify"
+            frmReportView.SelectCAOptions = Me
             frmReportView.Show()
         End If
         If rdoSummary.Checked Then
@@ -217,6 +219,7 @@ L0:     'Error Handle
                 frmCAPartialView.Tag = "Modify"
             End If
 
+            frmCAPartialView.SelectCAOptions = Me
             frmCAPartialView.Show()
 
         End If
