@@ -318,6 +318,7 @@ Partial Public Class EditStudentInfo
     End Sub
 
     Private Sub mnuGraphClassReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGraphClassReport.Click
+        frmSelectYearTerm.PastStudent = False
         frmSelectYearTerm.Tag = "Class Performance"
         frmSelectYearTerm.Text = "Show Class Performance Graph"
         frmSelectYearTerm.Show()
@@ -325,6 +326,7 @@ Partial Public Class EditStudentInfo
 
     Private Sub mnuGraphSubjectReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGraphSubjectReport.Click
 
+        frmSelectSubjectTermYear.PastStudent = False
         frmSelectSubjectTermYear.Tag = "Subject Performance"
         frmSelectSubjectTermYear.Text = "Show Subject Performance Graph"
         frmSelectSubjectTermYear.Show()
@@ -334,6 +336,7 @@ Partial Public Class EditStudentInfo
         CummulativeRecordStudents.Show()
     End Sub
     Private Sub tsbTerminalReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbTerminalReports.Click
+        frmSelectYearTerm.PastStudent = False
         frmSelectYearTerm.Tag = "Terminal Report"
         frmSelectYearTerm.Show()
     End Sub
