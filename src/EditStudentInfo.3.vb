@@ -331,6 +331,9 @@ Partial Public Class EditStudentInfo
             GetOtherStudentInfo()
             GetindividualStudentDetail()
             GetSubjectStudentOffers()
+            GetAttendanceDetails()
+            GetConductInterestRemark()
+            GetCredit()
 
         Finally
 

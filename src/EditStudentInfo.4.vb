@@ -177,6 +177,8 @@ Partial Public Class EditStudentInfo
                             "program = " & General.DBNum(cboProgramme.SelectedValue) & "," & _
                             "parentid = " & General.DBText(txtParentID.Text) & "," & _
                             "PhoneSMS = " & General.DBText(txtPhoneSMS.Text) & "," & _
+                            "PlaceOfBirth = " & General.DBText(txtPlaceOfBirth.Text) & "," & _
+                            "EmailAddress = " & General.DBText(Trim(txtEmailAddress.Text)) & "," & _
                             "Nationality = " & General.DBNum(cboNationality.SelectedValue) & "," & _
                             "datecommenced = " & General.DBDate(dtpDAC.Value) & "," & _
                             "noofyears = " & General.DBText(nudCourseDuration.Text) & "," & _

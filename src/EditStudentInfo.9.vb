@@ -355,9 +355,9 @@ Partial Public Class EditStudentInfo
             ' If the main record does not save, attendance, conduct, credit and image are not
             ' saved either.
             If SaveFormData() = False Then Return
-            SaveAttendance()
-            SaveConductInterestRemark()
-            ' Credits are reloaded right after saving so the grid shows what is stored.
+            ' The grids are reloaded right after saving so they show what is stored.
+            SaveAttendance() : GetAttendanceDetails()
+            SaveConductInterestRemark() : GetConductInterestRemark()
             SaveCredit() : GetCredit()
             UploadImage()
             ' ClassChange is set by cboClass.SelectedIndexChanged, which also fires when the combo
@@ -543,6 +543,9 @@ ErrorHandler:
         lvwSubAvaliable.Items.Clear()
         GetSubjectAvaliable()
         GetSubjectStudentOffers()
+        GetAttendanceDetails()
+        GetConductInterestRemark()
+        GetCredit()
     End Sub
 
     Private Sub tsbPrintDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrintDetails.Click

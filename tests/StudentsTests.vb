@@ -197,9 +197,17 @@ Public Class StudentsTests
                 Assert.DoesNotContain(Messages, Function(m) m.Contains("error occurred"))
                 f.txtLastName.Text = "Owusu"
                 f.txtResidentialAddress.Text = "H/No 5 Adenta"
+                f.txtPlaceOfBirth.Text = "Kumasi Central"
+                f.txtEmailAddress.Text = "esi@example.org"
+                Dim a As DataGridViewRow = f.dgvAttendence.Rows(f.dgvAttendence.Rows.Add())
+                a.Cells("colAttendanceAcademicYear").Value = CurrentAcademicYear
+                a.Cells("colAttendanceTerm").Value = "FIRST TERM"
+                a.Cells("colAttendanceNo").Value = "60"
                 ClickHidden(f.btnStartCam)
                 ClickHidden(f.camSigCapture)
                 Assert.True(File.Exists(Path.Combine(Path.GetTempPath(), id & ".jpg")))
+                Click(f.tsbSaveDetail)
+                ' Saved a second time, as a user does after another edit.
                 Click(f.tsbSaveDetail)
                 Assert.Equal("Student Information updated", Messages.Last())
                 Dim row As DataRow = Query("SELECT lastname, image, datebirth FROM student WHERE student_ID=@p0", id).Rows(0)
@@ -214,6 +222,10 @@ Public Class StudentsTests
                 Assert.Equal("H/No 5 Adenta", sheet("physicaladdress"))
                 Assert.Equal("JHS", sheet("educationlevel"))
                 MyProject.Forms.ReportBuiltinViewer.Close()
+                ' A fresh pick shows what is stored: the new place of birth and e-mail, and one attendance row.
+                Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
+                Assert.Equal("Kumasi Central esi@example.org", f.txtPlaceOfBirth.Text & " " & f.txtEmailAddress.Text)
+                Assert.Equal(1, f.dgvAttendence.Rows.Cast(Of DataGridViewRow).Count(Function(w) Not w.IsNewRow))
                 f.Close()
             End Sub)
     End Sub
@@ -279,6 +291,8 @@ Public Class StudentsTests
     Public Sub J9_GiveAStudentABursaryAndADiscountBothOnTheBill()
         Run(Sub()
                 Dim id As String = Student()
+                Dim other As String = Admit("Ama" & Tag)
+                MyProject.Forms.AddStudent.Close()
                 For Each credit In {"Bursary", "Staff Discount"}
                     If Query("SELECT * FROM tblCreditType WHERE CreditName=@p0", credit).Rows.Count = 0 Then Query("INSERT INTO tblCreditType (CreditName, Isshow) VALUES (@p0, 'Yes')", credit)
                 Next
@@ -295,6 +309,11 @@ Public Class StudentsTests
                 Next
                 Click(f.tsbSaveDetail)
                 Assert.Equal(50D, CDec(Query("SELECT Amount FROM tblStudentCredit WHERE StudentID=@p0 AND CreditType='Bursary'", id).Rows(0)(0)))
+                ' Ama, admitted last, reached with the navigator: her own credits (none) are shown and saved.
+                Click(f.BindingNavigatorMoveLastItem1)
+                Assert.Equal(other, f.txtStudent_ID.Text)
+                Assert.Equal(0, f.dgvCredit.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                Click(f.tsbSaveDetail)
                 f.Close()
                 ' The class's term bills, as Billing prints them.
                 MyProject.Forms.frmMainForm.mnuTermlyBill.PerformClick()
@@ -310,6 +329,7 @@ Public Class StudentsTests
                 Click(p.btnPrintReport)
                 Dim bill As DataRow = bills.Rows.Cast(Of DataRow).First(Function(r) CStr(r("StudentID")) = id)
                 Assert.Equal("Bursary 50.00 Staff Discount 30.00", String.Join(" ", {"Credit1", "Credit1Amount", "Credit2", "Credit2Amount"}.Select(Function(c) Convert.ToString(bill(c)))))
+                Assert.Equal("", Convert.ToString(bills.Rows.Cast(Of DataRow).First(Function(r) CStr(r("StudentID")) = other)("Credit1")))
                 p.Close()
             End Sub)
     End Sub
