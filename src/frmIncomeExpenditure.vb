@@ -485,12 +485,12 @@ Public Class frmIncomeExpenditure
     End Sub
 
     ''' <summary>
-    ''' Equal dates pass. Only a start later than the end fails, and focus then moves to the start
-    ''' picker.
+    ''' Only the days are compared, so equal days pass. Only a start day later than the end day
+    ''' fails, and focus then moves to the start picker.
     ''' </summary>
     Private Function ValidateFormData() As Boolean
         Dim blnIsDataValid As Boolean = True
-        If Me.dtpStartDate.Value > Me.dtpEndDate.Value Then
+        If Me.dtpStartDate.Value.Date > Me.dtpEndDate.Value.Date Then
             MsgBox("Start Date for search cannot be greater than end date", MsgBoxStyle.Exclamation, "ElneTec")
             Me.dtpStartDate.Focus()
             blnIsDataValid = False
@@ -499,11 +499,8 @@ Public Class frmIncomeExpenditure
         Return blnIsDataValid
     End Function
 
-    ''' <summary>
-    ''' A start date after the end date yields no data rows, since BETWEEN with a larger lower bound
-    ''' matches nothing. The grid then shows only the total rows.
-    ''' </summary>
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
+        If Not ValidateFormData() Then Return
         ClearDataGridViewContent()
         DisplayCashDetailsCount()
         GetDailyCash()
@@ -640,6 +637,7 @@ Public Class frmIncomeExpenditure
 
     Private Sub cboFilter_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboFilter.SelectedIndexChanged
         ' Each choice reloads the whole ledger for the current date range.
+        If Not ValidateFormData() Then Return
         ClearDataGridViewContent()
         DisplayCashDetailsCount()
         GetDailyCash()

@@ -537,10 +537,10 @@ Public Class frmIncomeExpenditureSummary
     End Sub
 
     Private Function ValidateFormData() As Boolean
-        ' DateTimePicker values carry the time of day, so this compares full DateTime values, not
-        ' just dates. Only the Search button checks this; loading the form and changing the filter
+        ' DateTimePicker values carry the time of day, so only the days are compared and a one-day
+        ' range passes. Only the Search button checks this; loading the form and changing the filter
         ' refresh without it.
-        If dtpStartDate.Value > dtpEndDate.Value Then
+        If dtpStartDate.Value.Date > dtpEndDate.Value.Date Then
             MsgBox("Start Date for search cannot be greater than end date", MsgBoxStyle.Exclamation, "ElneTec")
             dtpStartDate.Focus()
             Return False

@@ -381,7 +381,7 @@ Partial Public Class frmUpdateDB
             ' tblItemType.CategoryName receives the new category's numeric ID, not its text name.
             ExecuteSQL("INSERT INTO tblItemType(CategoryName,IsShow,ItemType)VALUES(" & DBNum(CStr(id)) & ",'Yes','Text Book')")
             ExecuteSQL("INSERT INTO tblItemType(CategoryName,IsShow,ItemType)VALUES(" & DBNum(CStr(id)) & ",'Yes','Exercise Book')")
-            ExecuteSQL("INSERT INTO tblTempItemCategory(CategoryName,IsShow,CatID)VALUES('Book','Yes','0')")
+            ExecuteSQL("INSERT INTO tblTempItemCategory(CategoryName,IsShow,CatID)VALUES('Books','Yes','0')")
         End If
 
         sql = "SELECT * FROM tblItemCategory WHERE CategoryName='School Uniforms'"

@@ -172,6 +172,9 @@ Public Class AccountsTests
                 Query("INSERT INTO tblOtherIncome (FeeAmt,PaidDate,Narration) VALUES (93,@p0,'Gift J93')", Today)
                 MyProject.Forms.frmMainForm.mnuIncomeExpenditure.PerformClick()
                 Dim f As frmIncomeExpenditure = MyProject.Forms.frmIncomeExpenditure
+                f.dtpStartDate.Value = Today.AddDays(1)
+                Click(f.btnSearch)
+                Assert.Contains("Start Date for search cannot be greater than end date", Messages)
                 f.dtpStartDate.Value = Today.AddDays(-1)
                 f.btnSearch.PerformClick()
                 f.btnPrint.PerformClick()
@@ -182,7 +185,8 @@ Public Class AccountsTests
                 f.btnSummary.PerformClick()
                 Dim s As frmIncomeExpenditureSummary = MyProject.Forms.frmIncomeExpenditureSummary
                 s.dtpStartDate.Value = Today.AddDays(1)
-                s.btnSearch.PerformClick()
+                Messages.Clear()
+                Click(s.btnSearch)
                 Assert.Contains("Start Date for search cannot be greater than end date", Messages)
                 s.dtpStartDate.Value = Today.AddDays(-1)
                 s.btnSearch.PerformClick()
@@ -193,6 +197,13 @@ Public Class AccountsTests
                 viewer.Close()
                 s.Close()
                 f.Close()
+                ' Opened from the menu, both pickers on today: a one-day range is searched.
+                CType(MyProject.Forms.frmMainForm.mnuIncomeExpenSummary.OwnerItem, ToolStripMenuItem).ShowDropDown()
+                Click(MyProject.Forms.frmMainForm.mnuIncomeExpenSummary)
+                Messages.Clear()
+                Click(MyProject.Forms.frmIncomeExpenditureSummary.btnSearch)
+                Assert.Empty(Messages)
+                MyProject.Forms.frmIncomeExpenditureSummary.Close()
             End Sub)
     End Sub
 

@@ -71,6 +71,30 @@ Public Class ShopTests
                 Assert.Equal(1.5D, CDec(Query("SELECT SellingPrice FROM tblItems WHERE ItemCode=@p0 AND ItemName='Jotter J119'", code).Rows(0)(0)))
                 Assert.Equal(20D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode=@p0", code).Rows(0)(0)))
                 Assert.Equal(1, Query("SELECT * FROM tblReceiveAdvice WHERE ItemCode=@p0 AND AdviceNo='119'", code).Rows.Count)
+                ' Two new text books of the seeded Books category, received one after the other.
+                Dim books As String() = {"Reader J119", "Atlas J119"}
+                Dim codes As New List(Of String)
+                For Each book As String In books
+                    f.rdoNew.Checked = True
+                    f.cboCategory.SelectedIndex = Pick(f.cboCategory, "Books")
+                    f.cboType.SelectedIndex = Pick(f.cboType, "Text Book")
+                    codes.Add(f.txtItemCode.Text)
+                    f.txtDetails.Text = book
+                    f.cboVendor.SelectedIndex = Pick(f.cboVendor, "SHOP VENDOR J119")
+                    f.lsbClass.SetItemChecked(Pick(f.lsbClass, "SHOP CLASS"), True)
+                    f.txtCost.Text = "4"
+                    f.txtSellingPrice.Text = "5"
+                    f.nudQuantity.Text = CStr(codes.Count)
+                    Click(f.btnAdd_Modify)
+                    Click(f.btnSave)
+                Next
+                Assert.NotEqual(codes(0), codes(1))
+                For i As Integer = 0 To 1
+                    ' Current Stock's own list.
+                    Dim item As DataRow = Query("SELECT itemname, Qty FROM vwCurrentStock WHERE ItemCode=@p0", codes(i)).Rows.Cast(Of DataRow).Single()
+                    Assert.Equal(books(i), item(0))
+                    Assert.Equal(i + 1, CInt(item(1)))
+                Next
                 f.Close()
             End Sub)
     End Sub
