@@ -43,8 +43,9 @@ Public Class frmReceiptPreview
             TransactionBegin()
             If IsNew Then
                 Dim paid As Decimal = CDec(Val(Receipt.rtbAmountPaid.Text))
-                Receipt.Query("INSERT INTO feesPaid (itemname,unitprice,totalprice,PaymentDate,StudentID,ReceiptNo,paymenttype,receivedfrom,cashpayment,bankdraft,chequepayment,payinslip,academicyear,ReceivedBy) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,'Receipt',@p6,'True','False','False','False',@p7,@p8)",
-                              Receipt.cboDescription.Text, paid, CDec(Val(Receipt.rtbAmountDue.Text)), Receipt.dtpReceivedDate.Value.Date, Receipt.lblStudentID.Text, ReceiptNumber, Receipt.lblName.Text, CurrentAcademicYear, LoggedInUserName)
+                Receipt.Query("INSERT INTO feesPaid (itemname,unitprice,totalprice,PaymentDate,StudentID,ReceiptNo,paymenttype,receivedfrom,cashpayment,bankdraft,chequepayment,payinslip,academicyear,ReceivedBy) VALUES (@p0,@p1,@p2,@p3,@p4,@p5,'Receipt',@p6,@p9,@p10,@p11,@p12,@p7,@p8)",
+                              Receipt.cboDescription.Text, paid, CDec(Val(Receipt.rtbAmountDue.Text)), Receipt.dtpReceivedDate.Value.Date, Receipt.lblStudentID.Text, ReceiptNumber, Receipt.lblName.Text, CurrentAcademicYear, LoggedInUserName,
+                              Trim(Receipt.txtCash.Text) <> "", Trim(Receipt.txtPostalOrder.Text) <> "", Trim(Receipt.txtCheque.Text) <> "", Trim(Receipt.txtPayInSlip.Text) <> "")
                 Receipt.Query("UPDATE Totalbill SET amountpaid = CASE WHEN amountpaid IS NULL THEN 0 ELSE amountpaid END + @p0 WHERE studentid=@p1", paid, Receipt.lblStudentID.Text)
                 Receipt.Query("UPDATE receipt SET receiptno = receiptno + 1")
             Else

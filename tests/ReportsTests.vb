@@ -265,24 +265,32 @@ Public Class ReportsTests
                 Query("INSERT INTO CLASS(ClassName,ISSHOW) VALUES ('Rpt Class 92','Yes')")
                 Query("INSERT INTO Student(student_ID,firstname,lastname,class,sex,ResidenceType,Nationality,House) VALUES ('RPT-92','Yaw','Payer',@p0,1,1,1,1)", Id("SELECT ClassID FROM CLASS WHERE ClassName=@p0", "Rpt Class 92"))
                 Query("INSERT INTO ReceiptDescription (DescriptionText) VALUES ('Tuition J92')")
-                ' Today's fee taken at Accounts > Receive Fees, then today's cash book.
+                ' Today's fees taken at Accounts > Receive Fees, 250 in cash, then 100 by cheque (cash box emptied,
+                ' cheque number typed), then today's cash book by category.
                 MyProject.Forms.frmMainForm.mnuReceipt.PerformClick()
                 Dim r92 = MyProject.Forms.Receipt
                 r92.cboClass.SelectedIndex = r92.cboClass.FindStringExact("Rpt Class 92")
                 r92.lsbStudent.Items(0).Selected = True
-                r92.rtbAmountPaid.Text = "250"
                 r92.cboDescription.SelectedIndex = r92.cboDescription.FindStringExact("Tuition J92")
-                OnForm(Of frmReceiptPreview)(Sub(p) Click(p.btnPrint))
-                OnForm(Of ReportBuiltinViewer)(Sub(v) v.Close())
-                Click(r92.btnPreview)
+                For Each paid As String In {"250", "100"}
+                    r92.rtbAmountPaid.Text = paid
+                    If paid = "100" Then r92.txtCash.Text = "" : r92.txtCheque.Text = "CHQ 92"
+                    OnForm(Of frmReceiptPreview)(Sub(p) Click(p.btnPrint))
+                    OnForm(Of ReportBuiltinViewer)(Sub(v) v.Close())
+                    Click(r92.btnPreview)
+                Next
                 r92.Close()
-                Dim receipt As String = CStr(Query("SELECT ReceiptNo FROM feesPaid WHERE StudentID='RPT-92'").Rows(0)(0))
+                Dim receipts As DataTable = Query("SELECT ReceiptNo FROM feesPaid WHERE StudentID='RPT-92' ORDER BY ID")
+                Dim receipt As String = CStr(receipts.Rows(0)(0)), cheque As String = CStr(receipts.Rows(1)(0))
                 MyProject.Forms.frmMainForm.mnuDailyCashBook.PerformClick()
                 Dim f = MyProject.Forms.frmDailyCashBook
                 f.dtpStartDate.Value = Today
                 f.dtpEndDate.Value = Today
-                f.btnSearch.PerformClick()
-                Assert.Contains(f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(2).Value) = receipt)
+                For Each c In {Tuple.Create("Cash Only", {receipt & "=250"}), Tuple.Create("Cheque Only", {cheque & "=100"}), Tuple.Create("All", {receipt & "=250", cheque & "=100"})}
+                    f.cboCategory.SelectedIndex = f.cboCategory.FindStringExact(c.Item1)
+                    Click(f.btnSearch)
+                    Assert.Equal(c.Item2.OrderBy(Function(t) t), f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(3).Value) = "RPT-92").Select(Function(r) CStr(r.Cells(2).Value) & "=" & CInt(r.Cells(7).Value)).OrderBy(Function(t) t))
+                Next
                 f.btnPrint.PerformClick()
                 Dim report = Shown(MyProject.Forms.ReportBuiltinViewer, MyProject.Forms.ReportBuiltinViewer.ReportContent)
                 Assert.Equal("elneTec.ReportDailyCashBook.rdlc", report.Item1)

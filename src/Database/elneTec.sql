@@ -520,8 +520,8 @@ CREATE TABLE [dbo].[feesPaid] (
     [ID] [int] IDENTITY(1,1) NOT NULL, [itemname] [varchar](150), [unitprice] [decimal](18, 2), [quantity] [varchar](50),
     [totalprice] [decimal](18, 2), [PaymentDate] [datetime], [StudentID] [varchar](50), [ReceiptNo] [varchar](50),
     [itemcode] [varchar](50), [Firstterm] [decimal](18, 2), [secondterm] [decimal](18, 2), [thirdterm] [decimal](18, 2),
-    [paymenttype] [varchar](50), [receivedfrom] [varchar](150), [academicyear] [varchar](15), [cashpayment] [varchar](5),
-    [chequepayment] [varchar](5), [bankdraft] [varchar](5), [payinslip] [varchar](5), [chequeamount] [decimal](18, 2),
+    [paymenttype] [varchar](50), [receivedfrom] [varchar](150), [academicyear] [varchar](15), [cashpayment] [bit],
+    [chequepayment] [bit], [bankdraft] [varchar](5), [payinslip] [varchar](5), [chequeamount] [decimal](18, 2),
     [ReceivedBy] [varchar](100), [bankdraftamount] [varchar](50), [payinslipamount] [varchar](50), [draftreceiptno] [varchar](50),
     [chequeno] [varchar](50), [Bank] [varchar](100), [Branch] [varchar](100), [PayInSlipNo] [varchar](50),
     [AmtPaid] [decimal](18, 2)
