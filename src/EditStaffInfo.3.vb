@@ -42,6 +42,7 @@ Partial Public Class EditStaffInfo
                 txtPostalAddress.Text = dr("postaladdress").ToString
 
                 picPhoto.ImageLocation = dr("image").ToString
+                txtFilePath.Text = dr("image").ToString
                 txtSalary.Text = dr("salary").ToString
                 txtEmail.Text = dr("email").ToString
                 txtPosition.Text = dr("position").ToString

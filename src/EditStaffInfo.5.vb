@@ -27,6 +27,7 @@ Partial Public Class EditStaffInfo
             & ",department = " & DBCombo(cboDepartment) _
             & ",physicaladdress = " & DBText(txtResidentialAddress.Text) _
             & ",postaladdress = " & DBText(txtPostalAddress.Text) _
+            & ",image = " & DBText(txtFilePath.Text) _
             & ",salary = " & DBText(txtSalary.Text) _
             & ",email = " & DBText(txtEmail.Text) _
             & ",position = " & DBText(txtPosition.Text) _

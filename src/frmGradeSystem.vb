@@ -2,6 +2,8 @@ Public Class frmGradeSystem
 
     Private Sub GradeBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles GradeBindingNavigatorSaveItem.Click
         Me.Validate()
+        ' A value the grid refuses (a word for a limit) stays in its cell to be corrected; nothing is saved till then.
+        If Not Me.dgvGradeSystem.EndEdit() Then Exit Sub
         CommitRows(sender, e)
         Me.TableAdapterManager.UpdateAll(Me.GradeSysDataSet)
         MsgBox("Grade System saved")
@@ -10,8 +12,10 @@ Public Class frmGradeSystem
     End Sub
 
     ' Mono's DataView reports a committed new row as added again and Mono's grid then shows it twice, so the rows are
-    ' rebuilt after each commit: before Add new (this runs before the navigator's own handler) and on Save.
+    ' rebuilt after each commit: before Add new (this runs before the navigator's own handler) and on Save. An edit
+    ' the grid cannot commit is left open: rows rebuilt under it lose the cell being edited.
     Private Sub CommitRows(sender As Object, e As EventArgs) Handles BindingNavigatorAddNewItem.Click
+        If Not Me.dgvGradeSystem.EndEdit() Then Exit Sub
         Me.dgvGradeSystem.CurrentCell = Nothing
         Me.GradeBindingSource.EndEdit()
         Me.GradeBindingSource.ResetBindings(False)

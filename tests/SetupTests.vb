@@ -202,16 +202,19 @@ Public Class SetupTests
                     MyProject.Forms.frmMainForm.mnuGradeSystem.PerformClick()
                     Dim f As frmGradeSystem = MyProject.Forms.frmGradeSystem
                     Dim g As DataGridView = f.dgvGradeSystem
-                    ' Each band on a row of its own from Add new, typed cell by cell.
+                    ' Each band on a row of its own from Add new, typed cell by cell; a cell the grid refuses stays in edit.
+                    Dim type = Sub(band As String())
+                                   Click(f.BindingNavigatorAddNewItem)
+                                   Dim row As DataGridViewRow = g.Rows(g.Rows.Count - 1)
+                                   For c As Integer = 0 To 3
+                                       g.CurrentCell = row.Cells({"colGrade", "colLowerLimit", "colUpperLimit", "colRemarks"}(c))
+                                       g.BeginEdit(True)
+                                       g.EditingControl.Text = band(c)
+                                       If Not g.EndEdit() Then Exit Sub
+                                   Next
+                               End Sub
                     For Each band In {({"A1", "80", "100", "Excellent"}), ({"B2", "70", "79", "Very Good"}), ({"C3", "60", "69", "Good"})}
-                        Click(f.BindingNavigatorAddNewItem)
-                        Dim row As DataGridViewRow = g.Rows(g.Rows.Count - 1)
-                        For c As Integer = 0 To 3
-                            g.CurrentCell = row.Cells({"colGrade", "colLowerLimit", "colUpperLimit", "colRemarks"}(c))
-                            g.BeginEdit(True)
-                            g.EditingControl.Text = band(c)
-                            g.EndEdit()
-                        Next
+                        type(band)
                     Next
                     Click(f.GradeBindingNavigatorSaveItem)
                     Assert.Contains("Grade System saved", Messages)
@@ -219,6 +222,18 @@ Public Class SetupTests
                     Dim saved = Query("SELECT grade, lower_range, upper_range, comment FROM grade ORDER BY lower_range DESC")
                     Assert.Equal({"A1", "B2", "C3"}, saved.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
                     Assert.Equal("A1,80,100,Excellent,B2,70,79,Very Good,C3,60,69,Good", String.Join(",", Query("SELECT column_2 FROM tblDestinyGradeSystem").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0)))))
+                    ' A word for a limit: Save Data leaves it in its cell to be corrected, then saves the band.
+                    type({"D4", "fifty", "59", "Credit"})
+                    Click(f.GradeBindingNavigatorSaveItem)
+                    Assert.Equal("fifty", g.EditingControl.Text)
+                    g.EditingControl.Text = "50"
+                    g.EndEdit()
+                    g.CurrentCell = g.Rows(3).Cells("colUpperLimit")
+                    g.BeginEdit(True)
+                    g.EditingControl.Text = "59"
+                    Click(f.GradeBindingNavigatorSaveItem)
+                    Assert.Equal(4, g.Rows.Count)
+                    Assert.Equal({"D4", "50", "59"}, Query("SELECT grade, lower_range, upper_range FROM grade WHERE grade='D4'").Rows(0).ItemArray.Select(Function(v) v.ToString()))
                     f.Close()
                 Finally
                     Query("DELETE FROM grade")

@@ -120,10 +120,21 @@ Public Class StaffTests
                 f.txtSalary.Text = "1800"
                 Click(f.tsbEdit)
                 Assert.Equal({"1", "0", photoFile}, Query("SELECT sex, maritalstatus, image FROM staff WHERE staffID=@p0", id).Rows(0).ItemArray.Select(Function(v) v.ToString()))
+                ' A photo changed with Change Photo is stored by Edit and by Update, and shown on a fresh pick.
+                Dim newPhoto As String = Photo()
+                PickFile(f.ofdSelectPhoto, newPhoto)
+                Click(f.btnChangePhoto)
+                Click(f.tsbEdit)
+                Assert.Equal(newPhoto, Query("SELECT image FROM staff WHERE staffID=@p0", id).Rows(0)(0))
                 Click(f.btnSearchID)
                 f.lsbStaff.Items(0).Selected = True
                 Pump()
                 Assert.Equal(name, f.cboDepartment.Text)
+                Assert.Equal(newPhoto, f.picPhoto.ImageLocation)
+                PickFile(f.ofdSelectPhoto, photoFile)
+                Click(f.btnChangePhoto)
+                Click(f.tsbModify)
+                Assert.Equal(photoFile, Query("SELECT image FROM staff WHERE staffID=@p0", id).Rows(0)(0))
                 f.tsbPrintDetails.PerformClick()
                 Dim viewer As ReportBuiltinViewer = MyProject.Forms.ReportBuiltinViewer
                 Assert.Equal("elneTec.ReportTeachingStaff.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
