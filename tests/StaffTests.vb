@@ -19,19 +19,6 @@ Public Class StaffTests
         list.SetItemChecked(list.SelectedIndex, True)
     End Sub
 
-    ''' <summary>Answers the next file dialog of <paramref name="dialog"/> with this file.</summary>
-    Friend Shared Sub PickFile(ByVal dialog As FileDialog, ByVal file As String)
-        OnDialog(Function(d)
-                     If d.GetType().Name <> "DialogForm" Then Return False
-                     d.BeginInvoke(Sub()
-                                       Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
-                                       CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
-                                       CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
-                                   End Sub)
-                     Return True
-                 End Function)
-    End Sub
-
     Friend Shared Function Photo() As String
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "elneTec-photo-" & Guid.NewGuid().ToString("N") & ".jpg")
         Using b As New Drawing.Bitmap(8, 8)

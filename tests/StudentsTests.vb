@@ -22,19 +22,6 @@ Public Class StudentsTests
         cbo.SelectedIndex = cbo.Items.Count - 1
     End Sub
 
-    ''' <summary>Answers the next open-file dialog of <paramref name="dialog"/> with this file.</summary>
-    Private Shared Sub PickFile(ByVal dialog As FileDialog, ByVal file As String)
-        Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
-        OnDialog(Function(f)
-                     If f IsNot field("form") Then Return False
-                     f.BeginInvoke(Sub()
-                                       DirectCast(field("fileNameComboBox"), ComboBox).Text = file
-                                       DirectCast(field("openSaveButton"), Button).PerformClick()
-                                   End Sub)
-                     Return True
-                 End Function)
-    End Sub
-
     ''' <summary>Education levels have no quick-add: System Setup's list gets one.</summary>
     Private Shared Sub SeedLevel()
         If Query("SELECT ID FROM tblEducationLevel WHERE EduLevel='JHS'").Rows.Count = 0 Then Query("INSERT INTO tblEducationLevel (EduLevel) VALUES ('JHS')")

@@ -55,6 +55,31 @@ Public Module Ui
         answers.Add(handle)
     End Sub
 
+    ''' <summary>Answers the next file dialog of <paramref name="dialog"/> with this file. Mono's dialog draws the
+    ''' folder's pictures on a thread that waits for the screen while it holds a lock that closing the dialog takes,
+    ''' so the file is opened only while this thread holds that lock.</summary>
+    Public Sub PickFile(ByVal dialog As FileDialog, ByVal file As String)
+        Dim field = Function(type As Type, owner As Object, name As String) If(owner Is Nothing, Nothing, type.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner))
+        Dim view As Control = field(GetType(FileDialog), dialog, "mwfFileView")
+        Dim open As Action = Nothing
+        open = Sub()
+                   Dim creator As Object = field(view.GetType(), view, "thumbCreator")
+                   Dim gate As Object = If(creator Is Nothing, New Object, field(creator.GetType(), creator, "lockobject"))
+                   If Not Monitor.TryEnter(gate) Then view.BeginInvoke(open) : Return
+                   Try
+                       DirectCast(field(GetType(FileDialog), dialog, "fileNameComboBox"), ComboBox).Text = file
+                       DirectCast(field(GetType(FileDialog), dialog, "openSaveButton"), Button).PerformClick()
+                   Finally
+                       Monitor.Exit(gate)
+                   End Try
+               End Sub
+        OnDialog(Function(f)
+                     If f IsNot field(GetType(FileDialog), dialog, "form") Then Return False
+                     f.BeginInvoke(open)
+                     Return True
+                 End Function)
+    End Sub
+
     ''' <summary>The next message box is answered with this button.</summary>
     Public Sub Answer(ByVal button As DialogResult)
         OnDialog(Function(f)
