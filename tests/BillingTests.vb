@@ -58,10 +58,6 @@ Public Class BillingTests
             End Sub)
     End Sub
 
-    Private Shared Sub Pick(ByVal box As ComboBox, ByVal text As String)
-        box.SelectedIndex = box.FindStringExact(text)
-    End Sub
-
     <Fact>
     Public Sub J61_StudentsTermBillIsShownAndPrinted()
         Run(Sub()
@@ -113,16 +109,8 @@ Public Class BillingTests
             End Sub)
     End Sub
 
-    Private Shared Sub ClickOn(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Shown(ByVal grid As DataGridView, ByVal text As String) As Boolean
         Return grid.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) Convert.ToString(c.Value) = text))
-    End Function
-
-    Private Shared Function ReportRows() As List(Of DataRow)
-        Return CType(MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).ToList
     End Function
 
     ''' <summary>Double-clicks a grid cell as Mono passes on a user's double-click: a click on the cell, then the grid's OnMouseDoubleClick.</summary>

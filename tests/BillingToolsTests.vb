@@ -14,14 +14,6 @@ Public Class BillingToolsTests
               "INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES (@p0, @p2, 0)", id, CurrentAcademicYear, bill)
     End Sub
 
-    Private Shared Sub Pick(ByVal box As ComboBox, ByVal text As String)
-        box.SelectedIndex = box.FindStringExact(text)
-    End Sub
-
-    Private Shared Function ReportRows() As List(Of DataRow)
-        Return CType(MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).ToList
-    End Function
-
     <Fact>
     Public Sub J75_ExpectedFeeBreakdownHeadsAColumnPerFee()
         Run(Sub()

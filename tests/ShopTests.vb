@@ -34,11 +34,6 @@ Public Class ShopTests
         Return items.Cast(Of Object).ToList().FindIndex(Function(i) i.ToString() = text)
     End Function
 
-    ''' <summary>Clicks a control as a user does (the product list loads on Click).</summary>
-    Private Shared Sub ClickOn(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     Private Shared Function Report() As Microsoft.Reporting.WinForms.LocalReport
         Pump()
         Return MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports elneTec
 Imports elneTec.My
 
@@ -15,7 +14,7 @@ Public Class StaffTests
     ''' <summary>Ticks a subject in the list as a click on it does.</summary>
     Private Shared Sub Tick(ByVal list As CheckedListBox, ByVal item As String)
         list.SelectedIndex = list.Items.IndexOf(item)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, New Object() {EventArgs.Empty})
+        ClickOn(list)
         list.SetItemChecked(list.SelectedIndex, True)
     End Sub
 

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports elneTec
 Imports elneTec.My
 
@@ -7,11 +6,6 @@ Imports elneTec.My
 Public Class StudentsTests
 
     Private Shared ReadOnly Tag As String = CStr(Now.Ticks Mod 1000000)
-
-    ''' <summary>A hidden button's click, as the code would raise it.</summary>
-    Private Shared Sub ClickHidden(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
 
     ''' <summary>Picks the "add new" entry of a combo and fills the quick-add form it opens.</summary>
     Private Shared Sub QuickAdd(Of T As Form)(ByVal cbo As ComboBox, ByVal fill As Action(Of T))
@@ -26,10 +20,6 @@ Public Class StudentsTests
     Private Shared Sub SeedLevel()
         If Query("SELECT ID FROM tblEducationLevel WHERE EduLevel='JHS'").Rows.Count = 0 Then Query("INSERT INTO tblEducationLevel (EduLevel) VALUES ('JHS')")
         If Query("SELECT ID FROM tblAcademicYear").Rows.Count = 0 Then Query("INSERT INTO tblAcademicYear (AcademicYear) VALUES (@p0)", CurrentAcademicYear)
-    End Sub
-
-    Private Shared Sub Pick(ByVal cbo As ComboBox, ByVal text As String)
-        cbo.SelectedIndex = cbo.FindStringExact(text)
     End Sub
 
     ''' <summary>Admits a student through Add Student (the class, house and programme of this run, quick-added once) and returns the new ID.</summary>
@@ -120,8 +110,8 @@ Public Class StudentsTests
                 f.btnOpenDialog.PerformClick()
                 Assert.Equal(photo, f.txtFilePath.Text)
                 MySettings.Default.PhotoFolder = Path.GetTempPath()
-                ClickHidden(f.btnStartCam)
-                ClickHidden(f.camSigCapture)
+                ClickOn(f.btnStartCam)
+                ClickOn(f.camSigCapture)
                 Assert.True(File.Exists(f.txtFilePath.Text))
                 Dim id As String = Admit("Kofi" & Tag)
                 Dim row As DataRow = Query("SELECT s.*, c.no_on_roll FROM student s JOIN class c ON c.ClassID=s.class WHERE student_ID=@p0", id).Rows(0)
@@ -190,8 +180,8 @@ Public Class StudentsTests
                 a.Cells("colAttendanceAcademicYear").Value = CurrentAcademicYear
                 a.Cells("colAttendanceTerm").Value = "FIRST TERM"
                 a.Cells("colAttendanceNo").Value = "60"
-                ClickHidden(f.btnStartCam)
-                ClickHidden(f.camSigCapture)
+                ClickOn(f.btnStartCam)
+                ClickOn(f.camSigCapture)
                 Assert.True(File.Exists(Path.Combine(Path.GetTempPath(), id & ".jpg")))
                 Click(f.tsbSaveDetail)
                 ' Saved a second time, as a user does after another edit.

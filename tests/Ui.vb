@@ -59,7 +59,7 @@ Public Module Ui
     ''' folder's pictures on a thread that waits for the screen while it holds a lock that closing the dialog takes,
     ''' so the file is opened only while this thread holds that lock.</summary>
     Public Sub PickFile(ByVal dialog As FileDialog, ByVal file As String)
-        Dim field = Function(type As Type, owner As Object, name As String) If(owner Is Nothing, Nothing, type.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner))
+        Dim field = Function(type As Type, owner As Object, name As String) type.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
         Dim view As Control = field(GetType(FileDialog), dialog, "mwfFileView")
         Dim open As Action = Nothing
         open = Sub()
@@ -79,6 +79,20 @@ Public Module Ui
                      Return True
                  End Function)
     End Sub
+
+    ''' <summary>A control's click as the code raises it, for a hidden control or one that acts on Click alone.</summary>
+    Public Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    Public Sub Pick(ByVal box As ComboBox, ByVal text As String)
+        box.SelectedIndex = box.FindStringExact(text)
+    End Sub
+
+    ''' <summary>The rows of the report the viewer shows.</summary>
+    Public Function ReportRows() As List(Of DataRow)
+        Return CType(elneTec.My.MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).ToList
+    End Function
 
     ''' <summary>The next message box is answered with this button.</summary>
     Public Sub Answer(ByVal button As DialogResult)
