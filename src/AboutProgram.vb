@@ -2,13 +2,11 @@ Imports System.Threading
 
 Public Class AboutProgram
     Private Sub CompanyWeb_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles CompanyWeb.LinkClicked
-        ' Mono 6's shell finds xdg-open for an address but never runs it (mono/mono#19836): xdg-open is named there.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then System.Diagnostics.Process.Start("xdg-open", "http://www.vendor.example") Else System.Diagnostics.Process.Start("http://www.vendor.example")
+        OpenAddress("http://www.vendor.example")
     End Sub
 
     Private Sub CompanyEmail_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles CompanyEmail.LinkClicked
-        ' Mono 6's shell finds xdg-open for an address but never runs it (mono/mono#19836): xdg-open is named there.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then System.Diagnostics.Process.Start("xdg-open", "mailto:info@vendor.example") Else System.Diagnostics.Process.Start("mailto:info@vendor.example")
+        OpenAddress("mailto:info@vendor.example")
     End Sub
     Private Sub AboutProgram_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' KeyPreview is set on the form, so F1 arrives here even when a child control has focus.

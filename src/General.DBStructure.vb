@@ -1456,4 +1456,12 @@ ErrorHandler:
         rst.Close()
         rst = Nothing
     End Sub
+
+    ''' <summary>
+    ''' Opens a web or mail address with the system's handler. Mono 6's shell finds xdg-open for an
+    ''' address but never runs it (mono/mono#19836), so under Mono the address is handed to xdg-open by name.
+    ''' </summary>
+    Public Sub OpenAddress(ByVal address As String)
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", address) Else Process.Start(address)
+    End Sub
 End Module

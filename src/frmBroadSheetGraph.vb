@@ -10,6 +10,13 @@ Public Class frmBroadSheetGraph
     Private StudentIDArray(,) As String = New String(0, 0) {}
     Private TotalSubjectTaken() As Integer
 
+    ''' <summary>The class list of the student screen that opened frmSelectYearTerm (OldStudentInformation for a past student).</summary>
+    Private ReadOnly Property StudentClass As ComboBox
+        Get
+            Return If(frmSelectYearTerm.PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass)
+        End Get
+    End Property
+
     Private Sub frmBroadSheetGraph_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = Theme
@@ -34,7 +41,7 @@ Public Class frmBroadSheetGraph
         Try
             For x As Integer = 0 To (StudentIDArray.Length / 2) - 1
                 If Not StudentIDArray(x, 0) = Nothing Then
-                    GetDataStr = "SELECT SUM(overalltotalpercentage) AS TotalScore FROM " & If(frmSelectYearTerm.PastStudent, "vwPastStudentCA", "vwClassReport") & " WHERE Class=" & DBNum(If(frmSelectYearTerm.PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).SelectedValue) & " AND Term=" & DBText(frmSelectYearTerm.cboTerm.Text) & " AND AcademicYear=" & DBText(frmSelectYearTerm.cboAcademicYear.Text) & " AND Student_ID=" & DBText(StudentIDArray(x, 0))
+                    GetDataStr = "SELECT SUM(overalltotalpercentage) AS TotalScore FROM " & If(frmSelectYearTerm.PastStudent, "vwPastStudentCA", "vwClassReport") & " WHERE Class=" & DBNum(StudentClass.SelectedValue) & " AND Term=" & DBText(frmSelectYearTerm.cboTerm.Text) & " AND AcademicYear=" & DBText(frmSelectYearTerm.cboAcademicYear.Text) & " AND Student_ID=" & DBText(StudentIDArray(x, 0))
                     GetDataReader = CreateReader(GetDataStr)
                     While GetDataReader.Read()
                         ReportArray(x, 0) = GetDataReader("TotalScore").ToString
@@ -63,7 +70,7 @@ Public Class frmBroadSheetGraph
         Try
             For x As Integer = 0 To (StudentIDArray.Length / 2) - 1
                 If Not StudentIDArray(x, 0) = Nothing Then
-                    GetDataStr = "SELECT COUNT(Subject) AS TotalSubject FROM " & If(frmSelectYearTerm.PastStudent, "vwPastStudentCA", "vwClassReport") & " WHERE Class=" & DBNum(If(frmSelectYearTerm.PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).SelectedValue) & " AND Term=" & DBText(frmSelectYearTerm.cboTerm.Text) & " AND AcademicYear=" & DBText(frmSelectYearTerm.cboAcademicYear.Text) & " AND Student_ID=" & DBText(StudentIDArray(x, 0))
+                    GetDataStr = "SELECT COUNT(Subject) AS TotalSubject FROM " & If(frmSelectYearTerm.PastStudent, "vwPastStudentCA", "vwClassReport") & " WHERE Class=" & DBNum(StudentClass.SelectedValue) & " AND Term=" & DBText(frmSelectYearTerm.cboTerm.Text) & " AND AcademicYear=" & DBText(frmSelectYearTerm.cboAcademicYear.Text) & " AND Student_ID=" & DBText(StudentIDArray(x, 0))
                     GetDataReader = CreateReader(GetDataStr)
                     While GetDataReader.Read()
                         TotalSubjectTaken(x) = CInt(GetDataReader("TotalSubject").ToString)
@@ -91,7 +98,7 @@ Public Class frmBroadSheetGraph
         Dim StudentIDCheck As String
         Dim x As Integer
         Try
-            GetDataStr = "SELECT FirstName,MiddleNames,LastName,Student_ID FROM " & If(frmSelectYearTerm.PastStudent, "vwPastStudentCA", "vwClassReport") & " WHERE Class=" & DBNum(If(frmSelectYearTerm.PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).SelectedValue) & " AND Term=" & DBText(frmSelectYearTerm.cboTerm.Text) & " AND AcademicYear=" & DBText(frmSelectYearTerm.cboAcademicYear.Text) & " ORDER BY Student_ID"
+            GetDataStr = "SELECT FirstName,MiddleNames,LastName,Student_ID FROM " & If(frmSelectYearTerm.PastStudent, "vwPastStudentCA", "vwClassReport") & " WHERE Class=" & DBNum(StudentClass.SelectedValue) & " AND Term=" & DBText(frmSelectYearTerm.cboTerm.Text) & " AND AcademicYear=" & DBText(frmSelectYearTerm.cboAcademicYear.Text) & " ORDER BY Student_ID"
             GetDataReader = CreateReader(GetDataStr)
             While GetDataReader.Read()
                 If Not StudentIDCheck = GetDataReader("Student_ID").ToString() Then
@@ -120,7 +127,7 @@ Public Class frmBroadSheetGraph
         Dim GetDataStr As String
         Dim GetDataReader As SqlClient.SqlDataReader
         Try
-            GetDataStr = "SELECT Count(*) AS StudentCounter FROM " & If(frmSelectYearTerm.PastStudent, "vwPastStudentCA", "vwClassReport") & " WHERE Class=" & DBNum(If(frmSelectYearTerm.PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).SelectedValue) & " AND Term=" & DBText(frmSelectYearTerm.cboTerm.Text) & " AND AcademicYear=" & DBText(frmSelectYearTerm.cboAcademicYear.Text)
+            GetDataStr = "SELECT Count(*) AS StudentCounter FROM " & If(frmSelectYearTerm.PastStudent, "vwPastStudentCA", "vwClassReport") & " WHERE Class=" & DBNum(StudentClass.SelectedValue) & " AND Term=" & DBText(frmSelectYearTerm.cboTerm.Text) & " AND AcademicYear=" & DBText(frmSelectYearTerm.cboAcademicYear.Text)
             GetDataReader = CreateReader(GetDataStr)
             While GetDataReader.Read()
                 StudentCounter = CInt(GetDataReader("StudentCounter").ToString())
@@ -181,7 +188,7 @@ Public Class frmBroadSheetGraph
         Dim sSQL As String
         Dim rsEX As SqlClient.SqlDataReader
         Try
-            sSQL = "SELECT Count(*) As IntCounter from " & If(frmSelectYearTerm.PastStudent, "CAPastStudents", "Continuousassessment") & " WHERE Term=" & DBText(frmSelectYearTerm.cboTerm.Text) & " AND Class=" & DBNum(If(frmSelectYearTerm.PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).SelectedValue) & " AND AcademicYear=" & DBText(frmSelectYearTerm.cboAcademicYear.Text)
+            sSQL = "SELECT Count(*) As IntCounter from " & If(frmSelectYearTerm.PastStudent, "CAPastStudents", "Continuousassessment") & " WHERE Term=" & DBText(frmSelectYearTerm.cboTerm.Text) & " AND Class=" & DBNum(StudentClass.SelectedValue) & " AND AcademicYear=" & DBText(frmSelectYearTerm.cboAcademicYear.Text)
             rsEX = CreateReader(sSQL)
             While rsEX.Read
                 IntCounter = CInt(rsEX.Item("IntCounter").ToString)

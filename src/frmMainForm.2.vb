@@ -492,9 +492,8 @@ Partial Public Class frmMainForm
         Dim strURL As String = "http://www.schoolhelpdesk.example/"
         ' Process.Start with a web address goes through the shell (UseShellExecute defaults to
         ' True on .NET Framework), so the user's default browser opens it. If no browser is
-        ' registered, the call throws. Mono 6's shell finds xdg-open for an address but never runs
-        ' it (mono/mono#19836), so under Mono the address is handed to xdg-open by name.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then Process.Start("xdg-open", strURL) Else Process.Start(strURL)
+        ' registered, the call throws.
+        OpenAddress(strURL)
     End Sub
 
     Private Sub mnuModifyOrder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuModifyOrder.Click

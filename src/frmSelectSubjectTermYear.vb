@@ -73,13 +73,20 @@ Public Class frmSelectSubjectTermYear
     Dim upper19
     Dim upper20
 
+    ''' <summary>The class list of the student screen that opened this form (OldStudentInformation for a past student).</summary>
+    Private ReadOnly Property StudentClass As ComboBox
+        Get
+            Return If(PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass)
+        End Get
+    End Property
+
     Private Sub frmSelectSubjectTermYear_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = General.Theme
         Me.Icon = My.Resources.elnetec
         Call GetSubject()
         Call GetAcademicYear()
-        lblClass.Text = If(PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).Text
+        lblClass.Text = StudentClass.Text
     End Sub
     Private Sub GetAcademicYear()
         Dim ssql As String
@@ -149,7 +156,7 @@ L0:
         Try
             ' Class comes from the selection of the student screen that opened this form, so that
             ' form must still be loaded with a class chosen.
-            ssql = "SELECT Overalltotalpercentage,FirstName,MiddleNames,LastName FROM " & If(PastStudent, "vwPastStudentCA", "vwStudentCA") & " WHERE Class = " & DBNum(If(PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).SelectedValue) & " AND Subject = " & DBCombo(cboSubject) & " AND Academicyear = " & DBText(cboAcademicYear.Text) & " AND Term = " & DBText(cboTerm.Text)
+            ssql = "SELECT Overalltotalpercentage,FirstName,MiddleNames,LastName FROM " & If(PastStudent, "vwPastStudentCA", "vwStudentCA") & " WHERE Class = " & DBNum(StudentClass.SelectedValue) & " AND Subject = " & DBCombo(cboSubject) & " AND Academicyear = " & DBText(cboAcademicYear.Text) & " AND Term = " & DBText(cboTerm.Text)
             srdr = CreateReader(ssql)
             Dim i As Integer
             While srdr.Read = True
@@ -220,7 +227,7 @@ L0:
         Try
             Dim ssql As String
             Dim srdr As SqlDataReader
-            ssql = "SELECT Count(*) As IntCounter from " & If(PastStudent, "CAPastStudents", "Continuousassessment") & " WHERE Subject=" & DBCombo(cboSubject) & " AND Term=" & DBText(cboTerm.Text) & " AND Class=" & DBNum(If(PastStudent, OldStudentInformation.cboClass, EditStudentInfo.cboClass).SelectedValue) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & ""
+            ssql = "SELECT Count(*) As IntCounter from " & If(PastStudent, "CAPastStudents", "Continuousassessment") & " WHERE Subject=" & DBCombo(cboSubject) & " AND Term=" & DBText(cboTerm.Text) & " AND Class=" & DBNum(StudentClass.SelectedValue) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & ""
             srdr = CreateReader(ssql)
             Do While srdr.Read
                 IntCounter = srdr("IntCounter").ToString()
