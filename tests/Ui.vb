@@ -56,22 +56,32 @@ Public Module Ui
     End Sub
 
     ''' <summary>Answers the next file dialog of <paramref name="dialog"/> with this file. Mono's dialog draws the
-    ''' folder's pictures on a thread that waits for the screen while it holds a lock that closing the dialog takes,
-    ''' so the file is opened only while this thread holds that lock.</summary>
+    ''' folder's pictures on a thread, started once the folder is listed, that waits for the screen while it holds a
+    ''' lock that closing the dialog takes, and that fails when it reaches the screen after the dialog closed; so the
+    ''' file is opened once the folder is listed and that thread is stopped under its lock and given time to draw the
+    ''' picture it was on, and only while this thread holds the lock.</summary>
     Public Sub PickFile(ByVal dialog As FileDialog, ByVal file As String)
         Dim field = Function(type As Type, owner As Object, name As String) type.GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
         Dim view As Control = field(GetType(FileDialog), dialog, "mwfFileView")
+        Dim stopped As Object = Nothing
         Dim open As Action = Nothing
         open = Sub()
                    Dim creator As Object = field(view.GetType(), view, "thumbCreator")
-                   Dim gate As Object = If(creator Is Nothing, New Object, field(creator.GetType(), creator, "lockobject"))
-                   If Not Monitor.TryEnter(gate) Then view.BeginInvoke(open) : Return
+                   Dim gate As Object = If(creator Is Nothing, Nothing, field(creator.GetType(), creator, "lockobject"))
+                   If gate Is Nothing OrElse Not Monitor.TryEnter(gate) Then view.BeginInvoke(open) : Return
+                   Dim stopping = creator IsNot stopped
                    Try
-                       DirectCast(field(GetType(FileDialog), dialog, "fileNameComboBox"), ComboBox).Text = file
-                       DirectCast(field(GetType(FileDialog), dialog, "openSaveButton"), Button).PerformClick()
+                       If stopping Then
+                           creator.GetType().GetMethod("Stop").Invoke(creator, Nothing)
+                           stopped = creator
+                       Else
+                           DirectCast(field(GetType(FileDialog), dialog, "fileNameComboBox"), ComboBox).Text = file
+                           DirectCast(field(GetType(FileDialog), dialog, "openSaveButton"), Button).PerformClick()
+                       End If
                    Finally
                        Monitor.Exit(gate)
                    End Try
+                   If stopping Then Thread.Sleep(100) : view.BeginInvoke(open)
                End Sub
         OnDialog(Function(f)
                      If f IsNot field(GetType(FileDialog), dialog, "form") Then Return False
