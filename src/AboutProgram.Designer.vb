@@ -4,8 +4,14 @@ Partial Class AboutProgram
 
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Mono closes a modeless form by disposing it: without the base Dispose the window stays on screen.
-        MyBase.Dispose(disposing)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' Mono closes a modeless form by disposing it: without the base Dispose the window stays on screen.
+            MyBase.Dispose(disposing)
+        End Try
     End Sub
 
     'Required by the Windows Form Designer
