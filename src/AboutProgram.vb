@@ -22,7 +22,7 @@ Public Class AboutProgram
             LabelLicensed.Text = "Licensed to " + LicStatus.Licensee + vbNewLine + "Serial number " + LicStatus.SerialNumber
         End If
         Dim vers As Version = (My.Application.Info.Version)
-        ProgramVersion.Text = "Version : " + "9.1.1"
+        ProgramVersion.Text = "Version : " + vers.ToString()
     End Sub
 
     Private Sub ActClose_Click(sender As Object, e As System.EventArgs) Handles ActClose.Click
