@@ -34,6 +34,7 @@ Partial Public Class AddStaff
         GetDepartment()
         GetOtherStaffInfo()
         GetSubjects()
+        Exit Sub
 ERRORHANDLER:
         General.GeneralError("AddStaff_Load.FillFormWithData", Err.GetException)
         On Error Resume Next
@@ -95,6 +96,7 @@ ERRORHANDLER:
         ' Half the list width gives two columns of subjects, e.g. a width of 300 gives columns of
         ' 150.
         clbSubjects.ColumnWidth = CInt(clbSubjects.Width / 2)
+        Exit Sub
 
 ERRORHANDLER:
         General.GeneralError("GetSubject.AddStaff", Err.GetException)
@@ -200,6 +202,7 @@ ERRORHANDLER:
 
         If ofdSelectPhoto.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Image.FromFile keeps the file open for as long as the image is in use.
+            If picPhoto.Image IsNot Nothing Then picPhoto.Image.Dispose()
             picPhoto.Image = Image.FromFile(ofdSelectPhoto.FileName)
             picPhoto.SizeMode = PictureBoxSizeMode.StretchImage
             picPhoto.BorderStyle = Windows.Forms.BorderStyle.Fixed3D
@@ -240,13 +243,13 @@ ERRORHANDLER:
 
         If Trim(txtPhone.Text) = "" Then
             MsgBox("Please supply phone number", MsgBoxStyle.Exclamation, "ElneTec")
-            dtpDOB.Focus()
+            txtPhone.Focus()
             Return False
         End If
 
         If cboSex.SelectedIndex = -1 Then
             MsgBox("Select Sex", MsgBoxStyle.Exclamation, "ElneTec")
-            dtpDOB.Focus()
+            cboSex.Focus()
             Return False
         End If
 
@@ -293,6 +296,8 @@ ERRORHANDLER:
                 Else
                     SexErrorProvider.Clear()
                 End If
+            Else
+                SexErrorProvider.Clear()
             End If
         End If
 
@@ -436,9 +441,10 @@ ERRORHANDLER:
 
         readerClass.Close()
         readerClass = Nothing
+        Exit Sub
 
 ERRORHANDLER:
-        General.GeneralError("Get Subject Avaliable.EditStudentInfo", Err.GetException)
+        General.GeneralError("GetClass.AddStaff", Err.GetException)
         On Error Resume Next
         If Not readerClass Is Nothing Then
             readerClass.Close()
