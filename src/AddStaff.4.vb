@@ -92,10 +92,9 @@ Err_Renamed:
         tvwClassSubject.EndUpdate()
     End Sub
     Private Sub ChildNode(ByVal newMonth As String, ByVal x As Integer, ByVal SubjectID As Integer)
-        tvwClassSubject.Nodes(0).Nodes(x).Nodes.Add(newMonth)
-        ' Name is set on the class node x, not on the new subject node, so with several subjects
-        ' the last ID read is the one kept.
-        tvwClassSubject.Nodes(0).Nodes(x).Name = SubjectID
+        Dim newNode As TreeNode = tvwClassSubject.Nodes(0).Nodes(x).Nodes.Add(newMonth)
+        ' Name is set on the new subject node, so each subject keeps its own ID.
+        newNode.Name = SubjectID
     End Sub
     Private Sub InitializeTreeView()
         Dim sqlQuery As String
@@ -192,7 +191,7 @@ Err_Renamed:
                        DBText(txtStaff_ID.Text) & ")"
             ExecuteSQLReturn(strQuery)
         Else
-            strQuery = "UPDATE staffotherinfo SET specify1 = " & DBText(cboSpecify1.Text) & ",otherinfo1 = " _
+            strQuery = "UPDATE staffotherinfo SET specify1 = " & DBCombo(cboSpecify1) & ",otherinfo1 = " _
                               & DBText(txtSpecify1.Text) & ",specify2 = " & DBCombo(cboSpecify2) & ",otherinfo2 = " _
                               & DBText(txtSpecify2.Text) & ",specify3 = " & DBCombo(cboSpecify3) & ",otherinfo3 = " _
                               & DBText(txtSpecify3.Text) & ",specify4 = " & DBCombo(cboSpecify4) & ",otherinfo4 = " _
@@ -293,8 +292,9 @@ Err_Renamed:
 
                 For x = 0 To intRange
                     ' With Option Compare Text this match ignores case, and only the first row
-                    ' with this subject is removed, whatever its class.
-                    If dgvSubjectTaught.Rows(x).Cells(1).Value = clbSubjects.SelectedItem.ToString Then
+                    ' with this subject for the current class is removed.
+                    If dgvSubjectTaught.Rows(x).Cells(1).Value = clbSubjects.SelectedItem.ToString _
+                        AndAlso dgvSubjectTaught.Rows(x).Cells(0).Value = cboClass.Text Then
                         dgvSubjectTaught.Rows.RemoveAt(x)
                         ' Exit For is required because intRange was fixed before the loop; after
                         ' RemoveAt the rows shift up, and going on would index past the last row.
