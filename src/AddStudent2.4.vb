@@ -113,6 +113,7 @@ Partial Public Class AddStudent2
             SaveFormData = True
         Catch ex As Exception
             General.TransactionRollback()
+            Me.Cursor = Cursors.Default
 
             ' The error is logged locally and also emailed with its message and stack trace.
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
@@ -137,10 +138,10 @@ Partial Public Class AddStudent2
         ClearFormContent()
         GetStudentDetail()
 
+        Dim ndr As SqlDataReader = Nothing
         Try
 
             Dim SQLquery As String
-            Dim ndr As SqlDataReader
 
             SQLquery = "SELECT id,otherinfo FROM other_stu_info ORDER BY otherinfo asc"
 
@@ -213,6 +214,10 @@ Partial Public Class AddStudent2
 
             ndr = Nothing
         Catch ex As Exception
+            If Not ndr Is Nothing Then
+                ndr.Close()
+                ndr = Nothing
+            End If
             General.TransactionRollback()
 
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
@@ -352,7 +357,12 @@ Partial Public Class AddStudent2
             ' which matches the message shown to the user.
             General.TransactionCommit()
             Me.Cursor = Cursors.Default
+            UpdateBill = True
         Catch ex As Exception
+            If Not ndr Is Nothing Then
+                ndr.Close()
+                ndr = Nothing
+            End If
             General.TransactionRollback()
             MsgBox("An error occurred when updating Billing info, no data has committed to the Database. Please try again", MsgBoxStyle.Information, "ElneTec")
 
