@@ -51,7 +51,9 @@ Partial Public Class Bill
         dtr = Nothing
 
         'set the default data
-        cboAcademicYear.SelectedIndex = 0
+        If cboAcademicYear.Items.Count > 0 Then
+            cboAcademicYear.SelectedIndex = 0
+        End If
     End Sub
 
     ''' <summary>
