@@ -210,6 +210,7 @@ Partial Public Class Bill
         End While
         sdr.Close()
         sdr = Nothing
+        Exit Sub
 Err_Handler:
         General.GeneralError("Get Student in Class.EditStudentInfo", Err.GetException)
         On Error Resume Next
@@ -282,14 +283,18 @@ Err_Handler:
     End Sub
 
     Private Sub btnLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLast.Click
-        ' This assumes the list has at least one item; on an empty list the index is -1.
+        ' On an empty list the index is -1, so nothing is selected.
         Dim LastItem As Integer = lsbStudent.Items.Count - 1
-        lsbStudent.Items(LastItem).Selected = True
+        If LastItem >= 0 Then
+            lsbStudent.Items(LastItem).Selected = True
+        End If
     End Sub
 
     Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
-        ' This assumes the list is not empty.
-        lsbStudent.Items(0).Selected = True
+        ' Nothing is selected when the list is empty.
+        If lsbStudent.Items.Count > 0 Then
+            lsbStudent.Items(0).Selected = True
+        End If
     End Sub
 
     Private Sub lsbStudent_ControlAdded(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles lsbStudent.ControlAdded
@@ -488,7 +493,7 @@ Err_Handler:
             sSql = "SELECT SUM(feedue - CASE WHEN amountpaid IS NOT NULL THEN amountpaid ELSE 0 END) As AmtLeft FROM totalbill WHERE studentid=" & General.DBText(lblStudentID.Text)
             CreditReader = General.CreateReader(sSql)
             While CreditReader.Read
-                AmtLeft = General.DBGetDecimal(CreditReader.Item("AmtLeft"))
+                AmtDue = General.DBGetDecimal(CreditReader.Item("AmtLeft"))
             End While
             CreditReader.Close()
             CreditReader = Nothing
