@@ -219,11 +219,13 @@ Partial Public Class Bill
                 Call General.ExecuteSQL(SQL)
             Else
                 SQL = "INSERT INTO tblStudentBill " &
-                        "(ColName1,Col1,ColName2,Col2,ColName3,Col3,ColName4,Col4,ColName5,Col5,ColName6,Col6,ColName7,Col7,ColName8,Col8,ColName9,Col9,ColName10,Col10," &
+                        "(StudentID,Term,AcademicYear," &
+                        "ColName1,Col1,ColName2,Col2,ColName3,Col3,ColName4,Col4,ColName5,Col5,ColName6,Col6,ColName7,Col7,ColName8,Col8,ColName9,Col9,ColName10,Col10," &
                         "ColName11,Col11,ColName12,Col12,ColName13,Col13,ColName14,Col14,ColName15,Col15,ColName16,Col16,ColName17,Col17,ColName18,Col18,ColName19,Col19,ColName20,Col20," &
                         "ColName21,Col21,ColName22,Col22,ColName23,Col23,ColName24,Col24,ColName25,Col25,ColName26,Col26,ColName27,Col27,ColName28,Col28,ColName29,Col29,ColName30,Col30" &
                         ") " &
-                        "VALUES (" & DBText(ColName1) & "," & DBNum(Col1) & "," & DBText(ColName2) & "," & DBNum(Col2) & "," & DBText(ColName3) & "," & DBNum(Col3) & "," & DBText(ColName4) & "," & DBNum(Col4) & "," &
+                        "VALUES (" & DBText(lblStudentID.Text) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," &
+                        DBText(ColName1) & "," & DBNum(Col1) & "," & DBText(ColName2) & "," & DBNum(Col2) & "," & DBText(ColName3) & "," & DBNum(Col3) & "," & DBText(ColName4) & "," & DBNum(Col4) & "," &
                         DBText(ColName5) & "," & DBNum(Col5) & "," & DBText(ColName6) & "," & DBNum(Col6) & "," & DBText(ColName7) & "," & DBNum(Col7) & "," & DBText(ColName8) & "," & DBNum(Col8) & "," &
                         DBText(ColName9) & "," & DBNum(Col9) & "," & DBText(ColName10) & "," & DBNum(Col10) & "," &
                         DBText(ColName11) & "," & DBNum(Col11) & "," & DBText(ColName12) & "," & DBNum(Col12) & "," & DBText(ColName13) & "," & DBNum(Col13) & "," & DBText(ColName14) & "," & DBNum(Col14) & "," &
@@ -233,12 +235,15 @@ Partial Public Class Bill
                         DBText(ColName25) & "," & DBNum(Col25) & "," & DBText(ColName26) & "," & DBNum(Col26) & "," & DBText(ColName27) & "," & DBNum(Col27) & "," & DBText(ColName28) & "," & DBNum(Col28) & "," &
                         DBText(ColName29) & "," & DBNum(Col29) & "," & DBText(ColName30) & "," & DBNum(Col30) &
                         ")"
+
+                Call General.ExecuteSQL(SQL)
             End If
 
             Me.Cursor = Cursors.Default
             Call General.TransactionCommit()
             Return True
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             Call General.TransactionRollback()
             MsgBox("An error occurred when saving Billing info, no data has committed to the Database. Please try again", MsgBoxStyle.Information, "ElneTec")
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
