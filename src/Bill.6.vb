@@ -67,6 +67,8 @@ Partial Public Class Bill
 
             Me.Cursor = Cursors.Default
 
+            Return True
+
         Catch ex As Exception
 
             TransactionRollback()
@@ -281,7 +283,7 @@ Partial Public Class Bill
     Private Sub tsbPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrint.Click
 
         ' The print rows are written before the viewer is shown.
-        SaveFormDataForPrint()
+        If Not SaveFormDataForPrint() Then Exit Sub
 
         ReportBuiltinViewer.Tag = "StudentBillReport"
 
@@ -313,7 +315,7 @@ Partial Public Class Bill
 
                     Dim CurrencyS As String = IIf(dgvFees.Rows(i).Cells("colCurrency").Value.ToString = String.Empty, "", dgvFees.Rows(i).Cells("colCurrency").Value.ToString)
 
-                    Dim Amount As Decimal = IIf(dgvFees.Rows(i).Cells("colAmount").Value.ToString = String.Empty, "", dgvFees.Rows(i).Cells("colAmount").Value.ToString)
+                    Dim Amount As Decimal = IIf(dgvFees.Rows(i).Cells("colAmount").Value.ToString = String.Empty, 0, dgvFees.Rows(i).Cells("colAmount").Value.ToString)
 
                     ' Every row repeats the student, term and total fields, so each printed line
                     ' carries the whole bill header.
@@ -382,7 +384,10 @@ Partial Public Class Bill
             If Me.dgvFees.Columns(e.ColumnIndex).Index = 7 Then
 
                 frmAddToStudentBill.Tag = "Add"
+                ' The dialog closes without a DialogResult either way; only a save sets lblNewValue.
+                lblNewValue.Text = ""
                 Call frmAddToStudentBill.ShowDialog()
+                If lblNewValue.Text = "" Then Exit Sub
                 WhatToPay()
                 GetTotalBill()
                 DebitCredit()
@@ -395,7 +400,9 @@ Partial Public Class Bill
 
             If Me.dgvFees.Columns(e.ColumnIndex).Index = 8 Then
                 frmAddToStudentBill.Tag = "Edit"
+                lblNewValue.Text = ""
                 Call frmAddToStudentBill.ShowDialog()
+                If lblNewValue.Text = "" Then Exit Sub
                 WhatToPay()
                 GetTotalBill()
                 DebitCredit()
