@@ -180,9 +180,8 @@ Partial Public Class BillSetup
 
                     If NationalityID <> Ghanaian Then
                         ' For example, 500 at a rate of 12.5 gives "40.00", which goes back into
-                        ' Amount as 40. A zero rate throws here and ends the whole run in the
-                        ' Catch.
-                        Amount = (Amount / ExchangeRate).ToString("N", System.Globalization.CultureInfo.InvariantCulture)
+                        ' Amount as 40. A zero rate (no rate set) leaves the amount unconverted.
+                        If ExchangeRate <> 0 Then Amount = (Amount / ExchangeRate).ToString("N", System.Globalization.CultureInfo.InvariantCulture)
                     End If
                     ' Each fee line is stored as "name|amount".
                     StudentFeeArray(x, col) = FeeID & "|" & Amount
