@@ -173,8 +173,10 @@ Partial Public Class BillSetup
 
             TransactionCommit()
             Cursor = Cursors.Default
+            Return True
 
         Catch ex As Exception
+            Cursor = Cursors.Default
             ' Rolls back everything written since TransactionBegin, so the message below can say
             ' that nothing was committed.
             TransactionRollback()
@@ -294,7 +296,9 @@ Partial Public Class BillSetup
             BillSetupDataGridView.ClearSelection()
             BillSetupDataGridView.AllowUserToAddRows = False
             ' Apply and Clone become available only when there are rows, an academic year and a
-            ' chosen term. The empty case disables tsbApplyBill only.
+            ' chosen term. Otherwise both are disabled.
+            tsbApplyBill.Enabled = False
+            tsbClone.Enabled = False
             If BillSetupDataGridView.RowCount > 0 Then
                 If cboFindAcademicYear.Text <> "" Then
                     If rdoFirst.Checked = True Or rdoSecond.Checked = True Or rdoThird.Checked = True Then
@@ -373,6 +377,7 @@ Partial Public Class BillSetup
         Dim ds As New DataSet
         conn = New SqlClient.SqlConnection(My.Settings.DBConnection)
         conn.Open()
+        conn.Close()
         If BillSetupDataGridView.CurrentCell.ColumnIndex.ToString = 1 Then
             strSql = "update otherfees set feecode=" & General.DBText(BillSetupDataGridView.CurrentRow.Cells(1).Value) & " where id=" & DBNum(BillSetupDataGridView.CurrentRow.Cells(0).Value)
             DeleteUpdateDataGridView(strSql)
@@ -414,9 +419,13 @@ Partial Public Class BillSetup
         Dim ds As New DataSet
         conn = New SqlClient.SqlConnection(My.Settings.DBConnection)
         conn.Open()
-        cmd.CommandText = strSql
-        cmd.Connection = conn
-        cmd.ExecuteNonQuery()
+        Try
+            cmd.CommandText = strSql
+            cmd.Connection = conn
+            cmd.ExecuteNonQuery()
+        Finally
+            conn.Close()
+        End Try
         ' Reloads after every single-cell write so the grid shows the stored value.
         reloadData()
     End Sub
