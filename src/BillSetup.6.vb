@@ -42,7 +42,7 @@ Partial Public Class BillSetup
 
         If cboShow.SelectedIndex = -1 Then
             MsgBox("Please select Active.", MsgBoxStyle.Exclamation, "ElneTec")
-            cboFeeType.Focus()
+            cboShow.Focus()
             Exit Function
         End If
         If Trim(cboFeeType.Text) = "" Then
@@ -93,7 +93,7 @@ Err_Renamed:
 
         If cboShow.SelectedIndex = -1 Then
             MsgBox("Please select Active.", MsgBoxStyle.Exclamation, "ElneTec")
-            cboFeeType.Focus()
+            cboShow.Focus()
             Exit Function
         End If
         If Trim(cboFeeType.Text) = "" Then
@@ -387,7 +387,7 @@ Err_Renamed:
             rtbtxtEditor = CType(Me.ActiveControl, RichTextBox)
 
             If Not (rtbtxtEditor Is Nothing) Then
-                rtbtxtEditor.ClearUndo()
+                rtbtxtEditor.Redo()
             End If
         Catch
 
@@ -463,9 +463,8 @@ Err_Renamed:
                 Dim strSql As String = "DELETE otherfees WHERE ID=" & DBNum(lblFeeID.Text)
                 DeleteUpdateDataGridView(strSql)
                 ClearControlContent()
-                ' After the delete, the form takes the id of whichever row is now current, so it
-                ' stays in edit mode for that row.
-                lblFeeID.Text = BillSetupDataGridView.CurrentRow.Cells("ID").Value.ToString
+                ' After the delete, the id is cleared, so a later save inserts a new fee.
+                lblFeeID.Text = ""
             End If
         Else
             MsgBox("Select an item  to delete", MsgBoxStyle.OkOnly, "ElneTec")
