@@ -29,30 +29,31 @@ Partial Public Class BillSetup
         Try
             Dim sql As String
             For Row = 0 To BillSetupDataGridView.Rows.Count - 1
+                If BillSetupDataGridView.Rows(Row).IsNewRow Then Continue For
                 ' A DBNull cell turns into an empty string here. IIf evaluates both branches, so
                 ' the cell is read twice.
-                Dim FeeCode As String = IIf(BillSetupDataGridView.Rows(Row).Cells("feecode").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("feecode").Value)
-                Dim fee_name As String = IIf(BillSetupDataGridView.Rows(Row).Cells("fee_name").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("fee_name").Value)
+                Dim FeeCode As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("feecode").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("feecode").Value)
+                Dim fee_name As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("fee_name").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("fee_name").Value)
                 ' The three flags are stored as the strings "True" or "False". Option Compare Text
                 ' makes the match case-insensitive, and any other term text leaves all three
                 ' False.
                 Dim term1 As String = IIf(frmCloneFee.cboTerm.Text = "FIRST TERM", True, False)
                 Dim term2 As String = IIf(frmCloneFee.cboTerm.Text = "SECOND TERM", True, False)
                 Dim term3 As String = IIf(frmCloneFee.cboTerm.Text = "THIRD TERM", True, False)
-                Dim Fem As String = IIf(BillSetupDataGridView.Rows(Row).Cells("Female").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("Female").Value)
-                Dim Male As String = IIf(BillSetupDataGridView.Rows(Row).Cells("Male").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("Male").Value)
-                Dim DayStudent As String = IIf(BillSetupDataGridView.Rows(Row).Cells("DayStudent").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("DayStudent").Value)
-                Dim Boarding As String = IIf(BillSetupDataGridView.Rows(Row).Cells("Boarding").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("Boarding").Value)
-                Dim amount As String = IIf(BillSetupDataGridView.Rows(Row).Cells("amount").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("amount").Value)
-                Dim InternationalStudent As String = IIf(BillSetupDataGridView.Rows(Row).Cells("InternationalStudent").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("InternationalStudent").Value)
-                Dim isshow As String = IIf(BillSetupDataGridView.Rows(Row).Cells("isshow").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("isshow").Value)
-                Dim LocalStudent As String = IIf(BillSetupDataGridView.Rows(Row).Cells("LocalStudent").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("LocalStudent").Value)
+                Dim Fem As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("Female").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("Female").Value)
+                Dim Male As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("Male").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("Male").Value)
+                Dim DayStudent As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("DayStudent").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("DayStudent").Value)
+                Dim Boarding As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("Boarding").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("Boarding").Value)
+                Dim amount As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("amount").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("amount").Value)
+                Dim InternationalStudent As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("InternationalStudent").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("InternationalStudent").Value)
+                Dim isshow As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("isshow").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("isshow").Value)
+                Dim LocalStudent As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("LocalStudent").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("LocalStudent").Value)
                 ' Every copied row gets the same target year from the dialog, whatever year the
                 ' source row had.
                 Dim Academic As String = frmCloneFee.cboToAcademicYrs.Text
-                Dim feetype As String = IIf(BillSetupDataGridView.Rows(Row).Cells("feetype").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("feetype").Value)
-                Dim formid As String = IIf(BillSetupDataGridView.Rows(Row).Cells("formid").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("formid").Value)
-                Dim form As String = IIf(BillSetupDataGridView.Rows(Row).Cells("form").Value.ToString = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("form").Value)
+                Dim feetype As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("feetype").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("feetype").Value)
+                Dim formid As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("formid").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("formid").Value)
+                Dim form As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("form").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("form").Value)
                 ' While lblFeeID holds any text, no row is inserted, yet the list still reloads
                 ' and the success message still shows.
                 If lblFeeID.Text = String.Empty Then
