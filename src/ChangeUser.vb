@@ -33,6 +33,8 @@ Public Class ChangeUser
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim errMessage As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(errMessage)
+        Finally
+            cn.Dispose()
         End Try
 
 
@@ -125,9 +127,11 @@ Public Class ChangeUser
 
             ' Get the password
             If IsDBNull(MyReader("Password")) Then
-                ' A NULL stored password is compared as the encryption of an empty password, so
-                ' such an account accepts a blank password entry.
-                Password = EncryptPassword(Trim(LoginID.Text), "")
+                ' An account with a NULL stored password cannot log in.
+                MsgBox("Invalid login ID or password.", MsgBoxStyle.Exclamation, "ElneTec")
+                MyReader.Close()
+                MyReader = Nothing
+                Return
             Else
                 Password = MyReader("Password")
             End If
@@ -175,6 +179,8 @@ Public Class ChangeUser
                     frmAcademicYear.ShowDialog()
                     If GetAcademicYear() = False Then
                         MsgBox("You did not enter a valid Term/Academic. This application will close.")
+                        frmMainForm.Close()
+                        Exit Sub
                     End If
                 Else
                     MsgBox("No Valid Term/Academic Year. Please contact System Administrator", , "ElneTec")
