@@ -159,14 +159,14 @@ Public Class CummulativeRecordStudents
         Dim s As Short
         Dim HasContent As Boolean
         Try
-            Me.Text = "Cummulative Record : " & lblStudentName.Text & " (" & cboClass.Text & ")"
+            Me.Text = "Cummulative Record : " & lblStudentName.Text & " (" & lblClass.Text & ")"
             ' The row index s starts at 0 on every call and advances only after a subject returned
             ' records, so every term of one subject lands in the same row s.
             For i = 0 To SubjectArray.Length - 1
                 SQL = "SELECT RTrim(AcademicYear) As AcademicYear,RTrim(Subjectname) As SubjectName,OverAllTotalPercentage,RTrim(Term)As Term FROM vwCummulative WHERE student_id=" & DBText(StudentID) & " AND Subject=" & DBNum(CStr(SubjectArray(i))) & " ORDER BY AcademicYear ASC"
                 sdr = General.CreateReader(SQL)
                 While sdr.Read
-                    dgvCummulative.Rows.Add(1)
+                    If Not HasContent Then dgvCummulative.Rows.Add(1)
                     HasContent = sdr.HasRows
                     SubjectName = sdr("subjectname").ToString()
                     dgvCummulative.Rows(s).Cells(0).Value = SubjectName
@@ -314,7 +314,7 @@ Public Class CummulativeRecordStudents
             AcademicYear(1) = Nothing
             AcademicYear(2) = Nothing
             AcademicYear(3) = Nothing
-            SQL = "SELECT Distinct RTrim(AcademicYear) AS AcademicYear FROM vwCummulative WHERE student_id=" & DBText(StudentID)
+            SQL = "SELECT Distinct RTrim(AcademicYear) AS AcademicYear FROM vwCummulative WHERE student_id=" & DBText(StudentID) & " ORDER BY AcademicYear ASC"
             sdr = General.CreateReader(SQL)
             While sdr.Read()
                 ' A fifth distinct year would index past slot 3. The exception is caught and
