@@ -212,7 +212,9 @@ ErrorHandler:
         End With
         If ofdSelectPhoto.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Image.FromFile keeps the file open for as long as the image exists.
+            Dim oldImage As Image = picPhoto.Image
             picPhoto.Image = Image.FromFile(ofdSelectPhoto.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             picPhoto.SizeMode = PictureBoxSizeMode.StretchImage
             picPhoto.BorderStyle = BorderStyle.Fixed3D
             txtFilePath.Text = ofdSelectPhoto.FileName
@@ -301,6 +303,7 @@ ErrorHandler:
             End If
         End If
 
+        Return True
     End Function
     Private Function UpdateFormData() As Boolean
         Try
