@@ -142,6 +142,8 @@ Partial Public Class EditStaffInfo
             sql = "SELECT * FROM vwStaffSubject WHERE StaffID=" & DBText(CStr(staffID))
             dr = General.CreateReader(sql)
 
+            dgvSubjectTaught.Rows.Clear()
+
             While dr.Read
 
                 Dim dgvrSajala As New DataGridViewRow
@@ -250,6 +252,7 @@ Partial Public Class EditStaffInfo
         End While
         oReaderLocal.Close()
         oReaderLocal = Nothing
+        Exit Sub
 
 L0:
         General.GeneralError("Get Subject Avaliable.EditStudentInfo", Err.GetException())
@@ -312,7 +315,9 @@ L0:
         End With
 
         If ofdSelectPhoto.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim oldImage As Image = picPhoto.Image
             picPhoto.Image = Image.FromFile(ofdSelectPhoto.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             picPhoto.SizeMode = PictureBoxSizeMode.StretchImage
             picPhoto.BorderStyle = BorderStyle.Fixed3D
             txtFilePath.Text = ofdSelectPhoto.FileName
@@ -355,7 +360,9 @@ L0:
             Dim activeTextBox As TextBox = ActiveControl
 
             If Not activeTextBox Is Nothing Then
-                activeTextBox.ClearUndo()
+                If activeTextBox.CanUndo Then
+                    activeTextBox.Undo()
+                End If
             End If
 
         Catch
