@@ -54,11 +54,11 @@ Partial Public Class EditStaffInfo
             param0007.Value = txtResidentialAddress.Text
             StaffCommandInsert.Parameters.Add(param0007)
 
-            Dim param0008 As New SqlParameter("@rtbQualification", SqlDbType.VarChar, 50)
+            Dim param0008 As New SqlParameter("@rtbQualification", SqlDbType.VarChar)
             param0008.Value = rtbQualification.Text
             StaffCommandInsert.Parameters.Add(param0008)
 
-            Dim param0009 As New SqlParameter("@txtPosition", SqlDbType.DateTime)
+            Dim param0009 As New SqlParameter("@txtPosition", SqlDbType.VarChar)
             param0009.Value = txtPosition.Text
             StaffCommandInsert.Parameters.Add(param0009)
 
@@ -68,9 +68,10 @@ Partial Public Class EditStaffInfo
                 PictureFilePaths = New IO.FileInfo(txtFilePath.Text)
                 Dim stream As IO.Stream = PictureFilePaths.OpenRead()
                 'create buffer to hold the picture 
-                Dim photo_Buffer(stream.Length) As Byte
+                Dim photo_Buffer(stream.Length - 1) As Byte
                 'read stream into byte array
                 stream.Read(photo_Buffer, 0, PictureFilePaths.Length)
+                stream.Close()
                 Dim param0010 As New SqlParameter("@Image", SqlDbType.VarBinary)
                 param0010.Value = photo_Buffer
                 StaffCommandInsert.Parameters.Add(param0010)
@@ -128,6 +129,7 @@ Partial Public Class EditStaffInfo
             TransactionRollback()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim strmessage = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
+            cnSQLConnect.Dispose()
             Result = False
         End Try
 
@@ -248,7 +250,7 @@ Error_Handler:
             End With
             dgvSubjectTaught.Rows.Add(objDataGridViewRow)
         Else
-            For index = 0 To dgvSubjectTaught.RowCount - 2
+            For index = dgvSubjectTaught.RowCount - 2 To 0 Step -1
                 If dgvSubjectTaught.Rows(index).Cells(1).Value = clbSubjects.SelectedItem.ToString Then
                     dgvSubjectTaught.Rows.RemoveAt(index)
 
@@ -271,7 +273,7 @@ Error_Handler:
                 dgvSubjectTaught.Rows.Add(objDataGridViewRow)
 
             Else
-                For index = 0 To dgvSubjectTaught.RowCount
+                For index = 0 To dgvSubjectTaught.RowCount - 2
                     If dgvSubjectTaught.Rows(index).Cells(1).Value = clbSubjects.SelectedItem.ToString Then
                         dgvSubjectTaught.Rows.RemoveAt(index)
                         Exit For
@@ -373,8 +375,8 @@ Error_Handler:
         tvwClassSubject.EndUpdate()
     End Sub
     Private Sub ChildNode(ByVal newMonth As String, ByVal x As Integer, ByVal SubjectID As Integer)
-        tvwClassSubject.Nodes(0).Nodes(x).Nodes.Add(newMonth)
-        tvwClassSubject.Nodes(0).Nodes(x).Name = CStr(SubjectID)
+        Dim subjectNode As TreeNode = tvwClassSubject.Nodes(0).Nodes(x).Nodes.Add(newMonth)
+        subjectNode.Name = CStr(SubjectID)
     End Sub
     Private Sub InitializeTreeView()
         Dim ClassSQL As String
