@@ -496,6 +496,7 @@ Partial Public Class EditStudentInfo
         Dim squery As String = "SELECT id,title FROM title ORDER BY title asc"
         Dim sdr As SqlDataReader ' declare reader as data reader
 
+        On Error GoTo ErrHandler
         sdr = CreateReader(squery)
         While sdr.Read
             'Add Items to ComboBox
@@ -510,7 +511,9 @@ Partial Public Class EditStudentInfo
 
         'A Problem was siscovered when the cboMothertitle dropdown had no value because the Query was not refreshed to include the list of mothertitle tble
         'erline handler so that error is bypassed.
+        Exit Sub
 
+ErrHandler:
         GeneralError("EditStudent_Load.FillFormWithSubjects", Err.GetException)
         On Error Resume Next
         If Not (sdr Is Nothing) Then
@@ -625,9 +628,9 @@ Partial Public Class EditStudentInfo
         Dim sclass As String
         Dim iduration As Integer
 
-        ' Substring(0, 3) needs at least three characters of class text. ToUpper plus Option
+        ' Strings.Left takes up to three characters of class text. ToUpper plus Option
         ' Compare Text make the "SHS" match case-insensitive.
-        sclass = Me.cboClass.Text.Substring(0, 3).ToUpper
+        sclass = Strings.Left(Me.cboClass.Text, 3).ToUpper
 
         If sclass = "SHS" Then
             iduration = 4
@@ -663,7 +666,9 @@ Partial Public Class EditStudentInfo
 
             'Provide file selected file for picturebox to view the picture
 
+            Dim oldImage As Drawing.Image = Me.picPhoto.Image
             Me.picPhoto.Image = Drawing.Image.FromFile(Me.ofdSelectPhoto.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             Me.picPhoto.SizeMode = PictureBoxSizeMode.StretchImage
             Me.picPhoto.BorderStyle = BorderStyle.Fixed3D
 
