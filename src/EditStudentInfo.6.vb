@@ -309,7 +309,7 @@ Partial Public Class EditStudentInfo
             Do While dr.Read
                 ' Option Compare Text makes these comparisons case-insensitive. Empty names are
                 ' skipped, and so is the literal text "Null" in any casing.
-                If dr("subjectname") <> "" Then
+                If Not IsDBNull(dr("subjectname")) AndAlso dr("subjectname") <> "" Then
                     If dr("subjectname") <> "Null" Then
                         lvwSubAvaliable.Items.Add(CStr(dr("subjectname")))
                     End If
@@ -527,8 +527,10 @@ Partial Public Class EditStudentInfo
         If ofdSelectPhoto.ShowDialog() = DialogResult.OK Then
             ' Image.FromFile keeps the file open until the image is disposed, so the chosen file
             ' stays locked while it is shown.
+            Dim oldImage As System.Drawing.Image = Me.picPhoto.Image
             Me.picPhoto.Image =
                     System.Drawing.Bitmap.FromFile(ofdSelectPhoto.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             picPhoto.SizeMode = PictureBoxSizeMode.StretchImage
             picPhoto.BorderStyle = BorderStyle.Fixed3D
             ' The path is kept so the chosen file can be found again after the dialog closes.
