@@ -15,7 +15,7 @@ Partial Public Class EditStudentInfo
     Private Sub tsbPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrint.Click
         Try
 
-            documentContents += vbNewLine + vbNewLine
+            documentContents = vbNewLine + vbNewLine
             documentContents += vbTab + vbTab + "[ STUDENTS INFORMATION ]" + vbNewLine + vbNewLine
             ' Each row ends with two line breaks, which leaves a blank line between rows. Tabs
             ' separate each label from its value and place paired fields side by side.
@@ -35,9 +35,9 @@ Partial Public Class EditStudentInfo
                 ' break is added and p is set to -1 so the increment returns it to 0. For 7 items
                 ' this gives lines of 3, 3 and 1, and the last partial line has no line break.
                 If p < 2 Then
-                    documentContents = documentContents + vbTab + subjName
+                    documentContents = documentContents + vbTab + lvwSubStudOffered.Items(k).Text
                 Else
-                    documentContents = documentContents + vbTab + subjName + vbNewLine
+                    documentContents = documentContents + vbTab + lvwSubStudOffered.Items(k).Text + vbNewLine
                     p = -1
                 End If
                 p += 1
