@@ -307,6 +307,7 @@ Partial Public Class EditStudentInfo
             '	the text for the given font within such a bounding 
             '	box, taking tabstops into account. 
             e.Graphics.DrawString(headers & "", printFont, Brushes.Black, headerBox, fmt)
+            printFont.Dispose()
             ' Each run starts from the full text in documentContents, and count marks that the
             ' header and the start have been handled.
             stringToPrint = documentContents
@@ -314,10 +315,6 @@ Partial Public Class EditStudentInfo
         End If
 
 
-
-        e.Graphics.MeasureString(stringToPrint, Me.Font, _
-           e.MarginBounds.Size, StringFormat.GenericTypographic, _
-           intCharsFitted, intLinesFilled)
 
         ' Draws the correct number of characters on this page.
         '
@@ -337,9 +334,15 @@ Partial Public Class EditStudentInfo
         ' This replaces the header's stops on the shared StringFormat, so the body uses only
         ' these.
         fmt.SetTabStops(0, tabStops)
+        printFont.Dispose()
         printFont = New Font("Arial", 8, FontStyle.Regular)
+        e.Graphics.MeasureString(stringToPrint, printFont, _
+           startBox.Size, fmt, _
+           intCharsFitted, intLinesFilled)
         e.Graphics.DrawString(stringToPrint, _
             printFont, Brushes.Black, startBox, fmt)
+        printFont.Dispose()
+        fmt.Dispose()
 
         ' Once the stringToPrint has been totally read,
         ' reset for the next time the module is used.
