@@ -3,6 +3,8 @@ Imports System.Data.SqlClient
 Imports System.Text.RegularExpressions
 Partial Public Class EditStudentInfo
     Inherits System.Windows.Forms.Form
+    Private UseSingleStudent As Boolean
+    Private DeleteFailed As Boolean
 
     ''' <summary>
     ''' Fills lsbStudent from one of three searches: by index number, or by first and/or last name
@@ -119,6 +121,7 @@ Partial Public Class EditStudentInfo
         Dim i As Integer = 0
         Dim Item As ListViewItem
 
+        If Items.Length > 0 AndAlso Items(0).ListView Is sender Then Exit Sub
         ' Add each item to the appropriate list view. Include only the name
         ' with the added item, instead of the full ListViewItem Object.
         For Each Item In Items
@@ -193,6 +196,7 @@ Partial Public Class EditStudentInfo
             Return True
         Catch ex As Exception
             General.TransactionRollback()
+            Me.Cursor = Cursors.Default
             ' So we can trace error - do not remove
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim SendErrorToText As String
@@ -207,11 +211,12 @@ Partial Public Class EditStudentInfo
     ''' </summary>
     Private Sub DeleteRecordFormStudent()
         Dim Sql As String
+        DeleteFailed = False
         Try
-            ' The branch follows the last choice made in the move dialog's default instance, also
-            ' when called from tsbDelete_Click. With Class chosen there, a delete removes every
-            ' student listed in lsbStudent, not only txtStudent_ID.
-            If frmSelectMoveType.rdoClass.Checked Then
+            ' The branch follows the last choice made in the move dialog's default instance unless
+            ' UseSingleStudent is set, as tsbDelete_Click does. With Class chosen there, a move
+            ' removes every student listed in lsbStudent, not only txtStudent_ID.
+            If frmSelectMoveType.rdoClass.Checked And Not UseSingleStudent Then
                 For index = 0 To lsbStudent.Items.Count - 1 Step 1
                     Sql = "DELETE FROM student WHERE (student_id =" & General.DBText(lsbStudent.Items(index).Text) & ")"
                     General.ExecuteSQLReturn(Sql)
@@ -234,6 +239,7 @@ Partial Public Class EditStudentInfo
             End If
             Me.Cursor = Cursors.Default
         Catch ex As Exception
+            DeleteFailed = True
             General.TransactionRollback()
             ' So we can trace error - do not remove
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
@@ -363,7 +369,9 @@ Partial Public Class EditStudentInfo
             ' ClassChange is set by cboClass.SelectedIndexChanged, which also fires when the combo
             ' is filled or set in code.
             If ClassChange = True Then
+                UseSingleStudent = True
                 UpdateNumberOnRoll()
+                UseSingleStudent = False
             End If
             MsgBox("Student Information updated", MsgBoxStyle.OkOnly, "ElneTec")
         Else
@@ -373,15 +381,15 @@ Partial Public Class EditStudentInfo
     ''' <summary>
     ''' Class sizes are recounted from the Student table rather than adjusted by one, so running
     ''' this twice gives the same totals. Which class is updated follows the move dialog's radio
-    ''' choice, also when called from the save button.
+    ''' choice unless UseSingleStudent is set, as the save and delete buttons do.
     ''' </summary>
     Private Sub UpdateNumberOnRoll()
         Dim newClassSize As Integer
         Dim OriginalClassSize As Integer
-        If frmSelectMoveType.rdoClass.Checked Then
+        If frmSelectMoveType.rdoClass.Checked And Not UseSingleStudent Then
             newClassSize = GetNumberOnRoll(General.DBCombo(cboSelectClass))
         End If
-        If frmSelectMoveType.rdoSingleStudent.Checked Then
+        If frmSelectMoveType.rdoSingleStudent.Checked Or UseSingleStudent Then
             newClassSize = GetNumberOnRoll(General.DBNum(cboClass.SelectedValue))
         End If
         OriginalClassSize = GetNumberOnRoll(General.DBNum(OriginalClass))
@@ -390,11 +398,11 @@ Partial Public Class EditStudentInfo
         On Error GoTo ErrorHandler
         Dim sql As String
         Me.Cursor = Cursors.WaitCursor
-        If frmSelectMoveType.rdoClass.Checked Then
+        If frmSelectMoveType.rdoClass.Checked And Not UseSingleStudent Then
             sql = "UPDATE Class SET no_on_roll =" & General.DBNum(newClassSize) & " WHERE ClassID=" & General.DBCombo(cboSelectClass)
             General.ExecuteSQL(sql)
         End If
-        If frmSelectMoveType.rdoSingleStudent.Checked Then
+        If frmSelectMoveType.rdoSingleStudent.Checked Or UseSingleStudent Then
             sql = "UPDATE Class SET no_on_roll =" & General.DBNum(newClassSize) & " WHERE ClassID=" & General.DBNum(cboClass.SelectedValue)
             General.ExecuteSQL(sql)
         End If
@@ -517,8 +525,11 @@ ErrorHandler:
     Private Sub tsbDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDelete.Click
         Dim createnewStud As Boolean = False
         If MsgBoxResult.Yes = MsgBox("You have selected to delete the student below. Note: This action cannot be undone. Deleting the student will result in deleting every information relating to the student, include financial information, Continuous Assessment, etc. Do you want to continue?", MsgBoxStyle.YesNo, "ElneTec") Then
+            UseSingleStudent = True
             DeleteRecordFormStudent()
             UpdateNumberOnRoll()
+            UseSingleStudent = False
+            If DeleteFailed Then Exit Sub
             GetStudentInClass(General.DBCombo(cboSelectClass))
             ' The count is taken after the list has been reloaded for the selected class.
             GroupBox2.Text = "Students: " & lsbStudent.Items.Count()
