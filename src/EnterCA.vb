@@ -281,16 +281,16 @@ Public Class EnterCA
 
     ''' <summary>
     ''' Adds students taking the subject in this class who have no record in the CA view. The
-    ''' subquery filters on subject only, not on term or year. There is no ORDER BY, so these rows
+    ''' subquery filters on subject, term, year and class. There is no ORDER BY, so these rows
     ''' follow the view's order after the loaded ones.
     ''' </summary>
     Private Sub GetNewOrTranferedStudents()
 
         Dim strGetStudent_CA As String
-        Dim dRdCA As SqlDataReader
+        Dim dRdCA As SqlDataReader = Nothing
         Dim strSurname As String
-        Dim studIDSQL As String = "SELECT Student_ID from vwStudentCA where subject=" & DBText(SelectCAOptions.txtSubjectID.Text)
-        Dim studIDSQL1 As String = "SELECT Student_ID from vwPastStudentCA where subject=" & DBText(SelectCAOptions.txtSubjectID.Text)
+        Dim studIDSQL As String = "SELECT Student_ID from vwStudentCA where subject=" & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass)
+        Dim studIDSQL1 As String = "SELECT Student_ID from vwPastStudentCA where subject=" & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass)
 
         Try
             If Me.Tag = "ReadOnly" Then
@@ -446,6 +446,7 @@ Public Class EnterCA
             ' Reset so the next refresh starts numbering at 0 again.
             Counter = 0
         Catch ex As Exception
+            If dRdCA IsNot Nothing Then dRdCA.Close()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim str As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(str)
@@ -459,7 +460,7 @@ Public Class EnterCA
     ''' </summary>
     Private Sub EditCA()
         Dim strGetStudent_CA As String
-        Dim dRdCA As SqlDataReader
+        Dim dRdCA As SqlDataReader = Nothing
         Dim strSurname As String
         Try
             If Me.Tag = "ReadOnly" Then
@@ -602,32 +603,32 @@ Public Class EnterCA
                 tlpCA.Controls.Add(richClassAssig1)
                 ' A stored -1 or NULL is shown as an empty box; any other value is shown as a
                 ' Decimal.
-                richClassAssig1.Text = IIf(dRdCA("cae1") IsNot DBNull.Value And dRdCA("cae1") <> -1, CDec(dRdCA("cae1")), "")
+                richClassAssig1.Text = If(dRdCA("cae1") IsNot DBNull.Value AndAlso dRdCA("cae1") <> -1, CDec(dRdCA("cae1")).ToString, "")
                 tlpCA.Controls.Add(richClassAssig2)
-                richClassAssig2.Text = IIf(dRdCA("cae2") IsNot DBNull.Value And dRdCA("cae2") <> -1, CDec(dRdCA("cae2")), "")
+                richClassAssig2.Text = If(dRdCA("cae2") IsNot DBNull.Value AndAlso dRdCA("cae2") <> -1, CDec(dRdCA("cae2")).ToString, "")
                 tlpCA.Controls.Add(richClassAssig3)
-                richClassAssig3.Text = IIf(dRdCA("cae3") IsNot DBNull.Value And dRdCA("cae3") <> -1, CDec(dRdCA("cae3")), "")
+                richClassAssig3.Text = If(dRdCA("cae3") IsNot DBNull.Value AndAlso dRdCA("cae3") <> -1, CDec(dRdCA("cae3")).ToString, "")
                 tlpCA.Controls.Add(richClassAssig4)
-                richClassAssig4.Text = IIf(dRdCA("cae4") IsNot DBNull.Value And dRdCA("cae4") <> -1, CDec(dRdCA("cae4")), "")
+                richClassAssig4.Text = If(dRdCA("cae4") IsNot DBNull.Value AndAlso dRdCA("cae4") <> -1, CDec(dRdCA("cae4")).ToString, "")
 
                 tlpCA.Controls.Add(richClassTest1)
-                richClassTest1.Text = IIf(dRdCA("classtest1") IsNot DBNull.Value And dRdCA("classtest1") <> -1, CDec(dRdCA("classtest1")), "")
+                richClassTest1.Text = If(dRdCA("classtest1") IsNot DBNull.Value AndAlso dRdCA("classtest1") <> -1, CDec(dRdCA("classtest1")).ToString, "")
                 tlpCA.Controls.Add(richClassTest2)
-                richClassTest2.Text = IIf(dRdCA("classtest2") IsNot DBNull.Value And dRdCA("classtest2") <> -1, CDec(dRdCA("classtest2")), "")
+                richClassTest2.Text = If(dRdCA("classtest2") IsNot DBNull.Value AndAlso dRdCA("classtest2") <> -1, CDec(dRdCA("classtest2")).ToString, "")
                 tlpCA.Controls.Add(richClassTest3)
-                richClassTest3.Text = IIf(dRdCA("classtest3") IsNot DBNull.Value And dRdCA("classtest3") <> -1, CDec(dRdCA("classtest3")), "")
+                richClassTest3.Text = If(dRdCA("classtest3") IsNot DBNull.Value AndAlso dRdCA("classtest3") <> -1, CDec(dRdCA("classtest3")).ToString, "")
 
                 tlpCA.Controls.Add(richHomeWork1)
-                richHomeWork1.Text = IIf(dRdCA("project_homework1") IsNot DBNull.Value And dRdCA("project_homework1") <> -1, CDec(dRdCA("project_homework1")), "")
+                richHomeWork1.Text = If(dRdCA("project_homework1") IsNot DBNull.Value AndAlso dRdCA("project_homework1") <> -1, CDec(dRdCA("project_homework1")).ToString, "")
                 tlpCA.Controls.Add(richHomeWork2)
-                richHomeWork2.Text = IIf(dRdCA("project_homework2") IsNot DBNull.Value And dRdCA("project_homework2") <> -1, CDec(dRdCA("project_homework2")), "")
+                richHomeWork2.Text = If(dRdCA("project_homework2") IsNot DBNull.Value AndAlso dRdCA("project_homework2") <> -1, CDec(dRdCA("project_homework2")).ToString, "")
                 tlpCA.Controls.Add(richHomeWork3)
-                richHomeWork3.Text = IIf(dRdCA("project_homework3") IsNot DBNull.Value And dRdCA("project_homework3") <> -1, CDec(dRdCA("project_homework3")), "")
+                richHomeWork3.Text = If(dRdCA("project_homework3") IsNot DBNull.Value AndAlso dRdCA("project_homework3") <> -1, CDec(dRdCA("project_homework3")).ToString, "")
                 tlpCA.Controls.Add(richHomeWork4)
-                richHomeWork4.Text = IIf(dRdCA("project_homework4") IsNot DBNull.Value And dRdCA("project_homework4") <> -1, CDec(dRdCA("project_homework4")), "")
+                richHomeWork4.Text = If(dRdCA("project_homework4") IsNot DBNull.Value AndAlso dRdCA("project_homework4") <> -1, CDec(dRdCA("project_homework4")).ToString, "")
 
                 tlpCA.Controls.Add(richEndOfTerm)
-                richEndOfTerm.Text = IIf(dRdCA("endoftermscore") IsNot DBNull.Value And dRdCA("endoftermscore") <> -1, CDec(dRdCA("endoftermscore")), "")
+                richEndOfTerm.Text = If(dRdCA("endoftermscore") IsNot DBNull.Value AndAlso dRdCA("endoftermscore") <> -1, CDec(dRdCA("endoftermscore")).ToString, "")
 
                 tlpCA.Controls.Add(richRemarks)
                 richRemarks.Text = dRdCA("remark").ToString
@@ -641,6 +642,7 @@ Public Class EnterCA
             dRdCA.Close()
             dRdCA = Nothing
         Catch ex As Exception
+            If dRdCA IsNot Nothing Then dRdCA.Close()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim str As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(str)
@@ -1018,42 +1020,42 @@ L0:
                     If tlpCA.Controls(Counter).Name = ct1 Then
                         strSQL = "UPDATE continuousassessment SET classtest1=" & DBText(Remark) & " WHERE subject = " & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass) & " AND Student_ID=" & DBText(tlpCA.Controls(Counter + 9).Text)
                         ExecuteSQLReturn(strSQL)
-                        subtotal_cae = subtotal_cae + Val(Remark)
+                        subtotal_CT = subtotal_CT + Val(Remark)
                     End If
 
                     If tlpCA.Controls(Counter).Name = ct2 Then
                         strSQL = "UPDATE continuousassessment SET classtest2=" & DBText(Remark) & " WHERE subject = " & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass) & " AND Student_ID=" & DBText(tlpCA.Controls(Counter + 8).Text)
                         ExecuteSQLReturn(strSQL)
-                        subtotal_cae = subtotal_cae + Val(Remark)
+                        subtotal_CT = subtotal_CT + Val(Remark)
                     End If
 
                     If tlpCA.Controls(Counter).Name = ct3 Then
                         strSQL = "UPDATE continuousassessment SET classtest3=" & DBText(Remark) & " WHERE subject = " & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass) & " AND Student_ID=" & DBText(tlpCA.Controls(Counter + 7).Text)
                         ExecuteSQLReturn(strSQL)
-                        subtotal_cae = subtotal_cae + Val(Remark)
+                        subtotal_CT = subtotal_CT + Val(Remark)
                     End If
 
                     If tlpCA.Controls(Counter).Name = project_home_work_1 Then
                         strSQL = "UPDATE continuousassessment SET project_homework1=" & DBText(Remark) & " WHERE subject = " & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass) & " AND Student_ID=" & DBText(tlpCA.Controls(Counter + 6).Text)
                         ExecuteSQLReturn(strSQL)
-                        subtotal_cae = subtotal_cae + Val(Remark)
+                        subtotal_proj_HW = subtotal_proj_HW + Val(Remark)
                     End If
 
                     If tlpCA.Controls(Counter).Name = project_home_work_2 Then
                         strSQL = "UPDATE continuousassessment SET project_homework2=" & DBText(Remark) & " WHERE subject = " & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass) & " AND Student_ID=" & DBText(tlpCA.Controls(Counter + 5).Text)
                         ExecuteSQLReturn(strSQL)
-                        subtotal_cae = subtotal_cae + Val(Remark)
+                        subtotal_proj_HW = subtotal_proj_HW + Val(Remark)
                     End If
                     If tlpCA.Controls(Counter).Name = project_home_work_3 Then
                         strSQL = "UPDATE continuousassessment SET project_homework3=" & DBText(Remark) & " WHERE subject = " & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass) & " AND Student_ID=" & DBText(tlpCA.Controls(Counter + 4).Text)
                         ExecuteSQLReturn(strSQL)
-                        subtotal_cae = subtotal_cae + Val(Remark)
+                        subtotal_proj_HW = subtotal_proj_HW + Val(Remark)
                     End If
 
                     If tlpCA.Controls(Counter).Name = project_home_work_4 Then
                         strSQL = "UPDATE continuousassessment SET project_homework4=" & DBText(Remark) & " WHERE subject = " & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass) & " AND Student_ID=" & DBText(tlpCA.Controls(Counter + 3).Text)
                         ExecuteSQLReturn(strSQL)
-                        subtotal_cae = subtotal_cae + Val(Remark)
+                        subtotal_proj_HW = subtotal_proj_HW + Val(Remark)
                     End If
 
                     If tlpCA.Controls(Counter).Name = end_of_term_exam Then
@@ -1157,7 +1159,7 @@ L0:
         Dim TextBox As RichTextBox = DirectCast(sender, RichTextBox)
         If InStr(TextBox.Name, "ClassAssignment") > 0 Then
             If TextBox.Text <> "" Then
-                If CDbl(TextBox.Text) > 10 Then
+                If Val(TextBox.Text) > 10 Then
                     MsgBox("Class Assignment Score cannot be greater 10. You entered " & TextBox.Text, vbOKOnly, "ElneTec")
                     TextBox.Text = ""
                     TextBox.Focus()
@@ -1172,7 +1174,7 @@ L0:
 
         If InStr(TextBox.Name, "HomeWork") > 0 Then
             If TextBox.Text <> "" Then
-                If CDbl(TextBox.Text) > 10 Then
+                If Val(TextBox.Text) > 10 Then
                     MsgBox("Projec/HomeWork Score cannot be greater 10. You entered " & TextBox.Text, vbOKOnly, "ElneTec")
                     TextBox.Text = ""
                     TextBox.Focus()
@@ -1192,7 +1194,7 @@ L0:
                 ' gets the 20 limit.
                 If InStr(TextBox.Name, "ClassTest1") > 0 Or InStr(TextBox.Name, "ClassTest2") > 0 Then
 
-                    If CDbl(TextBox.Text) > 10 Then
+                    If Val(TextBox.Text) > 10 Then
 
                         MsgBox("Class Score cannot be greater 10. You entered " & TextBox.Text, vbOKOnly, "ElneTec")
                         TextBox.Text = ""
@@ -1205,7 +1207,7 @@ L0:
 
                 Else
 
-                    If CDbl(TextBox.Text) > 20 Then
+                    If Val(TextBox.Text) > 20 Then
                         MsgBox("The last Class Score cannot be greater 20. You entered " & TextBox.Text, vbOKOnly, "ElneTec")
                         TextBox.Text = ""
                         TextBox.Focus()
@@ -1222,7 +1224,7 @@ L0:
 
         If InStr(TextBox.Name, "EndOfTerm") > 0 Then
             If TextBox.Text <> "" Then
-                If CDbl(TextBox.Text) > 100 Then
+                If Val(TextBox.Text) > 100 Then
                     MsgBox("End of term Score cannot be greater 100. You entered " & TextBox.Text, vbOKOnly, "ElneTec")
                     TextBox.Text = ""
                     TextBox.Focus()
