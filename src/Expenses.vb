@@ -167,6 +167,8 @@ Public Class Expenses
         Dim reader As SqlDataReader = Nothing
         If chkCheque.Checked = True Then
             ChequeAMT = Val(txtAmount.Text) - Val(rtbCheckAmount.Text)
+        Else
+            ChequeAMT = Val(txtAmount.Text)
         End If
         Try
             Cursor = Cursors.WaitCursor
@@ -190,6 +192,8 @@ Public Class Expenses
             End If
             Dim emailMessage As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(emailMessage)
+            Cursor = Cursors.Default
+            MsgBox("Unable to save. Please try again")
             SaveFormData = False
         End Try
     End Function
@@ -226,6 +230,7 @@ Public Class Expenses
 
         'Set cursor
         Cursor = Cursors.Default
+        Exit Sub
 L0:
         'Clean up
         Cursor = Cursors.Default
@@ -299,6 +304,8 @@ L0:
         Dim str As String
         If chkCheque.Checked = True Then
             CashPaymentAMt = Val(txtAmount.Text) - Val(rtbCheckAmount.Text)
+        Else
+            CashPaymentAMt = Val(txtAmount.Text)
         End If
         str = "UPDATE Expenses SET dateofexpense = " & DBDate(dtpExpenseDate.Value) & ",expensecategory = " & DBCombo(cboExpenseCategory) & ",expensename = " & DBText(txtExpenses.Text) & ",AuthorizedBy = " & DBText(txtAuthorizedBy.Text) & ",ReceivedBy = " & DBText(txtReceivedBy.Text) & ",Amount = " & DBText(txtAmount.Text) & ",CashPayment = " & DBText(chkCash.Checked) & ",ChequePayment = " & DBText(chkCheque.Checked) & ",ChequeAmount = " & DBNum(rtbCheckAmount.Text) & ",ChequeNo = " & DBText(rtbChequeNo.Text) & ",ChequeBank = " & DBText(rtbBank.Text) & ",ChequeBranch = " & DBText(rtbBranch.Text) & ",AmountInWords = " & DBText(ConvertCurrencyToWords(txtAmount.Text)) & ",CashAmount = " & DBText(CashPaymentAMt) & ",Enteredby = " & DBText(LoggedInUserName) & " WHERE refNo =" & DBText(Me.lblVoucherNumber.Text)
         ExecuteSQL(str)
@@ -332,7 +339,7 @@ L0:
             Exit Sub
         End If
         If MsgBox("Do you really want to delete " & dgvExpenses.CurrentRow.Cells("colExpense").Value.ToString, MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "ElneTec") = MsgBoxResult.Yes Then
-            MoveFormData()
+            If MoveFormData() = False Then Exit Sub
             dgvExpenses.Rows.RemoveAt(currentRowID)
             ClearSomeControls()
         End If
@@ -366,7 +373,7 @@ L0:
 
     Private Sub txtExpenses_KeyDown(sender As Object, e As KeyEventArgs) Handles txtExpenses.KeyDown
         If e.KeyCode = Keys.F1 Then
-            General.OnlineHelp(Me, "adding_a_bank.htm")
+            General.OnlineHelp(Me, "adding_expenditure.htm")
         End If
     End Sub
     Private Sub txtExpenses_TextChanged(sender As Object, e As EventArgs) Handles txtExpenses.TextChanged
@@ -423,6 +430,7 @@ L0:
     End Sub
 
     Private Sub cboSearch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboSearch.SelectedIndexChanged
+        intCounter = 1
         If cboSearch.SelectedIndex = 0 Then 'search by voucher
             frmExpenseSearchVoucher.ShowDialog()
             Me.dgvExpenses.Rows.Clear()
@@ -635,7 +643,6 @@ L0:
                     rtbBranch.Text = DBGetText(reader("ChequeBranch"))
                     txtReceivedBy.Text = DBGetText(reader("ReceivedBy"))
                     intCounter += 1
-                    Me.dgvExpenses.Rows.Add(row)
                 End With
             End While
             reader.Close()
