@@ -27,6 +27,8 @@ Public Class Form8
             drToReadFrom = Nothing
         Catch ex As Exception
             strerror = ex.Message + vbCrLf + ex.StackTrace & vbCrLf & "Error"
+            General.SendEmail(strerror)
+            Erase arr_students
             If Not drToReadFrom Is Nothing Then
                 drToReadFrom.Close()
                 drToReadFrom = Nothing
@@ -86,6 +88,8 @@ Public Class Form8
             ReDim arr_students(StudentCount)
         Catch ex As Exception
             strerror = ex.Message + vbCrLf + ex.StackTrace & vbCrLf & "Error"
+            General.SendEmail(strerror)
+            Erase arr_students
             If Not drToReadFrom Is Nothing Then
                 drToReadFrom.Close()
                 drToReadFrom = Nothing
@@ -108,14 +112,18 @@ Public Class Form8
         ' GetStudentCount must run first, since it sizes arr_students and GetStudentID fills that
         ' array by position.
         GetStudentCount()
+        If arr_students Is Nothing Then Exit Sub
         GetStudentID()
+        If arr_students Is Nothing Then Exit Sub
         For Each item In arr_students
             ' ResizeImage and UploadImage both work on picPhoto.Image, so they run only after it
             ' was loaded; students with a NULL image or a read error are skipped.
             If GetStudent_image(item) = True Then
                 ResizeImage(item)
                 UploadImage(item)
-                picPhoto.Dispose()
+                Dim oldImage As Image = picPhoto.Image
+                picPhoto.Image = Nothing
+                oldImage.Dispose()
             End If
         Next
 
@@ -147,6 +155,8 @@ Public Class Form8
             strerror = ex.Message + vbCrLf + ex.StackTrace & vbCrLf & "Error"
             ' Failures are emailed, not shown, and the loop goes on with the next student.
             General.SendEmail(strerror)
+        Finally
+            If Not con Is Nothing Then con.Dispose()
         End Try
     End Sub
 
@@ -160,6 +170,7 @@ Public Class Form8
         Dim g As Graphics = Graphics.FromImage(NewImage)
         g.InterpolationMode = InterpolationMode.Default
         g.DrawImage(FullsizeImage, 0, 0, NewImage.Width, NewImage.Height)
+        g.Dispose()
         Dim imagefilename As String
         imagefilename = studentid & ".jpg"
         Dim photodir As String = Application.StartupPath & "\Photos"
@@ -170,5 +181,6 @@ Public Class Form8
         ' folder.
         NewImage.Save(photodir & "\" & imagefilename, System.Drawing.Imaging.ImageFormat.Jpeg)
         picPhoto.Image = NewImage
+        FullsizeImage.Dispose()
     End Sub
 End Class
