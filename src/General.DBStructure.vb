@@ -12,7 +12,7 @@ Imports System.Deployment.Application
 Partial Module General
     Public ClassPositionArray(,) As Object = New Object(0, 0) {}
     Public Function IsValidEmail(ByVal email As String) As Boolean
-        Dim match As Match = Regex.Match(Trim$(email), "^([0-9a-zA-Z]([-.\w]*[0-9a-zA-Z])*@([0-9a-zA-Z][-\w]*[0-9a-zA-Z]\.)+[a-zA-Z]{2,3})$", RegexOptions.IgnoreCase)
+        Dim match As Match = Regex.Match(Trim$(email), "^([0-9a-zA-Z]([-.\w]*[0-9a-zA-Z])*@([0-9a-zA-Z][-\w]*[0-9a-zA-Z]\.)+[a-zA-Z]{2,})$", RegexOptions.IgnoreCase)
         'validate the format of the email address
         If (Not match.Success) Then
             Return False
@@ -75,7 +75,7 @@ Partial Module General
                 rst.Close()
                 rst = Nothing
             End If
-            Return 0
+            Throw
         End Try
     End Function
     Public Function BuildFontStyle(ByVal textStyle As String) As FontStyle
@@ -524,7 +524,7 @@ ErrorHandler:
         Else
             startDate = tmpReader("DueDate")
         End If
-        totalDays = DateDiff(DateInterval.Day, CDate(tmpReader("DueDate")), untilDate) - DateDiff(DateInterval.Day, CDate(tmpReader("DueDate")), startDate) - FineGraceDays
+        totalDays = Math.Max(0, DateDiff(DateInterval.Day, CDate(tmpReader("DueDate")), untilDate) - FineGraceDays) - Math.Max(0, DateDiff(DateInterval.Day, CDate(tmpReader("DueDate")), startDate) - FineGraceDays)
         If totalDays < 0 Then totalDays = 0
 
         fineAmount = CDec(0)
@@ -547,7 +547,11 @@ ErrorHandler:
 
 ErrorHandler:
         GeneralError("DailyProcessByPatronCopy", Err.GetException)
-        Resume Next
+        On Error Resume Next
+        If tmpReader IsNot Nothing Then
+            tmpReader.Close()
+            tmpReader = Nothing
+        End If
     End Sub
     Public Function DBDate(ByVal origText As String) As String
         ' Routine to take a textual version of a date and convert it to a DB compatible string
@@ -1009,7 +1013,7 @@ ErrorHandler:
         Dim Steps(9) As String
         Steps(2) = " Thousand "
         Steps(3) = " Million "
-        Steps(4) = "Billion "
+        Steps(4) = " Billion "
         Steps(5) = " Trillion "
 
         'Convert Val into String, trimming excess spaces
@@ -1279,7 +1283,9 @@ ErrorHandler:
                 Dim err As DeploymentDownloadException
                 err = dde
 
-                MsgBox(err.InnerException.Message.ToString)
+                If err.InnerException IsNot Nothing Then
+                    MsgBox(err.InnerException.Message.ToString)
+                End If
 
                 ' The new deployment manifest could not be downloaded.
                 MessageBox.Show("The new version of the application cannot be downloaded " + "at this time. " & vbLf & vbLf + "Please check your network connection, " + "or try again later. Error: " & err.Message)
@@ -1345,7 +1351,7 @@ ErrorHandler:
         Dim url, response As String
         Dim Params As String
         'PARAMS FROM LIBRARY ARE date,ac,,desc,bank_acc_id,tran_d,amt,ref
-        Params = "date=" & transdate & "&ac=" & deposit_acct & "&desc=" & desc & "&bank_acc_id=" & bank_acc_id & "&amt=" & Amt & "&ref=" & ref & "&itemacc=" & deposit_item _
+        Params = "date=" & transdate & "&ac=" & deposit_acct & "&desc=" & Uri.EscapeDataString(desc & "") & "&bank_acc_id=" & bank_acc_id & "&amt=" & Amt & "&ref=" & Uri.EscapeDataString(ref & "") & "&itemacc=" & deposit_item _
         & "&payment_type_id=" & payment_type_id & "&method=create_bank_trans&trans_type=" & transtype & "&module=test" & "&invoicetype=income"
         url = "http://localhost/asasipro/accounts/api_1.php?" & Params
         Dim strm As System.IO.Stream
@@ -1415,6 +1421,7 @@ ErrorHandler:
             End If
 
             Dim sExceptions As String = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
+            Throw
 
         End Try
 
