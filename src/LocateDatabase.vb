@@ -40,9 +40,11 @@ Public Class LocateDatabase
         connectString = connectString & _
                     ";Integrated Security=true"
       Else
+        Dim passwordPair As New System.Text.StringBuilder()
+        System.Data.Common.DbConnectionStringBuilder.AppendKeyValuePair(passwordPair, "Password", RecordPassword.Text)
         connectString = connectString & _
                     ";User ID=" & Trim(RecordUser.Text) & _
-                    ";Password=" & Trim(RecordPassword.Text)
+                    ";" & passwordPair.ToString()
       End If
 
 
@@ -118,7 +120,7 @@ Public Class LocateDatabase
     ' ";" and gives 2 pieces.
     For i = 1 To CountSubStr(connectString, ";") + 1
       substr = General.GetSubStr(connectString, ";", i)
-      value = Trim(General.GetSubStr(substr, "=", 2))
+      value = If(InStr(substr, "=") > 0, Trim(Mid(substr, InStr(substr, "=") + 1)), "")
       ' Keys are uppercased with spaces removed, so "Data Source" and "datasource" both match
       ' DATASOURCE.
       key = Replace(UCase(Trim(General.GetSubStr(substr, "=", 1))), " ", "")
@@ -137,6 +139,10 @@ Public Class LocateDatabase
         Case "PASSWORD"
           RecordAuthentication.SelectedIndex = RecordAuthentication.Items.IndexOf(AuthenticationTypeSQL)
           RecordPassword.Text = value
+          ' A password saved in quotes (one holding ; = ' " or edge spaces) is read back unquoted.
+          Dim savedConnection As New System.Data.Common.DbConnectionStringBuilder()
+          savedConnection.ConnectionString = connectString
+          RecordPassword.Text = savedConnection("Password")
       End Select
     Next
 
