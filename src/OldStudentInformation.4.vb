@@ -362,6 +362,7 @@ Partial Public Class OldStudentInformation
         Dim strsql As String
         Dim TitleReader As SqlDataReader
 
+        On Error GoTo TitleError
         strsql = "SELECT id,title FROM title ORDER BY title asc"
         TitleReader = General.CreateReader(strsql)
         While TitleReader.Read
@@ -371,7 +372,9 @@ Partial Public Class OldStudentInformation
         End While
         TitleReader.Close()
         TitleReader = Nothing
+        Exit Sub
 
+TitleError:
         General.GeneralError("EditStudent_Load.FillFormWithSubjects", Err.GetException)
         On Error Resume Next
         If TitleReader IsNot Nothing Then
@@ -425,7 +428,7 @@ Partial Public Class OldStudentInformation
 
         ' Only the first three characters decide the duration, upper-cased first: "shs 2A" gives 4
         ' years, "JHS 1" gives 3.
-        Dim ClassName As String = cboClass.Text.Substring(0, 3).ToUpper
+        Dim ClassName As String = Microsoft.VisualBasic.Left(cboClass.Text, 3).ToUpper
         If ClassName = "SHS" Then
             nudCourseDuration.Value = 4
         Else
@@ -453,7 +456,9 @@ Partial Public Class OldStudentInformation
         ' Display the OpenDialog and wait for user response.
         If ofdSelectPhoto.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Load selected photo to image control
+            Dim oldImage As Image = picPhoto.Image
             picPhoto.Image = Image.FromFile(ofdSelectPhoto.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             picPhoto.SizeMode = PictureBoxSizeMode.StretchImage
             picPhoto.BorderStyle = BorderStyle.Fixed3D
             ' Display the name of the selected filename
@@ -482,6 +487,8 @@ Partial Public Class OldStudentInformation
                 Else
                     SexErrorProvider.Clear()
                 End If
+            Else
+                SexErrorProvider.Clear()
             End If
         End If
 
@@ -531,10 +538,10 @@ Partial Public Class OldStudentInformation
             Else
                 cr1 = Array.BinarySearch(cboHouseTextArray, cboHouse.Text)
                 If cr1 < 0 Then
-                    ProgramErrorProvider.SetError(cboHouse, "Invalid Programme selection.")
+                    HouseErrorProvider.SetError(cboHouse, "Invalid House selection.")
                     Return False
                 Else
-                    ProgramErrorProvider.Clear()
+                    HouseErrorProvider.Clear()
                 End If
 
             End If
