@@ -61,6 +61,8 @@ Partial Public Class OldStudentInformation
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim error_Renamed As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
+            SendEmail(error_Renamed)
+            MsgBox("Student details could not be loaded completely: " & ex.Message, MsgBoxStyle.Exclamation, "ElneTec")
             If reader IsNot Nothing Then
                 reader.Close()
                 reader = Nothing
@@ -254,6 +256,7 @@ Partial Public Class OldStudentInformation
             Cursor = Cursors.Default
             Return True
         Catch ex As Exception
+            Cursor = Cursors.Default
             TransactionRollback()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim error_Renamed As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
@@ -280,6 +283,7 @@ Partial Public Class OldStudentInformation
             Cursor = Cursors.Default
             TransactionCommit()
         Catch ex As Exception
+            Cursor = Cursors.Default
             TransactionRollback()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim error_Renamed As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
