@@ -55,6 +55,7 @@ Public Class ReportBuiltinViewer
             SchoolDirectAddSQL = "SELECT school_logo FROM school_details"
             Dim rdrImage As SqlDataReader
             rdrImage = CreateReader(SchoolDirectAddSQL)
+            Try
             While rdrImage.Read
                 ' A NULL school_logo makes this cast throw, and the whole report then fails in the
                 ' Catch. With several rows in school_details, the last row's logo is used. With no
@@ -64,7 +65,9 @@ Public Class ReportBuiltinViewer
                 ' declares the logo as image/jpeg, whatever format the stored bytes are in.
                 Base64Logo = System.Convert.ToBase64String(imgdata)
             End While
-            rdrImage.Close()
+            Finally
+                rdrImage.Close()
+            End Try
             rdrImage = Nothing
             ' The file uses Option Compare Text, so these Case labels match regardless of letter
             ' case: a Tag of "house" selects "House". Spaces still count, so "Student Details"
