@@ -26,11 +26,11 @@ Public Class ReportSchemaBill
         End Set
     End Property
 
-    Public Property StudentName() As Integer
+    Public Property StudentName() As String
         Get
             Return StoredStudentName
         End Get
-        Set(ByVal value As Integer)
+        Set(ByVal value As String)
             StoredStudentName = value
         End Set
     End Property
