@@ -21,7 +21,7 @@ Public Class ReportSchemaStudentDetails
     Private StoredNationality As String
     Private StoredStatus As String
     Private StoredPlaceofBirth As String
-    Private StoredNoOfYears As Integer
+    Private StoredNoOfYears As String
     Private StoredEducationlevel As String
     ''' <summary>
     ''' Admission and commencement dates are text, so no date check or culture formatting is applied
