@@ -50,11 +50,11 @@ Public Class ReportSchemaTerminalReport
     Private StoredAverageScore As String
     Private StoredClassPosition As String
 
-    Public Property StudentName() As Integer
+    Public Property StudentName() As String
         Get
             Return StoredStudentName
         End Get
-        Set(ByVal value As Integer)
+        Set(ByVal value As String)
             StoredStudentName = value
         End Set
     End Property
