@@ -11,7 +11,7 @@ Public Class ReportSchemaVoucher
     Private StoredAuthorized As String
     Private StoredExpenseDetails As String
     Private StoredEnteredBy As String
-    Private StoredExpenseDate As String
+    Private StoredExpenseDate As Date
 
     ''' <summary>
     ''' refNo returns the stored voucher number. Its lower-case spelling, like expensename and
