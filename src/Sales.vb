@@ -332,9 +332,9 @@ GetProductDetails_Error:
         Dim strSql As String
         Dim rdo As SqlClient.SqlDataReader
 
-        ' The text before " - " is used as the customerID key for the credit lookup.
+        ' The text after the last " - " is used as the customerID key for the credit lookup.
         Dim splString As String() = Split(Me.cboCustomerName.Text, " - ")
-        Dim customerName As String = splString(0)
+        Dim customerName As String = splString(splString.Length - 1)
 
         strSql = "SELECT creditavailable FROM customerCreditLimit where customerID=" & _
                                    General.DBText(customerName)
@@ -362,6 +362,7 @@ GetProductDetails_Error:
 
 ' This label is reached on success as well, so the reader cleanup below runs on both paths.
 GetProductDetails_Error:
+        If Err.Number <> 0 Then decComputeCreditAvailable = -1
         General.GeneralError("ProductCategory.GetProductDetails", Err.GetException())
         ' FINALLY BLOCK
         On Error Resume Next
@@ -454,6 +455,7 @@ SaveContentIntoAccountsTable_Error:
         ' read the current information
         GetReceiptNo()
         ReadReceiptDataIntoTextFile()
+        If Me.txtDisplay.Text = "" Then Exit Sub
 
         If Not PrintDocument() Then
             MsgBox("No installed printer found on this computer", MsgBoxStyle.Exclamation, "ElneTec")
@@ -494,9 +496,8 @@ SaveContentIntoAccountsTable_Error:
             Dim taxpercentage As Decimal = Me.dgvProductSales.Rows(index).Cells("colTaxesPercentage").Value
             Dim taxamount As Decimal = Me.dgvProductSales.Rows(index).Cells("colTaxAmount").Value
             Dim dateofsale As Date = Me.dgvProductSales.Rows(index).Cells("colDateofSale").Value
-            ' Every line of the receipt takes the customer from the combo text, not from the row's
-            ' colCustomerName cell.
-            Dim customername As String = Me.cboCustomerName.Text
+            ' Every line of the receipt takes the customer from the row's colCustomerName cell.
+            Dim customername As String = Me.dgvProductSales.Rows(index).Cells("colCustomerName").Value.ToString()
 
             ' totalbill is stored as line total minus discount plus tax. For example, 15.00 - 1.50
             ' + 2.25 = 17.75.
@@ -526,6 +527,7 @@ SaveContentIntoAccountsTable_Error:
 
         ClearControlContent()
         ClearDataGridViewContent()
+        Me.dgvProductSales.Rows.Clear()
         Me.Cursor = Cursors.Default
 
         Return True
@@ -562,8 +564,7 @@ SaveContentIntoAccountsTable_Error:
     End Sub
 
     ''' <summary>
-    ''' Sets the stored quantity to the quantity read minus soldQty. The read and the write are two
-    ''' separate statements.
+    ''' Lowers by soldQty the quantity of one stock row of the item that holds at least soldQty.
     ''' </summary>
     Private Function UpdateStock(ByVal pdtCode As String, ByVal soldQty As Integer) As Boolean
 
@@ -593,10 +594,10 @@ SaveContentIntoAccountsTable_Error:
 
         Me.Cursor = Cursors.WaitCursor
 
-        strSql = "UPDATE tblItemLocQty SET Qty =" & _
-                          General.DBNum(newQuantity) & _
-                          "WHERE ItemCode=" & _
-                      General.DBText(pdtCode)
+        strSql = "UPDATE TOP (1) tblItemLocQty SET Qty = Qty - " & _
+                          General.DBNum(soldQty) & _
+                          " WHERE ItemCode=" & _
+                      General.DBText(pdtCode) & " AND Qty >= " & General.DBNum(soldQty)
 
         General.ExecuteSQL(strSql)
 
@@ -738,7 +739,7 @@ GetItemsToPrintReceip_Error:
             Me.dtpDateOfSale.Value = Me.dgvProductSales.CurrentRow.Cells("colDateofSale").Value.ToString()
             Me.txtUnitPrice.Text = Me.dgvProductSales.CurrentRow.Cells("colUnitPrice").Value.ToString()
             Me.txtProductCategory.Text = Me.dgvProductSales.CurrentRow.Cells("colItemCategory").Value.ToString()
-            Me.nudDiscount.Text = Me.dgvProductSales.CurrentRow.Cells("colDiscount").Value.ToString()
+            Me.nudDiscount.Text = Me.dgvProductSales.CurrentRow.Cells("colDiscountPercentage").Value.ToString()
             Me.txtHiddenTotalPrice.Text = Me.dgvProductSales.CurrentRow.Cells("colTotalPrice").Value.ToString()
             Me.txtHiddenTotalDiscount.Text = Me.dgvProductSales.CurrentRow.Cells("colDiscount").Value.ToString()
             Me.txtHiddenTotalTax.Text = Me.dgvProductSales.CurrentRow.Cells("colTaxAmount").Value.ToString()
@@ -947,11 +948,12 @@ GetItemsToPrintReceip_Error:
     End Function
 
     ''' <summary>
-    ''' ClearDataGridViewContent empties only the item picker grid, so the sale lines grid keeps its
-    ''' rows here.
+    ''' ClearDataGridViewContent empties only the item picker grid, so the sale lines grid is
+    ''' cleared separately here.
     ''' </summary>
     Private Sub tsbCancelSale_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCancelSale.Click
         ClearDataGridViewContent()
+        Me.dgvProductSales.Rows.Clear()
         ClearControlContent()
     End Sub
 
@@ -962,7 +964,7 @@ GetItemsToPrintReceip_Error:
     Private Sub ReadReceiptDataIntoTextFile()
 
         ' Writes the receipt to a file and reads it back into txtDisplay, which PrintDocument then
-        ' prints. Any exception is swallowed, and txtDisplay keeps its previous text.
+        ' prints. Any exception is reported, and txtDisplay is emptied.
         Dim outFile As FileStream
         Dim myWriter As StreamWriter
 
@@ -1024,7 +1026,11 @@ GetItemsToPrintReceip_Error:
             inFile.Close()
 
         Catch ex As Exception
+            Me.txtDisplay.Text = ""
+            General.GeneralError("Sales.ReadReceiptDataIntoTextFile", ex)
         Finally
+            If Not (myWriter Is Nothing) Then myWriter.Close()
+            If Not (outFile Is Nothing) Then outFile.Close()
             myWriter = Nothing
             outFile = Nothing
         End Try
