@@ -35,6 +35,7 @@ Public Class SelectCAOptions
         rdr = Nothing
 
         tlpSubject.Controls.Clear()
+        Exit Sub
 
 L0:     'Error Handle
         General.GeneralError("SelectCAOptions_Load.SelectCAOption", Err.GetException)
@@ -103,6 +104,7 @@ L0:     'Error Handle
         Me.Cursor = Cursors.Default
         rdr.Close()
         rdr = Nothing
+        Exit Sub
 
 L0:     'Error Handle
         General.GeneralError("SelectCAOptions_Load.SelectCAOption", Err.GetException)
