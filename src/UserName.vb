@@ -270,7 +270,7 @@ ErrorHandler:
         If ActiveID(0) = -1 Then
 
             ' INSERT record
-            CryptVal = EncryptPassword(Trim(RecordLoginID.Text), Trim(RecordPassword.Text))
+            CryptVal = EncryptPassword(Trim(RecordLoginID.Text), If(UCase(Trim(RecordPassword.Text)) = "NP", "", Trim(RecordPassword.Text)))
             SQL = "INSERT INTO UserName(FullName, LoginID, [Password], Active, GroupID, Staff_StudentID) VALUES (" &
                     DBText(RecordFullName.Text) & ", " &
                     DBText(RecordLoginID.Text) & ", " &
@@ -327,8 +327,8 @@ ErrorHandler:
 
         End If
 
-        ' if our group got munged, then rebuild our result
-        If LoggedInGroupID = ActiveID(0) Then
+        ' if our own record got munged, then rebuild our result
+        If LoggedInUserID = ActiveID(0) Then
             ReprocessSecuritySet()
         End If
 
