@@ -152,8 +152,8 @@ L0:
 
         If txtAcademicYear.Text = "" Then
             MsgBox("Please enter Academic Year. ", MsgBoxStyle.Exclamation, "ElneTec")
-            cboTerm.Focus()
-            cboTerm.BackColor = Color.Yellow
+            txtAcademicYear.Focus()
+            txtAcademicYear.BackColor = Color.Yellow
             ValidateFormData = False
             Exit Function
         End If
@@ -464,8 +464,8 @@ L0:
         End If
     End Sub
 
-    Private Sub txtAcademicYear_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAcademicYear.TextChanged
-        ' Fires only when the year text changes, not when the term changes.
+    Private Sub txtAcademicYear_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAcademicYear.TextChanged, cboTerm.SelectedIndexChanged
+        ' Fires when either the year text or the term selection changes.
         If cboTerm.Text <> "" And txtAcademicYear.Text <> "" Then
             tsbSave.Enabled = True
         Else
