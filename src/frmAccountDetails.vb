@@ -66,7 +66,7 @@ Public Class frmAccountDetails
         dtrReader = CreateReader(strSQL)
 
         While dtrReader.Read
-            strBalance = CStr(CDec(dtrReader("Balance")))
+            strBalance = CStr(CDec(If(IsDBNull(dtrReader("Balance")), 0, dtrReader("Balance"))))
             If CDbl(strBalance) < 0 Then
                 lblBalanceText.Text = strBalance & " Dr"
             Else
@@ -117,9 +117,13 @@ Public Class frmAccountDetails
         ' Cleared first, so switching accounts replaces rows instead of appending them.
         dgvAccounts.Rows.Clear()
 
-        strSQL = "SELECT TransactionDate,Description,Cr_Amount,Dr_Amount,OtherAC,AccountName,TransID FROM vwAccounts WHERE AccountType=" & DBCombo(cboAccount) & " ORDER BY TransactionDate DESC"
+        strSQL = "SELECT TransactionDate,Description,Cr_Amount,Dr_Amount,OtherAC,AccountName,TransID FROM vwAccounts WHERE AccountType=" & DBCombo(cboAccount) & _
+            " AND TransactionDate >= @Start AND TransactionDate < @End ORDER BY TransactionDate DESC"
 
-        dtrReader = CreateReader(strSQL)
+        Dim cmdEntry As New SqlCommand(strSQL, HyperplusDB, HoldTransaction)
+        cmdEntry.Parameters.AddWithValue("@Start", dtpStartDate.Value.Date)
+        cmdEntry.Parameters.AddWithValue("@End", dtpEndDate.Value.Date.AddDays(1))
+        dtrReader = cmdEntry.ExecuteReader()
 
         While dtrReader.Read
             rowAccount = New DataGridViewRow
@@ -145,6 +149,7 @@ Public Class frmAccountDetails
 
     Private Sub dgvAccounts_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvAccounts.CellDoubleClick
         ' frmEntry receives the TransID as a string through its Tag.
+        If dgvAccounts.CurrentRow Is Nothing Then Exit Sub
         frmEntry.Tag = dgvAccounts.CurrentRow.Cells("colID").Value.ToString
         frmEntry.Show()
 
