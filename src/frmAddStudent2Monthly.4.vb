@@ -58,6 +58,7 @@ Partial Public Class frmAddStudent2Monthly
             Me.Cursor = Cursors.Default
             Return True
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             TransactionRollback()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim MyMsg As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
