@@ -48,8 +48,10 @@ Partial Public Class frmAddStudent2Monthly
             Next
             General.TransactionCommit()
             Cursor = Cursors.Default
+            UpdateBill = True
         Catch ex As Exception
             General.TransactionRollback()
+            Cursor = Cursors.Default
             MsgBox("An error occurred when updating Billing info, no data has committed to the Database. Please try again", MsgBoxStyle.Information, "ElneTec")
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim mailex As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
@@ -134,11 +136,13 @@ Partial Public Class frmAddStudent2Monthly
                     IsFemale = CBool("True")
                 Else
                     IsMale = CBool("True")
+                    Gender = 2
                 End If
                 If ResidenceType = 1 Then
                     DayStudent = CBool("True")
                 Else
                     IsBoarding = CBool("True")
+                    ResidenceType = 2
                 End If
                 If Nationality = 1 Then
                     IsLocalStudent = CBool("True")
@@ -199,7 +203,7 @@ Partial Public Class frmAddStudent2Monthly
                         ' The converted amount is rounded to two decimals, e.g. 100 / 3 = 33.333
                         ' becomes 33.33. A zero exchange rate throws here, and the Catch ends the
                         ' loop, so later students get no fees.
-                        rate = CDec(Decimal.Divide(rate, ExchRate).ToString("N", CultureInfo.InvariantCulture))
+                        rate = Decimal.Parse(Decimal.Divide(rate, ExchRate).ToString("N", CultureInfo.InvariantCulture), NumberStyles.Number, CultureInfo.InvariantCulture)
                     End If
                     StudentFeeArray(Count, ArrayCounter) = FeeName & "|" & rate & "|" & FeeCode
                     ArrayCounter = ArrayCounter + 1
