@@ -4,6 +4,7 @@ Imports System.Data.SqlClient
 Public Class frmAddToMonthlyBill
     Dim el As New ErrorLogger
     Dim SchoolTerm As String
+    Dim FeeSaved As Boolean
 
     Private Sub tsbSave_Click(sender As Object, e As EventArgs) Handles tsbSave.Click
         If Not ValidateFormData() Then
@@ -12,13 +13,14 @@ Public Class frmAddToMonthlyBill
 
         ' Option Compare Text makes "add" match too; any other Tag edits the current grid row.
         If Me.Tag = "Add" Then
-            ' The new amount is handed to the bill form before the database write, whether or not
-            ' the write succeeds.
-            frmMonthlyBill.lblNewValue.Text = txtAmount.Text
+            ' The new amount is handed to the bill form only after the database write succeeds.
             AddFee()
-        Else
+            If Not FeeSaved Then Exit Sub
             frmMonthlyBill.lblNewValue.Text = txtAmount.Text
+        Else
             EditFee()
+            If Not FeeSaved Then Exit Sub
+            frmMonthlyBill.lblNewValue.Text = txtAmount.Text
         End If
 
         ClearForm()
@@ -82,16 +84,16 @@ Public Class frmAddToMonthlyBill
         ' that is logged and e-mailed, and nothing is saved.
         Dim RowIndex As Short = Val(frmMonthlyBill.txtRowCount.Text) - 1
         Dim amount As Decimal
-        ' Option Compare Text makes this match ignore case. A scholarship is stored as a negative
-        ' amount, so 500 becomes -500 and reduces the bill.
-        If cboScholarship.Text = "Scholarship, Bursary etc" Then
-            amount = txtAmount.Text * -1
-        Else
-            amount = txtAmount.Text
-        End If
-
-
+        FeeSaved = True
         Try
+            ' Option Compare Text makes this match ignore case. A scholarship is stored as a negative
+            ' amount, so 500 becomes -500 and reduces the bill.
+            If cboScholarship.Text = "Scholarship, Bursary etc" Then
+                amount = txtAmount.Text * -1
+            Else
+                amount = txtAmount.Text
+            End If
+
             ' The last grid row's colColumnName holds the highest slot number in use; above 29 all
             ' 30 slots are taken and nothing is written.
             If frmMonthlyBill.dgvFees.Rows(RowIndex).Cells("colColumnName").Value > 29 Then
@@ -133,6 +135,7 @@ Public Class frmAddToMonthlyBill
 
 
         Catch ex As Exception
+            FeeSaved = False
             If (dr IsNot Nothing) Then
                 dr.Close()
                 dr = Nothing
@@ -151,16 +154,22 @@ Public Class frmAddToMonthlyBill
         Dim ColValue As String
         Dim dr As SqlDataReader
         Try
+            FeeSaved = True
             ' Grid cells 3 and 4 hold the bill column names for this fee's name and amount. They
             ' are bracketed because they become identifiers in the UPDATE.
             ColName = frmMonthlyBill.dgvFees.CurrentRow.Cells(3).Value
             ColValue = frmMonthlyBill.dgvFees.CurrentRow.Cells(4).Value
-            ' The amount is written as typed, with no sign applied for the fee type.
+            ' A scholarship is always written as a negative amount; other fee types as typed.
+            ' The box then shows the amount written, which the caller hands to the bill form.
+            Dim amount As Decimal = CDec(txtAmount.Text)
+            If cboScholarship.Text = "Scholarship, Bursary etc" Then amount = -Math.Abs(amount)
             sql = "UPDATE tblStudentBill SET " & QuoteIdentifier(ColName) & "=" & DBText(txtFeeName.Text) & ", " & QuoteIdentifier(ColValue) & "=" &
-                   DBNum(txtAmount.Text) & " WHERE StudentID=" & DBText(frmMonthlyBill.lblStudentID.Text) &
+                   DBNum(CStr(amount)) & " WHERE StudentID=" & DBText(frmMonthlyBill.lblStudentID.Text) &
                     " AND Term=" & DBText(SchoolTerm) & " AND AcademicYear=" & DBText(frmMonthlyBill.cboAcademicYear.Text)
             General.ExecuteSQL(sql)
+            txtAmount.Text = CStr(amount)
         Catch ex As Exception
+            FeeSaved = False
             If (dr IsNot Nothing) Then
                 dr.Close()
                 dr = Nothing
@@ -201,12 +210,17 @@ Public Class frmAddToMonthlyBill
     End Sub
     Private Sub txtAmount_KeyDown(sender As Object, e As KeyEventArgs) Handles txtAmount.KeyDown
         If e.KeyCode = Keys.Enter Then
+            If Not ValidateFormData() Then
+                Exit Sub
+            End If
             If Me.Tag = "Add" Then
-                frmMonthlyBill.lblNewValue.Text = txtAmount.Text
                 AddFee()
-            Else
+                If Not FeeSaved Then Exit Sub
                 frmMonthlyBill.lblNewValue.Text = txtAmount.Text
+            Else
                 EditFee()
+                If Not FeeSaved Then Exit Sub
+                frmMonthlyBill.lblNewValue.Text = txtAmount.Text
             End If
 
             ClearForm()
