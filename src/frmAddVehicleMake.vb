@@ -50,7 +50,7 @@ Public Class frmAddVehicleMake
                 Lbl = New Label
                 ' Example: the first row sits at Top 100 with its label at 103. A second row goes
                 ' at 125, with its label at 128.
-                If NumericUpDown1.Value = 1 Then
+                If K = 0 Then
                     Txt.Top = 100
                     Txt.TabIndex = 0
                 Else
@@ -255,11 +255,12 @@ FormatError:
         Dim ID As Integer = -1
         Dim strSQL As String
 
-        ReDim General.ActiveID(Convert.ToInt32(NumericUpDown1.Value - 1))
+        ReDim General.ActiveID(Math.Max(0, Convert.ToInt32(NumericUpDown1.Value) - 1))
         ' Slot 0 stays -1 if the first insert fails, which is how callers see that nothing was
         ' saved.
         General.ActiveID(0) = -1
         On Error GoTo SaveError
+        TransactionBegin()
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -271,13 +272,13 @@ FormatError:
                     ' Blank rows are skipped and do not use up an ActiveID slot, so the IDs stay
                     ' packed from index 0.
                     If Trim(Me.Controls(K).Text) <> "" Then
-                        ' No transaction is opened here, so rows inserted before a failure stay in
-                        ' the table.
+                        ' All rows are inserted in one transaction, so a failure leaves none of
+                        ' them in the table.
                         strSQL = "INSERT INTO tblVehicleMake (make) VALUES (" & General.DBText(Trim((Me.Controls(K).Text))) & ")"
                         ExecuteSQLReturn(strSQL)
                         ' The new ID is read back by matching the trimmed make text, not returned
                         ' by the insert.
-                        strSQL = "SELECT ID from tblVehicleMake where make=" & DBText(Trim(Me.Controls(K).Text))
+                        strSQL = "SELECT MAX(ID) from tblVehicleMake where make=" & DBText(Trim(Me.Controls(K).Text))
                         ID = ExecuteSQLReturn(strSQL)
                         General.ActiveID(counter) = ID
                         counter = counter + 1
@@ -286,11 +287,14 @@ FormatError:
             Next K
         End If
 
+        TransactionCommit()
         Me.Cursor = Cursors.Default
         SaveFormData = True
         Exit Function
 
 SaveError:
+        TransactionRollback()
+        General.ActiveID(0) = -1
         Me.Cursor = Cursors.Default
         GeneralError("frmAddVehicleMake.SaveFormData", Err.GetException)
         SaveFormData = False
@@ -375,7 +379,9 @@ ValidateError:
             ' set txt to the active control    
             txt = Me.ActiveControl
             If txt IsNot Nothing Then
-                txt.ClearUndo()
+                If txt.CanUndo Then
+                    txt.Undo()
+                End If
             End If
         Catch
             ' do nothing
