@@ -335,6 +335,9 @@ Public Class frmAddVendor
                 ' hold the same ID once a supplier is loaded.
                 ExecuteSQL(sql)
 
+                sql = "DELETE FROM tblSupplierCategory WHERE SupplierID =" & DBNum(txtClientID.Text)
+                ExecuteSQL(sql)
+
                 'add the checked categories
                 For intcounter As Integer = 0 To lsbIndustry.CheckedItems.Count - 1
                     sql = "INSERT INTO tblSupplierCategory(SupplierID,CategoryID) VALUES (" _
@@ -463,6 +466,7 @@ errHandler:
         rtbTIN.Text = ""
         rtbSuppierSite.Text = ""
 
+        Call UncheckAllIndustry(False)
         cboRegion.SelectedText = ""
     End Sub
 
@@ -774,8 +778,8 @@ errHandler:
                                                MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.DefaultButton2, "ElneTec")
                 If result = MsgBoxResult.Yes Then
                     ' The delete runs on its own connection outside any transaction. EmptyPolicy
-                    ' logs failures without rethrowing, so the form resets and the list refreshes
-                    ' even if no row was removed.
+                    ' logs and rethrows failures, so the form resets and the list refreshes
+                    ' only when the delete succeeds.
                     Call EmptyPolicy("DELETE FROM tblClient Where ClientID=" & DBText(ClientCode))
                     AddClicked()
                     ' This re-runs the name search with whatever is in the name box.
@@ -783,6 +787,7 @@ errHandler:
                 End If
             End If
         Catch ex As Exception
+            MsgBox("The supplier could not be deleted. Please try again", vbExclamation, "ElneTec")
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim Errmsg As String = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
             SendEmail(Errmsg)
@@ -810,6 +815,7 @@ errHandler:
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim Errmsg As String = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
             SendEmail(Errmsg)
+            Throw
         Finally
             sqlDBConnection.Close()
         End Try
