@@ -267,15 +267,19 @@ Public Class frmAdjustFeeReceived
     Private Sub btnLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLast.Click
         Dim last As Integer
 
-        ' This requires at least one student in the list. With none, last is -1.
+        ' With no student in the list, last is -1 and nothing is selected.
         last = lsbStudent.Items.Count - 1
 
-        lsbStudent.Items(last).Selected = True
+        If last >= 0 Then
+            lsbStudent.Items(last).Selected = True
+        End If
     End Sub
 
     Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
-        ' This requires at least one student in the list.
-        lsbStudent.Items(0).Selected = True
+        ' With no student in the list, nothing is selected.
+        If lsbStudent.Items.Count > 0 Then
+            lsbStudent.Items(0).Selected = True
+        End If
     End Sub
 
     Private Sub btnSearchName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearchName.Click
