@@ -47,9 +47,8 @@ Public Class frmAdjustID
     End Sub
 
     Private Sub DataGridView1_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvItemCategory.CellContentDoubleClick
-        frmIndustryForm.lblID.Text = dgvItemCategory.CurrentRow.Cells(0).Value
-        frmIndustryForm.Tag = "edit"
-        frmIndustryForm.ShowDialog()
+        frmadjustpdtform.lblID.Text = dgvItemCategory.CurrentRow.Cells(0).Value
+        frmadjustpdtform.ShowDialog()
         GetData()
     End Sub
 
