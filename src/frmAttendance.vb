@@ -22,8 +22,8 @@ Public Class frmAttendance
     End Sub
 
     ''' <summary>
-    ''' The roster loads first so that saved attendance, if any, can replace it for the chosen term,
-    ''' week and year.
+    ''' The roster loads first so that saved attendance, if any, can fill in its days for the chosen
+    ''' term, week and year.
     ''' </summary>
     Private Sub cboClass_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboClass.SelectedIndexChanged
         GetStudentInClass()
@@ -138,24 +138,25 @@ Public Class frmAttendance
 
 
             Next
-            ' Reached only if every row saved. The success message and cursor reset happen here,
-            ' not on the failure path.
+            ' Reached only if every row saved. The success message happens here, not on the
+            ' failure path.
             TransactionCommit()
             MsgBox("Data Saved", MsgBoxStyle.Information, "ElneTec")
             Cursor = Cursors.Default
             Return True
         Catch ex As Exception
             TransactionRollback()
+            Cursor = Cursors.Default
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim ErrDes As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(ErrDes)
+            MsgBox("Data not saved: " & ex.Message, MsgBoxStyle.Critical, "ElneTec")
             Return False
         End Try
     End Function
 
     ''' <summary>
-    ''' Any error here returns False, which makes SaveFormData take the insert path for that
-    ''' student.
+    ''' Any error here is logged and passed on, so SaveFormData rolls back the whole save.
     ''' </summary>
     Private Function FindAttendance(Term As String, classID As Integer, WeekName As String, StudentID As String, AcademicYear As String) As Boolean
         Dim sql As String
@@ -182,17 +183,18 @@ Public Class frmAttendance
             End If
             Dim ErrDes As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(ErrDes)
-            Return False
+            Throw
         End Try
     End Function
 
     ''' <summary>
-    ''' The return value is not checked. The grid is reloaded from the database whether or not the
-    ''' save succeeded.
+    ''' The grid is reloaded from the database only if the save succeeded, so unsaved edits stay
+    ''' on screen.
     ''' </summary>
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        SaveFormData()
-        GetAttendance()
+        If SaveFormData() Then
+            GetAttendance()
+        End If
     End Sub
     Private Sub GetAttendance()
 
@@ -202,22 +204,27 @@ Public Class frmAttendance
         Try
             sql = "SELECT firstname,lastname,tblweeklyattendance.* FROM student  INNER JOIN tblweeklyattendance ON student.student_id=tblweeklyattendance.StudentID " & _
                 " WHERE classID=" & DBCombo(cboClass) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND WeekName=" & DBText(cboWeek.Text) & " ORDER BY FirstName Desc"
+            ' The roster is reloaded with all days unticked, then saved records fill in the days
+            ' of matching students. Students with no saved record stay unticked.
+            GetStudentInClass()
             rsAttendance = CreateReader(sql)
 
-            ' Rows are cleared only when saved records exist. With none, the grid keeps the roster
-            ' from GetStudentInClass with all days unticked, or, after a term, week or year
-            ' change, whatever it showed before.
-            If rsAttendance.HasRows Then
-                dgvAttendance.Rows.Clear()
-
-            End If
             While rsAttendance.Read
-                Dim row As New DataGridViewRow
-                row.CreateCells(dgvAttendance)
+                Dim row As DataGridViewRow = Nothing
+                For Each r As DataGridViewRow In dgvAttendance.Rows
+                    If Not r.IsNewRow AndAlso CStr(r.Cells(0).Value) = DBGetText(rsAttendance!studentid) Then row = r
+                Next
+                Dim isNew As Boolean = row Is Nothing
+                If isNew Then
+                    row = New DataGridViewRow
+                    row.CreateCells(dgvAttendance)
+                End If
 
                 With row
-                    .Cells(0).Value = DBGetText(rsAttendance!studentid)
-                    .Cells(1).Value = DBGetText(rsAttendance!FirstName) & " " & DBGetText(rsAttendance!LastName)
+                    If isNew Then
+                        .Cells(0).Value = DBGetText(rsAttendance!studentid)
+                        .Cells(1).Value = DBGetText(rsAttendance!FirstName) & " " & DBGetText(rsAttendance!LastName)
+                    End If
 
                     ' Day1 to Day5 fill the Monday to Friday check boxes in grid column order.
                     .Cells(2).Value = DBGetInteger(rsAttendance!Day1)
@@ -228,7 +235,9 @@ Public Class frmAttendance
 
                 End With
 
-                dgvAttendance.Rows.Add(row)
+                If isNew Then
+                    dgvAttendance.Rows.Add(row)
+                End If
             End While
             rsAttendance.Close()
             rsAttendance = Nothing
