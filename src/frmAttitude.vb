@@ -260,6 +260,7 @@ Err_Handler:
         On Error GoTo Err_Handler
 
         Me.Cursor = Cursors.WaitCursor
+        TransactionBegin()
 
         ' Adding to tblAttitudeValus:
         If ActiveID(0) = -1 Then
@@ -272,14 +273,14 @@ Err_Handler:
 
                     If Trim(Me.Controls(i).Text) <> "" Then
 
-                        ' Rows are inserted one at a time without a transaction. A failure part
-                        ' way through leaves the earlier rows stored.
+                        ' Rows are inserted one at a time inside a transaction. A failure part
+                        ' way through rolls back the earlier rows.
                         sCmdString = "INSERT INTO tblAttitudeValues (Attitude_Data) VALUES (" & DBText(Trim(Me.Controls(i).Text)) & ")"
                         ExecuteSQLReturn(sCmdString)
 
                         ' The new ID is looked up by its text. If the same text is already stored,
-                        ' this query matches more than one row.
-                        presultsetCountQuery = "SELECT ID from tblAttitudeValues where Attitude_Data=" & DBText(Trim(Me.Controls(i).Text))
+                        ' the newest matching row is taken.
+                        presultsetCountQuery = "SELECT MAX(ID) from tblAttitudeValues where Attitude_Data=" & DBText(Trim(Me.Controls(i).Text))
                         ID = ExecuteSQLReturn(presultsetCountQuery)
 
                         ActiveID(i2) = ID
@@ -291,6 +292,7 @@ Err_Handler:
 
         End If
 
+        TransactionCommit()
         Me.Cursor = Cursors.Default
 
         Return True
@@ -298,6 +300,8 @@ Err_Handler:
 Err_Handler:
         Me.Cursor = Cursors.Default
         GeneralError(Me.Name + ".SaveFormData", Err.GetException())
+        TransactionRollback()
+        ActiveID(0) = -1
         Return False
 
     End Function
@@ -380,8 +384,10 @@ Err_Handler:
         ChildForm = Me.ActiveMdiChild
         Try
             MyText = Me.ActiveControl
-            ' ClearUndo discards the undo buffer, so a later Undo has nothing to restore.
-            If Not MyText Is Nothing Then MyText.ClearUndo()
+            ' A second Undo on a TextBox restores the text the last Undo removed.
+            If Not MyText Is Nothing Then
+                If MyText.CanUndo Then MyText.Undo()
+            End If
         Catch
         End Try
 
@@ -442,6 +448,7 @@ Err_Handler:
                         ' Answering No moves the caret past the selection, so Paste inserts after
                         ' the selection instead of replacing it.
                         RichTextBoxDestination.SelectionStart = RichTextBoxDestination.SelectionStart + RichTextBoxDestination.SelectionLength
+                        RichTextBoxDestination.SelectionLength = 0
                     End If
                 End If
                 ' Yes it is, so display it in a text box.
