@@ -36,7 +36,7 @@ Partial Public Class frmBillIndividual
 
                 GetTotalBill()
 
-                UpdateBill()
+                If UpdateBill() = False Then Exit Sub
                 Msg = MsgBox("Fee successfully applied.", MsgBoxStyle.OkOnly, "ElneTec")
 
                 ' Reloads the student's details, image and fee view after the write, then
@@ -260,6 +260,7 @@ Partial Public Class frmBillIndividual
 
             TransactionCommit()
             Cursor = Cursors.Default
+            Return True
 
         Catch ex As Exception
 
