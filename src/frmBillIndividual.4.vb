@@ -10,8 +10,8 @@ Partial Public Class frmBillIndividual
     Private Sub LoadFees(ByVal Text As String)
 
         ClearDataGridViewContent()
-        ' This is set back to False only at the end of the Try block. If anything in the load
-        ' throws, the Catch leaves it True.
+        ' This is set back to False at the end of the Try block, or in the Catch if anything in
+        ' the load throws.
         dgvFees.AllowUserToAddRows = True
 
         ' fee option
@@ -682,6 +682,10 @@ Partial Public Class frmBillIndividual
                 rst.Close()
                 rst = Nothing
             End If
+            ClearDataGridViewContent()
+            dgvFees.AllowUserToAddRows = False
+            txtRowCount.Text = "0"
+            System.Windows.Forms.MessageBox.Show("The fees could not be loaded." & vbNewLine & ex.Message, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
 
