@@ -32,7 +32,7 @@ Public Class frmBillNote
             For intLoop = intExistingText To Convert.ToInt32(NumericUpDown1.Value) - 1
                 TextBox1 = New System.Windows.Forms.TextBox
                 Label1 = New System.Windows.Forms.Label
-                If NumericUpDown1.Value = 1 Then
+                If intLoop = 0 Then
                     TextBox1.Top = 100
                     TextBox1.TabIndex = 0
                 Else
@@ -262,12 +262,12 @@ FormatRecordName_Error:
         'Save a new entry
         Dim tmpNewActiveID As Integer = -1
 
+        On Error GoTo SaveFormData_ERH
+
         ' An upper bound of Value - 1 gives one slot per note box and replaces the array AddRecord
         ' sized. With 3 boxes the IDs land in ActiveID(0) to ActiveID(2).
         ReDim ActiveID(Convert.ToInt32(NumericUpDown1.Value - 1))
         ActiveID(0) = -1
-
-        On Error GoTo SaveFormData_ERH
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -280,8 +280,9 @@ FormatRecordName_Error:
                         ExecuteSQLReturn(strSQL)
 
                         ' The new row's ID is found by matching its note text, trimmed the same
-                        ' way as in the INSERT so both statements use the same value.
-                        strSQL = "SELECT ID from tblBillNote where Note=" & DBText((Trim(Me.Controls.Item(intLoop).Text)))
+                        ' way as in the INSERT so both statements use the same value. The highest
+                        ' matching ID is the row just inserted.
+                        strSQL = "SELECT MAX(ID) from tblBillNote where Note=" & DBText((Trim(Me.Controls.Item(intLoop).Text)))
                         tmpNewActiveID = ExecuteSQLReturn(strSQL)
                         ' intLoop2 only advances for saved boxes, so a blank box leaves no gap in
                         ' ActiveID.
@@ -405,9 +406,9 @@ ValidateFormData_ERH:
             TextObj = Me.ActiveControl
 
             If Not TextObj Is Nothing Then
-                ' A TextBox keeps one undo level. ClearUndo empties it, so a later Undo does
-                ' nothing.
-                CType(TextObj, TextBox).ClearUndo()
+                ' A TextBox keeps one undo level. Calling Undo again after an Undo restores
+                ' the undone edit.
+                If CType(TextObj, TextBox).CanUndo Then CType(TextObj, TextBox).Undo()
             End If
 
         Catch
@@ -475,7 +476,7 @@ ValidateFormData_ERH:
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
                         ' Moving the caret past the selection collapses it, so Paste inserts after
                         ' the selected text instead of replacing it.
-                        TextObj.SelectionStart = TextObj.SelectionStart + TextObj.SelectionLength
+                        TextObj.Select(TextObj.SelectionStart + TextObj.SelectionLength, 0)
 
                     End If
 
