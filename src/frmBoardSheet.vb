@@ -114,6 +114,12 @@ Public Class frmBoardSheet
     End Sub
 
     Private Sub cboClass_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboClass.SelectedIndexChanged
+        ' Clearing the stream buttons raises CheckedChanged for whichever one was checked, which
+        ' reloads that stream's grid. It is done first so the class load below runs last.
+        rdoSHS1.Checked = False
+        rdoSHS2.Checked = False
+        rdoSHS3.Checked = False
+        rdoSHS4.Checked = False
         ' Option Compare Text makes this test ignore case.
         If cboClass.Text <> "All" Then
             rdoSHS1.Visible = False
@@ -130,12 +136,6 @@ Public Class frmBoardSheet
             rdoSHS3.Visible = True
             rdoSHS4.Visible = True
         End If
-        ' Clearing the stream buttons raises CheckedChanged for whichever one was checked, which
-        ' reloads that stream's grid.
-        rdoSHS1.Checked = False
-        rdoSHS2.Checked = False
-        rdoSHS3.Checked = False
-        rdoSHS4.Checked = False
 
     End Sub
 
@@ -320,13 +320,10 @@ Public Class frmBoardSheet
             oDataReader = General.CreateReader(sql)
             Do While oDataReader.Read
                 dgvBoardSheet.Columns.Add(oDataReader.Item("SubjectID").ToString, oDataReader.Item("SubjectName").ToString)
-                dgvBoardSheet.Columns(cnt).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
-                ' cnt counts from 0 while subject columns start at index 3, so the width is set on
-                ' the fixed columns and earlier subjects. The test reduces to cnt <> 1, which
-                ' leaves only the Name column at its automatic width.
-                If cnt <> 1 Or cnt = 0 Then
-                    dgvBoardSheet.Columns(cnt).Width = 60
-                End If
+                dgvBoardSheet.Columns(cnt + 3).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
+                ' cnt counts from 0 while subject columns start at index 3, so cnt + 3 is the
+                ' subject just added.
+                dgvBoardSheet.Columns(cnt + 3).Width = 60
                 cnt = cnt + 1
                 TotalSubjects = TotalSubjects + 1
             Loop
