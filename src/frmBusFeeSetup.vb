@@ -123,8 +123,8 @@ Public Class frmBusFeeSetup
                 StudentFeeArray(i, 2) = cboFindAcademicYear.Text
                 StudentFeeArray(i, 9) = StudentID
 
-                strSQL = "SELECT amount FROM tblBusFeeSetup WHERE BusID like '%" & StudentID & "%' AND LocationID LIKE '%" & General.DBNum(StudentArray(i, 2)) _
-                & "%' AND Trip=" & General.DBText(StudentArray(i, 3))
+                strSQL = "SELECT amount FROM tblBusFeeSetup WHERE BusID LIKE '" & StudentID & "' AND ',' + LocationID + ',' LIKE '%," & General.DBNum(StudentArray(i, 2)) _
+                & ",%' AND Trip=" & General.DBText(StudentArray(i, 3)) & " AND Term=" & General.DBText(TermText) & " AND AcademicYear=" & General.DBText(cboFindAcademicYear.Text)
 
                 drSource = General.CreateReader(strSQL)
 
@@ -495,12 +495,12 @@ Public Class frmBusFeeSetup
                     ' Each CASE turns a NULL column into 0, because in SQL a single NULL in the
                     ' sum makes the whole total NULL. Example: Col1 = 250, Col2 = 100 and the
                     ' others NULL give 350. There is no term or year filter here.
-                    strSQL = "SELECT CASE WHEN Col1 IS NOT NULL THEN Col1 ELSE 0 END + CASE WHEN Col2 IS NOT NULL THEN Col2 ELSE 0 END + CASE WHEN Col3 IS NOT NULL THEN Col3 ELSE 0 END + CASE WHEN Col4 IS NOT NULL THEN Col4 ELSE 0 END + CASE WHEN Col5 IS NOT NULL THEN Col5 ELSE 0 END + CASE WHEN Col6 IS NOT NULL THEN Col6 ELSE 0 END AS TotalBill,StudentID FROM tblStudentTransportBill WHERE  StudentID=" & General.DBText(StudentArray(i, 1))
+                    strSQL = "SELECT SUM(CASE WHEN Col1 IS NOT NULL THEN Col1 ELSE 0 END + CASE WHEN Col2 IS NOT NULL THEN Col2 ELSE 0 END + CASE WHEN Col3 IS NOT NULL THEN Col3 ELSE 0 END + CASE WHEN Col4 IS NOT NULL THEN Col4 ELSE 0 END + CASE WHEN Col5 IS NOT NULL THEN Col5 ELSE 0 END + CASE WHEN Col6 IS NOT NULL THEN Col6 ELSE 0 END) AS TotalBill,StudentID FROM tblStudentTransportBill WHERE  StudentID=" & General.DBText(StudentArray(i, 1)) & " GROUP BY StudentID"
 
                     drSource = General.CreateReader(strSQL)
 
-                    ' When a student has several bill rows, the total from the last row read is
-                    ' kept.
+                    ' When a student has several bill rows, their totals are summed into one
+                    ' row.
                     While drSource.Read
 
                         StudentBillArray(i, 0) = General.DBGetDecimal(drSource("TotalBill"))
@@ -609,6 +609,7 @@ Public Class frmBusFeeSetup
             General.TransactionCommit()
 
             Cursor = Cursors.Default
+            Return True
         Catch ex As Exception
 
             General.TransactionRollback()
@@ -844,12 +845,16 @@ Public Class frmBusFeeSetup
         Dim dsSourceData As New DataSet
 
         cnSourceData = New SqlConnection(My.Settings.DBConnection)
-        cnSourceData.Open()
+        Try
+            cnSourceData.Open()
 
-        cmdSourceData.CommandText = strSql
+            cmdSourceData.CommandText = strSql
 
-        cmdSourceData.Connection = cnSourceData
-        cmdSourceData.ExecuteNonQuery()
+            cmdSourceData.Connection = cnSourceData
+            cmdSourceData.ExecuteNonQuery()
+        Finally
+            cnSourceData.Dispose()
+        End Try
 
         reloadData()
 
@@ -1395,7 +1400,11 @@ L0:
 
                 ' After the reload, lblFeeID takes the ID of the row that is now current, so
                 ' another Delete acts on that row.
-                lblFeeID.Text = dgvBusFee.CurrentRow.Cells("ID").Value.ToString
+                If dgvBusFee.CurrentRow IsNot Nothing Then
+                    lblFeeID.Text = dgvBusFee.CurrentRow.Cells("ID").Value.ToString
+                Else
+                    lblFeeID.Text = ""
+                End If
 
             End If
         Else
