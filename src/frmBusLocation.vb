@@ -111,7 +111,7 @@ Public Class frmBusLocation
     Private Function GetLocationID(LocationName As String) As Integer
         Dim rsLocation As SqlDataReader
         Dim strSQL As String
-        ' IDs above 32767 do not fit this Short, so the assignment throws and the Catch returns 0.
+        ' IDs above 32767 do not fit this Short, so the assignment throws and the Catch rethrows.
         Dim intStudent As Short
 
         Try
@@ -140,7 +140,7 @@ Public Class frmBusLocation
 
             End If
 
-            Return 0
+            Throw
 
 
         End Try
@@ -154,6 +154,7 @@ Public Class frmBusLocation
 
         ' This delete runs before the Try, and every checked area is inserted again below. Saving
         ' with nothing checked leaves the bus with no areas.
+        TransactionBegin()
         strSQL = "DELETE FROM tblBusLocation WHERE bus=" & DBCombo(cboBus)
         ExecuteSQL(strSQL)
 
