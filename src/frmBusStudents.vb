@@ -174,7 +174,10 @@ Public Class frmBusStudents
         Dim count As Integer = lvwStudents.Items.Count
 
         For a As Integer = 0 To count - 1
-            lvwStudBus.Items.Add((lvwStudents.Items(a).Text) & " > Round Trip" & " > " & frmJourneyType.cboLocation.Text)
+            Dim LI As ListViewItem = lvwStudBus.Items.Add((lvwStudents.Items(a).Text))
+            LI.SubItems.Add((lvwStudents.Items(a).SubItems(1).Text))
+            LI.SubItems.Add((frmJourneyType.cboJourneyType.Text))
+            LI.SubItems.Add((frmJourneyType.cboLocation.Text))
         Next
         lvwStudents.Items.Clear()
         lblTotalonBus.Text = lvwStudBus.Items.Count
@@ -248,6 +251,7 @@ Public Class frmBusStudents
 
         Catch ex As Exception
             TransactionRollback()
+            MsgBox("Save failed: " & ex.Message, vbCritical, "ElneTec")
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim msg As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(msg)
