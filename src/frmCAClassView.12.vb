@@ -232,7 +232,7 @@ Partial Public Class frmCAClassView
         Try
 
             If Me.Tag = "ReadOnly" Then
-                SQL = "SELECT COUNT(*) AS counter from CAPastStudents where subject=" & General.DBCombo(cboSubject7) & " AND Term=" & General.DBText(cboTerm.Text) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text) & " AND Class=" & General.DBCombo(cboSelectClass)
+                SQL = "SELECT COUNT(*) AS counter from CAPastStudents where subject=" & General.DBCombo(cboSubject7) & " AND Term=" & General.DBText(cboTerm.Text) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text) & " AND Class=" & General.DBCombo(cboStudentClass)
             Else
                 SQL = "SELECT COUNT(*) AS counter from Continuousassessment where subject=" & General.DBCombo(cboSubject7) & " AND Term=" & General.DBText(cboTerm.Text) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text) & " AND Class=" & General.DBCombo(cboStudentClass)
             End If
