@@ -210,10 +210,8 @@ Partial Public Class frmCAClassView
             decScore = EmptyStringToZero(rtbClassScore1.Text)
             ' The total is written as text. For example, class 30 and exam 45 give 75.
             rtbTotalScore1.Text = decScore + EmptyStringToZero(rtbExamScore1.Text)
-            ' Val reads only the leading number and always uses "." as the decimal separator. A
-            ' total written with a comma separator is therefore graded on its whole part, so 75,5
-            ' is read as 75.
-            Remark1.Text = GetRemark(Val(rtbTotalScore1.Text))
+            ' The remark is graded on the computed total itself, not on the text written above.
+            Remark1.Text = GetRemark(decScore + EmptyStringToZero(rtbExamScore1.Text))
 
         End If
     End Sub
@@ -223,7 +221,7 @@ Partial Public Class frmCAClassView
         If rtbClassScore2.Text <> String.Empty Or rtbExamScore2.Text <> String.Empty Then
             decScore = EmptyStringToZero(rtbClassScore2.Text)
             rtbTotalScore2.Text = decScore + EmptyStringToZero(rtbExamScore2.Text)
-            Remark2.Text = GetRemark(Val(rtbTotalScore2.Text))
+            Remark2.Text = GetRemark(decScore + EmptyStringToZero(rtbExamScore2.Text))
 
         End If
     End Sub
@@ -233,7 +231,7 @@ Partial Public Class frmCAClassView
         If rtbClassScore3.Text <> String.Empty Or rtbExamScore3.Text <> String.Empty Then
             decScore = EmptyStringToZero(rtbClassScore3.Text)
             rtbTotalScore3.Text = decScore + EmptyStringToZero(rtbExamScore3.Text)
-            Remark3.Text = GetRemark(Val(rtbTotalScore3.Text))
+            Remark3.Text = GetRemark(decScore + EmptyStringToZero(rtbExamScore3.Text))
 
         End If
     End Sub
@@ -243,7 +241,7 @@ Partial Public Class frmCAClassView
         If rtbClassScore4.Text <> String.Empty Or rtbExamScore4.Text <> String.Empty Then
             decScore = EmptyStringToZero(rtbClassScore4.Text)
             rtbTotalScore4.Text = decScore + EmptyStringToZero(rtbExamScore4.Text)
-            Remark4.Text = GetRemark(Val(rtbTotalScore4.Text))
+            Remark4.Text = GetRemark(decScore + EmptyStringToZero(rtbExamScore4.Text))
 
         End If
     End Sub
@@ -253,7 +251,7 @@ Partial Public Class frmCAClassView
         If rtbClassScore5.Text <> String.Empty Or rtbExamScore5.Text <> String.Empty Then
             decScore = EmptyStringToZero(rtbClassScore5.Text)
             rtbTotalScore5.Text = decScore + EmptyStringToZero(rtbExamScore5.Text)
-            Remark5.Text = GetRemark(Val(rtbTotalScore5.Text))
+            Remark5.Text = GetRemark(decScore + EmptyStringToZero(rtbExamScore5.Text))
 
         End If
     End Sub
@@ -263,7 +261,7 @@ Partial Public Class frmCAClassView
         If rtbClassScore6.Text <> String.Empty Or rtbExamScore6.Text <> String.Empty Then
             decScore = EmptyStringToZero(rtbClassScore6.Text)
             rtbTotalScore6.Text = decScore + EmptyStringToZero(rtbExamScore6.Text)
-            Remark6.Text = GetRemark(Val(rtbTotalScore6.Text))
+            Remark6.Text = GetRemark(decScore + EmptyStringToZero(rtbExamScore6.Text))
 
         End If
     End Sub
@@ -273,7 +271,7 @@ Partial Public Class frmCAClassView
         If rtbClassScore7.Text <> String.Empty Or rtbExamScore7.Text <> String.Empty Then
             decScore = EmptyStringToZero(rtbClassScore7.Text)
             rtbTotalScore7.Text = decScore + EmptyStringToZero(rtbExamScore7.Text)
-            Remark7.Text = GetRemark(Val(rtbTotalScore7.Text))
+            Remark7.Text = GetRemark(decScore + EmptyStringToZero(rtbExamScore7.Text))
 
         End If
     End Sub
@@ -284,7 +282,7 @@ Partial Public Class frmCAClassView
         If rtbClassScore8.Text <> String.Empty Or rtbExamScore8.Text <> String.Empty Then
             decScore = EmptyStringToZero(rtbClassScore8.Text)
             rtbTotalScore8.Text = decScore + EmptyStringToZero(rtbExamScore8.Text)
-            Remark8.Text = GetRemark(Val(rtbTotalScore8.Text))
+            Remark8.Text = GetRemark(decScore + EmptyStringToZero(rtbExamScore8.Text))
         End If
     End Sub
 
