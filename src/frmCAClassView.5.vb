@@ -587,7 +587,7 @@ Partial Public Class frmCAClassView
             ' form.
             lblClass.Text = SelectCAOptions.cboClass.Text
             lblClassID.Text = General.DBCombo(SelectCAOptions.cboClass)
-            cboStudentClass.SelectedIndex = cboStudentClass.Items.IndexOf(General.DBCombo(cboSelectClass))
+            cboStudentClass.SelectedIndex = cboStudentClass.Items.IndexOf(CInt(General.DBCombo(cboSelectClass)))
         Else
             lblClass.Text = SelectCAOptions.cboClass.Text
 
