@@ -195,6 +195,7 @@ Private Function SaveFormData1() As Boolean
 
         Return True
     Catch ex As Exception
+        Me.Cursor = Cursors.Default
         TransactionRollback()
         el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
         Dim message = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
@@ -390,6 +391,7 @@ Private Function SaveFormData2() As Boolean
 
         Return True
     Catch ex As Exception
+        Me.Cursor = Cursors.Default
         TransactionRollback()
         el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
         Dim message = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
@@ -585,6 +587,7 @@ Private Function SaveFormData3() As Boolean
 
         Return True
     Catch ex As Exception
+        Me.Cursor = Cursors.Default
         TransactionRollback()
         el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
         Dim message = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
