@@ -155,7 +155,7 @@ Partial Public Class frmCAClassView
                 TotalScoreTerm4Percent = Nothing
             End If
 
-            If GetCAScore(cboTerm.Text, DBCombo(cboSubject4), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
+            If GetCAScore(cboTerm.Text, If(lblOriginalSubject4.Text <> String.Empty, DBNum(lblOriginalSubject4.Text), DBCombo(cboSubject4)), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
                 Sql = "INSERT INTO ContinuousAssessment(TotalclassscorePercentage,EndofTermScorePercentage,OverAllTotalPercentage,Remark,Subject,Term,AcademicYear,Class,Program,student_id) VALUES (" & DBText(TotalClassScorePercentage) & "," & DBText(ExamScorePercentage) & "," & DBText(TotalScoreTerm4Percent) & "," & DBText(Remark4.Text) & "," & DBCombo(cboSubject4) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBCombo(cboStudentClass) & "," & DBCombo(cboPercentageType) & "," & DBText(lblStudentID.Text) & ")"
                 ExecuteSQLReturn(Sql)
             Else
@@ -198,6 +198,7 @@ Partial Public Class frmCAClassView
             Me.Cursor = Cursors.Default
             Return True
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             General.TransactionRollback()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim errormessage As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
@@ -352,7 +353,7 @@ Partial Public Class frmCAClassView
                 TotalScoreTerm5Percent = Nothing
             End If
 
-            If GetCAScore(cboTerm.Text, DBCombo(cboSubject5), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
+            If GetCAScore(cboTerm.Text, If(lblOriginalSubject5.Text <> String.Empty, DBNum(lblOriginalSubject5.Text), DBCombo(cboSubject5)), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
                 Sql = "INSERT INTO ContinuousAssessment(TotalclassscorePercentage,EndofTermScorePercentage,OverAllTotalPercentage,Remark,Subject,Term,AcademicYear,Class,Program,student_id) VALUES (" & DBText(TotalClassScorePercentage) & "," & DBText(ExamScorePercentage) & "," & DBText(TotalScoreTerm5Percent) & "," & DBText(Remark5.Text) & "," & DBCombo(cboSubject5) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBCombo(cboStudentClass) & "," & DBCombo(cboPercentageType) & "," & DBText(lblStudentID.Text) & ")"
                 ExecuteSQLReturn(Sql)
             Else
@@ -395,6 +396,7 @@ Partial Public Class frmCAClassView
             Me.Cursor = Cursors.Default
             Return True
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             General.TransactionRollback()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim errormessage As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
@@ -549,7 +551,7 @@ Partial Public Class frmCAClassView
                 TotalScoreTerm6Percent = Nothing
             End If
 
-            If GetCAScore(cboTerm.Text, DBCombo(cboSubject6), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
+            If GetCAScore(cboTerm.Text, If(lblOriginalSubject6.Text <> String.Empty, DBNum(lblOriginalSubject6.Text), DBCombo(cboSubject6)), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
                 Sql = "INSERT INTO ContinuousAssessment(TotalclassscorePercentage,EndofTermScorePercentage,OverAllTotalPercentage,Remark,Subject,Term,AcademicYear,Class,Program,student_id) VALUES (" & DBText(TotalClassScorePercentage) & "," & DBText(ExamScorePercentage) & "," & DBText(TotalScoreTerm6Percent) & "," & DBText(Remark6.Text) & "," & DBCombo(cboSubject6) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBCombo(cboStudentClass) & "," & DBCombo(cboPercentageType) & "," & DBText(lblStudentID.Text) & ")"
                 ExecuteSQLReturn(Sql)
             Else
@@ -592,6 +594,7 @@ Partial Public Class frmCAClassView
             Me.Cursor = Cursors.Default
             Return True
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             General.TransactionRollback()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim errormessage As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
