@@ -123,7 +123,7 @@ Partial Public Class frmCAClassView
                 StudentTotalScore = Nothing
             End If
 
-            If GetCAScore(cboTerm.Text, DBCombo(cboSubject7), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
+            If GetCAScore(cboTerm.Text, If(lblOriginalSubject7.Text <> String.Empty, DBNum(lblOriginalSubject7.Text), DBCombo(cboSubject7)), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
 
                 sql = "INSERT INTO ContinuousAssessment(TotalclassscorePercentage,EndofTermScorePercentage,OverAllTotalPercentage,Remark,Subject,Term,AcademicYear," _
                       & "Class,Program,student_id) VALUES (" & DBText(TotalClassScore) & "," _
@@ -185,6 +185,7 @@ Partial Public Class frmCAClassView
             Dim errorlog As String
             errorlog = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(errorlog)
+            Me.Cursor = Cursors.Default
             Return False
 
         End Try
@@ -307,7 +308,7 @@ Partial Public Class frmCAClassView
                 StudentTotalScore = Nothing
             End If
 
-            If GetCAScore(cboTerm.Text, DBCombo(cboSubject8), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
+            If GetCAScore(cboTerm.Text, If(lblOriginalSubject8.Text <> String.Empty, DBNum(lblOriginalSubject8.Text), DBCombo(cboSubject8)), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
 
                 sql = "INSERT INTO ContinuousAssessment(TotalclassscorePercentage,EndofTermScorePercentage,OverAllTotalPercentage,Remark,Subject,Term,AcademicYear," _
                       & "Class,Program,student_id) VALUES (" & DBText(TotalClassScore) & "," _
@@ -369,6 +370,7 @@ Partial Public Class frmCAClassView
             Dim errorlog As String
             errorlog = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(errorlog)
+            Me.Cursor = Cursors.Default
             Return False
 
         End Try
@@ -489,7 +491,7 @@ Partial Public Class frmCAClassView
                 StudentTotalScore = Nothing
             End If
 
-            If GetCAScore(cboTerm.Text, DBCombo(cboSubject9), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
+            If GetCAScore(cboTerm.Text, If(lblOriginalSubject9.Text <> String.Empty, DBNum(lblOriginalSubject9.Text), DBCombo(cboSubject9)), cboAcademicYear.Text, DBCombo(cboStudentClass), lblStudentID.Text) = False Then
 
                 sql = "INSERT INTO ContinuousAssessment(TotalclassscorePercentage,EndofTermScorePercentage,OverAllTotalPercentage,Remark,Subject,Term,AcademicYear," _
                       & "Class,Program,student_id) VALUES (" & DBText(TotalClassScore) & "," _
@@ -551,6 +553,7 @@ Partial Public Class frmCAClassView
             Dim errorlog As String
             errorlog = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(errorlog)
+            Me.Cursor = Cursors.Default
             Return False
 
         End Try
