@@ -160,6 +160,7 @@ Partial Public Class frmCAClassView
     End Sub
     Private Sub rtbExamScore4_LostFocus(sender As Object, e As EventArgs) Handles rtbExamScore4.LostFocus
         If rtbExamScore4.Text = String.Empty Then Exit Sub
+        ValidateFormData()
         If Not IsNumeric(rtbExamScore4.Text) Then
             MsgBox("Enter a valid number", MsgBoxStyle.OkOnly, "ElneTec")
             rtbExamScore4.Focus()
