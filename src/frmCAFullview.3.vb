@@ -225,6 +225,7 @@ Partial Public Class frmCAFullview
             End If
             If Score >= lower14 And Score <= upper14 Then
                 Remark = grade14
+                Return Remark
             End If
             If Score >= lower15 And Score <= upper15 Then
                 Remark = grade15
