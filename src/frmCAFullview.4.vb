@@ -57,6 +57,12 @@ Partial Public Class frmCAFullview
             Return newOrTransferedCount
 
         Catch ex As Exception
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            If mycmd IsNot Nothing Then
+                mycmd.Close() : mycmd = Nothing
+            End If
+            Dim emailbody As String = ex.Message & Constants.vbNewLine & ex.StackTrace & Constants.vbNewLine & "Error"
+            SendEmail(emailbody)
             Return 0
         End Try
     End Function
@@ -250,7 +256,7 @@ Partial Public Class frmCAFullview
 
         Try
             If Me.Tag = "Find" = True Then
-                sql = "SELECT * from vwStudentCA where subject=" & DBNum(frmFindCA.txtSubjectID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND Class=" & DBCombo(frmFindCA.cboClass) & " ORDER BY lastname asc"
+                sql = "SELECT * from vwStudentCA where subject=" & DBText(frmFindCA.txtSubjectID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND Class=" & DBCombo(frmFindCA.cboClass) & " ORDER BY lastname asc"
             Else
                 sql = "SELECT * from vwStudentCA where subject=" & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass) & " ORDER BY lastname asc"
             End If
