@@ -38,7 +38,7 @@ Partial Public Class frmCAFullview
                 If Tag = "Find" Then
                     ' Column 4 of PositionArray holds the position. fullname receives the same
                     ' noonroll value for every student.
-                    SQLValues = "UPDATE Continuousassessment " &
+                    SQLValues = "UPDATE CAPastStudents " &
                         "SET Positions =" & DBNum(PositionArray(i, 4)) &
                         ", fullname = " & noonroll &
                         " WHERE subject=" & DBText(PositionArray(i, 5)) &
@@ -531,6 +531,7 @@ Partial Public Class frmCAFullview
         Catch ex As Exception
             ' Any failure is logged, e-mailed and reported to the caller as False. True means
             ' every row was processed.
+            Cursor = Cursors.Default
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim strFormTag As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(strFormTag)
