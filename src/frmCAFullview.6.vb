@@ -86,7 +86,7 @@ Partial Public Class frmCAFullview
 
     Private Sub dgvCAs_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles dgvCAs.CellValidating
         ' Rows without a student ID skip every range check below.
-        If dgvCAs.Rows.Item(dgvCAs.CurrentRow.Index).Cells("colStudentID").Value.ToString() = String.Empty Then
+        If Convert.ToString(dgvCAs.Rows.Item(dgvCAs.CurrentRow.Index).Cells("colStudentID").Value) = String.Empty Then
             Exit Sub
         End If
         ' Columns 4 to 7 are the homework scores. The same block repeats for each score column up
