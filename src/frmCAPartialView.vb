@@ -199,6 +199,7 @@ Public Class frmCAPartialView
         ' the percentage type they were saved with. GetNewOrTranferedStudents then appends
         ' students taking the subject who still have no row, numbered on from RowCounter.
         ' Otherwise every student taking the subject is listed with blank scores.
+        RowCounter = 1
         If GetCADetailsCount() = True Then
             EditCA()
             GetPercentageUsed()
@@ -651,7 +652,11 @@ L0:
             ' Program holds the percentage_id that SaveFormData stored from cboPercentageType.
             ' TOP(1) takes one row, so all rows of this class, subject, term and year are expected
             ' to share one value.
-            sSQL = "SELECT TOP(1) Program As Percentage from ContinuousAssessment where subject=" & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass)
+            If Me.Tag = "ReadOnly" Then
+                sSQL = "SELECT TOP(1) Program As Percentage from CAPastStudents where subject=" & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass)
+            Else
+                sSQL = "SELECT TOP(1) Program As Percentage from ContinuousAssessment where subject=" & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass)
+            End If
             MyReader = General.CreateReader(sSQL)
             While MyReader.Read
                 Percent = DBGetInteger(MyReader("Percentage"))
@@ -742,6 +747,7 @@ L0:
         Dim MyReader As SqlDataReader
         Dim count As Integer
         Try
+            noonroll = 0
             ' Rows come back highest total first.
             If Me.Tag = "ReadOnly" Then ' reading from CAPastStudents Table
                 sSQL = "SELECT Student_ID,Term,AcademicYear,Class,Overalltotalpercentage , fullname = " & noonroll & "FROM CAPastStudents where subject=" & DBNum(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass) & " ORDER BY OverAllTotalPercentage DESC"
@@ -871,6 +877,8 @@ L0:
                     ' later SQL reads the student ID from the grid cell instead.
                     Index = dgvCA.Rows(aa).Cells("colStudentID").Value
                     Str = "SELECT housename,program_name from vwStudentDetails WHERE student_id=" & DBText(Index)
+                    House = Nothing
+                    programme = Nothing
                     Dim MyReader As SqlDataReader = CreateReader(Str)
                     While MyReader.Read
                         House = DBGetText(MyReader("housename"))
@@ -999,7 +1007,6 @@ L0:
                     Else
                         CurrentTotalClassScorePercent = Nothing
                         Index = Nothing
-                        EndOfTermScore = Nothing
                         CAESubTot = Nothing
                         ClassTestSubTot = Nothing
                         CAETot = Nothing
@@ -1279,10 +1286,8 @@ L0:
     Private Sub GetGradeSystem(ByVal studentclass As String)
         Dim MyReader As SqlDataReader
         Dim ctr As Integer = 1
-        ' Substring(0, 3) throws for a class name shorter than three characters. This runs before
-        ' the Try, so the exception reaches the caller; GetRemark catches it and returns an empty
-        ' remark.
-        Dim charstart As String = studentclass.Substring(0, 3)
+        ' Takes at most the first three characters of the class name.
+        Dim charstart As String = Strings.Left(studentclass, 3)
         studentclass = charstart + " %"
 
         Try
@@ -1674,6 +1679,8 @@ L0:
             ColumnImgUsers1.Image = My.Resources.delete_on
             'bcoz the default value is not in DataGridView it is in the DataGridViewButtonCell control
             ColumnImgUsers1.CellTemplate = New DefaultImageCell
+            ColumnImgUsers1.Name = "colDeleteIcon"
+            If dgvCA.Columns.Contains("colDeleteIcon") Then dgvCA.Columns.Remove("colDeleteIcon")
             dgvCA.Columns.Add(ColumnImgUsers1)
             ColumnImgUsers1.Width = 26
             ColumnImgUsers1.Frozen = True
@@ -1688,7 +1695,7 @@ L0:
             If GetCADetailsCount() = False Then
                 ColumnImgUsers1.Visible = False
             Else
-                ColumnImgUsers1.Visible = True
+                ColumnImgUsers1.Visible = (General.LoggedInGroupID = 1)
             End If
 
         Catch ex As Exception
