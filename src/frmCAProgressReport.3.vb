@@ -630,7 +630,7 @@ Partial Public Class frmCAProgressReport
                     Dim lstItem As ListViewItem
                     lstItem = lsbStudent.Items.Add(!student_id.ToString())
                     lstItem.SubItems.Add(!LastName.ToString & " " & !Firstname.ToString & " " & !middlenames.ToString)
-                    lblClass.Text = DBGetText(!LastName)
+                    lblClass.Text = DBGetText(!classname)
                     lblClassID.Text = DBGetInteger(!classid)
                 End While
                 If Not .HasRows Then MsgBox("No Records found", MsgBoxStyle.Information, "ElneTec")
@@ -721,6 +721,7 @@ Partial Public Class frmCAProgressReport
             sb.Append(ex.StackTrace)
             sb.Append(vbNewLine)
             sb.Append("Error")
+            General.SendEmail(sb.ToString())
             If Not Rd Is Nothing Then
                 Rd.Close()
                 Rd = Nothing
