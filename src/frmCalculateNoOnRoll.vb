@@ -10,7 +10,7 @@ Public Class frmCalculateNoOnRoll
 
     ''' <summary>
     ''' Counts the students whose Class equals the selected ClassID and writes that count to
-    ''' Class.no_on_roll. A failed count returns 0, and 0 is then saved.
+    ''' Class.no_on_roll. A failed count raises an error, and nothing is saved.
     ''' </summary>
     Private Sub UpdateNumberOnRoll()
 
@@ -20,6 +20,8 @@ Public Class frmCalculateNoOnRoll
         Dim numberonroll As Integer
 
         Dim Result As Boolean
+        ' The count, the update and the lines after them are covered by this handler.
+        On Error GoTo Err_Renamed
         numberonroll = GetNumberOnRoll(CType(General.DBCombo(cboSelectClass), Integer))
 
         '\/ Make Update Select command \/ 
@@ -28,8 +30,6 @@ Public Class frmCalculateNoOnRoll
                     " no_on_roll =" & General.DBNum(numberonroll) & _
                     " WHERE ClassID=" & DBCombo(cboSelectClass)
 
-        ' Only the update and the lines after it are covered by this handler.
-        On Error GoTo Err_Renamed
         'updates Records of Database with the New Values
         General.ExecuteSQL(SQLstring)
         MsgBox("Adjustment Successful", MsgBoxStyle.Information, "ElneTec")
@@ -69,7 +69,7 @@ Err_Renamed:
         Dim SQLstring As String
         Dim Reader As SqlDataReader
         ' The count is held in a Short, so a count above 32767 overflows into the Catch and the
-        ' function returns 0.
+        ' error is passed on to the caller.
         Dim numberonrollability As Short
 
         Try
@@ -106,8 +106,8 @@ Err_Renamed:
 
             General.SendEmail(err)
 
-            ' 0 on failure cannot be told apart from an empty class.
-            Return 0
+            ' The error is passed on so that no count is saved.
+            Throw
 
         End Try
 
