@@ -16,6 +16,7 @@ Public Class frmCashBook
             dr = CreateReader(Query)
             Dim i As Integer
             While dr.Read
+                If i >= dgvGeneralLedger.Rows.Count - 1 Then dgvGeneralLedger.Rows.Add()
                 dgvGeneralLedger.Rows(i).Cells(5).Value = dr.Item("DateOfExpense").ToString
                 dgvGeneralLedger.Rows(i).Cells(6).Value = dr.Item("RefNo").ToString
                 dgvGeneralLedger.Rows(i).Cells(7).Value = dr.Item("ExpenseName").ToString
@@ -26,8 +27,9 @@ Public Class frmCashBook
                 End If
 
                 ' Expenses use the same two-row split, with the cheque amount in cell 9 of row
-                ' i+1. No row is appended here, so row i+1 must already exist.
+                ' i+1. A row is appended when the row is missing or is the grid's new-record row.
                 If dr.Item("CashPayment").ToString = True And dr.Item("ChequePayment").ToString = True Then
+                    If i + 1 >= dgvGeneralLedger.Rows.Count - 1 Then dgvGeneralLedger.Rows.Add()
                     dgvGeneralLedger.Rows(i + 1).Cells(5).Value = dr.Item("DateOfExpense").ToString
                     dgvGeneralLedger.Rows(i + 1).Cells(6).Value = dr.Item("RefNo").ToString
                     dgvGeneralLedger.Rows(i + 1).Cells(7).Value = dr.Item("ExpenseName").ToString
@@ -60,6 +62,7 @@ Public Class frmCashBook
             dr = CreateReader(Query)
             Dim i As Integer
             While dr.Read
+                If i >= dgvGeneralLedger.Rows.Count - 1 Then dgvGeneralLedger.Rows.Add()
                 dgvGeneralLedger.Rows(i).Cells(0).Value = dr.Item("PaymentDate").ToString
                 dgvGeneralLedger.Rows(i).Cells(1).Value = dr.Item("ReceiptNo").ToString
                 dgvGeneralLedger.Rows(i).Cells(2).Value = dr.Item("ItemName").ToString
@@ -111,6 +114,9 @@ Public Class frmCashBook
             dr = Nothing
             Return ExpenseCount
         Catch ex As Exception
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            Dim strErr As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
+            SendEmail(strErr)
             Return ExpenseCount
         End Try
     End Function
@@ -129,6 +135,9 @@ Public Class frmCashBook
             dr = Nothing
             Return CashCount
         Catch ex As Exception
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            Dim strErr As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
+            SendEmail(strErr)
             Return CashCount
         End Try
     End Function
@@ -159,7 +168,7 @@ Public Class frmCashBook
         Dim CashCount = DisplayDailyCashCounter()
         If ExpenseCount > CashCount Then
             dgvGeneralLedger.Rows.Add(ExpenseCount)
-        Else
+        ElseIf CashCount > 0 Then
             dgvGeneralLedger.Rows.Add(CashCount)
         End If
         GetDailyCash()
