@@ -23,12 +23,10 @@ Public Class frmCategoryForm
             Exit Sub
         End If
 
-        If Me.Tag <> "Add" Then
-            ' The duplicate check runs only outside add mode. True means the name exists or the
-            ' lookup failed, and either stops the save.
-            If ValidateCategory() = True Then
-                Exit Sub
-            End If
+        ' The duplicate check runs in both modes; in modify mode the row being edited is not counted.
+        ' True means the name exists or the lookup failed, and either stops the save.
+        If ValidateCategory() = True Then
+            Exit Sub
         End If
 
 
@@ -47,7 +45,13 @@ Public Class frmCategoryForm
 
         ' The name is upper-cased for this lookup, but SaveFormData stores it as typed.
         strSQL = "SELECT CategoryName FROM tblItemCategory WHERE CategoryName=" & DBText(Me.rtbCategory.Text.ToUpper)
-        rsTemp = General.CreateReader(strSQL)
+        If Me.Tag <> "Add" Then
+            Dim cmd As New SqlCommand(strSQL & " AND id<>@id", General.HyperplusDB, General.HoldTransaction)
+            cmd.Parameters.AddWithValue("@id", CInt(Me.lblID.Text))
+            rsTemp = cmd.ExecuteReader()
+        Else
+            rsTemp = General.CreateReader(strSQL)
+        End If
 
         blnFound = rsTemp.HasRows
 
