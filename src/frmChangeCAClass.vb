@@ -69,7 +69,7 @@ Public Class frmChangeCAClass
         rd.Close()
         rd = Nothing
         cboAcademicYear.EndUpdate()
-        cboAcademicYear.SelectedIndex = 0
+        If cboAcademicYear.Items.Count > 0 Then cboAcademicYear.SelectedIndex = 0
     End Sub
     Private Sub frmChangeCAClass_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Call GetClass()
