@@ -44,10 +44,11 @@ Public Class frmChangeReceipt
     End Sub
 
     Private Sub GetDescription()
+        Dim rsData As SqlDataReader = Nothing
         Try
             cboDescription.Items.Clear()
             Dim strSQL As String = "SELECT * FROM ReceiptDescription"
-            Dim rsData As SqlDataReader = General.CreateReader(strSQL)
+            rsData = General.CreateReader(strSQL)
             Dim desc As Object
 
             Do While rsData.Read
@@ -59,6 +60,10 @@ Public Class frmChangeReceipt
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim errmessage As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
+            If Not rsData Is Nothing Then
+                rsData.Close()
+                rsData = Nothing
+            End If
             General.SendEmail(errmessage)
         End Try
 
@@ -71,9 +76,9 @@ Public Class frmChangeReceipt
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         If ValidateFormData() = True Then
             ' lblOriginalAmtPaid must still hold the amount from before the edit, since both bill
-            ' updates apply the difference against it. The text converts implicitly to Decimal, so
-            ' non-numeric or empty text throws here.
-            UpdateFeePaid(lblID.Text, rtbAmountPaid.Text, dtpReceivedDate.Value)
+            ' updates apply the difference against it. The text converts implicitly to Decimal, and
+            ' ValidateFormData has already checked that the amount is numeric.
+            If Not UpdateFeePaid(lblID.Text, rtbAmountPaid.Text, dtpReceivedDate.Value) Then Exit Sub
             UpdateBillIntblStudentBill(rtbAmountPaid.Text, lblOriginalAmtPaid.Text)
             UpdateTotalBill(lblOriginalAmtPaid.Text, rtbAmountPaid.Text)
             MsgBox("Changes Applied Successfully")
@@ -191,7 +196,7 @@ Public Class frmChangeReceipt
     Private Function ValidateFormData() As Boolean
 On Error GoTo L0
 
-        ' Only the year and term are checked here. The amount and description pass as they are.
+        ' Only the year, term and amount are checked here. The description passes as it is.
         If cboAcademicYear.SelectedIndex = -1 Then
             MsgBox("Please select academic year", , "ElneTec")
             Return False
@@ -199,6 +204,11 @@ On Error GoTo L0
 
         If cboTerm.SelectedIndex = -1 Then
             MsgBox("Please select Term", , "ElneTec")
+            Return False
+        End If
+
+        If Not IsNumeric(rtbAmountPaid.Text) Then
+            MsgBox("Please enter a valid amount", , "ElneTec")
             Return False
         End If
 
