@@ -51,8 +51,10 @@ Public Class frmChangeTermAcademicYearInCA
         RdStd = Nothing
         cboAcademicYear.EndUpdate()
 
-        ' This throws if the Year table has no rows, because the list is then empty.
-        cboAcademicYear.SelectedIndex = 0
+        ' Nothing is selected if the Year table has no rows, because the list is then empty.
+        If cboAcademicYear.Items.Count > 0 Then
+            cboAcademicYear.SelectedIndex = 0
+        End If
     End Sub
 
     Private Sub frmChangeCAClass_Load(sender As Object, e As EventArgs) Handles Me.Load
