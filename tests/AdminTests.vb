@@ -392,7 +392,8 @@ Public Class AdminTests
                 Main.mnuAbout.PerformClick()
                 Pump()
                 Dim about As AboutProgram = MyProject.Forms.AboutProgram
-                Assert.Equal("Version : 9.1.1", about.ProgramVersion.Text)
+                ' My.Application.Info reads the entry assembly: elneTec when the program runs, the test runner here.
+                Assert.Equal("Version : " & Reflection.Assembly.GetEntryAssembly().GetName().Version.ToString(), about.ProgramVersion.Text)
                 Assert.DoesNotContain("Licensed to", about.LabelLicensed.Text)
                 Click(about.ActClose)
                 Pump()
