@@ -73,6 +73,7 @@ Partial Public Class AddStaff
             .FilterIndex = 4 ' Select a certain filter.
         End With
         If ofdSelectPhoto.ShowDialog = Windows.Forms.DialogResult.OK Then
+            If picPhoto.Image IsNot Nothing Then picPhoto.Image.Dispose()
             picPhoto.Image = Image.FromFile(ofdSelectPhoto.FileName) 'Retrieves Image
             picPhoto.SizeMode = PictureBoxSizeMode.StretchImage 'Stretches the image in the picBox
             picPhoto.BorderStyle = BorderStyle.Fixed3D 'Adds a border style of Fixed3D
