@@ -528,7 +528,8 @@ ErrorHandler:
             dgvSubjectTaught.Rows.Add(row)
         Else
             For i As Integer = 0 To (dgvSubjectTaught.RowCount - 2) Step 1
-                If dgvSubjectTaught.Rows(i).Cells(1).Value = clbSubjects.SelectedItem.ToString Then
+                If dgvSubjectTaught.Rows(i).Cells(1).Value = clbSubjects.SelectedItem.ToString _
+                    AndAlso dgvSubjectTaught.Rows(i).Cells(0).Value = cboClass.Text Then
                     dgvSubjectTaught.Rows.RemoveAt(i)
                 End If
             Next
