@@ -81,6 +81,12 @@ Public Class BillingTests
                 GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(8, tuition.Index)})
                 Assert.Equal(450D, CDec(Query("SELECT Col1 FROM tblStudentBill WHERE StudentID='BIL061'").Rows(0)(0)))
                 Assert.Equal(450D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL061'").Rows(0)(0)))
+                ' Add to bill, then the dialog is closed without saving: the total stays.
+                OnForm(Of frmAddToStudentBill)(Sub(a) a.Close())
+                tuition = f.dgvFees.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colFeeName").Value) = "TUITION")
+                f.dgvFees.CurrentCell = tuition.Cells(7)
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(7, tuition.Index)})
+                Assert.Equal(450D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL061'").Rows(0)(0)))
                 f.tsbPrint.PerformClick()
                 Dim report = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
                 Assert.Equal("elneTec.ReportBill.rdlc", report.ReportEmbeddedResource)
