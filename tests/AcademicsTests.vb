@@ -220,6 +220,25 @@ Public Class AcademicsTests
     End Sub
 
     <Fact>
+    Public Sub J24_CumulativeRecordHasOneRowPerSubject()
+        Run(Sub()
+                Ready()
+                Exec("INSERT INTO CLASS(ClassName,ISSHOW) VALUES('ACA 24','Yes'); INSERT INTO Student(student_ID,firstname,lastname,class,sex,ResidenceType,Nationality,House) SELECT 'ACA024','Yaw','PupilACA024',ClassID,1,1,1,1 FROM CLASS WHERE ClassName='ACA 24'; " &
+                     "INSERT INTO studentsubject SELECT 'ACA024',SubjectID FROM SUBJECT WHERE SubjectName IN ('ACA Maths','ACA English')")
+                For Each term In {"FIRST TERM", "SECOND TERM"}
+                    Exec("INSERT INTO ContinuousAssessment(Student_ID,Subject,Class,Term,AcademicYear,overalltotalpercentage) SELECT 'ACA024',SubjectID,(SELECT ClassID FROM CLASS WHERE ClassName='ACA 24'),@p0,'2001/2002',60 FROM SUBJECT WHERE SubjectName IN ('ACA Maths','ACA English')", term)
+                Next
+                MyProject.Forms.frmMainForm.mnuCummulative.PerformClick()
+                Pump()
+                Dim cu = MyProject.Forms.CummulativeRecordStudents
+                cu.cboClass.SelectedIndex = cu.cboClass.FindStringExact("ACA 24")
+                cu.lsbStudent.Items(0).Selected = True
+                Assert.Equal({"ACA English", "ACA Maths"}, cu.dgvCummulative.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(0).Value)).OrderBy(Function(n) n))
+                cu.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J37_PromotionCriteriaAreSavedAndAnUngradedSubjectIsRefused()
         Run(Sub()
                 Ready()
