@@ -504,6 +504,9 @@ Public Class AcademicsTests
                 Dim row = Query("SELECT endoftermscore,overalltotalpercentage FROM ContinuousAssessment WHERE Student_ID='ACA001' AND Subject IN (SELECT SubjectID FROM SUBJECT WHERE SubjectName='ACA Science')").Rows(0)
                 Assert.Equal(70D, CDec(row(0)))
                 Assert.Equal(45.2D, CDec(row(1)))
+                ' The class test mark counts as a class test, not as an assignment.
+                Dim subtotals = Query("SELECT cae_subtotal,classtest_subtotal FROM ContinuousAssessment WHERE Student_ID='ACA001' AND Subject IN (SELECT SubjectID FROM SUBJECT WHERE SubjectName='ACA Science')").Rows(0)
+                Assert.Equal({0D, 8D}, {CDec(subtotals(0)), CDec(subtotals(1))})
                 c.Close()
             End Sub)
     End Sub

@@ -60,6 +60,8 @@ Public Class AccountsTests
                 f.btnOK.PerformClick()
                 Dim voucher As String = f.lblVoucherNumber.Text
                 Assert.Equal(150D, CDec(Query("SELECT amount FROM expenses WHERE RefNo=@p0 AND ReceivedBy='Driver J87'", voucher).Rows(0)(0)))
+                ' Paid all in cash, so the whole amount is the cash part.
+                Assert.Equal(150D, CDec(Query("SELECT CashAmount FROM expenses WHERE RefNo=@p0", voucher).Rows(0)(0)))
                 Dim viewer = MyProject.Forms.ReportBuiltinViewer
                 Assert.Equal("elneTec.ReportVoucher.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
                 Dim rows As DataTable = CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable)

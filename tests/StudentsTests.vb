@@ -247,6 +247,35 @@ Public Class StudentsTests
     End Sub
 
     <Fact>
+    Public Sub J10_DeleteAfterChoosingClassInTheMoveDialogDeletesOnlyTheStudentShown()
+        Run(Sub()
+                Dim kept As String = Student()
+                Dim gone As String = Admit("Kwesi" & Tag)
+                MyProject.Forms.AddStudent.Close()
+                MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
+                Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
+                Pick(f.cboSelectClass, "Class " & Tag)
+                ' Class is ticked in the move dialog, which is then cancelled.
+                OnForm(Of frmSelectMoveType)(Sub(m)
+                                                 m.rdoClass.Checked = True
+                                                 m.btnCancel.PerformClick()
+                                             End Sub)
+                f.tsbMoveTo.PerformClick()
+                f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = gone).Selected = True
+                Pump()
+                Click(f.tsbDelete)
+                Assert.Equal(0, Query("SELECT * FROM student WHERE student_ID=@p0", gone).Rows.Count)
+                Assert.Equal(1, Query("SELECT * FROM student WHERE student_ID=@p0", kept).Rows.Count)
+                OnForm(Of frmSelectMoveType)(Sub(m)
+                                                 m.rdoSingleStudent.Checked = True
+                                                 m.btnCancel.PerformClick()
+                                             End Sub)
+                f.tsbMoveTo.PerformClick()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J7_AnUnknownIDIsNotFoundAndAnEmptyFirstNameIsNotSaved()
         Run(Sub()
                 Dim id As String = Student()
