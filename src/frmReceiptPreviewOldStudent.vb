@@ -1681,7 +1681,7 @@ L0:
             ' none either.
             Place(2) = " Thousand "
             Place(3) = " Million "
-            Place(4) = "Billion "
+            Place(4) = " Billion "
             Place(5) = " Trillion "
 
 
