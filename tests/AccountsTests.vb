@@ -225,6 +225,9 @@ Public Class AccountsTests
                 Assert.Equal("Cash J95", f.dgvAccounts.Rows(0).Cells(5).Value)
                 Assert.Equal("300.00 Cr", f.lblBalanceText.Text)
                 Assert.Equal("A - Asset", f.lblTypeText.Text)
+                ' An account with no entries yet shows a zero balance.
+                f.cboAccount.SelectedIndex = f.cboAccount.FindStringExact("BJ95 - Bank J95")
+                Assert.Equal("0 Cr", f.lblBalanceText.Text)
                 f.Close()
             End Sub)
     End Sub

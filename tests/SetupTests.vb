@@ -132,6 +132,20 @@ Public Class SetupTests
     End Sub
 
     <Fact>
+    Public Sub J38_SaveIsOfferedWhenTheYearIsTypedBeforeTheTermIsPicked()
+        Run(Sub()
+                SignedIn()
+                MyProject.Forms.frmMainForm.mnuAcademicYear.PerformClick()
+                Dim f As frmAcademicYear = MyProject.Forms.frmAcademicYear
+                f.txtAcademicYear.Text = "2042/2043"
+                Assert.False(f.tsbSave.Enabled)
+                f.cboTerm.SelectedIndex = 0
+                Assert.True(f.tsbSave.Enabled)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J39_SaveTheSchoolDetailsWithALogoThatReportsShow()
         Run(Sub()
                 SignedIn()
