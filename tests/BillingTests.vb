@@ -418,6 +418,34 @@ Public Class BillingTests
     End Sub
 
     <Fact>
+    Public Sub J63_ScholarshipOnTheMonthlyBillIsEdited()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 63', 'Yes'); " &
+                      "INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL063', 'Esi', 'Bursary', 2, Nationality, (SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 63'), house, 1 FROM Student WHERE student_ID=@p0; " &
+                      "INSERT INTO tblStudentBill (StudentID, Term, AcademicYear, ColName1, Col1, ColName2, Col2, BillMonth) VALUES ('BIL063', 'SECOND TERM', @p1, 'FEEDING J63', 200, 'BURSARY J63', -100, @p2); INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL063', 100, 0)", student, CurrentAcademicYear, ThisMonth)
+                MyProject.Forms.frmMainForm.mnuMonthlyBill.PerformClick()
+                Dim f As frmMonthlyBill = MyProject.Forms.frmMonthlyBill
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                f.chk2ndTerm.Checked = True
+                Pick(f.cboSearchMonth, ThisMonth)
+                Pick(f.cboClass, "BILLING 63")
+                f.lsbStudent.Items(0).Selected = True
+                Dim bursary = f.dgvFees.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colFeeName").Value) = "BURSARY J63")
+                OnForm(Of frmAddToMonthlyBill)(Sub(a)
+                                                   Pick(a.cboScholarship, "Scholarship, Bursary etc")
+                                                   a.txtAmount.Text = "150"
+                                                   Click(a.tsbSave)
+                                               End Sub)
+                f.dgvFees.CurrentCell = bursary.Cells(8)
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(8, bursary.Index)})
+                Assert.Equal(-150D, CDec(Query("SELECT Col2 FROM tblStudentBill WHERE StudentID='BIL063'").Rows(0)(0)))
+                Assert.Equal(50D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL063'").Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J66_BillNoteIsAddedAndEdited()
         Run(Sub()
                 Ready()

@@ -412,4 +412,24 @@ Public Class StudentsTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J15_AnotherWeeksAttendanceStartsUnticked()
+        Run(Sub()
+                Dim id As String = Student()
+                MyProject.Forms.frmAttendance.Show()
+                Dim f As frmAttendance = MyProject.Forms.frmAttendance
+                Pick(f.cboTerm, "First Term")
+                Pick(f.cboWeek, "Week 3")
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                Pick(f.cboClass, "Class " & Tag)
+                f.dgvAttendance.Rows.Cast(Of DataGridViewRow)().First(Function(r) id = CStr(r.Cells("colStudentID").Value)).Cells("colMonday").Value = True
+                f.btnSave.PerformClick()
+                Pick(f.cboWeek, "Week 4")
+                f.btnSave.PerformClick()
+                Assert.Equal("Data Saved", Messages.Last())
+                Assert.NotEqual("True", Convert.ToString(Query("SELECT Day1 FROM tblWeeklyAttendance WHERE StudentID=@p0 AND WeekName='Week 4'", id).Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
 End Class
