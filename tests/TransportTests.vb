@@ -385,9 +385,16 @@ Public Class TransportTests
                 f.cboBus.SelectedIndex = f.cboBus.FindString("GR 106-J")
                 FindFees(f)
                 Assert.Equal(",Area J106", f.dgvBusFee.Rows(0).Cells("LocationName").Value)
+                ' The same bus, area and trip cost 90 in an earlier year; this term's 60 is billed.
+                Query("INSERT INTO tblBusFeeSetup (amount,term,trip,LocationID,LocationName,BusID,BusName,AcademicYear) SELECT 90,term,trip,LocationID,LocationName,BusID,BusName,'2001/2002' FROM tblBusFeeSetup WHERE LocationName=',Area J106'")
                 Click(f.tsbApplyBill)
                 Assert.Contains("Fee successfully applied to all student", Messages)
                 Assert.Equal(60D, CDec(Query("SELECT feedue FROM tblTotalTransportBill WHERE studentid='S106'").Rows(0)(0)))
+                ' Deleting the only fee listed leaves the grid empty.
+                f.dgvBusFee.CurrentCell = f.dgvBusFee.Rows(0).Cells("amount")
+                ClickOn(f.dgvBusFee, "OnCellClick", New DataGridViewCellEventArgs(f.dgvBusFee.CurrentCell.ColumnIndex, 0))
+                Click(f.Delete)
+                Assert.Equal(0, f.dgvBusFee.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
                 f.Close()
             End Sub)
     End Sub
