@@ -18,9 +18,7 @@ Partial Public Class frmCAClassView
             Dim Classscore As Decimal = EmptyStringToZero(rtbClassScore9.Text)
 
             rtbTotalScore9.Text = Classscore + EmptyStringToZero(rtbExamScore9.Text)
-            ' The total is read back from the text box with Val, which stops at the first
-            ' character it cannot parse.
-            Remark9.Text = GetRemark(Val(rtbTotalScore9.Text))
+            Remark9.Text = GetRemark(Classscore + EmptyStringToZero(rtbExamScore9.Text))
 
         End If
 
