@@ -131,7 +131,7 @@ Private Function SaveFormData1() As Boolean
             Percentage = Nothing
         End If
 
-        If GetCAScore(cboTerm.Text, General.DBCombo(cboSubject1), cboAcademicYear.Text, General.DBCombo(cboStudentClass), lblStudentID.Text) = False Then
+        If GetCAScore(cboTerm.Text, If(lblOriginalSubject1.Text <> String.Empty, General.DBNum(lblOriginalSubject1.Text), General.DBCombo(cboSubject1)), cboAcademicYear.Text, General.DBCombo(cboStudentClass), lblStudentID.Text) = False Then
             SQLCA = "INSERT INTO ContinuousAssessment(" +
                         "TotalclassscorePercentage," +
                         "EndofTermScorePercentage," +
@@ -327,7 +327,7 @@ Private Function SaveFormData2() As Boolean
             Percentage = Nothing
         End If
 
-        If GetCAScore(cboTerm.Text, General.DBCombo(cboSubject2), cboAcademicYear.Text, General.DBCombo(cboStudentClass), lblStudentID.Text) = False Then
+        If GetCAScore(cboTerm.Text, If(lblOriginalSubject2.Text <> String.Empty, General.DBNum(lblOriginalSubject2.Text), General.DBCombo(cboSubject2)), cboAcademicYear.Text, General.DBCombo(cboStudentClass), lblStudentID.Text) = False Then
             SQLCA = "INSERT INTO ContinuousAssessment(" +
                          "TotalclassscorePercentage," +
                          "EndofTermScorePercentage," +
@@ -523,7 +523,7 @@ Private Function SaveFormData3() As Boolean
             Percentage = Nothing
         End If
 
-        If GetCAScore(cboTerm.Text, General.DBCombo(cboSubject3), cboAcademicYear.Text, General.DBCombo(cboStudentClass), lblStudentID.Text) = False Then
+        If GetCAScore(cboTerm.Text, If(lblOriginalSubject3.Text <> String.Empty, General.DBNum(lblOriginalSubject3.Text), General.DBCombo(cboSubject3)), cboAcademicYear.Text, General.DBCombo(cboStudentClass), lblStudentID.Text) = False Then
             SQLCA = "INSERT INTO ContinuousAssessment(" +
                          "TotalclassscorePercentage," +
                          "EndofTermScorePercentage," +
