@@ -541,6 +541,39 @@ Public Class AcademicsTests
     End Sub
 
     <Fact>
+    Public Sub J20_StudentViewMovesAMarkToAnotherSubject()
+        Run(Sub()
+                Ready()
+                Exec("IF NOT EXISTS (SELECT * FROM SUBJECT WHERE SubjectName='ACA Drawing') INSERT INTO SUBJECT(SubjectName,CATEGORY) VALUES('ACA Drawing','CORE')")
+                Dim open = Function()
+                               ChooseCA(Function(f) f.rdoStudentView)
+                               Dim v = MyProject.Forms.frmCAClassView
+                               v.cboAcademicYear.Text = General.CurrentAcademicYear
+                               v.cboTerm.Text = General.CurrentTerm
+                               v.cboPercentageType.SelectedIndex = 0
+                               v.lsbStudent.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "ACA002").Selected = True
+                               Return v
+                           End Function
+                Dim box = Function(v As frmCAClassView, text As String) CType(Enumerable.Range(1, 9).Select(Function(i) v.Controls.Find("cboSubject" & i, True)(0)).First(Function(c) c.Text = "ACA Maths" OrElse c.Text = text), ComboBox)
+                ' A Maths mark for ACA002 in its slot or the first free one, then the mark is moved to ACA Drawing.
+                Dim s = open()
+                Dim maths = box(s, "")
+                Pick(maths, "ACA Maths")
+                s.Controls.Find(maths.Name.Replace("cboSubject", "rtbExamScore"), True)(0).Text = "50"
+                Click(s.btnSave)
+                s.Close()
+                s = open()
+                Pick(box(s, "ACA Maths"), "ACA Drawing")
+                Click(s.btnSave)
+                Assert.Contains("Scores Saved", Messages)
+                Dim count = Function(subject As String) CInt(Query("SELECT COUNT(*) FROM ContinuousAssessment WHERE Student_ID='ACA002' AND Term=@p0 AND AcademicYear=@p1 AND Subject IN (SELECT SubjectID FROM SUBJECT WHERE SubjectName=@p2)", General.CurrentTerm, General.CurrentAcademicYear, subject).Rows(0)(0))
+                Assert.Equal(0, count("ACA Maths"))
+                Assert.Equal(1, count("ACA Drawing"))
+                s.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J26_PastStudentsTerminalReportIsPrintedFromTheStudentsScreen()
         Run(Sub()
                 Ready()
