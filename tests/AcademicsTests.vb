@@ -574,6 +574,33 @@ Public Class AcademicsTests
     End Sub
 
     <Fact>
+    Public Sub J20_SummaryViewSavesTheTotalOfAnExamOnlyMark()
+        Run(Sub()
+                Ready()
+                Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES('ACA 5','Yes',1); INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS,ResidenceType,Nationality,House,program) " &
+                     "SELECT 'ACA005','Yaw','PupilACA005',c.ClassID,1,1,'0244000001',1,1,1,p.id FROM CLASS c, programs p WHERE c.ClassName='ACA 5' AND p.program_name='ACA GENERAL'; INSERT INTO studentsubject SELECT 'ACA005',SubjectID FROM SUBJECT WHERE SubjectName='ACA Science'")
+                OnForm(Of SelectCAOptions)(Sub(f)
+                                               f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 5")
+                                               f.tlpSubject.Controls.OfType(Of RadioButton)().First(Function(r) r.Text = "ACA Science").Checked = True
+                                               f.rdoSummary.Checked = True
+                                               f.btnContinue.PerformClick()
+                                               f.Close()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.mnuCA.PerformClick()
+                Pump()
+                Dim p = MyProject.Forms.frmCAPartialView
+                p.cboAcademicYear.Text = General.CurrentAcademicYear
+                p.cboTerm.Text = General.CurrentTerm
+                ' Only the exam is entered; its 60% share is the whole total.
+                p.dgvCA.Rows(0).Cells("colExam").Value = "80"
+                p.btnSave.PerformClick()
+                Assert.Contains("Scores Saved", Messages)
+                Assert.Equal(48D, CDec(Query("SELECT overalltotalpercentage FROM ContinuousAssessment WHERE Student_ID='ACA005'").Rows(0)(0)))
+                p.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J26_PastStudentsTerminalReportIsPrintedFromTheStudentsScreen()
         Run(Sub()
                 Ready()

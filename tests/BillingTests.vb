@@ -596,6 +596,10 @@ Public Class BillingTests
                 Assert.Contains("Please select academic year", Messages)
                 Pick(c.cboAcademicYear, CurrentAcademicYear)
                 Pick(c.cboTerm, "SECOND TERM")
+                c.rtbAmountPaid.Text = ""
+                c.btnSave.PerformClick()
+                Assert.Contains("Please enter a valid amount", Messages)
+                c.rtbAmountPaid.Text = "80"
                 Dim report As Microsoft.Reporting.WinForms.LocalReport = Nothing
                 OnForm(Of ReportBuiltinViewer)(Sub(v)
                                                    report = v.ReportContent.LocalReport

@@ -425,6 +425,32 @@ Public Class ShopTests
     End Sub
 
     <Fact>
+    Public Sub J131_CategoryIsModifiedUnderItsOwnNameAndADuplicateIsRefused()
+        Run(Sub()
+                Ready()
+                MyProject.Forms.frmMainForm.mnuItemCategory.PerformClick()
+                Dim g = MyProject.Forms.frmItemCategory
+                g.dgvItemCategory.CurrentCell = g.dgvItemCategory.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(2).Value) = "SHOP BOOKS").Cells(2)
+                OnForm(Of frmCategoryForm)(Sub(f)
+                                               f.btnSave.PerformClick()
+                                               f.Close()
+                                           End Sub)
+                g.btnEdit.PerformClick()
+                Assert.Contains("Category Information is updated", Messages)
+                OnForm(Of frmCategoryForm)(Sub(f)
+                                               f.rtbCategory.Text = "SHOP BOOKS"
+                                               f.cboActive.Text = "Yes"
+                                               f.btnSave.PerformClick()
+                                               f.Close()
+                                           End Sub)
+                g.btnAdd.PerformClick()
+                Assert.Contains("Category already exist. Please add another Category", Messages)
+                Assert.Equal(1, Query("SELECT * FROM tblItemCategory WHERE CategoryName='SHOP BOOKS'").Rows.Count)
+                g.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J132_CategoryIDIsAdjusted()
         Run(Sub()
                 Ready()
