@@ -22,11 +22,10 @@ Public Class frmAttendance
     End Sub
 
     ''' <summary>
-    ''' The roster loads first so that saved attendance, if any, can fill in its days for the chosen
-    ''' term, week and year.
+    ''' GetAttendance loads the roster first, so that saved attendance, if any, can fill in its days
+    ''' for the chosen term, week and year.
     ''' </summary>
     Private Sub cboClass_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboClass.SelectedIndexChanged
-        GetStudentInClass()
         GetAttendance()
     End Sub
 
