@@ -209,22 +209,9 @@ Public Class frmAddToMonthlyBill
         End Try
     End Sub
     Private Sub txtAmount_KeyDown(sender As Object, e As KeyEventArgs) Handles txtAmount.KeyDown
+        ' Enter saves as the Save button does.
         If e.KeyCode = Keys.Enter Then
-            If Not ValidateFormData() Then
-                Exit Sub
-            End If
-            If Me.Tag = "Add" Then
-                AddFee()
-                If Not FeeSaved Then Exit Sub
-                frmMonthlyBill.lblNewValue.Text = txtAmount.Text
-            Else
-                EditFee()
-                If Not FeeSaved Then Exit Sub
-                frmMonthlyBill.lblNewValue.Text = txtAmount.Text
-            End If
-
-            ClearForm()
-            Me.Close()
+            tsbSave_Click(sender, e)
         End If
     End Sub
 
