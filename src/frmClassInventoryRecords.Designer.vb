@@ -1273,175 +1273,175 @@ Partial Class frmClassInventoryRecords
         '
         'colNoChairs
         '
-        Me.colNoChairs.Frozen = True
+        Me.colNoChairs.Frozen = False
         Me.colNoChairs.HeaderText = "Chairs"
         Me.colNoChairs.Name = "colNoChairs"
         Me.colNoChairs.ReadOnly = True
         '
         'colNoTables
         '
-        Me.colNoTables.Frozen = True
+        Me.colNoTables.Frozen = False
         Me.colNoTables.HeaderText = "Tables"
         Me.colNoTables.Name = "colNoTables"
         Me.colNoTables.ReadOnly = True
         '
         'colNoCupboard
         '
-        Me.colNoCupboard.Frozen = True
+        Me.colNoCupboard.Frozen = False
         Me.colNoCupboard.HeaderText = "Cupboard"
         Me.colNoCupboard.Name = "colNoCupboard"
         Me.colNoCupboard.ReadOnly = True
         '
         'colNoFan
         '
-        Me.colNoFan.Frozen = True
+        Me.colNoFan.Frozen = False
         Me.colNoFan.HeaderText = "Fan"
         Me.colNoFan.Name = "colNoFan"
         Me.colNoFan.ReadOnly = True
         '
         'colNoLight
         '
-        Me.colNoLight.Frozen = True
+        Me.colNoLight.Frozen = False
         Me.colNoLight.HeaderText = "Lights"
         Me.colNoLight.Name = "colNoLight"
         Me.colNoLight.ReadOnly = True
         '
         'colChairReplace
         '
-        Me.colChairReplace.Frozen = True
+        Me.colChairReplace.Frozen = False
         Me.colChairReplace.HeaderText = "No. of Chair to Replace"
         Me.colChairReplace.Name = "colChairReplace"
         Me.colChairReplace.ReadOnly = True
         '
         'colChairRepair
         '
-        Me.colChairRepair.Frozen = True
+        Me.colChairRepair.Frozen = False
         Me.colChairRepair.HeaderText = "No. of Chair to Repair"
         Me.colChairRepair.Name = "colChairRepair"
         Me.colChairRepair.ReadOnly = True
         '
         'colTableReplace
         '
-        Me.colTableReplace.Frozen = True
+        Me.colTableReplace.Frozen = False
         Me.colTableReplace.HeaderText = "No. of Tables to Replace"
         Me.colTableReplace.Name = "colTableReplace"
         Me.colTableReplace.ReadOnly = True
         '
         'colTableRepair
         '
-        Me.colTableRepair.Frozen = True
+        Me.colTableRepair.Frozen = False
         Me.colTableRepair.HeaderText = "No. of Tables to Repair"
         Me.colTableRepair.Name = "colTableRepair"
         Me.colTableRepair.ReadOnly = True
         '
         'colFanReplace
         '
-        Me.colFanReplace.Frozen = True
+        Me.colFanReplace.Frozen = False
         Me.colFanReplace.HeaderText = "No. of Fans to Replace"
         Me.colFanReplace.Name = "colFanReplace"
         Me.colFanReplace.ReadOnly = True
         '
         'colFanRepair
         '
-        Me.colFanRepair.Frozen = True
+        Me.colFanRepair.Frozen = False
         Me.colFanRepair.HeaderText = "No of Fans to Repair"
         Me.colFanRepair.Name = "colFanRepair"
         Me.colFanRepair.ReadOnly = True
         '
         'colLightReplace
         '
-        Me.colLightReplace.Frozen = True
+        Me.colLightReplace.Frozen = False
         Me.colLightReplace.HeaderText = "No of Lights to Replace"
         Me.colLightReplace.Name = "colLightReplace"
         Me.colLightReplace.ReadOnly = True
         '
         'colLightRepair
         '
-        Me.colLightRepair.Frozen = True
+        Me.colLightRepair.Frozen = False
         Me.colLightRepair.HeaderText = "No. of Lights to Repair"
         Me.colLightRepair.Name = "colLightRepair"
         Me.colLightRepair.ReadOnly = True
         '
         'colCupboardReplace
         '
-        Me.colCupboardReplace.Frozen = True
+        Me.colCupboardReplace.Frozen = False
         Me.colCupboardReplace.HeaderText = "No. of Cupboard to Replace"
         Me.colCupboardReplace.Name = "colCupboardReplace"
         Me.colCupboardReplace.ReadOnly = True
         '
         'colCupboardRepair
         '
-        Me.colCupboardRepair.Frozen = True
+        Me.colCupboardRepair.Frozen = False
         Me.colCupboardRepair.HeaderText = "No. of Cupboard to Repair"
         Me.colCupboardRepair.Name = "colCupboardRepair"
         Me.colCupboardRepair.ReadOnly = True
         '
         'colChalkboardReplace
         '
-        Me.colChalkboardReplace.Frozen = True
+        Me.colChalkboardReplace.Frozen = False
         Me.colChalkboardReplace.HeaderText = "No. of Chalkboard to Replace"
         Me.colChalkboardReplace.Name = "colChalkboardReplace"
         Me.colChalkboardReplace.ReadOnly = True
         '
         'colChalkboardRepair
         '
-        Me.colChalkboardRepair.Frozen = True
+        Me.colChalkboardRepair.Frozen = False
         Me.colChalkboardRepair.HeaderText = "No. of Chalkboad to Repair"
         Me.colChalkboardRepair.Name = "colChalkboardRepair"
         Me.colChalkboardRepair.ReadOnly = True
         '
         'colTeachchReplace
         '
-        Me.colTeachchReplace.Frozen = True
+        Me.colTeachchReplace.Frozen = False
         Me.colTeachchReplace.HeaderText = "Replace Teacher Chair "
         Me.colTeachchReplace.Name = "colTeachchReplace"
         Me.colTeachchReplace.ReadOnly = True
         '
         'colTeachchRepair
         '
-        Me.colTeachchRepair.Frozen = True
+        Me.colTeachchRepair.Frozen = False
         Me.colTeachchRepair.HeaderText = "Repair Teacher Chair "
         Me.colTeachchRepair.Name = "colTeachchRepair"
         Me.colTeachchRepair.ReadOnly = True
         '
         'colTeachertaReplace
         '
-        Me.colTeachertaReplace.Frozen = True
+        Me.colTeachertaReplace.Frozen = False
         Me.colTeachertaReplace.HeaderText = "Replace Teacher Table "
         Me.colTeachertaReplace.Name = "colTeachertaReplace"
         Me.colTeachertaReplace.ReadOnly = True
         '
         'colTeachertaRepair
         '
-        Me.colTeachertaRepair.Frozen = True
+        Me.colTeachertaRepair.Frozen = False
         Me.colTeachertaRepair.HeaderText = "Repair Teacher Table "
         Me.colTeachertaRepair.Name = "colTeachertaRepair"
         Me.colTeachertaRepair.ReadOnly = True
         '
         'colOther
         '
-        Me.colOther.Frozen = True
+        Me.colOther.Frozen = False
         Me.colOther.HeaderText = "Other Facility"
         Me.colOther.Name = "colOther"
         Me.colOther.ReadOnly = True
         '
         'colRemarks
         '
-        Me.colRemarks.Frozen = True
+        Me.colRemarks.Frozen = False
         Me.colRemarks.HeaderText = "Remarks"
         Me.colRemarks.Name = "colRemarks"
         Me.colRemarks.ReadOnly = True
         '
         'colDateRecord
         '
-        Me.colDateRecord.Frozen = True
+        Me.colDateRecord.Frozen = False
         Me.colDateRecord.HeaderText = "Date Recorded"
         Me.colDateRecord.Name = "colDateRecord"
         Me.colDateRecord.ReadOnly = True
         '
         'colID
         '
-        Me.colID.Frozen = True
+        Me.colID.Frozen = False
         Me.colID.HeaderText = "ID"
         Me.colID.Name = "colID"
         Me.colID.ReadOnly = True
@@ -1449,7 +1449,7 @@ Partial Class frmClassInventoryRecords
         '
         'colClassID
         '
-        Me.colClassID.Frozen = True
+        Me.colClassID.Frozen = False
         Me.colClassID.HeaderText = "ClassID"
         Me.colClassID.Name = "colClassID"
         Me.colClassID.ReadOnly = True
