@@ -116,6 +116,8 @@ L0:
             ' Cell indexes below follow the designer column order, colTeacher to colClassID.
             ' Adding or reordering a grid column shifts every index.
             row.CreateCells(dgvData)
+            ' The grid has no chalkboard column, so the row keeps that text in its Tag.
+            row.Tag = DBGetText(rs("chalkboard"))
 
             With row
                 .Cells(0).Value = DBGetText(rs("teacher"))
@@ -210,7 +212,7 @@ L0:
         ' Clearing first means any field not set below does not keep values from the last record.
         ClearForm()
 
-        If dgvData.CurrentRow.Cells("colID").Value.ToString <> "" Then
+        If dgvData.CurrentRow IsNot Nothing AndAlso dgvData.CurrentRow.Cells("colID").Value IsNot Nothing AndAlso dgvData.CurrentRow.Cells("colID").Value.ToString <> "" Then
             lblID.Text = dgvData.CurrentRow.Cells("colID").Value.ToString
             cboTeacher.Text = dgvData.CurrentRow.Cells("colTeacher").Value.ToString
             ' The cell text is converted to Decimal implicitly. A value over the control's Maximum
@@ -220,7 +222,7 @@ L0:
             nudCupboard.Value = dgvData.CurrentRow.Cells("colNoCupboard").Value.ToString
             nudFans.Value = dgvData.CurrentRow.Cells("colNoFan").Value.ToString
             nudLight.Value = dgvData.CurrentRow.Cells("colNoLight").Value.ToString
-            rtbChalkBoard.Text = dgvData.CurrentRow.Cells("colRemarks").Value.ToString
+            rtbChalkBoard.Text = If(dgvData.CurrentRow.Tag, "").ToString
             nudChairRepair.Value = dgvData.CurrentRow.Cells("colChairRepair").Value.ToString
             nudChairReplacement.Value = dgvData.CurrentRow.Cells("colChairReplace").Value.ToString
             nudTableReplacement.Value = dgvData.CurrentRow.Cells("colTableReplace").Value.ToString
@@ -246,7 +248,7 @@ L0:
             ' the row.
             cboTerm.Text = cboSearchTerm.Text
             cboAcademicYear.Text = cboSearchYear.Text
-            cboClass.SelectedValue = dgvData.CurrentRow.Cells("colClassID").Value.ToString
+            cboClass.SelectedIndex = cboClass.Items.IndexOf(CInt(dgvData.CurrentRow.Cells("colClassID").Value))
 
         End If
     End Sub
