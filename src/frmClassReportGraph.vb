@@ -14,6 +14,7 @@ Public Class frmClassReportGraph
     Dim lower17, lower18, lower19, lower20 As Object
     Dim upper1, upper2, upper3, upper4, upper5, upper6, upper7, upper8, upper9, upper10, upper11, upper12, upper13, upper14, upper15, upper16 As Object
     Dim upper17, upper18, upper19, upper20 As Object
+    Dim blnCleared As Boolean
 
     Private Sub frmClassReportGraph_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
@@ -21,6 +22,7 @@ Public Class frmClassReportGraph
         ' rows, then read ClassReport back. Otherwise stale rows or an unsized array would be
         ' used.
         DeleteRecords()
+        If Not blnCleared Then Exit Sub
         ArrayCount()
         GetData()
         CreateReport()
@@ -59,7 +61,8 @@ Public Class frmClassReportGraph
             Cursor = System.Windows.Forms.Cursors.Default
             MyReader.Close()
             MyReader = Nothing
-        Catch ex As SqlException
+        Catch ex As Exception
+            Cursor = System.Windows.Forms.Cursors.Default
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             ' Send via email error message - so users will be able to call me and explain what they were doing when they got this error message
             Dim MessageBody As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
@@ -102,6 +105,7 @@ Public Class frmClassReportGraph
         Try
             Dim strSQL As String = "DELETE FROM ClassReport"
             ExecuteSQLReturn(strSQL)
+            blnCleared = True
         Catch ex As Exception
             ' Write error message to table in sql database
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
