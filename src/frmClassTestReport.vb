@@ -132,6 +132,7 @@ Public Class frmClassTestReport
             ' calls GetSubjects.
             tlpSubject.Controls.Clear()
         Catch ex As Exception
+            cboClass.EndUpdate()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim logMessage = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
             If Not reader Is Nothing Then
@@ -205,6 +206,7 @@ Public Class frmClassTestReport
             reader = General.CreateReader(sql)
 
             Do While reader.Read()
+                grade = ""
                 'grade calculation
                 If Not reader("overalltotalpercentage") Is DBNull.Value Then
                     ' Each of the 20 bands is tested in turn, and both ends are inclusive. A later
@@ -458,6 +460,10 @@ Public Class frmClassTestReport
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim logMessage = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
             General.SendEmail(logMessage)
+            If Not reader Is Nothing Then
+                reader.Close()
+                reader = Nothing
+            End If
         End Try
     End Sub
 
