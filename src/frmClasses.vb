@@ -66,8 +66,8 @@ Public Class frmClasses
                 cmdRace.Items.Add("Yes")
                 cmdRace.Items.Add("No")
 
-                ' The column headings are only shown when the value is exactly 1.
-                If NumericUpDown1.Value = 1 Then
+                ' The column headings are shown when the first row is added.
+                If i = 0 Then
                     TextBox.Top = 130
                     Label.Top = 130
                     TextBox.TabIndex = 0
@@ -119,10 +119,10 @@ Public Class frmClasses
             ' controls and 2 rows too many gives j = 19 and 15, removing indexes 19 to 12. If the
             ' counts are equal, the loop runs zero times.
             For j = Me.Controls.Count - 1 To Me.Controls.Count - 4 * (ConCount - CInt(NumericUpDown1.Value)) Step -4
-                Me.Controls.Remove(Me.Controls(j))
-                Me.Controls.Remove(Me.Controls(j - 1))
-                Me.Controls.Remove(Me.Controls(j - 2))
-                Me.Controls.Remove(Me.Controls(j - 3))
+                Me.Controls(j).Dispose()
+                Me.Controls(j - 1).Dispose()
+                Me.Controls(j - 2).Dispose()
+                Me.Controls(j - 3).Dispose()
             Next
 
         End If
@@ -299,8 +299,8 @@ DbError:
         Dim sSql As String
         Dim lPKey As Integer = -1
 
-        ' This sizes the array to exactly one slot per row. AddRecord sizes it one larger.
-        ReDim ActiveID(NumericUpDown1.Value - 1)
+        ' This sizes the array to one slot per row, with at least one slot. AddRecord sizes it one larger.
+        ReDim ActiveID(Math.Max(CInt(NumericUpDown1.Value) - 1, 0))
         ActiveID(0) = -1
 
         On Error GoTo DbError
@@ -319,7 +319,7 @@ DbError:
                         sSql = "INSERT INTO class" & " (classname" & ",no_on_roll,isshow) VALUES (" & DBText(Me.Controls(i).Text) & ", " & DBText(Me.Controls(i + 1).Text) & ", " & DBText(Me.Controls(i + 2).Text) & ")"
                         ExecuteSQLReturn(sSql)
                         ' The new ID is looked up by class name, not read back from the insert.
-                        sSql = "SELECT classID from class where classname=" & DBText(Me.Controls(i).Text)
+                        sSql = "SELECT MAX(classID) from class where classname=" & DBText(Me.Controls(i).Text)
                         lPKey = ExecuteSQLReturn(sSql)
                         ' ActiveID is filled in row order, one entry per non-blank name.
                         ActiveID(actCnt) = lPKey
@@ -485,10 +485,10 @@ DbError:
         End Try
 
     End Sub
-    Private Sub frmClasses_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        If MsgBoxResult.Yes = MsgBox("Do you want to exit Add Class", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, "ElneTec") Then
+    Private Sub frmClasses_FormClosed(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If MsgBoxResult.Yes <> MsgBox("Do you want to exit Add Class", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, "ElneTec") Then
 
-            Me.Close()
+            e.Cancel = True
         End If
 
     End Sub
