@@ -25,6 +25,8 @@ Public Class frmClearBillFees
         Dim myReader As SqlDataReader
         Dim fromID = 1
         Try
+            lblFeeID.Text = String.Empty
+            rtbTotalFees.Text = String.Empty
             strSQL = "SELECT id,feedue FROM TotalBill WHERE StudentID=" & DBText(StudentID)
             myReader = CreateReader(strSQL)
             Do While myReader.Read
@@ -74,6 +76,7 @@ Public Class frmClearBillFees
             myReader = Nothing
             cboClass.EndUpdate()
         Catch ex As Exception
+            cboClass.EndUpdate()
             Dim ErrorMessage As String
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             ErrorMessage = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
@@ -162,6 +165,7 @@ Public Class frmClearBillFees
         Dim myReader As SqlDataReader
         Dim fromID = 1
         Try
+            rtbTotalBill.Text = String.Empty
             strSQL = "SELECT feedue FROM vwTotalBill WHERE StudentID=" & DBText(StudentID)
             myReader = CreateReader(strSQL)
             Do While myReader.Read
