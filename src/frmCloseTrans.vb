@@ -7,6 +7,7 @@ Public Class frmCloseTrans
     Private StockArray(,) As Object = New Object(0, 0) {}
     Dim IntCounter As Integer
     Dim el As ErrorLogger
+    Dim blnBalanceRead As Boolean
 
     Private Sub btClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btClose.Click
 
@@ -16,6 +17,7 @@ Public Class frmCloseTrans
         ' GetColumnName then runs the update.
         GetItemCount()
         GetStockBalance()
+        If Not Me.blnBalanceRead Then Exit Sub
         GetColumnName()
 
     End Sub
@@ -41,11 +43,12 @@ Public Class frmCloseTrans
 
             Next
         Catch ex As Exception
-            ' An error ends the loop at that row. It is logged and e-mailed instead of shown to
+            ' An error ends the loop at that row. It is logged, e-mailed and shown to
             ' the user.
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim strBody = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             Call General.SendEmail(strBody)
+            MsgBox("The stock close did not complete: " & ex.Message, MsgBoxStyle.Critical, "ElneTec")
         End Try
     End Sub
 
@@ -99,6 +102,7 @@ Public Class frmCloseTrans
         Dim SQL As String
         Dim dr As SqlClient.SqlDataReader = Nothing
         Dim Ctr As Integer
+        Me.blnBalanceRead = False
         Try
             SQL = "SELECT ItemCode,Qty FROM tblItemLocQty"
             dr = General.CreateReader(SQL)
@@ -112,6 +116,7 @@ Public Class frmCloseTrans
 
             dr.Close()
             dr = Nothing
+            Me.blnBalanceRead = True
         Catch ex As Exception
             If Not dr Is Nothing Then
                 dr.Close()
