@@ -67,7 +67,8 @@ Public Class frmCodes
             str = MsgBox("You have selected to delete " & dgvStations.CurrentRow.Cells(3).Value & " . Note: Deleting this Station will result in Issues associated it being lost. You cannot undo this action. To continue Click Yes, otherwise click No", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "ElneTec")
             If vbYes = str Then
                 ExecuteSQL("DELETE FROM tblCodes Where ID=" & DBNum(dgvStations.CurrentRow.Cells(0).Value))
-
+                ClearDataGridView()
+                GetCodes()
             End If
         End If
     End Sub
