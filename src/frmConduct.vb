@@ -43,7 +43,7 @@ Public Class frmConduct
                 newText = New TextBox
                 newLabel = New Label
 
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     newText.Top = 100
                     newText.TabIndex = 0
                 Else
@@ -73,8 +73,12 @@ Public Class frmConduct
             ' Count 8, and lowering to one removes at i = 7 and i = 5. When the count is
             ' unchanged, the range is empty and nothing is removed.
             For i = Me.Controls.Count - 1 To Me.Controls.Count - 2 * (iExistTextBox - NumericUpDown1.Value) Step -2
-                Me.Controls.Remove(Me.Controls.Item(i))
-                Me.Controls.Remove(Me.Controls.Item(i - 1))
+                Dim removedLabel As Control = Me.Controls.Item(i)
+                Dim removedText As Control = Me.Controls.Item(i - 1)
+                Me.Controls.Remove(removedLabel)
+                Me.Controls.Remove(removedText)
+                removedLabel.Dispose()
+                removedText.Dispose()
             Next
         End If
 
@@ -269,6 +273,8 @@ FormatRecordName_Error:
 
         newID = -1
 
+        General.TransactionBegin()
+
         ' Gives one slot per requested value. A count of zero yields an empty array, so the next
         ' line raises an error and the save returns False.
         ReDim General.ActiveID(CInt(NumericUpDown1.Value - 1))
@@ -289,9 +295,9 @@ FormatRecordName_Error:
                         General.ExecuteSQLReturn(SQL)
 
 
-                        ' The new ID is found by the text just saved, not taken from the insert.
-                        ' Values must be unique for it to name the row just added.
-                        SQL = "SELECT ID from tblConductValues where Conduct_Data=" & General.DBText(Trim(Me.Controls.Item(i).Text))
+                        ' The new ID is found by the text just saved, not taken from the insert:
+                        ' the highest ID with that text is the row just added.
+                        SQL = "SELECT MAX(ID) from tblConductValues where Conduct_Data=" & General.DBText(Trim(Me.Controls.Item(i).Text))
                         newID = General.ExecuteSQLReturn(SQL)
 
                         General.ActiveID(iCounter) = newID
@@ -303,6 +309,8 @@ FormatRecordName_Error:
             Next
         End If
 
+        General.TransactionCommit()
+
         Cursor = Cursors.Default
 
         SaveFormData = True
@@ -312,6 +320,7 @@ SaveFormData_Error:
 
         Cursor = Cursors.Default
         Call General.GeneralError("frmConduct.SaveFormData()", Err.GetException)
+        General.TransactionRollback()
         SaveFormData = False
 
     End Function
@@ -423,8 +432,10 @@ ValidateFormData_Error:
             If Not (TextBoxControl Is Nothing) Then
 
 
-                ' Clears the box's undo buffer, so a later Undo has nothing to revert.
-                TextBoxControl.ClearUndo()
+                ' A further Undo reverts the last Undo, restoring the change.
+                If TextBoxControl.CanUndo = True Then
+                    TextBoxControl.Undo()
+                End If
 
             End If
 
@@ -499,6 +510,7 @@ ValidateFormData_Error:
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No Then
 
                         box.SelectionStart = box.SelectionStart + box.SelectionLength
+                        box.SelectionLength = 0
                     End If
                 End If
 
