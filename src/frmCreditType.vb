@@ -25,13 +25,12 @@ Public Class frmCreditType
             For i = tmp To NumericUpDown1.Value - 1
                 tBox = New TextBox
                 lblCo = New Label
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     tBox.Top = 100
                     tBox.TabIndex = 0
                 Else
                     ' This relies on the last two controls being the previous text box and its
-                    ' label. That holds when the value rises one step from a pair that was already
-                    ' added.
+                    ' label, added before this one.
                     tBox.Top = Controls(Controls.Count - 2).Top + 25
                 End If
                 lblCo.Left = 20
@@ -48,11 +47,11 @@ Public Class frmCreditType
             Next i
         Else
             ' The loop bounds are evaluated once, before any removal shrinks Controls. Each step
-            ' removes a label at i and then its text box at i - 1. For example, with 3 boxes and
+            ' disposes (and so removes) a label at i and then its text box at i - 1. For example, with 3 boxes and
             ' Value 2, Count is 8, so only i = 7 runs, removing Controls(7) and Controls(6).
             For i = Controls.Count - 1 To Controls.Count - 2 * (tmp - NumericUpDown1.Value) Step -2
-                Controls.Remove(Controls(i))
-                Controls.Remove(Controls(i - 1))
+                Controls(i).Dispose()
+                Controls(i - 1).Dispose()
             Next i
         End If
 
@@ -218,9 +217,9 @@ ErrHandler:
     Private Function SaveFormData() As Boolean
         Dim sSQL As String
         Dim lNewID As Integer = -1
-        ' Element 0 is written before the error handler is set, so NumericUpDown1.Value must be at
-        ' least 1 here. The array holds one slot per generated box.
-        ReDim General.ActiveID((NumericUpDown1.Value - 1))
+        ' Element 0 is written before the error handler is set, so the array keeps at least one
+        ' slot. It holds one slot per generated box.
+        ReDim General.ActiveID(Math.Max(CInt(NumericUpDown1.Value) - 1, 0))
         General.ActiveID(0) = -1
         On Error GoTo ErrHandler
         Me.Cursor = Cursors.WaitCursor
@@ -234,7 +233,7 @@ ErrHandler:
                     If Trim(Controls(i).Text) <> "" Then
                         sSQL = "INSERT INTO tblCreditType (CreditName)" & " VALUES (" & General.DBText(Trim(Controls(i).Text)) & ")"
                         General.ExecuteSQLReturn(sSQL)
-                        sSQL = "SELECT ID from tblCreditType WHERE CreditName=" & General.DBText(Controls(i).Text)
+                        sSQL = "SELECT MAX(ID) from tblCreditType WHERE CreditName=" & General.DBText(Trim(Controls(i).Text))
                         lNewID = CInt(General.ExecuteSQLReturn(sSQL))
                         ' IDs are stored in the order the boxes appear in Controls, and co counts
                         ' only boxes that were saved.
@@ -341,8 +340,10 @@ ErrHandler:
             activeContrl = Me.ActiveControl
 
             If Not activeContrl Is Nothing Then
-                ' This clears the box's undo buffer, so a later Undo has nothing to revert.
-                activeContrl.ClearUndo()
+                ' A TextBox keeps one level of undo, so undoing again restores the undone edit.
+                If (activeContrl.CanUndo) Then
+                    activeContrl.Undo()
+                End If
             End If
         Catch
         End Try
@@ -407,7 +408,7 @@ ErrHandler:
                 If activeTxt.SelectionLength > 0 Then
                     Dim iAns As Integer = MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo)
                     If iAns = DialogResult.No Then
-                        activeTxt.SelectionStart = activeTxt.SelectionStart + activeTxt.SelectionLength
+                        activeTxt.Select(activeTxt.SelectionStart + activeTxt.SelectionLength, 0)
                     End If
                 End If
                 activeTxt.Paste()
