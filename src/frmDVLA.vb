@@ -111,6 +111,7 @@ Public Class frmDVLA
         Next
 
         cboRegNo.Text = Make
+        Exit Sub
 
 DispErr:
         'Display any errors that might have occured
