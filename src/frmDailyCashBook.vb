@@ -23,8 +23,8 @@ Public Class frmDailyCashBook
             ' check category by user
             If cboCategory.Text = "All" Then
                 ' Option Compare Text makes these category matches ignore case. Any category not
-                ' matched here, including the pay-in slip and postal order ones, adds no clause,
-                ' so every feesPaid row is read with no date filter and no ORDER BY.
+                ' matched here adds no clause, so every feesPaid row is read with no date filter
+                ' and no ORDER BY.
                 sql = sql & " WHERE  (PaymentDate BETWEEN " & General.DBDate(dtpStartDate.Value) & _
             " AND " & General.DBDate(dtpEndDate.Value) & ") ORDER BY PaymentDate ASC"
 
@@ -35,9 +35,12 @@ Public Class frmDailyCashBook
                 sql = sql & " WHERE  (PaymentDate BETWEEN " & General.DBDate(dtpStartDate.Value) & _
                                " AND " & General.DBDate(dtpEndDate.Value) & ") AND ChequePayment=0 AND CashPayment=1 ORDER BY PaymentDate ASC"
             ElseIf cboCategory.Text = "Pay In Slip Only" Then
-
+                sql = sql & " WHERE  (PaymentDate BETWEEN " & General.DBDate(dtpStartDate.Value) & _
+                               " AND " & General.DBDate(dtpEndDate.Value) & ") AND PayInSlip IN ('True','1') ORDER BY PaymentDate ASC"
 
             ElseIf cboCategory.Text = "Postal Order/Bank Draft Only" Then
+                sql = sql & " WHERE  (PaymentDate BETWEEN " & General.DBDate(dtpStartDate.Value) & _
+                               " AND " & General.DBDate(dtpEndDate.Value) & ") AND BankDraft IN ('True','1') ORDER BY PaymentDate ASC"
 
             End If
             ' The hidden label keeps only the feesPaid query, not the later ones.
@@ -76,9 +79,9 @@ Public Class frmDailyCashBook
                     .Cells(16).Value = General.DBGetText(rd("Branch"))
                     .Cells(17).Value = General.DBGetText(rd("ReceivedBy"))
 
-                    ' The four totals read cells 7, 8, 11 and 14. Cells 11 and 14 hold text, and
+                    ' The four totals read cells 10, 8, 11 and 14. Cells 11 and 14 hold text, and
                     ' Val reads empty text as 0.
-                    TotalCashTotal = TotalCashTotal + Val(dgvrAward.Cells(7).Value)
+                    TotalCashTotal = TotalCashTotal + Val(dgvrAward.Cells(10).Value)
                     TotalChequeTotal = TotalChequeTotal + Val(dgvrAward.Cells(8).Value)
                     TotalShipTotal = TotalShipTotal + Val(dgvrAward.Cells(11).Value)
                     TotalPostalOrderTotal = TotalPostalOrderTotal + Val(dgvrAward.Cells(14).Value)
@@ -239,25 +242,26 @@ Public Class frmDailyCashBook
             rd.Close()
             rd = Nothing
 
-            btnTotalCash.Text = "Total Cash Amount: GHC: " & TotalCashTotal
-            btnChequeTotal.Text = "Total Cheque Amount: GHC: " & TotalChequeTotal
-            btnSlipAmount.Text = "Total Pay In Slip Amount: GHC: " & TotalShipTotal
-            btnTotalOrder.Text = "Total B Order/ P Order: GHC: " & TotalPostalOrderTotal
-            ' The grand total is the sum of the four totals. For example, 1000 + 200 + 50 + 0
-            ' gives 1250.
-            btnGrandTotal.Text = "Grand Total: " & (TotalCashTotal + TotalChequeTotal + TotalShipTotal + TotalPostalOrderTotal)
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim msg As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(msg)
             ' Each reader is closed before the next query reuses rd, so only the current reader
-            ' can still be open here. Rows added before the failure stay in the grid, and the user
-            ' sees no message.
+            ' can still be open here. Rows added before the failure stay in the grid, the totals
+            ' below count them, and the user sees the error message.
             If Not rd Is Nothing Then
                 rd.Close()
                 rd = Nothing
             End If
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
+        btnTotalCash.Text = "Total Cash Amount: GHC: " & TotalCashTotal
+        btnChequeTotal.Text = "Total Cheque Amount: GHC: " & TotalChequeTotal
+        btnSlipAmount.Text = "Total Pay In Slip Amount: GHC: " & TotalShipTotal
+        btnTotalOrder.Text = "Total B Order/ P Order: GHC: " & TotalPostalOrderTotal
+        ' The grand total is the sum of the four totals. For example, 1000 + 200 + 50 + 0
+        ' gives 1250.
+        btnGrandTotal.Text = "Grand Total: " & (TotalCashTotal + TotalChequeTotal + TotalShipTotal + TotalPostalOrderTotal)
     End Sub
     Private Sub GetTotalRevenue()
         Dim rd As SqlClient.SqlDataReader
@@ -271,11 +275,13 @@ Public Class frmDailyCashBook
             rd = General.CreateReader(sql)
             While rd.Read
                 ' SUM over no rows returns NULL, whose ToString is empty. In that case the button
-                ' keeps the text from the previous search.
+                ' shows zero.
                 If rd.Item("TotalRevenue").ToString() <> String.Empty Then
                     ' The invariant "N" format gives two decimals with comma grouping, so 1234.5
                     ' shows as 1,234.50.
                     btnTotalRevenue.Text = CDbl(rd.Item("TotalRevenue")).ToString("N", System.Globalization.CultureInfo.InvariantCulture)
+                Else
+                    btnTotalRevenue.Text = CDbl(0).ToString("N", System.Globalization.CultureInfo.InvariantCulture)
                 End If
             End While
             rd.Close()
@@ -337,13 +343,12 @@ Public Class frmDailyCashBook
         Try
             Dim INSERTSQL As String
             Dim RecordCount As Integer
-            ' The delete runs before TransactionBegin, outside the begin and commit pair.
-            General.ExecuteSQL("Delete FROM tblPrintDailyCash")
-
             Me.Cursor = Cursors.WaitCursor
 
             'BEGIN TRANSACTION
             General.TransactionBegin()
+            ' The delete runs after TransactionBegin, inside the begin and commit pair.
+            General.ExecuteSQL("Delete FROM tblPrintDailyCash")
             ' Count minus 2 skips the blank new-row placeholder that AllowUserToAddRows adds at
             ' the end. With 5 data rows plus the placeholder, Count is 6 and the loop runs 0 to 4.
             ' If AllowUserToAddRows were false, the last data row would be left out.
@@ -399,7 +404,7 @@ Public Class frmDailyCashBook
     End Sub
 
     Private Sub btnPrint_Click_1(sender As Object, e As EventArgs) Handles btnPrint.Click
-        SaveFormDataForPrint()
+        If Not SaveFormDataForPrint() Then Exit Sub
         ReportBuiltinViewer.Tag = "DailyCash"
         ReportBuiltinViewer.Show()
     End Sub
