@@ -42,7 +42,7 @@ Public Class frmDepartment
       For RowCount = TotalRowCount To (CInt(NumericUpDown1.Value) - 1)
         textbx = New TextBox   'THIS IS THE CONTROL TO ADD TO THE
         Lbl = New Label   'THIS IS THE CONTROL TO ADD TO THE SCREEN
-        If NumericUpDown1.Value = 1 Then
+        If RowCount = 0 Then
           ' top is based upon  2 line  under the el[block label]
           textbx.Top = 100
           textbx.TabIndex = 0
@@ -73,8 +73,8 @@ Public Class frmDepartment
       ' eliminate blank textboxes  
       '------------------------------------------
       For ConLen = (Me.Controls.Count - 1) To (Me.Controls.Count - (2 * (TotalRowCount - CInt(NumericUpDown1.Value)))) Step -2
-        Me.Controls.Remove(Me.Controls.Item(ConLen))
-        Me.Controls.Remove(Me.Controls.Item(ConLen - 1))
+        Me.Controls.Item(ConLen).Dispose()
+        Me.Controls.Item(ConLen - 1).Dispose()
       Next
     End If
     ' Any change to the count makes the set of boxes savable again.
@@ -313,7 +313,7 @@ ErrHandler:
     RecordID = -1
     ' Upper bound Value - 1 gives one slot per generated textbox. Validation rejects blank boxes,
     ' so CurIndex stops at Value - 1.
-    ReDim ActiveID(NumericUpDown1.Value - 1)
+    ReDim ActiveID(Math.Max(CInt(NumericUpDown1.Value) - 1, 0))
     ' set the active id
     ActiveID(0) = -1
 
@@ -335,9 +335,9 @@ ErrHandler:
             ' for the blank check, the insert and the lookup.
             SQL = "INSERT INTO Department (deptname) VALUES (" & DBText(Trim(Me.Controls.Item(Me.Controls.IndexOf(ControlName)).Text)) & ")"
             ExecuteSQLReturn(SQL)
-            ' The new ID is read back by name, so this relies on deptname picking out the row just
+            ' The new ID is read back as the highest ID with this name, which is the row just
             ' inserted.
-            SQL = "SELECT ID from Department where deptname=" & DBText(Trim(ControlName.Text))
+            SQL = "SELECT MAX(ID) from Department where deptname=" & DBText(Trim(ControlName.Text))
             RecordID = ExecuteSQLReturn(SQL)
             ActiveID(CurIndex) = RecordID
             CurIndex = CurIndex + 1
@@ -469,9 +469,11 @@ ErrHandler:
     Try
       tbActive = Me.ActiveControl
 
-      ' A TextBox keeps only one undo step; ClearUndo drops it, so a following Undo has nothing to
-      ' restore.
-      If Not tbActive Is Nothing Then tbActive.ClearUndo()
+      ' A TextBox keeps only one undo step; calling Undo again after an undo restores the undone
+      ' change.
+      If Not tbActive Is Nothing Then
+        If tbActive.CanUndo Then tbActive.Undo()
+      End If
     Catch
 
     End Try
@@ -524,6 +526,7 @@ ErrHandler:
         If tbActive.SelectionLength > 0 Then
           If System.Windows.Forms.MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No Then
             tbActive.SelectionStart = tbActive.SelectionStart + tbActive.SelectionLength
+            tbActive.SelectionLength = 0
           End If
         End If
         tbActive.Paste()
