@@ -81,8 +81,8 @@ Public Class frmDisplayDownTime
 
         ' Cleared on each model change so only the current model's registrations are listed.
         cboRegNo.Items.Clear()
-        ' Matches on the model name alone; the selected make is not part of the condition.
-        sSQL = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text)
+        ' Matches on the selected make and model name.
+        sSQL = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text) & " AND make = " & DBCombo(cboMake)
         'get the reader from the database wrapper
         rsRegNo = CreateReader(sSQL)
         'looping through the records in the reader object
@@ -139,9 +139,9 @@ Public Class frmDisplayDownTime
     End Sub
 
     Private Sub btnAdd_Click(sender As Object, e As EventArgs) Handles btnAdd.Click
-        ' Show returns at once, so the reload below runs while the add form is still open.
+        ' The grid reloads when the add form closes, so it includes the new record.
+        AddHandler frmDownTime.FormClosed, Sub() DisplayDownTime()
         frmDownTime.Show()
-        DisplayDownTime()
     End Sub
 
     Private Sub FilterRecord(ByVal sDate As Date, ByVal eDate As Date)
@@ -190,6 +190,8 @@ Public Class frmDisplayDownTime
             rsDisplay = Nothing
         Catch ex As Exception
             Dim s As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
+            SendEmail(s)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
             If Not rsDisplay Is Nothing Then
                 rsDisplay.Close()
                 rsDisplay = Nothing
@@ -249,6 +251,8 @@ Public Class frmDisplayDownTime
             rsDisplay = Nothing
         Catch ex As Exception
             Dim s As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
+            SendEmail(s)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
             If Not rsDisplay Is Nothing Then
                 rsDisplay.Close()
                 rsDisplay = Nothing
@@ -300,6 +304,8 @@ Public Class frmDisplayDownTime
             rsDisplay = Nothing
         Catch ex As Exception
             Dim s As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
+            SendEmail(s)
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error")
             If Not rsDisplay Is Nothing Then
                 rsDisplay.Close()
                 rsDisplay = Nothing
@@ -323,6 +329,7 @@ Public Class frmDisplayDownTime
     Private Sub dgvDisplay_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvDisplay.CellClick
         'this procedure permits editing or deleting a particular record, by passing
         'the down time id of the selected record
+        If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Exit Sub
         If dgvDisplay.Columns(e.ColumnIndex).Index = 9 Then
             'pass the down time id of the record for editing
             frmDownTime.lblID.Text = dgvDisplay.CurrentRow.Cells("colID").Value.ToString
