@@ -63,9 +63,9 @@ Public Class frmDisplayMileage
     End Sub
     Private Sub GetRegNo()
         cboRegNo.Items.Clear()
-        ' This filters by model name only, so registrations of another make that shares the model
-        ' name also appear.
-        Dim sSQL As String = "SELECT regno FROM tblVehicles WHERE model = " + General.DBText(cboModel.Text)
+        ' This filters by both make and model name, so only registrations of the selected make
+        ' appear.
+        Dim sSQL As String = "SELECT regno FROM tblVehicles WHERE model = " + General.DBText(cboModel.Text) + " AND make = " + General.DBCombo(cboMake)
         Dim aReader As SqlDataReader = General.CreateReader(sSQL)
         While aReader.Read
             cboRegNo.Items.Add(aReader.Item("regno"))
@@ -177,6 +177,7 @@ Public Class frmDisplayMileage
                 myReader.Close()
                 myReader = Nothing
             End If
+            General.SendEmail(strError)
 
         End Try
     End Sub
@@ -238,6 +239,7 @@ Public Class frmDisplayMileage
                 myReader.Close()
                 myReader = Nothing
             End If
+            General.SendEmail(strError)
 
         End Try
     End Sub
@@ -296,6 +298,7 @@ Public Class frmDisplayMileage
                 myReader.Close()
                 myReader = Nothing
             End If
+            General.SendEmail(strError)
 
         End Try
     End Sub
