@@ -63,9 +63,9 @@ Public Class frmDisplayVehicles
         Dim sql As String
 
         cboRegNo.Items.Clear()
-        ' Matches on model name only, so registration numbers of every make with that model name
+        ' Matches on the selected make and model name, so only that make's registration numbers
         ' are listed.
-        sql = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text)
+        sql = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text) & " AND make = " & DBCombo(cboMake)
         dr = CreateReader(sql)
 
         While dr.Read
@@ -120,9 +120,9 @@ Public Class frmDisplayVehicles
     End Class
 
     Private Sub btnAdd_Click(sender As System.Object, e As System.EventArgs) Handles btnAdd.Click
-        ' Show returns at once, so the grid refreshes while the add form is still open.
+        ' The grid refreshes when the add form closes, so it shows the saved vehicle.
+        AddHandler frmAddVehicle.FormClosed, Sub() DisplayVehicle()
         frmAddVehicle.Show()
-        DisplayVehicle()
     End Sub
 
     Private Sub cboRegNo_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboRegNo.SelectedIndexChanged
@@ -166,7 +166,9 @@ Public Class frmDisplayVehicles
             dr = Nothing
             dgvDisplay.AllowUserToAddRows = True
         Catch ex As Exception
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim body As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
+            SendEmail(body)
             ' Closes the reader on failure so it does not stay open.
             If dr IsNot Nothing Then
                 dr.Close()
@@ -210,7 +212,9 @@ Public Class frmDisplayVehicles
             dr = Nothing
             dgvDisplay.AllowUserToAddRows = True
         Catch ex As Exception
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim body As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
+            SendEmail(body)
             If dr IsNot Nothing Then
                 dr.Close()
                 dr = Nothing
