@@ -34,7 +34,7 @@ Public Class frmEditAdmissionYr
             For i = ctr To CInt(NumericUpDown1.Value) - 1
                 txtbox = New TextBox()
                 label = New Label()
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     txtbox.Top = 100
                     txtbox.TabIndex = 0
                 Else
@@ -58,8 +58,8 @@ Public Class frmEditAdmissionYr
             'calculate the no of text to remove
             For i = Me.Controls.Count - 1 To Me.Controls.Count - 2 * (ctr - CInt(NumericUpDown1.Value)) Step -2
                 ' Removing the label at i first leaves the index of its text box at i-1 unchanged.
-                Me.Controls.Remove(Me.Controls(i))
-                Me.Controls.Remove(Me.Controls(i - 1))
+                Me.Controls(i).Dispose()
+                Me.Controls(i - 1).Dispose()
             Next i
         End If
 
@@ -226,6 +226,7 @@ DiaErr1:
         If ActiveID(0) = -1 Then
 
             ctr = 0
+            TransactionBegin()
             ' IDs are stored in the order of the non-empty text boxes, so ActiveID(ctr) follows
             ' form order, not year order.
             For i As Integer = 0 To Me.Controls.Count - 1
@@ -233,13 +234,14 @@ DiaErr1:
                     If Trim(Me.Controls(i).Text) <> "" Then
                         SQL = "INSERT INTO tblAcademicYear " & "(AcademicYear) " & "VALUES (" & DBText(Trim(Me.Controls(i).Text)) & ")"
                         ExecuteSQLReturn(SQL)
-                        SQL = "SELECT ID from tblAcademicYear where AcademicYear=" & DBText(Me.Controls(i).Text)
+                        SQL = "SELECT ID from tblAcademicYear where AcademicYear=" & DBText(Trim(Me.Controls(i).Text))
                         catId = ExecuteSQLReturn(SQL)
                         ActiveID(ctr) = catId
                         ctr = ctr + 1
                     End If
                 End If
             Next
+            TransactionCommit()
         End If
         Cursor = System.Windows.Forms.Cursors.Default
         Return True
@@ -247,6 +249,7 @@ DiaErr1:
 ' without closing.
 DiaErr1:
         Cursor = System.Windows.Forms.Cursors.Default
+        TransactionRollback()
         GeneralError("frmAdmissionYear.SaveFormData", Err.GetException)
     End Function
 
@@ -326,7 +329,9 @@ DiaErr1:
             Dim txb As TextBox
             txb = Me.ActiveControl
             If Not txb Is Nothing Then
-                txb.ClearUndo()
+                If txb.CanUndo Then
+                    txb.Undo()
+                End If
             End If
 
             Exit Sub
@@ -387,6 +392,7 @@ DiaErr1:
                         ' Choosing No moves the caret past the selection, so the paste inserts
                         ' after it instead of replacing it.
                         tb.SelectionStart = tb.SelectionStart + tb.SelectionLength
+                        tb.SelectionLength = 0
                     End If
                 End If
 
