@@ -74,9 +74,11 @@ ErrorHandler:
         Dim ActiveMDI As Form
         ActiveMDI = Me.ActiveMdiChild
         Try
-            Dim ActiveBox As TextBox = CType(Me.ActiveControl, TextBox)
+            Dim ActiveBox As RichTextBox = CType(Me.ActiveControl, RichTextBox)
             If ActiveBox IsNot Nothing Then
-                ActiveBox.ClearUndo()
+                If ActiveBox.CanRedo Then
+                    ActiveBox.Redo()
+                End If
             End If
         Catch Except As Exception
         End Try
@@ -125,6 +127,7 @@ ErrorHandler:
                             ' Collapsing the selection to its end makes Paste insert after the
                             ' selected text instead of replacing it.
                             .SelectionStart = .SelectionStart + .SelectionLength
+                            .SelectionLength = 0
                         End If
                     End If
                     .Paste()
