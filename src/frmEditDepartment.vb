@@ -130,13 +130,13 @@ ErrHandler:
 
 
         Dim objForm As Form = Me.ActiveMdiChild
-        Dim txtBoxText As TextBox
+        Dim txtBoxText As RichTextBox
 
 
         Try
 
-            txtBoxText = CType(Me.ActiveControl, TextBox)
-            
+            txtBoxText = CType(Me.ActiveControl, RichTextBox)
+            If txtBoxText.CanRedo Then txtBoxText.Redo()
         Catch
 
         End Try
@@ -203,6 +203,7 @@ ErrHandler:
                     ' replaces it.
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No Then
                         focusControl.SelectionStart = focusControl.SelectionStart + focusControl.SelectionLength
+                        focusControl.SelectionLength = 0
                     End If
                 End If
                 ' paste text into the text box
