@@ -99,9 +99,9 @@ Error_Handler:
     Private Sub stbRedo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles stbRedo.Click
         Dim ChildForm As Form = Me.ActiveMdiChild
         Try
-            Dim txtInput As TextBox = Me.ActiveControl
+            Dim txtInput As RichTextBox = Me.ActiveControl
             If Not txtInput Is Nothing Then
-
+                If txtInput.CanRedo Then txtInput.Redo()
             End If
         Catch ex As Exception
 
@@ -147,7 +147,7 @@ Error_Handler:
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No Then
                         ' Answering No moves the caret past the selection, so the paste inserts
                         ' after the selection instead of replacing it.
-                        txtInput.SelectionStart = txtInput.SelectionStart + txtInput.SelectionLength
+                        txtInput.Select(txtInput.SelectionStart + txtInput.SelectionLength, 0)
                     End If
                 End If
                 txtInput.Paste()
