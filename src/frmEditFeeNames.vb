@@ -113,9 +113,9 @@ Err_Handler:
         frmTemp = Me.ActiveMdiChild 'Return active MDI child form.
 
         Try
-            Dim selectBox As TextBoxBase = CType(Me.ActiveControl, TextBoxBase)
+            Dim selectBox As RichTextBox = CType(Me.ActiveControl, RichTextBox)
             If selectBox IsNot Nothing Then
-
+                If selectBox.CanRedo Then selectBox.Redo()
             End If
         Catch
         End Try
@@ -161,9 +161,10 @@ Err_Handler:
             If Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
                 If selectBox.SelectionLength > 0 Then
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No Then
-                        ' Moving the caret past the selection clears it, so Paste inserts after
+                        ' Moving the caret past the selection and clearing its length makes Paste insert after
                         ' the selected text instead of replacing it.
                         selectBox.SelectionStart = selectBox.SelectionStart + selectBox.SelectionLength
+                        selectBox.SelectionLength = 0
                     End If
                 End If
 
