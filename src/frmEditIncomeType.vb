@@ -87,8 +87,8 @@ SaveFormData_Error:
         Dim frm As Form = Me.ActiveMdiChild
         Try
             If Me.ActiveControl IsNot Nothing Then
-                With CType(Me.ActiveControl, TextBox)
-                    .ClearUndo()
+                With CType(Me.ActiveControl, RichTextBox)
+                    If .CanRedo Then .Redo()
                 End With
             End If
         Catch
@@ -134,7 +134,7 @@ SaveFormData_Error:
                     If .SelectionLength > 0 Then
                         If MessageBox.Show("Do you want to paste over current selection?", _
                                             "Cut Example", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
-                            .SelectionStart += .SelectionLength
+                            .Select(.SelectionStart + .SelectionLength, 0)
                         End If
                     End If
                     .Paste()
