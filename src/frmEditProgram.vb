@@ -153,7 +153,7 @@ SaveFormData_Error:
 
     Private Sub stbRedo_Click(sender As Object, e As EventArgs) Handles stbRedo.Click
         Dim objForm As Form
-        Dim objTextBox As TextBox
+        Dim objTextBox As RichTextBox
 
         'get the active MDI child window (if any)
         objForm = Me.ActiveMdiChild
@@ -162,6 +162,7 @@ SaveFormData_Error:
 
             'get the active control on the form
             objTextBox = Me.ActiveControl
+            If objTextBox.CanRedo Then objTextBox.Redo()
 
         Catch ex As Exception
 
@@ -263,6 +264,7 @@ SaveFormData_Error:
 
                         'position to the end of the selection
                         objTextBox.SelectionStart = objTextBox.SelectionStart + objTextBox.SelectionLength
+                        objTextBox.SelectionLength = 0
 
                     End If
 
