@@ -126,13 +126,13 @@ SaveFormDataVbErr:
 
     'UPGRADE_WARNING: Event stbRedo.Click may fire when form is initialized. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="88B12AE1-6DE0-48A0-86F1-60C0686C026A"'
     Private Sub stbRedo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles stbRedo.Click
-        Dim tbRedo As TextBoxBase
+        Dim tbRedo As RichTextBox
         Dim fMDI As Form = Me.ActiveMdiChild
 
         Try
             tbRedo = ActiveControl
             If Not tbRedo Is Nothing Then
-                'UPGRADE_ISSUE: Control CanRedo was not upgraded. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="5BE300F3"'
+                If tbRedo.CanRedo Then tbRedo.Redo()
             End If
         Catch
             'comes here if the ActiveControl is not a text box
@@ -190,7 +190,7 @@ SaveFormDataVbErr:
             If System.Windows.Forms.Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) = True Then
                 If tbPaste.SelectionLength > 0 Then
                     If System.Windows.Forms.MessageBox.Show("Do you want to paste over current selection?", "Cut Example", System.Windows.Forms.MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.No Then
-                        tbPaste.SelectionStart = tbPaste.SelectionStart + tbPaste.SelectionLength
+                        tbPaste.Select(tbPaste.SelectionStart + tbPaste.SelectionLength, 0)
                     End If
                 End If
                 tbPaste.Paste()
