@@ -102,9 +102,9 @@ Err_Handler:
         Dim frm As Form
         frm = Me.ActiveMdiChild
         Try
-            Dim txtBox As TextBox = Me.ActiveControl
+            Dim txtBox As RichTextBox = Me.ActiveControl
             If Not txtBox Is Nothing Then _
-                        txtBox.ClearUndo()
+                        txtBox.Redo()
 
         Catch ex As Exception
         End Try
@@ -153,6 +153,7 @@ Err_Handler:
                         ' it, so the paste inserts after the selected text instead of replacing
                         ' it.
                         txtBox.SelectionStart = txtBox.SelectionStart + txtBox.SelectionLength
+                        txtBox.SelectionLength = 0
                     End If
                 End If
                 txtBox.Paste()
