@@ -256,7 +256,10 @@ ErrHandler:
         Try
             txtBox = Me.ActiveControl
             If Not txtBox Is Nothing Then
-                txtBox.ClearUndo()
+                If TypeOf txtBox Is RichTextBox Then
+                    Dim rtb As RichTextBox = DirectCast(txtBox, RichTextBox)
+                    If rtb.CanRedo Then rtb.Redo()
+                End If
             End If
         Catch
         End Try
@@ -307,6 +310,7 @@ ErrHandler:
 
                     If ans = DialogResult.No Then
                         txtBox.SelectionStart = txtBox.SelectionStart + txtBox.SelectionLength
+                        txtBox.SelectionLength = 0
                     End If
                 End If
                 txtBox.Paste() 'Paste the contents of the Clipboard.
