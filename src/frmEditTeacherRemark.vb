@@ -114,9 +114,9 @@ Proc_Err:
 
         On Error GoTo Proc_Err
 
-        Dim ctrlInFocus As TextBox = Me.ActiveControl
+        Dim ctrlInFocus As RichTextBox = Me.ActiveControl
         If Not ctrlInFocus Is Nothing Then
-            ctrlInFocus.ClearUndo()
+            If ctrlInFocus.CanRedo Then ctrlInFocus.Redo()
         End If
 Proc_Exit:
         Exit Sub
@@ -181,6 +181,7 @@ Proc_Err:
                 If MessageBox.Show("Do you want to paste over current selection?",
                  "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No Then
                     ctrlInFocus.SelectionStart = ctrlInFocus.SelectionStart + ctrlInFocus.SelectionLength
+                    ctrlInFocus.SelectionLength = 0
                 End If
             End If
             ctrlInFocus.Paste()
