@@ -74,11 +74,13 @@ ErrorHandler:
 
     Private Sub tsbRedo_Click(sender As Object, e As EventArgs) Handles tsbRedo.Click
         Dim frm As Form
-        Dim ctl As TextBox
+        Dim ctl As RichTextBox
         frm = Me.ActiveMdiChild
         Try
-            ctl = CType(Me.ActiveControl, System.Windows.Forms.TextBox)
-            If Not ctl Is Nothing Then ctl.ClearUndo()
+            ctl = CType(Me.ActiveControl, System.Windows.Forms.RichTextBox)
+            If Not ctl Is Nothing Then
+                If ctl.CanRedo Then ctl.Redo()
+            End If
         Catch
         End Try
     End Sub
@@ -122,6 +124,7 @@ ErrorHandler:
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No Then
                         'Paste AFTER selected text
                         txtBox.SelectionStart = txtBox.SelectionStart + txtBox.SelectionLength
+                        txtBox.SelectionLength = 0
                     End If
                 End If
                 txtBox.Paste()
