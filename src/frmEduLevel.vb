@@ -176,7 +176,7 @@ FormatRecordName_Error:
             For i = iBoxCounter To CInt(NumericUpDown1.Value) - 1
                 txtProgram = New TextBox
                 lblProgram = New Label
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     txtProgram.Top = 130
                     txtProgram.TabIndex = 0
                 Else
@@ -209,8 +209,8 @@ FormatRecordName_Error:
             ' = 5, which removes the last two rows. When the count already equals the value, the
             ' range is empty and nothing is removed.
             For i = Me.Controls.Count - 1 To Me.Controls.Count - 2 * (iBoxCounter - CInt(NumericUpDown1.Value)) Step -2
-                Me.Controls.Remove(Me.Controls.Item(i))
-                Me.Controls.Remove(Me.Controls.Item(i - 1))
+                Me.Controls.Item(i).Dispose()
+                Me.Controls.Item(i - 1).Dispose()
             Next
         End If
 
@@ -233,6 +233,7 @@ FormatRecordName_Error:
 
             j = 0
 
+            TransactionBegin()
             For i = 0 To Me.Controls.Count - 1
                 If Me.Controls(i).GetType Is GetType(TextBox) Then
                     If Trim(Me.Controls(i).Text) <> "" Then
@@ -249,6 +250,7 @@ FormatRecordName_Error:
                     End If
                 End If
             Next i
+            TransactionCommit()
         End If
 
         Me.Cursor = System.Windows.Forms.Cursors.Default
@@ -256,6 +258,7 @@ FormatRecordName_Error:
 
 SaveFormData_Error:
         Me.Cursor = System.Windows.Forms.Cursors.Default
+        TransactionRollback()
         GeneralError("Programmes.SaveFormData", Err.GetException)
 
     End Function
@@ -335,8 +338,10 @@ ValidateFormData_Error:
         Try
             Dim TempTextBox As System.Windows.Forms.TextBox = Me.ActiveControl
             If Not TempTextBox Is Nothing Then
-                ' Redo clears the undo buffer instead of reapplying an undone change.
-                TempTextBox.ClearUndo()
+                ' A TextBox keeps one undo step, so undoing again reapplies the undone change.
+                If TempTextBox.CanUndo = True Then
+                    TempTextBox.Undo()
+                End If
             End If
         Catch
             'Error: Cut, copy, or paste operations can be performed only on the contents of a text box.
@@ -386,6 +391,7 @@ ValidateFormData_Error:
                         ' Move the current insertion point to the end of the selected text
                         ' in the TextBox control.
                         oTextBox.SelectionStart = oTextBox.SelectionStart + oTextBox.SelectionLength
+                        oTextBox.SelectionLength = 0
 
                     End If
                 End If
