@@ -34,12 +34,22 @@ Public Class frmEnterIncome
 
         SQLstring = "SELECT distinct academicyear FROM year ORDER BY academicyear DESC"
 
-        Dim rdr As SqlDataReader = CreateReader(SQLstring)
-        While rdr.Read
-            cboAcademicYear.Items.Add(CStr(rdr("academicyear")))
-        End While
-        rdr.Close()
-        rdr = Nothing
+        Dim rdr As SqlDataReader = Nothing
+        Try
+            rdr = CreateReader(SQLstring)
+            While rdr.Read
+                cboAcademicYear.Items.Add(CStr(rdr("academicyear")))
+            End While
+        Catch ex As Exception
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            Dim msg As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
+            SendEmail(msg)
+        Finally
+            If rdr IsNot Nothing Then
+                rdr.Close()
+                rdr = Nothing
+            End If
+        End Try
 
     End Sub
 
@@ -80,8 +90,7 @@ Public Class frmEnterIncome
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         If ValidateFormData() = False Then Exit Sub
-        SaveFormData()
-        clearcontent()
+        If SaveFormData() Then clearcontent()
     End Sub
     Private Function ValidateFormData() As Boolean
         If cboAcademicYear.SelectedIndex = -1 Then
