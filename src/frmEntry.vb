@@ -270,9 +270,10 @@ Public Class frmEntry
         End If
     End Sub
     Private Function ValidateFormData() As Boolean
-        ' The balance label is the only balance check. It is refreshed only when the amount box
-        ' loses focus and when Debit or Credit is toggled, so it shows the totals as of that
-        ' refresh. CDbl needs the label to hold a number.
+        ' The balance label is the only balance check. It is refreshed from the grid totals here,
+        ' as well as when the amount box loses focus and when Debit or Credit is toggled.
+        ' CDbl needs the label to hold a number.
+        lblBalance.Text = CStr(Math.Abs(GetTotalCredit - GetTotalDebit))
         If CDbl(lblBalance.Text) <> 0 Then
             MsgBox("Debit and Credit not equal", MsgBoxStyle.Exclamation, Title:="ElneTec")
             Return False
@@ -302,7 +303,7 @@ Public Class frmEntry
             For Index As Integer = 0 To dgvEntry.Rows.Count - 2
                 strSQL = "INSERT INTO tblEntry (TransactionDate,AccountType,Description,Dr_Amount,Cr_Amount,TransID) VALUES (" & General.DBDate(CDate(dtpTransDate.Value)) & "," &
                 General.DBNum(dgvEntry.Rows(Index).Cells("colAccountID").Value.ToString) & "," &
-                General.DBText(dgvEntry.Rows(Index).Cells("colDescription").Value.ToString) & "," &
+                General.DBText(Convert.ToString(dgvEntry.Rows(Index).Cells("colDescription").Value)) & "," &
                 General.DBNum(dgvEntry.Rows(Index).Cells("colDebit").Value.ToString) & "," &
                 General.DBNum(dgvEntry.Rows(Index).Cells("colCredit").Value.ToString) & "," &
                 General.DBText(TransID) & ")"
@@ -322,6 +323,7 @@ Public Class frmEntry
             End If
             General.TransactionCommit()
             EditValues = False
+            lblTransID.Text = TransID
             Cursor = Cursors.Default
             MsgBox("Entries saved", MsgBoxStyle.OkOnly, Title:="ElneTec")
             Return True
@@ -411,6 +413,7 @@ Public Class frmEntry
         Dim strSQL As String = "SELECT ID,AccountName,Type,Description FROM tblAccounts WHERE ID=" & General.DBCombo(cboAccount)
         Dim rdr As SqlClient.SqlDataReader = General.CreateReader(strSQL)
         Dim AccountType As String
+        Try
         Do While rdr.Read
             ' The highlighted button marks the account's normal side: debit for Asset and Expense,
             ' credit for Liability, Equity and Income. Any unrecognized type code is treated as
@@ -451,8 +454,10 @@ Public Class frmEntry
 
             End If
         Loop
+        Finally
         rdr.Close()
         rdr = Nothing
+        End Try
     End Sub
 
     Private Sub tsbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -481,6 +486,9 @@ Public Class frmEntry
     End Sub
 
     Private Sub tsbEntryNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEntryNew.Click
+        tsbEntryCancel_Click(sender, e)
+        Tag = String.Empty
+        EditValues = False
         cboAccount.Enabled = True
         txtAmount.Enabled = True
         txtDescription.Enabled = True
@@ -500,6 +508,7 @@ Public Class frmEntry
         ' Clears the edit flag so that a save of the duplicate inserts its lines under a new
         ' TransID.
         EditValues = False
+        Tag = String.Empty
 
     End Sub
 
