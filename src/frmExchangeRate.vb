@@ -45,7 +45,9 @@ L0:
         If Not ValidateFormData() Then
             Exit Sub
         End If
-        SaveFormEditedData()
+        If Not SaveFormEditedData() Then
+            Exit Sub
+        End If
         MsgBox("Exchange Rate updated", , "ElneTec")
     End Sub
 
