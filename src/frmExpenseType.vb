@@ -27,7 +27,7 @@ Public Class frmExpenseType
             For i = c To (CInt(NumericUpDown1.Value) - 1)
                 tb = New TextBox
                 lbl = New Label
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     tb.Top = 100
                     tb.TabIndex = 0
                 Else
@@ -55,8 +55,8 @@ Public Class frmExpenseType
             ' having been appended at the end of Controls. Example: with 3 boxes and a new value
             ' of 1, the loop runs twice and removes 4 controls.
             For i = Me.Controls.Count - 1 To Me.Controls.Count - 2 * (c - CInt(NumericUpDown1.Value)) Step -2
-                Me.Controls.Remove(Me.Controls.Item(i))
-                Me.Controls.Remove(Me.Controls.Item(i - 1))
+                Me.Controls.Item(i).Dispose()
+                Me.Controls.Item(i - 1).Dispose()
             Next i
         End If
         stbSave.Enabled = True
@@ -257,7 +257,7 @@ Error_Handler:
 
                         ExecuteSQLReturn(SQL)
 
-                        SQL = "SELECT ID from ExpenseType where CategoryName=" & DBText(Controls.Item(i).Text)
+                        SQL = "SELECT MAX(ID) from ExpenseType where CategoryName=" & DBText(Trim(Controls.Item(i).Text))
                         parentID = ExecuteSQLReturn(SQL)
                         ActiveID(c) = parentID
                         c += 1
@@ -356,7 +356,9 @@ Error_Handler:
             TextBoxClicked = CType(ActiveControl, TextBox)
 
             If TextBoxClicked IsNot Nothing Then
-                TextBoxClicked.ClearUndo()
+                If TextBoxClicked.CanUndo Then
+                    TextBoxClicked.Undo()
+                End If
             End If
 
         Catch
@@ -414,6 +416,7 @@ Error_Handler:
                     ' pasting.
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
                         tb.SelectionStart = tb.SelectionStart + tb.SelectionLength
+                        tb.SelectionLength = 0
                     End If
                 End If
                 tb.Paste()
