@@ -36,7 +36,7 @@ Public Class frmFeeBreakDown
                 ' against that text.
                 SQL = "SELECT Count(*) As IntCounter From Otherfees WHERE (term1='" + CType(Term1, String) + "' AND term2='" + CType(Term2, String) + "' AND term3='" + CType(Term3, String) + "') AND AcademicYear=" + DBText(cboAcademicYear.Text) + " AND FormID like '%" + DBCombo(cboClass) + "%'  AND Isshow='Yes'"
             Else
-                SQL = "SELECT Count(*) As IntCounter From Otherfees WHERE (term1='" + CType(Term1, String) + "' AND term2='" + CType(Term2, String) + "' AND term3='" + CType(Term3, String) + "') AND AcademicYear=" + DBText(cboAcademicYear.Text) + " AND Isshow='Yes'"
+                SQL = "SELECT Count(DISTINCT fee_name) As IntCounter From Otherfees WHERE (term1='" + CType(Term1, String) + "' AND term2='" + CType(Term2, String) + "' AND term3='" + CType(Term3, String) + "') AND AcademicYear=" + DBText(cboAcademicYear.Text) + " AND FormID like '%" + DBCombo(cboClass) + "%'"
             End If
             rst = CreateReader(SQL)
             While rst.Read
@@ -139,6 +139,7 @@ Public Class frmFeeBreakDown
     End Sub
     Private Function CreateColumnHeader() As Boolean
         Try
+            dgvFeeBreakDown.Columns.Clear()
             Dim ubound As Integer = StudentBillArray.GetUpperBound(0)
             For i As Integer = 0 To ubound
                 If StudentBillArray(i, 0) <> Nothing Then
@@ -148,6 +149,7 @@ Public Class frmFeeBreakDown
                 End If
             Next
             Me.Cursor = Cursors.Default
+            Return True
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim body As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
