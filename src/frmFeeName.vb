@@ -40,7 +40,7 @@ Public Class frmFeeName
                 T = New TextBox()
                 L = New Label()
 
-                If Me.NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     T.Top = 100
                     T.TabIndex = 0
                 Else
@@ -72,8 +72,8 @@ Public Class frmFeeName
             ' from 5 boxes to 3 runs twice and drops the last 4 controls.
             For i As Integer = Me.Controls.Count - 1 To Me.Controls.Count - (2 * (SomeVal - CInt(Me.NumericUpDown1.Value))) Step -2
 
-                Me.Controls.Remove(Me.Controls(i))
-                Me.Controls.Remove(Me.Controls(i - 1))
+                Me.Controls(i).Dispose()
+                Me.Controls(i - 1).Dispose()
 
             Next
         End If
@@ -297,9 +297,9 @@ DbErr:
                             " VALUES (" &
                               DBText(Trim(Me.Controls(i).Text)) & ")"
                         ExecuteSQLReturn(SQL)
-                        ' The new id is read back by name, which relies on FeeName being unique in
-                        ' tblFeeNames.
-                        SQL = "SELECT id from tblFeeNames where FeeName=" & DBText(Trim(Me.Controls(i).Text))
+                        ' The new id is read back by name; with a repeated FeeName the newest row
+                        ' is taken.
+                        SQL = "SELECT MAX(id) from tblFeeNames where FeeName=" & DBText(Trim(Me.Controls(i).Text))
                         InsertIndex = ExecuteSQLReturn(SQL)
                         ActiveID(j) = InsertIndex
                         j = j + 1
@@ -400,9 +400,9 @@ ValidateError:
         Try
             Dim InArray As TextBox = CType(Me.ActiveControl, TextBox)
             If InArray IsNot Nothing Then
-                ' A TextBox keeps a single undo step. Clearing it stops a later Undo from
-                ' reversing the last change.
-                InArray.ClearUndo()
+                ' A TextBox keeps a single undo step. Undoing again after an Undo
+                ' restores the change that was undone.
+                If InArray.CanUndo Then InArray.Undo()
             End If
         Catch
             Return
@@ -457,6 +457,7 @@ ValidateError:
                         ' Answering No moves the caret past the selection, so the paste inserts
                         ' after it instead of replacing it.
                         InArray.SelectionStart = InArray.SelectionStart + InArray.SelectionLength
+                        InArray.SelectionLength = 0
                     End If
                 End If
 
