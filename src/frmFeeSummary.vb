@@ -61,7 +61,7 @@ Public Class frmFeeSummary
         Try
             GetTermInformation()
             Me.Cursor = Cursors.WaitCursor
-            Dim strSql = "SELECT DISTINCT fee_name FROM Otherfees WHERE (term1='" & Term1 & "' AND term2='" & Term2 & "' AND term3='" & Term3 & "') AND AcademicYear=" & General.DBText(cboAcademicYear.Text) & " ORDER BY fee_name"
+            Dim strSql = "SELECT DISTINCT fee_name FROM Otherfees WHERE (term1='" & Term1 & "' AND term2='" & Term2 & "' AND term3='" & Term3 & "') AND AcademicYear=" & General.DBText(cboAcademicYear.Text) & " AND Isshow='Yes' ORDER BY fee_name"
             rdr = General.CreateReader(strSql)
             Dim c As Integer
             Do While rdr.Read
@@ -90,7 +90,7 @@ Public Class frmFeeSummary
         Dim colTotal As Object
         Try
             Me.Cursor = Cursors.WaitCursor
-            Dim strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            Dim strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -100,17 +100,27 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col2) AS Total2 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName2='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col2) AS Total2 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName2=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
-                If Not rdr("Total1") Is DBNull.Value Then
+                If Not rdr("Total2") Is DBNull.Value Then
                     colTotal += General.DBGetDecimal(rdr("Total2"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col3) AS Total3 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName3='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col3) AS Total3 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName3=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            rdr = General.CreateReader(strSql)
+            Do While rdr.Read
+                If Not rdr("Total3") Is DBNull.Value Then
+                    colTotal += General.DBGetDecimal(rdr("Total3"))
+                End If
+            Loop
+            rdr.Close()
+            rdr = Nothing
+
+            strSql = "SELECT SUM(col4) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName4=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -120,279 +130,269 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col4) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName4='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col5) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName5=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col5) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName5='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col6) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName6=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col6) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName6='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
-            rdr = Nothing
-
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
-                End If
-            Loop
-            rdr.Close()
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " ColName1='" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
-            rdr = General.CreateReader(strSql)
-            Do While rdr.Read
-                If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal = General.DBGetDecimal(rdr("Total1"))
+                    colTotal += General.DBGetDecimal(rdr("Total1"))
                 End If
             Loop
             rdr.Close()
@@ -431,6 +431,7 @@ Public Class frmFeeSummary
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
 
             Dim message As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
+            General.SendEmail(message)
             If Not rdr Is Nothing Then
                 rdr.Close()
                 rdr = Nothing
@@ -439,6 +440,7 @@ Public Class frmFeeSummary
     End Sub
 
     Private Sub btnPrintReport_Click(sender As Object, e As EventArgs) Handles btnPrintReport.Click
+        GetTermInformation()
         ArrayCount()
         GetBillItems()
         GetBillItemTotal()
