@@ -255,8 +255,8 @@ Public Class frmFeedingFee
         Dim prevIndex As Integer
 
 
-        ' Selecting an item in code does not raise lsbStudent.Click, so moving the selection does
-        ' not reload the labels or fees.
+        ' Selecting an item in code does not raise lsbStudent.Click, so the handler is called
+        ' directly after each move to reload the labels and fees.
         If Me.lsbStudent.SelectedItems.Count = 0 Then
             Exit Sub
         End If
@@ -271,6 +271,7 @@ Public Class frmFeedingFee
                 If move = "previous" Then
                     prevIndex = index - 1
                     lsbStudent.Items.Item(prevIndex).Selected = True
+                    lsbStudent_Click(lsbStudent, EventArgs.Empty)
                 End If
 
             End If
@@ -280,6 +281,7 @@ Public Class frmFeedingFee
                 If move = "next" Then
                     nextIndex = index + 1
                     lsbStudent.Items.Item(nextIndex).Selected = True
+                    lsbStudent_Click(lsbStudent, EventArgs.Empty)
                 End If
             End If
 
@@ -405,9 +407,9 @@ Public Class frmFeedingFee
         Try
             If FindFeePaid() = False Then
 
-                ' The class ID is matched as a substring of ClassID, not by equality. Quotes are
-                ' doubled so the ID stays inside the literal.
-                strsql = "SELECT * FROM tblFeedingFeeSetup WHERE ClassID like '%" & Replace(lblClassID.Text, "'", "''") & "%' " & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text)
+                ' The class ID must match a whole comma-separated entry of ClassID, so 5 does not
+                ' match 15. Quotes are doubled so the ID stays inside the literal.
+                strsql = "SELECT * FROM tblFeedingFeeSetup WHERE ',' + REPLACE(CAST(ClassID AS VARCHAR(MAX)), ' ', '') + ',' LIKE '%," & Replace(lblClassID.Text, "'", "''") & ",%' " & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text)
                 datRecordSet = CreateReader(strsql)
                 Dim NewDataRow As DataGridViewRow
                 Do While datRecordSet.Read = True
@@ -507,7 +509,7 @@ Public Class frmFeedingFee
                 ' student, term and year filter. An empty list would make "NOT IN ()" invalid SQL.
                 ' Example: saved WeekIDs 1, 2 and 4 give "NOT IN (1,2,4)", so only the other setup
                 ' weeks are added below the saved ones.
-                strsql = "SELECT * FROM tblFeedingFeesetup WHERE Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND WeekID NOT IN (" & Weeks & ")"
+                strsql = "SELECT * FROM tblFeedingFeesetup WHERE ',' + REPLACE(CAST(ClassID AS VARCHAR(MAX)), ' ', '') + ',' LIKE '%," & Replace(lblClassID.Text, "'", "''") & ",%' AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND WeekID NOT IN (" & Weeks & ")"
                 datRecordSet = CreateReader(strsql)
 
                 Do While datRecordSet.Read = True
@@ -825,7 +827,9 @@ Public Class frmFeedingFee
         Dim strsql As String
         Dim dateMon, dateTue, dateWed, dateThur, dateFri As String
 
+        Dim inserted As New List(Of DataGridViewRow)
         TransactionBegin()
+        Try
 
         For R = 0 To CInt(dgvFees.Rows.Count) - 1
             ' A Nothing or "" day cell counts as no payment for that day.
@@ -864,6 +868,7 @@ Public Class frmFeedingFee
                 "TotalFee,AmtPaid,WeekName,Balance,WeekID,EnteredBy) OUTPUT INSERTED.ID " &
                 "VALUES (" & DBText(lblStudentID.Text) & "," & DBText(lblStudentName.Text) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBNum(dgvFees.Rows(R).Cells("colMonday").Value) & "," & DBNum(dgvFees.Rows(R).Cells("colTuesday").Value) & "," & DBNum(dgvFees.Rows(R).Cells("colWednesday").Value) & "," & DBNum(dgvFees.Rows(R).Cells("colThursday").Value) & "," & DBNum(dgvFees.Rows(R).Cells("colFriday").Value) & "," & DBText(dateMon) & "," & DBText(dateTue) & "," & DBText(dateWed) & "," & DBText(dateThur) & "," & DBText(dateFri) & "," & DBNum(dgvFees.Rows(R).Cells("colTotal").Value) & "," & DBNum(dgvFees.Rows(R).Cells("colAmtPaid").Value) & "," & DBText(dgvFees.Rows(R).Cells("colWeek").Value) & "," & DBText(dgvFees.Rows(R).Cells("colBalance").Value) & "," & DBText(dgvFees.Rows(R).Cells("colWeekID").Value) & "," & DBText(LoggedInUserName) & ")"
                 dgvFees.Rows(R).Cells("colID").Value = ExecuteSQLReturn(strsql)
+                inserted.Add(dgvFees.Rows(R))
 
             Else
                 strsql = "UPDATE tblFeedingFee SET " &
@@ -892,10 +897,25 @@ Public Class frmFeedingFee
             End If
         Next
         TransactionCommit()
+        Catch ex As Exception
+            TransactionRollback()
+            ' The rolled-back rows are not stored, so they lose the IDs they were given.
+            For Each row As DataGridViewRow In inserted
+                row.Cells("colID").Value = ""
+            Next
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            Dim strErr As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
+            Call SendEmail(strErr)
+            MsgBox("Feeding Fee not saved", MsgBoxStyle.Exclamation, "ElneTec")
+            Exit Sub
+        End Try
 
         ' Fee rows are committed before the payment rows are rebuilt. The two run as separate
         ' transactions, so a failure in InsertFeeData leaves the committed fee rows in place.
-        InsertFeeData()
+        If InsertFeeData() = False Then
+            MsgBox("Feeding Fee payments not saved", MsgBoxStyle.Exclamation, "ElneTec")
+            Exit Sub
+        End If
         MsgBox("Feeding Fee Save", MsgBoxStyle.Information, "ElneTec")
 
     End Sub
@@ -1036,6 +1056,7 @@ Public Class frmFeedingFee
             Next
 
             TransactionCommit()
+            Return True
 
         Catch ex As Exception
             TransactionRollback()
