@@ -387,7 +387,7 @@ Public Class frmFeedingLedger
                 End With
                 intCounter += 1
                 dgvGeneralLedger.Rows.Add(dgvGeneralLedgerRow)
-                dgvGeneralLedger.CurrentRow.Cells("colCredit").ReadOnly = True
+                dgvGeneralLedgerRow.Cells("colCredit").ReadOnly = True
             End While
 
             myReader.Close()
@@ -550,12 +550,12 @@ Public Class frmFeedingLedger
                 ' here, and the catch rolls back.
                 date2 = DateTime.ParseExact(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colDate").Value, formats, System.Globalization.DateTimeFormatInfo.InvariantInfo, System.Globalization.DateTimeStyles.None)
 
-                If Not dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value Is Nothing Then
+                If Not String.IsNullOrEmpty(Convert.ToString(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value)) Then
                     UpdateFeePaidDate(CType(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value, Integer), date2)
 
                 End If
-                If Not dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value Is Nothing Then
-                    UpdateFeePaid(CType(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value, Integer), CType(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colCredit").Value, Decimal), date2)
+                If Not String.IsNullOrEmpty(Convert.ToString(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value)) Then
+                    If Not UpdateFeePaid(CType(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value, Integer), CType(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colCredit").Value, Decimal), date2) Then Exit Sub
                     ' colOriginalAmount still holds the amount as it was loaded. These calls must
                     ' therefore run before the grid is reloaded below, because the reload
                     ' overwrites it with the new amount.
@@ -686,27 +686,24 @@ Public Class frmFeedingLedger
 
         ExecuteSQL(Sql)
         lblFeeID.Text = CType(ID, String)
-        TransactionCommit()
         Me.Cursor = Cursors.Default
         Return True
 
     End Function
     ''' <summary>
-    ''' Sets the amount, date and receiver in one statement under its own transaction. On failure it
-    ''' rolls back, logs the error and returns False.
+    ''' Sets the amount, date and receiver in one statement inside the caller's transaction. On
+    ''' failure it rolls that transaction back, logs the error and returns False.
     ''' </summary>
     Private Function UpdateFeePaid(ByVal ID As Integer, ByVal AmtPaid As Decimal, ByVal PaymentDate As Date) As Boolean
 
         Try
             Dim Sql As String
-            TransactionBegin()
             Sql = "UPDATE tblFeedingfeesPaid SET unitprice=" & DBNum(CType(AmtPaid, String)) & _
                 ",paymentdate=" & DBDate(PaymentDate) & _
                 ",ReceivedBy=" & DBText(LoggedInUserName) & _
                 " WHERE ID=" & DBNum(CType(ID, String))
 
             ExecuteSQL(Sql)
-            TransactionCommit()
             Me.Cursor = Cursors.Default
             Return True
         Catch ex As Exception
