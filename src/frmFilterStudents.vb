@@ -10,7 +10,6 @@ Public Class frmFilterStudents
 
     Private Sub frmFilterStudents_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Icon = My.Resources.elnetec
-        ExecuteSQL("UPDATE student SET admissionyear=1")
         'This line of code loads data into the 'StudentInfoDataSet.vwStudentInformation' table.
         Me.VwStudentInformationTableAdapter.Fill(Me.StudentInfoDataSet.vwStudentInformation)
         Me.BackColor = Theme
