@@ -111,6 +111,7 @@ ErrorHandler:
 ErrorHandler:
         General.GeneralError("SelectCAOptions_Load.SelectCAOption", Err.GetException())
         On Error Resume Next
+        Me.Cursor = Cursors.Default
         If Not myClassesReader Is Nothing Then
             myClassesReader.Close()
             myClassesReader = Nothing
