@@ -65,7 +65,6 @@ Public Class frmFixTotalFee
             End While
             RD.Close()
             RD = Nothing
-            cboClass.EndUpdate()
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim ErrorString As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
@@ -73,6 +72,8 @@ Public Class frmFixTotalFee
                 RD.Close()
                 RD = Nothing
             End If
+        Finally
+            cboClass.EndUpdate()
         End Try
       
     End Sub
@@ -155,8 +156,8 @@ Public Class frmFixTotalFee
         Try
             strSQL = "SELECT feedue FROM vwTotalBill WHERE StudentID=" & DBText(StudentID)
 
-            RD = CreateReader(strSQL)
             rtbTotalBill.Text = ""
+            RD = CreateReader(strSQL)
             ' With several rows, only the last feedue read is shown.
             While RD.Read
                 rtbTotalBill.Text = DBGetDecimal(RD.Item("feedue"))
