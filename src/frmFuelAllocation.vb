@@ -192,16 +192,10 @@ Public Class frmfuelallocation
         Next item
 
         ' Selecting the model in turn runs GetRegNo, which fills cboRegNo before its text is set
-        ' below.
-        For Each item As ListItemData In Me.cboModel.Items
-
-            If item.ItemData = iModel Then
-
-                cboModel.SelectedIndex = cboModel.FindString(item.ItemText)
-                Exit For
-
-            End If
-        Next item
+        ' below. The stored model holds the make id, so the model is found from the saved regno.
+        Dim cmd As New SqlCommand("SELECT model FROM tblVehicles WHERE regno=@regno", HyperplusDB, HoldTransaction)
+        cmd.Parameters.AddWithValue("@regno", sRegNo)
+        cboModel.SelectedIndex = cboModel.FindStringExact(DBGetText(cmd.ExecuteScalar()))
 
         cboRegNo.Text = sRegNo
 
