@@ -163,7 +163,7 @@ Partial Public Class frmFullPaymentCopy
                     _TotalBill = _TotalBill + DBGetDecimal(reader("feedue"))
                     _TotalPaid = _TotalPaid + DBGetDecimal(reader("AmountPaid"))
                     _TotalBursary = _TotalBursary + DBGetDecimal(reader("bursary"))
-                    _TotalBalance = _TotalBill - DBGetDecimal(reader("Balance"))
+                    _TotalBalance = _TotalBalance + DBGetDecimal(reader("Balance"))
 
                 End With
 
@@ -230,7 +230,7 @@ Partial Public Class frmFullPaymentCopy
 
                     _TotalBill = _TotalBill + DBGetDecimal(reader("feedue"))
                     _TotalPaid = _TotalPaid + DBGetDecimal(reader("AmountPaid"))
-                    _TotalBalance = _TotalBill - DBGetDecimal(reader("Balance"))
+                    _TotalBalance = _TotalBalance + DBGetDecimal(reader("Balance"))
 
                 End With
 
@@ -313,7 +313,7 @@ Partial Public Class frmFullPaymentCopy
                     _TotalBill = _TotalBill + DBGetDecimal(reader("feedue"))
                     _TotalPaid = _TotalPaid + DBGetDecimal(reader("AmountPaid"))
                     _TotalBursary = _TotalBursary + DBGetDecimal(reader("bursary"))
-                    _TotalBalance = _TotalBill - DBGetDecimal(reader("Balance"))
+                    _TotalBalance = _TotalBalance + DBGetDecimal(reader("Balance"))
 
                 End With
 
