@@ -300,6 +300,7 @@ Partial Public Class frmFullPaymentCopy
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim strError As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
+            SendEmail(strError)
 
             If rdrStudent IsNot Nothing Then
                 rdrStudent.Close()
@@ -370,6 +371,7 @@ Partial Public Class frmFullPaymentCopy
     Private Sub cboacadyear_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboacadyear.SelectedIndexChanged
         cboterm.Enabled = True
         chkNoFee.Enabled = True
+        If cboacadyear.SelectedIndex = -1 Then Exit Sub
         ' The grid only reloads once a term is also chosen. A selected class adds the class
         ' filter.
         If cboterm.Text <> String.Empty Then
@@ -386,6 +388,7 @@ Partial Public Class frmFullPaymentCopy
         cboStatus.Enabled = False
         cboSelectClass.Enabled = True
         chkNoFee.Enabled = True
+        If cboterm.SelectedIndex = -1 Then Exit Sub
         If cboSelectClass.SelectedIndex <> -1 Then
             GetTermPayment("Filter")
         Else
@@ -531,6 +534,7 @@ Partial Public Class frmFullPaymentCopy
                     _TotalBill = _TotalBill + General.DBGetDecimal(rdrStudentList("feedue"))
                     _TotalPaid = _TotalPaid + General.DBGetDecimal(rdrStudentList("AmountPaid"))
                     _TotalBursary = _TotalBursary + General.DBGetDecimal(rdrStudentList("bursary"))
+                    _TotalBalance = _TotalBalance + CType(.Cells(7).Value, Decimal)
                 End With
 
                 dgvArrears.Rows.Add(row)
@@ -595,7 +599,6 @@ Partial Public Class frmFullPaymentCopy
             chkNoFee.Checked = False
             chkNoFee.Enabled = False
         Else
-            chkNoFee.Enabled = False
             cboacadyear.Enabled = True
             cboacadyear.SelectedIndex = -1
             cboterm.Enabled = False
@@ -606,6 +609,7 @@ Partial Public Class frmFullPaymentCopy
             cboStatus.SelectedIndex = -1
             chkShow.Enabled = False
             dgvArrears.Columns("colBursary").Width = 100
+            chkNoFee.Enabled = False
         End If
     End Sub
 
