@@ -64,6 +64,7 @@ Public Class frmGradeSystem
 
         Catch ex As Exception
             Call TransactionRollback()
+            MsgBox("Grade System table could not be updated: " & ex.Message)
         End Try
 
     End Sub
