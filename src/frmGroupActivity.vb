@@ -33,7 +33,7 @@ Public Class frmGroupActivity
             Do While rsActivity.Read
 
                 ' SaveFormData reads the activity ID back from this text as whatever follows the
-                ' first ">", so this "FullName > ID" format must stay in step with it.
+                ' last ">", so this "FullName > ID" format must stay in step with it.
                 activityname = rsActivity.Item("FullName") & " > " & rsActivity.Item("ID")
                 lsbPermissions.Items.Add(New ListItemData(activityname, rsActivity.Item("ID")))
             Loop
@@ -197,11 +197,11 @@ Public Class frmGroupActivity
 
 
                 ' For example, an item "Fees > 12" splits into "Fees " and " 12", and Trim turns
-                ' part(1) into ID 12.
+                ' the last part into ID 12.
                 part = lsbPermissions.CheckedItems(counter).ToString.Split(">"c)
 
-                'trim out the spaces from the string values and convert part (1) to activity ID
-                activityID = Trim(part(1))
+                'trim out the spaces from the string values and convert the last part to activity ID
+                activityID = Trim(part(part.Length - 1))
 
                 ' Rows are rebuilt from scratch: the DELETE above drops unchecked activities, and
                 ' one row is inserted per checked item. With nothing checked, the group ends with
@@ -266,6 +266,7 @@ Public Class frmGroupActivity
         End If
 
         If Not Me.SaveFormData Then
+            MsgBox("Permission not updated", MsgBoxStyle.Exclamation, "ElneTec")
         End If
 
     End Sub
