@@ -61,6 +61,9 @@ Public Class frmHireBus
 L0:
         General.GeneralError("frmHireBus.GetDetails()", Err.GetException)
         On Error Resume Next
+        If Not objreader Is Nothing Then objreader.Close()
+        objreader = Nothing
+        btnSave.Enabled = False
     End Sub
 
     Private Sub ClearControls()
