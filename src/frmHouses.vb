@@ -32,7 +32,7 @@ Public Class frmHouses
                 mytextBox = New TextBox
                 myLabel = New Label
                 ' The first box is placed at a fixed height, below the group box.
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     mytextBox.Top = 100
                     mytextBox.TabIndex = 0
                 Else
@@ -255,7 +255,7 @@ DiaErr1:
                         General.ExecuteSQLReturn(SQL)
                         ' The new ID is found again by its trimmed name, so the name is the only
                         ' link between the insert and the stored ID.
-                        SQL = "SELECT ID from HOUSE where housename=" & General.DBText(Trim(Me.Controls.Item(i).Text))
+                        SQL = "SELECT MAX(ID) from HOUSE where housename=" & General.DBText(Trim(Me.Controls.Item(i).Text))
                         intID = General.ExecuteSQLReturn(SQL)
                         General.ActiveID(lngIndex) = intID
                         lngIndex += 1
@@ -344,7 +344,9 @@ DiaErr1:
         Dim aTextBox As TextBox
         Try
             aTextBox = Me.ActiveControl
-            If Not (aTextBox Is Nothing) Then aTextBox.ClearUndo()
+            If Not (aTextBox Is Nothing) Then
+                If aTextBox.CanUndo Then aTextBox.Undo()
+            End If
         Catch
         End Try
     End Sub
