@@ -340,7 +340,7 @@ Public Class frmIncomeExpenditure
             End With
             Me.dgvGeneralLedger.Rows.Add(objTotalRev)
         Catch ex As Exception
-            ' Errors are only logged and emailed. The user sees no message, and the grid keeps
+            ' Errors are logged and emailed, and the user is warned. The grid keeps
             ' whatever rows were added before the failure.
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim exceptionMessage As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
@@ -349,6 +349,7 @@ Public Class frmIncomeExpenditure
                 dbRead.Close()
                 dbRead = Nothing
             End If
+            MsgBox("Income could not be fully loaded. The totals shown may be incomplete.", MsgBoxStyle.Exclamation, "ElneTec")
         End Try
     End Sub
 
@@ -363,9 +364,9 @@ Public Class frmIncomeExpenditure
         Dim bolSetTitle As Boolean = True
         Try
 
-            ' Only an empty filter lists every expense. A category other than the two fee filters
+            ' Only an empty filter or "All" lists every expense. A category other than the two fee filters
             ' lists no expense rows, leaving only the totals.
-            If cboFilter.Text = String.Empty Then
+            If cboFilter.Text = String.Empty Or cboFilter.Text = "All" Then
                 strSQL = "SELECT * FROM vwExpenditure WHERE (DateofExpense BETWEEN " & General.DBDate(Me.dtpStartDate.Value) & " AND " & General.DBDate(Me.dtpEndDate.Value) & ") ORDER BY DateofExpense ASC"
                 dbRead = CreateReader(strSQL)
                 While dbRead.Read
@@ -583,7 +584,7 @@ Public Class frmIncomeExpenditure
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles tsbPrint.Click
         ' The save runs before the viewer opens, so the print table holds the grid rows as
         ' currently shown.
-        SaveFormDataForPrint()
+        If Not SaveFormDataForPrint() Then Return
         ReportBuiltinViewer.Tag = "IncomeExpenditure"
         ReportBuiltinViewer.Show()
     End Sub
@@ -609,6 +610,7 @@ Public Class frmIncomeExpenditure
             Return True
         Catch ex As Exception
             General.TransactionRollback()
+            Me.Cursor = Cursors.Default
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim exceptionMessage As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             General.SendEmail(exceptionMessage)
@@ -648,7 +650,7 @@ Public Class frmIncomeExpenditure
     Private Sub btnPrint_Click_1(sender As Object, e As EventArgs) Handles btnPrint.Click
         ' The save runs before the viewer opens, so the print table holds the grid rows as
         ' currently shown.
-        SaveFormDataForPrint()
+        If Not SaveFormDataForPrint() Then Return
         ReportBuiltinViewer.Tag = "IncomeExpenditure"
         ReportBuiltinViewer.Show()
     End Sub
