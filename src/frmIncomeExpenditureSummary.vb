@@ -11,6 +11,7 @@ Public Class frmIncomeExpenditureSummary
     ''' surplus/deficit row uses stale or partial income.
     ''' </summary>
     Private TotalExpenditure, TotalRevenue As Decimal
+    Private blnIncomeFailed As Boolean
 
     Private Sub frmCashBook_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -39,6 +40,7 @@ Public Class frmIncomeExpenditureSummary
     Private Sub ClearDataGridViewContent()
         TotalExpenditure = 0
         TotalRevenue = 0
+        blnIncomeFailed = False
         Try
             dgvGeneralLedger.Visible = True
             If dgvGeneralLedger.RowCount > 0 Then
@@ -381,6 +383,7 @@ Public Class frmIncomeExpenditureSummary
             Dim exStr As String
             exStr = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
             SendEmail(exStr)
+            blnIncomeFailed = True
             If objDataReader IsNot Nothing Then
                 objDataReader.Close()
                 objDataReader = Nothing
@@ -396,12 +399,13 @@ Public Class frmIncomeExpenditureSummary
         Dim dclExpenditure As Decimal
         Dim dclVariance As Decimal
 
+        If blnIncomeFailed Then Return
         Try
-            ' Expense rows depend on the filter text. An empty filter lists every category,
+            ' Expense rows depend on the filter text. An empty filter or "All" lists every category,
             ' "Feeding Fee" lists only 'Feeding Service', and "Transportation Fee" lists only 'Bus
-            ' Service'. Any other filter, "All" included, adds no expense rows, so Total
-            ' Expenditure and the variance rest on income alone.
-            If cboFilter.Text = String.Empty Then
+            ' Service'. Any other filter adds no expense rows, so Total Expenditure and the
+            ' variance rest on income alone.
+            If cboFilter.Text = String.Empty Or cboFilter.Text = "All" Then
                 ' The CASE gives these four categories 1 to 4 and every other category NULL.
                 ' Sorted descending, SQL Server puts NULLs last, so the order is Salaries, Ssnit,
                 ' 2nd Tier, Ghana Revenue Authority, then the rest in no fixed order. Renaming a
@@ -631,7 +635,7 @@ Public Class frmIncomeExpenditureSummary
 
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrint.Click
         ' Both print buttons write the same table and differ only in the Tag handed to the viewer.
-        SaveFormDataForPrint()
+        If Not SaveFormDataForPrint() Then Return
 
         My.Forms.ReportBuiltinViewer.Tag = "IncomeExpenditure"
         My.Forms.ReportBuiltinViewer.Show()
@@ -678,6 +682,7 @@ Public Class frmIncomeExpenditureSummary
             Return True
         Catch ex As Exception
             TransactionRollback()
+            Cursor = Cursors.Default
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim exStr As String
             exStr = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
@@ -686,7 +691,7 @@ Public Class frmIncomeExpenditureSummary
         End Try
     End Function
     Private Sub btnPrint_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
-        SaveFormDataForPrint()
+        If Not SaveFormDataForPrint() Then Return
 
         My.Forms.ReportBuiltinViewer.Tag = "IncomeExpenditureSummary"
         My.Forms.ReportBuiltinViewer.Show()
