@@ -252,9 +252,9 @@ DoError:
 
                         ExecuteSQLReturn(SQL)
 
-                        ' The new ID is read back by CategoryName, so this relies on the name
-                        ' matching the row just inserted.
-                        SQL = "SELECT ID from tblIncomeType where CategoryName=" & DBText(Trim(Controls(i).Text))
+                        ' The new ID is read back by CategoryName, taking the highest ID so the
+                        ' row just inserted is returned even when the name already exists.
+                        SQL = "SELECT MAX(ID) from tblIncomeType where CategoryName=" & DBText(Trim(Controls(i).Text))
 
                         NewID = ExecuteSQLReturn(SQL)
                         ActiveID(cnt) = NewID
@@ -356,8 +356,8 @@ DoError:
         Try
             Dim txb As TextBox = Me.ActiveControl
             If Not txb Is Nothing Then
-                ' ClearUndo empties the box's undo buffer, so a later Undo has nothing to restore.
-                txb.ClearUndo()
+                ' A TextBox keeps one undo step, and undoing again reverses the last Undo.
+                If txb.CanUndo Then txb.Undo()
             End If
 
         Catch
