@@ -46,10 +46,8 @@ Public Class frmIndividualAttendance
 
             rdData = CreateReader(strSQL)
 
-            ' The grid is cleared only when the query returns at least one row.
-            If rdData.HasRows = True Then
-                dgvAttendance.Rows.Clear()
-            End If
+            ' The grid is cleared before the rows for this student are added.
+            dgvAttendance.Rows.Clear()
             Do While rdData.Read()
                 Dim NewRow As New DataGridViewRow
                 ' Builds cells from the grid's own columns, so indexes 0 to 5 follow the order
@@ -119,6 +117,7 @@ Public Class frmIndividualAttendance
         Loop
         rdData.Close()
         rdData = Nothing
+        Exit Sub
 
 L0:     GeneralError("Get Student in Class.EditStudentInfo", Err.GetException)
 
