@@ -56,12 +56,13 @@ Public Class frmIssueReport
             dr = CreateReader(strSQL)
             While dr.Read
                 ' SUM returns NULL when no row falls in the range, and that reads as an empty
-                ' string here. In that case the button keeps whatever total an earlier search left
-                ' on it.
+                ' string here. In that case the button shows a zero total.
                 If dr("TotalRevenue").ToString <> String.Empty Then
                     ' The "N" format with the invariant culture gives comma grouping and two
                     ' decimals, so 12345.5 shows as "12,345.50" on any machine.
                     btnTotalRevenue.Text = CDbl(dr("TotalRevenue")).ToString("N", CultureInfo.InvariantCulture)
+                Else
+                    btnTotalRevenue.Text = 0.0R.ToString("N", CultureInfo.InvariantCulture)
                 End If
             End While
             dr.Close() : dr = Nothing
