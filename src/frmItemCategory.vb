@@ -92,6 +92,9 @@ Public Class frmItemCategory
 
 
 
+        If dgvItemCategory.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         If String.IsNullOrEmpty(dgvItemCategory.CurrentRow.Cells(2).Value) Then
             Exit Sub
         End If
