@@ -34,7 +34,7 @@ Public Class frmItemCategoryForm
         ' No matching row leaves the name cleared; with several rows, the last one wins.
         While reader.Read()
 
-            rtbCategory.Text = reader!Name.ToString
+            rtbCategory.Text = reader!CategoryName.ToString
             ' The stored isshow value is shown only if it matches a list item, "Yes" or "No".
             cboActive.Text = reader!isshow.ToString
 
