@@ -13,10 +13,9 @@ Public Class frmItemType
 
     Private Sub DataGridView1_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvType.CellContentDoubleClick
         ' Option Compare Text makes this column-name check case-insensitive.
+        ' The edit dialog for colID is opened by dgvType_CellDoubleClick, which also fires here.
         If dgvType.Columns(e.ColumnIndex).Name = "colID" Then
             lblID.Text = dgvType.CurrentRow.Cells(0).Value
-            frmItemTypeForm.Tag = "edit"
-            frmItemTypeForm.ShowDialog()
         End If
         If dgvType.Columns(e.ColumnIndex).Name = "colCategory" Then
             lblID.Text = dgvType.CurrentRow.Cells(0).Value
@@ -42,6 +41,7 @@ Public Class frmItemType
     ''' The hidden lblID carries the selected row's ID, and Tag sets the dialog's mode.
     ''' </summary>
     Private Sub btnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
+        If dgvType.CurrentRow Is Nothing Then Exit Sub
         lblID.Text = dgvType.CurrentRow.Cells(0).Value
         frmItemTypeForm.Tag = "edit"
         frmItemTypeForm.ShowDialog()
@@ -54,6 +54,7 @@ Public Class frmItemType
     ''' the selected row has an empty ID.
     ''' </summary>
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
+        If dgvType.CurrentRow Is Nothing Then Exit Sub
         If String.IsNullOrEmpty(dgvType.CurrentRow.Cells(0).Value) Then Exit Sub
         Dim answer As Integer
         ' Cells(1) is the Category column, so the prompt names the category, not the type.
@@ -101,6 +102,7 @@ Public Class frmItemType
             Me.Cursor = Cursors.Default
         Catch ex As Exception
             ' Load errors are logged and e-mailed rather than shown to the user.
+            Me.Cursor = Cursors.Default
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             If rst IsNot Nothing Then
                 rst.Close()
@@ -114,6 +116,7 @@ Public Class frmItemType
     End Sub
 
     Private Sub dgvType_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvType.CellDoubleClick
+        If e.ColumnIndex < 0 Then Exit Sub
         If dgvType.Columns(e.ColumnIndex).Name = "colID" Then
             lblID.Text = dgvType.CurrentRow.Cells(0).Value
             frmItemTypeForm.Tag = "edit"
