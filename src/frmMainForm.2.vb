@@ -349,9 +349,13 @@ Partial Public Class frmMainForm
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
 
         ' This is the same default instance that the Update Database menu opens with Show. If that
-        ' window is already visible, ShowDialog throws InvalidOperationException, because a
-        ' visible form cannot be made modal.
-        frmUpdateDB.ShowDialog()
+        ' window is already visible, it is brought forward instead, because a visible form cannot
+        ' be made modal.
+        If frmUpdateDB.Visible Then
+            frmUpdateDB.Activate()
+        Else
+            frmUpdateDB.ShowDialog()
+        End If
 
     End Sub
 
