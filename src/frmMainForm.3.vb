@@ -336,7 +336,7 @@ Partial Public Class frmMainForm
     Private Sub FineMotorSkillsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FineMotorSkillsToolStripMenuItem.Click
         If Not General.SecurityProfile(35) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Fine Motor Skills"
-        Stage = "KG 2"
+        Stage = "KG 1"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
         ListEditRecords = Nothing
     End Sub
