@@ -50,6 +50,7 @@ Public Class frmMaintenance
         Next item
 
         cboRegNo.Text = strRegNo
+        Exit Sub
 
 ProcError:
         GeneralError("frmCategoryForm.GetDetails()", Err.GetException())
