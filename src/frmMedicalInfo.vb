@@ -180,9 +180,8 @@ Error_Renamed:
         Dim newid As Integer = -1
 
         ' Upper bound Value - 1 gives one slot per text box, e.g. Value 3 gives indexes 0 to 2.
-        ' With Value 0 the array is empty, and the next line throws before the error handler is
-        ' set.
-        ReDim General.ActiveID(CInt(NumericUpDown1.Value - 1))
+        ' With Value 0 one slot is still kept, so slot 0 can hold the -1 for no saved entries.
+        ReDim General.ActiveID(Math.Max(0, CInt(NumericUpDown1.Value - 1)))
         General.ActiveID(0) = -1
 
         On Error GoTo Error_Renamed
@@ -202,8 +201,8 @@ Error_Renamed:
                         General.DBText(Trim(Me.Controls.Item(i).Text)) & ")"
                         General.ExecuteSQLReturn(sql)
 
-                        sql = "SELECT ID from medicalinfo where otherinfo=" & _
-                        General.DBText(Me.Controls.Item(i).Text)
+                        sql = "SELECT MAX(ID) from medicalinfo where otherinfo=" & _
+                        General.DBText(Trim(Me.Controls.Item(i).Text))
 
                         newid = General.ExecuteSQLReturn(sql)
                         ' The counter advances only for saved boxes, so the IDs are packed from
@@ -304,9 +303,10 @@ Error_Renamed:
             'try catch errors.
             control = ActiveControl
             If control IsNot Nothing Then
-                ' ClearUndo discards the undo buffer, so Undo cannot revert edits made before
-                ' this.
-                control.ClearUndo()
+                ' Undo on a TextBox toggles, so calling it after an Undo reapplies the undone edit.
+                If control.CanUndo = True Then
+                    control.Undo()
+                End If
             End If
         Catch
         End Try
@@ -363,7 +363,7 @@ Error_Renamed:
                         ' Moving the caret to the end collapses the selection, so Paste inserts
                         ' after it instead of replacing it. Start 2 with length 3 puts the caret
                         ' at 5.
-                        control.SelectionStart = control.SelectionStart + control.SelectionLength
+                        control.Select(control.SelectionStart + control.SelectionLength, 0)
                     End If
                 End If
                 control.Paste()
@@ -417,7 +417,7 @@ Error_Renamed:
 
                 ' Pairs are added text box first, then label, so Count - 2 is always the last text
                 ' box. Each new box sits 25 below it, e.g. tops 100, 125, 150.
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     txtMinfo.Top = 100
                     txtMinfo.TabIndex = 0
 
@@ -447,8 +447,12 @@ Error_Renamed:
         Else
             'remove last two controls (label, textbox)
             For i = Me.Controls.Count - 1 To Me.Controls.Count - 2 * (numtextboxes - NumericUpDown1.Value) Step -2
-                Me.Controls.Remove(Me.Controls.Item(i))
-                Me.Controls.Remove(Me.Controls.Item(i - 1))
+                Dim removedLabel As Control = Me.Controls.Item(i)
+                Dim removedBox As Control = Me.Controls.Item(i - 1)
+                Me.Controls.Remove(removedLabel)
+                Me.Controls.Remove(removedBox)
+                removedLabel.Dispose()
+                removedBox.Dispose()
             Next
         End If
 
