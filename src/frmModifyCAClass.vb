@@ -78,8 +78,10 @@ Public Class frmModifyCAClass
             If dgvCAClass.CurrentCell.ColumnIndex.ToString = 6 Then
                 ' The combo holds class names only, so the ID is looked up again by name.
                 Dim id As Int16 = GetClassID(dgvCAClass.CurrentRow.Cells(6).Value)
-                Dim sql As String = "update ContinuousAssessment set Class=" & DBNum(id) & " where id= " & DBNum(dgvCAClass.CurrentRow.Cells(1).Value)
-                General.ExecuteSQL(sql)
+                If id <> -1 Then
+                    Dim sql As String = "update ContinuousAssessment set Class=" & DBNum(id) & " where id= " & DBNum(dgvCAClass.CurrentRow.Cells(1).Value)
+                    General.ExecuteSQL(sql)
+                End If
             End If
         End If
     End Sub
@@ -101,11 +103,12 @@ Public Class frmModifyCAClass
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim body As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
+            General.SendEmail(body)
             If Not myreader Is Nothing Then
                 myreader.Close()
                 myreader = Nothing
             End If
-            Return id
+            Return -1
         End Try
 
     End Function
