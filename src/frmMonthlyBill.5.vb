@@ -307,6 +307,7 @@ Partial Public Class frmMonthlyBill
             ' Rollback runs first, so the transaction is closed before the modal message box
             ' appears. Logging and the e-mail run only after the user dismisses the box.
             TransactionRollback()
+            Me.Cursor = Cursors.Default
             ' The message tells the user nothing was committed. That holds only because the
             ' rollback above runs before it.
             MsgBox("An error occurred when saving Billing info, no data has committed to the Database. Please try again", vbInformation, "ElneTec")
