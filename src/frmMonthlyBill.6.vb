@@ -51,6 +51,7 @@ Partial Public Class frmMonthlyBill
             General.TransactionCommit()
 
             Cursor = Cursors.Default
+            Return True
 
 
         Catch ex As Exception
@@ -199,9 +200,10 @@ Partial Public Class frmMonthlyBill
 
     Private Sub tsbPrint_Click(sender As Object, e As EventArgs) Handles tsbPrint.Click
         ' The report reads PrintStudentBill, so the table is filled before the viewer opens.
-        SaveFormDataForPrint()
-        ReportBuiltinViewer.Tag = "StudentBillReport"
-        ReportBuiltinViewer.Show()
+        If SaveFormDataForPrint() Then
+            ReportBuiltinViewer.Tag = "StudentBillReport"
+            ReportBuiltinViewer.Show()
+        End If
     End Sub
     Private Function SaveFormDataForPrint() As Boolean
         Try
