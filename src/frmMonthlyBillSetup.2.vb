@@ -21,9 +21,11 @@ Partial Public Class frmMonthlyBillSetup
         Dim rd As SqlDataReader = Nothing
         Try
             Dim SQL As String : SQL = "SELECT term1,term2,term3 FROM otherfees WHERE BillMonth=" & DBText(cboSearchMonth.Text) & " AND AcademicYear=" & DBText(cboFindAcademicYear.Text) : rd = CreateReader(SQL)
-            ' Term1 to Term3 are not reset before reading. If no row matches the month and year,
-            ' they keep their values from the previous call. If several rows match, the last row
-            ' read wins.
+            ' Term1 to Term3, the term buttons and TermText are cleared before reading, so that a
+            ' month and year with no matching row shows no term. If several rows match, the last
+            ' row read wins.
+            Term1 = False : Term2 = False : Term3 = False : TermText = ""
+            rdoFirst.Checked = False : rdoSecond.Checked = False : rdoThird.Checked = False
             While rd.Read
                 Term1 = DBGetInteger(rd.Item("term1"))
                 Term2 = DBGetInteger(rd.Item("term2"))
