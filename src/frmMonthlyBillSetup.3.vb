@@ -83,7 +83,7 @@ Partial Public Class frmMonthlyBillSetup
                     feecode = General.DBGetText(FeeDR.Item("feecode"))
                     ' The amount is divided by the rate and rounded to two places through the "N"
                     ' format. For example, 100 at a rate of 3 gives "33.33".
-                    If LevelID <> Ghanaian Then amount = (amount / ExchangeRate).ToString("N", System.Globalization.CultureInfo.InvariantCulture)
+                    If LevelID <> Ghanaian Then amount = Decimal.Parse((amount / ExchangeRate).ToString("N", System.Globalization.CultureInfo.InvariantCulture), System.Globalization.NumberStyles.Number, System.Globalization.CultureInfo.InvariantCulture)
                     ' Each fee is stored as "name|amount|feecode" in the next free column.
                     StudentFeeArray(i, k) = feeName & "|" & amount & "|" & feecode
                     k = k + 1
