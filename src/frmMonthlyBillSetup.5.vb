@@ -171,7 +171,10 @@ Partial Public Class frmMonthlyBillSetup
             TransactionCommit()
 
             Cursor = Cursors.Default
+            Return True
         Catch ex As Exception
+            Cursor = Cursors.Default
+
             'Rollback and end transaction
             TransactionRollback()
 
@@ -433,6 +436,7 @@ Partial Public Class frmMonthlyBillSetup
             strSQL = "update otherfees set isshow=" & DBText(BillSetupDataGridView.CurrentRow.Cells(10).Value) & " where id=" & DBNum(BillSetupDataGridView.CurrentRow.Cells(0).Value)
             DeleteUpdateDataGridView(strSQL)
         End If
+        cnSql.Close()
 
 
     End Sub
@@ -445,9 +449,13 @@ Partial Public Class frmMonthlyBillSetup
 
         cnSql = New SqlConnection(My.Settings.DBConnection)
         cnSql.Open()
-        cmdsql.CommandText = strSql
-        cmdsql.Connection = cnSql
-        cmdsql.ExecuteNonQuery()
+        Try
+            cmdsql.CommandText = strSql
+            cmdsql.Connection = cnSql
+            cmdsql.ExecuteNonQuery()
+        Finally
+            cnSql.Close()
+        End Try
         reloadData()
     End Sub
 
@@ -502,7 +510,7 @@ Partial Public Class frmMonthlyBillSetup
         Try
             Cursor = Cursors.WaitCursor
 
-            strSQL = "SELECT StudentID FROM tblStudentBill WHERE  Term=" & DBText(TermText) & " AND AcademicYear=" & DBText(cboSearchMonth.Text)
+            strSQL = "SELECT StudentID FROM tblStudentBill WHERE  Term=" & DBText(TermText) & " AND AcademicYear=" & DBText(cboFindAcademicYear.Text)
 
             dbReader = CreateReader(strSQL)
             StudentCount = dbReader.HasRows
