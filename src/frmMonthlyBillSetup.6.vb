@@ -258,7 +258,7 @@ PROC_ERR:
         With BillSetupDataGridView
 
             ' Rows with no ID, such as the new row, are ignored.
-            If .CurrentRow.Cells("id").Value.ToString = "" Then
+            If Convert.ToString(.CurrentRow.Cells("id").Value) = "" Then
                 Exit Sub
             End If
 
@@ -336,6 +336,7 @@ PROC_ERR:
 
             lblFeeID.Text = ""
             tsbNew.Enabled = False
+            Return True
         Else
             Return False
         End If
