@@ -336,7 +336,7 @@ Public Class frmMonthlyPaymentHistory
     End Sub
     Private Sub dgvGeneralLedger_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvGeneralLedger.CellClick
         ' Column 9 is the colSave image column, so clicking it saves that row.
-        If dgvGeneralLedger.CurrentCell.ColumnIndex = 9 Then
+        If dgvGeneralLedger.CurrentCell IsNot Nothing AndAlso dgvGeneralLedger.CurrentCell.ColumnIndex = 9 Then
             Try
                 ' All five updates share this transaction. A failure in any of them rolls back the
                 ' rest.
@@ -359,11 +359,15 @@ Public Class frmMonthlyPaymentHistory
                     TransactionCommit()
                     dgvGeneralLedger.Rows.Clear()
                     LoadFees(lblStudentID.Text)
+                Else
+                    TransactionRollback()
                 End If
             Catch ex As Exception
                 ' The update helpers set the wait cursor and may not reset it when they throw.
                 Me.Cursor = Cursors.Default
                 TransactionRollback()
+                MsgBox("The changes could not be saved.", MsgBoxStyle.Critical, "ElneTec")
+                LoadFees(lblStudentID.Text)
                 el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
                 Dim errs As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
                 SendEmail(errs)
@@ -523,6 +527,7 @@ Public Class frmMonthlyPaymentHistory
 
         mysql = "UPDATE Totalbill SET amountpaid =" & DBNum(CStr(NewAmountPaid)) & " where studentid=" & DBText(lblStudentID.Text)
         ExecuteSQL(mysql)
+        Me.Cursor = Cursors.Default
     End Sub
     Private Function UpdateFeePaidDate(ByVal ReceiptNo As String, ByVal PaymentDate As Date) As Boolean
         Dim mySQL As String
