@@ -308,10 +308,10 @@ Partial Public Class frmMonthlyReceiptPreview
             If bytBLOBData IsNot Nothing Then
                 Dim ms As New MemoryStream(bytBLOBData)
 
-                ' Both images come from the same MemoryStream. Image.FromStream needs its stream
-                ' to stay open for as long as the image is in use.
+                ' Each image comes from its own MemoryStream over the same bytes. Image.FromStream
+                ' needs its stream to stay open for as long as the image is in use.
                 picPhoto.Image = Image.FromStream(ms)
-                picDupLogo.Image = Image.FromStream(ms)
+                picDupLogo.Image = Image.FromStream(New MemoryStream(bytBLOBData))
 
             End If
 
