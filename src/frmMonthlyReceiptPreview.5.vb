@@ -20,14 +20,14 @@ Partial Public Class frmMonthlyReceiptPreview
 
             rsBill = General.CreateReader(strSQL2)
 
-            Dim currentValue As Integer
+            Dim currentValue As Decimal
             ' With several matching rows the last one read wins. With none, currentValue stays 0
             ' and the UPDATE below matches no rows either.
             While rsBill.Read
                 Dim result As Object = rsBill.Item("amountpaid")
-                ' CInt rounds the stored decimal to a whole number first, so 120.75 already paid
-                ' plus "30" typed gives 151.
-                currentValue = CInt(General.DBGetDecimal(result))
+                ' The stored decimal is kept with its cents, so 120.75 already paid
+                ' plus "30" typed gives 150.75.
+                currentValue = General.DBGetDecimal(result)
 
             End While
             rsBill.Close()
@@ -43,6 +43,7 @@ Partial Public Class frmMonthlyReceiptPreview
             Cursor = Cursors.Default
             Return True
         Catch ex As Exception
+            Cursor = Cursors.Default
             TransactionRollback()
             If rsBill Is Nothing = False Then
                 rsBill.Close()
@@ -113,6 +114,7 @@ Partial Public Class frmMonthlyReceiptPreview
         ' Create graphic context to drawing area
         g = Me.CreateGraphics
         formSize = Me.Size
+        If formImage IsNot Nothing Then formImage.Dispose()
         formImage = New Bitmap(formSize.Width, formSize.Height, g)
         Dim ig As Graphics = Graphics.FromImage(formImage)
 
@@ -138,6 +140,8 @@ Partial Public Class frmMonthlyReceiptPreview
         g.ReleaseHdc(hdcSource)
 
         ig.ReleaseHdc(ihdcDest)
+        ig.Dispose()
+        g.Dispose()
     End Sub
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Me.Close()
