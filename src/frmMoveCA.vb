@@ -42,8 +42,8 @@ Public Class frmMoveCA
         End Try
     End Sub
     ''' <summary>
-    ''' Copies the chosen term's scores into tempcontinuousassessment, then deletes them from
-    ''' ContinuousAssessment. The copy must come first or the rows are lost.
+    ''' Copies the chosen term's scores into tempcontinuousassessment, then deletes from
+    ''' ContinuousAssessment only the rows that were copied, so rows saved in between stay.
     ''' </summary>
     Private Sub btnMove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMove.Click
 
@@ -56,7 +56,7 @@ Public Class frmMoveCA
             ' same order.
             Dim strSQL As String = "INSERT tempcontinuousassessment SELECT * FROM ContinuousAssessment WHERE (Term =" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & ")"
             ExecuteSQLReturn(strSQL)
-            strSQL = "DELETE FROM ContinuousAssessment WHERE (Term =" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & ")"
+            strSQL = "DELETE FROM ContinuousAssessment WHERE (Term =" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text) & ") AND ID IN (SELECT ID FROM tempcontinuousassessment)"
             ExecuteSQLReturn(strSQL)
             MsgBox("Move completed successfully", vbOKOnly + vbInformation, "ElneTec")
 
@@ -71,7 +71,7 @@ Public Class frmMoveCA
     End Sub
 
     ''' <summary>
-    ''' Closes and reopens the form's shared connection on every call and leaves it open afterwards.
+    ''' Closes and reopens the form's shared connection on every call and closes it afterwards.
     ''' Only SqlException is caught.
     ''' </summary>
     Sub CreateTable(ByVal sql As String)
@@ -84,6 +84,9 @@ Public Class frmMoveCA
             cmd.ExecuteNonQuery()
         Catch ex As SqlException
             MessageBox.Show(ex.Message.ToString)
+        Finally
+            cmd.Dispose()
+            conn.Close()
         End Try
 
     End Sub
