@@ -32,7 +32,7 @@ Public Class frmNationality
                 Nattextbox = New TextBox
                 Natlabel = New Label
 
-                If NumericUpDown1.Value = 1 Then
+                If I = 0 Then
                     Nattextbox.Top = 100
                     Nattextbox.TabIndex = 0
                 Else
@@ -60,8 +60,12 @@ Public Class frmNationality
             For I = Controls.Count - 1 To Controls.Count - (2 * (cont - CInt(NumericUpDown1.Value))) Step -2
                 ' The label goes first, then its textbox at I - 1, so each pass drops one whole
                 ' pair.
-                Controls.Remove(Controls(I))
-                Controls.Remove(Controls(I - 1))
+                Dim RemovedLabel As Control = Controls(I)
+                Dim RemovedTextbox As Control = Controls(I - 1)
+                Controls.Remove(RemovedLabel)
+                Controls.Remove(RemovedTextbox)
+                RemovedLabel.Dispose()
+                RemovedTextbox.Dispose()
             Next
         End If
         stbSave.Enabled = True
@@ -260,8 +264,8 @@ PROC_ERR:
         Dim strSQL As String, naturalID As Integer = -1
 
         ' One slot per box, indexed from 0; X fills them in the order the boxes appear in
-        ' Controls.
-        ReDim General.ActiveID(CInt(NumericUpDown1.Value - 1))
+        ' Controls. With Value 0 one slot is still kept for the -1 below.
+        ReDim General.ActiveID(Math.Max(0, CInt(NumericUpDown1.Value - 1)))
         General.ActiveID(0) = -1
 
         On Error GoTo ErrHandler
@@ -277,8 +281,8 @@ PROC_ERR:
                         strSQL = "INSERT INTO tblNationality (Nationality)" & " VALUES (" & General.DBText(Trim(Controls(I).Text)) & ")"
 
                         General.ExecuteSQLReturn(strSQL)
-                        strSQL = "SELECT ID from tblNationality where Nationality=" &
-                                General.DBText(CStr(Controls(I).Text))
+                        strSQL = "SELECT MAX(ID) from tblNationality where Nationality=" &
+                                General.DBText(Trim(Controls(I).Text))
                         ' The new record's ID is read back by looking it up by name.
                         naturalID = General.ExecuteSQLReturn(strSQL)
                         ' this returns the id of the new record
@@ -406,9 +410,11 @@ ErrHandler:
         Try
             ctl = ActiveControl
             If ctl IsNot Nothing Then
-                ' This only discards the textbox's undo buffer; it does not reapply an undone
+                ' A TextBox keeps one level of undo, so undoing again reapplies the undone
                 ' edit.
-                ctl.ClearUndo()
+                If ctl.CanUndo Then
+                    ctl.Undo()
+                End If
             End If
         Catch
             ' Swallow the exception
