@@ -193,7 +193,9 @@ Public Class frmPastStudentCummula
                 ' All rows of this reader belong to the one subject SubjectArray(i), so they all
                 ' write into grid row ROW.
                 While rst.Read()
-                    dgvCummulative.Rows.Add(1)
+                    If hasRows = False Then
+                        dgvCummulative.Rows.Add(1)
+                    End If
                     hasRows = rst.HasRows
                     SubjectName = rst.Item("subjectname").ToString
                     dgvCummulative.Rows(ROW).Cells(0).Value = SubjectName
@@ -301,18 +303,18 @@ Public Class frmPastStudentCummula
                                 dgvCummulative.Rows(ROW).Cells(12).Value =
                                     dgvCummulative.Rows(ROW).Cells(9).Value + dgvCummulative.Rows(ROW).Cells(10).Value + dgvCummulative.Rows(ROW).Cells(11).Value
                                 dgvCummulative.Rows(ROW).Cells(12).Value =
-                                    DBGetDecimal(FormatNumber(((dgvCummulative.Rows(ROW).Cells(12).Value / 2) * Percentage) / 100, 2))
+                                    DBGetDecimal(FormatNumber(((dgvCummulative.Rows(ROW).Cells(12).Value / 3) * Percentage) / 100, 2))
                                 dgvCummulative.Rows(ROW).Cells(16).Value =
                                     dgvCummulative.Rows(ROW).Cells(4).Value + dgvCummulative.Rows(ROW).Cells(8).Value + dgvCummulative.Rows(ROW).Cells(12).Value + dgvCummulative.Rows(ROW).Cells(15).Value
                                 dgvCummulative.Rows(ROW).Cells(16).Value =
-                                    DBGetDecimal(FormatNumber(((dgvCummulative.Rows(ROW).Cells(16).Value / 3) * Percentage) / 100, 2))
+                                    DBGetDecimal(FormatNumber(dgvCummulative.Rows(ROW).Cells(16).Value / 3, 2))
                             End If
                             If DBGetText(rst.Item("Term")) = "SECOND TERM" Then
                                 dgvCummulative.Rows(ROW).Cells(10).Value = DBGetDecimal(rst.Item("OverAllTotalPercentage"))
                                 dgvCummulative.Rows(ROW).Cells(12).Value =
                                dgvCummulative.Rows(ROW).Cells(9).Value + dgvCummulative.Rows(ROW).Cells(10).Value + dgvCummulative.Rows(ROW).Cells(11).Value
                                 dgvCummulative.Rows(ROW).Cells(12).Value =
-                                    DBGetDecimal(FormatNumber(((dgvCummulative.Rows(ROW).Cells(12).Value / 2) * Percentage) / 100, 2))
+                                    DBGetDecimal(FormatNumber(((dgvCummulative.Rows(ROW).Cells(12).Value / 3) * Percentage) / 100, 2))
                                 dgvCummulative.Rows(ROW).Cells(16).Value =
                                dgvCummulative.Rows(ROW).Cells(4).Value + dgvCummulative.Rows(ROW).Cells(8).Value + dgvCummulative.Rows(ROW).Cells(12).Value + dgvCummulative.Rows(ROW).Cells(15).Value
                                 dgvCummulative.Rows(ROW).Cells(16).Value =
@@ -344,7 +346,7 @@ Public Class frmPastStudentCummula
                                 dgvCummulative.Rows(ROW).Cells(16).Value =
                                     dgvCummulative.Rows(ROW).Cells(4).Value + dgvCummulative.Rows(ROW).Cells(8).Value + dgvCummulative.Rows(ROW).Cells(12).Value + dgvCummulative.Rows(ROW).Cells(15).Value
                                 dgvCummulative.Rows(ROW).Cells(16).Value =
-                                 DBGetDecimal(FormatNumber((dgvCummulative.Rows(ROW).Cells(16).Value / 3 * Percentage) / 100, 2))
+                                 DBGetDecimal(FormatNumber(dgvCummulative.Rows(ROW).Cells(16).Value / 3, 2))
                             End If
                             If DBGetText(rst.Item("Term")) = "SECOND TERM" Then
                                 dgvCummulative.Rows(ROW).Cells(14).Value = DBGetDecimal(rst.Item("OverAllTotalPercentage"))
@@ -386,7 +388,7 @@ Public Class frmPastStudentCummula
     End Sub
 
     ''' <summary>
-    ''' Fills the AcademicYear slots in the order the reader returns the years. A fifth distinct
+    ''' Fills the AcademicYear slots in year order, earliest first. A fifth distinct
     ''' year would index past slot 3 and throw. The catch logs it, and the first four slots keep
     ''' their values.
     ''' </summary>
@@ -395,7 +397,7 @@ Public Class frmPastStudentCummula
         Dim rst As SqlDataReader
         Dim i As Integer
         Try
-            SQL = "SELECT Distinct RTrim(AcademicYear) AS AcademicYear FROM vwPastStudentCummulative WHERE student_id=" & General.DBText(StudentID)
+            SQL = "SELECT Distinct RTrim(AcademicYear) AS AcademicYear FROM vwPastStudentCummulative WHERE student_id=" & General.DBText(StudentID) & " ORDER BY AcademicYear"
             rst = General.CreateReader(SQL)
 
             While rst.Read
