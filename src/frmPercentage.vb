@@ -21,6 +21,7 @@ Public Class frmPercentage
             Dim sql As String
             Dim dr As SqlDataReader
             lblPercentageID.Text = ""
+            btnSave.Text = "Save"
             dgvPercentage.Rows.Clear()
 
             sql = "SELECT * FROM Percentage"
