@@ -347,8 +347,8 @@ Public Class frmPrintMonthlyBill
 
     ''' <summary>
     ''' Worked example: "2013/2014" has length 9, its last four digits give 2014, and the result is
-    ''' "2012/2013". The 7-character form "2013/14" uses the last two digits and gives "12/13", with
-    ''' two-digit parts. Trailing characters that are not digits make CInt throw.
+    ''' "2012/2013". The 7-character form "2013/14" uses the first four digits and gives "2012/13", in
+    ''' the same form. Characters that are not digits where a year is read make CInt throw.
     ''' </summary>
     Private Function GetCurrentOrPreviousAcademicYear() As String
 
@@ -359,9 +359,9 @@ Public Class frmPrintMonthlyBill
 
             If Len(cboAcademicYear.Text) = 7 Then
 
-                ' take the last two digits of the academic year, subtract 2 for the 1st part and 1 for the 2nd part, e.g. 13/14 gives 12/13
+                ' take the first four digits of the academic year, subtract 1 for the 1st part and keep their last two digits for the 2nd part, e.g. 2013/14 gives 2012/13
 
-                GetCurrentOrPreviousAcademicYear = CInt(Microsoft.VisualBasic.Right(cboAcademicYear.Text, 2)) - 2 & "/" & CInt(Microsoft.VisualBasic.Right(cboAcademicYear.Text, 2)) - 1
+                GetCurrentOrPreviousAcademicYear = CInt(Microsoft.VisualBasic.Left(cboAcademicYear.Text, 4)) - 1 & "/" & Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(cboAcademicYear.Text, 4), 2)
 
             Else
 
@@ -393,7 +393,7 @@ Public Class frmPrintMonthlyBill
 
         'CreateMergeTable inserts all data in temp table and generates the images for bill printing but does not have access to images in student table
 
-        CreateMergeTable() 'merge lump sum and bills into a table used as datasource for the report
+        If Not CreateMergeTable() Then Exit Sub 'merge lump sum and bills into a table used as datasource for the report
 
         UpdateImages() 'this method is called to copy images from student table to temp merge table which could not be done inside CreateMergeTable() method
 
@@ -657,11 +657,13 @@ Public Class frmPrintMonthlyBill
             TransactionCommit()
 
             Me.Cursor = Cursors.Default
+            Return True
 
         Catch ex As Exception
             'if transaction IS NOT commited do not commit the change to the table
 
             TransactionRollback()
+            Me.Cursor = Cursors.Default
 
             MsgBox("An error occurred when creating Billing info, no data has committed to the Database. Please try again", vbInformation, "ElneTec")
 
