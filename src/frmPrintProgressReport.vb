@@ -8,6 +8,7 @@ Imports System.Data.SqlClient
 ''' </summary>
 Public Class frmPrintProgressReport
     Dim el As New ErrorLogger
+    Dim reportFailed As Boolean = False
     Dim ScoreArray(0, 24)
     Private Sub frmSelectReportToPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
@@ -17,9 +18,13 @@ Public Class frmPrintProgressReport
     End Sub
     Private Sub btnPrintReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles btnPrintReport.Click
-        ' GetReport logs and handles its own errors, so this message shows and the form closes
-        ' even when the refresh failed.
+        ' GetReport logs and handles its own errors; when the refresh failed it tells the user
+        ' and the form stays open.
         GetReport()
+        If reportFailed Then
+            reportFailed = False
+            Exit Sub
+        End If
         MsgBox("Report Ready. Open the related word document and print")
         Close()
     End Sub
@@ -78,6 +83,8 @@ Public Class frmPrintProgressReport
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim errmsg As String = (ex.Message + ControlChars.NewLine + ex.StackTrace + ControlChars.NewLine + "Error")
             General.SendEmail(errmsg)
+            reportFailed = True
+            MsgBox("The report could not be prepared: " & ex.Message)
             If Not (reader Is Nothing) Then
                 reader.Close()
                 reader = Nothing
@@ -106,6 +113,8 @@ Public Class frmPrintProgressReport
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim errmsg As String = (ex.Message + ControlChars.NewLine + ex.StackTrace + ControlChars.NewLine + "Error")
+            General.SendEmail(errmsg)
+            MsgBox("The academic years could not be loaded: " & ex.Message)
             If Not (reader Is Nothing) Then
                 reader.Close()
                 reader = Nothing
