@@ -273,6 +273,7 @@ Public Class frmPrintReportSolvoLor
             End If
             If Counter = 20 Then
                 grade20 = rsSettings("grade")
+                Remark20 = rsSettings("Comment")
                 lower20 = rsSettings("lower_range")
                 upper20 = rsSettings("upper_range")
             End If
@@ -359,6 +360,7 @@ CatchError:
             End If
             If (Score >= lower14) And (Score <= upper14) Then
                 TempRemark = Remark14
+                Return TempRemark
             End If
             If (Score >= lower15) And (Score <= upper15) Then
                 TempRemark = Remark15
@@ -607,6 +609,7 @@ CatchError:
                 SQL = "SELECT SubjectName,Totalclassscorepercentage,endoftermscorepercentage,overalltotalpercentage,Program, positions,remark,category,ClassName,FirstName,MiddleNames,LastName,Student_ID FROM vwStudentCA WHERE Class = " & _
                        DBCombo(cboClass) & " AND Student_ID = " & DBText(ScoreArray(inti, 10)) & " AND academicyear = " & DBText(cboAcademicYear.Text) & " AND term = " & DBText(cboTerm.Text) & " order by Student_ID,Category ASC"
                 'Get recordset and loop through it to list all the subject that the student is doing
+                Try
                 rsTmp = CreateReader(SQL)
                 While rsTmp.Read
                     ' IIf evaluates both arguments. A null overall total becomes 0 here, which
@@ -799,7 +802,7 @@ CatchError:
                         'put position in array
                         .SetValue(DBGetText(rsTmp!positions), intCurrentStudent, SubjectCtr + 5)
                         'put remark in array
-                        .SetValue(GetRemark(ScoreArray(intCol, 3)), intCurrentStudent, SubjectCtr + 6)
+                        .SetValue(GetRemark(tempHold), intCurrentStudent, SubjectCtr + 6)
                         .SetValue(DBGetText(rsTmp!FirstName), intCurrentStudent, SubjectCtr + 7)
                         .SetValue(DBGetText(rsTmp!MiddleNames), intCurrentStudent, SubjectCtr + 8)
                         .SetValue(DBGetText(rsTmp!LastName), intCurrentStudent, SubjectCtr + 9)
@@ -820,6 +823,12 @@ CatchError:
                 Me.Cursor = Cursors.Default
                 rsTmp.Close()
                 rsTmp = Nothing
+                Finally
+                    If rsTmp IsNot Nothing Then
+                        rsTmp.Close()
+                        rsTmp = Nothing
+                    End If
+                End Try
             End If
         Next
 
