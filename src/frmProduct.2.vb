@@ -333,9 +333,13 @@ errHandler:
         cboStandardUoM.EndUpdate()
         cboIssueUoM.EndUpdate()
         cboReceivingUoM.EndUpdate()
+        Exit Sub
 errHandler:
         GeneralError("frmProduct.GetCategory", Err.GetException())
         On Error Resume Next
+        cboStandardUoM.EndUpdate()
+        cboIssueUoM.EndUpdate()
+        cboReceivingUoM.EndUpdate()
 
         If rsR IsNot Nothing Then
             rsR.Close()
@@ -431,7 +435,9 @@ errHandler:
         If Me.ofdSelectPhoto.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Image.FromFile keeps the file open while this image is alive, so the file stays
             ' locked.
+            Dim oldImage As Image = picPhoto.Image
             picPhoto.Image = Image.FromFile(Me.ofdSelectPhoto.FileName)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             picPhoto.SizeMode = PictureBoxSizeMode.StretchImage
             picPhoto.BorderStyle = BorderStyle.Fixed3D
             txtFilePath.Text = Me.ofdSelectPhoto.FileName
@@ -454,6 +460,7 @@ errHandler:
         Dim gSmall As Graphics = Graphics.FromImage(bmPhotoSmall)
         gSmall.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
         gSmall.DrawImage(picPhoto.Image, 0, 0, bmPhotoSmall.Width, bmPhotoSmall.Height)
+        gSmall.Dispose()
 
         ' AutoSize makes the picture box take the new 193x103 size.
         picPhoto.SizeMode = PictureBoxSizeMode.AutoSize
