@@ -46,12 +46,14 @@ Partial Public Class frmProduct
             General.TransactionBegin()
             Dim categoryCode As Integer
             Dim con As SqlConnection = New SqlConnection(connectionString)
+            Try
             If txtFilePath.Text <> "" Then
                 ResizeImage(txtFilePath.Text)
                 Dim fp As FileInfo = New FileInfo(My.Settings.ProductPictureFile)
                 Dim s As Stream = fp.OpenRead()
-                Dim b() As Byte = New [Byte](s.Length) {}
+                Dim b() As Byte = New [Byte](s.Length - 1) {}
                 s.Read(b, 0, fp.Length)
+                s.Close()
                 Dim cmd As SqlCommand = New SqlCommand("INSERT INTO tblItems (ItemCode,ItemName,Description,ReceivedDate,CategoryID,Cost,sellingprice,Picture,Type,Remarks) VALUES (@txtItemCode,@txtItemName,@rtbDescription,@Date,@cboCategory,@txtCost,@txtSellingPrice,@PicPath,@cboType,@Remarks)", con)
                 Dim pitem As SqlParameter = New SqlParameter("@txtItemCode", SqlDbType.VarChar, 50)
                 pitem.Value = txtItemCode.Text
@@ -120,8 +122,10 @@ Partial Public Class frmProduct
                 con.Open()
                 cmd.ExecuteNonQuery()
             End If
+            Finally
             con.Close()
             con.Dispose()
+            End Try
             SQL = "INSERT INTO tblStorageInfo (ReorderPoint,ReorderQty,ItemCode) VALUES (" & General.DBText(nudReorderLevel.Text) & ", " & General.DBText(nudReorderQty.Text) & ", " & General.DBText(txtItemCode.Text) & ")"
             General.ExecuteSQLReturn(SQL)
             SQL = "INSERT INTO tblItemUoM(ItemCode,StandardUoM,ShipUoM,ReceiveUoM) VALUES (" & General.DBText(txtItemCode.Text) & ", " & General.DBCombo(cboStandardUoM) & ", " & General.DBCombo(cboIssueUoM) & ", " & General.DBCombo(cboReceivingUoM) & ")"
@@ -268,7 +272,7 @@ Partial Public Class frmProduct
     Private Function ValidateOpenBalance(ByVal ItemCode As String) As Boolean
         Dim reader As SqlDataReader
         Dim SQL As String
-        SQL = "SELECT * FROM tblBalances WHERE ItemCode=" & General.DBText(ItemCode)
+        SQL = "SELECT * FROM tblBalances WHERE ItemCode=" & General.DBText(ItemCode) & " AND Year=" & General.DBNum(Today.Year)
         reader = CreateReader(SQL)
         ValidateOpenBalance = reader.HasRows
         reader.Close()
