@@ -106,8 +106,9 @@ Partial Public Class frmProduct
             Dim info As String
             info = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(info)
-            ' Nothing converts to 0 for a Decimal, so a failed read looks the same as zero stock.
-            Return Nothing
+            ' The error is passed on so that a failed read is not taken as zero stock.
+            Me.Cursor = Cursors.Default
+            Throw
         End Try
     End Function
 
@@ -343,7 +344,8 @@ ErrorHandler:
                     .Cells(3).Value = RecDate.ToShortDateString
                     .Cells(4).Value = DBGetText(objReader.Item("Status"))
                     .Cells(5).Value = DBGetInteger(objReader.Item("Quantity"))
-                    .Cells(6).Value = DBGetInteger(objReader.Item("TotalAmount"))
+                    .Cells(6).Value = DBGetDecimal(objReader.Item("UnitPrice"))
+                    .Cells(7).Value = DBGetDecimal(objReader.Item("TotalAmount"))
 
                 End With
                 X = X + 1
@@ -731,15 +733,15 @@ ErrorHandler:
         Dim strType As String
         Dim lngCount As Long
 
-        ' A category of one character, or a type shorter than three characters, makes Substring
-        ' throw. For example, "Tools" gives "Too", and type "Kit" gives "Kit".
+        ' A category of one character makes Substring throw. For example, "Tools" gives "Too",
+        ' and type "Kit" gives "Kit".
         If cboCategory.Text.Length < 3 Then
             strCat = cboCategory.Text.Substring(0, 2)
         Else
             strCat = cboCategory.Text.Substring(0, 3)
         End If
         If cboType.Text.Length < 4 Then
-            strType = cboType.Text.Substring(0, 3)
+            strType = cboType.Text
         Else
             strType = cboType.Text.Substring(0, 4)
         End If
@@ -761,20 +763,31 @@ ErrorHandler:
         UncheckAllVendors(False)
         ClearDataGridViewContent()
 
+        Try
         strSQL = "SELECT * FROM tblVendorItems WHERE ItemCode=" & DBText(lblItemCodeID.Text)
 
         objReader = CreateReader(strSQL)
         Do While objReader.Read
             With lsbVendor
                 ' lsbVendor must hold items equal to the integer VendorID. An unmatched ID gives
-                ' IndexOf -1, SetItemChecked then throws, and with no handler here the exception
-                ' reaches the caller.
+                ' IndexOf -1, SetItemChecked then throws, and the throw is caught below.
                 .SetItemChecked(lsbVendor.Items.IndexOf(DBGetInteger(objReader.Item("VendorID"))), True)
             End With
         Loop
 
         objReader.Close()
         objReader = Nothing
+
+        Catch ex As Exception
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            If Not objReader Is Nothing Then
+                objReader.Close()
+                objReader = Nothing
+            End If
+            Dim info As String
+            info = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
+            SendEmail(info)
+        End Try
 
     End Sub
 
@@ -801,6 +814,10 @@ ErrorHandler:
 
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            If Not objReader Is Nothing Then
+                objReader.Close()
+                objReader = Nothing
+            End If
 
             Dim info As String
             info = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
