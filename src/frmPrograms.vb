@@ -174,7 +174,7 @@ ErrLabel:
             For index = myCount To NumericUpDown1.Value - 1
                 MyText = New TextBox
                 MyLabel = New Label
-                If NumericUpDown1.Value = 1 Then
+                If index = 0 Then
                     MyText.Top = 130     'change the number to specify the start place 
                     MyText.TabIndex = 0
                 Else
@@ -229,7 +229,7 @@ ErrLabel:
                         ' General.DBText rather than concatenated raw.
                         SQL = "INSERT INTO programs (program_name) VALUES (" & General.DBText(Trim(Me.Controls(index).Text)) & ")"
                         Call General.ExecuteSQLReturn(SQL)
-                        SQL = "SELECT ID from programs where program_name=" & General.DBText(Me.Controls(index).Text)
+                        SQL = "SELECT MAX(ID) from programs where program_name=" & General.DBText(Trim(Me.Controls(index).Text))
                         ProgramID = General.ExecuteSQLReturn(SQL)
                         General.ActiveID(j) = ProgramID
                         j = j + 1
@@ -340,9 +340,10 @@ ErrLabel:
             txt = Me.ActiveControl
             If Not txt Is Nothing Then
                 With txt
-                    ' ClearUndo only empties the text box undo buffer, so a later Undo has nothing
-                    ' to restore.
-                    .ClearUndo()
+                    ' A text box Undo called right after an Undo reapplies the undone change.
+                    If .CanUndo Then
+                        .Undo()
+                    End If
                 End With
             End If
         Catch
