@@ -38,7 +38,7 @@ Public Class frmProgressReport
                 txtCtl = New TextBox()
                 lblCtl = New Label()
 
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     txtCtl.Top = 100
                     txtCtl.TabIndex = 0
                 Else
@@ -263,7 +263,7 @@ ErrHandler:
         Dim newid As Integer = -1
 
         ' Resizes ActiveID to hold one entry per requested remark. Resetting slot 0 to -1 means
-        ' the insert branch below always runs.
+        ' the insert branch below always runs; a save that failed part-way was rolled back.
         ReDim ActiveID(CInt(NumericUpDown1.Value - 1))
         ActiveID(0) = -1
 
@@ -271,6 +271,7 @@ ErrHandler:
         On Error GoTo ErrHandler
 
         Cursor = Cursors.WaitCursor
+        TransactionBegin()
 
         'set recordid for new record, to prevent duplicated creation of record
 
@@ -292,7 +293,7 @@ ErrHandler:
                         ExecuteSQLReturn(SQLText)
 
                         ' The new row's ID is read back by matching its remark text.
-                        SQLText = "SELECT ID from tblProgressReport where Remark_Data=" & DBText(Controls(i).Text)
+                        SQLText = "SELECT MAX(ID) from tblProgressReport where Remark_Data=" & DBText(Trim(Controls(i).Text))
                         newid = ExecuteSQLReturn(SQLText)
 
                         ActiveID(k) = newid
@@ -307,6 +308,7 @@ ErrHandler:
         End If
 
 
+        TransactionCommit()
         Cursor = Cursors.Default
         SaveFormData = True
 
@@ -314,6 +316,7 @@ ErrHandler:
         Exit Function
 
 ErrHandler:
+        TransactionRollback()
         Cursor = Cursors.Default
         GeneralError("frmRemark.SaveFormData", Err.GetException)
         SaveFormData = False
@@ -408,7 +411,9 @@ ErrHandler:
         Try
             Dim ctl As TextBox = CType(Me.ActiveControl, TextBox)
             If ctl IsNot Nothing Then
-                ctl.ClearUndo()
+                If ctl.CanUndo = True Then
+                    ctl.Undo()
+                End If
             End If
         Catch
         End Try
@@ -455,6 +460,7 @@ ErrHandler:
                 If ctl.SelectionLength > 0 Then
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.No Then
                         ctl.SelectionStart = ctl.SelectionStart + ctl.SelectionLength
+                        ctl.SelectionLength = 0
                     End If
                 End If
                 ctl.Paste()
