@@ -182,7 +182,10 @@ Public Class frmPromote
             ' old tables before their live rows are deleted, since the deletion removes the rows
             ' the copy selects from.
             If (ClassName = "Old Student" Or ClassName = "Old Students") Then
-                MoveFormData()
+                If Not MoveFormData() Then
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
+                End If
                 DeleteRecordFormStudent()
             Else
                 Dim strSQL As String
@@ -391,7 +394,7 @@ Error_Handler:
         Dim Reader As SqlClient.SqlDataReader
         Dim blnStudentExist As Boolean = False
         Try
-            If (Not cboToClass.Text.ToUpper = "Old Student".ToUpper Or Not cboToClass.Text.ToUpper = "Old Students".ToUpper) Then
+            If (Not cboToClass.Text.ToUpper = "Old Student".ToUpper And Not cboToClass.Text.ToUpper = "Old Students".ToUpper) Then
 
                 strSQL = "SELECT Student_ID FROM Student WHERE Class=" & DBCombo(cboToClass)
                 Reader = CreateReader(strSQL)
