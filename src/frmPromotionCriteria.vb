@@ -169,6 +169,11 @@ Public Class frmPromotionCriteria
 
             Cursor = Cursors.WaitCursor
 
+            ' Saving replaces the class's earlier criteria.
+            Dim cmdDelete As New SqlCommand("DELETE FROM tblpromotecriteria WHERE class=@class", HyperplusDB, HoldTransaction)
+            cmdDelete.Parameters.AddWithValue("@class", CInt(General.DBCombo(cboClass)))
+            cmdDelete.ExecuteNonQuery()
+
             For counter As Integer = 0 To dgvSubjects.Rows.Count - 1
                 cellCollectionChk = dgvSubjects.Rows(counter).Cells("colChkGrade")
                 ' The box's TrueValue is the string "True", and Option Compare Text makes this
@@ -194,6 +199,8 @@ Public Class frmPromotionCriteria
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim message As String = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
             General.SendEmail(message)
+            Cursor = Cursors.Default
+            Call MsgBox("Promotion Criteria could not be saved", vbOKOnly, "ElneTec")
             Return False
 
         End Try
@@ -204,8 +211,8 @@ Public Class frmPromotionCriteria
 
         Try
             ' The pattern has a leading % only, so it matches any grade ending in the chosen text.
-            ' The loop keeps the last matching row's lower_range. With no match, or on an error,
-            ' the function returns 0.
+            ' The loop keeps the last matching row's lower_range. With no match the function
+            ' returns 0. An error is passed on to the caller.
             Dim sqlstr As String = "SELECT lower_range FROM grade WHERE grade LIKE '%" & Replace(Convert.ToString(dgvSubjects.Rows(counter).Cells("colLeastGrade").Value), "'", "''") & "'"
             reader = General.CreateReader(sqlstr)
 
@@ -226,6 +233,7 @@ Public Class frmPromotionCriteria
             End If
             Dim message As String = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error"
             General.SendEmail(message)
+            Throw
         End Try
 
     End Function
