@@ -339,6 +339,8 @@ L0:
             Return True
         Catch ex As Exception
             TransactionRollback()
+            Me.Cursor = Cursors.Default
+            MsgBox("Unable to save. Please try again")
             el.WriteToErrorLog(ex.Message, ex.StackTrace, ("Error"))
             Dim strError As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
             SendEmail(strError)
@@ -561,12 +563,11 @@ L0:
 
         If MsgBox("You have selected to delete the item below. To continue click Yes to cancel click No. Please Note this is irreversible!", MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "ElneTec") = MsgBoxResult.Yes Then
 
-            ' The grid is reloaded with the supplier chosen in the supplier search dialog,
-            ' whichever search filled it before.
-            DeleteLPO()
-            ClearDataGridViewContent()
-            GetOrderBySupplier()
-            CalculateTotalCost()
+            ' Only the deleted line is taken out of the grid, and only when the delete succeeded.
+            If DeleteLPO() Then
+                dgvItems.Rows.RemoveAt(currentRowID)
+                CalculateTotalCost()
+            End If
 
         End If
 
@@ -1067,6 +1068,7 @@ L0:
     End Sub
 
     Private Sub cboItemCode_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboItemCode.SelectedIndexChanged
+        If cboItemCode.SelectedIndex = -1 Then Exit Sub
         ' Validation looks in tblItemCode while the list is filled from tblItems, so a listed
         ' entry is accepted only when its code is also in tblItemCode.
         If ValidateItemCode() = False Then
