@@ -54,8 +54,8 @@ Public Class frmReceiptDescription
             ' pairs go.
             For i As Integer = Me.Controls.Count - 1 To Me.Controls.Count - 2 * (textboxcount - CInt(NumericUpDown1.Value)) Step -2
 
-                Me.Controls.Remove(Me.Controls.Item(i))
-                Me.Controls.Remove(Me.Controls.Item(i - 1))
+                Me.Controls.Item(i).Dispose()
+                Me.Controls.Item(i - 1).Dispose()
 
             Next i
         End If
@@ -254,6 +254,7 @@ FormatRecordNameError:
         On Error GoTo SaveFormDataError
 
         Cursor = Cursors.WaitCursor
+        TransactionBegin()
 
         ' Save source data
         ' Get the Primary Key value
@@ -273,9 +274,9 @@ FormatRecordNameError:
 
                         Call ExecuteSQLReturn(SQL)
 
-                        ' The new ID is read back by matching the description text, not taken from
-                        ' the insert.
-                        SQL = "SELECT DescId from ReceiptDescription where DescriptionText=" & General.DBText(Me.Controls.Item(icontrol).Text)
+                        ' The new ID is read back as the newest row matching the trimmed description
+                        ' text, not taken from the insert.
+                        SQL = "SELECT MAX(DescId) from ReceiptDescription where DescriptionText=" & General.DBText(Trim(Me.Controls.Item(icontrol).Text))
 
                         recordID = CInt(ExecuteSQLReturn(SQL))
 
@@ -286,6 +287,7 @@ FormatRecordNameError:
                 End If
             Next icontrol
         End If
+        Call TransactionCommit()
 
 
         Cursor = Cursors.Default
@@ -297,6 +299,7 @@ SaveFormDataError:
 
         Cursor = Cursors.Default
         GeneralError("Receipt_Description.SaveFormData", Err.GetException)
+        Call TransactionRollback()
         SaveFormData = False
 
     End Function
@@ -385,8 +388,10 @@ NoTextBox:
         On Error GoTo NoTextBox
         txtBox = Me.ActiveControl
         If txtBox IsNot Nothing Then
-            ' ClearUndo discards the undo buffer, so after this Undo has nothing to restore.
-            txtBox.ClearUndo()
+            ' A second Undo after an Undo restores the undone edit.
+            If txtBox.CanUndo Then
+                txtBox.Undo()
+            End If
         End If
 NoTextBox:
     End Sub
