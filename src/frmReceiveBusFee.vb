@@ -218,9 +218,8 @@ Public Class frmReceiveBusFee
                 lblName.Text = item.SubItems(1).Text
             Next
 
-            ' GetStudentDetail must run before FeeDue, because it calls ClearControlsOnForm, which
-            ' blanks rtbAmountDue and lblCredit; reversing the calls would wipe the amounts FeeDue
-            ' just filled in.
+            ' GetStudentDetail must run before FeeDue, because it blanks rtbAmountDue and
+            ' lblCredit; reversing the calls would wipe the amounts FeeDue just filled in.
             GetStudentDetail(StudentID)
             FeeDue(StudentID)
 
@@ -267,7 +266,7 @@ Public Class frmReceiveBusFee
             ' with payments of 450 shows 750, while a bill of 400 with payments of 450 shows -50.
             rtbAmountDue.Text = (TransportBill - TransportPayment)
 
-            ' lblCredit is only ever set here. It is cleared only through ClearControlsOnForm.
+            ' lblCredit is only ever set here. It is cleared when a student's details load.
             If Val(rtbAmountDue.Text) < 0 Then
                 lblCredit.Text = "Credit"
             End If
@@ -297,9 +296,15 @@ Public Class frmReceiveBusFee
 
 
         Try
-            ' This also empties lsbStudent and the three search boxes, so the list the student was
-            ' picked from is cleared when the details load.
-            ClearControlsOnForm()
+            ' The details are blanked first; the student list and the search boxes are kept, so
+            ' the list can still be walked.
+            lblCredit.Text = ""
+            rtbReceivedFrom.Text = ""
+            lblName.Text = ""
+            lblStudentID.Text = ""
+            rtbAmountDue.Text = ""
+            rtbAmountPaid.Text = ""
+            lblClass.Text = ""
 
             Str = "SELECT parentid,firstname,lastname,middlenames,ClassName FROM vwStudentClass WHERE student_id=" & DBText(stud_ID) & " ORDER BY lastname asc"
             dr0 = CreateReader(Str)
@@ -399,6 +404,7 @@ Public Class frmReceiveBusFee
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", _
                                   MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
                         rtf.SelectionStart = rtf.SelectionStart + rtf.SelectionLength
+                        rtf.SelectionLength = 0
                     End If
                 End If
                 rtf.Paste()
