@@ -125,6 +125,8 @@ Public Class frmReceiveFeeOldStudent
 
                 If fromDB < 0 Then
                     lblCredit.Text = "Credit"
+                Else
+                    lblCredit.Text = ""
                 End If
 
                 Dim _AmountDue As Double = Val(rtbAmountDue.Text)
@@ -307,7 +309,9 @@ L0:
         Try
             Dim rtb As RichTextBox = DirectCast(Me.ActiveControl, RichTextBox)
             If rtb IsNot Nothing Then
-                rtb.ClearUndo()
+                If rtb.CanRedo Then
+                    rtb.Redo()
+                End If
             End If
         Catch
 
@@ -348,6 +352,7 @@ L0:
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.No Then
                         ' set selection as current plus new selection
                         frmSearchDoc.SelectionStart = frmSearchDoc.SelectionStart + frmSearchDoc.SelectionLength
+                        frmSearchDoc.SelectionLength = 0
                     End If
 
                 End If
@@ -452,11 +457,15 @@ L0:
 
     Private Sub btnLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLast.Click
         Dim endOfList As Integer = lsbStudent.Items.Count - 1
-        lsbStudent.Items(endOfList).Selected = True
+        If endOfList >= 0 Then
+            lsbStudent.Items(endOfList).Selected = True
+        End If
     End Sub
 
     Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
-        lsbStudent.Items(0).Selected = True
+        If lsbStudent.Items.Count > 0 Then
+            lsbStudent.Items(0).Selected = True
+        End If
     End Sub
 
     Private Sub GetStudent(ByVal StudentType As String)
@@ -738,9 +747,13 @@ L0:
             MsgBox("Please supply cheque amount", vbOKOnly + vbExclamation, "ElneTec")
             rtbCheckAmount.Focus()
             Return False
-        ElseIf chkPostalOrder.Checked = True And rtbBDReceipt.Text = "" Then
+        ElseIf chkPostalOrder.Checked = True And rtbDraftAmount.Text = "" Then
             MsgBox("Please supply Postal Order/Bank Draft amount", vbOKOnly + vbExclamation, "ElneTec")
-            rtbCheckAmount.Focus()
+            rtbDraftAmount.Focus()
+            Return False
+        ElseIf chkPostalOrder.Checked = True And rtbBDReceipt.Text = "" Then
+            MsgBox("Please supply Postal Order/Bank Draft receipt number", vbOKOnly + vbExclamation, "ElneTec")
+            rtbBDReceipt.Focus()
             Return False
         Else
             ' All three breakdown amounts are summed whatever their check boxes show. That is why
