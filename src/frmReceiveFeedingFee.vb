@@ -208,7 +208,13 @@ Public Class frmReceiveFeedingFee
         Try
             ' Clearing first means a pupil with no row in vwStudentClass shows blank fields
             ' instead of the previous pupil's.
-            Call ClearControlsOnForm()
+            Me.lblCredit.Text = ""
+            Me.rtbReceivedFrom.Text = ""
+            Me.lblName.Text = ""
+            Me.lblStudentID.Text = ""
+            Me.rtbAmountDue.Text = ""
+            Me.rtbAmountPaid.Text = ""
+            Me.lblClass.Text = ""
 
             Dim strSQL As String = "SELECT parentid,firstname,lastname,middlenames,ClassName FROM vwStudentClass WHERE student_id=" & DBText(stud_ID) & " ORDER BY lastname asc"
             Dim objReader As SqlDataReader = CreateReader(strSQL)
@@ -301,6 +307,7 @@ Public Class frmReceiveFeedingFee
                         ' inserted after it instead of replacing it. For example, with "25"
                         ' selected in "1250", the text goes after "25".
                         RTF.SelectionStart = RTF.SelectionStart + RTF.SelectionLength
+                        RTF.SelectionLength = 0
                     End If
                 End If
                 RTF.Paste()
@@ -387,10 +394,12 @@ Public Class frmReceiveFeedingFee
         End If
     End Sub
     Private Sub btnLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLast.Click
+        If Me.lsbStudent.Items.Count = 0 Then Exit Sub
         Dim lastItem As Integer = Me.lsbStudent.Items.Count - 1
         Me.lsbStudent.Items.Item(lastItem).Selected = True
     End Sub
     Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
+        If Me.lsbStudent.Items.Count = 0 Then Exit Sub
         Dim firstItem As Integer = 0
         Me.lsbStudent.Items.Item(firstItem).Selected = True
     End Sub
