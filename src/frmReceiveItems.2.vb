@@ -199,8 +199,8 @@ Partial Public Class frmReceiveItems
         Dim SplitClass As Array
         Dim Uncheck As Boolean = False
         UncheckAllClasses(Uncheck)
-        ' The checked set comes from the current row's colClass cell, exactly as in CheckClass().
-        ClassValue = dgvItems.CurrentRow.Cells("colClass").Value.ToString
+        ' The checked set comes from the given classid, split the same way as in CheckClass().
+        ClassValue = classid
 
         SplitClass = ClassValue.Split(",")
         For i As Integer = 0 To SplitClass.Length - 1 Step 1
@@ -316,6 +316,7 @@ Partial Public Class frmReceiveItems
             dgvItems.AllowUserToAddRows = False
 
         Catch ex As Exception
+            Me.Cursor = Cursors.Default
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             If (dr Is Nothing) = False Then
                 dr.Close()
