@@ -47,11 +47,10 @@ Partial Public Class frmReceiveItems
             cboCategory.SelectedIndex = cboCategory.Items.IndexOf(CInt(CategoryID))
             cboType.SelectedIndex = cboType.Items.IndexOf(CInt(DeliveryTypeID))
 
-            ' The item is matched by ItemData but selected through FindString. FindString selects
-            ' the first entry whose text starts with ItemText.
+            ' The item is matched by ItemData and selected by its own position in the list.
             For Each mem As ListItemData In cboItem.Items
                 If mem.ItemData = ItemCodeID Then
-                    cboItem.SelectedIndex = cboItem.FindString(mem.ItemText)
+                    cboItem.SelectedIndex = cboItem.Items.IndexOf(mem)
                     Exit For
                 End If
             Next
@@ -61,6 +60,7 @@ Partial Public Class frmReceiveItems
         Catch ex As Exception
             ' Each error is written to the log and then emailed with its stack trace. Any fields
             ' already filled are left on the form.
+            Cursor = Cursors.Default
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             If Not IsNothing(dr) Then
                 dr.Close()
@@ -86,7 +86,7 @@ Partial Public Class frmReceiveItems
             ' Only clicks on the edit-icon column load the row into the fields. GetIcons appends
             ' that column after the data columns that InsertIntoDataGridView fills as cells 0 to
             ' 13.
-            If dgvItems.Columns(e.ColumnIndex).Index = 14 Then
+            If e.ColumnIndex = 14 Then
                 txtItemCode.Text = dgvItems.CurrentRow.Cells("colItemCode").Value.ToString()
                 nudQuantity.Text = dgvItems.CurrentRow.Cells("colQty").Value.ToString()
                 lblID.Text = dgvItems.CurrentRow.Cells("colID").Value.ToString()
@@ -178,6 +178,7 @@ Partial Public Class frmReceiveItems
             editIcon.CellTemplate = New DefaultImageCell()
             dgvItems.Columns.Add(editIcon)
             editIcon.Width = 26
+            editIcon.DisplayIndex = 0
             ' A frozen column stays in view when the grid scrolls sideways.
             editIcon.Frozen = True
         Catch ex As Exception
