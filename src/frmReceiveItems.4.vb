@@ -73,7 +73,8 @@ Partial Public Class frmReceiveItems
 
                         ' The item row is created only when tblItems has no row with this
                         ' code. OUTPUT INSERTED.ID makes the insert return the new row's ID.
-                        If ValidateProduct(dgvItems.Rows(j).Cells("colItemCode").Value.ToString) = False Then
+                        Dim ItemIsNew As Boolean = (ValidateProduct(dgvItems.Rows(j).Cells("colItemCode").Value.ToString) = False)
+                        If ItemIsNew Then
                             Sql = "INSERT INTO tblItems (ItemCode,ItemName,Description,ReceivedDate,CategoryID,Cost,sellingprice,Type,ClassID,Remarks)  " & _
                                 "OUTPUT INSERTED.ID " & _
                                 "VALUES (" & General.DBText(dgvItems.Rows(j).Cells("colItemCode").Value.ToString) & "," & _
@@ -107,11 +108,12 @@ Partial Public Class frmReceiveItems
                             ' category stay as stored.
                             Sql = "UPDATE tblItems SET ReceivedDate=" & General.DBDate(dgvItems.Rows(j).Cells("ColDate").Value.ToString) & ",Cost=" & General.DBNum(dgvItems.Rows(j).Cells("ColCostPrice").Value.ToString) & ",sellingprice=" & General.DBNum(dgvItems.Rows(j).Cells("colSellingPrice").Value.ToString) & ",classid=" & General.DBText(classText.Substring(1)) & " WHERE ItemCode=" & General.DBText(dgvItems.Rows(j).Cells("colItemCode").Value.ToString)
                             General.ExecuteSQL(Sql)
+                            Sql = "SELECT ID FROM tblItems WHERE ItemCode=" & General.DBText(dgvItems.Rows(j).Cells("colItemCode").Value.ToString)
+                            ID = General.ExecuteSQLReturn(Sql)
                         End If
 
-                        ' ItemCodeID takes ID, which is only assigned when this row inserted a
-                        ' new item. Otherwise ID still holds the value from an earlier row, or
-                        ' 0.
+                        ' ItemCodeID takes ID, the row ID of the item inserted or looked up
+                        ' above.
                         Sql = "INSERT INTO tblReceiveAdvice (AdviceNo,ReceivedDate,Details,ReceivedQty,ItemCode,ItemCodeID,SellingPrice,costprice,DeliveryType,SRA,ClassID,vocabulary,EnteredBy) VALUES (" & General.DBText(txtWayBill.Text) & "," & _
                               General.DBDate(dgvItems.Rows(j).Cells("colDate").Value.ToString) & "," & _
                               General.DBText(dgvItems.Rows(j).Cells("colDetails").Value.ToString) & "," & _
@@ -147,16 +149,17 @@ Partial Public Class frmReceiveItems
                         Sql = "UPDATE tblItemCategory SET CatID=" & General.DBNum(intUniqueID) & " WHERE CategoryName= " & General.DBText(cboCategory.Text)
                         General.ExecuteSQL(Sql)
                         SaveItemCode(dgvItems.Rows(j).Cells("colItemCode").Value.ToString, dgvItems.Rows(j).Cells("colDetails").Value.ToString)
-                        ' This and the UoM insert sit outside the ValidateProduct test, so
-                        ' they run for every New row, even when the item already existed.
-                        Sql = "INSERT INTO tblStorageInfo (ReorderPoint,ReorderQty,ItemCode) VALUES (" & General.DBNum(0) & ", " & General.DBNum(0) & ", " & General.DBText(ItemCode) & ")"
-                        General.ExecuteSQLReturn(Sql)
+                        ' This and the UoM insert run only when this row created the item.
+                        If ItemIsNew Then
+                            Sql = "INSERT INTO tblStorageInfo (ReorderPoint,ReorderQty,ItemCode) VALUES (" & General.DBNum(0) & ", " & General.DBNum(0) & ", " & General.DBText(ItemCode) & ")"
+                            General.ExecuteSQLReturn(Sql)
 
-                        Sql = "INSERT INTO tblItemUoM(ItemCode,StandardUoM,ShipUoM,ReceiveUoM) VALUES (" & General.DBText(ItemCode) & ", " & _
-                        General.DBNum(-1) & ", " & _
-                        General.DBCombo(cboIssueUoM) & ", " & _
-                        General.DBNum(-1) & ")"
-                        General.ExecuteSQLReturn(Sql)
+                            Sql = "INSERT INTO tblItemUoM(ItemCode,StandardUoM,ShipUoM,ReceiveUoM) VALUES (" & General.DBText(ItemCode) & ", " & _
+                            General.DBNum(-1) & ", " & _
+                            General.DBCombo(cboIssueUoM) & ", " & _
+                            General.DBNum(-1) & ")"
+                            General.ExecuteSQLReturn(Sql)
+                        End If
                     End If
                     If dgvItems.Rows(j).Cells("colID").Value.ToString = "old" Then
                         ' The column order differs from the New-row insert. Vocabulary,
@@ -214,7 +217,7 @@ Partial Public Class frmReceiveItems
                 ' Edit rows rewrite the existing receipt found by the ID held in colID.
                 ' OrderedQty and ReceivedQty both get the grid quantity.
                 If lblType.Text = "Edit" Then
-                    If dgvItems.Rows(j).Cells("colID").Value.ToString <> "old" Or dgvItems.Rows(j).Cells("colID").Value.ToString <> "new" Then
+                    If dgvItems.Rows(j).Cells("colID").Value.ToString <> "old" And dgvItems.Rows(j).Cells("colID").Value.ToString <> "new" Then
 
 
                         Sql = "UPDATE tblReceiveAdvice SET itemcode=" & General.DBText(dgvItems.Rows(j).Cells("colItemCode").Value.ToString) & ",itemcodeid=" & General.DBText(dgvItems.Rows(j).Cells("colitemcodeid").Value.ToString) & ",AdviceNo=" & General.DBText(dgvItems.Rows(j).Cells("colWayBill").Value.ToString) & ",ReceivedDate=" & General.DBDate(dgvItems.Rows(j).Cells("ColDate").Value.ToString) & ",Details=" & General.DBText(dgvItems.Rows(j).Cells("colDetails").Value.ToString) & ",Vocabulary=" & General.DBText(dgvItems.Rows(j).Cells("colCategory").Value.ToString) & ",OrderedQty=" & General.DBNum(dgvItems.Rows(j).Cells("colQty").Value.ToString) & ",ReceivedQty=" & General.DBNum(dgvItems.Rows(j).Cells("colQty").Value.ToString) & ",costprice=" & General.DBNum(dgvItems.Rows(j).Cells("colcostprice").Value.ToString) & ",SellingPrice=" & General.DBNum(dgvItems.Rows(j).Cells("colSellingPrice").Value.ToString) & ",EnteredBy=" & General.DBText(General.LoggedInUserName) & " WHERE ID=" & General.DBNum(dgvItems.Rows(j).Cells("colID").Value.ToString)
@@ -226,10 +229,14 @@ Partial Public Class frmReceiveItems
                         Sql = "UPDATE tblItemLocQty SET Qty=" & General.DBNum(Qty) & " ,ReceivedDate=" & General.DBDate(Today) & " WHERE ItemCode=" & General.DBText(ItemCode)
                         General.ExecuteSQL(Sql)
 
-                        For i As Integer = 0 To lsbClass.CheckedItems.Count - 1
-                            Sql = "INSERT INTO tblClassItems(ItemCode,ClassID) " & _
-                                "VALUES (" & General.DBText(dgvItems.Rows(j).Cells("colItemCode").Value.ToString) & ", " & General.DBCombo(cboVendor) & ")"
-                            General.ExecuteSQL(Sql)
+                        General.ExecuteSQL("DELETE FROM tblClassItems WHERE ItemCode=" & General.DBText(ItemCode))
+                        Dim strListOfClasses As String() = dgvItems.Rows(j).Cells("colClass").Value.ToString.Split(",")
+                        For i As Integer = 0 To strListOfClasses.Count - 1
+                            If strListOfClasses(i) <> String.Empty Then
+                                Sql = "INSERT INTO tblClassItems(ItemCode,ClassID) " & _
+                                    "VALUES (" & General.DBText(dgvItems.Rows(j).Cells("colItemCode").Value.ToString) & ", " & General.DBNum(strListOfClasses(i)) & ")"
+                                General.ExecuteSQL(Sql)
+                            End If
                         Next
                     End If
                 End If
@@ -251,9 +258,11 @@ Partial Public Class frmReceiveItems
             Me.Cursor = Cursors.Default
             Return True
         Catch ex As Exception
-            ' A failure is logged and emailed but not shown to the user. The grid is kept, so
+            ' A failure is logged, emailed and shown to the user. The grid is kept, so
             ' the rows can be saved again.
             General.TransactionRollback()
+            Me.Cursor = Cursors.Default
+            MsgBox("Receive Advice was not saved." & vbCrLf & ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "ElneTec")
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
 
             Dim strMessage As String = ex.Message + vbCrLf + ex.StackTrace + vbCrLf + "Error"
