@@ -493,6 +493,7 @@ ErrorHandler:
     Private Sub GetUoM()
         cboIssueUoM.Items.Clear()
         cboIssueUoM.BeginUpdate()
+        Dim bUpdating As Boolean = True
         On Error GoTo ErrorHandler
 
         Dim sSQL As String = "SELECT id,units FROM tblUnits WHERE isshow='Yes' ORDER BY UnitName"
@@ -506,6 +507,7 @@ ErrorHandler:
         dr.Close()
         dr = Nothing
         cboIssueUoM.EndUpdate()
+        bUpdating = False
         ' Needs at least one unit row. With none, setting index 0 raises and control goes to the
         ' handler.
         cboIssueUoM.SelectedIndex = 0
@@ -516,6 +518,7 @@ ErrorHandler:
         GeneralError("frmReceiveItems.GetUoM", Err.GetException)
         ' Resume Next here keeps a failing Close from raising a second error inside the handler.
         On Error Resume Next
+        If bUpdating Then cboIssueUoM.EndUpdate()
         If Not (dr Is Nothing) Then
             dr.Close()
             dr = Nothing
