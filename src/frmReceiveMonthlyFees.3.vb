@@ -416,7 +416,7 @@ Partial Public Class frmReceiveMonthlyFees
         Dim fsReceipt1 As FileStream
         Dim srReceiptWriter As StreamWriter
 
-        ' Any failure is swallowed, leaving rtbDisplay with its previous text.
+        ' Any failure is logged and rtbDisplay is cleared.
         Try
             Dim FILE_NAME As String = My.Settings.PrintFolder & "MyFile1.txt"
             ' FileMode.Create overwrites the file on every receipt. The text is then read back
@@ -441,11 +441,11 @@ Partial Public Class frmReceiveMonthlyFees
             srReceiptWriter.WriteLine()
             ' FormatNumber with two places and a leading zero turns 0.5 into 0.50 and 1250 into
             ' 1,250.00.
-            srReceiptWriter.WriteLine("{0,5}", "Received sum of " + FormatNumber(rtbAmountDue.Text, 2, TriState.True) + "")
-            srReceiptWriter.WriteLine("{0,10}", "from " + rtbReceivedFrom.Text + "beingrtbDescription.Text" + "")
+            srReceiptWriter.WriteLine("{0,5}", "Received sum of " + FormatNumber(rtbAmountPaid.Text, 2, TriState.True) + "")
+            srReceiptWriter.WriteLine("{0,10}", "from " + rtbReceivedFrom.Text + " being " + cboDescription.Text + "")
             ' "{0,5}{1,31}" right-aligns each value in its width without truncating: "Total" fills
             ' its 5 places, and 1,250.00 (8 characters) gets 23 leading spaces.
-            srReceiptWriter.WriteLine("{0,5}{1,31}", "Total", FormatNumber(rtbAmountDue.Text, 2, TriState.True))
+            srReceiptWriter.WriteLine("{0,5}{1,31}", "Total", FormatNumber(rtbAmountPaid.Text, 2, TriState.True))
             srReceiptWriter.WriteLine()
             srReceiptWriter.WriteLine("{0,5}", "Thank you.")
             srReceiptWriter.WriteLine("----------------------------------------------------")
@@ -463,7 +463,13 @@ Partial Public Class frmReceiveMonthlyFees
             myreader.Close()
             fsReceipt1.Close()
         Catch ex As Exception
+            rtbDisplay.Text = ""
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            Dim MesseageString As String = ex.Message + "" + vbNewLine + ex.StackTrace + vbNewLine + "Error"
+            SendEmail(MesseageString)
         Finally
+            If Not fsReceipt Is Nothing Then fsReceipt.Close()
+            If Not fsReceipt1 Is Nothing Then fsReceipt1.Close()
             srReceiptWriter = Nothing
             fsReceipt = Nothing
         End Try
@@ -555,6 +561,7 @@ Partial Public Class frmReceiveMonthlyFees
                         ' On No the caret moves to the end of the selection, so the paste inserts
                         ' after it instead of replacing it.
                         rtbBox.SelectionStart = rtbBox.SelectionStart + rtbBox.SelectionLength
+                        rtbBox.SelectionLength = 0
                     End If
                 End If
                 rtbBox.Paste()
