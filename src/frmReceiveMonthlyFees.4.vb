@@ -244,7 +244,7 @@ Partial Public Class frmReceiveMonthlyFees
         dtrData.Close()
         dtrData = Nothing
 
-        ' If the Year table returns no rows, setting index 0 throws ArgumentOutOfRangeException.
-        cboAcademicYear.SelectedIndex = 0
+        ' If the Year table returns no rows, no year is selected.
+        If cboAcademicYear.Items.Count > 0 Then cboAcademicYear.SelectedIndex = 0
     End Sub
 End Class
