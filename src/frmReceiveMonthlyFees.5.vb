@@ -179,7 +179,7 @@ Partial Public Class frmReceiveMonthlyFees
                             dgvFee.Rows(3).Cells("colNo").Value = "Col4"
                             dgvFee.Rows(3).Cells("colFeeName").Value = General.DBGetText(rdo3.Item("ColName4"))
                             dgvFee.Rows(3).Cells("colCurrency").Value = Currency
-                            dgvFee.Rows(3).Cells("colAmount").Value = General.DBGetDecimal(rdo3.Item("Col4")) + CDec(lcounter) + FindValueInArray(rdo3("FeeCode4"))
+                            dgvFee.Rows(3).Cells("colAmount").Value = General.DBGetDecimal(rdo3.Item("Col4")) + FindValueInArray(rdo3("FeeCode4"))
                             dgvFee.Rows(3).Cells("colColumnName").Value = 4
                             dgvFee.Rows(3).Cells("colTotalPaid").Value = 0D
                             dgvFee.Rows(3).Cells("colFeeID").Value = General.DBGetInteger(rdo3.Item("FeeCode4"))
@@ -805,6 +805,7 @@ Partial Public Class frmReceiveMonthlyFees
                 rdo3.Close()
                 rdo3 = Nothing
             End If
+            dgvFee.AllowUserToAddRows = False
         End Try
     End Sub
 End Class
