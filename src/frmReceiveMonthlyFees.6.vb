@@ -180,10 +180,10 @@ Partial Public Class frmReceiveMonthlyFees
     Public Function FindValueInArray(ByVal FeeID As Integer) As Decimal
         For i As Integer = 0 To FeeArray.GetUpperBound(0)
             For j As Integer = 0 To FeeArray.GetUpperBound(1)
-                ' Any numeric cell equal to FeeID counts as a match. The value from column 2 of
-                ' that row is returned, a later match overwrites an earlier one, and 0 is returned
-                ' when nothing matches.
-                If IsNumeric(FeeArray(i, j)) Then
+                ' Any numeric cell other than the column 2 amount that equals FeeID counts as a
+                ' match. The value from column 2 of that row is returned, a later match overwrites
+                ' an earlier one, and 0 is returned when nothing matches.
+                If j <> 2 AndAlso IsNumeric(FeeArray(i, j)) Then
                     If FeeArray(i, j) = FeeID Then
                         FindValueInArray = FeeArray(i, 2)
                     End If
@@ -196,7 +196,9 @@ Partial Public Class frmReceiveMonthlyFees
     Private Sub btnPrintFeeSchedule_Click(sender As System.Object, e As System.EventArgs) Handles btnPrintFeeSchedule.Click
         ' The preview table has to be filled before the viewer opens, since the viewer is shown
         ' right after.
-        Call SaveFormData()
+        If Not SaveFormData() Then
+            Exit Sub
+        End If
         ReportBuiltinViewer.Tag = "PrintFeeSchedule"
         ReportBuiltinViewer.Show()
     End Sub
@@ -225,6 +227,7 @@ Partial Public Class frmReceiveMonthlyFees
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim body As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(body)
+            Cursor = Cursors.Default
             Return False
         End Try
     End Function
