@@ -10,7 +10,7 @@ Public Class frmReceiveReport
 
     ''' <summary>
     ''' Sums quantities per item per day, since ReceivedDate is part of the GROUP BY. Cells are
-    ''' filled by position in the detail grid's column order, and cells 7 to 9 stay empty.
+    ''' filled by position in the detail grid's column order, and cells 6, 7 and 9 stay empty.
     ''' </summary>
     Private Sub GetItemReceivedSummary()
         Dim sSQL As String
@@ -35,7 +35,7 @@ Public Class frmReceiveReport
                     .Cells(3).Value = General.DBGetText(oRds("Details"))
                     .Cells(4).Value = General.DBGetDecimal(oRds("OrderedQty"))
                     .Cells(5).Value = General.DBGetDecimal(oRds("ReceivedQty"))
-                    .Cells(6).Value = General.DBGetDecimal(oRds("Balance"))
+                    .Cells(8).Value = General.DBGetDecimal(oRds("Balance"))
                 End With
                 count2 = count2 + 1
                 dgvReceivedItems.Rows.Add(oRow)
