@@ -284,6 +284,8 @@ LocalErr:
 
         Me.Cursor = Cursors.WaitCursor
 
+        Call General.TransactionBegin()
+
         If General.ActiveID(0) = -1 Then
             Dim count As Integer = 0
 
@@ -295,8 +297,8 @@ LocalErr:
                         Sql = "INSERT INTO tblRemarkValues (Remark_Data) VALUES (" & General.DBText(Trim(Controls(rpt).Text)) & ")"
 
                         Call General.ExecuteSQLReturn(Sql)
-                        ' The new ID is read back by matching the remark text just inserted.
-                        Sql = "SELECT ID from tblRemarkValues where Remark_Data=" & General.DBText(Trim(Controls(rpt).Text))
+                        ' The new ID is read back as the newest row matching the remark text just inserted.
+                        Sql = "SELECT MAX(ID) from tblRemarkValues where Remark_Data=" & General.DBText(Trim(Controls(rpt).Text))
 
                         RecID = General.ExecuteSQLReturn(Sql)
 
@@ -309,12 +311,15 @@ LocalErr:
                 End If
             Next
         End If
+        Call General.TransactionCommit()
         Me.Cursor = Cursors.Default
         Return True
 
 LocalErr:
         Me.Cursor = Cursors.Default
         Call General.GeneralError("frmRemark.SaveFormData", Err.GetException)
+        Call General.TransactionRollback()
+        General.ActiveID(0) = -1
         Return False
 
     End Function
@@ -398,8 +403,8 @@ LocalErr:
         Try
             Dim T As TextBox = Me.ActiveControl
             If T IsNot Nothing Then
-                ' ClearUndo empties the undo buffer, so a later Undo has nothing to restore.
-                T.ClearUndo()
+                ' A TextBox keeps one level of undo, so undoing again restores the undone edit.
+                If T.CanUndo Then T.Undo()
             End If
         Catch
 
