@@ -71,6 +71,9 @@ Public Class frmReportFeedingFee
                 rsCash.Close()
                 rsCash = Nothing
             End If
+            ClearDataGridViewContent()
+            btnTotalCash.Text = "Total Amount: GHC: 0"
+            MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
 
         End Try
