@@ -300,4 +300,29 @@ Public Class ReportsTests
             End Sub)
     End Sub
 
+    ''' <summary>A fee paid partly by cheque counts once in the grand total, and the pay-in slip category lists only
+    ''' the slips of the chosen dates.</summary>
+    <Fact>
+    Public Sub J92_CashBookCountsAChequeOnceAndKeepsSlipsToThePeriod()
+        Run(Sub()
+                SignedIn()
+                Query("INSERT INTO CLASS(ClassName,ISSHOW) VALUES ('Rpt Class 92B','Yes')")
+                Query("INSERT INTO Student(student_ID,firstname,lastname,class,sex,ResidenceType,Nationality,House) VALUES ('RPT-92B','Ama','Split',@p0,1,1,1,1)", Id("SELECT ClassID FROM CLASS WHERE ClassName=@p0", "Rpt Class 92B"))
+                Query("INSERT INTO feesPaid (itemname,unitprice,PaymentDate,StudentID,ReceiptNo,cashpayment,chequepayment,chequeamount,payinslip) VALUES ('Tuition',300,@p0,'RPT-92B','92001','True','True',100,'False')", New Date(2001, 1, 10))
+                Query("INSERT INTO feesPaid (itemname,unitprice,PaymentDate,StudentID,ReceiptNo,cashpayment,chequepayment,payinslip,payinslipamount) VALUES ('Tuition',50,@p0,'RPT-92B','92002','False','False','True','50')", New Date(2001, 6, 10))
+                MyProject.Forms.frmMainForm.mnuDailyCashBook.PerformClick()
+                Dim f = MyProject.Forms.frmDailyCashBook
+                f.dtpStartDate.Value = New Date(2001, 1, 1)
+                f.dtpEndDate.Value = New Date(2001, 1, 31)
+                Pick(f.cboCategory, "All")
+                Click(f.btnSearch)
+                Assert.Equal("Grand Total: 300", f.btnGrandTotal.Text)
+                f.dtpEndDate.Value = New Date(2001, 6, 30)
+                Pick(f.cboCategory, "Pay In Slip Only")
+                Click(f.btnSearch)
+                Assert.Equal({"92002"}, f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow).Where(Function(r) CStr(r.Cells(3).Value) = "RPT-92B").Select(Function(r) CStr(r.Cells(2).Value)))
+                f.Close()
+            End Sub)
+    End Sub
+
 End Class

@@ -480,6 +480,8 @@ Public Class ShopTests
                 f.cboTerm.SelectedIndex = 2
                 f.cboAcademicYear.SelectedIndex = 0
                 f.nudChair.Value = 31
+                f.rtbChalkBoard.Text = "Cracked"
+                f.rtbRemarks.Text = "Good"
                 f.btnSave.PerformClick()
                 Assert.Contains("Inventory added", Messages)
                 f.cboSearchClass.SelectedIndex = f.cboClass.SelectedIndex
@@ -490,6 +492,12 @@ Public Class ShopTests
                 f.cboSearchTerm.SelectedIndex = 2
                 f.btnSearch.PerformClick()
                 Assert.Equal(31, CInt(f.dgvData.Rows(0).Cells(1).Value))
+                ' The found record is loaded back into the form by clicking its row.
+                f.dgvData.CurrentCell = f.dgvData.Rows(0).Cells(0)
+                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvData, New Object() {New DataGridViewCellEventArgs(0, 0)})
+                Assert.Equal("Cracked", f.rtbChalkBoard.Text)
+                Assert.Equal("Good", f.rtbRemarks.Text)
+                Assert.Equal("SHOP CLASS", f.cboClass.Text)
                 f.btnViewReport.PerformClick()
                 Dim r = Report()
                 Assert.Equal("elneTec.ReportInventory.rdlc", r.ReportEmbeddedResource)
