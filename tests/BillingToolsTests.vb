@@ -98,6 +98,29 @@ Public Class BillingToolsTests
     End Sub
 
     <Fact>
+    Public Sub J79_PasteBesideASelectionKeepsTheSelectedText()
+        Run(Sub()
+                BillingTests.Ready()
+                Query("INSERT INTO ReceiptDescription (DescriptionText) VALUES ('Being payment J79P')")
+                OnForm(Of ListEditRecords)(Sub(l)
+                                               l.RecordsList.SelectedIndex = l.RecordsList.FindStringExact("Being payment J79P")
+                                               OnForm(Of frmEditReceiptDescription)(Sub(e)
+                                                                                        Clipboard.SetText(" part")
+                                                                                        e.rtbReceiptDescription.Select()
+                                                                                        e.rtbReceiptDescription.Select(0, 5)
+                                                                                        Answer(DialogResult.No)
+                                                                                        Click(e.stbPaste)
+                                                                                        e.stbSave.PerformClick()
+                                                                                    End Sub)
+                                               l.ActEdit.PerformClick()
+                                               l.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.mnuReceiptDescription.PerformClick()
+                Assert.Equal(1, Query("SELECT DescId FROM ReceiptDescription WHERE DescriptionText='Being part payment J79P'").Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J80_StudentsOnScholarshipAreListedAndPrinted()
         Run(Sub()
                 Student("BTL080", "0244000080", 300D)
