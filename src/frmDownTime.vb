@@ -112,7 +112,7 @@ Public Class frmDownTime
         Dim sSQL As String
         Dim rsData As SqlClient.SqlDataReader
 
-        sSQL = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text)
+        sSQL = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text) & " AND make = " & DBCombo(cboMake)
         rsData = CreateReader(sSQL)
         While rsData.Read
             cboRegNo.Items.Add(rsData.Item("regno"))
