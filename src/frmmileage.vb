@@ -91,7 +91,7 @@ Public Class frmmileage
 
         cboRegNo.Items.Clear()
         strSQL = "SELECT regno FROM tblVehicles WHERE " & _
-                 "model = " & DBText(cboModel.Text)
+                 "model = " & DBText(cboModel.Text) & " AND make = " & DBCombo(cboMake)
         dtrDetails = CreateReader(strSQL)
         While dtrDetails.Read
             cboRegNo.Items.Add(dtrDetails.Item("regno"))
