@@ -36,7 +36,7 @@ Public Class frmInterest
 
                 TextBox1 = New TextBox
                 Label1 = New Label
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     TextBox1.Top = 100
                     TextBox1.TabIndex = 0
                 Else
