@@ -41,7 +41,7 @@ Public Class frmStaffInfo
 
                 ' The group box ends at 94 (top 33 plus height 61), so the first box at 100 sits
                 ' just below it.
-                If NumericUpDown1.Value = 1 Then
+                If j = 0 Then
                     newset.Top = 100
                     newset.TabIndex = 0
                 Else
