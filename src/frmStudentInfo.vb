@@ -37,7 +37,7 @@ Public Class frmStudentInfo
                 newTextBox = New TextBox()
                 newLabel = New Label()
                 ' Only the first box gets a fixed Top of 100, which puts it just below GroupBox1.
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     newTextBox.Top = 100
                     newTextBox.TabIndex = 0
                 Else
