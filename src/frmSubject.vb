@@ -55,8 +55,8 @@ Public Class frmSubject
                 acboBox.SelectedIndex = 0
                 alblLabel = New Label
 
-                ' if the counter = 1 insert textbox right below the groupbox 
-                If NumericUpDown1.Value = 1 Then
+                ' if the counter = 0 insert textbox right below the groupbox 
+                If Counter = 0 Then
                     atxtBox.Top = 100
                     alblLabel.Top = 100
                     atxtBox.TabIndex = 0
