@@ -36,7 +36,7 @@ Public Class frmSystemActivity
             For i = CountText To (CInt(NumericUpDown1.Value) - 1)
                 oText = New TextBox
                 oLabel = New Label
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     oText.Top = 100
                     oText.TabIndex = 0
                 Else
