@@ -44,7 +44,7 @@ Public Class frmTeacherRemark
                 TextBox1 = New System.Windows.Forms.TextBox
                 Label1 = New System.Windows.Forms.Label
 
-                If NumericUpDown1.Value = 1 Then
+                If intCount = 0 Then
                     TextBox1.Top = 100
                     TextBox1.TabIndex = 0
                 Else
