@@ -38,7 +38,7 @@ Public Class frmWeeks
                 tb = New TextBox
                 lbl = New Label
 
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     tb.Top = 100
                     tb.TabIndex = 0
                 Else
