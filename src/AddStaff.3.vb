@@ -37,6 +37,7 @@ Partial Public Class AddStaff
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.No Then
                         'set the insertion point to the end of the selection and paste
                         CurrentTextBox.SelectionStart = CurrentTextBox.SelectionStart + CurrentTextBox.SelectionLength
+                        CurrentTextBox.SelectionLength = 0
                     End If
                 End If
 
