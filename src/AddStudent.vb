@@ -798,6 +798,7 @@ Public Class AddStudent
                         ' Answering No moves the caret past the selection, so the paste is
                         ' inserted after it instead of replacing it.
                         tb.SelectionStart = tb.SelectionStart + tb.SelectionLength
+                        tb.SelectionLength = 0
                     End If
                 End If
                 tb.Paste()
