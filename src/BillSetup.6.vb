@@ -444,6 +444,7 @@ Err_Renamed:
                         ' Moving the caret to the end of the selection makes Paste insert after
                         ' the selected text instead of replacing it.
                         RichBox.SelectionStart = (RichBox.SelectionStart + RichBox.SelectionLength)
+                        RichBox.SelectionLength = 0
 
                     End If
                 End If
