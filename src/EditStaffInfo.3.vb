@@ -276,6 +276,7 @@ L0:
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No Then
                         ' Move the current insertion point to the end if it was decided not to replace selected text with Clipboard contents.
                         activeTextBox.SelectionStart = activeTextBox.SelectionStart + activeTextBox.SelectionLength
+                        activeTextBox.SelectionLength = 0
                     End If
                 End If
                 ' Paste current text in Clipboard into text box.
