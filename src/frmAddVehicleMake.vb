@@ -446,6 +446,7 @@ ValidateError:
                     If response = DialogResult.No Then
                         'Move the current caret to be folling any selected block of text.
                         txt.SelectionStart = txt.SelectionStart + txt.SelectionLength()
+                        txt.SelectionLength = 0
                     End If
                 End If
                 txt.Paste()
