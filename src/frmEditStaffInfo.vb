@@ -176,6 +176,7 @@ SaveDetailRecord_Error:
                     If MessageBox.Show("Do you want to paste over current selection?", _
                                        "Cut Example", MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.No Then
                         tempRTB.SelectionStart = tempRTB.SelectionStart + tempRTB.SelectionLength
+                        tempRTB.SelectionLength = 0
                     End If
                 End If
 
