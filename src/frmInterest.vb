@@ -446,6 +446,7 @@ DbErrorHandler:
                         ' Answering No moves the selection start past the selected text before
                         ' pasting.
                         activeCtl.SelectionStart = activeCtl.SelectionStart + activeCtl.SelectionLength
+                        activeCtl.SelectionLength = 0
                     End If
                 End If
                 activeCtl.Paste()
