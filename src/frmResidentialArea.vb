@@ -378,6 +378,7 @@ HandleErr:
                         ' Answering No moves the caret past the selection, so the paste is
                         ' inserted after it instead of replacing it.
                         tb.SelectionStart = tb.SelectionStart + tb.SelectionLength
+                        tb.SelectionLength = 0
                     End If
                 End If
 
