@@ -246,6 +246,7 @@ L0:
                         ' Answering No moves the caret past the selection, so the paste is
                         ' inserted after it instead of replacing it.
                         cust.SelectionStart = (cust.SelectionStart + cust.SelectionLength)
+                        cust.SelectionLength = 0
                     End If
                 End If
                 cust.Paste()
