@@ -448,6 +448,7 @@ DbError:
                         ' Answering No moves the selection start past the current selection before
                         ' pasting.
                         letter_body.SelectionStart = letter_body.SelectionStart + letter_body.SelectionLength
+                        letter_body.SelectionLength = 0
                     End If
                 End If
                 letter_body.Paste()
