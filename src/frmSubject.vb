@@ -518,6 +518,7 @@ ValidateFormDataErr:
                     Dim zpos As Boolean = MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No
                     If zpos = True Then
                         zzpaste.SelectionStart = zzpaste.SelectionStart + zzpaste.SelectionLength
+                        zzpaste.SelectionLength = 0
                     End If
                 End If
                 zzpaste.Paste()
