@@ -469,6 +469,7 @@ ValidateError:
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No Then
                         'moves cursor to after selected text
                         txtBox.SelectionStart = txtBox.SelectionStart + txtBox.SelectionLength
+                        txtBox.SelectionLength = 0
                     End If
                 End If
                 txtBox.Paste()
