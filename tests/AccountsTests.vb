@@ -232,4 +232,29 @@ Public Class AccountsTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J95_DuplicatedEntryIsSavedBesideTheOriginal()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO tblAccounts (AccountName,Abbrev,Type) VALUES ('Bank J95D','BJ95D','A')")
+                Query("INSERT INTO tblAccounts (AccountName,Abbrev,Type) VALUES ('Cash J95D','CJ95D','A')")
+                Dim id As DataTable = Query("SELECT ID FROM tblAccounts WHERE Abbrev IN ('BJ95D','CJ95D') ORDER BY Abbrev")
+                Query("INSERT INTO tblEntry (TransID,TransactionDate,AccountType,OtherAC,Description,Dr_Amount,Cr_Amount) VALUES ('T95D',@p0,@p1,@p2,'Float J95D',100,0)", Today, id.Rows(1)(0), id.Rows(0)(0))
+                Query("INSERT INTO tblEntry (TransID,TransactionDate,AccountType,OtherAC,Description,Dr_Amount,Cr_Amount) VALUES ('T95D',@p0,@p2,@p1,'Float J95D',0,100)", Today, id.Rows(1)(0), id.Rows(0)(0))
+                MyProject.Forms.frmMainForm.tsbGeneralLedger.PerformClick()
+                Dim f As frmAccountDetails = MyProject.Forms.frmAccountDetails
+                Pick(f.cboAccount, "CJ95D - Cash J95D")
+                f.dgvAccounts.CurrentCell = f.dgvAccounts.Rows(0).Cells(2)
+                GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvAccounts, New Object() {New DataGridViewCellEventArgs(2, 0)})
+                Dim entry As frmEntry = MyProject.Forms.frmEntry
+                Click(entry.tsbEntryDuplicate)
+                Click(entry.tsbEntrySave)
+                Assert.Contains("Entries saved", Messages)
+                Assert.Equal(2, Query("SELECT TransID FROM tblEntry WHERE TransID='T95D'").Rows.Count)
+                Assert.Equal(4, Query("SELECT TransID FROM tblEntry WHERE Description='Float J95D'").Rows.Count)
+                entry.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
 End Class

@@ -471,6 +471,27 @@ Public Class TransportTests
     End Sub
 
     <Fact>
+    Public Sub J98_FeeTypedAfterPreviousIsSavedForThePupilMovedTo()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewStudent("S98P1", "Class J98P")
+                Query("INSERT INTO Student (student_ID,firstname,middlenames,lastname,class,sex,ResidenceType,Nationality,house) SELECT 'S98P2','Ama','','S98P2',ClassID,1,1,1,1 FROM CLASS WHERE ClassName='Class J98P'")
+                Query("INSERT INTO tblFeedingFeeSetup (Term,AcademicYear,WeekID,WeekName,Amt,ClassID) SELECT @p0,@p1,98,'Wk J98P',25,','+CAST(ClassID AS varchar) FROM CLASS WHERE ClassName='Class J98P'", General.CurrentTerm, General.CurrentAcademicYear)
+                Main.mnuReceiveFeedingFeeWeekly.PerformClick()
+                Dim f As frmFeedingFee = MyProject.Forms.frmFeedingFee
+                f.cboClass.SelectedIndex = f.cboClass.FindStringExact("Class J98P")
+                f.lsbStudent.Items(1).Selected = True
+                ClickOn(f.lsbStudent)
+                Click(f.btnPrevious)
+                Assert.Equal("S98P1", f.lblStudentID.Text)
+                Assert.Equal(1, DatesAsked(f.dgvFees, f.dgvFees.Rows(0).Cells("colMonday")))
+                Assert.True(Typed(f.dgvFees, f.dgvFees.Rows(0).Cells("colMonday"), "10"))
+                Assert.Equal({"S98P1"}, Query("SELECT StudentID FROM tblFeedingFee WHERE WeekName='Wk J98P'").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J101_J108_LedgersShowBillsAndPaymentsAndTakeAnEditedPayment()
         Run(Sub()
                 AccountsTests.Ready()
