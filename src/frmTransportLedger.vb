@@ -368,7 +368,7 @@ Public Class frmTransportLedger
                 intCounter += 1
 
                 dgvGeneralLedger.Rows.Add(row)
-                dgvGeneralLedger.CurrentRow.Cells("colCredit").ReadOnly = True
+                row.Cells("colCredit").ReadOnly = True
             Loop
 
             dtrSQL.Close()
@@ -526,14 +526,14 @@ Public Class frmTransportLedger
                                                                                                     System.Globalization.DateTimeFormatInfo.InvariantInfo,
                                                                                                     System.Globalization.DateTimeStyles.None)
 
-                If dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value IsNot Nothing Then
+                If Not String.IsNullOrEmpty(Convert.ToString(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value)) Then
                     Call UpdateFeePaidDate(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value, ddate)
 
                 End If
 
-                If dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value IsNot Nothing Then
-                    Call UpdateFeePaid(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value,
-                                                        dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colCredit").Value, ddate)
+                If Not String.IsNullOrEmpty(Convert.ToString(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value)) Then
+                    If Not UpdateFeePaid(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value,
+                                                        dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colCredit").Value, ddate) Then Exit Sub
 
                     'caculate the amt paid for tblStudentBill per Year & Term...The total bill changes based on the amt he pays on Credit
                     Call UpdateBillIntblStudentBill(dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colCredit").Value, dgvGeneralLedger.Rows(dgvGeneralLedger.CurrentRow.Index).Cells("colOriginalAmount").Value)
@@ -648,7 +648,6 @@ Public Class frmTransportLedger
 
         ExecuteSQL(strSQL)
         lblFeeID.Text = ID
-        TransactionCommit()
         Me.Cursor = Cursors.Default
 
         Return True
@@ -660,12 +659,9 @@ Public Class frmTransportLedger
         Dim strSQL As String
 
         Try
-            TransactionBegin()
-
             strSQL = "UPDATE tblTransportfeesPaid SET unitprice=" & DBNum(AmtPaid) & ",paymentdate=" & DBDate(PaymentDate) & ",ReceivedBy=" & DBText(LoggedInUserName) & " WHERE ID=" & DBNum(ID)
             ExecuteSQL(strSQL)
 
-            TransactionCommit()
             Me.Cursor = Cursors.Default
             Return True
 
