@@ -492,7 +492,7 @@ Public Class frmStudentGeneralLedger
                 End With
                 intCounter += 1
                 Me.dgvGeneralLedger.Rows.Add(row)
-                Me.dgvGeneralLedger.CurrentRow.Cells("colCredit").ReadOnly = True
+                row.Cells("colCredit").ReadOnly = True
             Loop
 
             dr.Close()
@@ -742,17 +742,16 @@ Public Class frmStudentGeneralLedger
 
                 Dim result = DateTime.ParseExact(dgvGeneralLedger.Rows(Me.dgvGeneralLedger.CurrentRow.Index).Cells("colDate").Value, formatString, CultureInfo.InvariantCulture, DateTimeStyles.None)
 
-                ' On bill rows colID holds "", which is not Nothing. Converting it to Integer
-                ' throws, so clicking save on a bill row ends in the rollback.
-                If Me.dgvGeneralLedger.Rows(Me.dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value IsNot Nothing Then
+                ' On bill rows colID holds "", so only the receipt form is opened.
+                If Not String.IsNullOrEmpty(Convert.ToString(Me.dgvGeneralLedger.Rows(Me.dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value)) Then
                     Me.UpdateFeePaidDate(Me.dgvGeneralLedger.Rows(Me.dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value, result)
 
                 End If
 
-                If Me.dgvGeneralLedger.Rows(Me.dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value IsNot Nothing Then
+                If Not String.IsNullOrEmpty(Convert.ToString(Me.dgvGeneralLedger.Rows(Me.dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value)) Then
                     ' colCredit is passed as Decimal. Empty text fails that conversion and also
                     ' lands in the rollback.
-                    Me.UpdateFeePaid(Me.dgvGeneralLedger.Rows(Me.dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value, Me.dgvGeneralLedger.Rows(Me.dgvGeneralLedger.CurrentRow.Index).Cells("colCredit").Value, result)
+                    If Not Me.UpdateFeePaid(Me.dgvGeneralLedger.Rows(Me.dgvGeneralLedger.CurrentRow.Index).Cells("colID").Value, Me.dgvGeneralLedger.Rows(Me.dgvGeneralLedger.CurrentRow.Index).Cells("colCredit").Value, result) Then Exit Sub
                     ' Both bill adjustments use the gap between the edited credit and
                     ' colOriginalAmount. colOriginalAmount must still hold the amount loaded from
                     ' the database when this runs.
@@ -877,7 +876,6 @@ Public Class frmStudentGeneralLedger
         General.ExecuteSQL(sql)
 
         Me.lblFeeID.Text = ID
-        General.TransactionCommit()
         Me.Cursor = Cursors.Default
 
         Return True
@@ -888,11 +886,9 @@ Public Class frmStudentGeneralLedger
 
         Try
             Dim sql As String
-            General.TransactionBegin()
 
             sql = "UPDATE feesPaid SET unitprice=" & General.DBNum(AmtPaid) & ",paymentdate=" & General.DBDate(PaymentDate) & ",ReceivedBy=" & General.DBText(General.LoggedInUserName) & " WHERE ID=" & General.DBNum(ID)
             General.ExecuteSQL(sql)
-            General.TransactionCommit()
             Me.Cursor = Cursors.Default
             Return True
 
