@@ -368,7 +368,7 @@ Public Class frmStudentLedgerMonthlyPayment
                 End With
                 intCounter += 1
                 dgvGeneralLedger.Rows.Add(row)
-                dgvGeneralLedger.CurrentRow.Cells("colCredit").ReadOnly = True
+                row.Cells("colCredit").ReadOnly = True
             Loop
             drData.Close()
             drData = Nothing
