@@ -66,9 +66,9 @@ Public Class frmFeedingFeeSetupTermly
                 StudentFeeArray(t, 0) = StudentID
                 StudentFeeArray(t, 1) = TermText
                 StudentFeeArray(t, 2) = cboFindAcademicYear.Text
-                ' LIKE with wildcards on both sides matches the student's class value anywhere
-                ' inside the comma list stored in ClassID, not only as a whole entry.
-                sSQL = "SELECT amount FROM tblFeedingFeeSetupTermly WHERE ClassID LIKE '%" & DBNum(StudentArray(t, 1)) & "%'"
+                ' The student's class must match a whole entry of the comma list stored in
+                ' ClassID, so 5 does not match 15.
+                sSQL = "SELECT amount FROM tblFeedingFeeSetupTermly WHERE ',' + REPLACE(CAST(ClassID AS VARCHAR(MAX)), ' ', '') + ',' LIKE '%," & DBNum(StudentArray(t, 1)) & ",%'"
                 rsTerm = CreateReader(sSQL)
                 ' Each matching fee row overwrites column 3, so only the last row read is kept. A
                 ' student with no match keeps Nothing there.
