@@ -143,13 +143,11 @@ Public Class frmmileage
                 Exit For
             End If
         Next
-        ' Selecting the model likewise fills cboRegNo, which the next assignment needs.
-        For Each lid As ListItemData In cboModel.Items
-            If lid.ItemData = iModelID Then
-                cboModel.SelectedIndex = cboModel.FindString(lid.ItemText)
-                Exit For
-            End If
-        Next
+        ' Selecting the model likewise fills cboRegNo, which the next assignment needs. The stored
+        ' model holds the make id, so the model is found from the saved regno.
+        Dim cmd As New SqlCommand("SELECT model FROM tblVehicles WHERE regno=@regno", HyperplusDB, HoldTransaction)
+        cmd.Parameters.AddWithValue("@regno", strRegNo)
+        cboModel.SelectedIndex = cboModel.FindStringExact(DBGetText(cmd.ExecuteScalar()))
         ' cboRegNo is a drop-down list, so this only selects a registration already loaded for the
         ' chosen model.
         cboRegNo.Text = strRegNo
