@@ -157,13 +157,11 @@ Public Class frmDownTime
         Next
 
         ' Selecting the model fires GetRegNo, which refills cboRegNo, so the registration is set
-        ' only after this loop.
-        For Each target As ListItemData In cboModel.Items
-            If target.ItemData = iModel Then
-                cboModel.SelectedIndex = cboModel.FindString(target.ItemText)
-                Exit For
-            End If
-        Next
+        ' only after this. The stored model holds the make id, so the model is found from the
+        ' saved regno.
+        Dim cmd As New SqlClient.SqlCommand("SELECT model FROM tblVehicles WHERE regno=@regno", HyperplusDB, HoldTransaction)
+        cmd.Parameters.AddWithValue("@regno", sRegNo)
+        cboModel.SelectedIndex = cboModel.FindStringExact(DBGetText(cmd.ExecuteScalar()))
 
         cboRegNo.Text = sRegNo
         Exit Sub
