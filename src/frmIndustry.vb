@@ -76,6 +76,7 @@ Public Class frmIndustry
     End Sub
 
     Private Sub btnDelete_Click(sender As System.Object, e As System.EventArgs) Handles btnDelete.Click
+        If dgvItemCategory.CurrentRow Is Nothing Then Exit Sub
         If Not String.IsNullOrEmpty(CStr(dgvItemCategory.CurrentRow.Cells(0).Value)) Then
             ' vbDefaultButton2 makes No the default, so Enter alone does not delete.
             Dim iAnswer As Integer = MsgBox("You have selected to delete " & dgvItemCategory.CurrentRow.Cells(2).Value & " . Note: You cannot undo this action. To continue Click Yes, otherwise click No", vbYesNo + vbDefaultButton2 + vbCritical, "ElneTec")
