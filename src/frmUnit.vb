@@ -69,6 +69,7 @@ Public Class frmUnit
     End Sub
 
     Private Sub btnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
+        If dgvUnits.CurrentRow Is Nothing Then Exit Sub
         ' The ID and Tag are set before ShowDialog so they are in place while the dialog is open.
         lblID.Text = dgvUnits.CurrentRow.Cells(0).Value
         frmUnitForm.Tag = "edit"
@@ -77,6 +78,7 @@ Public Class frmUnit
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
+        If dgvUnits.CurrentRow Is Nothing Then Exit Sub
         If Not String.IsNullOrEmpty(dgvUnits.CurrentRow.Cells(0).Value) Then
             Dim msg As Integer
             msg = MsgBox("You have selected to delete " & dgvUnits.CurrentRow.Cells(1).Value & " . Note: You cannot undo this action. To continue Click Yes, otherwise click No", vbCritical + vbYesNo + vbDefaultButton2, "ElneTec")
