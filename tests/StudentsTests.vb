@@ -408,6 +408,12 @@ Public Class StudentsTests
                 i.lsbStudent.Items.Cast(Of ListViewItem)().First(Function(l) l.Text = id).Selected = True
                 Assert.Equal("Week 1", CStr(i.dgvAttendance.Rows(0).Cells(0).Value))
                 Assert.True(CBool(i.dgvAttendance.Rows(0).Cells(1).Value))
+                ' A term with no attendance shows none, not the term seen before.
+                Pick(i.cboTerm, "Second Term")
+                Dim pupil As ListViewItem = i.lsbStudent.Items.Cast(Of ListViewItem)().First(Function(l) l.Text = id)
+                pupil.Selected = False
+                pupil.Selected = True
+                Assert.DoesNotContain(i.dgvAttendance.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value) = "Week 1")
                 i.Close()
             End Sub)
     End Sub

@@ -245,6 +245,39 @@ Public Class TransportTests
     End Sub
 
     <Fact>
+    Public Sub J118_AnEditedFuelAllocationKeepsItsVehicle()
+        Run(Sub()
+                AccountsTests.Ready()
+                ' A make with two models; the allocation is for the second one.
+                NewBus("Make J118F", "GR 118-A")
+                Query("INSERT INTO tblVehicles (make,model,regno,busname,active) SELECT id,'GR 118-B','GR 118-B','GR 118-B','Yes' FROM tblVehicleMake WHERE make='Make J118F'")
+                Main.mnuFuelAllocation.PerformClick()
+                Dim list As frmDisplayFuelAllocation = MyProject.Forms.frmDisplayFuelAllocation
+                list.btnAdd.PerformClick()
+                Dim f As frmfuelallocation = MyProject.Forms.frmfuelallocation
+                Ctl(Of ComboBox)(f, "cboMake").SelectedIndex = Ctl(Of ComboBox)(f, "cboMake").FindStringExact("Make J118F")
+                Ctl(Of ComboBox)(f, "cboModel").SelectedIndex = Ctl(Of ComboBox)(f, "cboModel").FindStringExact("GR 118-B")
+                Ctl(Of ComboBox)(f, "cboRegNo").SelectedIndex = 0
+                Ctl(Of Button)(f, "btnSave").PerformClick()
+                f.Close()
+                list.btnShow.PerformClick()
+                Dim row As DataGridViewRow = list.dgvDisplay.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colReg").Value) = "GR 118-B")
+                Dim id As Integer = CInt(row.Cells("colID").Value)
+                ' Opened for editing and saved unchanged, it still shows and names its vehicle.
+                Dim model As String = Nothing
+                OnForm(Of frmfuelallocation)(Sub(e)
+                                                 model = Ctl(Of ComboBox)(e, "cboModel").Text
+                                                 Ctl(Of Button)(e, "btnSave").PerformClick()
+                                                 e.Close()
+                                             End Sub)
+                ClickOn(list.dgvDisplay, "OnCellContentClick", New DataGridViewCellEventArgs(list.dgvDisplay.Columns("colEdit").Index, row.Index))
+                Assert.Equal("GR 118-B", model)
+                Assert.Equal("GR 118-B", CStr(Query("SELECT regno FROM tblFuelAllocation WHERE id=@p0", id).Rows(0)(0)))
+                list.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J97_J110_WeeklyFeedingAndTransportFeesAreSetUp()
         Run(Sub()
                 AccountsTests.Ready()
