@@ -308,6 +308,26 @@ Public Class AcademicsTests
     End Sub
 
     <Fact>
+    Public Sub J33_KG1FineMotorSkillsItemIsAKG1Item()
+        Run(Sub()
+                Ready()
+                OnForm(Of ListEditRecords)(Sub(f)
+                                               OnForm(Of frmProgressReport)(Sub(t)
+                                                                                t.NumericUpDown1.Value = 1
+                                                                                t.Controls.OfType(Of TextBox)().First().Text = "Holds a pencil J33"
+                                                                                t.stbSave.PerformClick()
+                                                                            End Sub)
+                                               f.ActAdd.PerformClick()
+                                               f.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.FineMotorSkillsToolStripMenuItem.PerformClick()
+                Dim row = Query("SELECT Remark_Type,Class_ID FROM tblProgressReport WHERE Remark_Data='Holds a pencil J33'").Rows(0)
+                Assert.Equal("Fine Motor Skills", row(0))
+                Assert.Equal("KG 1", row(1))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J36_StudentsArePromotedOnlyIntoAnEmptyClass()
         Run(Sub()
                 Ready()

@@ -225,6 +225,17 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub J140_ToolbarButtonWhileUpdateDatabaseIsOpen()
+        Run(Sub()
+                SignedIn()
+                Main.mnuUpdateDatabase.PerformClick()
+                Click(Main.ToolStripButton1)
+                Assert.True(MyProject.Forms.frmUpdateDB.Visible)
+                MyProject.Forms.frmUpdateDB.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J141_ArchiveATermsCA()
         Run(Sub()
                 SignedIn()
