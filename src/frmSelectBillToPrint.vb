@@ -413,10 +413,9 @@ Public Class frmSelectBillToPrint
 
         If cboTerm.Text = "FIRST TERM" Then
             If Len(cboAcademicYear.Text) = 7 Then
-                ' A seven-character year keeps two-digit parts: "2023/24" takes 24 and gives
-                ' "22/23". CInt drops leading zeros, so "2009/10" gives "8/9". Non-numeric
-                ' trailing text throws.
-                ReturnValue = (CInt(Microsoft.VisualBasic.Right(cboAcademicYear.Text, 2)) - 2) & "/" & (CInt(Microsoft.VisualBasic.Right(cboAcademicYear.Text, 2)) - 1)
+                ' A seven-character year keeps its form: "2023/24" takes 2023 and gives
+                ' "2022/23". Non-numeric leading text throws.
+                ReturnValue = (CInt(Microsoft.VisualBasic.Left(cboAcademicYear.Text, 4)) - 1) & "/" & Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(cboAcademicYear.Text, 4), 2)
             Else
                 ' Any other length uses the last four characters: "2023/2024" gives "2022/2023".
                 ReturnValue = (CInt(Microsoft.VisualBasic.Right(cboAcademicYear.Text, 4)) - 2) & "/" & (CInt(Microsoft.VisualBasic.Right(cboAcademicYear.Text, 4)) - 1)
@@ -430,15 +429,14 @@ Public Class frmSelectBillToPrint
     ''' <summary>
     ''' The order matters. GetTotalBill fills the rows, and GetPix reads the StudentID in slot 60 of
     ''' each one. CreateMergeTable empties and refills tblBillsMerge before UpdateImages writes the
-    ''' photos into those rows. The Boolean from CreateMergeTable is not checked, so the report
-    ''' opens after a rollback as well.
+    ''' photos into those rows. After a rollback in CreateMergeTable the report does not open.
     ''' </summary>
     Private Sub btnPrintReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintReport.Click
 
         GetTotalBill()
         DebitCredit()
         GetPix()
-        CreateMergeTable()
+        If Not CreateMergeTable() Then Exit Sub
         UpdateImages()
 
         My.Forms.ReportBuiltinViewer.Tag = "AllStudentBillReport"
@@ -630,6 +628,7 @@ Public Class frmSelectBillToPrint
 
             General.TransactionCommit()
             Me.Cursor = Cursors.Default
+            Return True
         Catch ex As Exception
             General.TransactionRollback()
             MsgBox("An error occurred when creating Billing info, no data has committed to the Database. Please try again", vbInformation, "ElneTec")
