@@ -558,10 +558,10 @@ Err_Handler:
     ''' </summary>
     Private Function GetCurrentOrPreviousAcademicYear() As String
         If cboTerm.Text = "FIRST TERM" Then
-            ' A 7-character year uses its last two digits, so "2019/20" gives "18/19". Any other
+            ' A 7-character year uses its first four digits, so "2019/20" gives "2018/19". Any other
             ' length uses the last four, so "2019/2020" gives "2018/2019".
             If Len(cboAcademicYear.Text) = 7 Then
-                CPAcademicYear = CInt(Strings.Right(cboAcademicYear.Text, 2)) - 2 & "/" & CInt(Strings.Right(cboAcademicYear.Text, 2)) - 1
+                CPAcademicYear = CInt(Strings.Left(cboAcademicYear.Text, 4)) - 1 & "/" & Strings.Right(Strings.Left(cboAcademicYear.Text, 4), 2)
             Else
                 CPAcademicYear = CInt(Strings.Right(cboAcademicYear.Text, 4)) - 2 & "/" & CInt(Strings.Right(cboAcademicYear.Text, 4)) - 1
             End If
