@@ -438,9 +438,9 @@ Error_Handler:
         Dim s As String
         If lblTerm.Text = "FIRST TERM" Then
             If Len(cboAcademicYear.Text) = 7 Then
-                ' Two-digit form, e.g. "2023/24" (7 characters): "24" gives "22/23". CInt raises
-                ' if the last characters are not digits.
-                s = CInt(Microsoft.VisualBasic.Right(cboAcademicYear.Text, 2)) - 2 & "/" & CInt(Microsoft.VisualBasic.Right(cboAcademicYear.Text, 2)) - 1
+                ' Two-digit form, e.g. "2023/24" (7 characters): "2023" gives "2022/23". CInt raises
+                ' if the first characters are not digits.
+                s = CInt(Microsoft.VisualBasic.Left(cboAcademicYear.Text, 4)) - 1 & "/" & Microsoft.VisualBasic.Right(Microsoft.VisualBasic.Left(cboAcademicYear.Text, 4), 2)
             Else
                 ' Any other length uses the last four characters, e.g. "2023/2024" gives
                 ' "2022/2023".
