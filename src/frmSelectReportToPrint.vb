@@ -358,6 +358,7 @@ Public Class frmSelectReportToPrint
 
             If incrementer = 20 Then
                 grade20 = GradeSystemReader("grade")
+                Remark20 = GradeSystemReader("Comment")
                 lower20 = GradeSystemReader("lower_range")
                 upper20 = GradeSystemReader("upper_range")
             End If
