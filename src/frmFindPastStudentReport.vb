@@ -875,7 +875,7 @@ Public Class frmFindPastStudentReport
             End If
             If count = 20 Then
                 grade20 = objDataReader("grade")
-
+                Remark20 = objDataReader("Comment")
                 lower20 = objDataReader("lower_range")
                 upper20 = objDataReader("upper_range")
             End If
