@@ -802,6 +802,7 @@ L0:
             End If
             If intIndex = 20 Then
                 grade20 = dr.Item("grade")
+                Remark20 = dr.Item("Comment")
                 lower20 = dr.Item("lower_range")
                 upper20 = dr.Item("upper_range")
             End If
