@@ -490,6 +490,23 @@ Public Class AcademicsTests
                 Assert.Equal("ACA009", cu.lblStudentID.Text)
                 Assert.Equal(70D, CDec(cu.dgvCummulative.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "ACA Maths").Cells(1).Value))
                 cu.Close()
+                ' Three earlier years, the third with two terms so far: one row, each year's terms summed / 3 at 40%, the overall the years' sum / 3.
+                For Each t In {({"2001/2002", "FIRST TERM", 60}), ({"2002/2003", "FIRST TERM", 60}), ({"2003/2004", "FIRST TERM", 60}), ({"2003/2004", "SECOND TERM", 70})}
+                    Exec("INSERT INTO CAPastStudents(Student_ID,Subject,Class,AcademicYear,Term,overalltotalpercentage) VALUES('ACA009',@p0,@p1,@p2,@p3,@p4)", subjectID, classID, t(0), t(1), t(2))
+                Next
+                Click(o.tsbCummulativeRec)
+                Pump()
+                y = MyProject.Forms.frmSelectYearTerm
+                y.cboAcademicYear.Text = General.CurrentAcademicYear
+                y.cboTerm.Text = General.CurrentTerm
+                Click(y.btnSubmit)
+                Pump()
+                cu = MyProject.Forms.frmPastStudentCummula
+                Dim rows = cu.dgvCummulative.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).ToList()
+                Assert.Equal({"ACA Maths"}, rows.Select(Function(r) CStr(r.Cells(0).Value)))
+                Assert.Equal({8D, 8D, 17.33D, 14D, 15.78D}, {4, 8, 12, 15, 16}.Select(Function(c) CDec(rows(0).Cells(c).Value)))
+                Exec("DELETE FROM CAPastStudents WHERE Student_ID='ACA009' AND AcademicYear<'2004'")
+                cu.Close()
                 o.Close()
             End Sub)
     End Sub

@@ -173,13 +173,15 @@ Public Class ShopTests
     Public Sub J122_ProductWithAPictureIsCreatedThenPickedChangedAndSavedAndOneWithoutANameIsRefused()
         Run(Sub()
                 Ready()
-                Query("INSERT INTO tblClient (BusinessName) VALUES ('SHOP VENDOR J122')")
+                Query("INSERT INTO tblClient (BusinessName) VALUES ('SHOP VENDOR J122'); INSERT INTO tblItemType (CategoryName, IsShow, ItemType) SELECT MAX(ID), 'Yes', 'CD' FROM tblItemCategory WHERE CategoryName='SHOP BOOKS'")
                 Messages.Clear()
                 MySettings.Default.ProductPictureFile = IO.Path.Combine(IO.Path.GetTempPath(), "elneTec-pix-" & Port & ".jpg")
                 MyProject.Forms.frmMainForm.mnuProductDetails.PerformClick()
                 Dim f As frmProduct = MyProject.Forms.frmProduct
                 f.btnAdd.PerformClick()
                 f.cboCategory.SelectedIndex = Pick(f.cboCategory, "SHOP BOOKS")
+                ' A two-letter type is picked first, then changed.
+                f.cboType.SelectedIndex = Pick(f.cboType, "CD")
                 f.cboType.SelectedIndex = Pick(f.cboType, "NOTEBOOKS")
                 f.nudUnitSellingPrice.Value = 4
                 f.cboIssueUoM.SelectedIndex = Pick(f.cboIssueUoM, "BOX J122")
