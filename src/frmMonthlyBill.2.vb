@@ -139,9 +139,9 @@ Partial Public Class frmMonthlyBill
         dbreader.Close()
         dbreader = Nothing
 
-        ' The years are sorted newest first, so this selects the latest year; with no rows this
-        ' raises ArgumentOutOfRangeException.
-        cboAcademicYear.SelectedIndex = 0
+        ' The years are sorted newest first, so this selects the latest year; with no rows no
+        ' year is selected.
+        If cboAcademicYear.Items.Count > 0 Then cboAcademicYear.SelectedIndex = 0
 
     End Sub
 
