@@ -579,6 +579,26 @@ Public Class TransportTests
     End Sub
 
     <Fact>
+    Public Sub J100_J107_NextWalksTheClassListAfterAPupilIsPicked()
+        Run(Sub()
+                AccountsTests.Ready()
+                NewStudent("S100N1", "Class J100N")
+                Query("INSERT INTO Student (student_ID,firstname,middlenames,lastname,class,sex,ResidenceType,Nationality,house) SELECT 'S100N2','Ama','','S100N2',class,1,1,1,1 FROM Student WHERE student_ID='S100N1'")
+                Main.mnuReceiveFeedingFeeTermly.PerformClick()
+                Main.mnuReceiveBusFee.PerformClick()
+                For Each f As Form In {MyProject.Forms.frmReceiveFeedingFee, MyProject.Forms.frmReceiveBusFee}
+                    Dim cbo As ComboBox = Ctl(Of ComboBox)(f, "cboClass")
+                    cbo.SelectedIndex = cbo.FindStringExact("Class J100N")
+                    Ctl(Of ListView)(f, "lsbStudent").Items(0).Selected = True
+                    Assert.Equal("S100N1", Ctl(Of Label)(f, "lblStudentID").Text)
+                    Click(Ctl(Of Button)(f, "btnNext"))
+                    Assert.Equal("S100N2", Ctl(Of Label)(f, "lblStudentID").Text)
+                    f.Close()
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J100_J107_TermlyFeedingAndBusFeesAreReceivedOnTheirOwnBillsAndTheReceiptsPrinted()
         Run(Sub()
                 AccountsTests.Ready()
