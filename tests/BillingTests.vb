@@ -638,6 +638,27 @@ Public Class BillingTests
     End Sub
 
     <Fact>
+    Public Sub J69_APastStudentWhoOwesIsNotShownInCredit()
+        Run(Sub()
+                Ready()
+                For Each p In {New With {.id = "BIL069C", .paid = 150, .parent = 691}, New With {.id = "BIL069D", .paid = 0, .parent = 692}}
+                    Query("INSERT INTO Student (student_ID, firstname, lastname, parentid) VALUES (@p0, 'Kofi', 'Past', @p2); INSERT oldstudents SELECT * FROM student WHERE student_id=@p0; " &
+                          "DELETE FROM student WHERE student_id=@p0; INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES (@p0, 100, @p1)", p.id, p.paid, p.parent)
+                Next
+                MyProject.Forms.frmReceiveFeeOldStudent.Show()
+                Dim f As frmReceiveFeeOldStudent = MyProject.Forms.frmReceiveFeeOldStudent
+                For Each p In {New With {.id = "BIL069C", .credit = "Credit"}, New With {.id = "BIL069D", .credit = ""}}
+                    f.rtbIndexNo.Text = p.id
+                    f.btnSearchID.PerformClick()
+                    f.lsbStudent.Items(0).Selected = True
+                    Assert.Equal(p.id, f.lblStudentID.Text)
+                    Assert.Equal(p.credit, f.lblCredit.Text)
+                Next
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J69_PastStudentsFeeIsReceivedAndTheReceiptPrinted()
         Run(Sub()
                 Ready()
