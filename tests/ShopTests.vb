@@ -266,6 +266,12 @@ Public Class ShopTests
                 f.btnSearch.PerformClick()
                 Dim row As DataGridViewRow = f.dgvReceivedItems.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(3).Value) = "Globe J125")
                 Assert.Equal(4D, CDec(row.Cells(5).Value))
+                ' The per-day summary shows the summed balance under Balance.
+                Query("UPDATE tblReceiveAdvice SET Balance=3 WHERE ItemCode='SHOP-J125'")
+                Click(f.btnSummary)
+                row = f.dgvReceivedItems.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(3).Value) = "Globe J125")
+                Assert.Equal("Balance", f.dgvReceivedItems.Columns(8).HeaderText)
+                Assert.Equal(3D, CDec(row.Cells(8).Value))
                 f.Close()
             End Sub)
     End Sub
