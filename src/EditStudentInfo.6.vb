@@ -481,6 +481,7 @@ Partial Public Class EditStudentInfo
                     ' clicks no.
                     txtBox.SelectionStart = _
                     txtBox.SelectionStart + txtBox.SelectionLength
+                    txtBox.SelectionLength = 0
 
                 End If
                 txtBox.Paste()
