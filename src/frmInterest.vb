@@ -393,8 +393,8 @@ DbErrorHandler:
         Try
             Dim activeCtl = CType(Me.ActiveControl, TextBox)
             If activeCtl IsNot Nothing Then
-                ' This empties the text box's undo buffer, so a later Undo has nothing to revert.
-                activeCtl.ClearUndo()
+                ' A TextBox keeps one level of undo, so undoing again restores the undone edit.
+                If activeCtl.CanUndo Then activeCtl.Undo()
             End If
         Catch ex As Exception
             'if the activecontrol is not a texbox, it throws error, so catch and do nothing
