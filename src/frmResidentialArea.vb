@@ -327,9 +327,8 @@ HandleErr:
         Try
             Dim tb As TextBox = Me.ActiveControl
             If tb IsNot Nothing Then
-                ' This empties the focused box's undo buffer, so a later Undo has nothing to
-                ' revert.
-                tb.ClearUndo()
+                ' A TextBox keeps one level of undo, so undoing again restores the undone edit.
+                If tb.CanUndo Then tb.Undo()
             End If
         Catch
         End Try
