@@ -396,9 +396,8 @@ DbError:
             Dim letter_body As TextBoxBase = Me.ActiveControl
 
             If letter_body IsNot Nothing Then
-                ' This clears the undo buffer, so stbUndo_Click finds CanUndo False until the next
-                ' edit.
-                letter_body.ClearUndo()
+                ' A TextBox keeps one level of undo, so undoing again restores the undone edit.
+                If letter_body.CanUndo Then letter_body.Undo()
             End If
 
         Catch
