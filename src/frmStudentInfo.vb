@@ -434,7 +434,7 @@ ValidateError:
         Try
             Dim tb As TextBox = ActiveControl
             If Not tb Is Nothing Then
-                tb.ClearUndo()
+                If tb.CanUndo Then tb.Undo()
             End If
         Catch ex As Exception
         End Try
@@ -488,6 +488,7 @@ ValidateError:
                 If tb.SelectionLength > 0 Then
                     If DialogResult.No = MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) Then
                         tb.SelectionStart += tb.SelectionLength
+                        tb.SelectionLength = 0
                     End If
                 End If
                 tb.Paste()
