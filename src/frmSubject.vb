@@ -461,7 +461,7 @@ ValidateFormDataErr:
             'window context is a textbox control
             Dim rt As TextBox = Me.ActiveControl
             If Not rt Is Nothing Then
-                rt.ClearUndo()
+                If rt.CanUndo Then rt.Undo()
             End If
 
         Catch
