@@ -407,8 +407,8 @@ DBError:
 
         Try
             Dim ACtiveTextBox As TextBox = Me.ActiveControl
-            ' A TextBox keeps a single undo step, and this discards it.
-            If ACtiveTextBox IsNot Nothing Then ACtiveTextBox.ClearUndo()
+            ' A TextBox keeps a single undo step, so undoing again restores the undone edit.
+            If ACtiveTextBox IsNot Nothing AndAlso ACtiveTextBox.CanUndo Then ACtiveTextBox.Undo()
         Catch
 
         End Try
@@ -463,6 +463,7 @@ DBError:
                         ' the selection instead of replacing it.
                         ACtiveTextBox.SelectionStart = _
                           ACtiveTextBox.SelectionStart + ACtiveTextBox.SelectionLength
+                        ACtiveTextBox.SelectionLength = 0
                     End If
                 End If
                 ACtiveTextBox.Paste()
