@@ -522,8 +522,8 @@ ValidateFormData_Error:
 
 
             If frm IsNot Nothing Then
-                ' This discards the box's undo history, so a later Undo does nothing.
-                frm.ClearUndo()
+                ' A TextBox keeps one level of undo, so undoing again restores the undone edit.
+                If frm.CanUndo Then frm.Undo()
             End If
 
         Catch
@@ -610,6 +610,7 @@ ValidateFormData_Error:
                         MessageBoxButtons.YesNo) = DialogResult.No Then
                         ' Move the insertion point to the end of the selection.
                         frm.SelectionStart += frm.SelectionLength
+                        frm.SelectionLength = 0
                     End If
 
                 End If
