@@ -394,9 +394,8 @@ ValidateError:
             ctl = Me.ActiveControl
             txtBox = ctl
             If Not txtBox Is Nothing Then
-                ' This empties the undo buffer instead of reapplying an edit, so Undo has nothing
-                ' to restore afterwards.
-                txtBox.ClearUndo()
+                ' A TextBox keeps one level of undo, so undoing again restores the undone edit.
+                If txtBox.CanUndo Then txtBox.Undo()
             End If
         Catch
 
