@@ -73,6 +73,9 @@ Public Class frmReportFeedingFeeTermly
                 rd.Close()
                 rd = Nothing
             End If
+            ClearDataGridViewContent()
+            btnTotalCash.Text = "Total Amount: GHC: 0"
+            MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
