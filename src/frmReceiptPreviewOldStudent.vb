@@ -62,6 +62,9 @@ Public Class frmReceiptPreviewOldStudent
         Call GetAutomaticReceiptID()
 
         Try
+            ' pd is created before the labels are filled, so the print button works even when
+            ' filling them fails.
+            pd = New PrintDocument
             If Me.Tag = "New" Then
                 ' Date.Today has no time part, so the implicit conversion to text shows only the
                 ' date in the current culture's short format.
@@ -93,8 +96,6 @@ Public Class frmReceiptPreviewOldStudent
                 lblPayTo.Text = LoggedInUserName
             End If
 
-            ' pd is created only once all the labels are filled; the print button depends on it.
-            pd = New PrintDocument
             Me.StartPosition = FormStartPosition.CenterScreen
         Catch ex As Exception
             ' Every Catch in this form logs through el and then passes the same text to SendEmail:
@@ -183,7 +184,7 @@ Public Class frmReceiptPreviewOldStudent
     ''' the amount over the student's bills, adds it to the Totalbill total and advances the receipt
     ''' counter. Otherwise it rewrites the feesPaid row chosen on frmRetrieveReceipt and adjusts
     ''' that term's bill and the Totalbill total. It returns True only when no exception reaches its
-    ''' own Catch.
+    ''' own Catch; on the "New" path a step that returns False raises one.
     ''' </summary>
     Private Function SaveFormData() As Boolean
         Try
@@ -237,15 +238,16 @@ Public Class frmReceiptPreviewOldStudent
                 Call ExecuteSQLReturn(sql)
 
                 'Updating the totalBill table student
-                Call UpdateBilltblStudentBill_Receipt()
+                ' Each step returns False when it fails, and the Catch below then rolls back the
+                ' whole payment.
+                If Not UpdateBilltblStudentBill_Receipt() Then Throw New Exception("The bills could not be updated.")
 
-                ' Runs after UpdateBilltblStudentBill_Receipt, which has already called
-                ' TransactionCommit.
-                Call UpdateBill()
+                ' Runs after UpdateBilltblStudentBill_Receipt, inside the same transaction.
+                If Not UpdateBill() Then Throw New Exception("The total bill could not be updated.")
                 ' CInt needs the bare number that GetAutomaticReceiptID put in the label at load.
                 ' UpdateReceiptNo replaces it with the "SFD"-prefixed next number, so this
                 ' conversion can succeed only once per form.
-                Call UpdateReceiptNo(CInt(lblReceiptNumber.Text))
+                If Not UpdateReceiptNo(CInt(lblReceiptNumber.Text)) Then Throw New Exception("The receipt number could not be updated.")
             Else
                 'AND PAYMENT TO DB
                 sql = "UPDATE feesPaid SET " _
@@ -521,7 +523,7 @@ Public Class frmReceiptPreviewOldStudent
     ''' Spreads one new payment across the student's outstanding bills from vwTotalOldStudentbill.
     ''' It fills each bill in the order the rows were read and carries any surplus to the next. Each
     ''' nesting level below handles one bill further along the list, so the depth of the nesting is
-    ''' how many bills a single payment can reach. It returns True after its own TransactionCommit.
+    ''' how many bills a single payment can reach. It returns True without committing; SaveFormData commits.
     ''' On any exception it calls TransactionRollback, logs the error and returns False.
     ''' </summary>
     Private Function UpdateBilltblStudentBill_Receipt() As Boolean
@@ -567,9 +569,9 @@ Public Class frmReceiptPreviewOldStudent
             ' row.
             For count = 0 To (Fees.Length / 3) - 1
 
-                ' A bill with nothing left is skipped without reaching the exit test at the bottom
-                ' of the loop, so scanning moves on to the next row.
-                If Fees(count, 0) <> 0 Then
+                ' A bill with nothing left, or already overpaid, is skipped without reaching the
+                ' exit test at the bottom of the loop, so scanning moves on to the next row.
+                If Fees(count, 0) > 0 Then
                     If Fees(count, 0) > 0 Then
                         ' Amount_Due is the payment less this bill's balance. Above zero leaves a
                         ' surplus for later bills, zero settles this bill exactly, and below zero
@@ -646,16 +648,16 @@ Public Class frmReceiptPreviewOldStudent
                                     newvalue = Remain_Due
                                 End If
 
-                                If Remain_Due > 0 Then
+                                If Remain_Due >= 0 Then
                                     If Not value1 Then
                                         strSQL = "UPDATE tblStudentBill SET" _
-                                           & " AmountPaid =" & DBNum(Fees(count + 1, 0)) _
+                                           & " AmountPaid =" & DBNum(Fees(count + 1, 0) + Fees(count + 1, 2)) _
                                            & " WHERE ID=" & DBNum(Fees(count + 1, 1)) _
                                            & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                         Call ExecuteSQL(strSQL)
                                     Else
                                         strSQL = "UPDATE tblStudentBill SET" _
-                                           & " AmountPaid =" & DBNum(Remain_Due) _
+                                           & " AmountPaid =" & DBNum(Remain_Due + Fees(count + 1, 2)) _
                                            & " WHERE ID=" & DBNum(Fees(count + 1, 1)) _
                                            & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                         Call ExecuteSQL(strSQL)
@@ -678,16 +680,16 @@ Public Class frmReceiptPreviewOldStudent
                                             newvalue = Remain_Due2
                                         End If
 
-                                        If Remain_Due2 > 0 Then
+                                        If Remain_Due2 >= 0 Then
                                             If Not value2 Then
                                                 strSQL = "UPDATE tblStudentBill SET" _
-                                                   & " AmountPaid =" & DBNum(Fees(count + 2, 0)) _
+                                                   & " AmountPaid =" & DBNum(Fees(count + 2, 0) + Fees(count + 2, 2)) _
                                                    & " WHERE ID=" & DBNum(Fees(count + 2, 1)) _
                                                    & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                 Call ExecuteSQL(strSQL)
                                             Else
                                                 strSQL = "UPDATE tblStudentBill SET" _
-                                                   & " AmountPaid =" & DBNum(Remain_Due2) _
+                                                   & " AmountPaid =" & DBNum(Remain_Due2 + Fees(count + 2, 2)) _
                                                    & " WHERE ID=" & DBNum(Fees(count + 2, 1)) _
                                                    & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                 Call ExecuteSQL(strSQL)
@@ -707,16 +709,16 @@ Public Class frmReceiptPreviewOldStudent
                                                     newvalue = Remain_Due3
                                                 End If
 
-                                                If Remain_Due3 > 0 Then
+                                                If Remain_Due3 >= 0 Then
                                                     If Not value3 Then
                                                         strSQL = "UPDATE tblStudentBill SET" _
-                                                           & " AmountPaid =" & DBNum(Fees(count + 3, 0)) _
+                                                           & " AmountPaid =" & DBNum(Fees(count + 3, 0) + Fees(count + 3, 2)) _
                                                            & " WHERE ID=" & DBNum(Fees(count + 3, 1)) _
                                                            & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                         Call ExecuteSQL(strSQL)
                                                     Else
                                                         strSQL = "UPDATE tblStudentBill SET" _
-                                                           & " AmountPaid =" & DBNum(Remain_Due3) _
+                                                           & " AmountPaid =" & DBNum(Remain_Due3 + Fees(count + 3, 2)) _
                                                            & " WHERE ID=" & DBNum(Fees(count + 3, 1)) _
                                                            & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                         Call ExecuteSQL(strSQL)
@@ -736,16 +738,16 @@ Public Class frmReceiptPreviewOldStudent
                                                             newvalue = Remain_Due4
                                                         End If
 
-                                                        If Remain_Due4 > 0 Then
+                                                        If Remain_Due4 >= 0 Then
                                                             If Not value4 Then
                                                                 strSQL = "UPDATE tblStudentBill SET" _
-                                                                   & " AmountPaid =" & DBNum(Fees(count + 4, 0)) _
+                                                                   & " AmountPaid =" & DBNum(Fees(count + 4, 0) + Fees(count + 4, 2)) _
                                                                    & " WHERE ID=" & DBNum(Fees(count + 4, 1)) _
                                                                    & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                 Call ExecuteSQL(strSQL)
                                                             Else
                                                                 strSQL = "UPDATE tblStudentBill SET" _
-                                                                   & " AmountPaid =" & DBNum(Remain_Due4) _
+                                                                   & " AmountPaid =" & DBNum(Remain_Due4 + Fees(count + 4, 2)) _
                                                                    & " WHERE ID=" & DBNum(Fees(count + 4, 1)) _
                                                                    & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                 Call ExecuteSQL(strSQL)
@@ -765,16 +767,16 @@ Public Class frmReceiptPreviewOldStudent
                                                                     newvalue = Remain_Due4
                                                                 End If
 
-                                                                If Remain_Due5 > 0 Then
+                                                                If Remain_Due5 >= 0 Then
                                                                     If Not value5 Then
                                                                         strSQL = "UPDATE tblStudentBill SET" _
-                                                                           & " AmountPaid =" & DBNum(Fees(count + 5, 0)) _
+                                                                           & " AmountPaid =" & DBNum(Fees(count + 5, 0) + Fees(count + 5, 2)) _
                                                                            & " WHERE ID=" & DBNum(Fees(count + 5, 1)) _
                                                                            & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                         Call ExecuteSQL(strSQL)
                                                                     Else
                                                                         strSQL = "UPDATE tblStudentBill SET" _
-                                                                           & " AmountPaid =" & DBNum(Remain_Due5) _
+                                                                           & " AmountPaid =" & DBNum(Remain_Due5 + Fees(count + 5, 2)) _
                                                                            & " WHERE ID=" & DBNum(Fees(count + 5, 1)) _
                                                                            & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                         Call ExecuteSQL(strSQL)
@@ -794,16 +796,16 @@ Public Class frmReceiptPreviewOldStudent
                                                                             newvalue = Remain_Due6
                                                                         End If
 
-                                                                        If Remain_Due6 > 0 Then
+                                                                        If Remain_Due6 >= 0 Then
                                                                             If Not value6 Then
                                                                                 strSQL = "UPDATE tblStudentBill SET" _
-                                                                                   & " AmountPaid =" & DBNum(Fees(count + 6, 0)) _
+                                                                                   & " AmountPaid =" & DBNum(Fees(count + 6, 0) + Fees(count + 6, 2)) _
                                                                                    & " WHERE ID=" & DBNum(Fees(count + 6, 1)) _
                                                                                    & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                                 Call ExecuteSQL(strSQL)
                                                                             Else
                                                                                 strSQL = "UPDATE tblStudentBill SET" _
-                                                                                   & " AmountPaid =" & DBNum(Remain_Due6) _
+                                                                                   & " AmountPaid =" & DBNum(Remain_Due6 + Fees(count + 6, 2)) _
                                                                                    & " WHERE ID=" & DBNum(Fees(count + 6, 1)) _
                                                                                    & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                                 Call ExecuteSQL(strSQL)
@@ -823,16 +825,16 @@ Public Class frmReceiptPreviewOldStudent
                                                                                     newvalue = Remain_Due7
                                                                                 End If
 
-                                                                                If Remain_Due7 > 0 Then
+                                                                                If Remain_Due7 >= 0 Then
                                                                                     If Not value7 Then
                                                                                         strSQL = "UPDATE tblStudentBill SET" _
-                                                                                           & " AmountPaid =" & DBNum(Fees(count + 7, 0)) _
+                                                                                           & " AmountPaid =" & DBNum(Fees(count + 7, 0) + Fees(count + 7, 2)) _
                                                                                            & " WHERE ID=" & DBNum(Fees(count + 7, 1)) _
                                                                                            & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                                         Call ExecuteSQL(strSQL)
                                                                                     Else
                                                                                         strSQL = "UPDATE tblStudentBill SET" _
-                                                                                           & " AmountPaid =" & DBNum(Remain_Due7) _
+                                                                                           & " AmountPaid =" & DBNum(Remain_Due7 + Fees(count + 7, 2)) _
                                                                                            & " WHERE ID=" & DBNum(Fees(count + 7, 1)) _
                                                                                            & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                                         Call ExecuteSQL(strSQL)
@@ -852,16 +854,16 @@ Public Class frmReceiptPreviewOldStudent
                                                                                             newvalue = Remain_Due8
                                                                                         End If
 
-                                                                                        If Remain_Due8 > 0 Then
+                                                                                        If Remain_Due8 >= 0 Then
                                                                                             If Not value8 Then
                                                                                                 strSQL = "UPDATE tblStudentBill SET" _
-                                                                                                   & " AmountPaid =" & DBNum(Fees(count + 8, 0)) _
+                                                                                                   & " AmountPaid =" & DBNum(Fees(count + 8, 0) + Fees(count + 8, 2)) _
                                                                                                    & " WHERE ID=" & DBNum(Fees(count + 8, 1)) _
                                                                                                    & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                                                 Call ExecuteSQL(strSQL)
                                                                                             Else
                                                                                                 strSQL = "UPDATE tblStudentBill SET" _
-                                                                                                   & " AmountPaid =" & DBNum(Remain_Due8) _
+                                                                                                   & " AmountPaid =" & DBNum(Remain_Due8 + Fees(count + 8, 2)) _
                                                                                                    & " WHERE ID=" & DBNum(Fees(count + 8, 1)) _
                                                                                                    & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                                                 Call ExecuteSQL(strSQL)
@@ -881,16 +883,16 @@ Public Class frmReceiptPreviewOldStudent
                                                                                                     newvalue = Remain_Due9
                                                                                                 End If
 
-                                                                                                If Remain_Due9 > 0 Then
+                                                                                                If Remain_Due9 >= 0 Then
                                                                                                     If Not value9 Then
                                                                                                         strSQL = "UPDATE tblStudentBill SET" _
-                                                                                                           & " AmountPaid =" & DBNum(Fees(count + 9, 0)) _
+                                                                                                           & " AmountPaid =" & DBNum(Fees(count + 9, 0) + Fees(count + 9, 2)) _
                                                                                                            & " WHERE ID=" & DBNum(Fees(count + 9, 1)) _
                                                                                                            & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                                                         Call ExecuteSQL(strSQL)
                                                                                                     Else
                                                                                                         strSQL = "UPDATE tblStudentBill SET" _
-                                                                                                           & " AmountPaid =" & DBNum(Remain_Due9) _
+                                                                                                           & " AmountPaid =" & DBNum(Remain_Due9 + Fees(count + 9, 2)) _
                                                                                                            & " WHERE ID=" & DBNum(Fees(count + 9, 1)) _
                                                                                                            & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                                                         Call ExecuteSQL(strSQL)
@@ -910,16 +912,16 @@ Public Class frmReceiptPreviewOldStudent
                                                                                                             newvalue = Remain_Due10
                                                                                                         End If
 
-                                                                                                        If Remain_Due10 > 0 Then
+                                                                                                        If Remain_Due10 >= 0 Then
                                                                                                             If Not value10 Then
                                                                                                                 strSQL = "UPDATE tblStudentBill SET" _
-                                                                                                                   & " AmountPaid =" & DBNum(Fees(count + 10, 0)) _
+                                                                                                                   & " AmountPaid =" & DBNum(Fees(count + 10, 0) + Fees(count + 10, 2)) _
                                                                                                                    & " WHERE ID=" & DBNum(Fees(count + 10, 1)) _
                                                                                                                    & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                                                                 Call ExecuteSQL(strSQL)
                                                                                                             Else
                                                                                                                 strSQL = "UPDATE tblStudentBill SET" _
-                                                                                                                   & " AmountPaid =" & DBNum(Remain_Due10) _
+                                                                                                                   & " AmountPaid =" & DBNum(Remain_Due10 + Fees(count + 10, 2)) _
                                                                                                                    & " WHERE ID=" & DBNum(Fees(count + 10, 1)) _
                                                                                                                    & " AND StudentID=" & DBText(frmReceiveFeeOldStudent.lblStudentID.Text)
                                                                                                                 Call ExecuteSQL(strSQL)
@@ -1526,9 +1528,8 @@ Public Class frmReceiptPreviewOldStudent
 
                     ' newvalue starts at zero. Short and exact payments leave it at zero or below,
                     ' as does a surplus that runs out, so the loop stops. exitValue stops it when
-                    ' the last bill took the rest. A bill with a negative balance writes nothing,
-                    ' and if it comes before any bill is written, newvalue is still zero and the
-                    ' loop stops there.
+                    ' the last bill took the rest. A bill with a negative balance is skipped before
+                    ' this test.
                     If newvalue <= 0 Then
                         Exit For
                     Else
@@ -1541,10 +1542,8 @@ Public Class frmReceiptPreviewOldStudent
             Next
 
 
-            ' TransactionCommit is called here, inside the transaction SaveFormData began.
-            ' SaveFormData then goes on to UpdateBill and UpdateReceiptNo and calls
-            ' TransactionCommit again.
-            Call TransactionCommit()
+            ' The transaction SaveFormData began stays open; SaveFormData commits it after
+            ' UpdateBill and UpdateReceiptNo.
             Fees(12, 2) = Nothing
             Me.Cursor = Cursors.Default
             Return True
@@ -1656,6 +1655,8 @@ L0:
         Graphics.FromImage(memoryImage).CopyFromScreen(Me.PointToScreen(New Point(0 - xmov, 0 - ymov)), Point.Empty, New Size(Me.ClientRectangle.Width + xtrax, Me.ClientRectangle.Height + ytrax))
         graph.ReleaseHdc(dc1)
         memoryGraphics.ReleaseHdc(dc2)
+        graph.Dispose()
+        memoryGraphics.Dispose()
         ' formImage is set only after both device contexts are released, so the bitmap holds the
         ' copied pixels when PrintPage uses it.
         formImage = memoryImage
