@@ -688,4 +688,29 @@ Public Class BillingTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J69_APaymentPassesAnOverpaidBillAndIsAddedToWhatEachLaterBillHasPaid()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO Student (student_ID, firstname, lastname, parentid) VALUES ('BIL169', 'Kofi', 'Past', '169'); INSERT oldstudents SELECT * FROM student WHERE student_id='BIL169'; " &
+                      "DELETE FROM student WHERE student_id='BIL169'; INSERT INTO tblStudentBill (StudentID, Term, AcademicYear, ColName1, Col1, AmountPaid) VALUES " &
+                      "('BIL169', 'FIRST TERM', '2020/2021', 'TUITION', 100, 150), ('BIL169', 'FIRST TERM', @p0, 'TUITION', 400, 0), ('BIL169', 'SECOND TERM', @p0, 'TUITION', 300, 100), ('BIL169', 'THIRD TERM', @p0, 'TUITION', 500, 50); " &
+                      "INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL169', 1300, 300)", CurrentAcademicYear)
+                MyProject.Forms.frmReceiveFeeOldStudent.Show()
+                Dim f As frmReceiveFeeOldStudent = MyProject.Forms.frmReceiveFeeOldStudent
+                f.rtbIndexNo.Text = "BIL169"
+                f.btnSearchID.PerformClick()
+                f.lsbStudent.Items(0).Selected = True
+                f.rtbAmountPaid.Text = "600"
+                OnForm(Of frmReceiptPreviewOldStudent)(Sub(p)
+                                                           Pump(500)
+                                                           p.btnPrint.PerformClick()
+                                                       End Sub)
+                f.btnPreview.PerformClick()
+                ' The second bill is cleared with 400, and the 200 left over exactly clears the third on top of its 100.
+                Assert.Equal({150D, 400D, 300D, 50D}, Query("SELECT AmountPaid FROM tblStudentBill WHERE StudentID='BIL169' ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))).ToArray)
+                f.Close()
+            End Sub)
+    End Sub
+
 End Class
