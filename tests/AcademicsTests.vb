@@ -253,6 +253,10 @@ Public Class AcademicsTests
                 f.tsbSave.PerformClick()
                 Assert.Contains("Promotion Criteria Updated", Messages)
                 Assert.Equal(50D, CDec(Query("SELECT mark FROM tblpromotecriteria WHERE class=@p0 AND subject=@p1", classID, subjectID).Rows(0)(0)))
+                ' Saving again with another least grade replaces the class's criteria.
+                f.dgvSubjects.Rows(0).Cells("colLeastGrade").Value = "F"
+                f.tsbSave.PerformClick()
+                Assert.Equal({0D}, Query("SELECT mark FROM tblpromotecriteria WHERE class=@p0 AND subject=@p1", classID, subjectID).Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))))
                 f.Close()
             End Sub)
     End Sub
