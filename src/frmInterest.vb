@@ -287,9 +287,9 @@ DbErrorHandler:
                         " VALUES (" & DBText(Trim(Me.Controls.Item(i).Text)) & ")"
                         lngNewRecID = ExecuteSQLReturn(sSQL)
                         'Get ID of Inserted Interest Values
-                        sSQL = "SELECT ID from tblInterestValues where Interest_Data=" & DBText(Trim(Me.Controls.Item(i).Text))
+                        sSQL = "SELECT MAX(ID) from tblInterestValues where Interest_Data=" & DBText(Trim(Me.Controls.Item(i).Text))
                         ' This overwrites the value returned by the insert. The stored ID comes
-                        ' from matching the trimmed text.
+                        ' from the newest row matching the trimmed text.
                         lngNewRecID = ExecuteSQLReturn(sSQL)
                         ActiveID(intCount) = lngNewRecID
                         intCount = intCount + 1
