@@ -228,8 +228,8 @@ HandleErr:
                         & "(" & General.DBText(Trim(Me.Controls.Item(I).Text)) & ")"
                         General.ExecuteSQLReturn(strSql)
 
-                        ' The new ID is read back by matching the trimmed name just inserted.
-                        strSql = "SELECT ID from tblResidentialArea where AreaName=" & General.DBText(Trim(Me.Controls.Item(I).Text))
+                        ' The new ID is read back as the newest row with the trimmed name just inserted.
+                        strSql = "SELECT MAX(ID) from tblResidentialArea where AreaName=" & General.DBText(Trim(Me.Controls.Item(I).Text))
                         lngNewID = General.ExecuteSQLReturn(strSql)
                         General.ActiveID(J) = lngNewID
                         J = J + 1
