@@ -285,8 +285,9 @@ DbError:
 
                         ExecuteSQLReturn(sql)
 
-                        ' The new row's ID is found by matching its text, not by a generated key.
-                        sql = "SELECT ID from other_instru_info where otherinfo=" & DBText(Me.Controls.Item(i).Text)
+                        ' The new row's ID is found as the newest row matching its trimmed text, not by
+                        ' a generated key.
+                        sql = "SELECT MAX(ID) from other_instru_info where otherinfo=" & DBText(Trim(Me.Controls.Item(i).Text))
 
                         NewDistributionListId = ExecuteSQLReturn(sql)
 
