@@ -322,9 +322,8 @@ FormatRecordNameErr:
                                   DBText(Trim(Me.Controls.Item(Counter + 1).Text)) & ")"
 
                         Call ExecuteSQLReturn(strSQL)
-                        ' The new ID is read back by subject name, so this relies on the name
-                        ' matching a single row.
-                        strSQL = "SELECT SUBJECTID from SUBJECT where subjectname=" & DBText((Me.Controls.Item(Counter).Text))
+                        ' The new ID is read back as the newest row with the trimmed subject name.
+                        strSQL = "SELECT MAX(SUBJECTID) from SUBJECT where subjectname=" & DBText(Trim(Me.Controls.Item(Counter).Text))
                         newID = CInt(ExecuteSQLReturn(strSQL))
 
                         ActiveID(l) = newID
