@@ -371,8 +371,8 @@ FormatRecordName_Error:
                         SQL = "INSERT INTO tblTeacherRemark " & _
                                 "(Remark_Type,Remark_Data) VALUES (" & General.DBText(lblRemarkType.Text) & "," & General.DBText(Trim(Controls(i).Text)) & ")"
                         General.ExecuteSQLReturn(SQL)
-                        ' The new ID is read back by matching the remark text just inserted.
-                        SQL = "SELECT ID from tblTeacherRemark where Remark_Data=" & General.DBText(Trim(Controls(i).Text))
+                        ' The new ID is read back as the newest row with the remark text just inserted.
+                        SQL = "SELECT MAX(ID) from tblTeacherRemark where Remark_Data=" & General.DBText(Trim(Controls(i).Text))
                         NewRecID = General.ExecuteSQLReturn(SQL)
                         ' idx counts only non-blank boxes, so the saved IDs fill ActiveID from
                         ' index 0 without gaps.
