@@ -256,9 +256,8 @@ ErrorHandler:
                     If Trim(Me.Controls.Item(i).Text) <> "" Then
                         sSQL = "INSERT INTO tblWeeks (WeekName) " & "VALUES (" & General.DBText(Trim(Me.Controls.Item(i).Text)) & ")"
                         General.ExecuteSQLReturn(sSQL)
-                        ' The new ID is read back by WeekName, so this relies on the name
-                        ' identifying the row that was just inserted.
-                        sSQL = "SELECT ID from tblWeeks where WeekName=" & DBText(Trim(Me.Controls.Item(i).Text))
+                        ' The new ID is read back as the newest row with that WeekName.
+                        sSQL = "SELECT MAX(ID) from tblWeeks where WeekName=" & DBText(Trim(Me.Controls.Item(i).Text))
                         RecordID = General.ExecuteSQLReturn(sSQL)
                         ' LoopCount only advances for non-blank boxes, so the saved IDs sit at the
                         ' front of ActiveID in on-screen order.
