@@ -103,12 +103,10 @@ Public Class frmDVLA
                 Exit For
             End If
         Next
-        For Each li In cboModel.Items
-            If li.ItemData = modelId Then
-                cboModel.SelectedIndex = cboModel.FindString(li.ItemText)
-                Exit For
-            End If
-        Next
+        ' The stored model holds the make id, so the model is found from the saved regno.
+        Dim cmd As New SqlCommand("SELECT model FROM tblVehicles WHERE regno=@regno", HyperplusDB, HoldTransaction)
+        cmd.Parameters.AddWithValue("@regno", Make)
+        cboModel.SelectedIndex = cboModel.FindStringExact(DBGetText(cmd.ExecuteScalar()))
 
         cboRegNo.Text = Make
         Exit Sub
@@ -200,7 +198,7 @@ DispErr:
         cboRegNo.Items.Clear()
         Dim InstructorSQLText2 As String
         Dim InstructorReader2 As SqlDataReader
-        InstructorSQLText2 = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text)
+        InstructorSQLText2 = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text) & " AND make = " & DBCombo(cboMake)
         InstructorReader2 = CreateReader(InstructorSQLText2)
         While InstructorReader2.Read
             cboRegNo.Items.Add(InstructorReader2("regno"))

@@ -69,7 +69,7 @@ Public Class frmfuelallocation
         Dim strsql As String
         Dim rs As SqlDataReader
 
-        strsql = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text)
+        strsql = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text) & " AND make = " & DBCombo(cboMake)
 
         rs = CreateReader(strsql)
 

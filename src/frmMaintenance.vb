@@ -42,12 +42,10 @@ Public Class frmMaintenance
             End If
         Next item
 
-        For Each item As ListItemData In cboModel.Items
-            If item.ItemData = shtModel Then
-                cboModel.SelectedIndex = cboModel.FindString(item.ItemText)
-                Exit For
-            End If
-        Next item
+        ' The stored model holds the make id, so the model is found from the saved regno.
+        Dim cmd As New SqlCommand("SELECT model FROM tblVehicles WHERE regno=@regno", HyperplusDB, HoldTransaction)
+        cmd.Parameters.AddWithValue("@regno", strRegNo)
+        cboModel.SelectedIndex = cboModel.FindStringExact(DBGetText(cmd.ExecuteScalar()))
 
         cboRegNo.Text = strRegNo
         Exit Sub
@@ -108,7 +106,7 @@ ProcError:
         Dim rsData As SqlDataReader
         cboRegNo.Items.Clear()
 
-        strSQL = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text)
+        strSQL = "SELECT regno FROM tblVehicles WHERE model = " & DBText(cboModel.Text) & " AND make = " & DBCombo(cboMake)
         rsData = CreateReader(strSQL)
 
         While rsData.Read
