@@ -273,9 +273,8 @@ Public Class frmMonthlyPaymentHistory
         Loop
         RdrAcademicYear.Close()
         RdrAcademicYear = Nothing
-        ' Index 0 throws if the Year table is empty. There is no Try here, so the error reaches
-        ' the form's Load handler.
-        cboAcademicYear.SelectedIndex = 0
+        ' If the Year table returns no rows, no year is selected.
+        If cboAcademicYear.Items.Count > 0 Then cboAcademicYear.SelectedIndex = 0
     End Sub
     ''' <summary>
     ''' Always filters by student, term, academic year and the picker date range. chkUseDate only
