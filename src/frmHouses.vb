@@ -389,6 +389,7 @@ DiaErr1:
                         ' Moving the caret past the selection collapses it, so the paste inserts
                         ' after the text instead of replacing it.
                         aTextBox.SelectionStart = aTextBox.SelectionStart + aTextBox.SelectionLength
+                        aTextBox.SelectionLength = 0
                     End If
                 End If
                 aTextBox.Paste()

@@ -410,6 +410,7 @@ DoError:
                         ' Moving the caret past the selection collapses it, so Paste inserts after
                         ' the selected text instead of replacing it.
                         txb.SelectionStart = txb.SelectionStart + txb.SelectionLength
+                        txb.SelectionLength = 0
                     End If
                 End If
 

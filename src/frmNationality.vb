@@ -477,6 +477,7 @@ ErrHandler:
                         ' Moving the caret past the selection makes the paste insert after it
                         ' rather than replace it.
                         ctl.SelectionStart = ctl.SelectionStart + ctl.SelectionLength
+                        ctl.SelectionLength = 0
                     End If
                 End If
                 ' Only text data is pasted; other clipboard formats are ignored.

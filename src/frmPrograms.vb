@@ -402,6 +402,7 @@ ErrLabel:
                     If answer = DialogResult.No Then
                         ' Move the insertion point to the end of the selected text and paste.
                         MyTextBox.SelectionStart = MyTextBox.SelectionStart + MyTextBox.SelectionLength
+                        MyTextBox.SelectionLength = 0
                     End If
                 End If
                 MyTextBox.Paste()

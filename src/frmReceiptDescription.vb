@@ -443,6 +443,7 @@ NoTextBox:
                     ' Moving the start past the selection makes Paste insert after it instead of
                     ' replacing it.
                     txtBox.SelectionStart = txtBox.SelectionStart + txtBox.SelectionLength
+                    txtBox.SelectionLength = 0
                 End If
             End If
             txtBox.Paste()     ' Paste current text in Clipboard into

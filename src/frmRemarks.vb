@@ -455,6 +455,7 @@ LocalErr:
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No Then
                         'Insertion point moves to end of selection before pasting.
                         T.SelectionStart = T.SelectionStart + T.SelectionLength()
+                        T.SelectionLength = 0
                     End If
 
                 End If
