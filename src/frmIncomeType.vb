@@ -32,7 +32,7 @@ Public Class frmIncomeType
             For i = Cnt To Convert.ToInt32(NumericUpDown1.Value) - 1
                 tbx = New TextBox
                 lbl = New Label
-                If NumericUpDown1.Value = 1 Then
+                If i = 0 Then
                     tbx.Top = 100
                     tbx.TabIndex = 0
                 Else

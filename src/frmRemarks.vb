@@ -31,8 +31,8 @@ Public Class frmRemarks
             For n = count To Convert.ToInt32(NumericUpDown1.Value) - 1
                 NewWidget = New TextBox
                 NewLabel = New Label
-                ' A single remark always starts at a fixed top of 100.
-                If NumericUpDown1.Value = 1 Then
+                ' The first remark always starts at a fixed top of 100.
+                If n = 0 Then
                     NewWidget.Top = 100
                     NewWidget.TabIndex = 0
                 Else
