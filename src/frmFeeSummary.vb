@@ -150,7 +150,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col7) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName7=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -160,7 +160,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col8) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName8=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -170,7 +170,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col9) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName9=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -180,7 +180,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col10) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName10=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -190,7 +190,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col11) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName11=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -200,7 +200,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col12) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName12=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -210,7 +210,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col13) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName13=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -220,7 +220,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col14) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName14=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -230,7 +230,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col15) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName15=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -240,7 +240,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col16) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName16=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -250,7 +250,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col17) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName17=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -260,7 +260,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col18) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName18=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -270,7 +270,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col19) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName19=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -280,7 +280,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col20) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName20=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -290,7 +290,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col21) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName21=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -300,7 +300,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col22) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName22=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -310,7 +310,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col23) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName23=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -320,7 +320,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col24) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName24=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -330,7 +330,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col25) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName25=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -340,7 +340,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col26) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName26=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -350,7 +350,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col27) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName27=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -360,7 +360,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col28) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName28=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -370,7 +370,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col29) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName29=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
@@ -380,15 +380,7 @@ Public Class frmFeeSummary
             rdr.Close()
             rdr = Nothing
 
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
-            rdr = General.CreateReader(strSql)
-            Do While rdr.Read
-                If Not rdr("Total1") Is DBNull.Value Then
-                    colTotal += General.DBGetDecimal(rdr("Total1"))
-                End If
-            Loop
-            rdr.Close()
-            strSql = "SELECT SUM(col1) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName1=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+            strSql = "SELECT SUM(col30) AS Total1 FROM tblStudentBill WHERE Term=" & General.DBText(cboTerm.Text) & " AND ColName30=" & General.DBText(CStr(StudentBillArray(c, 0))) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
             rdr = General.CreateReader(strSql)
             Do While rdr.Read
                 If Not rdr("Total1") Is DBNull.Value Then
