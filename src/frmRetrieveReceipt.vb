@@ -124,6 +124,8 @@ Public Class frmRetrieveReceipt
                 rtbAmountDue.Text = Math.Abs(AmountRemaining)
                 If AmountRemaining < 0 Then
                     lblCredit.Text = "Credit"
+                Else
+                    lblCredit.Text = ""
                 End If
             End While
             objRsReceipt.Close()
@@ -316,11 +318,15 @@ L0:
 
     Private Sub btnLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLast.Click
         Dim LastIndex As Integer = lsbReceipts.Items.Count - 1
-        lsbReceipts.Items(LastIndex).Selected = True
+        If LastIndex >= 0 Then
+            lsbReceipts.Items(LastIndex).Selected = True
+        End If
     End Sub
 
     Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
-        lsbReceipts.Items(0).Selected = True
+        If lsbReceipts.Items.Count > 0 Then
+            lsbReceipts.Items(0).Selected = True
+        End If
     End Sub
 
     Private Sub GetReceipt()
@@ -559,9 +565,9 @@ L0:
 
         End If
 
-        ' Pay-in slip is not counted here, so a payment ticked only as pay-in slip fails this
+        ' Pay-in slip is counted here, so a payment ticked only as pay-in slip passes this
         ' check.
-        If chkCash.Checked = False And chkCheque.Checked = False And chkPostalOrder.Checked = False Then
+        If chkCash.Checked = False And chkCheque.Checked = False And chkPostalOrder.Checked = False And chkPayInSlip.Checked = False Then
             MsgBox("Please select at least on method of payment", MsgBoxStyle.Exclamation, "ElneTec")
             chkCash.Focus()
             Return False
@@ -577,7 +583,7 @@ L0:
         If chkPostalOrder.Checked = True And rtbBDReceipt.Text = "" Then
             MsgBox("Please supply Postal Order/Bank Draft amount", MsgBoxStyle.Exclamation, "ElneTec")
 
-            rtbCheckAmount.Focus()
+            rtbBDReceipt.Focus()
             Return False
 
 
