@@ -130,6 +130,7 @@ Public Class frmSalesReport
         MyPrintDialog.UseEXDialog = True
 
         If (MyPrintDialog.ShowDialog <> System.Windows.Forms.DialogResult.OK) Then
+            MyPrintDialog.Dispose()
             Return False
         End If
 
@@ -137,6 +138,7 @@ Public Class frmSalesReport
         MyPrintDocument.PrinterSettings = MyPrintDialog.PrinterSettings
         MyPrintDocument.DefaultPageSettings = MyPrintDialog.PrinterSettings.DefaultPageSettings
         MyPrintDocument.DefaultPageSettings.Margins = New System.Drawing.Printing.Margins(40, 40, 40, 40)
+        MyPrintDialog.Dispose()
 
         MyDataGridViewPrinter = New DataGridViewPrinter(dgvSales, MyPrintDocument, False, True, Me.Text, New Font("Tahoma", 12, FontStyle.Bold, GraphicsUnit.Point), Color.Black, True)
 
@@ -149,6 +151,7 @@ Public Class frmSalesReport
         Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog()
         MyPrintPreviewDialog.Document = MyPrintDocument
         MyPrintPreviewDialog.ShowDialog()
+        MyPrintPreviewDialog.Dispose()
 
     End Sub
 
