@@ -109,8 +109,8 @@ GetLocationsError:
     End Sub
 
     Private Sub dgvItemInStock_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvItemInStock.CellContentClick
-        ' Index 1 is colCategory, because the hidden colID takes index 0.
-        If dgvItemInStock.Columns(e.ColumnIndex).Index = 1 Then
+        ' Index 3 is colView, because the hidden colID takes index 0.
+        If dgvItemInStock.Columns(e.ColumnIndex).Index = 3 Then
             GetQuantity()
         End If
     End Sub
