@@ -173,7 +173,8 @@ L0:
 
             srdr.Close()
             srdr = Nothing
-        Catch ex As System.Data.SqlClient.SqlException
+        Catch ex As Exception
+            Me.Cursor = Cursors.Default
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim errordetails As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             General.SendEmail(errordetails)
