@@ -103,9 +103,12 @@ Public Class frmShipping
                 Dim Qty As Decimal = CDec(dgvItems.Rows(dgvItems.CurrentRow.Index).Cells("colQty").Value)
                 Dim UnitPrice As Decimal = CDec(dgvItems.Rows(dgvItems.CurrentRow.Index).Cells("colUnitPrice").Value)
                 dgvItems.Rows(dgvItems.CurrentRow.Index).Cells("colSub_Total").Value = UnitPrice * Qty
-                ' GrandTotal is added to on each entry into this column; it is not summed from the
-                ' rows. The label text is what SaveFormData stores as GrandTotal.
-                GrandTotal = GrandTotal + (UnitPrice * Qty)
+                ' GrandTotal is summed from the rows on each entry into this column. The label
+                ' text is what SaveFormData stores as GrandTotal.
+                GrandTotal = 0
+                For Each row As DataGridViewRow In dgvItems.Rows
+                    If Not row.IsNewRow Then GrandTotal = GrandTotal + CDec(row.Cells("colSub_Total").Value)
+                Next
                 lblTotalCost.Text = GrandTotal
             Catch ex As Exception
                 el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
@@ -231,13 +234,18 @@ Public Class frmShipping
                                 "," & DBText(txtReceiver.Text) & "," & DBText(rtbRemarks.Text) & "," & DBNum(lblTotalCost.Text) & "," & DBText(pdtCode) & "," & DBText(pdtName) & _
                                 "," & DBNum(CType(pdtQty, String)) & "," & DBNum(CType(pdtPrice, String)) & "," & DBNum(lblIssueID.Text) & "," & DBText(pdtSubTotal) & ")"
                 ExecuteSQLReturn(strSQL)
-                UpdateStock(pdtCode, pdtQty)
+                If Not UpdateStock(pdtCode, pdtQty) Then
+                    Me.Cursor = Cursors.Default
+                    Return False
+                End If
             Next
-            ' The next number comes from intIssueID as read at load or New, not from the table at
-            ' save time: 41 becomes 42.
+            ' The next number comes from intIssueID as read at load, New or the last save, not from
+            ' the table at save time: 41 becomes 42.
             Dim intNewIssueID As Integer = intIssueID + 1
             strSQL = "UPDATE autoIssueID SET auto_ID = " & (DBNum(CType(intNewIssueID, String)))
             ExecuteSQL(strSQL)
+            ClearFormContent()
+            GetIssueID()
             MsgBox("Transaction Complete", , "ElneTec")
             Me.Cursor = Cursors.Default
         Catch ex As Exception
@@ -305,6 +313,7 @@ L0:
             End If
             txtIssuedBy.Text = ""
             txtReceiver.Text = ""
+            GrandTotal = 0
             lblTotalCost.Text = ""
             rtbRemarks.Text = ""
         Catch ex As Exception
@@ -335,13 +344,17 @@ L0:
                 strSQL = "INSERT INTO tblItems (ReceivedBy,ReceivedDate,ReceivedID,ItemCode,ItemName,Qty,Cost,SubTotal) VALUES (" & DBText(lblReceivedBy.Text) & "," & DBDate(dtpReceivedDate.Value) & _
                               "," & DBNum(lblReceivedID.Text) & "," & DBText(pdtCode) & "," & DBText(pdtName) & "," & DBNum(CType(pdtQty, String)) & "," & DBNum(CType(pdtPrice, String)) & "," & DBText(pdtSubTotal) & ")"
                 ExecuteSQLReturn(strSQL)
-                UpdateReceivedStock(pdtCode, pdtQty)
+                If Not UpdateReceivedStock(pdtCode, pdtQty) Then
+                    Me.Cursor = Cursors.Default
+                    Return False
+                End If
             Next
             ' Here the next number is taken from the label text rather than from intReceivedID:
             ' "17" gives 18.
             Dim intNewIssueID As Integer = CType(lblReceivedID.Text, Double) + 1
             strSQL = "UPDATE autoReceiveID SET auto_ID = " & (DBNum(CType(intNewIssueID, String)))
             ExecuteSQL(strSQL)
+            GetReceiveID()
             MsgBox("Transaction Complete", , "ElneTec")
             Me.Cursor = Cursors.Default
         Catch ex As Exception
@@ -419,14 +432,17 @@ L0:
                 SendEmail(message)
             End Try
         End If
-        ' Entering SubTotal (column 4) computes quantity times price and adds it to
+        ' Entering SubTotal (column 4) computes quantity times price and sums the rows into
         ' ReceiveGrandTotal, as the issue grid does. For example, 3 at 5.00 gives 15.00.
         If dgvReceive.CurrentCell.ColumnIndex = 4 Then
             Try
                 Dim ReceivedQty As Decimal = CDec(dgvReceive.Rows(dgvReceive.CurrentRow.Index).Cells("colReceiveQty").Value)
                 Dim ReceivedUnitPrice As Decimal = CDec(dgvReceive.Rows(dgvReceive.CurrentRow.Index).Cells("colReceivePrice").Value)
                 dgvReceive.Rows(dgvReceive.CurrentRow.Index).Cells("colReceiveSubTotal").Value = ReceivedQty * ReceivedUnitPrice
-                ReceiveGrandTotal = ReceiveGrandTotal + (ReceivedUnitPrice * ReceivedQty)
+                ReceiveGrandTotal = 0
+                For Each row As DataGridViewRow In dgvReceive.Rows
+                    If Not row.IsNewRow Then ReceiveGrandTotal = ReceiveGrandTotal + CDec(row.Cells("colReceiveSubTotal").Value)
+                Next
                 lblReceivedCost.Text = ReceiveGrandTotal
             Catch ex As Exception
                 el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
