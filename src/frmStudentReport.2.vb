@@ -81,6 +81,7 @@ Partial Public Class frmStudentReport
             dr = CreateReader(query)
             ' If several rows match, the last one read sets the photo.
             While dr.Read
+                Dim oldImage As Image = picPhoto.Image
                 If Not dr("Image") Is DBNull.Value Then
                     Dim imgbyte As Byte() = CType(dr("Image"), Byte())
                     Dim ms As New System.IO.MemoryStream(imgbyte)
@@ -90,6 +91,7 @@ Partial Public Class frmStudentReport
                 Else
                     picPhoto.Image = Nothing
                 End If
+                If Not oldImage Is Nothing Then oldImage.Dispose()
             End While
             dr.Close()
             dr = Nothing
@@ -436,6 +438,7 @@ Partial Public Class frmStudentReport
             End If
             If Score >= lower14 And Score <= upper14 Then
                 Remark = Remark14
+                Return Remark
             End If
             If Score >= lower15 And Score <= upper15 Then
                 Remark = Remark15
