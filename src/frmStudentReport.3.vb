@@ -198,6 +198,7 @@ Partial Public Class frmStudentReport
             If intRowCount = 20 Then
                 If Not IsDBNull(dr("grade")) Then
                     grade20 = dr("grade")
+                    Remark20 = dr("Comment")
                     lower20 = dr("lower_range")
                     upper20 = dr("upper_range")
                 End If
@@ -277,6 +278,7 @@ Err_Handler:
 
 
         Catch ex As Exception
+            lblClass.Text = ""
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim sSubject As String
             sSubject = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
@@ -312,6 +314,7 @@ Err_Handler:
                 _Grade = IIf(dgvStudentReport.Rows(n).Cells("colGrade").Value Is Nothing, "", dgvStudentReport.Rows(n).Cells("colGrade").Value.ToString)
                 _Position = IIf(dgvStudentReport.Rows(n).Cells("colPosition").Value Is Nothing, "", dgvStudentReport.Rows(n).Cells("colPosition").Value)
 
+                _Remark = ""
                 If Not dgvStudentReport.Rows(n).Cells("colRemark").Value Is Nothing Then
                     _Remark = dgvStudentReport.Rows(n).Cells("colRemark").Value
                 End If
@@ -346,7 +349,7 @@ Err_Handler:
     End Function
 
     Private Sub btnPrint_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbPrint.Click
-        SaveFormDataForPrint()
+        If Not SaveFormDataForPrint() Then Exit Sub
 
         ReportBuiltinViewer.Tag = "StudentTerminalReport"
 
@@ -474,14 +477,15 @@ Err_Handler:
 
         Dim messageDelivery As Integer = 1 'Message Delivery
         Dim serverResponse As String = ""
-        Dim URL = "http://" & serviceAddress & ":" & portNumber & "/bulksms/bulksms?username=" & UserName & "&password=" & Password & "&type=" & (messageType) & "&dlr=" & (messageDelivery) & "&destination=" & (destinationNumber) & "&source=" & SenderName & "&message=" & (messageBody) & ""
+        Dim URL = "http://" & serviceAddress & ":" & portNumber & "/bulksms/bulksms?username=" & HttpUtility.UrlEncode(UserName) & "&password=" & HttpUtility.UrlEncode(Password) & "&type=" & (messageType) & "&dlr=" & (messageDelivery) & "&destination=" & (destinationNumber) & "&source=" & SenderName & "&message=" & (messageBody) & ""
         Dim Request As WebRequest = WebRequest.Create(URL)
         Request.Timeout = 25000 ' 25 Second Timeout
         Try
-            Dim Response As WebResponse = Request.GetResponse()
-            Dim Reader As New StreamReader(Response.GetResponseStream)
-            serverResponse = Reader.ReadToEnd()
-            Response.Close()
+            Using Response As WebResponse = Request.GetResponse()
+                Using Reader As New StreamReader(Response.GetResponseStream)
+                    serverResponse = Reader.ReadToEnd()
+                End Using
+            End Using
             MsgBox("Message(s) send to recepient: Tel " & PhoneNum, MsgBoxStyle.OkOnly, "ElneTec")
             PhoneNum = ""
 
