@@ -141,8 +141,8 @@ Partial Public Class frmStudentReport
     End Sub
 
     ''' <summary>
-    ''' Decides between insert and update from tblConduct alone, and the same choice is applied to
-    ''' the attendance table as well.
+    ''' Decides between insert and update from tblConduct alone. On update, an attendance row is
+    ''' added if none exists for the term.
     ''' </summary>
     Private Function SaveFormData() As Boolean
         'Purpose: SAVE the form contents into the database
@@ -174,12 +174,22 @@ Partial Public Class frmStudentReport
 
             MsgBox("Details added", vbInformation, "ElneTec")
         Else
-            ' The update path never changes OutOf; only the attendance count is rewritten.
+            ' For an existing attendance row OutOf is never changed; only the attendance count is rewritten.
             sqlUpdate = "UPDATE tblConduct SET Conduct=" & DBText(cboConduct.Text) & ",Interest=" & DBText(cboInterest.Text) & ",RemarkTeacher=" & DBText(cboRemark1.Text) & ",ClassPosition=" & DBNum(lblPosition.Text) & ",TotalAverage=" & DBNum(lblAverageScore.Text) & ",RemarkHeadmaster=" & DBText(cboRemark2.Text) & " WHERE IndexNo=" & DBText(lblStudentID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text)
             ''Execute the update string
             ExecuteSQLReturn(sqlUpdate)
 
-            sqlUpdate = "UPDATE attendance SET attendance=" & DBNum(txtAttendance.Text) & " WHERE IndexNo=" & DBText(lblStudentID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text)
+            ' tblConduct may hold a row for a term that has no attendance row yet, so that row is added.
+            Dim cmdAttendance As New SqlCommand("SELECT COUNT(*) FROM attendance WHERE IndexNo=@id AND Term=@term AND AcademicYear=@year", HyperplusDB)
+            cmdAttendance.Parameters.AddWithValue("@id", lblStudentID.Text)
+            cmdAttendance.Parameters.AddWithValue("@term", cboTerm.Text)
+            cmdAttendance.Parameters.AddWithValue("@year", cboAcademicYear.Text)
+            If CInt(cmdAttendance.ExecuteScalar()) = 0 Then
+                sqlUpdate = "INSERT INTO attendance (IndexNo,attendance,class,Term,AcademicYear,OutOf) VALUES (" & DBText(lblStudentID.Text) & "," & DBNum(txtAttendance.Text) & "," & DBText(cboClass.Text) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBNum(Me.TotalAttendance) & ")"
+            Else
+                sqlUpdate = "UPDATE attendance SET attendance=" & DBNum(txtAttendance.Text) & " WHERE IndexNo=" & DBText(lblStudentID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text)
+            End If
+            cmdAttendance.Dispose()
             ''Execute the update string
             ExecuteSQLReturn(sqlUpdate)
 
