@@ -24,7 +24,7 @@ Partial Public Class frmSystemTray
     Private contextMenu1 As System.Windows.Forms.ContextMenu
     Friend WithEvents notifyIcon1 As System.Windows.Forms.NotifyIcon
 
-    Private Declare Function RemoveMenu Lib "user32" (ByVal hMenu As IntPtr, ByVal nPosition As Integer, ByVal wFlags As Long) As IntPtr
+    Private Declare Function RemoveMenu Lib "user32" (ByVal hMenu As IntPtr, ByVal nPosition As Integer, ByVal wFlags As Integer) As IntPtr
     Private Declare Function GetSystemMenu Lib "user32" (ByVal hWnd As IntPtr, ByVal bRevert As Boolean) As IntPtr
     Private Declare Function GetMenuItemCount Lib "user32" (ByVal hMenu As IntPtr) As Integer
     Private Declare Function DrawMenuBar Lib "user32" (ByVal hwnd As IntPtr) As Boolean
@@ -510,9 +510,8 @@ Partial Public Class frmSystemTray
                     ScoreArray(rowIndex, 26) = (DBGetText(reader.Item("Program")))
                     ScoreArray(rowIndex, 27) = (DBGetText(reader.Item("fullname")))
                     ScoreArray(rowIndex, 28) = (DBGetText(reader.Item("EnteredBy")))
-                    ' h is a 12-hour hour without padding or an AM/PM marker, so 14:05:09 is
-                    ' stored as 2:5:9.
-                    ScoreArray(rowIndex, 29) = (DBGetText(IIf(IsDBNull(reader.Item("TimeStamp")), "", Convert.ToDateTime(reader.Item("TimeStamp")).ToString("yyyy-MM-dd h:m:s"))))
+                    ' HH is a padded 24-hour hour, so 14:05:09 is stored as 14:05:09.
+                    ScoreArray(rowIndex, 29) = (DBGetText(IIf(IsDBNull(reader.Item("TimeStamp")), "", Convert.ToDateTime(reader.Item("TimeStamp")).ToString("yyyy-MM-dd HH:mm:ss"))))
                     ScoreArray(rowIndex, 30) = (DBGetText(reader.Item("id")))
                     rowIndex = rowIndex + 1
                 End While
