@@ -31,6 +31,7 @@ Public Class frmTax
                 rd.Close()
                 rd = Nothing
             End If
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
