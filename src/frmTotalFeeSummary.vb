@@ -148,7 +148,7 @@ Public Class frmTotalFeeSummary
             GetTermInformation()
             Me.Cursor = Cursors.WaitCursor
             'Get Bill Items into an Array
-            SQL = "SELECT DISTINCT fee_name FROM Otherfees WHERE (term1='" & Term1 & "' AND term2='" & Term2 & "' AND term3='" & Term3 & "') AND AcademicYear=" & DBText(cboAcademicYear.Text) & " ORDER BY fee_name"
+            SQL = "SELECT DISTINCT fee_name FROM Otherfees WHERE (term1='" & Term1 & "' AND term2='" & Term2 & "' AND term3='" & Term3 & "') AND AcademicYear=" & DBText(cboAcademicYear.Text) & " AND Isshow='Yes' ORDER BY fee_name"
             rs = CreateReader(SQL)
             ' i starts at 0, the Integer default, so the first name goes to row 0.
             Dim i As Integer
@@ -1498,6 +1498,7 @@ Public Class frmTotalFeeSummary
                         rs.Close()
                         rs = Nothing
                     Next
+                    Fee27 = FeesTotal27
                     StudentBillArray(27, 1) = FeesTotal27
                 End If
             End If
@@ -1547,6 +1548,7 @@ Public Class frmTotalFeeSummary
                         rs.Close()
                         rs = Nothing
                     Next
+                    Fee28 = FeesTotal28
                     StudentBillArray(28, 1) = FeesTotal28
                 End If
             End If
