@@ -204,12 +204,14 @@ Public Class frmTransportationFee
             If move = "previous" Then
                 PreviousSelectedIndex = CurrentSelectedIndex - 1
                 lsbStudent.Items(PreviousSelectedIndex).Selected = True
+                lsbStudent_Click(lsbStudent, EventArgs.Empty)
             End If
         End If
         If CurrentSelectedIndex <> lsbStudent.Items.Count - 1 Then
             If move = "next" Then
                 NextSelectedIndex = CurrentSelectedIndex + 1
                 lsbStudent.Items(NextSelectedIndex).Selected = True
+                lsbStudent_Click(lsbStudent, EventArgs.Empty)
             End If
         End If
     End Sub
@@ -374,7 +376,7 @@ Public Class frmTransportationFee
                 dgvFees.AllowUserToAddRows = False
 
                 'Get records from the Transportation Fee Setup Table for weeks not in the Transportation Fee Paid Table
-                StrSQL = "SELECT * FROM tblTransportationFeeSetupBK WHERE LocationID=" & DBNum(lbllocationID.Text) & " AND WeekID NOT IN (" & WeekIDs & ")"
+                StrSQL = "SELECT * FROM tblTransportationFeeSetupBK WHERE LocationID=" & DBNum(lbllocationID.Text) & " AND Term=" & General.DBText(cboTerm.Text) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text) & " AND WeekID NOT IN (" & WeekIDs & ")"
                 Reader = General.CreateReader(StrSQL)
                 Do While Reader.Read
                     Dim dgvTransRow As New DataGridViewRow
@@ -639,8 +641,10 @@ Public Class frmTransportationFee
         Dim ThurDate As String
         Dim FriDate As String
         Dim rowCount As Integer
+        Dim inserted As New List(Of DataGridViewRow)
 
         General.TransactionBegin()
+        Try
 
         rowCount = dgvFees.Rows.Count - 1
         For i As Integer = 0 To rowCount
@@ -694,6 +698,7 @@ Public Class frmTransportationFee
                                   General.DBText(dgvFees.Rows(i).Cells("colWeekID").Value) & "," &
                                   General.DBText(LoggedInUserName) & ")"
                 dgvFees.Rows(i).Cells("colID").Value = General.ExecuteSQLReturn(StrSQL)
+                inserted.Add(dgvFees.Rows(i))
             Else
                 StrSQL = "UPDATE tblTransportationFee SET WeekID=" & DBText(dgvFees.Rows(i).Cells("colWeekID").Value) & "," & _
                          "StudentID=" & General.DBText(lblStudentID.Text) & "," & _
@@ -721,8 +726,23 @@ Public Class frmTransportationFee
         Next
 
         General.TransactionCommit()
+        Catch ex As Exception
+            General.TransactionRollback()
+            ' The rolled-back rows are not stored, so they lose the IDs they were given.
+            For Each row As DataGridViewRow In inserted
+                row.Cells("colID").Value = ""
+            Next
+            el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
+            Dim exMessage = ex.Message + vbNewLine + ex.StackTrace + vbNewLine & "Error"
+            SendEmail(exMessage)
+            MsgBox("Transportation fee not saved", vbExclamation, "ElneTec")
+            Exit Sub
+        End Try
 #Region "Insert Fees Paid"
-        InsertFeeData()
+        If Not InsertFeeData() Then
+            MsgBox("Transportation fee not saved", vbExclamation, "ElneTec")
+            Exit Sub
+        End If
 #End Region
 
         MsgBox("Transportation fee Save", vbInformation, "ElneTec")
@@ -916,6 +936,7 @@ Public Class frmTransportationFee
             Next
 
             General.TransactionCommit()
+            Return True
 
         Catch ex As Exception
             General.TransactionRollback()
