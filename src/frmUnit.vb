@@ -81,7 +81,7 @@ Public Class frmUnit
         If dgvUnits.CurrentRow Is Nothing Then Exit Sub
         If Not String.IsNullOrEmpty(dgvUnits.CurrentRow.Cells(0).Value) Then
             Dim msg As Integer
-            msg = MsgBox("You have selected to delete " & dgvUnits.CurrentRow.Cells(1).Value & " . Note: You cannot undo this action. To continue Click Yes, otherwise click No", vbCritical + vbYesNo + vbDefaultButton2, "ElneTec")
+            msg = MsgBox("You have selected to delete " & dgvUnits.CurrentRow.Cells(2).Value & " . Note: You cannot undo this action. To continue Click Yes, otherwise click No", vbCritical + vbYesNo + vbDefaultButton2, "ElneTec")
             If msg = vbYes Then
             End If
         End If
