@@ -221,7 +221,7 @@ Partial Public Class frmUpdateDB
                   "[achieved35] [varchar](3) NULL," & _
                   "[need35] [varchar](3) NULL," & _
                   "[types35] [varchar](250) NULL," & _
-                  "[remarkdata36] [varchar](250) NULL," & _
+                  "[remarkdata36] [varchar](400) NULL," & _
                   "[outstanding36] [varchar](3) NULL," & _
                   "[achieved36] [varchar](3) NULL," & _
                   "[need36] [varchar](3) NULL," & _
@@ -247,7 +247,7 @@ Partial Public Class frmUpdateDB
                   "[need40] [varchar](3) NULL," & _
                   "[types40] [varchar](250) NULL," & _
                   "[remarktype41] [varchar](250) NULL," & _
-                  "[remarkdata41] [varchar](3) NULL," & _
+                  "[remarkdata41] [varchar](400) NULL," & _
                   "[outstanding41] [varchar](3) NULL," & _
                   "[achieved41] [varchar](3) NULL," & _
                   "[need41] [varchar](3) NULL," & _
@@ -482,7 +482,7 @@ Partial Public Class frmUpdateDB
                   "[achieved87] [varchar](3) NULL," & _
                   "[need87] [varchar](3) NULL," & _
                   "[types87] [varchar](250) NULL," & _
-                  "[remarkdata88] [varchar](250) NULL," & _
+                  "[remarkdata88] [varchar](400) NULL," & _
                   "[outstanding88] [varchar](3) NULL," & _
                   "[achieved88] [varchar](3) NULL," & _
                   "[need88] [varchar](3) NULL," & _
@@ -655,7 +655,18 @@ Partial Public Class frmUpdateDB
         ' database that already has the table, the batch makes no changes. The text is a fixed
         ' literal with no values spliced in.
         ExecuteSQLStmt(STR)
+        WidenRemarkData("tblPrintProgressReportKG1")
 
+    End Sub
+
+    ''' <summary>
+    ''' Widens remarkdata36, 41 and 88 of a progress-report table made before they were varchar(400)
+    ''' like the other remark columns; a table already at 400 keeps its width.
+    ''' </summary>
+    Private Sub WidenRemarkData(ByVal table As String)
+        For Each n As Integer In {36, 41, 88}
+            ExecuteSQLStmt("ALTER TABLE [dbo].[" & table & "] ALTER COLUMN [remarkdata" & n & "] [varchar](400) NULL")
+        Next
     End Sub
 
 
