@@ -66,13 +66,13 @@ Partial Public Class frmUpdateDB
                 "[need33] [varchar](3) NULL,[types33] [varchar](250) NULL,[remarkdata34] [varchar](400) NULL,[outstanding34] [varchar](3) NULL," &
                 "[achieved34] [varchar](3) NULL,[need34] [varchar](3) NULL,[types34] [varchar](250) NULL,[remarkdata35] [varchar](400) NULL," &
                 "[outstanding35] [varchar](3) NULL,[achieved35] [varchar](3) NULL,[need35] [varchar](3) NULL,[types35] [varchar](250) NULL," &
-                "[remarkdata36] [varchar](250) NULL,[outstanding36] [varchar](3) NULL,[achieved36] [varchar](3) NULL,[need36] [varchar](3) NULL," &
+                "[remarkdata36] [varchar](400) NULL,[outstanding36] [varchar](3) NULL,[achieved36] [varchar](3) NULL,[need36] [varchar](3) NULL," &
                 "[types36] [varchar](250) NULL,[remarkdata37] [varchar](400) NULL,[outstanding37] [varchar](3) NULL,[achieved37] [varchar](3) NULL," &
                 "[need37] [varchar](3) NULL,[types37] [varchar](250) NULL,[remarkdata38] [varchar](400) NULL,[outstanding38] [varchar](3) NULL," &
                 "[achieved38] [varchar](3) NULL,[need38] [varchar](3) NULL,[types38] [varchar](250) NULL,[remarkdata39] [varchar](400) NULL," &
                 "[outstanding39] [varchar](3) NULL,[achieved39] [varchar](3) NULL,[need39] [varchar](3) NULL,[types39] [varchar](250) NULL," &
                 "[remarkdata40] [varchar](400) NULL,[outstanding40] [varchar](3) NULL,[achieved40] [varchar](3) NULL,[need40] [varchar](3) NULL," &
-                "[types40] [varchar](250) NULL,[remarktype41] [varchar](250) NULL,[remarkdata41] [varchar](3) NULL,[outstanding41] [varchar](3) NULL," &
+                "[types40] [varchar](250) NULL,[remarktype41] [varchar](250) NULL,[remarkdata41] [varchar](400) NULL,[outstanding41] [varchar](3) NULL," &
                 "[achieved41] [varchar](3) NULL,[need41] [varchar](3) NULL,[types41] [varchar](250) NULL,[remarkdata42] [varchar](400) NULL," &
                 "[outstanding42] [varchar](3) NULL,[achieved42] [varchar](3) NULL,[need42] [varchar](3) NULL,[types42] [varchar](250) NULL," &
                 "[remarkdata43] [varchar](400) NULL,[outstanding43] [varchar](3) NULL,[achieved43] [varchar](3) NULL,[need43] [varchar](3) NULL," &
@@ -152,7 +152,7 @@ Partial Public Class frmUpdateDB
                 "[need86] [varchar](3) NULL,[types86] [varchar](250) NULL," &
                 "[remarkdata87] [varchar](400) NULL,[outstanding87] [varchar](3) NULL,[achieved87] [varchar](3) NULL," &
                 "[need87] [varchar](3) NULL,[types87] [varchar](250) NULL," &
-                "[remarkdata88] [varchar](250) NULL,[outstanding88] [varchar](3) NULL,[achieved88] [varchar](3) NULL," &
+                "[remarkdata88] [varchar](400) NULL,[outstanding88] [varchar](3) NULL,[achieved88] [varchar](3) NULL," &
                 "[need88] [varchar](3) NULL,[types88] [varchar](250) NULL," &
                 "[remarkdata89] [varchar](400) NULL,[outstanding89] [varchar](3) NULL,[achieved89] [varchar](3) NULL," &
                 "[need89] [varchar](3) NULL,[types89] [varchar](250) NULL," &
@@ -255,6 +255,8 @@ Partial Public Class frmUpdateDB
         ' The existence check and CREATE TABLE go to the server as one statement string, so both
         ' are evaluated in the same batch.
         ExecuteSQLStmt(sqlTxt)
+
+        WidenRemarkData("tblPrintProgressReport_KG2")
         Return
     End Sub
 End Class
