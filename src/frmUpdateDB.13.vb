@@ -215,7 +215,7 @@ Partial Public Class frmUpdateDB
          "[achieved35] [varchar](3) NULL," &
          "[need35] [varchar](3) NULL," &
          "[types35] [varchar](250) NULL," &
-         "[remarkdata36] [varchar](250) NULL," &
+         "[remarkdata36] [varchar](400) NULL," &
          "[outstanding36] [varchar](3) NULL," &
          "[achieved36] [varchar](3) NULL," &
          "[need36] [varchar](3) NULL," &
@@ -241,7 +241,7 @@ Partial Public Class frmUpdateDB
          "[need40] [varchar](3) NULL," &
          "[types40] [varchar](250) NULL," &
          "[remarktype41] [varchar](250) NULL," &
-         "[remarkdata41] [varchar](3) NULL," &
+         "[remarkdata41] [varchar](400) NULL," &
          "[outstanding41] [varchar](3) NULL," &
          "[achieved41] [varchar](3) NULL," &
          "[need41] [varchar](3) NULL," &
@@ -476,7 +476,7 @@ Partial Public Class frmUpdateDB
          "[achieved87] [varchar](3) NULL," &
          "[need87] [varchar](3) NULL," &
          "[types87] [varchar](250) NULL," &
-         "[remarkdata88] [varchar](250) NULL," &
+         "[remarkdata88] [varchar](400) NULL," &
          "[outstanding88] [varchar](3) NULL," &
          "[achieved88] [varchar](3) NULL," &
          "[need88] [varchar](3) NULL," &
@@ -548,5 +548,6 @@ Partial Public Class frmUpdateDB
         ' routine can stay in the update sequence on every run without the caller first checking
         ' whether the table exists.
         ExecuteSQLStmt(sSQLstmt)
+        WidenRemarkData("tblPrintProgressReport_NL")
     End Sub
 End Class
