@@ -222,7 +222,7 @@ Partial Public Class frmUpdateDB
             "[achieved35] [varchar](3) NULL," & _
             "[need35] [varchar](3) NULL," & _
             "[types35] [varchar](250) NULL," & _
-            "[remarkdata36] [varchar](250) NULL," & _
+            "[remarkdata36] [varchar](400) NULL," & _
             "[outstanding36] [varchar](3) NULL," & _
             "[achieved36] [varchar](3) NULL," & _
             "[need36] [varchar](3) NULL," & _
@@ -248,7 +248,7 @@ Partial Public Class frmUpdateDB
             "[need40] [varchar](3) NULL," & _
             "[types40] [varchar](250) NULL," & _
             "[remarktype41] [varchar](250) NULL," & _
-            "[remarkdata41] [varchar](3) NULL," & _
+            "[remarkdata41] [varchar](400) NULL," & _
             "[outstanding41] [varchar](3) NULL," & _
             "[achieved41] [varchar](3) NULL," & _
             "[need41] [varchar](3) NULL," & _
@@ -483,7 +483,7 @@ Partial Public Class frmUpdateDB
             "[achieved87] [varchar](3) NULL," & _
             "[need87] [varchar](3) NULL," & _
             "[types87] [varchar](250) NULL," & _
-            "[remarkdata88] [varchar](250) NULL," & _
+            "[remarkdata88] [varchar](400) NULL," & _
             "[outstanding88] [varchar](3) NULL," & _
             "[achieved88] [varchar](3) NULL," & _
             "[need88] [varchar](3) NULL," & _
@@ -554,6 +554,7 @@ Partial Public Class frmUpdateDB
         ' into it. Whether a server error is shown, logged or ignored depends on ExecuteSQLStmt,
         ' and this method cannot tell a fresh creation from a skipped one.
         ExecuteSQLStmt(strSQL)
+        WidenRemarkData("tblPrintProgressReportNL")
     End Sub
 #End Region
 
