@@ -212,7 +212,7 @@ Partial Public Class frmUpdateDB
 "[achieved35] [varchar](3) NULL," &
 "[need35] [varchar](3) NULL," &
 "[types35] [varchar](250) NULL," &
-"[remarkdata36] [varchar](250) NULL," &
+"[remarkdata36] [varchar](400) NULL," &
 "[outstanding36] [varchar](3) NULL," &
 "[achieved36] [varchar](3) NULL," &
 "[need36] [varchar](3) NULL," &
@@ -238,7 +238,7 @@ Partial Public Class frmUpdateDB
 "[need40] [varchar](3) NULL," &
 "[types40] [varchar](250) NULL," &
 "[remarktype41] [varchar](250) NULL," &
-"[remarkdata41] [varchar](3) NULL," &
+"[remarkdata41] [varchar](400) NULL," &
 "[outstanding41] [varchar](3) NULL," &
 "[achieved41] [varchar](3) NULL," &
 "[need41] [varchar](3) NULL," &
@@ -473,7 +473,7 @@ Partial Public Class frmUpdateDB
 "[achieved87] [varchar](3) NULL," &
 "[need87] [varchar](3) NULL," &
 "[types87] [varchar](250) NULL," &
-"[remarkdata88] [varchar](250) NULL," &
+"[remarkdata88] [varchar](400) NULL," &
 "[outstanding88] [varchar](3) NULL," &
 "[achieved88] [varchar](3) NULL," &
 "[need88] [varchar](3) NULL," &
@@ -543,5 +543,6 @@ Partial Public Class frmUpdateDB
         ' only created when that check finds no table. Nothing in the text comes from user input,
         ' so it carries no parameters.
         ExecuteSQLStmt(strTemp)
+        WidenRemarkData("tblPrintProgressReport_NU")
     End Sub
 End Class
