@@ -217,7 +217,7 @@ Partial Public Class frmUpdateDB
     & "[achieved35] [varchar](3) NULL," _
     & "[need35] [varchar](3) NULL," _
     & "[types35] [varchar](250) NULL," _
-    & "[remarkdata36] [varchar](250) NULL," _
+    & "[remarkdata36] [varchar](400) NULL," _
     & "[outstanding36] [varchar](3) NULL," _
     & "[achieved36] [varchar](3) NULL," _
     & "[need36] [varchar](3) NULL," _
@@ -243,7 +243,7 @@ Partial Public Class frmUpdateDB
     & "[need40] [varchar](3) NULL," _
     & "[types40] [varchar](250) NULL," _
     & "[remarktype41] [varchar](250) NULL," _
-    & "[remarkdata41] [varchar](3) NULL," _
+    & "[remarkdata41] [varchar](400) NULL," _
     & "[outstanding41] [varchar](3) NULL," _
     & "[achieved41] [varchar](3) NULL," _
     & "[need41] [varchar](3) NULL," _
@@ -478,7 +478,7 @@ Partial Public Class frmUpdateDB
     & "[achieved87] [varchar](3) NULL," _
     & "[need87] [varchar](3) NULL," _
     & "[types87] [varchar](250) NULL," _
-    & "[remarkdata88] [varchar](250) NULL," _
+    & "[remarkdata88] [varchar](400) NULL," _
     & "[outstanding88] [varchar](3) NULL," _
     & "[achieved88] [varchar](3) NULL," _
     & "[need88] [varchar](3) NULL," _
@@ -649,5 +649,6 @@ Partial Public Class frmUpdateDB
         ' The existence check and the CREATE are sent together as one batch, so both run in a
         ' single round trip against the same database.
         Me.ExecuteSQLStmt(str)
+        WidenRemarkData("tblPrintProgressReport_PR")
     End Sub
 End Class
