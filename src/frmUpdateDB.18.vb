@@ -50,12 +50,12 @@ Partial Public Class frmUpdateDB
 "[remarkdata33] [varchar](400) NULL,[outstanding33] [varchar](3) NULL,[achieved33] [varchar](3) NULL,[need33] [varchar](3) NULL,[types33] [varchar](250) NULL," &
 "[remarkdata34] [varchar](400) NULL,[outstanding34] [varchar](3) NULL,[achieved34] [varchar](3) NULL,[need34] [varchar](3) NULL,[types34] [varchar](250) NULL," &
 "[remarkdata35] [varchar](400) NULL,[outstanding35] [varchar](3) NULL,[achieved35] [varchar](3) NULL,[need35] [varchar](3) NULL,[types35] [varchar](250) NULL," &
-"[remarkdata36] [varchar](250) NULL,[outstanding36] [varchar](3) NULL,[achieved36] [varchar](3) NULL,[need36] [varchar](3) NULL,[types36] [varchar](250) NULL," &
+"[remarkdata36] [varchar](400) NULL,[outstanding36] [varchar](3) NULL,[achieved36] [varchar](3) NULL,[need36] [varchar](3) NULL,[types36] [varchar](250) NULL," &
 "[remarkdata37] [varchar](400) NULL,[outstanding37] [varchar](3) NULL,[achieved37] [varchar](3) NULL,[need37] [varchar](3) NULL,[types37] [varchar](250) NULL," &
 "[remarkdata38] [varchar](400) NULL,[outstanding38] [varchar](3) NULL,[achieved38] [varchar](3) NULL,[need38] [varchar](3) NULL,[types38] [varchar](250) NULL," &
 "[remarkdata39] [varchar](400) NULL,[outstanding39] [varchar](3) NULL,[achieved39] [varchar](3) NULL,[need39] [varchar](3) NULL,[types39] [varchar](250) NULL," &
 "[remarkdata40] [varchar](400) NULL,[outstanding40] [varchar](3) NULL,[achieved40] [varchar](3) NULL,[need40] [varchar](3) NULL,[types40] [varchar](250) NULL," &
-"[remarktype41] [varchar](250) NULL,[remarkdata41] [varchar](3) NULL,[outstanding41] [varchar](3) NULL,[achieved41] [varchar](3) NULL,[need41] [varchar](3) NULL,[types41] [varchar](250) NULL," &
+"[remarktype41] [varchar](250) NULL,[remarkdata41] [varchar](400) NULL,[outstanding41] [varchar](3) NULL,[achieved41] [varchar](3) NULL,[need41] [varchar](3) NULL,[types41] [varchar](250) NULL," &
 "[remarkdata42] [varchar](400) NULL,[outstanding42] [varchar](3) NULL,[achieved42] [varchar](3) NULL,[need42] [varchar](3) NULL,[types42] [varchar](250) NULL," &
 "[remarkdata43] [varchar](400) NULL,[outstanding43] [varchar](3) NULL,[achieved43] [varchar](3) NULL,[need43] [varchar](3) NULL,[types43] [varchar](250) NULL," &
 "[remarkdata44] [varchar](400) NULL,[outstanding44] [varchar](3) NULL,[achieved44] [varchar](3) NULL,[need44] [varchar](3) NULL,[types44] [varchar](250) NULL," &
@@ -102,7 +102,7 @@ Partial Public Class frmUpdateDB
 "[remarkdata85] [varchar](400) NULL,[outstanding85] [varchar](3) NULL,[achieved85] [varchar](3) NULL,[need85] [varchar](3) NULL,[types85] [varchar](250) NULL," &
 "[remarkdata86] [varchar](400) NULL,[outstanding86] [varchar](3) NULL,[achieved86] [varchar](3) NULL,[need86] [varchar](3) NULL,[types86] [varchar](250) NULL," &
 "[remarkdata87] [varchar](400) NULL,[outstanding87] [varchar](3) NULL,[achieved87] [varchar](3) NULL,[need87] [varchar](3) NULL,[types87] [varchar](250) NULL," &
-"[remarkdata88] [varchar](250) NULL,[outstanding88] [varchar](3) NULL,[achieved88] [varchar](3) NULL,[need88] [varchar](3) NULL,[types88] [varchar](250) NULL," &
+"[remarkdata88] [varchar](400) NULL,[outstanding88] [varchar](3) NULL,[achieved88] [varchar](3) NULL,[need88] [varchar](3) NULL,[types88] [varchar](250) NULL," &
 "[remarkdata89] [varchar](400) NULL,[outstanding89] [varchar](3) NULL,[achieved89] [varchar](3) NULL,[need89] [varchar](3) NULL,[types89] [varchar](250) NULL," &
 "[remarkdata90] [varchar](400) NULL,[outstanding90] [varchar](3) NULL,[achieved90] [varchar](3) NULL,[need90] [varchar](3) NULL,[types90] [varchar](250) NULL," &
 "[remarkdata91] [varchar](400) NULL,[outstanding91] [varchar](3) NULL,[achieved91] [varchar](3) NULL,[need91] [varchar](3) NULL,[types91] [varchar](250) NULL," &
@@ -140,6 +140,7 @@ Partial Public Class frmUpdateDB
         ' The whole script is passed as a single statement string, and nothing in it depends on
         ' input from the screen.
         ExecuteSQLStmt(strSQL)
+        WidenRemarkData("tblPrintProgressReportPR")
 
     End Sub
 
