@@ -220,7 +220,7 @@ Partial Class frmUpdateDB
         "[achieved35] [varchar](3) NULL," &
         "[need35] [varchar](3) NULL," &
         "[types35] [varchar](250) NULL," &
-        "[remarkdata36] [varchar](250) NULL," &
+        "[remarkdata36] [varchar](400) NULL," &
         "[outstanding36] [varchar](3) NULL," &
         "[achieved36] [varchar](3) NULL," &
         "[need36] [varchar](3) NULL," &
@@ -246,7 +246,7 @@ Partial Class frmUpdateDB
         "[need40] [varchar](3) NULL," &
         "[types40] [varchar](250) NULL," &
         "[remarktype41] [varchar](250) NULL," &
-        "[remarkdata41] [varchar](3) NULL," &
+        "[remarkdata41] [varchar](400) NULL," &
         "[outstanding41] [varchar](3) NULL," &
         "[achieved41] [varchar](3) NULL," &
         "[need41] [varchar](3) NULL," &
@@ -481,7 +481,7 @@ Partial Class frmUpdateDB
         "[achieved87] [varchar](3) NULL," &
         "[need87] [varchar](3) NULL," &
         "[types87] [varchar](250) NULL," &
-        "[remarkdata88] [varchar](250) NULL," &
+        "[remarkdata88] [varchar](400) NULL," &
         "[outstanding88] [varchar](3) NULL," &
         "[achieved88] [varchar](3) NULL," &
         "[need88] [varchar](3) NULL," &
@@ -553,6 +553,7 @@ Partial Class frmUpdateDB
         ' The guard, the CREATE and its column list go to the server as a single string in one
         ' call.
         ExecuteSQLStmt(sqlstmt)
+        WidenRemarkData("tblPrintProgressReport_PK")
     End Sub
 
 End Class
