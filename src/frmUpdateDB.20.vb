@@ -219,7 +219,7 @@ Partial Public Class frmUpdateDB
                                       "[achieved35] [varchar](3) NULL," +
                                       "[need35] [varchar](3) NULL," +
                                       "[types35] [varchar](250) NULL," +
-                                      "[remarkdata36] [varchar](250) NULL," +
+                                      "[remarkdata36] [varchar](400) NULL," +
                                       "[outstanding36] [varchar](3) NULL," +
                                       "[achieved36] [varchar](3) NULL," +
                                       "[need36] [varchar](3) NULL," +
@@ -245,7 +245,7 @@ Partial Public Class frmUpdateDB
                                       "[need40] [varchar](3) NULL," +
                                       "[types40] [varchar](250) NULL," +
                                       "[remarktype41] [varchar](250) NULL," +
-                                      "[remarkdata41] [varchar](3) NULL," +
+                                      "[remarkdata41] [varchar](400) NULL," +
                                       "[outstanding41] [varchar](3) NULL," +
                                       "[achieved41] [varchar](3) NULL," +
                                       "[need41] [varchar](3) NULL," +
@@ -480,7 +480,7 @@ Partial Public Class frmUpdateDB
                                       "[achieved87] [varchar](3) NULL," +
                                       "[need87] [varchar](3) NULL," +
                                       "[types87] [varchar](250) NULL," +
-                                      "[remarkdata88] [varchar](250) NULL," +
+                                      "[remarkdata88] [varchar](400) NULL," +
                                       "[outstanding88] [varchar](3) NULL," +
                                       "[achieved88] [varchar](3) NULL," +
                                       "[need88] [varchar](3) NULL," +
@@ -551,6 +551,7 @@ Partial Public Class frmUpdateDB
         ' The existence test and the CREATE TABLE are passed as one string, so they run together
         ' in a single batch.
         ExecuteSQLStmt(Str)
+        WidenRemarkData("tblPrintProgressReportPK")
 
     End Sub
 
