@@ -223,7 +223,7 @@ Partial Public Class frmUpdateDB
 "INSERT INTO tblProgressReport(Remark_Type,Remark_Data,Class_ID) VALUES ('Mathematics','Addition','KG 2') " & _
 "INSERT INTO tblProgressReport(Remark_Type,Remark_Data,Class_ID) VALUES ('Mathematics','Subtraction','KG 2') " & _
 "INSERT INTO tblProgressReport(Remark_Type,Remark_Data,Class_ID) VALUES ('Writing','Has control of penmanship','KG 2') " & _
-"INSERT INTO tblProgressReport(Remark_Type,Remark_Data,Class_ID) VALUES ('Witing','Writes legibly with control over letter size and form, letter slant letter word and sentence spacing','KG 2') " & _
+"INSERT INTO tblProgressReport(Remark_Type,Remark_Data,Class_ID) VALUES ('Writing','Writes legibly with control over letter size and form, letter slant letter word and sentence spacing','KG 2') " & _
 "INSERT INTO tblProgressReport(Remark_Type,Remark_Data,Class_ID) VALUES ('Reading','Has an awareness that print represent spoken language and conveys meaning','Primary') " & _
 "INSERT INTO tblProgressReport(Remark_Type,Remark_Data,Class_ID) VALUES ('Reading','Understands all the parts of a book and functions','Primary') " & _
 "INSERT INTO tblProgressReport(Remark_Type,Remark_Data,Class_ID) VALUES ('Reading','Understands the concept of letter, word and sentence','Primary') " & _
