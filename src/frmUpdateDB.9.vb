@@ -217,7 +217,7 @@ Partial Public Class frmUpdateDB
                       "[achieved35] [varchar](3) NULL," +
                       "[need35] [varchar](3) NULL," +
                       "[types35] [varchar](250) NULL," +
-                      "[remarkdata36] [varchar](250) NULL," +
+                      "[remarkdata36] [varchar](400) NULL," +
                       "[outstanding36] [varchar](3) NULL," +
                       "[achieved36] [varchar](3) NULL," +
                       "[need36] [varchar](3) NULL," +
@@ -243,7 +243,7 @@ Partial Public Class frmUpdateDB
                       "[need40] [varchar](3) NULL," +
                       "[types40] [varchar](250) NULL," +
                       "[remarktype41] [varchar](250) NULL," +
-                      "[remarkdata41] [varchar](3) NULL," +
+                      "[remarkdata41] [varchar](400) NULL," +
                       "[outstanding41] [varchar](3) NULL," +
                       "[achieved41] [varchar](3) NULL," +
                       "[need41] [varchar](3) NULL," +
@@ -478,7 +478,7 @@ Partial Public Class frmUpdateDB
                       "[achieved87] [varchar](3) NULL," +
                       "[need87] [varchar](3) NULL," +
                       "[types87] [varchar](250) NULL," +
-                      "[remarkdata88] [varchar](250) NULL," +
+                      "[remarkdata88] [varchar](400) NULL," +
                       "[outstanding88] [varchar](3) NULL," +
                       "[achieved88] [varchar](3) NULL," +
                       "[need88] [varchar](3) NULL," +
@@ -652,6 +652,7 @@ Partial Public Class frmUpdateDB
         ' is referenced here, and the table has no foreign keys that would need another table to
         ' exist first.
         ExecuteSQLStmt(sqlstmt)
+        WidenRemarkData("tblPrintProgressReport_KG1")
     End Sub
 
 End Class
