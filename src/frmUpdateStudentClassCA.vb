@@ -52,6 +52,7 @@ Public Class frmUpdateStudentClassCA
         Catch exp As Exception
             el.WriteToErrorLog(exp.Message, exp.StackTrace, "Error")
             Dim err As String = exp.Message & ControlChars.NewLine & exp.StackTrace & ControlChars.NewLine & "Error"
+            MsgBox(err, MsgBoxStyle.Critical)
             If rs IsNot Nothing Then
                 rs.Close()
                 rs = Nothing
@@ -136,6 +137,11 @@ Public Class frmUpdateStudentClassCA
     ''' </summary>
     Private Sub lsbStudent_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lsbStudent.SelectedIndexChanged
 
+        If lsbStudent.SelectedItems.Count > 0 AndAlso String.IsNullOrEmpty(cboTerm.Text) Then
+            MsgBox("Please select a term first.", MsgBoxStyle.Exclamation)
+            lsbStudent.SelectedItems.Clear()
+            Exit Sub
+        End If
         Populateform()
         For Each itm As ListViewItem In lsbStudent.SelectedItems
             lsbStudent.Items.Remove(itm)
