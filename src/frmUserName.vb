@@ -141,6 +141,10 @@ LocalError:
             ' written; otherwise the stored value is left as it is.
             If rtbConfirm.Text <> "" Then 'avoid if it is blank
                 strSql = strSql & ", [Password] = " & General.DBText(ePWD)
+            ElseIf OrigLoginID <> "" And UCase(Trim(OrigLoginID)) <> UCase(Trim(rtbLoginID.Text)) Then
+                MsgBox("Please re-enter the password for the new Login ID", MsgBoxStyle.Exclamation, "ElneTec")
+                rtbPassword.Focus()
+                Return False
             End If
         End If
 
@@ -411,6 +415,7 @@ LocalError:
             btnModifyUser.Visible = True
         Else
             btnAddUser.Visible = True
+            btnModifyUser.Visible = False
         End If
 
         Exit Sub
@@ -459,11 +464,16 @@ LocalError:
         ' Connect to the database
 
         AddConn = New SqlConnection(connectionString)
-        AddConn.Open()
+        Try
+            AddConn.Open()
 
-        AddCMD.CommandText = sqlTextInfo
-        AddCMD.Connection = AddConn
-        AddCMD.ExecuteNonQuery()
+            AddCMD.CommandText = sqlTextInfo
+            AddCMD.Connection = AddConn
+            AddCMD.ExecuteNonQuery()
+        Finally
+            AddCMD.Dispose()
+            AddConn.Dispose()
+        End Try
 
     End Sub
 
