@@ -32,8 +32,9 @@ Public Class frmadjustpdtform
         While drdata.Read()
 
             rtbCategory.Text = drdata.Item("CategoryName").ToString()
-            ' NumericUpDown keeps its default range of 0 to 100 here, so a CatID of 150 raises an
-            ' error and jumps to L0.
+            ' NumericUpDown has a default maximum of 100; CatID is an int running number, so the
+            ' range is opened to the column's.
+            nudID.Maximum = Integer.MaxValue
             nudID.Value = drdata.Item("CatID").ToString()
         End While
 
