@@ -135,7 +135,7 @@ L0:
     End Sub
 
     Private Sub btnFirst_Click(sender As Object, e As EventArgs) Handles btnFirst.Click
-        lsbStudent.SelectedIndex = 0
+        If lsbStudent.Items.Count > 0 Then lsbStudent.SelectedIndex = 0
     End Sub
 
     Public Sub New()
@@ -276,6 +276,8 @@ L0:
 L0:
         Me.Cursor = Cursors.Default
         General.GeneralError("Sales.SaveFormData", Err.GetException)
+        On Error Resume Next
+        If Not rs Is Nothing Then rs.Close() : rs = Nothing
     End Sub
 
     Private Sub tsbPrint_Click(sender As Object, e As EventArgs) Handles tsbPrint.Click
@@ -283,6 +285,7 @@ L0:
         ' comes before saving, and if printing fails nothing is written to the database.
         GetReceiptNo()
         ReadReceiptDataIntoTextFile()
+        If txtDisplay.Text = "" Then Exit Sub
         If Not PrintDocument() Then
             MsgBox("No installed printer found on this computer", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
@@ -304,7 +307,7 @@ L0:
             Dim currentTotalPrice As Decimal = dgvFees.Rows(rowCounter).Cells("colTotalPrice").Value
             Dim dateofSale As Date = dgvFees.Rows(rowCounter).Cells("colDateofSale").Value
             Dim studentID As String = dgvFees.Rows(rowCounter).Cells("colStudentID").Value
-            Dim receiptnumber As String = CStr(CInt(dgvFees.Rows(rowCounter).Cells("colReceiptNo").Value))
+            Dim receiptnumber As String = CStr(ReceiptNo)
             ' FirstTerm, SecondTerm and ThirdTerm are never set in this method, so they go in as
             ' the Integer default 0.
             SQL = "INSERT INTO feesPaid (itemname,unitprice,quantity, TotalPrice,paymentdate,studentID,receiptno,itemcode,FirstTerm,SecondTerm, ThirdTerm, PaymentType) VALUES (" & General.DBText(itemName) & "," & General.DBNum(CStr(unitPrice)) & "," & General.DBNum(CStr(Quantity)) & _
@@ -337,14 +340,14 @@ L0:
 
     Private Function UpdateBill() As Boolean
         On Error GoTo L0
-        Dim amountDue As Integer
+        Dim amountDue As Decimal
         Dim RSql As String = "SELECT amountpaid FROM Totalbill where studentid=" & General.DBText(txtStudentID.Text)
         Dim rs As SqlDataReader = General.CreateReader(RSql)
         ' If the student has no Totalbill row, amountDue stays 0 and the UPDATE below changes
         ' nothing.
         While rs.Read
-            ' amountDue is an Integer, so a fractional amountpaid is rounded to a whole number
-            ' before the new total is added (150.5 becomes 150).
+            ' amountDue is a Decimal, so a fractional amountpaid keeps its cents when the new
+            ' total is added (150.5 stays 150.5).
             amountDue = rs("amountpaid").ToString()
         End While
         rs.Close()
@@ -405,8 +408,8 @@ L0:
 
     Private Sub dgvProductSales_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvFees.CellContentClick
         If dgvFees.CurrentRow.Cells("colItemCode").Value <> "" Then
-            ' The row index is kept for btnEditSale and btnDelete, which remove by this index
-            ' rather than by the current selection.
+            ' The row index is kept for btnEditSale, which removes by this index rather than by
+            ' the current selection.
             currentRowID = dgvFees.CurrentRow.Index
             btnEditSale.Visible = True
             btnDelete.Enabled = True
@@ -417,7 +420,7 @@ L0:
             ' are overwritten.
             txtFeeCode.Text = dgvFees.CurrentRow.Cells("colItemCode").Value.ToString()
             txtFeeItem.Text = dgvFees.CurrentRow.Cells("colItemName").Value.ToString()
-            txtStudentName.Text = dgvFees.CurrentRow.Cells("colStudentID").Value.ToString()
+            txtStudentID.Text = dgvFees.CurrentRow.Cells("colStudentID").Value.ToString()
             nudQuantity.Text = dgvFees.CurrentRow.Cells("colQuantity").Value.ToString()
             txtUnitPrice.Text = dgvFees.CurrentRow.Cells("colUnitPrice").Value.ToString()
             txtHiddenTotalPrice.Text = dgvFees.CurrentRow.Cells("colTotalPrice").Value.ToString()
@@ -494,7 +497,7 @@ L0:
 
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
-        If Trim(txtFeeCode.Text) = "" Then
+        If Trim(txtFeeCode.Text) = "" OrElse dgvFees.CurrentRow Is Nothing OrElse dgvFees.CurrentRow.IsNewRow Then
             MsgBox("Please select Item you want to delete", MsgBoxStyle.Exclamation, "ElneTec")
             txtFeeCode.Focus()
             txtFeeCode.BackColor = Color.Yellow
@@ -507,7 +510,7 @@ L0:
             ' 6 is the Yes result of MsgBox.
             If result = 6 Then
                 'Delete
-                dgvFees.Rows.RemoveAt(currentRowID)
+                dgvFees.Rows.RemoveAt(dgvFees.CurrentRow.Index)
                 For rowCount = 0 To dgvFees.Rows.Count - 2
                     TotalPriceAmount = CDec(dgvFees.Rows(rowCount).Cells("colTotalPrice").Value) + TotalPriceAmount
                 Next
@@ -619,7 +622,13 @@ L0:
             readdata.Close()
             lpctreader.Close()
         Catch ex As Exception
+            txtDisplay.Text = ""
+            General.GeneralError("Invoice.ReadReceiptDataIntoTextFile", ex)
         Finally
+            If writedata IsNot Nothing Then writedata.Close()
+            If lpctdata IsNot Nothing Then lpctdata.Close()
+            If readdata IsNot Nothing Then readdata.Close()
+            If lpctreader IsNot Nothing Then lpctreader.Close()
             writedata = Nothing
             lpctdata = Nothing
         End Try
