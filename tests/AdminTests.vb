@@ -295,6 +295,29 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Public Sub J142_StudentClickedBeforeATermIsKeptUntilATermIsChosen()
+        Run(Sub()
+                SignedIn()
+                Dim student As String = NewStudent(1420)
+                Dim noClass As Integer = NewCA(student, -1)
+                Main.mnuUpdateClassInCA.PerformClick()
+                Pump()
+                Dim u As frmUpdateStudentClassCA = MyProject.Forms.frmUpdateStudentClassCA
+                u.cboAcademicYear.Text = Year
+                u.cboSelectClass.SelectedIndex = u.cboSelectClass.Items.IndexOf(ClassID)
+                Dim item As ListViewItem = u.lsbStudent.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = student)
+                item.Selected = True
+                Assert.Equal("Please select a term first.", Messages.Last())
+                Assert.Contains(item, u.lsbStudent.Items.Cast(Of ListViewItem)())
+                u.cboTerm.Text = "FIRST TERM"
+                item.Selected = True
+                Assert.DoesNotContain(item, u.lsbStudent.Items.Cast(Of ListViewItem)())
+                u.Close()
+                Assert.Equal(ClassID, CInt(Query("SELECT Class FROM ContinuousAssessment WHERE ID=@p0", noClass).Rows(0)(0)))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J142_CAWithNoClassIsGivenAClass()
         Run(Sub()
                 SignedIn()
