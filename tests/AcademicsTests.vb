@@ -394,6 +394,21 @@ Public Class AcademicsTests
     End Sub
 
     <Fact>
+    Public Sub J34_KG2WritingRemarksAreOneType()
+        Run(Sub()
+                Ready()
+                MyProject.Forms.frmMainForm.ProgressReportToolStripMenuItem.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmCAProgressReport
+                f.cboStageType.SelectedIndex = f.cboStageType.FindStringExact("KG 2")
+                Assert.Equal(-1, f.cboType.FindStringExact("Witing"))
+                f.cboType.SelectedIndex = f.cboType.FindStringExact("Writing")
+                Assert.Equal(2, f.dgvProgressReport.Rows.Count)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J28_TerminalReportsArePrintedForAClass()
         Run(Sub()
                 Ready()
