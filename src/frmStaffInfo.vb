@@ -126,14 +126,6 @@ Public Class frmStaffInfo
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean
         On Error GoTo DbError
 
-        If LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active Staff Info.", MsgBoxStyle.Exclamation, "ElneTec")
-            DeleteRecord = False
-
-            Exit Function
-        End If
-
-
         If MsgBox("Do you really wish to delete the selected Staff Info?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ElneTec") <> MsgBoxResult.Yes Then
             DeleteRecord = False
 
