@@ -274,8 +274,9 @@ RecordNameError:
         Dim intUserID As Integer = -1
         Dim i As Integer
 
-        ' ActiveID(0) is set to -1 just below, so the insert branch always runs.
-        ReDim ActiveID(Convert.ToInt32(NumericUpDown1.Value - 1))
+        ' ActiveID(0) is set to -1 just below, so the insert branch always runs. With the count
+        ' at 0 one slot is still kept for that -1.
+        ReDim ActiveID(Convert.ToInt32(Math.Max(0D, NumericUpDown1.Value - 1)))
         ActiveID(0) = -1
 
         On Error GoTo SaveFailed
@@ -300,9 +301,9 @@ RecordNameError:
 
                         ExecuteSQLReturn(strSQL)
 
-                        ' The new ID is found by matching the text just inserted. If the same
-                        ' otherinfo text already exists, more than one row matches.
-                        strSQL = "SELECT ID from other_stu_info " +
+                        ' The new ID is found as the newest row matching the text just inserted,
+                        ' as the same otherinfo text may already exist.
+                        strSQL = "SELECT MAX(ID) from other_stu_info " +
                         "where otherinfo=" + DBText(Trim(Me.Controls(j).Text))
                         intUserID = ExecuteSQLReturn(strSQL)
                         ActiveID(i) = intUserID
