@@ -108,12 +108,6 @@ Public Class frmBillNote
 
         On Error GoTo DeleteRecord_Error
 
-        If LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active nationality.", vbOKOnly + vbExclamation, "ElneTec")
-            DeleteRecord = False
-            Exit Function
-        End If
-
         ' Any answer but Yes cancels the delete.
         If MsgBox("Do you really wish to delete the selected Note?", vbQuestion + vbYesNo, "ElneTec") <> vbYes Then
             DeleteRecord = False

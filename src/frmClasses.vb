@@ -161,11 +161,6 @@ Public Class frmClasses
         ' False.
         On Error GoTo DbError
 
-        If LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active Class.", MsgBoxStyle.Exclamation, "ElneTec")
-            Return False
-        End If
-
         ' CONFIRM DELETION
         If MsgBox("Do you really wish to delete the selected Class?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ElneTec") <> MsgBoxResult.Yes Then Return False
 

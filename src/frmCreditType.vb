@@ -93,14 +93,6 @@ Public Class frmCreditType
         Dim sSQL As String
         On Error GoTo ErrHandler
 
-        ' Check that we are not deleting the active User
-
-        If General.LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active credit.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "ElneTec")
-            ' Exit Function leaves the Boolean result at its default, False.
-            Exit Function
-        End If
-
         If MsgBox("Do you really wish to delete the selected credit record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ElneTec") <> MsgBoxResult.Yes Then Return False
 
         ' Start transaction

@@ -127,13 +127,6 @@ Public Class frmDepartment
 
     On Error GoTo ErrHandler
 
-    ' cannot delete current user.
-    If LoggedInUserID = recordID Then
-      MsgBox("You cannot delete the active Department.", MsgBoxStyle.Exclamation + MsgBoxStyle.OKOnly, "ElneTec")
-      DeleteRecord = False
-      Exit Function
-    End If
-
     ' Check with the user. They might have clicked this button by accident.
     If MsgBox("Do you really wish to delete the selected Department record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ElneTec") <> MsgBoxResult.Yes Then
       DeleteRecord = False

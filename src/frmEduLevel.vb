@@ -50,13 +50,6 @@ Public Class frmEduLevel
         On Error GoTo DeleteRecord_Error
         Dim SQL As String
 
-        ' This compares the record ID against the logged-in user's ID and refuses the delete when
-        ' they match.
-        If General.LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active education level record.", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "ElneTec")
-            Return False
-        End If
-
         If MsgBox("Do you really wish to delete the selected education level?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "ElneTec") <> MsgBoxResult.Yes Then Return False
 
         ' The single DELETE runs inside a transaction so the error path can roll it back.

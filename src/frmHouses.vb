@@ -105,12 +105,6 @@ Public Class frmHouses
         On Error GoTo DiaErr1
         Dim SQL As String
 
-        If General.LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active house.", vbExclamation + vbOKOnly, "ElneTec")
-            DeleteRecord = False
-            Exit Function
-        End If
-
         If MsgBox("Do you really wish to delete the selected house record?", vbQuestion + vbYesNo, "ElneTec") <> MsgBoxResult.Yes Then
             DeleteRecord = False
             Exit Function

@@ -62,12 +62,6 @@ Public Class frmMedicalInfo
 
         On Error GoTo Error_Renamed
 
-        If General.LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active Student Info.", MsgBoxStyle.Exclamation, "ElneTec")
-            DeleteRecord = False
-            Exit Function
-        End If
-
         If MsgBox("Do you really wish to delete the selected Student Info?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "ElneTec") <> MsgBoxResult.Yes Then
             DeleteRecord = False
             Exit Function

@@ -50,12 +50,6 @@ Public Class frmPrograms
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean
         On Error GoTo ErrLabel
         Dim SQL As String
-        ' A record whose ID equals General.LoggedInUserID is never deleted.
-        If General.LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active programme record.", MsgBoxStyle.Exclamation, "ElneTec")
-            DeleteRecord = False
-            Exit Function
-        End If
         If MsgBox("Do you really wish to delete the selected programme?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ElneTec") <> MsgBoxResult.Yes Then
             DeleteRecord = False
             Exit Function

@@ -110,16 +110,6 @@ Public Class frmStudentInfo
 
         On Error GoTo DeleteFailed
 
-        ' Check to see if we are trying to delete the current user.
-
-        If (LoggedInUserID = recordID) Then
-            MsgBox("You cannot delete the active Student Info.", _
-                                                            MsgBoxStyle.Exclamation, _
-                                                            "ElneTec")
-            DeleteRecord = False
-            Exit Function
-        End If
-
         ' MAKE SURE THAT THE USER WANTS TO DELETE
 
         If (MsgBox("Do you really wish to delete the selected Student Info?", vbYesNo + MsgBoxStyle.Question, "ElneTec") = vbNo) Then
