@@ -231,7 +231,7 @@ Error_Handler:
 
         ' The upper bound is Value - 1, so the array holds one slot per box. The insert loop must
         ' never fill more than NumericUpDown1.Value ids.
-        ReDim ActiveID((NumericUpDown1.Value - 1))
+        ReDim ActiveID((Math.Max(0D, NumericUpDown1.Value - 1)))
 
         ActiveID(0) = -1
         On Error GoTo Error_Handler

@@ -270,7 +270,7 @@ DbErr:
         InsertIndex = -1
 
         ' This gives one slot per requested name. With a value of 3, the slots are 0 to 2.
-        ReDim ActiveID(CInt(Me.NumericUpDown1.Value - 1))
+        ReDim ActiveID(CInt(Math.Max(0D, Me.NumericUpDown1.Value - 1)))
         ActiveID(0) = -1
 
         On Error GoTo SaveError

@@ -225,7 +225,7 @@ DoError:
         Dim SQL As String
         Dim NewID As Integer = -1
         ' ReDim takes an upper bound, so Value - 1 gives one slot per box.
-        ReDim ActiveID((NumericUpDown1.Value - 1))
+        ReDim ActiveID((Math.Max(0D, NumericUpDown1.Value - 1)))
         ActiveID(0) = -1
         On Error GoTo DoError
 

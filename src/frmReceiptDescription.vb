@@ -241,7 +241,7 @@ FormatRecordNameError:
         Dim recordID As Integer = -1
         ' Sizes the ID array to one slot per description box. Setting slot 0 to -1 makes the
         ' insert branch below always run.
-        ReDim ActiveID(NumericUpDown1.Value - 1)
+        ReDim ActiveID(Math.Max(0D, NumericUpDown1.Value - 1))
         ActiveID(0) = -1
         On Error GoTo SaveFormDataError
 

@@ -251,7 +251,7 @@ DbError:
         Dim sql As String
 
         ' ActiveID(0) is set to -1 just above, so the insert branch below always runs.
-        ReDim ActiveID(NumericUpDown1.Value - 1)
+        ReDim ActiveID(Math.Max(0D, NumericUpDown1.Value - 1))
         ActiveID(0) = -1
 
         On Error GoTo DbError
