@@ -234,7 +234,7 @@ DiaErr1:
                     If Trim(Me.Controls(i).Text) <> "" Then
                         SQL = "INSERT INTO tblAcademicYear " & "(AcademicYear) " & "VALUES (" & DBText(Trim(Me.Controls(i).Text)) & ")"
                         ExecuteSQLReturn(SQL)
-                        SQL = "SELECT ID from tblAcademicYear where AcademicYear=" & DBText(Trim(Me.Controls(i).Text))
+                        SQL = "SELECT MAX(ID) from tblAcademicYear where AcademicYear=" & DBText(Trim(Me.Controls(i).Text))
                         catId = ExecuteSQLReturn(SQL)
                         ActiveID(ctr) = catId
                         ctr = ctr + 1

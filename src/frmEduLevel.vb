@@ -232,9 +232,9 @@ FormatRecordName_Error:
                     If Trim(Me.Controls(i).Text) <> "" Then
                         SQL = "INSERT INTO tblEducationLevel (edulevel) VALUES (" & DBText(Trim(Me.Controls(i).Text)) & ")"
                         ExecuteSQLReturn(SQL)
-                        ' The new ID is read back by matching the trimmed name that was just
-                        ' inserted.
-                        SQL = "SELECT ID from tblEducationLevel where edulevel=" & DBText(Trim(Me.Controls(i).Text))
+                        ' The new ID is read back as the newest row with the trimmed name that
+                        ' was just inserted.
+                        SQL = "SELECT MAX(ID) from tblEducationLevel where edulevel=" & DBText(Trim(Me.Controls(i).Text))
                         EduLevelID = ExecuteSQLReturn(SQL)
                         ' j advances only for non-empty boxes, so the IDs are packed from slot 0
                         ' in the order the boxes were created.
