@@ -153,6 +153,16 @@ Public Class AdminTests
                 Assert.Equal(4, CInt(row("GroupID")))
                 Assert.Equal(General.EncryptPassword("u137" & Tag, "pw137"), CStr(row("Password")))
                 Assert.Equal({"User Information added"}, Messages.Skip(before))
+                ' A new login ID keys the stored password, so the password is asked for again.
+                f.btnSearchID.PerformClick()
+                f.lsbStaff.Items(0).Selected = True
+                f.rtbLoginID.Text = "v137" & Tag
+                Click(f.btnModifyUser)
+                Assert.Equal("Please re-enter the password for the new Login ID", Messages.Last())
+                f.rtbPassword.Text = "pw137"
+                f.rtbConfirm.Text = "pw137"
+                Click(f.btnModifyUser)
+                Assert.Equal(General.EncryptPassword("v137" & Tag, "pw137"), CStr(Query("SELECT Password FROM UserName WHERE LoginID=@p0", "v137" & Tag).Rows(0)(0)))
                 f.Close()
             End Sub)
     End Sub

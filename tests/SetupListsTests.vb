@@ -114,6 +114,13 @@ Public Class SetupListsTests
                 Assert.Equal("elneTec.ReportOtherStudentInfo.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
                 Assert.Equal(1, CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Select("otherinfo='" & name & "'").Length)
                 viewer.Close()
+                ' Save with the count left at 0 adds nothing and closes the form.
+                OnForm(Of ListEditRecords)(Sub(l)
+                                               OnForm(Of frmStudentInfo)(Sub(d) Click(d.stbSave))
+                                               l.ActAdd.PerformClick()
+                                               l.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.tsbOtherStudentInfo.PerformClick()
             End Sub)
     End Sub
 

@@ -462,16 +462,21 @@ Public Class ShopTests
     Public Sub J132_CategoryIDIsAdjusted()
         Run(Sub()
                 Ready()
+                ' A category that has received more than 100 items.
+                Query("UPDATE tblItemCategory SET CatID=150 WHERE CategoryName='SHOP BOOKS'")
                 MyProject.Forms.frmMainForm.AdjustProductIDToolStripMenuItem.PerformClick()
                 Dim f As frmAdjustID = MyProject.Forms.frmAdjustID
                 f.dgvItemCategory.CurrentCell = f.dgvItemCategory.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(2).Value) = "SHOP BOOKS").Cells(2)
+                Dim shown As Decimal
                 OnForm(Of frmadjustpdtform)(Sub(a)
                                                 Assert.Equal("SHOP BOOKS", a.rtbCategory.Text)
+                                                shown = a.nudID.Value
                                                 a.nudID.Value = 40
                                                 a.btnSave.PerformClick()
                                                 a.Close()
                                             End Sub)
                 f.btnEdit.PerformClick()
+                Assert.Equal(150D, shown)
                 Assert.Contains("ID Information is updated", Messages)
                 Assert.Equal(40, CInt(Query("SELECT MAX(CatID) FROM tblItemCategory WHERE CategoryName='SHOP BOOKS'").Rows(0)(0)))
                 f.Close()
