@@ -32,6 +32,7 @@ Public Class frmReportFeedingFeeTermly
             'Index
             Dim counter As Integer = 1
             Dim totalAmount As Decimal
+            btnPrint.Enabled = False
             Do While rd.Read
                 ' Print is enabled only once a row has been read.
                 btnPrint.Enabled = True
@@ -74,6 +75,7 @@ Public Class frmReportFeedingFeeTermly
                 rd = Nothing
             End If
             ClearDataGridViewContent()
+            btnPrint.Enabled = False
             btnTotalCash.Text = "Total Amount: GHC: 0"
             MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
