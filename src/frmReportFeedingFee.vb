@@ -29,6 +29,7 @@ Public Class frmReportFeedingFee
 
             rsCash = General.CreateReader(SQL)
 
+            btnPrint.Enabled = False
             Do While rsCash.Read
                 ' Print stays disabled until a search returns at least one row.
                 btnPrint.Enabled = True
@@ -72,6 +73,7 @@ Public Class frmReportFeedingFee
                 rsCash = Nothing
             End If
             ClearDataGridViewContent()
+            btnPrint.Enabled = False
             btnTotalCash.Text = "Total Amount: GHC: 0"
             MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
