@@ -185,7 +185,7 @@ Public Class frmSelectBillToPrint
     ''' to 67 are pupil, term, year, names, class and total. Slots 68 to 83 are credit pairs, and
     ''' slot 84 is the last one. Rows are filled from row 0 in the view's order.
     ''' </summary>
-    Private Sub GetTotalBill()
+    Private Function GetTotalBill() As Boolean
         Dim SQL As String
         Dim dr As SqlDataReader 'data reader/connection
         ' PupilCounter starts at 0, so the first pupil goes in row 0. The array holds the Student
@@ -336,18 +336,21 @@ Public Class frmSelectBillToPrint
             dr.Close()
             dr = Nothing
             Me.Cursor = Cursors.Default
+            Return True
         Catch ex As Exception
             Me.Cursor = Cursors.Default
             If Not dr Is Nothing Then
                 dr.Close()
                 dr = Nothing
             End If
+            MsgBox("An error occurred when reading the bills. Please try again", vbInformation, "ElneTec")
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim Message As String
             Message = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             General.SendEmail(Message)
+            Return False
         End Try
-    End Sub
+    End Function
     Private Function GetNextTerm() As String
         Dim ReturnValue As String
 
@@ -429,11 +432,12 @@ Public Class frmSelectBillToPrint
     ''' <summary>
     ''' The order matters. GetTotalBill fills the rows, and GetPix reads the StudentID in slot 60 of
     ''' each one. CreateMergeTable empties and refills tblBillsMerge before UpdateImages writes the
-    ''' photos into those rows. After a rollback in CreateMergeTable the report does not open.
+    ''' photos into those rows. When the bills cannot be read, or CreateMergeTable rolls back, the
+    ''' report does not open.
     ''' </summary>
     Private Sub btnPrintReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintReport.Click
 
-        GetTotalBill()
+        If Not GetTotalBill() Then Exit Sub
         DebitCredit()
         GetPix()
         If Not CreateMergeTable() Then Exit Sub
