@@ -135,7 +135,7 @@ Public Class frmPrintMonthlyBill
         dr = Nothing 'set reader object to nothing to release memory consumption
     End Sub
 
-    Private Sub GetTotalBill()
+    Private Function GetTotalBill() As Boolean
 
         ' this routine is to get Bill information for all students with their details
 
@@ -273,6 +273,7 @@ Public Class frmPrintMonthlyBill
             dr = Nothing 'set reader object to nothing to release memory consumption
 
             Me.Cursor = Cursors.Default
+            Return True
 
         Catch ex As Exception
 
@@ -283,13 +284,15 @@ Public Class frmPrintMonthlyBill
                 dr.Close()  'close datareader object after use
                 dr = Nothing 'set reader object to nothing to release memory consumption
             End If
+            MsgBox("An error occurred when reading the bills. Please try again", vbInformation, "ElneTec")
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error") 'write error message to txt file
             Dim msg As String = ex.Message + vbNewLine + ex.StackTrace + vbNewLine + "Error" 'variable to hold message to send as email message
             Call SendEmail(msg) 'send email message
+            Return False
 
         End Try
 
-    End Sub
+    End Function
 
     ''' <summary>
     ''' This reads CurrentTerm, not the term combo box. Any value other than the three terms returns
@@ -384,7 +387,7 @@ Public Class frmPrintMonthlyBill
     ''' </summary>
     Private Sub btnPrintReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrintReport.Click
 
-        GetTotalBill() 'get all bills for all students
+        If Not GetTotalBill() Then Exit Sub 'get all bills for all students
 
         DebitCredit()
 
