@@ -173,6 +173,7 @@ Public Class frmTransportLedger
                 intPreviousIndex = intSelctedIndex - 1
 
                 lsbStudent.Items.Item(intPreviousIndex).Selected = True
+                Call lsbStudent_click(lsbStudent, EventArgs.Empty)
             End If
 
         End If
@@ -182,16 +183,19 @@ Public Class frmTransportLedger
                 intNextIndex = intSelctedIndex + 1
 
                 lsbStudent.Items.Item(intNextIndex).Selected = True
+                Call lsbStudent_click(lsbStudent, EventArgs.Empty)
             End If
         End If
     End Sub
 
     Private Sub btnLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLast.Click
+        If lsbStudent.Items.Count = 0 Then Exit Sub
         Dim intLast As Integer = lsbStudent.Items.Count - 1
         lsbStudent.Items.Item(intLast).Selected = True
     End Sub
 
     Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
+        If lsbStudent.Items.Count = 0 Then Exit Sub
         lsbStudent.Items.Item(0).Selected = True
     End Sub
 
