@@ -167,7 +167,7 @@ Public Class frmFeedingLedger
 
     ''' <summary>
     ''' The selection moves one item and stops at either end; with MultiSelect off, the old item is
-    ''' deselected. Setting Selected does not raise Click, so the ledger is not reloaded.
+    ''' deselected. Setting Selected does not raise Click, so the click handler is called to reload the ledger.
     ''' </summary>
     Private Sub MoveNext(ByVal move As Object)
         Dim Row As Integer, iprev As Integer, inext As Integer
@@ -180,6 +180,7 @@ Public Class frmFeedingLedger
                     If move = "previous" Then
                         iprev = Row - 1
                         lsbStudent.Items(iprev).Selected = True
+                        lsbStudent_click(lsbStudent, EventArgs.Empty)
                     End If
                 End If
                 'Move Down
@@ -187,6 +188,7 @@ Public Class frmFeedingLedger
                     If move = "next" Then
                         inext = Row + 1
                         lsbStudent.Items(inext).Selected = True
+                        lsbStudent_click(lsbStudent, EventArgs.Empty)
                     End If
                 End If
             End If
@@ -195,15 +197,16 @@ Public Class frmFeedingLedger
     End Sub
 
     ''' <summary>
-    ''' These first and last handlers need at least one student in the list. An empty list makes the
-    ''' index -1 here, or 0 in btnFirst, and throws.
+    ''' These first and last handlers do nothing while the student list is empty.
     ''' </summary>
     Private Sub btnLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLast.Click
+        If lsbStudent.Items.Count = 0 Then Exit Sub
         Dim Row As Integer
         Row = lsbStudent.Items.Count - 1
         lsbStudent.Items(Row).Selected = True
     End Sub
     Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
+        If lsbStudent.Items.Count = 0 Then Exit Sub
         lsbStudent.Items(0).Selected = True
     End Sub
 
