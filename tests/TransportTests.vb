@@ -465,6 +465,7 @@ Public Class TransportTests
                 Query("UPDATE Student SET ResidentialArea=(SELECT ID FROM tblResidentialArea WHERE AreaName='Area J111') WHERE student_ID='S98'")
                 Query("INSERT INTO tblFeedingFeeSetup (Term,AcademicYear,WeekID,WeekName,Amt,ClassID) SELECT @p0,@p1,98,'Wk J98',25,','+CAST(ClassID AS varchar) FROM CLASS WHERE ClassName='Class J98'", General.CurrentTerm, General.CurrentAcademicYear)
                 Query("INSERT INTO tblTransportationFeeSetupBK (Term,AcademicYear,WeekID,WeekName,Amt,LocationID) SELECT @p0,@p1,111,'Wk J111',20,ID FROM tblResidentialArea WHERE AreaName='Area J111'", General.CurrentTerm, General.CurrentAcademicYear)
+                Query("INSERT INTO tblTransportationFeeSetupBK (Term,AcademicYear,WeekID,WeekName,Amt,LocationID) SELECT @p0,'2001/2002',112,'Wk J111 2001',20,ID FROM tblResidentialArea WHERE AreaName='Area J111'", General.CurrentTerm)
                 Main.mnuReceiveFeedingFeeWeekly.PerformClick()
                 Dim f As frmFeedingFee = MyProject.Forms.frmFeedingFee
                 PickPupil(f, "cboClass", "Class J98")
@@ -494,6 +495,9 @@ Public Class TransportTests
                 Click(t.btnSave)
                 Assert.Equal(5D, CDec(Query("SELECT FeeAmt FROM tblTransportationFeePaid WHERE StudentID='S98'").Rows(0)(0)))
                 Assert.Equal(1, Query("SELECT * FROM tblTransportationFee WHERE StudentID='S98'").Rows.Count)
+                ' Picked again, the pupil has the saved week and no week set up for another year.
+                ClickOn(t.lsbStudent)
+                Assert.Equal({"Wk J111"}, t.dgvFees.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("colWeek").Value)))
                 Click(t.btnPrint)
                 report = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
                 Assert.Equal("elneTec.ReportTransportationFee.rdlc", report.ReportEmbeddedResource)
@@ -529,12 +533,15 @@ Public Class TransportTests
         Run(Sub()
                 AccountsTests.Ready()
                 NewStudent("S101", "Class J101")
+                Query("INSERT INTO Student (student_ID,firstname,middlenames,lastname,class,sex,ResidenceType,Nationality,house) SELECT 'S101B','Ama','','S101B',class,1,1,1,1 FROM Student WHERE student_ID='S101'")
                 For Each fee In {"Feeding", "Transport"}
                     Query("INSERT INTO tblStudent" & fee & "Bill (StudentID,Term,AcademicYear,Col1,BillDate,AmountPaid) VALUES ('S101','FIRST TERM','2026/2027',100,@p0,40)", Today)
                     Query("INSERT INTO tbl" & fee & "feesPaid (itemname,unitprice,PaymentDate,StudentID,ReceiptNo) VALUES ('Paid J101',40,@p0,'S101','R101')", Today)
                 Next
                 For Each f As Form In {MyProject.Forms.frmFeedingLedger, MyProject.Forms.frmTransportLedger}
                     If TypeOf f Is frmFeedingLedger Then Main.mnuFeedingLedger.PerformClick() Else Main.mnuLedger.PerformClick()
+                    ' First with no class picked yet: the list is empty and nothing happens.
+                    Click(Ctl(Of Button)(f, "btnFirst"))
                     PickPupil(f, "cboSelectClass", "Class J101")
                     Dim g As DataGridView = Ctl(Of DataGridView)(f, "dgvGeneralLedger")
                     Assert.Equal(100D, CDec(g.Rows(0).Cells("colDebit").Value))
@@ -547,6 +554,10 @@ Public Class TransportTests
                     Assert.Equal(50D, CDec(g.Rows(g.RowCount - 1).Cells("colBalance").Value))
                     Assert.Equal("R101", MyProject.Forms.frmPrintReceiptForStudentLedger.lblReceiptNumber.Text)
                     MyProject.Forms.frmPrintReceiptForStudentLedger.Close()
+                    ' Next shows the next pupil's ledger, without S101's payment.
+                    Click(Ctl(Of Button)(f, "btnNext"))
+                    Assert.Equal("S101B", Ctl(Of Label)(f, "lblStudentID").Text)
+                    Assert.DoesNotContain(g.Rows.Cast(Of DataGridViewRow), Function(r) Convert.ToString(r.Cells("colParticulars").Value) = "PAID J101")
                     f.Close()
                 Next
                 Assert.Equal(50D, CDec(Query("SELECT unitprice FROM tblFeedingfeesPaid WHERE StudentID='S101'").Rows(0)(0)))
