@@ -434,6 +434,7 @@ LabelError:
             End If
             If (Score >= lower14 And Score <= upper14) Then
                 Remark = Remark14
+                Return Remark
             End If
             If (Score >= lower15 And Score <= upper15) Then
                 Remark = Remark15
@@ -1296,7 +1297,7 @@ LabelError:
                         ' connection rather than through the concatenated SQL strings used
                         ' elsewhere. It runs after the INSERT because the UPDATE needs the row to
                         ' exist.
-                        Dim conn As New SqlClient.SqlConnection(conString)
+                        Using conn As New SqlClient.SqlConnection(conString)
                         Dim cmd As New SqlClient.SqlCommand("UPDATE tblReportMerge SET Pix=@image WHERE StudentID=" & _
                         DBText(ScoreArray(i, 10)), conn)
                         Dim param As New SqlClient.SqlParameter("@Image", SqlDbType.VarBinary)
@@ -1306,7 +1307,7 @@ LabelError:
                         conn.Open()
                         cmd.ExecuteNonQuery()
                         conn.Close()
-                        conn.Dispose()
+                        End Using
 
                         ' strOldIndexNo is stored in the same DBText form it is compared in, so
                         ' later rows of the same student compare equal and go to the UPDATE blocks
