@@ -167,9 +167,10 @@ L0:
             GetCAPercentage()
             ' The save reads the grid and the attendance and conduct labels, so it must come after
             ' every Get step above.
-            SaveFormDataForPrint()
-            ReportBuiltinViewer.Tag = "StudentTerminalReport"
-            ReportBuiltinViewer.Show()
+            If SaveFormDataForPrint() Then
+                ReportBuiltinViewer.Tag = "StudentTerminalReport"
+                ReportBuiltinViewer.Show()
+            End If
         ElseIf Me.Tag = "Cummulative" Then
             ' Only OldStudentInformation asks for this: the past student's record, which reads lblStudentID.
             frmPastStudentCummula.Tag = "Individual"
@@ -640,7 +641,10 @@ L0:
                 remark = Remark13
                 Return remark
             End If
-            If Score >= lower14 And Score <= upper14 Then remark = Remark14
+            If Score >= lower14 And Score <= upper14 Then
+                remark = Remark14
+                Return remark
+            End If
             If Score >= lower15 And Score <= upper15 Then
                 remark = Remark15
                 Return remark
