@@ -934,7 +934,7 @@ ErrorHandler:
                 s5 = IIf(dgvStudentReport.Rows(k).Cells("colGrade").Value Is Nothing, "", dgvStudentReport.Rows(k).Cells("colGrade").Value.ToString)
                 s6 = IIf(dgvStudentReport.Rows(k).Cells("colPosition").Value Is Nothing, "", dgvStudentReport.Rows(k).Cells("colPosition").Value)
 
-
+                remark = Nothing
                 If dgvStudentReport.Rows(k).Cells("colRemark").Value IsNot Nothing Then
                     remark = dgvStudentReport.Rows(k).Cells("colRemark").Value
 
@@ -975,7 +975,7 @@ ErrorHandler:
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles tsbPrint.Click
 
-        SaveFormDataForPrint()
+        If Not SaveFormDataForPrint() Then Exit Sub
         ReportBuiltinViewer.Tag = "StudentTerminalReport"
         ReportBuiltinViewer.Show()
 
