@@ -374,7 +374,7 @@ Public Class frmSendSMSFeeArrears
                     encodedString = ConvertToUnicode(encodedString)
                 End If
 
-                url = "http://" & server & ":" & port & "/bulksms/bulksms" & "?username=" & UserName & "&password=" & Password & "&type=" & type & "&dlr=" & dlr & "&destination=" & Unicode & "&source=" & SenderName & "&message=" & encodedString & ""
+                url = "http://" & server & ":" & port & "/bulksms/bulksms" & "?username=" & HttpUtility.UrlEncode(UserName) & "&password=" & HttpUtility.UrlEncode(Password) & "&type=" & type & "&dlr=" & dlr & "&destination=" & Unicode & "&source=" & SenderName & "&message=" & encodedString & ""
 
                 request = Net.WebRequest.Create(url)
                 request.Timeout = 25000

@@ -311,7 +311,7 @@ Public Class frmBusFeeReceiptPreview
         Dim number As String = "233" & Replace(frmReceiveBusFee.lblPhoneSMS.Text, 0, "", 1, 1, CompareMethod.Text)
         Dim result As String = ""
 
-        Dim URL As String = "http://" & SMSServer & ":" & SMSPort & "/bulksms/bulksms?" & "username=" & UserName & "&password=" & Password & "&type=" & messageType & "&dlr=" & reportType & "&destination=" & number & "&source=" & SenderName & "&message=" & message & ""
+        Dim URL As String = "http://" & SMSServer & ":" & SMSPort & "/bulksms/bulksms?" & "username=" & HttpUtility.UrlEncode(UserName) & "&password=" & HttpUtility.UrlEncode(Password) & "&type=" & messageType & "&dlr=" & reportType & "&destination=" & number & "&source=" & SenderName & "&message=" & message & ""
         'Create a new WebRequest object to the mentioned URL.
         myHttpWebRequest = WebRequest.Create(URL)
         myHttpWebRequest.Timeout = 25000

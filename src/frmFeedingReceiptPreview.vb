@@ -317,7 +317,7 @@ Public Class frmFeedingReceiptPreview
         Dim Destination As String = "233" & Replace(frmReceiveFeedingFee.lblPhoneSMS.Text, 0, "", 1, 1)
 
         Dim StrRes As String = ""
-        Dim request As String = "http://" & Provider & ":" & Port & "/bulksms/bulksms?" & "username=" & Me.UserName & "&password=" & Password & "&type=" & MessageType & "&dlr=" & DeliveryReport & "&destination=" & Destination & "&source=" & SenderName & "&message=" & Message
+        Dim request As String = "http://" & Provider & ":" & Port & "/bulksms/bulksms?" & "username=" & System.Web.HttpUtility.UrlEncode(Me.UserName) & "&password=" & System.Web.HttpUtility.UrlEncode(Password) & "&type=" & MessageType & "&dlr=" & DeliveryReport & "&destination=" & Destination & "&source=" & SenderName & "&message=" & Message
         ' Create runs outside the Try, so a request string it cannot parse throws out of SendSMS.
         Dim oRequest As System.Net.WebRequest = System.Net.WebRequest.Create(request)
         ' 25000 ms is 25 seconds. GetResponse runs on the UI thread, so the form stays

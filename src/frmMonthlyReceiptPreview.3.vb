@@ -213,7 +213,7 @@ Partial Public Class frmMonthlyReceiptPreview
         Dim sResponse As String = ""
 
         Dim thrUri As String = "http" & "://" & sServer & ":" & sPort & "/bulksms/bulksms" & _
-            "?username=" & Me.UserName & "&password=" & Password & _
+            "?username=" & System.Web.HttpUtility.UrlEncode(Me.UserName) & "&password=" & System.Web.HttpUtility.UrlEncode(Password) & _
             "&type=" & iType & "&dlr=" & iDelivery_enquiry & "&destination=" & sDestination & _
             "&source=" & SenderName & "&message=" & sMessage
 
