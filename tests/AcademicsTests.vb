@@ -82,12 +82,12 @@ Public Class AcademicsTests
     End Sub
 
     ''' <summary>Opens the student report as the menu item does and picks pupil ACA001 of ACA 1.</summary>
-    Private Shared Function OpenReport(ByVal item As ToolStripMenuItem) As frmStudentReport
+    Private Shared Function OpenReport(ByVal item As ToolStripMenuItem, Optional ByVal pupil As String = Nothing) As frmStudentReport
         item.PerformClick()
         Pump()
         Dim f = MyProject.Forms.frmStudentReport
         f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 1")
-        f.lsbStudent.Items(0).Selected = True
+        If pupil Is Nothing Then f.lsbStudent.Items(0).Selected = True Else f.lsbStudent.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = pupil).Selected = True
         Pump()
         Return f
     End Function
@@ -115,6 +115,23 @@ Public Class AcademicsTests
                 Assert.EndsWith("ReportTerminal.rdlc", viewer.ReportContent.LocalReport.ReportEmbeddedResource)
                 Assert.Equal(General.SchoolName, viewer.ReportContent.LocalReport.Parameters.First(Function(p) p.Name = "SchoolName").Values(0))
                 viewer.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J25_AttendanceIsSavedForAPupilWhoseConductWasEnteredOnTheStudentScreen()
+        Run(Sub()
+                Ready()
+                ' Conduct only, as the Conduct grid of Student Info saves it.
+                Exec("INSERT INTO tblConduct(indexno,conduct,term,academicyear) VALUES('ACA002','Fair',@p0,@p1)", General.CurrentTerm, General.CurrentAcademicYear)
+                Dim f = OpenReport(MyProject.Forms.frmMainForm.mnuAddModifyConduct, "ACA002")
+                f.txtAttendance.Text = "57"
+                f.btnSave.PerformClick()
+                Assert.Contains("Details updated", Messages)
+                f.Close()
+                f = OpenReport(MyProject.Forms.frmMainForm.mnuStudentReport, "ACA002")
+                Assert.Equal("57", f.lblAttendance.Text)
                 f.Close()
             End Sub)
     End Sub
