@@ -638,6 +638,28 @@ Public Class BillingTests
     End Sub
 
     <Fact>
+    Public Sub J77_APayInSlipReceiptIsRetrievedForPreview()
+        Run(Sub()
+                Paid("7702", 100D)
+                Query("UPDATE feesPaid SET cashpayment='False', payinslip='True', payinslipamount='100' WHERE ReceiptNo='7702'")
+                MyProject.Forms.frmMainForm.mnuRetrieveReceipt.PerformClick()
+                Dim f As frmRetrieveReceipt = MyProject.Forms.frmRetrieveReceipt
+                f.rtbIndexNo.Text = payer
+                f.btnSearchID.PerformClick()
+                f.lsbReceipts.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "7702").Selected = True
+                Assert.True(f.chkPayInSlip.Checked)
+                Dim previewed As Boolean
+                OnForm(Of frmReceiptPreview)(Sub(p)
+                                                 previewed = True
+                                                 p.Close()
+                                             End Sub)
+                f.btnPreview.PerformClick()
+                Assert.True(previewed, String.Join(" | ", Messages))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J69_APastStudentWhoOwesIsNotShownInCredit()
         Run(Sub()
                 Ready()

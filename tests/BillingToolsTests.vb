@@ -247,6 +247,7 @@ Public Class BillingToolsTests
                 Dim paid = Query("SELECT totalprice, paymenttype FROM feesPaid WHERE StudentID='S85'")
                 Assert.Equal("Invoice", paid.Rows(0)("paymenttype"))
                 Assert.Equal(90D, CDec(paid.Rows(0)("totalprice")))
+                Assert.Equal(CStr(receipt), CStr(Query("SELECT receiptno FROM feesPaid WHERE StudentID='S85'").Rows(0)(0)))
                 Assert.Equal(90D, CDec(Query("SELECT amountpaid FROM Totalbill WHERE studentid='S85'").Rows(0)(0)))
                 f.Close()
             End Sub)

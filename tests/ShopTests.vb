@@ -347,6 +347,9 @@ Public Class ShopTests
                 f.dgvItems.CurrentCell = row.Cells(2)
                 row.Cells("colQty").Value = 3
                 f.dgvItems.CurrentCell = row.Cells(3)
+                f.dgvItems.CurrentCell = row.Cells(2)
+                f.dgvItems.CurrentCell = row.Cells(3)
+                Assert.Equal(6D, CDec(f.lblTotalCost.Text))
                 f.tsbSave.PerformClick()
                 Assert.Contains("Please supply Receiver", Messages)
                 f.txtReceiver.Text = "Class Teacher J129"
@@ -355,6 +358,7 @@ Public Class ShopTests
                 Dim issued As DataRow = Query("SELECT Qty, Price, SubTotal FROM tblItemsIssued WHERE ItemCode='SHOP-J129' AND Receiver='Class Teacher J129'").Rows(0)
                 Assert.Equal(3D, CDec(issued(0)))
                 Assert.Equal(6D, CDec(issued(2)))
+                Assert.Equal(6D, CDec(Query("SELECT GrandTotal FROM tblItemsIssued WHERE ItemCode='SHOP-J129'").Rows(0)(0)))
                 f.Close()
             End Sub)
     End Sub
