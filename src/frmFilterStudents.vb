@@ -72,6 +72,7 @@ Public Class frmFilterStudents
         Dim MyPrintPreviewDialog As New PrintingPreviewDialog()
         MyPrintPreviewDialog.Document = MyPrintDocument
         MyPrintPreviewDialog.ShowDialog()
+        MyPrintPreviewDialog.Dispose()
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As System.EventArgs) Handles tsbPrint.Click
