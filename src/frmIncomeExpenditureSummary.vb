@@ -629,6 +629,7 @@ Public Class frmIncomeExpenditureSummary
             Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
     End Sub
     Private MyDataGridViewPrinter As DataGridViewPrinter
