@@ -384,6 +384,7 @@ Partial Public Class frmFullPaymentCopy
             Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
 
     End Sub
