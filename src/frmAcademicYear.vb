@@ -417,6 +417,7 @@ L0:
 
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
 
         End If
     End Sub
