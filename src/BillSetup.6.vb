@@ -541,6 +541,7 @@ Err_Renamed:
             MyPrintPreviewDialog.Document = MyPrintDocument
 
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
     End Sub
 
