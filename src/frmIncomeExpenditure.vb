@@ -578,6 +578,7 @@ Public Class frmIncomeExpenditure
             Dim MyPrintPreviewDialog As New PrintingPreviewDialog()
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
     End Sub
 
