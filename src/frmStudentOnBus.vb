@@ -84,6 +84,7 @@ Public Class frmStudentOnBus
             Dim MyPrintPreviewDialog As New PrintingPreviewDialog()
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
 
     End Sub
