@@ -160,6 +160,7 @@ Public Class frmReceiveReport
         Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog()
         MyPrintPreviewDialog.Document = MyPrintDocument
         MyPrintPreviewDialog.ShowDialog()
+        MyPrintPreviewDialog.Dispose()
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles tsbPrint.Click
