@@ -762,6 +762,7 @@ GetError:
             MyPrintPreviewDialog = New PrintingPreviewDialog
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
     End Sub
 
@@ -833,6 +834,7 @@ GetError:
             MyPrintPreviewDialog = New PrintingPreviewDialog
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
     End Sub
 
