@@ -609,6 +609,7 @@ Public Class frmFullPayment
             Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintingPreviewDialog()
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
     End Sub
 
