@@ -132,6 +132,7 @@ Public Class frmAllStudent
             Dim MyPrintPreviewDialog As New PrintingPreviewDialog
             MyPrintPreviewDialog.Document = MyPrintDocument
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
     End Sub
 
