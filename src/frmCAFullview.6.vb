@@ -423,6 +423,7 @@ Partial Public Class frmCAFullview
             MyPrintPreviewDialog.Document = MyPrintDocument
             ' The preview raises PrintPage to draw the pages but sends nothing to the printer.
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
 
     End Sub
