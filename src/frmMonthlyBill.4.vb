@@ -251,13 +251,13 @@ Error_Handler:
         End If
     End Sub
     Private Sub btnLast_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnLast.Click
+        If lsbStudent.Items.Count = 0 Then Exit Sub
         Dim NoOfLastItemInList As Integer = (lsbStudent.Items.Count - 1)
-        ' On an empty list this index is -1, which raises.
         lsbStudent.Items(NoOfLastItemInList).Selected = True
     End Sub
 
     Private Sub btnFirst_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnFirst.Click
-        ' Raises on an empty list.
+        If lsbStudent.Items.Count = 0 Then Exit Sub
         lsbStudent.Items(0).Selected = True
     End Sub
     Private Sub lsbStudent_ControlAdded(ByVal sender As Object, ByVal e As ControlEventArgs) Handles lsbStudent.ControlAdded
