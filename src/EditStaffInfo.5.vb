@@ -228,13 +228,13 @@ EditStaffInfoError:
     End Sub
 
     Private Sub btnLast_Click(sender As Object, e As EventArgs) Handles btnLast.Click
-        ' Assumes the list has at least one item. With none, index is -1 and Items(-1) throws.
+        If lsbStaff.Items.Count = 0 Then Exit Sub
         Dim index As Integer = lsbStaff.Items.Count - 1
         lsbStaff.Items(index).Selected() = True
     End Sub
 
     Private Sub btnFirst_Click(sender As Object, e As EventArgs) Handles btnFirst.Click
-        ' Assumes the list has at least one item. With none, Items(0) throws.
+        If lsbStaff.Items.Count = 0 Then Exit Sub
         lsbStaff.Items(0).Selected() = True
     End Sub
 
