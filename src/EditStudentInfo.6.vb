@@ -447,15 +447,14 @@ Partial Public Class EditStudentInfo
 
     End Sub
     Private Sub btnLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLast.Click
-        ' This assumes the list has at least one student. With an empty list last is -1, and the
-        ' indexer throws ArgumentOutOfRangeException.
+        If lsbStudent.Items.Count = 0 Then Exit Sub
         Dim last As Integer = lsbStudent.Items.Count - 1
         lsbStudent.Items.Item(last).Selected = True
 
     End Sub
 
     Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
-        ' This needs a non-empty list, because Items.Item(0) throws when there are no students.
+        If lsbStudent.Items.Count = 0 Then Exit Sub
         lsbStudent.Items.Item(0).Selected = True
 
 
