@@ -906,13 +906,13 @@ LoadError:
     ''' Removes the row only from the grid. The database and stock are not touched.
     ''' </summary>
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
-        If cboItemCode.SelectedIndex = -1 Then
+        If cboItemCode.SelectedIndex = -1 OrElse dgvIssues.CurrentRow Is Nothing Then
             MsgBox("Please select Item you want to delete", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "ElneTec")
             cboItemCode.Focus()
             cboItemCode.BackColor = Color.Yellow
         Else
             If MsgBox("Do you really want to delete " & dgvIssues.CurrentRow.Cells("colItemName").Value.ToString & " from Issue List", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation + vbYesNo, "ElneTec") = MsgBoxResult.Yes Then
-                dgvIssues.Rows.RemoveAt(currentRowID)
+                dgvIssues.Rows.RemoveAt(dgvIssues.CurrentRow.Index)
                 Call ClearSomeControls()
             End If
         End If
