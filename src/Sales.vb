@@ -444,6 +444,8 @@ GetProductDetails_Error:
 SaveContentIntoAccountsTable_Error:
         Me.Cursor = Cursors.Default
         General.GeneralError("Sales.SaveFormData", Err.GetException())
+        On Error Resume Next
+        If Not rdo Is Nothing Then rdo.Close() : rdo = Nothing
     End Sub
 
     ''' <summary>
