@@ -274,6 +274,8 @@ L0:
         Me.Cursor = Cursors.Default
 
         Call GeneralError("Sales.SaveFormData", Err.GetException)
+        On Error Resume Next
+        If Not rsData Is Nothing Then rsData.Close() : rsData = Nothing
     End Sub
 
     Private Sub btn100cedis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn100cedis.Click
