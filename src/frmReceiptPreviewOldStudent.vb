@@ -470,9 +470,8 @@ Public Class frmReceiptPreviewOldStudent
     Private Function UpdateBillIntblStudentBill() As Boolean
         Dim strSQL As String
         Dim rdr As SqlDataReader = Nothing
-        ' Total is an Integer, so the Decimal read below is rounded to a whole number, with halves
-        ' going to the even side: 250.50 becomes 250 and 251.50 becomes 252.
-        Dim Total As Integer
+        ' Total is a Decimal, so a stored 250.50 keeps its cents.
+        Dim Total As Decimal
 
         Try
             ' If no row matches, Total stays 0 and the UPDATE below changes nothing.
