@@ -532,7 +532,7 @@ Public Class frmStudentLedgerMonthlyPayment
         Dim PreviousTerm As String = GetPreviousTerm()
         Dim strSQl As String
         Dim drData As SqlDataReader
-        Dim intAmtPaid As Integer
+        Dim intAmtPaid As Decimal
         Dim intBillID As Integer
         Dim AmtPayable As Decimal
 
@@ -543,9 +543,7 @@ Public Class frmStudentLedgerMonthlyPayment
             strSQl = "SELECT TOP 1 amountpaid,ID FROM vwTotalStudentbill where (Totalbill <> AmountPaid) AND StudentID=" & DBText(lblStudentID.Text)
             drData = CreateReader(strSQl)
             Do While drData.Read
-                ' CInt rounds the stored amount to a whole number before the difference is applied
-                ' to it.
-                intAmtPaid = CInt(DBGetDecimal(drData("amountpaid")))
+                intAmtPaid = DBGetDecimal(drData("amountpaid"))
                 intBillID = DBGetInteger(drData("ID"))
             Loop
             drData.Close()
