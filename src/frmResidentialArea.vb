@@ -26,7 +26,7 @@ Public Class frmResidentialArea
             For I = J To Convert.ToInt32(Me.NumericUpDown1.Value) - 1
                 textlist = New TextBox()
                 labellist = New Label()
-                If Me.NumericUpDown1.Value = 1 Then
+                If I = 0 Then
                     textlist.Top = 100
                     textlist.TabIndex = 0
                 Else
@@ -206,14 +206,15 @@ HandleErr:
         Dim lngNewID As Integer
         lngNewID = -1
 
-        ' This gives Value elements, indexes 0 to Value-1. Setting element 0 to -1 makes the
+        ' This gives Value elements (at least one), indexes 0 to Value-1. Setting element 0 to -1 makes the
         ' insert branch below run on every call.
-        ReDim General.ActiveID(Convert.ToInt32(Me.NumericUpDown1.Value - 1))
+        ReDim General.ActiveID(Math.Max(0, Convert.ToInt32(Me.NumericUpDown1.Value - 1)))
         General.ActiveID(0) = -1
 
         On Error GoTo HandleErr
 
         Me.Cursor = Cursors.WaitCursor
+        General.TransactionBegin()
 
         If General.ActiveID(0) = -1 Then
             Dim J As Integer = 0
@@ -237,6 +238,7 @@ HandleErr:
                 End If
             Next I
         End If
+        General.TransactionCommit()
 
         Me.Cursor = Cursors.Default
         SaveFormData = True
@@ -245,6 +247,7 @@ HandleErr:
 HandleErr:
         Me.Cursor = Cursors.Default
         General.GeneralError("Residential Area.SaveFormData", Err.GetException)
+        General.TransactionRollback()
 
         SaveFormData = False
     End Function
