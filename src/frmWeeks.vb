@@ -237,14 +237,15 @@ ErrorHandler:
         Dim RecordID As Integer = -1
         Dim lastID As Integer
 
-        ' ActiveID gets exactly Value entries, and setting entry 0 to -1 means the insert branch
+        ' ActiveID gets Value entries (at least one), and setting entry 0 to -1 means the insert branch
         ' below always runs.
-        ReDim General.ActiveID(Convert.ToInt32(NumericUpDown1.Value - 1))
+        ReDim General.ActiveID(Math.Max(0, Convert.ToInt32(NumericUpDown1.Value - 1)))
         General.ActiveID(0) = -1
 
         On Error GoTo SaveError
 
         Cursor = Cursors.WaitCursor
+        General.TransactionBegin()
 
         If General.ActiveID(0) = -1 Then
             Dim i, LoopCount As Integer
@@ -272,7 +273,7 @@ ErrorHandler:
 
 
         End If
-
+        General.TransactionCommit()
 
         Cursor = Cursors.Default
 
@@ -281,6 +282,7 @@ ErrorHandler:
 SaveError:
         Cursor = Cursors.Default
         General.GeneralError("Weeks.SaveFormData", Err.GetException)
+        General.TransactionRollback()
         Return False
 
     End Function
