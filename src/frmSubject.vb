@@ -410,7 +410,7 @@ ValidateFormDataErr:
 
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        If Microsoft.VisualBasic.vbYes = MsgBox("Do you want to exit Add Subject", vbYesNo + vbCritical + vbQuestion, "ElneTec") Then
+        If Microsoft.VisualBasic.vbYes = MsgBox("Do you want to exit Add Subject", vbYesNo + vbQuestion, "ElneTec") Then
             Me.Close()
         Else
         End If
