@@ -296,13 +296,14 @@ FormatRecordNameErr:
         Dim strSQL As String
         Dim newID As Integer = -1
 
-        ' One slot per requested subject, filled in the order the text boxes appear in Controls.
-        ReDim ActiveID(CInt(NumericUpDown1.Value - 1))
+        ' One slot per requested subject (at least one), filled in the order the text boxes appear in Controls.
+        ReDim ActiveID(Math.Max(0, CInt(NumericUpDown1.Value - 1)))
         ActiveID(0) = -1
 
         On Error GoTo SaveFormDataErr
 
         Cursor = Cursors.WaitCursor
+        TransactionBegin()
 
         If ActiveID(0) = -1 Then
 
@@ -333,6 +334,7 @@ FormatRecordNameErr:
             Next
 
         End If
+        TransactionCommit()
 
         Cursor = Cursors.Default
 
@@ -343,6 +345,7 @@ SaveFormDataErr:
         Cursor = Cursors.Default
 
         Call GeneralError("Subject.SaveFormData", Err.GetException())
+        TransactionRollback()
 
         Return False
     End Function
