@@ -279,6 +279,7 @@ DBError:
 
         ' Show the user we're busy...
         Me.Cursor = Cursors.WaitCursor
+        TransactionBegin()
 
         ' Check to see if a new record needs to be created.
         If ActiveID(0) = -1 Then
@@ -292,9 +293,8 @@ DBError:
                        DBNum(CInt(ID)) & "," & DBText(Trim(Me.Controls(i).Text)) & ")"
                         ' Execute the SQL statement.
                         ExecuteSQLReturn(SQL)
-                        ' The stored ID is read back by matching the name, not taken from ID.
-                        SQL = "SELECT ID from Activity where FullName=" & General.DBText(Me.Controls(i).Text)
-                        SubjectID = ExecuteSQLReturn(SQL)
+                        ' The stored ID is the ID just inserted.
+                        SubjectID = ID
                         ' j counts only inserted rows, so ActiveID holds the new IDs packed from
                         ' index 0.
                         ActiveID(j) = SubjectID
@@ -308,6 +308,7 @@ DBError:
                 End If
             Next i
         End If
+        TransactionCommit()
 
         ' Show the user that we are done.
         Me.Cursor = Cursors.Default
@@ -321,6 +322,7 @@ DBError:
         Me.Cursor = Cursors.Default
 
         GeneralError("frmActivity.SaveFormData", Err.GetException)
+        TransactionRollback()
         Return False
     End Function
 
