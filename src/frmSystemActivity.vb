@@ -272,7 +272,7 @@ DBError:
         ' IDs are assigned here, starting at the highest existing ID plus one. Example: highest 41
         ' gives 42, 43. ID is a Short, so CShort throws past 32767.
         ID = CShort(GetLastID() + 1)
-        ReDim ActiveID(NumericUpDown1.Value - 1)
+        ReDim ActiveID(Math.Max(0, NumericUpDown1.Value - 1))
         ActiveID(0) = -1
 
         On Error GoTo DBError
