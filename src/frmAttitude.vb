@@ -255,7 +255,7 @@ Err_Handler:
         Dim ID As Integer = -1
 
         'Declares an array to save each record ID
-        ReDim ActiveID(Convert.ToInt32(Math.Max(0D, NumericUpDown1.Value - 1)))
+        ReDim ActiveID(Math.Max(0, Convert.ToInt32(NumericUpDown1.Value - 1)))
         ActiveID(0) = -1
         On Error GoTo Err_Handler
 

@@ -217,7 +217,7 @@ FormatRecordName_Error:
         EduLevelID = -1
         ' The array is re-sized to exactly one slot per requested box, and any IDs from before are
         ' thrown away.
-        ReDim General.ActiveID(CInt(NumericUpDown1.Value - 1))
+        ReDim General.ActiveID(Math.Max(0, CInt(NumericUpDown1.Value - 1)))
         General.ActiveID(0) = -1
 
         On Error GoTo SaveFormData_Error

@@ -98,6 +98,12 @@ Public Class frmExpenseType
 
         On Error GoTo Error_Handler
 
+        If LoggedInUserID = recordID Then
+            MsgBox("You cannot delete the active Expense.", MsgBoxStyle.Exclamation, "ElneTec")
+            DeleteRecord = False
+            Exit Function
+        End If
+
         If MsgBox("Do you really wish to delete the selected expense record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ElneTec") <> MsgBoxResult.Yes Then
             DeleteRecord = False
             Exit Function
@@ -231,7 +237,7 @@ Error_Handler:
 
         ' The upper bound is Value - 1, so the array holds one slot per box. The insert loop must
         ' never fill more than NumericUpDown1.Value ids.
-        ReDim ActiveID((Math.Max(0D, NumericUpDown1.Value - 1)))
+        ReDim ActiveID(Math.Max(0, NumericUpDown1.Value - 1))
 
         ActiveID(0) = -1
         On Error GoTo Error_Handler

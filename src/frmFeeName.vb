@@ -122,6 +122,13 @@ Public Class frmFeeName
         Dim SQL As String
         On Error GoTo DbErr
 
+        If LoggedInUserID = recordID Then
+
+            MsgBox("You cannot delete the active Fee Name.", MsgBoxStyle.Exclamation, "ElneTec")
+            Return False
+
+        End If
+
         If Not (MsgBox("Do you really wish to delete the selected Fee Name?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "ElneTec") = MsgBoxResult.Yes) Then _
             Return False
 
@@ -270,7 +277,7 @@ DbErr:
         InsertIndex = -1
 
         ' This gives one slot per requested name. With a value of 3, the slots are 0 to 2.
-        ReDim ActiveID(CInt(Math.Max(0D, Me.NumericUpDown1.Value - 1)))
+        ReDim ActiveID(Math.Max(0, CInt(Me.NumericUpDown1.Value - 1)))
         ActiveID(0) = -1
 
         On Error GoTo SaveError

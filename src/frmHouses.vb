@@ -232,7 +232,7 @@ DiaErr1:
         Dim intID As Integer = -1
         ' This replaces the array sized in AddRecord, so AddRecord returns whatever this save
         ' leaves in it.
-        ReDim General.ActiveID(CInt(NumericUpDown1.Value - 1))
+        ReDim General.ActiveID(Math.Max(0, CInt(NumericUpDown1.Value - 1)))
         General.ActiveID(0) = -1
         On Error GoTo DiaErr1
 

@@ -101,6 +101,11 @@ Public Class frmIncomeType
 
         Dim SQL As String
 
+        If LoggedInUserID = recordID Then
+            MsgBox("You cannot delete the active Income.", MsgBoxStyle.Exclamation, "ElneTec")
+            Return False
+        End If
+
         ' Declining leaves the function's default Boolean, False, as the result.
         If MsgBox("Do you really wish to delete the selected income record?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "ElneTec") <> MsgBoxResult.Yes Then
             Exit Function
@@ -225,7 +230,7 @@ DoError:
         Dim SQL As String
         Dim NewID As Integer = -1
         ' ReDim takes an upper bound, so Value - 1 gives one slot per box.
-        ReDim ActiveID((Math.Max(0D, NumericUpDown1.Value - 1)))
+        ReDim ActiveID(Math.Max(0, NumericUpDown1.Value - 1))
         ActiveID(0) = -1
         On Error GoTo DoError
 

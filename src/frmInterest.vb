@@ -261,7 +261,7 @@ DbErrorHandler:
 
         ' The upper bound is Value - 1, giving exactly one slot per text box for the IDs collected
         ' below.
-        ReDim ActiveID(Math.Max(0D, NumericUpDown1.Value - 1))
+        ReDim ActiveID(Math.Max(0, NumericUpDown1.Value - 1))
         ActiveID(0) = -1
 
         On Error GoTo DbErrorHandler

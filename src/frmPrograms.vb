@@ -208,7 +208,7 @@ ErrLabel:
         ProgramID = -1
         ' One slot per requested field. IDs are stored in control order, which is the order the
         ' fields were generated, and only for non-blank names, so trailing slots can stay 0.
-        ReDim General.ActiveID(NumericUpDown1.Value - 1)
+        ReDim General.ActiveID(Math.Max(0, NumericUpDown1.Value - 1))
         General.ActiveID(0) = -1
         On Error GoTo ErrLabel
         Me.Cursor = Cursors.WaitCursor

@@ -264,7 +264,7 @@ ErrHandler:
 
         ' Resizes ActiveID to hold one entry per requested remark. Resetting slot 0 to -1 means
         ' the insert branch below always runs; a save that failed part-way was rolled back.
-        ReDim ActiveID(CInt(Math.Max(0D, NumericUpDown1.Value - 1)))
+        ReDim ActiveID(Math.Max(0, CInt(NumericUpDown1.Value - 1)))
         ActiveID(0) = -1
 
 

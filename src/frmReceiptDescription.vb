@@ -110,6 +110,14 @@ Public Class frmReceiptDescription
         ' back and reports False.
         On Error GoTo DeleteRecordError
 
+        ' Make sure that we aren't trying to delete this user
+
+        If LoggedInUserID = recordID Then
+            MsgBox("You cannot delete the active Receipt Description.", vbExclamation + vbOKOnly, "ElneTec")
+            DeleteRecord = False
+            Exit Function
+        End If
+
         If MsgBox("Do you really wish to delete the selected receiption description record?", _
           vbQuestion + vbYesNo, "ElneTec") = vbNo Then
             DeleteRecord = False
@@ -241,7 +249,7 @@ FormatRecordNameError:
         Dim recordID As Integer = -1
         ' Sizes the ID array to one slot per description box. Setting slot 0 to -1 makes the
         ' insert branch below always run.
-        ReDim ActiveID(Math.Max(0D, NumericUpDown1.Value - 1))
+        ReDim ActiveID(Math.Max(0, NumericUpDown1.Value - 1))
         ActiveID(0) = -1
         On Error GoTo SaveFormDataError
 

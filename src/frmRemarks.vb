@@ -277,7 +277,7 @@ LocalErr:
         RecID = -1 ' mean no value is inserted
 
         ' The upper bound is Value - 1, so this holds exactly one slot per requested remark.
-        ReDim General.ActiveID(NumericUpDown1.Value - 1)
+        ReDim General.ActiveID(Math.Max(0, NumericUpDown1.Value - 1))
         General.ActiveID(0) = -1
 
         On Error GoTo LocalErr

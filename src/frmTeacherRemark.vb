@@ -353,7 +353,7 @@ FormatRecordName_Error:
 
         ' ReDim takes an upper bound, so this gives one slot per generated box. For example, a
         ' value of 3 gives indexes 0 to 2.
-        ReDim General.ActiveID(NumericUpDown1.Value - 1)
+        ReDim General.ActiveID(Math.Max(0, NumericUpDown1.Value - 1))
         'Create a temp value just so that tableEdit returns a value other
         'than -1 (which is the only "invalid" value)
         General.ActiveID(0) = -1
