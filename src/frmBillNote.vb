@@ -264,6 +264,7 @@ FormatRecordName_Error:
         ActiveID(0) = -1
 
         Me.Cursor = Cursors.WaitCursor
+        TransactionBegin()
 
         If ActiveID(0) = -1 Then
             intLoop2 = 0
@@ -287,6 +288,7 @@ FormatRecordName_Error:
             Next
         End If
 
+        TransactionCommit()
         Me.Cursor = Cursors.Default
 
         SaveFormData = True
@@ -297,6 +299,7 @@ SaveFormData_ERH:
 
         Me.Cursor = Cursors.Default
         GeneralError("frmBillNote.SaveFormData", Err.GetException())
+        TransactionRollback()
         SaveFormData = False
     End Function
 

@@ -301,6 +301,7 @@ DbError:
         On Error GoTo DbError
 
         Me.Cursor = Cursors.WaitCursor
+        TransactionBegin()
         ' ActiveID(0) was set to -1 just above, so the insert branch always runs.
         If ActiveID(0) = -1 Then
 
@@ -323,12 +324,14 @@ DbError:
                 End If
             Next
         End If
+        TransactionCommit()
         Me.Cursor = Cursors.Default
         Return True
 
 DbError:
         Me.Cursor = Cursors.Default
         GeneralError("Class.SaveFormData", Err.GetException())
+        TransactionRollback()
         Return False
 
     End Function

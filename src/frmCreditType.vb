@@ -215,6 +215,7 @@ ErrHandler:
         General.ActiveID(0) = -1
         On Error GoTo ErrHandler
         Me.Cursor = Cursors.WaitCursor
+        General.TransactionBegin()
 
         If General.ActiveID(0) = -1 Then
 
@@ -236,12 +237,14 @@ ErrHandler:
             Next
         End If
 
+        General.TransactionCommit()
         Me.Cursor = Cursors.Default
         Return True
 
 ErrHandler:
         Me.Cursor = Cursors.Default
         General.GeneralError("frmCreditType.SaveFormData", Err.GetException)
+        General.TransactionRollback()
         Return False
     End Function
 

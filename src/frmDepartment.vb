@@ -313,6 +313,7 @@ ErrHandler:
     On Error GoTo ErrHandler
     ' Change the mouse cursor to show that we are doing something.
     Me.Cursor = Windows.Forms.Cursors.WaitCursor
+    TransactionBegin()
 
     If ActiveID(0) = -1 Then
       Dim CurIndex As Integer
@@ -338,6 +339,7 @@ ErrHandler:
         End If
       Next
     End If
+    TransactionCommit()
     Me.Cursor = Windows.Forms.Cursors.Default
     Return True
 
@@ -345,6 +347,7 @@ ErrHandler:
     ' Change the mouse cursor back to default
     Me.Cursor = Windows.Forms.Cursors.Default
     GeneralError("frmDepartment.SaveFormData", Err.GetException)
+    TransactionRollback()
     Return False
   End Function
 

@@ -242,6 +242,7 @@ Error_Handler:
         ActiveID(0) = -1
         On Error GoTo Error_Handler
         Me.Cursor = Cursors.WaitCursor
+        TransactionBegin()
 
         SaveFormData = True
         ' ActiveID(0) is set to -1 just above, so the insert loop always runs.
@@ -266,6 +267,7 @@ Error_Handler:
                 End If
             Next
         End If
+        TransactionCommit()
         Me.Cursor = System.Windows.Forms.Cursors.Default
         Exit Function
 
@@ -273,6 +275,7 @@ Error_Handler:
 
         Me.Cursor = System.Windows.Forms.Cursors.Default
         GeneralError("frmExpenseType.SaveFormData", Err.GetException())
+        TransactionRollback()
         SaveFormData = False
     End Function
 

@@ -283,6 +283,7 @@ DbErr:
         On Error GoTo SaveError
 
         Cursor = Cursors.WaitCursor
+        TransactionBegin()
 
 
         If ActiveID(0) = -1 Then
@@ -309,6 +310,7 @@ DbErr:
         End If
 
         ' The cursor is reset on both the success and the error path.
+        TransactionCommit()
         Cursor = Cursors.Default
 
         Return True
@@ -317,6 +319,7 @@ SaveError:
         Cursor = Cursors.Default
 
         GeneralError("Fee Name.SaveFormData", Err.GetException())
+        TransactionRollback()
 
         Return False
 

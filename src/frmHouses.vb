@@ -237,6 +237,7 @@ DiaErr1:
         On Error GoTo DiaErr1
 
         Me.Cursor = Cursors.WaitCursor
+        General.TransactionBegin()
 
         If General.ActiveID(0) = -1 Then
             Dim lngIndex As Integer = 0
@@ -258,6 +259,7 @@ DiaErr1:
             Next
         End If
 
+        General.TransactionCommit()
         Me.Cursor = Cursors.Default
 
 
@@ -266,6 +268,7 @@ DiaErr1:
 DiaErr1:
         Me.Cursor = Cursors.Default
         General.GeneralError("Houses.SaveFormData", Err.GetException())
+        General.TransactionRollback()
         SaveFormData = False
     End Function
 

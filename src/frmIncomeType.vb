@@ -235,6 +235,7 @@ DoError:
         On Error GoTo DoError
 
         Me.Cursor = Cursors.WaitCursor
+        TransactionBegin()
 
         ' ActiveID(0) is set to -1 just above, so this branch always runs and every filled box is
         ' inserted as a new row.
@@ -265,6 +266,7 @@ DoError:
 
         End If
 
+        TransactionCommit()
         Me.Cursor = Cursors.Default
 
         Return True
@@ -274,6 +276,7 @@ DoError:
         Me.Cursor = Cursors.Default
 
         GeneralError("frmIncomeType.SaveFormData", Err.GetException)
+        TransactionRollback()
 
         Return False
     End Function

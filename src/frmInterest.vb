@@ -267,6 +267,7 @@ DbErrorHandler:
         On Error GoTo DbErrorHandler
 
         Me.Cursor = Cursors.WaitCursor
+        TransactionBegin()
 
 
         ' ActiveID(0) was just set to -1, so this branch always runs.
@@ -274,8 +275,6 @@ DbErrorHandler:
             'Add the new Items to the Interest table
             Dim intCount As Integer = 0
 
-            ' No transaction wraps these inserts, so rows written before an error stay in the
-            ' table.
             For i = 0 To Me.Controls.Count - 1 Step 1
 
                 'Check for instance of Text Boxes
@@ -300,6 +299,7 @@ DbErrorHandler:
 
         End If
 
+        TransactionCommit()
         Me.Cursor = Cursors.Default
         Return True
 
@@ -308,6 +308,7 @@ DbErrorHandler:
 DbErrorHandler:
         Me.Cursor = Cursors.Default
         GeneralError("frmInterest.SaveFormData", Err.GetException)
+        TransactionRollback()
         Return False
     End Function
 

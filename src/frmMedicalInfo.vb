@@ -180,6 +180,7 @@ Error_Renamed:
 
         On Error GoTo Error_Renamed
         Me.Cursor = Cursors.WaitCursor
+        TransactionBegin()
 
         If General.ActiveID(0) = -1 Then
             Dim counter As Integer = 0
@@ -210,6 +211,7 @@ Error_Renamed:
         End If
 
 
+        TransactionCommit()
         Me.Cursor = Cursors.Default
         SaveFormData = True
         Exit Function
@@ -217,6 +219,7 @@ Error_Renamed:
 Error_Renamed:
         Me.Cursor = Cursors.Default
         GeneralError("Medical_Info.SaveFormData", Err.GetException)
+        TransactionRollback()
         SaveFormData = False
     End Function
 

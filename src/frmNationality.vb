@@ -270,6 +270,7 @@ PROC_ERR:
 
         On Error GoTo ErrHandler
         Cursor = Cursors.WaitCursor
+        General.TransactionBegin()
 
         If General.ActiveID(0) = -1 Then
             X = 0
@@ -295,6 +296,7 @@ PROC_ERR:
         End If
 
         'Go back to default mouse cursor
+        General.TransactionCommit()
         Cursor = Cursors.Default
         SaveFormData = True
 
@@ -303,6 +305,7 @@ ErrHandler:
 
         Cursor = Cursors.Default
         General.GeneralError("frmNationality.SaveFormData", Err.GetException)
+        General.TransactionRollback()
         SaveFormData = False
 
     End Function

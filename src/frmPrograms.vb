@@ -212,6 +212,7 @@ ErrLabel:
         General.ActiveID(0) = -1
         On Error GoTo ErrLabel
         Me.Cursor = Cursors.WaitCursor
+        General.TransactionBegin()
         If General.ActiveID(0) = -1 Then
             'Inserting a new record
             Dim index, j As Integer
@@ -232,12 +233,14 @@ ErrLabel:
             Next
         End If
 
+        General.TransactionCommit()
         Me.Cursor = Cursors.Default
         SaveFormData = True
         Exit Function
 ErrLabel:
         Me.Cursor = Cursors.Default
         Call General.GeneralError(Me.Name & ".Programmes.SaveFormData", Err.GetException())
+        General.TransactionRollback()
         SaveFormData = False
     End Function
 

@@ -359,6 +359,7 @@ FormatRecordName_Error:
         General.ActiveID(0) = -1
         On Error GoTo SaveFormData_Error
         Me.Cursor = Cursors.WaitCursor
+        General.TransactionBegin()
 
         ' This check always passes, because the line above has just set ActiveID(0) to -1.
         If General.ActiveID(0) = -1 Then
@@ -385,6 +386,7 @@ FormatRecordName_Error:
 
         End If
 
+        General.TransactionCommit()
         Me.Cursor = Cursors.Default
 
         SaveFormData = True
@@ -394,6 +396,7 @@ SaveFormData_Error:
         Me.Cursor = Cursors.Default
 
         General.GeneralError("frmRemark.SaveFormData", Err.GetException)
+        General.TransactionRollback()
         SaveFormData = False
     End Function
 
