@@ -144,6 +144,35 @@ Public Class TransportTests
     End Sub
 
     <Fact>
+    Public Sub J113_AreasSavedWithNoRowsOrTypedTwoAtOnce()
+        Run(Sub()
+                AccountsTests.Ready()
+                OnForm(Of ListEditRecords)(Sub(f)
+                                               OnForm(Of frmResidentialArea)(Sub(t)
+                                                                                 ' Save with no rows asked for closes the form, adding nothing.
+                                                                                 Click(t.btnSave)
+                                                                                 Assert.False(t.Visible)
+                                                                             End Sub)
+                                               f.ActAdd.PerformClick()
+                                               OnForm(Of frmResidentialArea)(Sub(t)
+                                                                                 t.NumericUpDown1.Value = 2
+                                                                                 Dim boxes = t.Controls.OfType(Of TextBox)().ToList()
+                                                                                 ' The first box stands below the count, the second below it.
+                                                                                 Assert.True(boxes(0).Top >= t.GroupBox1.Bottom, "first box over the count")
+                                                                                 Assert.Equal(boxes(0).Top + 25, boxes(1).Top)
+                                                                                 boxes(0).Text = "Area J113a"
+                                                                                 boxes(1).Text = "Area J113b"
+                                                                                 Click(t.btnSave)
+                                                                             End Sub)
+                                               f.ActAdd.PerformClick()
+                                               f.ActClose.PerformClick()
+                                           End Sub)
+                Main.ResidentialAreaToolStripMenuItem.PerformClick()
+                Assert.Equal(2, Query("SELECT * FROM tblResidentialArea WHERE AreaName IN ('Area J113a','Area J113b')").Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J114_J115_VehicleMakeAndVehicleAreAdded()
         Run(Sub()
                 AccountsTests.Ready()
