@@ -293,10 +293,10 @@ FormatError:
         Exit Function
 
 SaveError:
-        TransactionRollback()
         General.ActiveID(0) = -1
         Me.Cursor = Cursors.Default
         GeneralError("frmAddVehicleMake.SaveFormData", Err.GetException)
+        TransactionRollback()
         SaveFormData = False
     End Function
 

@@ -249,8 +249,8 @@ DiaErr1:
 ' without closing.
 DiaErr1:
         Cursor = System.Windows.Forms.Cursors.Default
-        TransactionRollback()
         GeneralError("frmAdmissionYear.SaveFormData", Err.GetException)
+        TransactionRollback()
     End Function
 
     Private Sub cmdCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -251,8 +251,8 @@ FormatRecordName_Error:
 
 SaveFormData_Error:
         Me.Cursor = System.Windows.Forms.Cursors.Default
-        TransactionRollback()
         GeneralError("Programmes.SaveFormData", Err.GetException)
+        TransactionRollback()
 
     End Function
 

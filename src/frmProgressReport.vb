@@ -316,9 +316,9 @@ ErrHandler:
         Exit Function
 
 ErrHandler:
-        TransactionRollback()
         Cursor = Cursors.Default
         GeneralError("frmRemark.SaveFormData", Err.GetException)
+        TransactionRollback()
         SaveFormData = False
 
     End Function
