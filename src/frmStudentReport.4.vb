@@ -148,7 +148,7 @@ Partial Public Class frmStudentReport
         'Purpose: SAVE the form contents into the database
 
         On Error GoTo Err_Handler
-        Dim sqlAdd, sqlUpdate As String
+        Dim sqlAdd, sqlUpdate, sqlAttendance As String
         Dim rdrStudent As SqlDataReader
         Dim blnExist As Boolean
 
@@ -160,17 +160,18 @@ Partial Public Class frmStudentReport
         rdrStudent.Close()
         rdrStudent = Nothing
 
+        ' OutOf comes from TotalAttendance, which stays 0 unless GetTotalAttendance has run
+        ' before this save.
+        sqlAttendance = "INSERT INTO attendance (IndexNo,attendance,class,Term,AcademicYear,OutOf) VALUES (" & DBText(lblStudentID.Text) & "," & DBNum(txtAttendance.Text) & "," & DBText(cboClass.Text) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBNum(Me.TotalAttendance) & ")"
+
         'Normal Save>Add
         If blnExist = False Then
             sqlAdd = "INSERT INTO tblConduct (IndexNo,ClassPosition,TotalAverage,Term,AcademicYear,Conduct,Interest,RemarkTeacher,RemarkHeadmaster) VALUES (" & DBText(lblStudentID.Text) & "," & DBNum(lblPosition.Text) & "," & DBNum(lblAverageScore.Text) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBText(cboConduct.Text) & "," & DBText(cboInterest.Text) & "," & DBText(cboRemark1.Text) & "," & DBText(cboRemark2.Text) & ")"
             ''Execute the add string
             ExecuteSQLReturn(sqlAdd)
 
-            ' OutOf comes from TotalAttendance, which stays 0 unless GetTotalAttendance has run
-            ' before this save.
-            sqlAdd = "INSERT INTO attendance (IndexNo,attendance,class,Term,AcademicYear,OutOf) VALUES (" & DBText(lblStudentID.Text) & "," & DBNum(txtAttendance.Text) & "," & DBText(cboClass.Text) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBNum(Me.TotalAttendance) & ")"
             ''Execute the add string
-            ExecuteSQLReturn(sqlAdd)
+            ExecuteSQLReturn(sqlAttendance)
 
             MsgBox("Details added", vbInformation, "ElneTec")
         Else
@@ -185,7 +186,7 @@ Partial Public Class frmStudentReport
             cmdAttendance.Parameters.AddWithValue("@term", cboTerm.Text)
             cmdAttendance.Parameters.AddWithValue("@year", cboAcademicYear.Text)
             If CInt(cmdAttendance.ExecuteScalar()) = 0 Then
-                sqlUpdate = "INSERT INTO attendance (IndexNo,attendance,class,Term,AcademicYear,OutOf) VALUES (" & DBText(lblStudentID.Text) & "," & DBNum(txtAttendance.Text) & "," & DBText(cboClass.Text) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & "," & DBNum(Me.TotalAttendance) & ")"
+                sqlUpdate = sqlAttendance
             Else
                 sqlUpdate = "UPDATE attendance SET attendance=" & DBNum(txtAttendance.Text) & " WHERE IndexNo=" & DBText(lblStudentID.Text) & " AND Term=" & DBText(cboTerm.Text) & " AND AcademicYear=" & DBText(cboAcademicYear.Text)
             End If
