@@ -3,8 +3,8 @@
 -- System Setup > Administrative Tools > Update Database, which is meant to run on a database made from this script.
 -- Two exceptions: tempcontinuousassessment, made here with all of ContinuousAssessment's columns because frmMoveCA copies
 -- into it with INSERT ... SELECT * (the CREATE in frmMoveCA/frmUpdateDB lacks the six columns the ALTERs add to
--- ContinuousAssessment), and tblStudentCredit, with the columns of frmUpdateDB.2.vb, because vw_FeePaymentStatus reads it.
--- frmUpdateDB.23.vb re-creates vwStudentClass, vwStudentDetails, vwStudentInformation and vw_FeePaymentStatus with the same text.
+-- ContinuousAssessment), and tblStudentCredit, with the columns of frmUpdateDB.FeeTables.vb, because vw_FeePaymentStatus reads it.
+-- frmUpdateDB.StudentViews.vb re-creates vwStudentClass, vwStudentDetails, vwStudentInformation and vw_FeePaymentStatus with the same text.
 -- Same column order, for INSERT x SELECT * FROM y: Student/OldStudents, studentotherinfo/oldstudentotherinfo,
 -- studentsubject/oldstudentsubject, ContinuousAssessment/CAPastStudents/tempcontinuousassessment.
 
@@ -920,7 +920,7 @@ CREATE VIEW [dbo].[vwStudentClass] AS SELECT dbo.Student.student_ID, dbo.Student
     dbo.class.no_on_roll, dbo.programs.program_name FROM dbo.Student INNER JOIN dbo.class ON dbo.Student.class = dbo.class.classID
     LEFT OUTER JOIN dbo.programs ON dbo.Student.program = dbo.programs.id
 GO
--- frmUpdateDB.3.vb's CreateView() holds this view, but nothing calls it; EditStudentInfo and the CA screens read it.
+-- frmUpdateDB.StudentAndAssessmentColumns.vb's CreateView() holds this view, but nothing calls it; EditStudentInfo and the CA screens read it.
 CREATE VIEW [dbo].[VW_studentsubject] AS SELECT dbo.studentsubject.student_id, dbo.Student.firstname,dbo.Student.middlenames, dbo.Student.lastname, dbo.Student.educationlevel, dbo.subject.subjectname,dbo.studentsubject.subject, dbo.Student.class, dbo.subject.category FROM dbo.studentsubject INNER JOIN dbo.Student ON dbo.studentsubject.student_id = dbo.Student.student_ID INNER JOIN dbo.subject ON dbo.studentsubject.subject = dbo.subject.subjectID
 GO
 CREATE VIEW [dbo].[vwStudentDetails] AS SELECT dbo.Student.student_ID, dbo.Student.firstname, dbo.Student.middlenames, dbo.Student.lastname,
@@ -1074,7 +1074,7 @@ INSERT INTO GroupName ([ID], [FullName]) VALUES (5, 'Head Teacher')
 INSERT INTO GroupName ([ID], [FullName]) VALUES (6, 'Cashier')
 INSERT INTO GroupName ([ID], [FullName]) VALUES (7, 'Proprietor')
 GO
--- The 76 rights (General.LibrarySecurity 1..76); the same rows frmUpdateDB.21.vb Activity() writes.
+-- The 76 rights (General.LibrarySecurity 1..76); the same rows frmUpdateDB.InventoryTables.vb Activity() writes.
 INSERT INTO Activity ([ID], [FullName]) VALUES (1, 'Add Students Details')
 INSERT INTO Activity ([ID], [FullName]) VALUES (2, 'Edit Student Details')
 INSERT INTO Activity ([ID], [FullName]) VALUES (3, 'View Past Student Details')
@@ -1190,9 +1190,9 @@ GO
 -- and the level boxes as 'True'/'False' text, as the form saves them.
 INSERT INTO school_Details ([school_name], [school_tel3], [school_tel4], [school_fax2], [school_logo]) VALUES ('', 'False', 'False', 'False', 0xffd8ffe000104a46494600010100000100010000ffdb004300100b0c0e0c0a100e0d0e1211101318281a181616183123251d283a333d3c3933383740485c4e404457453738506d51575f626768673e4d71797064785c656763ffc0000b080001000101011100ffc40014000100000000000000000000000000000007ffc40014100100000000000000000000000000000000ffda0008010100003f00407fffd9)
 GO
--- Lookups read by ID but never inserted: sex 1 = Female, 2 = Male and residence 1 = Day, 2 = Boarding (AddStudent2.5.vb);
--- Nationality 1 = 'Ghanaian' (AddStudent2.5.vb, AddStudent2.7.vb); Location 1 (frmProduct.3.vb inserts Location 1);
--- title.sex 'M'/'F'/'MF' (EditStudentInfo.3.vb); currency 'GHC' (Expenses.vb). IDENTITY numbers them in this order.
+-- Lookups read by ID but never inserted: sex 1 = Female, 2 = Male and residence 1 = Day, 2 = Boarding (AddStudent2.StudentFees.vb);
+-- Nationality 1 = 'Ghanaian' (AddStudent2.StudentFees.vb, AddStudent2.Lookups.vb); Location 1 (frmProduct.Saving.vb inserts Location 1);
+-- title.sex 'M'/'F'/'MF' (EditStudentInfo.DataBinding.vb); currency 'GHC' (Expenses.vb). IDENTITY numbers them in this order.
 INSERT INTO tblGender ([Gender]) VALUES ('Female')
 INSERT INTO tblGender ([Gender]) VALUES ('Male')
 GO
