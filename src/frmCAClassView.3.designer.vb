@@ -1,4 +1,0 @@
-Partial Class frmCAClassView
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmMainForm
-    Inherits System.Windows.Forms.Form
-
-End Class
