@@ -452,7 +452,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
-        Form8.Show()
+        frmResizeStudentPhotos.Show()
     End Sub
 
     Private Sub mnuHeadSignature_Click(sender As Object, e As EventArgs) Handles mnuHeadSignature.Click

@@ -398,8 +398,8 @@ Public Class AdminTests
                 ' The hidden button's click, as the code raises it.
                 GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main.Button1, {EventArgs.Empty})
                 Pump()
-                MyProject.Forms.Form8.btnResize.PerformClick()
-                MyProject.Forms.Form8.Close()
+                MyProject.Forms.frmResizeStudentPhotos.btnResize.PerformClick()
+                MyProject.Forms.frmResizeStudentPhotos.Close()
                 Using stored As Image = Image.FromStream(New MemoryStream(DirectCast(Query("SELECT image FROM Student WHERE student_ID=@p0", id).Rows(0)(0), Byte())))
                     Assert.Equal(New Size(120, 100), stored.Size)
                 End Using

@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Form8
+Partial Class frmResizeStudentPhotos
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -44,7 +44,7 @@ Partial Class Form8
         Me.btnResize.Text = "Resize Images"
         Me.btnResize.UseVisualStyleBackColor = True
         '
-        'Form8
+        'frmResizeStudentPhotos
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -52,7 +52,7 @@ Partial Class Form8
         Me.Controls.Add(Me.btnResize)
         Me.Controls.Add(Me.picPhoto)
         Me.Margin = New System.Windows.Forms.Padding(2, 2, 2, 2)
-        Me.Name = "Form8"
+        Me.Name = "frmResizeStudentPhotos"
         Me.Text = "Form8"
         CType(Me.picPhoto, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Drawing.Drawing2D
 Imports System.Text
 
-Public Class Form8
+Public Class frmResizeStudentPhotos
     Dim asciiChars As New ArrayList
     Dim StudentCount As Int16
     Dim arr_students() As String
@@ -98,7 +98,7 @@ Public Class Form8
 
     End Sub
 
-    Private Sub Form8_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmResizeStudentPhotos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
     Private Sub Decode()
