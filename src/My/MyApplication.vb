@@ -51,10 +51,10 @@ Namespace My
 
             ' Val gives 0 for an empty or non-numeric value, so a missing version is rejected.
             ' CInt rounds, so "1.4" passes but "1.6" becomes 2 and fails.
-            If CInt(Val(DatabaseVersion)) <> 1 Then
+            If CInt(Val(DatabaseVersion)) <> UseDBVersion Then
 
                 MsgBox("The program cannot continue due to an incompatible database. The current database version is '" & DatabaseVersion &
-                       "'. The application version is '" & CStr(1) & "'.", vbCritical, "ElneTec")
+                       "'. The application version is '" & CStr(UseDBVersion) & "'.", vbCritical, "ElneTec")
                 General.CleanUpProgram()
                 MyBase.HideSplashScreen()
                 e.Cancel = True
