@@ -396,7 +396,7 @@ Public Class AdminTests
                 Dim id As String = NewStudent(145)
                 Query("UPDATE Student SET image=@p0 WHERE student_ID=@p1", Photo(), id)
                 ' The hidden button's click, as the code raises it.
-                GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main.Button1, {EventArgs.Empty})
+                ClickOn(Main.Button1)
                 Pump()
                 MyProject.Forms.frmResizeStudentPhotos.btnResize.PerformClick()
                 MyProject.Forms.frmResizeStudentPhotos.Close()
