@@ -536,8 +536,7 @@ Public Class Exec
     End Function
 
     Private Shared Function VarKey(e As ScalarExpression) As String
-        Dim n = If(TypeOf e Is VariableReference, CType(e, VariableReference).Name, "")
-        Return n.ToLowerInvariant()
+        Return If(TypeOf e Is VariableReference, CType(e, VariableReference).Name, "").ToLowerInvariant()
     End Function
 
     Private Function EmitQuery(q As QueryExpression, ByRef cols As List(Of Col)) As String
