@@ -10,7 +10,7 @@ Public Class TransportTests
         End Get
     End Property
 
-    ''' <summary>Adds one record through a System Setup list (ListEditRecords and its editor T), first trying it empty.</summary>
+    ''' <summary>Adds one record through a System Setup list (ListEditRecords and its editor E), first trying it empty.</summary>
     Private Shared Sub AddInList(Of E As BaseCodeForm)(ByVal menu As ToolStripMenuItem, ByVal name As String)
         OnForm(Of ListEditRecords)(Sub(f)
                                        OnForm(Of E)(Sub(t)
