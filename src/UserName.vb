@@ -41,28 +41,28 @@ Public Class UserName
 
         ' Allow them access to this feature.
 
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
 
     End Function
     Public Overrides Function CanUserEdit() As Boolean
 
         ' Allow them access to this feature.
 
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
 
     End Function
     Public Overrides Function CanUserDelete() As Boolean
 
         ' Allow them access to this feature.
 
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
 
     End Function
     Public Overrides Function CanUserViewConnectivity() As Boolean
 
         ' Only let them access the connectivity viewer if they can edit.
 
-        Return SecurityProfile(44)
+        Return SecurityProfile(LibrarySecurity.ManageUserConnectivity)
 
     End Function
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean

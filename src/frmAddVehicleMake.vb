@@ -108,22 +108,22 @@ Public Class frmAddVehicleMake
     ''' </summary>
     Public Overrides Function CanUserAdd() As Boolean
         ' returns true if the user has appropriate permissions to add
-        CanUserAdd = SecurityProfile(35)
+        CanUserAdd = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
         ' returns true if the user has appropriate permissions to edit
-        CanUserEdit = SecurityProfile(35)
+        CanUserEdit = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
         ' returns true if the user has appropriate permissions to delete
-        CanUserDelete = SecurityProfile(35)
+        CanUserDelete = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
         ' returns true if the user has appropriate permissions to view the connectivity
-        CanUserViewConnectivity = SecurityProfile(44)
+        CanUserViewConnectivity = SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean

@@ -97,19 +97,19 @@ Public Class frmAttitude
 
     Public Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete are all controlled by the same profile entry.
-        CanUserAdd = SecurityProfile(35)
+        CanUserAdd = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
-        CanUserEdit = SecurityProfile(35)
+        CanUserEdit = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        CanUserDelete = SecurityProfile(35)
+        CanUserDelete = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        CanUserViewConnectivity = SecurityProfile(44)
+        CanUserViewConnectivity = SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
 

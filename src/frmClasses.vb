@@ -11,19 +11,19 @@ Public Class frmClasses
     Public Overloads Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete all read the same profile entry, so they are granted or denied
         ' together.
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overloads Overrides Function CanUserEdit() As Boolean
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overloads Overrides Function CanUserDelete() As Boolean
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overloads Overrides Function CanUserViewConnectivity() As Boolean
-        Return SecurityProfile(44)
+        Return SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
     Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown1.ValueChanged

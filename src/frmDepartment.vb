@@ -104,22 +104,22 @@ Public Class frmDepartment
   ''' </summary>
   Public Overrides Function CanUserAdd() As Boolean
     ' does the user have security permission to perform this action ?
-    Return SecurityProfile(35)
+    Return SecurityProfile(LibrarySecurity.ManageUsers)
   End Function
 
   Public Overrides Function CanUserEdit() As Boolean
     ' does the user have security permission to perform this action ?
-    Return SecurityProfile(35)
+    Return SecurityProfile(LibrarySecurity.ManageUsers)
   End Function
 
   Public Overrides Function CanUserDelete() As Boolean
     ' does the user have security permission to perform this action ?
-    Return SecurityProfile(35)
+    Return SecurityProfile(LibrarySecurity.ManageUsers)
   End Function
 
   Public Overrides Function CanUserViewConnectivity() As Boolean
     ' does the user have security permission to perform this action ?
-    Return SecurityProfile(44)
+    Return SecurityProfile(LibrarySecurity.ManageUserConnectivity)
   End Function
 
   Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean

@@ -30,19 +30,19 @@ Public Class frmEduLevel
     Public Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete all read the same profile entry, so they cannot be granted
         ' separately.
-        Return General.SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
-        Return General.SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        Return General.SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        Return General.SecurityProfile(44)
+        Return SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean

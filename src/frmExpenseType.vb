@@ -81,16 +81,16 @@ Public Class frmExpenseType
     Public Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete share one SecurityProfile entry. Connectivity uses a separate
         ' entry.
-        CanUserAdd = SecurityProfile(35)
+        CanUserAdd = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
     Public Overrides Function CanUserEdit() As Boolean
-        CanUserEdit = SecurityProfile(35)
+        CanUserEdit = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
     Public Overrides Function CanUserDelete() As Boolean
-        CanUserDelete = SecurityProfile(35)
+        CanUserDelete = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        CanUserViewConnectivity = SecurityProfile(44)
+        CanUserViewConnectivity = SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean

@@ -100,22 +100,22 @@ Public Class frmFeeName
     Public Overrides Function CanUserAdd() As Boolean
 
         ' Add, edit and delete share one profile entry, so they cannot be granted separately.
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
 
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
 
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
 
-        Return SecurityProfile(44)
+        Return SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean

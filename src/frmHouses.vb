@@ -84,20 +84,20 @@ Public Class frmHouses
 
     Public Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete all share the same security profile entry.
-        Return General.SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
 
     Public Overrides Function CanUserEdit() As Boolean
-        Return General.SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        Return General.SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        Return General.SecurityProfile(44)
+        Return SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
 

@@ -80,19 +80,19 @@ Public Class frmIncomeType
     ''' Add, edit and delete all check the same profile entry.
     ''' </summary>
     Public Overrides Function CanUserAdd() As Boolean
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        Return SecurityProfile(35)
+        Return SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        Return SecurityProfile(44)
+        Return SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
     Public Overrides Function DeleteRecord(recordID As Integer) As Boolean

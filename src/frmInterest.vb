@@ -95,7 +95,7 @@ Public Class frmInterest
     Public Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete all check the same profile entry, so they cannot be granted
         ' separately.
-        If SecurityProfile(35) Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) Then
             Return True
         Else
             Return False
@@ -103,7 +103,7 @@ Public Class frmInterest
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
-        If SecurityProfile(35) Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) Then
             Return True
         Else
             Return False
@@ -111,7 +111,7 @@ Public Class frmInterest
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        If SecurityProfile(35) Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) Then
             Return True
         Else
             Return False
@@ -119,7 +119,7 @@ Public Class frmInterest
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        If SecurityProfile(44) Then
+        If SecurityProfile(LibrarySecurity.ManageUserConnectivity) Then
             Return True
         Else
             Return False

@@ -48,7 +48,7 @@ Partial Public Class frmMainForm
     Private Sub mnuBillNote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuBillNote.Click
         ' The permission check comes before anything is created or shown. A denied user gets only
         ' the message, and ListEditRecords is never touched.
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -170,7 +170,7 @@ Partial Public Class frmMainForm
     Private Sub mnuExpenseType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExpenseType.Click
         ' Expense types are gated by profile entry 28, the same entry as income types. The other
         ' list-edit gates here use 35.
-        If SecurityProfile(28) = False Then
+        If SecurityProfile(LibrarySecurity.ManageHouse) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -297,7 +297,7 @@ Partial Public Class frmMainForm
     Private Sub mnuMedicalInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMedicalInfo.Click
         ' Medical information sits behind profile entry 35, like the fee, bill-note, week and
         ' teacher-remark lists.
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -396,7 +396,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuReceiptDescription_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuReceiptDescription.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -406,7 +406,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuFeeNames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFeeNames.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -428,7 +428,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuWeeks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuWeeks.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -474,7 +474,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuResidentialArea_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuResidentialArea.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -511,7 +511,7 @@ Partial Public Class frmMainForm
     Private Sub mnuComm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuComm.Click
         ' Each subject command below repeats the same three steps: check profile 35, set the
         ' heading, then open frmTeacherRemark.
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -526,7 +526,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuPSED_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPSED.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -538,7 +538,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuArtCreativity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuArtCreativity.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -548,7 +548,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuMathDev_Click(sender As System.Object, e As System.EventArgs) Handles mnuMathDev.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -558,7 +558,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuKUW_Click(sender As System.Object, e As System.EventArgs) Handles mnuKUW.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -568,7 +568,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuEnglishLanguage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuEnglishLanguage.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -578,7 +578,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuMaths_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMaths.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -588,7 +588,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuScience_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuScience.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -598,7 +598,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuTechnology_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuTechnology.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -608,7 +608,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuPSHE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPSHE.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -618,7 +618,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuRME_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuRME.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -629,7 +629,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuSocialStudies_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSocialStudies.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -639,7 +639,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuFrench_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFrench.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -649,7 +649,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuGhanaLanguage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGhanaLanguage.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -660,7 +660,7 @@ Partial Public Class frmMainForm
 
 
     Private Sub mnuSocialPersonalDev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSocialPersonalDev.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -670,7 +670,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuLearningDevelopment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuLearningDevelopment.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -680,7 +680,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuPhysicalEducationRecActivity_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPhysicalEducationRecActivity.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -723,7 +723,7 @@ Partial Public Class frmMainForm
     Private Sub mnuIncomeType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIncomeType.Click
         ' Income types share profile entry 28 with expense types, so one permission covers both
         ' lists.
-        If SecurityProfile(28) = False Then
+        If SecurityProfile(LibrarySecurity.ManageHouse) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If

@@ -7,10 +7,10 @@ Partial Public Class frmMainForm
     ''' the title text and the Stage string change from one handler to the next.
     ''' </summary>
     Private Sub MathsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MathsToolStripMenuItem.Click
-        ' If SecurityProfile(35) is False, the message is shown and the handler exits before
+        ' If SecurityProfile(LibrarySecurity.ManageUsers) is False, the message is shown and the handler exits before
         ' anything is assigned. lblTeacherRemark and Stage then keep the values from the last
         ' permitted choice.
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -30,7 +30,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ScienceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ScienceToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -43,7 +43,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub SOCIALSTUDIESHISTORYGEOGRAPHYToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SOCIALSTUDIESHISTORYGEOGRAPHYToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -56,7 +56,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub OtherSubjectAreasToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OtherSubjectAreasToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -70,7 +70,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub SwimmingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SwimmingToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -83,7 +83,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub PianoLessonsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PianoLessonsToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -96,7 +96,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ForeignLanguageFrenchToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ForeignLanguageFrenchToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -109,7 +109,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub BehaviourAffectingAllLearningToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BehaviourAffectingAllLearningToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -122,7 +122,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub SocialEmotionalDevelopmentToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SocialEmotionalDevelopmentToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -137,7 +137,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ReadinessWorkHabitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReadinessWorkHabitToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -152,7 +152,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub MathReasoningToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MathReasoningToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -166,7 +166,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub PhysicalDevelopementToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PhysicalDevelopementToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -182,7 +182,7 @@ Partial Public Class frmMainForm
 
 
     Private Sub FineMotorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FineMotorToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -195,7 +195,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub LanguageDevelopmentToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LanguageDevelopmentToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -208,12 +208,12 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' The activity list is gated by the same SecurityProfile(35) check as the progress reports. It
+    ''' The activity list is gated by the same SecurityProfile(LibrarySecurity.ManageUsers) check as the progress reports. It
     ''' opens frmSystemActivity through the same ManageRecords and reset steps but leaves the title
     ''' and Stage untouched.
     ''' </summary>
     Private Sub mnuActivity_Click(sender As Object, e As EventArgs) Handles mnuActivity.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -231,7 +231,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub SocialAndEmotionalDevelopmentToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles SocialAndEmotionalDevelopmentToolStripMenuItem3.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -246,7 +246,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ReadinessAndWorkHabitsToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ReadinessAndWorkHabitsToolStripMenuItem3.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -259,7 +259,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub GrossMotorSkillsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles GrossMotorSkillsToolStripMenuItem1.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -272,7 +272,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub FineMotorSkillsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles FineMotorSkillsToolStripMenuItem1.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -285,7 +285,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub LanguageDevelopmentVocabularyAndMemorySkillsToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles LanguageDevelopmentVocabularyAndMemorySkillsToolStripMenuItem2.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -299,7 +299,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ComprehensionToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ComprehensionToolStripMenuItem2.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -312,7 +312,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub MathematicsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles MathematicsToolStripMenuItem1.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -327,7 +327,7 @@ Partial Public Class frmMainForm
 
 
     Private Sub TransportationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TransportationToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -342,7 +342,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub NamesAllTheExternalBodyPartsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NamesAllTheExternalBodyPartsToolStripMenuItem.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -374,11 +374,11 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' The education level list uses the same SecurityProfile(35) check and ManageRecords steps as
+    ''' The education level list uses the same SecurityProfile(LibrarySecurity.ManageUsers) check and ManageRecords steps as
     ''' the activity list, with no title or Stage set.
     ''' </summary>
     Private Sub ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem2.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If

@@ -8,7 +8,7 @@ Partial Public Class frmMainForm
     ''' the screen from the menu therefore needs both.
     ''' </summary>
     Private Sub mnuSubjects_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSubjects.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -24,7 +24,7 @@ Partial Public Class frmMainForm
     ''' be True.
     ''' </summary>
     Private Sub mnuClassForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClassForm.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -34,7 +34,7 @@ Partial Public Class frmMainForm
         ListEditRecords = Nothing
     End Sub
     Private Sub mnuHouses_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHouses.Click
-        If SecurityProfile(28) = False Then
+        If SecurityProfile(LibrarySecurity.ManageHouse) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -43,7 +43,7 @@ Partial Public Class frmMainForm
         ListEditRecords = Nothing
     End Sub
     Private Sub mnuSchoolDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSchoolDetails.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -54,7 +54,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuProgram_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuProgram.Click, tsbProgrammes.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -63,7 +63,7 @@ Partial Public Class frmMainForm
         ListEditRecords = Nothing
     End Sub
     Private Sub mnuAdmissionYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAdmissionYear.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -82,7 +82,7 @@ Partial Public Class frmMainForm
 
     End Sub
     Private Sub mnuGradeSystem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuGradeSystem.Click
-        If SecurityProfile(26) = False Then
+        If SecurityProfile(LibrarySecurity.ManageGradeSystem) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -90,7 +90,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuPercentage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuPercentage.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -98,7 +98,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuStaffInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStaffInfo.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -108,7 +108,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuStudentInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStudentInfo.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -148,335 +148,335 @@ Partial Public Class frmMainForm
     Private Sub SecuritySettings()
 
 
-        If SecurityProfile(25) = False Then
+        If SecurityProfile(LibrarySecurity.ManageAcademicYear) = False Then
             tsbAcademicYear.Visible = False
             mnuAcademicYear.Visible = False
             mnuAdmissionYear.Visible = False
         End If
-        If SecurityProfile(27) = False Then
+        If SecurityProfile(LibrarySecurity.ManageClass) = False Then
             tsbAddClass.Visible = False
             mnuClassForm.Visible = False
         End If
 
-        If SecurityProfile(38) = False Then
+        If SecurityProfile(LibrarySecurity.ManageDepartment) = False Then
             tsbDepartments.Visible = False
             mnuDepartment.Visible = False
         End If
-        If SecurityProfile(14) = False Then
+        If SecurityProfile(LibrarySecurity.AddExpenses) = False Then
             tsbExpenses.Visible = False
             mnuExpenditureAdd.Visible = False
         End If
-        If SecurityProfile(15) = False Then
+        If SecurityProfile(LibrarySecurity.ViewExpenses) = False Then
 
             mnuViewExpenditure.Visible = False
         End If
-        If SecurityProfile(16) = False Then
+        If SecurityProfile(LibrarySecurity.EditExpenses) = False Then
             mnuEditExpense.Visible = False
 
         End If
 
 
-        If SecurityProfile(36) = False Then
+        If SecurityProfile(LibrarySecurity.ManageFeeSetup) = False Then
             tsbFeeSetup.Visible = False
             mnuFees.Visible = False
         End If
 
-        If SecurityProfile(32) = False Then
+        If SecurityProfile(LibrarySecurity.OtherStaffInfo) = False Then
             tsbOtherStaffInfo.Visible = False
             mnuStaffInfo.Visible = False
         End If
 
 
-        If SecurityProfile(33) = False Then
+        If SecurityProfile(LibrarySecurity.OtherStudentInfo) = False Then
             tsbOtherStudentInfo.Visible = False
             mnuStudentInfo.Visible = False
         End If
 
-        If SecurityProfile(41) = False Then
+        If SecurityProfile(LibrarySecurity.ManageExchangeRate) = False Then
             tsbExchangeRate.Visible = False
             mnuExchangeRate.Visible = False
         End If
 
-        If SecurityProfile(26) = False Then
+        If SecurityProfile(LibrarySecurity.ManageGradeSystem) = False Then
             tsbGradeSystem.Visible = False
             mnuGradeSystem.Visible = False
         End If
-        If SecurityProfile(39) = False Then
+        If SecurityProfile(LibrarySecurity.ManageGroupActivity) = False Then
             tsbGroupActivity.Visible = False
             mnuGroupActivity.Visible = False
         End If
 
-        If SecurityProfile(28) = False Then
+        If SecurityProfile(LibrarySecurity.ManageHouse) = False Then
             tsbHouses.Visible = False
             mnuHouses.Visible = False
         End If
 
-        If SecurityProfile(40) = False Then
+        If SecurityProfile(LibrarySecurity.ManageNationality) = False Then
             tsbNationality.Visible = False
             mnuNationality.Visible = False
         End If
-        If SecurityProfile(30) = False Then
+        If SecurityProfile(LibrarySecurity.ManagePercentage) = False Then
             tsbPercentage.Visible = False
             mnuPercentage.Visible = False
         End If
-        If SecurityProfile(31) = False Then
+        If SecurityProfile(LibrarySecurity.ManageProgrammes) = False Then
             tsbProgrammes.Visible = False
             mnuProgram.Visible = False
         End If
 
-        If SecurityProfile(29) = False Then
+        If SecurityProfile(LibrarySecurity.ManageSchoolDetails) = False Then
             tsbSchoolDetails.Visible = False
             mnuSchoolDetails.Visible = False
         End If
         ' Index 45 hides only the toolbar SMS button. SmsToolStripMenuItem and
         ' CashBookToolStripMenuItem are not gated by any index in this method.
-        If SecurityProfile(45) = False Then
+        If SecurityProfile(LibrarySecurity.SendSMS) = False Then
             tsbSMS.Visible = False
 
         End If
-        If SecurityProfile(34) = False Then
+        If SecurityProfile(LibrarySecurity.ManageSubjects) = False Then
             tsbSubject.Visible = False
             mnuSubjects.Visible = False
         End If
 
-        If SecurityProfile(47) = False Then
+        If SecurityProfile(LibrarySecurity.ManageAdministration) = False Then
             mnuAdministration.Visible = False
 
         End If
-        If SecurityProfile(37) = False Then
+        If SecurityProfile(LibrarySecurity.ManageIDPrefix) = False Then
             mnuStudentIDPrefix.Visible = False
         End If
         ' mnuStaffInfo is hidden by index 32 above as well as by 6. Index 6 also hides
         ' tsbStaffInfo and, further down, mnuEditStaffInfo.
-        If SecurityProfile(6) = False Then
+        If SecurityProfile(LibrarySecurity.EditStaffDetails) = False Then
             tsbStaffInfo.Visible = False
             mnuStaffInfo.Visible = False
         End If
-        If SecurityProfile(1) = False Then
+        If SecurityProfile(LibrarySecurity.AddStudents) = False Then
             tsbAddStudent.Visible = False
             mnuAddStudent.Visible = False
         End If
-        If SecurityProfile(2) = False Then
+        If SecurityProfile(LibrarySecurity.EditStudents) = False Then
             mnuEditStudentInfo.Visible = False
             tsbStudent.Visible = False
         End If
-        If SecurityProfile(4) = False Then
+        If SecurityProfile(LibrarySecurity.FilterStudentInfo) = False Then
             tsbAllStudents.Visible = False
             mnuAllStudentReport.Visible = False
         End If
-        If SecurityProfile(12) = False Then
+        If SecurityProfile(LibrarySecurity.ManageDailyCashBook) = False Then
             tsbDailyCash.Visible = False
             mnuDailyCashBook.Visible = False
 
         End If
-        If SecurityProfile(10) = False Then
+        If SecurityProfile(LibrarySecurity.ReceiveFees) = False Then
             tsbReceipt.Visible = False
             mnuReceipt.Visible = False
         End If
-        If SecurityProfile(8) = False Then
+        If SecurityProfile(LibrarySecurity.ManageBilling) = False Then
             tsbBill.Visible = False
             mnuBill.Visible = False
         End If
-        If SecurityProfile(42) = False Then
+        If SecurityProfile(LibrarySecurity.ManagePromotion) = False Then
             mnuPromote.Visible = False
         End If
         ' Index 35 hides only mnuSysUsers here. It is also the index most click handlers check
         ' before opening their screen, so a user without 35 still sees those items but gets the
         ' not-authorized message.
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             mnuSysUsers.Visible = False
 
         End If
-        If SecurityProfile(7) = False Then
+        If SecurityProfile(LibrarySecurity.ManageGeneralLedger) = False Then
 
             mnuGeneralAccounts.Visible = False
             tsbGeneralLedger.Visible = False
         End If
 
-        If SecurityProfile(18) = False Then
+        If SecurityProfile(LibrarySecurity.BillIndividuals) = False Then
             mnuBillIndividual.Visible = False
         End If
-        If SecurityProfile(11) = False Then
+        If SecurityProfile(LibrarySecurity.ViewStudentLedger) = False Then
             tsbStudentLedger.Visible = False
             mnuStudentGL.Visible = False
         End If
-        If SecurityProfile(3) = False Then
+        If SecurityProfile(LibrarySecurity.ViewPastStudentInfo) = False Then
             ViewStudentsPast.Visible = False
             tsbPastStudent.Visible = False
         End If
 
-        If SecurityProfile(9) = False Then
+        If SecurityProfile(LibrarySecurity.ViewFeePaymentStatus) = False Then
 
             mnuFeeStatus.Visible = False
 
         End If
-        If SecurityProfile(23) = False Then
+        If SecurityProfile(LibrarySecurity.ManageCA) = False Then
             tsbCA.Visible = False
             mnuCA.Visible = False
         End If
-        If SecurityProfile(22) = False Then
+        If SecurityProfile(LibrarySecurity.ViewCummulativeRecord) = False Then
             mnuCummulative.Visible = False
             tsbCummulative.Visible = False
         End If
-        If SecurityProfile(21) = False Then
+        If SecurityProfile(LibrarySecurity.ViewBroadSheet) = False Then
             tsbBoardSheet.Visible = False
             mnuBroadSheet.Visible = False
         End If
-        If SecurityProfile(17) = False Then
+        If SecurityProfile(LibrarySecurity.ReceiveFeesPastStudents) = False Then
             mnuReceiveFeesOldStudents.Visible = False
         End If
         ' Repeats the index 3 block above with the same two items. Because blocks only hide, the
         ' repeat changes nothing.
-        If SecurityProfile(3) = False Then
+        If SecurityProfile(LibrarySecurity.ViewPastStudentInfo) = False Then
             tsbPastStudent.Visible = False
             ViewStudentsPast.Visible = False
         End If
-        If SecurityProfile(5) = False Then
+        If SecurityProfile(LibrarySecurity.AddStaff) = False Then
             tsbAddStaff.Visible = False
             mnuAddStaff.Visible = False
         End If
-        If SecurityProfile(44) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUserConnectivity) = False Then
             mnuUsersConnectivity.Visible = False
         End If
-        If SecurityProfile(6) = False Then
+        If SecurityProfile(LibrarySecurity.EditStaffDetails) = False Then
             mnuEditStaffInfo.Visible = False
         End If
         ' Repeats the index 38 block above with the same items.
-        If SecurityProfile(38) = False Then
+        If SecurityProfile(LibrarySecurity.ManageDepartment) = False Then
 
             tsbDepartments.Visible = False
             mnuDepartment.Visible = False
         End If
-        If SecurityProfile(43) = False Then
+        If SecurityProfile(LibrarySecurity.ManageBillNote) = False Then
             mnuBillNote.Visible = False
         End If
-        If SecurityProfile(13) = False Then
+        If SecurityProfile(LibrarySecurity.ManageIncomeExpenditure) = False Then
             mnuIncomeExpenditure.Visible = False
             mnuIncomeExpenSummary.Visible = False
 
         End If
 
-        If SecurityProfile(20) = False Then
+        If SecurityProfile(LibrarySecurity.ManageClassReport) = False Then
             tsbClassReport.Visible = False
             mnuClassReport.Visible = False
         End If
-        If SecurityProfile(19) = False Then
+        If SecurityProfile(LibrarySecurity.ManageStudentReport) = False Then
             tsbReport.Visible = False
             mnuStudentReport.Visible = False
         End If
 
-        If SecurityProfile(24) = False Then
+        If SecurityProfile(LibrarySecurity.FindCA) = False Then
             mnuFindCA.Visible = False
             tsbFindCA.Visible = False
         End If
         ' mnuUsersConnectivity is hidden by either 44 or 35.
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             mnuUsersConnectivity.Visible = False
         End If
-        If SecurityProfile(48) = False Then
+        If SecurityProfile(LibrarySecurity.ManageSystemSetup) = False Then
             mnuSystemSetup.Visible = False
         End If
-        If SecurityProfile(46) = False Then
+        If SecurityProfile(LibrarySecurity.AdministrativeTools) = False Then
             mnuAdminTools.Visible = False
         End If
-        If SecurityProfile(49) = False Then
+        If SecurityProfile(LibrarySecurity.ManageAccounts) = False Then
             mnuAccountSetup.Visible = False
         End If
         ' Index 16 already hid mnuEditExpense earlier. This block also hides tsbEditExpenditure.
-        If SecurityProfile(16) = False Then
+        If SecurityProfile(LibrarySecurity.EditExpenses) = False Then
             mnuEditExpense.Visible = False
             tsbEditExpenditure.Visible = False
         End If
-        If SecurityProfile(50) = False Then
+        If SecurityProfile(LibrarySecurity.ManageFleet) = False Then
             mnuFleet.Visible = False
         End If
-        If SecurityProfile(51) = False Then
+        If SecurityProfile(LibrarySecurity.ManageBookShop) = False Then
             mnuBookshop.Visible = False
         End If
-        If SecurityProfile(52) = False Then
+        If SecurityProfile(LibrarySecurity.ManageAcademics) = False Then
             mnuAcademics.Visible = False
         End If
 
-        If SecurityProfile(53) = False Then
+        If SecurityProfile(LibrarySecurity.ViewTermlyBill) = False Then
             mnuTermlyBill.Visible = False
         End If
-        If SecurityProfile(54) = False Then
+        If SecurityProfile(LibrarySecurity.ReceiveTransportationFee) = False Then
             mnuReceiveTransportFee.Visible = False
         End If
-        If SecurityProfile(55) = False Then
+        If SecurityProfile(LibrarySecurity.ReceiveFeedingFee) = False Then
             mnuReceiveFeedingFee.Visible = False
         End If
         ' mnuDailyCashBook is hidden by index 12 as well as 56. Index 12 alone also hides
         ' tsbDailyCash, so the button and the menu item can end up with different visibility.
-        If SecurityProfile(56) = False Then
+        If SecurityProfile(LibrarySecurity.ViewDailyCashBook) = False Then
             mnuDailyCashBook.Visible = False
         End If
-        If SecurityProfile(57) = False Then
+        If SecurityProfile(LibrarySecurity.SMSArrearsToParents) = False Then
             mnuSMSArrears.Visible = False
         End If
         ' mnuIncomeExpenditure is also hidden by index 13 above. Together with 58 and 59, all
         ' three must be True for it to show.
-        If SecurityProfile(58) = False Then
+        If SecurityProfile(LibrarySecurity.ViweIncomeExpenditureSummary) = False Then
             mnuIncomeExpenditure.Visible = False
         End If
-        If SecurityProfile(59) = False Then
+        If SecurityProfile(LibrarySecurity.PrintBill) = False Then
             mnuIncomeExpenditure.Visible = False
         End If
-        If SecurityProfile(60) = False Then
+        If SecurityProfile(LibrarySecurity.ManageCreditType) = False Then
             mnuCreditType.Visible = False
         End If
-        If SecurityProfile(61) = False Then
+        If SecurityProfile(LibrarySecurity.ViewFeeSummary) = False Then
             mnuFeeSummary.Visible = False
         End If
-        If SecurityProfile(62) = False Then
+        If SecurityProfile(LibrarySecurity.ReceiveMonthlyFee) = False Then
             mnuReceiveMonthlyFee.Visible = False
         End If
 
-        If SecurityProfile(63) = False Then
+        If SecurityProfile(LibrarySecurity.ManageScholarship) = False Then
             mnuScholarship.Visible = False
         End If
-        If SecurityProfile(64) = False Then
+        If SecurityProfile(LibrarySecurity.EnterOtherIncome) = False Then
             mnuOtherIncome.Visible = False
         End If
         ' mnuExpenditure is hidden by any of indexes 65, 12, 47 and 15. A user needs all four to
         ' see it.
-        If SecurityProfile(65) = False Then
+        If SecurityProfile(LibrarySecurity.ManageExpenditure) = False Then
             mnuExpenditure.Visible = False
         End If
-        If SecurityProfile(12) = False Then
+        If SecurityProfile(LibrarySecurity.ManageDailyCashBook) = False Then
             mnuExpenditure.Visible = False
         End If
-        If SecurityProfile(47) = False Then
+        If SecurityProfile(LibrarySecurity.ManageAdministration) = False Then
             mnuExpenditure.Visible = False
         End If
-        If SecurityProfile(15) = False Then
+        If SecurityProfile(LibrarySecurity.ViewExpenses) = False Then
             mnuExpenditure.Visible = False
         End If
-        If SecurityProfile(66) = False Then
+        If SecurityProfile(LibrarySecurity.SetupFeedingFeeWeeks) = False Then
             mnuWeeks.Visible = False
         End If
-        If SecurityProfile(67) = False Then
+        If SecurityProfile(LibrarySecurity.ReceiveFeedingFeeWeekly) = False Then
             mnuReceiveFeedingFeeWeekly.Visible = False
         End If
-        If SecurityProfile(68) = False Then
+        If SecurityProfile(LibrarySecurity.FeedingFeeSetupWeekly) = False Then
             mnuFeedingFeeSetupWeekly.Visible = False
         End If
-        If SecurityProfile(69) = False Then
+        If SecurityProfile(LibrarySecurity.FeedingFeeSetupTermly) = False Then
             mnuFeedingFeeSetupTermly.Visible = False
         End If
-        If SecurityProfile(70) = False Then
+        If SecurityProfile(LibrarySecurity.ReceiveFeedingTermly) = False Then
             mnuReceiveFeedingFeeTermly.Visible = False
         End If
-        If SecurityProfile(71) = False Then
+        If SecurityProfile(LibrarySecurity.ViewFeedingFeeLedger) = False Then
             mnuFeedingLedger.Visible = False
         End If
-        If SecurityProfile(72) = False Then
+        If SecurityProfile(LibrarySecurity.viewFeedingFeeStatement) = False Then
             mnuFeedingStatement.Visible = False
         End If
-        If SecurityProfile(75) = False Then
+        If SecurityProfile(LibrarySecurity.ManageFleetDetails) = False Then
             mnuFleetManagment.Visible = False
         End If
-        If SecurityProfile(76) = False Then
+        If SecurityProfile(LibrarySecurity.ManageFleetSystemSetup) = False Then
             mnuFleetSystemSetup.Visible = False
         End If
 
@@ -590,7 +590,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuNationality_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuNationality.Click
-        If SecurityProfile(40) = False Then
+        If SecurityProfile(LibrarySecurity.ManageNationality) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
@@ -629,7 +629,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuDepartment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDepartment.Click
-        If SecurityProfile(35) = False Then
+        If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If

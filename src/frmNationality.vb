@@ -100,19 +100,19 @@ Public Class frmNationality
     Public Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete all read the same profile entry, so they are granted or refused
         ' together.
-        CanUserAdd = General.SecurityProfile(35)
+        CanUserAdd = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
-        CanUserEdit = General.SecurityProfile(35)
+        CanUserEdit = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        CanUserDelete = General.SecurityProfile(35)
+        CanUserDelete = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        CanUserViewConnectivity = General.SecurityProfile(44)
+        CanUserViewConnectivity = SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
 

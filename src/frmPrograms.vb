@@ -32,19 +32,19 @@ Public Class frmPrograms
     ''' Add, edit and delete share one security profile entry. Connectivity uses a separate one.
     ''' </summary>
     Public Overrides Function CanUserAdd() As Boolean
-        CanUserAdd = General.SecurityProfile(35)
+        CanUserAdd = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
-        CanUserEdit = General.SecurityProfile(35)
+        CanUserEdit = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        CanUserDelete = General.SecurityProfile(35)
+        CanUserDelete = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        CanUserViewConnectivity = General.SecurityProfile(44)
+        CanUserViewConnectivity = SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean

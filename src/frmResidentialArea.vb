@@ -72,18 +72,18 @@ Public Class frmResidentialArea
     End Function
     Public Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete all check the same profile index.
-        CanUserAdd = General.SecurityProfile(35)
+        CanUserAdd = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
     Public Overrides Function CanUserEdit() As Boolean
-        CanUserEdit = General.SecurityProfile(35)
+        CanUserEdit = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        CanUserDelete = General.SecurityProfile(35)
+        CanUserDelete = SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        CanUserViewConnectivity = General.SecurityProfile(44)
+        CanUserViewConnectivity = SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
     Public Overrides Function DeleteRecord(recordID As Integer) As Boolean
         'Function returns True if the record was successfully deleted.

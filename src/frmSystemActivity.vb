@@ -88,19 +88,19 @@ Public Class frmSystemActivity
 
         ' Add, edit and delete are all governed by the same profile entry, 35; connectivity uses
         ' 44.
-        CanUserAdd = (SecurityProfile(35) = True)
+        CanUserAdd = (SecurityProfile(LibrarySecurity.ManageUsers) = True)
 
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
-        CanUserEdit = (SecurityProfile(35) = True)
+        CanUserEdit = (SecurityProfile(LibrarySecurity.ManageUsers) = True)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        CanUserDelete = (SecurityProfile(35) = True)
+        CanUserDelete = (SecurityProfile(LibrarySecurity.ManageUsers) = True)
     End Function
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        CanUserViewConnectivity = (SecurityProfile(44) = True)
+        CanUserViewConnectivity = (SecurityProfile(LibrarySecurity.ManageUserConnectivity) = True)
     End Function
 
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean
