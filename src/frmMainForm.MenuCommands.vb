@@ -168,8 +168,8 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuExpenseType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExpenseType.Click
-        ' Expense types are gated by profile entry 28, the same entry as income types. The other
-        ' list-edit gates here use 35.
+        ' Expense types are gated by the ManageHouse right, the same entry as income types. The other
+        ' list-edit gates here use ManageUsers.
         If SecurityProfile(LibrarySecurity.ManageHouse) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
@@ -295,7 +295,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuMedicalInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuMedicalInfo.Click
-        ' Medical information sits behind profile entry 35, like the fee, bill-note, week and
+        ' Medical information sits behind the ManageUsers right, like the fee, bill-note, week and
         ' teacher-remark lists.
         If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
@@ -509,7 +509,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuComm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuComm.Click
-        ' Each subject command below repeats the same three steps: check profile 35, set the
+        ' Each subject command below repeats the same three steps: check ManageUsers, set the
         ' heading, then open frmTeacherRemark.
         If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
@@ -721,7 +721,7 @@ Partial Public Class frmMainForm
 
 
     Private Sub mnuIncomeType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuIncomeType.Click
-        ' Income types share profile entry 28 with expense types, so one permission covers both
+        ' Income types share the ManageHouse right with expense types, so one permission covers both
         ' lists.
         If SecurityProfile(LibrarySecurity.ManageHouse) = False Then
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
