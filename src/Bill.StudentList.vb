@@ -24,7 +24,7 @@ Partial Public Class Bill
             img.Width = 26
             img.Frozen = True
             ' The delete column is added for every user but is visible only to group 1.
-            If Not (General.LoggedInGroupID = 1) Then
+            If Not (General.LoggedInGroupID = enGroupID.Group_Administrator) Then
                 img.Visible = False
             End If
 

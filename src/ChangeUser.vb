@@ -174,7 +174,7 @@ Public Class ChangeUser
             If AcademicYearValid = False Then
                 ' Only group 1 is offered the academic year form; other users get the toolbar and
                 ' menu disabled and return before the tray form is shown.
-                If LoggedInGroupID = 1 Then
+                If LoggedInGroupID = enGroupID.Group_Administrator Then
                     frmAcademicYear.Tag = "No Valid Academic Year"
                     frmAcademicYear.ShowDialog()
                     If GetAcademicYear() = False Then

@@ -47,7 +47,7 @@ Partial Public Class EditStudentInfo
 
         ' This only turns the button on. For every other group it keeps whatever visibility it
         ' already had.
-        If LoggedInGroupID = 1 Then
+        If LoggedInGroupID = enGroupID.Group_Administrator Then
             tsbDelete.Visible = True
         End If
 

@@ -38,7 +38,7 @@ Partial Public Class OldStudentInformation
 
 
         'disable the delete button for all users but admin
-        If General.LoggedInGroupID = 1 Then
+        If General.LoggedInGroupID = enGroupID.Group_Administrator Then
             ' This line only ever shows the button, and only for group 1. It never hides it, so
             ' for other groups the button keeps whatever visibility it already had.
             tsbDelete.Visible = True

@@ -20,7 +20,7 @@ Public Class SelectCAOptions
 
         ' Group 1 sees all classes except two fixed IDs; other staff see only classes linked to
         ' them in vwStaffSubject.
-        If General.LoggedInGroupID = 1 Then
+        If General.LoggedInGroupID = enGroupID.Group_Administrator Then
             sSQL = "SELECT Distinct ClassID,ClassName FROM class WHERE (Classid <> 233 AND ClassID <> 234) order by classname"
         Else
             sSQL = "SELECT Distinct ClassID,ClassName FROM vwStaffSubject WHERE staffID=" & General.CurrentStaffID & " order by classname"
@@ -84,7 +84,7 @@ L0:     'Error Handle
 
         ' Group 1 sees every subject; other staff see only the subjects they teach in the chosen
         ' class.
-        If General.LoggedInGroupID = 1 Then
+        If General.LoggedInGroupID = enGroupID.Group_Administrator Then
             sSQL = "SELECT SubjectID,SubjectName FROM Subject ORDER BY SubjectName"
         Else
             sSQL = "SELECT StaffSubject.Subject As SubjectID,Subject.SubjectName FROM StaffSubject INNER JOIN Subject ON  Subject = SubjectID WHERE form=" & DBCombo(cboClass) & " and staffID=" & General.CurrentStaffID & " ORDER BY subject asc"

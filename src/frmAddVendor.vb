@@ -29,7 +29,7 @@ Public Class frmAddVendor
         ClearControls()
         ' Only group 1 may delete; other users see the button (after a supplier is selected) but
         ' it stays disabled.
-        If LoggedInGroupID <> 1 Then
+        If LoggedInGroupID <> enGroupID.Group_Administrator Then
             btnDelete.Enabled = False
         End If
 

@@ -49,7 +49,7 @@ Public Class frmBoardSheet
         Dim sql As String
         Dim oDataReader As SqlClient.SqlDataReader
         Try
-            If General.LoggedInGroupID = 1 Then
+            If General.LoggedInGroupID = enGroupID.Group_Administrator Then
                 sql = "SELECT Class.classname,Class.ClassID FROM Class  WHERE isshow='Yes' AND Classid <> 233 ORDER BY Class.classname asc"
             Else
                 ' The join returns one row per subject a staff member teaches, so a class can come

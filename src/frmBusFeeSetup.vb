@@ -705,7 +705,7 @@ Public Class frmBusFeeSetup
             ImageColumn.Width = 26
             ImageColumn.Frozen = True 'left most column
             'Only administrator can delete fee
-            If General.LoggedInGroupID <> 1 Then
+            If General.LoggedInGroupID <> enGroupID.Group_Administrator Then
                 ImageColumn.Visible = False
             End If
 

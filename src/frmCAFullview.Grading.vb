@@ -305,13 +305,13 @@ Partial Public Class frmCAFullview
             ' column is added last, so all score columns stop scrolling horizontally too.
             gdel.Frozen = True
             'If user is admin user then he can see delete icon and delete records else no icon and no edit
-            If General.LoggedInGroupID <> 1 Then
+            If General.LoggedInGroupID <> enGroupID.Group_Administrator Then
                 gdel.Visible = False
             End If
             'Hide delete icon when there are no CA details
             If GetCADetailsCount() = False Then
                 gdel.Visible = False
-            ElseIf General.LoggedInGroupID = 1 Then
+            ElseIf General.LoggedInGroupID = enGroupID.Group_Administrator Then
                 gdel.Visible = True
             End If
         Catch ex As Exception

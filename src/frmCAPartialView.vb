@@ -1686,7 +1686,7 @@ L0:
             ColumnImgUsers1.Frozen = True
 
 
-            If General.LoggedInGroupID <> 1 Then
+            If General.LoggedInGroupID <> enGroupID.Group_Administrator Then
                 'if you are not admin, make the delete button invisible 
                 ColumnImgUsers1.Visible = False
             End If
@@ -1695,7 +1695,7 @@ L0:
             If GetCADetailsCount() = False Then
                 ColumnImgUsers1.Visible = False
             Else
-                ColumnImgUsers1.Visible = (General.LoggedInGroupID = 1)
+                ColumnImgUsers1.Visible = (General.LoggedInGroupID = enGroupID.Group_Administrator)
             End If
 
         Catch ex As Exception

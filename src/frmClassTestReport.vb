@@ -108,7 +108,7 @@ Public Class frmClassTestReport
         Dim reader As SqlDataReader
         Try
             'check if the system user is in admin group
-            If General.LoggedInGroupID = 1 Then
+            If General.LoggedInGroupID = enGroupID.Group_Administrator Then
                 ' Group 1 sees every class with isshow='Yes' except IDs 233 and 234. Any other
                 ' user sees only the classes linked to their staff ID in StaffSubject.
                 sql = "SELECT Class.classname,Class.ClassID FROM Class  WHERE isshow='Yes' AND (Classid <> 233 AND ClassID <> 234) ORDER BY Class.classname asc"
@@ -490,7 +490,7 @@ Public Class frmClassTestReport
             ' Old subject buttons are removed first. The grid is not cleared here, so it keeps the
             ' last report until a subject is checked again.
             tlpSubject.Controls.Clear()
-            If General.LoggedInGroupID = 1 Then
+            If General.LoggedInGroupID = enGroupID.Group_Administrator Then
                 sql = "SELECT SubjectID,SubjectName FROM subject ORDER BY SubjectName asc"
             Else
                 ' Staff only get subjects linked to them for the selected class. Group 1 gets

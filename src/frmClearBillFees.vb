@@ -57,7 +57,7 @@ Public Class frmClearBillFees
         Dim TempID As String
         Dim myReader As SqlDataReader
         Try
-            If LoggedInGroupID = 1 Then
+            If LoggedInGroupID = enGroupID.Group_Administrator Then
                 strSQL = "SELECT Class.classname,Class.ClassID FROM Class  WHERE isshow='Yes' AND (Classid <> 233 AND ClassID <> 234) AND ISSHOW='Yes' ORDER BY Class.classname asc"
             Else
                 strSQL = "SELECT Class.classname,Class.ClassID FROM Class INNER JOIN StaffSubject ON Class.ClassID = StaffSubject.Form WHERE StaffSubject.staffID=" & CurrentStaffID & " ORDER BY Class.classname asc"

@@ -119,7 +119,7 @@ Public Class frmDisplayDownTime
             'keep the column in place when scrolling
             delete.Frozen = True
             'show the delete column only for the administrator
-            If LoggedInGroupID <> 1 Then
+            If LoggedInGroupID <> enGroupID.Group_Administrator Then
                 delete.Visible = False
             End If
 

@@ -17,7 +17,7 @@ Public Class frmDisplayHireBus
         Me.Icon = My.Resources.elnetec
         Me.BackColor = General.Theme
         ' only admin can delete
-        colDelete.Visible = (LoggedInGroupID = 1)
+        colDelete.Visible = (LoggedInGroupID = enGroupID.Group_Administrator)
         GetRegNo()
     End Sub
 

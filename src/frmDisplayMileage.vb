@@ -98,7 +98,7 @@ Public Class frmDisplayMileage
             newDeleteImageCol.Frozen = True
 
             ' only admin can delete
-            If LoggedInGroupID <> 1 Then
+            If LoggedInGroupID <> enGroupID.Group_Administrator Then
                 newDeleteImageCol.Visible = False
             End If
 

@@ -95,7 +95,7 @@ Public Class frmDisplayVehicles
             cmdColumn.Frozen = True
             ' Only group 1 sees the edit column; it stays in the grid, so index 9 holds for every
             ' user.
-            If LoggedInGroupID <> 1 Then cmdColumn.Visible = False
+            If LoggedInGroupID <> enGroupID.Group_Administrator Then cmdColumn.Visible = False
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
 

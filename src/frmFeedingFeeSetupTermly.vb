@@ -336,7 +336,7 @@ Public Class frmFeedingFeeSetupTermly
 
             DeleteIconColumn.Width = 26
             DeleteIconColumn.Frozen = True
-            If LoggedInGroupID <> 1 Then
+            If LoggedInGroupID <> enGroupID.Group_Administrator Then
                 DeleteIconColumn.Visible = False
             End If
 

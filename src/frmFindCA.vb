@@ -42,7 +42,7 @@ Public Class frmFindCA
 
         cboClass.Items.Clear()
         Dim sqlText As String
-        If General.LoggedInGroupID = 1 Then
+        If General.LoggedInGroupID = enGroupID.Group_Administrator Then
             sqlText = "SELECT Distinct ClassID,ClassName FROM class WHERE (Classid <> 233 AND ClassID <> 234)"
         Else
             sqlText = "SELECT Distinct ClassID,ClassName FROM vwStaffSubject WHERE staffID=" & General.CurrentStaffID
@@ -84,7 +84,7 @@ ErrorHandler:
         On Error GoTo ErrorHandler
         tlpSubject.Controls.Clear()
         Dim sqlText As String
-        If General.LoggedInGroupID = 1 Then
+        If General.LoggedInGroupID = enGroupID.Group_Administrator Then
             sqlText = "SELECT SubjectID,SubjectName FROM Subject"
         Else
             sqlText = "SELECT StaffSubject.Subject As SubjectID,Subject.SubjectName FROM StaffSubject INNER JOIN Subject ON  Subject = SubjectID WHERE form=" & General.DBCombo(cboClass) & " and staffID=" & General.CurrentStaffID & " ORDER BY subject asc"

@@ -452,7 +452,7 @@ Public Class frmFindPastStudentReport
             dgvStudentReport.Columns.Add(ImageCol)
             ImageCol.Width = 26
             ImageCol.Frozen = True
-            If General.LoggedInGroupID <> 1 Then
+            If General.LoggedInGroupID <> enGroupID.Group_Administrator Then
                 ImageCol.Visible = False
             End If
 

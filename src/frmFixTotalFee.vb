@@ -46,7 +46,7 @@ Public Class frmFixTotalFee
         Try
             ' Group 1 sees every shown class except IDs 233 and 234. Other users see only the
             ' classes linked to them through StaffSubject.
-            If LoggedInGroupID = 1 Then
+            If LoggedInGroupID = enGroupID.Group_Administrator Then
                 strSQL = "SELECT Class.classname,Class.ClassID FROM Class  WHERE isshow='Yes' AND (Classid <> 233 AND ClassID <> 234) AND ISSHOW='Yes' ORDER BY Class.classname asc"
             Else
                 strSQL = "SELECT Class.classname,Class.ClassID FROM Class INNER JOIN StaffSubject ON Class.ClassID = StaffSubject.Form WHERE StaffSubject.staffID=" & CurrentStaffID & " ORDER BY Class.classname asc"

@@ -21,7 +21,7 @@ Partial Public Class frmMonthlyBill
                 imgDelete.Frozen = True
                 ' Only group 1 sees the delete column. It is still added, hidden, so the add and
                 ' edit columns keep the same positions for every group.
-                If General.LoggedInGroupID <> 1 Then
+                If General.LoggedInGroupID <> enGroupID.Group_Administrator Then
                     imgDelete.Visible = False
                 End If
                 Dim imgAdd As New DataGridViewImageColumn

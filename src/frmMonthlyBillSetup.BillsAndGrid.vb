@@ -254,7 +254,7 @@ Partial Public Class frmMonthlyBillSetup
             ImageColumn.Width = 26
             ImageColumn.Frozen = True
 
-            If LoggedInGroupID <> 1 Then ImageColumn.Visible = False
+            If LoggedInGroupID <> enGroupID.Group_Administrator Then ImageColumn.Visible = False
 
         Catch ex As Exception
             'build error string

@@ -21,7 +21,7 @@ Partial Public Class frmReceiveMonthlyFees
             ' Freezing a column also keeps every column to its left in view while scrolling.
             img0.Frozen = True
             ' Only group 1 sees the delete column.
-            If LoggedInGroupID <> 1 Then
+            If LoggedInGroupID <> enGroupID.Group_Administrator Then
                 img0.Visible = False
             End If
 

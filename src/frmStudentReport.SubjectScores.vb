@@ -141,7 +141,7 @@ Partial Public Class frmStudentReport
             EditColumn.Frozen = True
             ' The delete column is shown only to group 1, and it stays frozen at the left while
             ' scrolling.
-            If Not General.LoggedInGroupID = 1 Then
+            If Not General.LoggedInGroupID = enGroupID.Group_Administrator Then
                 EditColumn.Visible = False
             End If
         Catch ex As Exception

@@ -60,7 +60,7 @@ Public Class frmdisplayDLVA
         Me.Icon = My.Resources.elnetec
         Me.BackColor = General.Theme
         ' only admin can delete
-        colDelete.Visible = (LoggedInGroupID = 1)
+        colDelete.Visible = (LoggedInGroupID = enGroupID.Group_Administrator)
         GetMake()
     End Sub
 
