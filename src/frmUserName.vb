@@ -439,12 +439,12 @@ LocalError:
 
         Dim Remove As Integer
 
-        ' MsgBox returns 6 for Yes. DefaultButton2 makes No the default, so pressing Enter does
+        ' DefaultButton2 makes No the default, so pressing Enter does
         ' not delete.
         Remove = MsgBox("You have selected to delete " & rtbStaffName.Text & " . Note: You cannot undo this action. To continue Click Yes, otherwise click No", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2, "ElneTec")
 
         'Remove Record
-        If Remove = 6 Then
+        If Remove = MsgBoxResult.Yes Then
             EmptyPolicy("DELETE FROM Staff Where Staff_StudentID=" & General.DBText(ClientCode))
             Call ClearControls()
             Call GetClients("StaffName")

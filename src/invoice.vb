@@ -507,8 +507,7 @@ L0:
             Dim TotalPriceAmount, TotalDiscountAmount, TotalTaxAmount As Decimal
             Dim result As Integer
             result = MsgBox("Do you really want to delete " & dgvFees.CurrentRow.Cells("colItemName").Value.ToString() & " from product category", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "ElneTec")
-            ' 6 is the Yes result of MsgBox.
-            If result = 6 Then
+            If result = MsgBoxResult.Yes Then
                 'Delete
                 dgvFees.Rows.RemoveAt(dgvFees.CurrentRow.Index)
                 For rowCount = 0 To dgvFees.Rows.Count - 2
