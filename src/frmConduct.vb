@@ -355,7 +355,7 @@ SaveFormData_Error:
                 ' Stops at the first blank box. Yellow highlights from earlier attempts are not
                 ' reset.
                 If Trim(Me.Controls.Item(i).Text) = "" Then
-                    MsgBox("Please supply Conduct", 48, "ElneTec")
+                    MsgBox("Please supply Conduct", MsgBoxStyle.Exclamation, "ElneTec")
                     Me.Controls.Item(i).Focus()
                     Me.Controls.Item(i).BackColor = Color.Yellow
                     ValidateFormData = False
