@@ -100,7 +100,7 @@ Public Class frmDepartment
   End Function
 
   ''' <summary>
-  ''' Add, edit and delete all share entry 35, so one cannot be granted without the others.
+  ''' Add, edit and delete all share entry ManageUsers, so one cannot be granted without the others.
   ''' </summary>
   Public Overrides Function CanUserAdd() As Boolean
     ' does the user have security permission to perform this action ?

@@ -88,7 +88,7 @@ Partial Public Class frmMainForm
         ' fails. An allowed user goes straight on to the next statement.
         If Not SecurityProfile(LibrarySecurity.ManageFleet) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
 
-        ' Unlike most transport screens, which open without a check, this one needs right 50.
+        ' Unlike most transport screens, which open without a check, this one needs right ManageFleet.
         Call ListEditRecords.ManageRecords(New frmAddVehicleMake)
         ListEditRecords = Nothing
     End Sub
@@ -139,7 +139,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ResidentialAreaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResidentialAreaToolStripMenuItem.Click
-        ' This uses right 35, the same check as the weeks and progress-report screens.
+        ' This uses right ManageUsers, the same check as the weeks and progress-report screens.
         If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
 
         Call ListEditRecords.ManageRecords(New frmResidentialArea)
@@ -173,7 +173,7 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' This menu and mnuFeedingWeeks below open the same frmWeeks screen under the same right 35.
+    ''' This menu and mnuFeedingWeeks below open the same frmWeeks screen under the same right ManageUsers.
     ''' Changing one without the other gives two different paths to the same records.
     ''' </summary>
     Private Sub WeeksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WeeksToolStripMenuItem.Click

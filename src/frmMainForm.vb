@@ -4,7 +4,7 @@ Partial Public Class frmMainForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The visibility of mnuSubjects comes from index 34, while this click checks index 35. Opening
+    ''' The visibility of mnuSubjects comes from ManageSubjects, while this click checks ManageUsers. Opening
     ''' the screen from the menu therefore needs both.
     ''' </summary>
     Private Sub mnuSubjects_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSubjects.Click
@@ -20,7 +20,7 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' The visibility of mnuClassForm comes from index 27, but this click checks 35, so both must
+    ''' The visibility of mnuClassForm comes from ManageClass, but this click checks ManageUsers, so both must
     ''' be True.
     ''' </summary>
     Private Sub mnuClassForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuClassForm.Click
@@ -72,7 +72,7 @@ Partial Public Class frmMainForm
         ListEditRecords = Nothing
     End Sub
     ''' <summary>
-    ''' No profile check here. Whether this item is reachable depends only on index 25 in
+    ''' No profile check here. Whether this item is reachable depends only on ManageAcademicYear in
     ''' SecuritySettings.
     ''' </summary>
     Private Sub mnuAcademicYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAcademicYear.Click
@@ -228,7 +228,7 @@ Partial Public Class frmMainForm
             tsbSchoolDetails.Visible = False
             mnuSchoolDetails.Visible = False
         End If
-        ' Index 45 hides only the toolbar SMS button. SmsToolStripMenuItem and
+        ' SendSMS hides only the toolbar SMS button. SmsToolStripMenuItem and
         ' CashBookToolStripMenuItem are not gated by any index in this method.
         If SecurityProfile(LibrarySecurity.SendSMS) = False Then
             tsbSMS.Visible = False
@@ -246,7 +246,7 @@ Partial Public Class frmMainForm
         If SecurityProfile(LibrarySecurity.ManageIDPrefix) = False Then
             mnuStudentIDPrefix.Visible = False
         End If
-        ' mnuStaffInfo is hidden by index 32 above as well as by 6. Index 6 also hides
+        ' mnuStaffInfo is hidden by OtherStaffInfo above as well as by EditStaffDetails. EditStaffDetails also hides
         ' tsbStaffInfo and, further down, mnuEditStaffInfo.
         If SecurityProfile(LibrarySecurity.EditStaffDetails) = False Then
             tsbStaffInfo.Visible = False
@@ -280,8 +280,8 @@ Partial Public Class frmMainForm
         If SecurityProfile(LibrarySecurity.ManagePromotion) = False Then
             mnuPromote.Visible = False
         End If
-        ' Index 35 hides only mnuSysUsers here. It is also the index most click handlers check
-        ' before opening their screen, so a user without 35 still sees those items but gets the
+        ' ManageUsers hides only mnuSysUsers here. It is also the index most click handlers check
+        ' before opening their screen, so a user without ManageUsers still sees those items but gets the
         ' not-authorized message.
         If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             mnuSysUsers.Visible = False
@@ -325,7 +325,7 @@ Partial Public Class frmMainForm
         If SecurityProfile(LibrarySecurity.ReceiveFeesPastStudents) = False Then
             mnuReceiveFeesOldStudents.Visible = False
         End If
-        ' Repeats the index 3 block above with the same two items. Because blocks only hide, the
+        ' Repeats the ViewPastStudentInfo block above with the same two items. Because blocks only hide, the
         ' repeat changes nothing.
         If SecurityProfile(LibrarySecurity.ViewPastStudentInfo) = False Then
             tsbPastStudent.Visible = False
@@ -341,7 +341,7 @@ Partial Public Class frmMainForm
         If SecurityProfile(LibrarySecurity.EditStaffDetails) = False Then
             mnuEditStaffInfo.Visible = False
         End If
-        ' Repeats the index 38 block above with the same items.
+        ' Repeats the ManageDepartment block above with the same items.
         If SecurityProfile(LibrarySecurity.ManageDepartment) = False Then
 
             tsbDepartments.Visible = False
@@ -369,7 +369,7 @@ Partial Public Class frmMainForm
             mnuFindCA.Visible = False
             tsbFindCA.Visible = False
         End If
-        ' mnuUsersConnectivity is hidden by either 44 or 35.
+        ' mnuUsersConnectivity is hidden by either ManageUserConnectivity or ManageUsers.
         If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
             mnuUsersConnectivity.Visible = False
         End If
@@ -382,7 +382,7 @@ Partial Public Class frmMainForm
         If SecurityProfile(LibrarySecurity.ManageAccounts) = False Then
             mnuAccountSetup.Visible = False
         End If
-        ' Index 16 already hid mnuEditExpense earlier. This block also hides tsbEditExpenditure.
+        ' EditExpenses already hid mnuEditExpense earlier. This block also hides tsbEditExpenditure.
         If SecurityProfile(LibrarySecurity.EditExpenses) = False Then
             mnuEditExpense.Visible = False
             tsbEditExpenditure.Visible = False
@@ -406,7 +406,7 @@ Partial Public Class frmMainForm
         If SecurityProfile(LibrarySecurity.ReceiveFeedingFee) = False Then
             mnuReceiveFeedingFee.Visible = False
         End If
-        ' mnuDailyCashBook is hidden by index 12 as well as 56. Index 12 alone also hides
+        ' mnuDailyCashBook is hidden by ManageDailyCashBook as well as ViewDailyCashBook. ManageDailyCashBook alone also hides
         ' tsbDailyCash, so the button and the menu item can end up with different visibility.
         If SecurityProfile(LibrarySecurity.ViewDailyCashBook) = False Then
             mnuDailyCashBook.Visible = False
@@ -414,7 +414,7 @@ Partial Public Class frmMainForm
         If SecurityProfile(LibrarySecurity.SMSArrearsToParents) = False Then
             mnuSMSArrears.Visible = False
         End If
-        ' mnuIncomeExpenditure is also hidden by index 13 above. Together with 58 and 59, all
+        ' mnuIncomeExpenditure is also hidden by ManageIncomeExpenditure above. Together with ViweIncomeExpenditureSummary and PrintBill, all
         ' three must be True for it to show.
         If SecurityProfile(LibrarySecurity.ViweIncomeExpenditureSummary) = False Then
             mnuIncomeExpenditure.Visible = False
@@ -438,7 +438,7 @@ Partial Public Class frmMainForm
         If SecurityProfile(LibrarySecurity.EnterOtherIncome) = False Then
             mnuOtherIncome.Visible = False
         End If
-        ' mnuExpenditure is hidden by any of indexes 65, 12, 47 and 15. A user needs all four to
+        ' mnuExpenditure is hidden by any of ManageExpenditure, ManageDailyCashBook, ManageAdministration and ViewExpenses. A user needs all four to
         ' see it.
         If SecurityProfile(LibrarySecurity.ManageExpenditure) = False Then
             mnuExpenditure.Visible = False
@@ -604,7 +604,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub mnuExchangeRate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExchangeRate.Click
-        ' Opened modally, with no profile check in this handler. Visibility comes from index 41.
+        ' Opened modally, with no profile check in this handler. Visibility comes from ManageExchangeRate.
         frmExchangeRate.ShowDialog()
     End Sub
 
@@ -766,8 +766,8 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' No profile check here, unlike mnuStudentInfo_Click, which checks 35. Reaching this screen
-    ''' from the toolbar depends only on SecuritySettings hiding the button through index 33.
+    ''' No profile check here, unlike mnuStudentInfo_Click, which checks ManageUsers. Reaching this screen
+    ''' from the toolbar depends only on SecuritySettings hiding the button through OtherStudentInfo.
     ''' </summary>
     Private Sub tsbOtherStudentInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbOtherStudentInfo.Click
         Dim BaseCodeForm As BaseCodeForm = New frmStudentInfo
@@ -776,7 +776,7 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' No profile check here. Reaching the screen depends only on index 32 hiding
+    ''' No profile check here. Reaching the screen depends only on OtherStaffInfo hiding
     ''' tsbOtherStaffInfo.
     ''' </summary>
     Private Sub tsbOtherStaffInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbOtherStaffInfo.Click
@@ -786,8 +786,8 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' No profile check here, while mnuNationality_Click checks 40. The button is hidden by that
-    ''' same index 40.
+    ''' No profile check here, while mnuNationality_Click checks ManageNationality. The button is hidden by that
+    ''' same ManageNationality.
     ''' </summary>
     Private Sub tsbNationality_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbNationality.Click
         Dim BaseCodeForm As BaseCodeForm = New frmNationality
@@ -796,8 +796,8 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' No profile check here, while mnuHouses_Click checks 28. The button is hidden by that same
-    ''' index 28.
+    ''' No profile check here, while mnuHouses_Click checks ManageHouse. The button is hidden by that same
+    ''' ManageHouse.
     ''' </summary>
     Private Sub tsbHouses_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbHouses.Click
         Dim BaseCodeForm As BaseCodeForm = New frmHouses
@@ -810,8 +810,8 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' No profile check here, while mnuGradeSystem_Click checks 26. The button is hidden by that
-    ''' same index 26.
+    ''' No profile check here, while mnuGradeSystem_Click checks ManageGradeSystem. The button is hidden by that
+    ''' same ManageGradeSystem.
     ''' </summary>
     Private Sub tsbGradeSystem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbGradeSystem.Click
         frmGradeSystem.Show()
@@ -822,8 +822,8 @@ Partial Public Class frmMainForm
     End Sub
 
     ''' <summary>
-    ''' No profile check here. mnuDepartment_Click checks 35, but this button is hidden only by
-    ''' index 38.
+    ''' No profile check here. mnuDepartment_Click checks ManageUsers, but this button is hidden only by
+    ''' ManageDepartment.
     ''' </summary>
     Private Sub tsbDepartments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDepartments.Click
         Dim BaseCodeForm As BaseCodeForm = New frmDepartment

@@ -86,8 +86,8 @@ Public Class frmSystemActivity
 
     Public Overrides Function CanUserAdd() As Boolean
 
-        ' Add, edit and delete are all governed by the same profile entry, 35; connectivity uses
-        ' 44.
+        ' Add, edit and delete are all governed by the same profile entry, ManageUsers; connectivity uses
+        ' ManageUserConnectivity.
         CanUserAdd = (SecurityProfile(LibrarySecurity.ManageUsers) = True)
 
     End Function
