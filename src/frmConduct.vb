@@ -104,19 +104,19 @@ Public Class frmConduct
 
     Public Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete all read the same profile entry.
-        CanUserAdd = SecurityProfile(LibrarySecurity.ManageUsers)
+        CanUserAdd = General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
-        CanUserEdit = SecurityProfile(LibrarySecurity.ManageUsers)
+        CanUserEdit = General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        CanUserDelete = SecurityProfile(LibrarySecurity.ManageUsers)
+        CanUserDelete = General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        CanUserViewConnectivity = SecurityProfile(LibrarySecurity.ManageUserConnectivity)
+        CanUserViewConnectivity = General.SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
 

@@ -78,16 +78,16 @@ Public Class frmCreditType
 
     Public Overrides Function CanUserAdd() As Boolean
         ' Adding, editing and deleting are all governed by the same security profile entry.
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
     Public Overrides Function CanUserEdit() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
     Public Overrides Function CanUserDelete() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUserConnectivity)
+        Return General.SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean
         Dim sSQL As String

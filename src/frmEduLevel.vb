@@ -30,19 +30,19 @@ Public Class frmEduLevel
     Public Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete all read the same profile entry, so they cannot be granted
         ' separately.
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUserConnectivity)
+        Return General.SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean

@@ -84,20 +84,20 @@ Public Class frmHouses
 
     Public Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete all share the same security profile entry.
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
 
     Public Overrides Function CanUserEdit() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUserConnectivity)
+        Return General.SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
 

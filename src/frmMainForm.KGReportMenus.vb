@@ -86,7 +86,7 @@ Partial Public Class frmMainForm
     Private Sub mnuVehicleMake_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVehicleMake.Click
         ' On a single-line If, the MsgBox and the Exit Sub after Then both run only when the check
         ' fails. An allowed user goes straight on to the next statement.
-        If Not SecurityProfile(LibrarySecurity.ManageFleet) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageFleet) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
 
         ' Unlike most transport screens, which open without a check, this one needs right ManageFleet.
         Call ListEditRecords.ManageRecords(New frmAddVehicleMake)
@@ -140,7 +140,7 @@ Partial Public Class frmMainForm
 
     Private Sub ResidentialAreaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResidentialAreaToolStripMenuItem.Click
         ' This uses right ManageUsers, the same check as the weeks and progress-report screens.
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
 
         Call ListEditRecords.ManageRecords(New frmResidentialArea)
         ListEditRecords = Nothing
@@ -177,7 +177,7 @@ Partial Public Class frmMainForm
     ''' Changing one without the other gives two different paths to the same records.
     ''' </summary>
     Private Sub WeeksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WeeksToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
 
         Call ListEditRecords.ManageRecords(New frmWeeks)
         ListEditRecords = Nothing
@@ -211,7 +211,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub WeeksToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFeedingWeeks.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         Call ListEditRecords.ManageRecords(New frmWeeks)
         ListEditRecords = Nothing
     End Sub
@@ -222,7 +222,7 @@ Partial Public Class frmMainForm
     ''' as they were before the click.
     ''' </summary>
     Private Sub SocialAndEmotionalDevelopmentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SocialAndEmotionalDevelopmentToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         ' The remark text and Stage are both in place before frmProgressReport is created and
         ' passed on. Code run during ManageRecords therefore sees this menu's area and class
         ' level.
@@ -238,7 +238,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ReadinessAndWorkHabitsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadinessAndWorkHabitsToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Readiness And Work Habits"
         Stage = "Nursery Lower"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -258,7 +258,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub MathAndReasoningToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MathAndReasoningToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Maths And Reasoning"
         Stage = "Nursery Lower"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -266,7 +266,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub FineMotorSkillsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Fine Motor Skills"
         Me.Tag = "Nursery Lower"
 
@@ -276,7 +276,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub GrossMotorSkillsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GrossMotorSkillsToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Gross Motor Skills"
         Stage = "Nursery Lower"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -285,7 +285,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub FineMotorSkillsToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FineMotorSkillsToolStripMenuItem3.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Fine Motor Skills"
         Stage = "Nursery Lower"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -294,7 +294,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub LanguageDevelopementToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LanguageDevelopementToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Language Development"
         Stage = "Nursery Lower"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -306,7 +306,7 @@ Partial Public Class frmMainForm
     ''' two apart, so the pair (remark, Stage) identifies the area, not the remark alone.
     ''' </summary>
     Private Sub SocialAndEmotionalDevelopmentToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SocialAndEmotionalDevelopmentToolStripMenuItem1.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Social And Emotional Development"
         Stage = "KG 1"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -314,7 +314,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ReadinessAndWorkHabitsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadinessAndWorkHabitsToolStripMenuItem1.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Readiness And Work Habits"
         Stage = "KG 1"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -326,7 +326,7 @@ Partial Public Class frmMainForm
     ''' Stage "KG 1" is what separates this entry.
     ''' </summary>
     Private Sub GrossMotorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GrossMotorToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Gross Motor Skills"
         Stage = "KG 1"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -334,7 +334,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub FineMotorSkillsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FineMotorSkillsToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Fine Motor Skills"
         Stage = "KG 1"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -342,7 +342,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub LanguageDevelopmentVocabularyAndMemorySkillsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LanguageDevelopmentVocabularyAndMemorySkillsToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         ' The remark text here is longer than the menu-style names elsewhere. Any lookup keyed on
         ' the label must use this exact wording, comma included.
         lblTeacherRemark.Text = "Language Development, Vocabulary And Memory Skills"
@@ -352,7 +352,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ComprehensionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComprehensionToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Comprehension"
         Stage = "KG 1"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -360,7 +360,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub NumeracyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumeracyToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Numeracy"
         Stage = "KG 1"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -368,7 +368,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub PhonicsphonologicalAwarenessToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhonicsphonologicalAwarenessToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         ' The slash is part of the stored remark text, as in "Phonics/Phonological Awareness".
         lblTeacherRemark.Text = "Phonics/Phonological Awareness"
         Stage = "KG 1"
@@ -377,7 +377,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ScienceAndNatureToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScienceAndNatureToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Farm Animals"
         Stage = "KG 1"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -385,7 +385,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub DayAndNightToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DayAndNightToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Day And Night"
         Stage = "KG 1"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -393,7 +393,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub WritingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WritingToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Writing"
         Stage = "KG 1"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -405,7 +405,7 @@ Partial Public Class frmMainForm
     ''' only difference from the matching KG 1 handler.
     ''' </summary>
     Private Sub SocialAndEmotionalDevelopmentToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SocialAndEmotionalDevelopmentToolStripMenuItem2.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Social And Emotional Development"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -413,7 +413,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ReadinessAndWorkHabitsToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadinessAndWorkHabitsToolStripMenuItem2.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Readiness And Work Habits"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -426,7 +426,7 @@ Partial Public Class frmMainForm
     ''' screen.
     ''' </summary>
     Private Sub PhysicalDevelopmentToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhysicalDevelopmentToolStripMenuItem2.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Gross Motor Skills"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -434,7 +434,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub FineMotorSkillsToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FineMotorSkillsToolStripMenuItem2.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Fine Motor Skills"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -442,7 +442,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub LanguageDevelopmentVocabularyAndMemorySkillsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LanguageDevelopmentVocabularyAndMemorySkillsToolStripMenuItem1.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Language Development, Vocabulary And Memory Skills"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -450,7 +450,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ComprehensionToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComprehensionToolStripMenuItem1.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Comprehension"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -461,7 +461,7 @@ Partial Public Class frmMainForm
     ''' "Concept Of Print" appears only under KG 2 among these handlers.
     ''' </summary>
     Private Sub ConceptOfPrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConceptOfPrintToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Concept Of Print"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -469,7 +469,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub PhonicsphonologicalAwarenessToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhonicsphonologicalAwarenessToolStripMenuItem1.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Phonics/Phonological Awareness"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -477,7 +477,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub ReadingToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadingToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Reading"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -485,7 +485,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub MathematicsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MathematicsToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Mathematics"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -493,7 +493,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub PerformsNumericalOperationsAccuratelyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Performs Numerical Operations Accurately"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -501,7 +501,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub WritingToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WritingToolStripMenuItem1.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Writing"
         Stage = "KG 2"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -513,7 +513,7 @@ Partial Public Class frmMainForm
     ''' KG 2. Again, only Stage distinguishes them.
     ''' </summary>
     Private Sub ReadingToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadingToolStripMenuItem1.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Reading"
         Stage = "Primary"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -521,7 +521,7 @@ Partial Public Class frmMainForm
     End Sub
 
     Private Sub WritingToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WritingToolStripMenuItem2.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Writing"
         Stage = "Primary"
         Call ListEditRecords.ManageRecords(New frmProgressReport)
@@ -533,7 +533,7 @@ Partial Public Class frmMainForm
     ''' The label text is the value set for the progress-report screen.
     ''' </summary>
     Private Sub SpeakingListeningSkillsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeakingListeningSkillsToolStripMenuItem.Click
-        If Not SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
+        If Not General.SecurityProfile(LibrarySecurity.ManageUsers) Then MsgBox("You are not authorized to perform this task.", vbExclamation, "ElneTec") : Exit Sub
         lblTeacherRemark.Text = "Speaking And Listening Skills"
         Stage = "Primary"
         Call ListEditRecords.ManageRecords(New frmProgressReport)

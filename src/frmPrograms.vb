@@ -32,19 +32,19 @@ Public Class frmPrograms
     ''' Add, edit and delete share one security profile entry. Connectivity uses a separate one.
     ''' </summary>
     Public Overrides Function CanUserAdd() As Boolean
-        CanUserAdd = SecurityProfile(LibrarySecurity.ManageUsers)
+        CanUserAdd = General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
-        CanUserEdit = SecurityProfile(LibrarySecurity.ManageUsers)
+        CanUserEdit = General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        CanUserDelete = SecurityProfile(LibrarySecurity.ManageUsers)
+        CanUserDelete = General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        CanUserViewConnectivity = SecurityProfile(LibrarySecurity.ManageUserConnectivity)
+        CanUserViewConnectivity = General.SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean

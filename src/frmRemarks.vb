@@ -90,21 +90,21 @@ Public Class frmRemarks
     Public Overrides Function CanUserAdd() As Boolean
 
         'Return true if currently logged in user can add new remarks to the table
-        Return (SecurityProfile(LibrarySecurity.ManageUsers))
+        Return (General.SecurityProfile(LibrarySecurity.ManageUsers))
 
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
 
         'Return true if currently logged in user can edit an existing remark in the tblRemarkValues table
-        Return (SecurityProfile(LibrarySecurity.ManageUsers))
+        Return (General.SecurityProfile(LibrarySecurity.ManageUsers))
 
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
 
         'Return true if currently logged in user can delete an existing remark from the tblRemarkValues table
-        Return (SecurityProfile(LibrarySecurity.ManageUsers))
+        Return (General.SecurityProfile(LibrarySecurity.ManageUsers))
 
     End Function
 
@@ -112,7 +112,7 @@ Public Class frmRemarks
 
         'Return true if currently logged in user can view which parent tables refer to this even
         'if they do not have permission to modify the parent tables
-        Return (SecurityProfile(LibrarySecurity.ManageUserConnectivity))
+        Return (General.SecurityProfile(LibrarySecurity.ManageUserConnectivity))
 
     End Function
 

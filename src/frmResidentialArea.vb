@@ -72,18 +72,18 @@ Public Class frmResidentialArea
     End Function
     Public Overrides Function CanUserAdd() As Boolean
         ' Add, edit and delete all check the same profile index.
-        CanUserAdd = SecurityProfile(LibrarySecurity.ManageUsers)
+        CanUserAdd = General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
     Public Overrides Function CanUserEdit() As Boolean
-        CanUserEdit = SecurityProfile(LibrarySecurity.ManageUsers)
+        CanUserEdit = General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        CanUserDelete = SecurityProfile(LibrarySecurity.ManageUsers)
+        CanUserDelete = General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        CanUserViewConnectivity = SecurityProfile(LibrarySecurity.ManageUserConnectivity)
+        CanUserViewConnectivity = General.SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
     Public Overrides Function DeleteRecord(recordID As Integer) As Boolean
         'Function returns True if the record was successfully deleted.

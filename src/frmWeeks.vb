@@ -97,19 +97,19 @@ Public Class frmWeeks
     ''' separately here.
     ''' </summary>
     Public Overrides Function CanUserAdd() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserEdit() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserDelete() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUsers)
+        Return General.SecurityProfile(LibrarySecurity.ManageUsers)
     End Function
 
     Public Overrides Function CanUserViewConnectivity() As Boolean
-        Return SecurityProfile(LibrarySecurity.ManageUserConnectivity)
+        Return General.SecurityProfile(LibrarySecurity.ManageUserConnectivity)
     End Function
 
     Public Overrides Function DeleteRecord(ByVal recordID As Integer) As Boolean
