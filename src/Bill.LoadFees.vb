@@ -40,17 +40,17 @@ Partial Public Class Bill
         Dim Bol As Boolean
 
         If ResidenceType = 1 Then
-            Bol = CStr("True")
+            Bol = True
         Else
-            Bol = CStr("True")
+            Bol = True
         End If
 
         Dim BolGender As Boolean
 
         If Gender = 1 Then
-            BolGender = CStr("True")
+            BolGender = True
         Else
-            BolGender = CStr("True")
+            BolGender = True
         End If
 
         Dim BolNationality As Boolean
@@ -58,9 +58,9 @@ Partial Public Class Bill
 
         If Nationality = 1 Then
 
-            BolNationality = CStr("True")
+            BolNationality = True
         Else
-            BolNationality = CStr("True")
+            BolNationality = True
 
         End If
 

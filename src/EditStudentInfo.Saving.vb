@@ -112,7 +112,7 @@ Partial Public Class EditStudentInfo
         Dim rect As New Rectangle(cropX, cropY, cropWidth, cropHeight)
         Dim cropped As Bitmap = bmp.Clone(rect, bmp.PixelFormat)
 
-        picPhoto.Image = CType(cropped, Image)
+        picPhoto.Image = cropped
 
     End Sub
 

@@ -37,10 +37,10 @@ Public Class ListEditRecords
         ' refresh button enabled status
 
         ' enable edit button when record selected
-        ActEdit.Enabled = CBool(RecordsList.SelectedIndex <> -1)
+        ActEdit.Enabled = RecordsList.SelectedIndex <> -1
 
         ' enable delete button when record selected
-        ActDelete.Enabled = CBool(RecordsList.SelectedIndex <> -1)
+        ActDelete.Enabled = RecordsList.SelectedIndex <> -1
 
     End Sub
 

@@ -180,7 +180,7 @@ Partial Public Class frmAddStudent2Monthly
                 Do While .Read()
                     ' intstudents is a Short, so a count above 32767 raises an overflow. The Catch
                     ' then logs it, and the arrays keep their previous size.
-                    intstudents = CStr(.Item("IntCounter").ToString())
+                    intstudents = .Item("IntCounter").ToString()
                 Loop
             End With
 

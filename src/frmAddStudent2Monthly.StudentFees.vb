@@ -133,21 +133,21 @@ Partial Public Class frmAddStudent2Monthly
                 ' Gender 1 is female and any other value male. Likewise ResidenceType 1 is a day
                 ' student and Nationality 1 a local student.
                 If Gender = 1 Then
-                    IsFemale = CBool("True")
+                    IsFemale = True
                 Else
-                    IsMale = CBool("True")
+                    IsMale = True
                     Gender = 2
                 End If
                 If ResidenceType = 1 Then
-                    DayStudent = CBool("True")
+                    DayStudent = True
                 Else
-                    IsBoarding = CBool("True")
+                    IsBoarding = True
                     ResidenceType = 2
                 End If
                 If Nationality = 1 Then
-                    IsLocalStudent = CBool("True")
+                    IsLocalStudent = True
                 Else
-                    IsIntStudent = CBool("True")
+                    IsIntStudent = True
                 End If
                 Dim ExchRate As Decimal
                 ' Conversion is keyed on Ghanaian, while fee selection below tests the literal 1.

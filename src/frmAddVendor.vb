@@ -607,7 +607,7 @@ errHandler:
                     If selectedIndex <> lsbClients.Items.Count - 1 Then
                         ' select next item
                         If move = "next" Then
-                            nextIndex = CInt(selectedIndex) + 1
+                            nextIndex = selectedIndex + 1
                             lsbClients.Items(nextIndex).Selected = True
                         End If
                     End If

@@ -385,7 +385,7 @@ ValidateFormData_ERH:
             TextObj = Me.ActiveControl
 
             If Not TextObj Is Nothing Then
-                If CType(TextObj, TextBox).CanUndo Then CType(TextObj, TextBox).Undo()
+                If TextObj.CanUndo Then TextObj.Undo()
             End If
 
         Catch
@@ -405,7 +405,7 @@ ValidateFormData_ERH:
             If Not TextObj Is Nothing Then
                 ' A TextBox keeps one undo level. Calling Undo again after an Undo restores
                 ' the undone edit.
-                If CType(TextObj, TextBox).CanUndo Then CType(TextObj, TextBox).Undo()
+                If TextObj.CanUndo Then TextObj.Undo()
             End If
 
         Catch

@@ -338,7 +338,7 @@ Partial Public Class frmCAFullview
                     ' Each mark is stored as the cell text as typed, or as an empty string when
                     ' the cell is Nothing. Only the subtotals and percentages are computed.
                     If dgvCAs.Rows(i).Cells("colHomeWork1").Value IsNot Nothing Then
-                        CAE_HW1 = CStr(dgvCAs.Rows(i).Cells("colHomeWork1").Value.ToString())
+                        CAE_HW1 = dgvCAs.Rows(i).Cells("colHomeWork1").Value.ToString()
                     Else
                         CAE_HW1 = ""
                     End If
@@ -346,7 +346,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim CAE_HW2 As String
                     If dgvCAs.Rows(i).Cells("colHomeWork2").Value IsNot Nothing Then
-                        CAE_HW2 = CStr(dgvCAs.Rows(i).Cells("colHomeWork2").Value.ToString())
+                        CAE_HW2 = dgvCAs.Rows(i).Cells("colHomeWork2").Value.ToString()
                     Else
                         CAE_HW2 = ""
                     End If
@@ -354,7 +354,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim CAE_HW3 As String
                     If dgvCAs.Rows(i).Cells("colHomeWork3").Value IsNot Nothing Then
-                        CAE_HW3 = CStr(dgvCAs.Rows(i).Cells("colHomeWork3").Value.ToString())
+                        CAE_HW3 = dgvCAs.Rows(i).Cells("colHomeWork3").Value.ToString()
                     Else
                         CAE_HW3 = ""
                     End If
@@ -362,7 +362,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim CAE_HW4 As String
                     If dgvCAs.Rows(i).Cells("colHomeWork4").Value IsNot Nothing Then
-                        CAE_HW4 = CStr(dgvCAs.Rows(i).Cells("colHomeWork4").Value.ToString())
+                        CAE_HW4 = dgvCAs.Rows(i).Cells("colHomeWork4").Value.ToString()
                     Else
                         CAE_HW4 = ""
                     End If
@@ -370,7 +370,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim ClassTest1 As String
                     If dgvCAs.Rows(i).Cells("colClassTest1").Value IsNot Nothing Then
-                        ClassTest1 = CStr(dgvCAs.Rows(i).Cells("colClassTest1").Value.ToString())
+                        ClassTest1 = dgvCAs.Rows(i).Cells("colClassTest1").Value.ToString()
                     Else
                         ClassTest1 = ""
                     End If
@@ -378,7 +378,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim ClassTest2 As String
                     If dgvCAs.Rows(i).Cells("colClassTest2").Value IsNot Nothing Then
-                        ClassTest2 = CStr(dgvCAs.Rows(i).Cells("colClassTest2").Value.ToString())
+                        ClassTest2 = dgvCAs.Rows(i).Cells("colClassTest2").Value.ToString()
                     Else
                         ClassTest2 = ""
                     End If
@@ -386,7 +386,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim ClassTest3 As String
                     If dgvCAs.Rows(i).Cells("colClassTest3").Value IsNot Nothing Then
-                        ClassTest3 = CStr(dgvCAs.Rows(i).Cells("colClassTest3").Value.ToString())
+                        ClassTest3 = dgvCAs.Rows(i).Cells("colClassTest3").Value.ToString()
                     Else
                         ClassTest3 = ""
                     End If
@@ -394,7 +394,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim Project1 As String
                     If dgvCAs.Rows(i).Cells("colProject1").Value IsNot Nothing Then
-                        Project1 = CStr(dgvCAs.Rows(i).Cells("colProject1").Value.ToString())
+                        Project1 = dgvCAs.Rows(i).Cells("colProject1").Value.ToString()
                     Else
                         Project1 = ""
                     End If
@@ -402,7 +402,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim Project2 As String
                     If dgvCAs.Rows(i).Cells("colProject2").Value IsNot Nothing Then
-                        Project2 = CStr(dgvCAs.Rows(i).Cells("colProject2").Value.ToString())
+                        Project2 = dgvCAs.Rows(i).Cells("colProject2").Value.ToString()
                     Else
                         Project2 = ""
                     End If
@@ -410,7 +410,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim Project3 As String
                     If dgvCAs.Rows(i).Cells("colProject3").Value IsNot Nothing Then
-                        Project3 = CStr(dgvCAs.Rows(i).Cells("colProject3").Value.ToString())
+                        Project3 = dgvCAs.Rows(i).Cells("colProject3").Value.ToString()
                     Else
                         Project3 = ""
                     End If
@@ -418,7 +418,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim Project4 As String
                     If dgvCAs.Rows(i).Cells("colProject4").Value IsNot Nothing Then
-                        Project4 = CStr(dgvCAs.Rows(i).Cells("colProject4").Value.ToString())
+                        Project4 = dgvCAs.Rows(i).Cells("colProject4").Value.ToString()
                     Else
                         Project4 = ""
                     End If
@@ -426,7 +426,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim Examination As String
                     If dgvCAs.Rows(i).Cells("colExamination").Value IsNot Nothing Then
-                        Examination = CStr(dgvCAs.Rows(i).Cells("colExamination").Value.ToString())
+                        Examination = dgvCAs.Rows(i).Cells("colExamination").Value.ToString()
                     Else
                         Examination = ""
                     End If
@@ -434,7 +434,7 @@ Partial Public Class frmCAFullview
                     '===============================================================================
                     Dim Remark As String
                     If dgvCAs.Rows(i).Cells("colRemarks").Value IsNot Nothing Then
-                        Remark = CStr(dgvCAs.Rows(i).Cells("colRemarks").Value.ToString())
+                        Remark = dgvCAs.Rows(i).Cells("colRemarks").Value.ToString()
                     Else
                         Remark = ""
                     End If

@@ -485,7 +485,7 @@ ValidateFormData_Error:
 
 
                 If TextBoxControl.SelectionLength > 0 Then
-                    Clipboard.SetDataObject(CStr(TextBoxControl.SelectedText))
+                    Clipboard.SetDataObject(TextBoxControl.SelectedText)
                 End If
 
             End If

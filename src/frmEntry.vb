@@ -301,7 +301,7 @@ Public Class frmEntry
             End If
             'Save normally
             For Index As Integer = 0 To dgvEntry.Rows.Count - 2
-                strSQL = "INSERT INTO tblEntry (TransactionDate,AccountType,Description,Dr_Amount,Cr_Amount,TransID) VALUES (" & General.DBDate(CDate(dtpTransDate.Value)) & "," &
+                strSQL = "INSERT INTO tblEntry (TransactionDate,AccountType,Description,Dr_Amount,Cr_Amount,TransID) VALUES (" & General.DBDate(dtpTransDate.Value) & "," &
                 General.DBNum(dgvEntry.Rows(Index).Cells("colAccountID").Value.ToString) & "," &
                 General.DBText(Convert.ToString(dgvEntry.Rows(Index).Cells("colDescription").Value)) & "," &
                 General.DBNum(dgvEntry.Rows(Index).Cells("colDebit").Value.ToString) & "," &
