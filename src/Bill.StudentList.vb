@@ -264,7 +264,7 @@ Err_Handler:
         ' A current selection is needed. At the first item "previous", and at the last item
         ' "next", leave the selection unchanged.
         If lsbStudent.SelectedItems.Count <> 0 Then
-            Dim CurentIndex As Integer = CInt(lsbStudent.SelectedIndices(0).ToString)
+            Dim CurentIndex As Integer = lsbStudent.SelectedIndices(0)
             If CurentIndex <> -1 Then
                 If CurentIndex <> 0 Then
                     If move = "previous" Then

@@ -46,7 +46,7 @@ Public Class CummulativeRecordStudents
     Private Sub MoveNext(ByVal move)
         Dim intPosition As Integer
         If lsbStudent.SelectedItems.Count = 0 Then Exit Sub
-        intPosition = lsbStudent.SelectedIndices(0).ToString()
+        intPosition = lsbStudent.SelectedIndices(0)
         If intPosition = -1 Then Exit Sub
         If intPosition <> 0 Then
             If move = "previous" Then

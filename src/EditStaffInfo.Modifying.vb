@@ -210,7 +210,7 @@ EditStaffInfoError:
     ''' </summary>
     Private Sub MoveNext(ByVal move As Object)
         If lsbStaff.SelectedItems.Count = 0 Then Exit Sub
-        Dim index As Integer = lsbStaff.SelectedIndices.Item(0).ToString
+        Dim index As Integer = lsbStaff.SelectedIndices.Item(0)
         Dim intPrevious, intNext As Integer
         If index = -1 Then Exit Sub
         If index <> 0 Then

@@ -425,9 +425,8 @@ Partial Public Class EditStudentInfo
         ' At the first item "previous" does nothing, and at the last item "next" does nothing, so
         ' stepping never wraps around.
         If lsbStudent.SelectedItems.Count = 0 Then Exit Sub
-        ' SelectedIndices gives the row's position in the list, which is converted to a string and
-        ' then back to Integer.
-        Dim current As Integer = lsbStudent.SelectedIndices.Item(0).ToString()
+        ' SelectedIndices gives the row's position in the list.
+        Dim current As Integer = lsbStudent.SelectedIndices.Item(0)
 
         If current = -1 Then Exit Sub
         If current <> 0 Then

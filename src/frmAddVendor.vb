@@ -591,7 +591,7 @@ errHandler:
         Dim nextIndex As Integer
         Try
             If lsbClients.SelectedItems.Count <> 0 Then
-                selectedIndex = CInt(lsbClients.SelectedIndices(0).ToString)
+                selectedIndex = lsbClients.SelectedIndices(0)
 
                 ' check record has been selected
                 If selectedIndex <> -1 Then

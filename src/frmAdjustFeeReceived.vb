@@ -233,7 +233,7 @@ Public Class frmAdjustFeeReceived
         If lsbStudent.SelectedItems.Count = 0 Then
             Exit Sub
         End If
-        Dim cur As Integer = CType(lsbStudent.SelectedIndices(0).ToString, Integer)
+        Dim cur As Integer = lsbStudent.SelectedIndices(0)
 
         If cur = -1 Then
             Exit Sub

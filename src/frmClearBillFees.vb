@@ -234,7 +234,7 @@ Public Class frmClearBillFees
         Dim previous As Integer
         Dim nextnumber As Integer
         If lsbStudent.SelectedItems.Count = 0 Then Exit Sub
-        Id = CInt(lsbStudent.SelectedIndices.Item(0).ToString)
+        Id = lsbStudent.SelectedIndices.Item(0)
         If Id = -1 Then Exit Sub
         If Not (Id = 0) Then
             If move = "previous" Then
