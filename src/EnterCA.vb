@@ -127,7 +127,7 @@ Public Class EnterCA
     Private Sub GetCADetails()
         Dim strGetStudent_CA As String
         Dim dRdCA As SqlDataReader
-        Dim strSurname As String
+        Dim strFullName As String
         Dim rowNumber As Integer
         Try
             If Me.Tag = "ReadOnly" Then
@@ -202,12 +202,12 @@ Public Class EnterCA
 
                 ' A NULL middle name becomes an empty string, which leaves two spaces between the
                 ' other names.
-                strSurname = dRdCA("firstname").ToString + " " + dRdCA("middlenames").ToString + " " + dRdCA("lastname").ToString
+                strFullName = dRdCA("firstname").ToString + " " + dRdCA("middlenames").ToString + " " + dRdCA("lastname").ToString
 
                 txtEducationLevel.Text = dRdCA("educationlevel").ToString
 
                 lblStudent.Text = dRdCA("Student_ID").ToString
-                lblClass.Text = strSurname.ToString
+                lblClass.Text = strFullName
                 lblClass.Name = dRdCA("subject").ToString
                 ' Every row writes the same roll count taken from the options form.
                 lblNoOnRoll.Text = SelectCAOptions.txtRoll.Text
@@ -288,7 +288,7 @@ Public Class EnterCA
 
         Dim strGetStudent_CA As String
         Dim dRdCA As SqlDataReader = Nothing
-        Dim strSurname As String
+        Dim strFullName As String
         Dim studIDSQL As String = "SELECT Student_ID from vwStudentCA where subject=" & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass)
         Dim studIDSQL1 As String = "SELECT Student_ID from vwPastStudentCA where subject=" & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass)
 
@@ -371,12 +371,12 @@ Public Class EnterCA
                 richEndOfTerm.Size = New Size(100, 20)
                 richRemarks.Size = New Size(200, 20)
 
-                strSurname = dRdCA("firstname").ToString + " " + dRdCA("middlenames").ToString + " " + dRdCA("lastname").ToString
+                strFullName = dRdCA("firstname").ToString + " " + dRdCA("middlenames").ToString + " " + dRdCA("lastname").ToString
                 ' The hidden txtEducationLevel ends up holding the last student's level, and
                 ' SaveFormData passes it to GetCAPercentage.
                 txtEducationLevel.Text = dRdCA("educationlevel").ToString
                 lblStudent.Text = dRdCA("Student_ID").ToString
-                lblClass.Text = strSurname.ToString
+                lblClass.Text = strFullName
                 lblClass.Name = dRdCA("subject").ToString
                 lblNoOnRoll.Text = SelectCAOptions.txtRoll.Text
                 lblClass.AutoSize = True
@@ -461,7 +461,7 @@ Public Class EnterCA
     Private Sub EditCA()
         Dim strGetStudent_CA As String
         Dim dRdCA As SqlDataReader = Nothing
-        Dim strSurname As String
+        Dim strFullName As String
         Try
             If Me.Tag = "ReadOnly" Then
                 strGetStudent_CA = "SELECT * from vwPastStudentCA where subject=" & DBNum(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(lblTerm.Text) & " AND AcademicYear=" & DBText(lblAcademicYear.Text) & " AND Class=" & DBCombo(SelectCAOptions.cboClass) & " ORDER BY lastname asc"
@@ -559,10 +559,10 @@ Public Class EnterCA
                 richEndOfTerm.Size = New Size(100, 20)
                 richRemarks.Size = New Size(200, 20)
 
-                strSurname = dRdCA("firstname").ToString + " " + dRdCA("middlenames").ToString + " " + dRdCA("lastname").ToString
+                strFullName = dRdCA("firstname").ToString + " " + dRdCA("middlenames").ToString + " " + dRdCA("lastname").ToString
 
                 lblStudent.Text = dRdCA("Student_ID").ToString
-                lblClass.Text = strSurname.ToString
+                lblClass.Text = strFullName
                 lblClass.Name = dRdCA("subject").ToString
                 lblClass.AutoSize = True
                 richClassAssig1.Name = "ClassAssignment1" & Counter

@@ -203,7 +203,7 @@ Public Class frmCASummaryView
                 ' CreateHeader.
                 lblNoOnRoll.Text = SelectCAOptions.txtRoll.Text
 
-                Label.Text = StudentName.ToString
+                Label.Text = StudentName
                 Label.Name = Reader.Item("subject").ToString
                 ' SaveFormData finds boxes by these names. The suffix must equal the row's
                 ' position in the grid, counted from 0 after the header. The local Counter starts
@@ -292,7 +292,7 @@ Public Class frmCASummaryView
                 IDLabel.Text = Reader.Item("Student_ID").ToString
                 lblNoOnRoll.Text = SelectCAOptions.txtRoll.Text
 
-                Label.Text = StudentName.ToString
+                Label.Text = StudentName
                 Label.Name = Reader.Item("subject").ToString
                 ' The suffix is the form-level Counter left by EditCA, not a local one.
                 RichTextboxtemp.Name = "ClassTest" & Counter
@@ -375,7 +375,7 @@ Public Class frmCASummaryView
                 RichTextboxtemp3.Size = New System.Drawing.Size(200, 20)
 
                 IDLabel.Text = Reader.Item("Student_ID").ToString
-                Label.Text = Studentname.ToString
+                Label.Text = Studentname
                 Label.Name = Reader.Item("subject").ToString
                 Label.AutoSize = True
 
