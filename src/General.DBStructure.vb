@@ -642,14 +642,11 @@ ErrorHandler:
     End Sub
     Public Function ExecuteSQLReturn(ByVal sqlText As String) As Object
         Dim tmpCommand As SqlClient.SqlCommand = New SqlClient.SqlCommand(sqlText, HyperplusDB)
-        Dim returnValue As Object
 
         If HoldTransaction IsNot Nothing Then
             tmpCommand.Transaction = HoldTransaction
         End If
-        returnValue = tmpCommand.ExecuteScalar
-
-        Return returnValue
+        Return tmpCommand.ExecuteScalar
     End Function
     Public Function FitTextToWidth(ByVal origText As String, _
                                    ByVal pixelWidth As Integer, _
@@ -691,7 +688,7 @@ ErrorHandler:
     End Sub
     Public Function GetTextLength(ByVal textItem As String) As String
         Dim count, numberofspaces, count2 As Integer
-        Dim displaytext, spaces As String
+        Dim spaces As String
 
         spaces = ""
         count = textItem.Length
@@ -704,9 +701,7 @@ ErrorHandler:
 
             spaces += " "
         Next
-        displaytext = textItem & spaces
-
-        Return displaytext
+        Return textItem & spaces
 
     End Function
     Public Function GetBarcodeFont() As String
@@ -1190,7 +1185,7 @@ ErrorHandler:
         End If
     End Sub
     Public Function FeeDue(ByVal stud_ID) As Decimal
-        Dim Amt, paidamt, Balance As Decimal
+        Dim Amt, paidamt As Decimal
         Dim sql As String = "SELECT SUM(TotalBill) AS overallbill FROM vwTotalStudentBillPlusScholarship " &
         "WHERE StudentID=" & DBText(stud_ID)
         '"OVERALL STUDENT BILL"
@@ -1213,9 +1208,8 @@ ErrorHandler:
         End While
         rst.Close()
         rst = Nothing
-        Balance = Amt - paidamt
         '"OVERALL OUTSTANDING PAYMENT"
-        Return Balance
+        Return Amt - paidamt
     End Function
 
     Public Function ActivationCode(ByVal pwd As String) As String

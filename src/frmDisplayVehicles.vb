@@ -113,8 +113,7 @@ Public Class frmDisplayVehicles
         ''' </summary>
         Public Overrides ReadOnly Property DefaultNewRowValue() As Object
             Get
-                Dim b As Image = My.Resources.edit
-                Return b
+                Return My.Resources.edit
             End Get
         End Property
     End Class
