@@ -292,9 +292,8 @@ Err_Renamed:
     Private Sub CheckClasses()
         Dim ClassID As String
         Dim ClassArray As Array
-        Dim Iscolumnexist As Boolean = False
 
-        UncheckAllClasses(Iscolumnexist)
+        UncheckAllClasses(False)
 
         ClassID = BillSetupDataGridView.CurrentRow.Cells("FormID").Value.ToString
         ClassArray = ClassID.Split(",")
@@ -311,9 +310,8 @@ Err_Renamed:
     End Sub
 
     Private Sub tsbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbNew.Click
-        Dim Iscolumnexist As Boolean = False
         ClearControlContent()
-        UncheckAllClasses(Iscolumnexist)
+        UncheckAllClasses(False)
         ' An empty id puts SaveFormData into insert mode.
         lblFeeID.Text = ""
     End Sub
@@ -647,14 +645,12 @@ Err_Renamed:
     End Sub
 
     Private Sub lbCheckAll_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbCheckAll.LinkClicked
-        Dim Iscolumnexist As Boolean = True
         ' Passing True checks every class. The link below passes False to clear them.
-        UncheckPermission(Iscolumnexist)
+        UncheckPermission(True)
     End Sub
 
     Private Sub lbkUncheckAll_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbkUncheckAll.LinkClicked
-        Dim Iscolumnexist As Boolean = False
-        UncheckPermission(Iscolumnexist)
+        UncheckPermission(False)
     End Sub
 
     ''' <summary>

@@ -338,8 +338,7 @@ Partial Public Class frmCAClassView
         Try
             ' This version reads the class from the options form, while the overload below takes
             ' it as an argument. Both list students by first name in descending order.
-            Dim billitems As String = "SELECT student_id,firstname,lastname FROM student WHERE class=" & General.DBCombo(SelectCAOptions.cboClass) & " ORDER BY FirstName Desc"
-            studentstr = billitems
+            studentstr = "SELECT student_id,firstname,lastname FROM student WHERE class=" & General.DBCombo(SelectCAOptions.cboClass) & " ORDER BY FirstName Desc"
 
             reader = General.CreateReader(studentstr)
 
@@ -460,8 +459,7 @@ Partial Public Class frmCAClassView
         Dim lststudent As ListViewItem
         Dim index As Int16
         Try
-            Dim billitems As String = "SELECT student_id,firstname,lastname FROM student WHERE class=" & General.DBNum(classname) & " ORDER BY FirstName Desc"
-            studentstr = billitems
+            studentstr = "SELECT student_id,firstname,lastname FROM student WHERE class=" & General.DBNum(classname) & " ORDER BY FirstName Desc"
 
             reader = General.CreateReader(studentstr)
 
