@@ -250,7 +250,7 @@ L0:     'Error Handle
         End If
     End Sub
 
-    Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSubjectID.KeyDown
+    Private Sub txtSubjectID_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSubjectID.KeyDown
         MsgBox("ensure only numeric keys are enabled")
     End Sub
 

@@ -46,7 +46,7 @@ Public Class frmAdjustID
         End Try
     End Sub
 
-    Private Sub DataGridView1_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvItemCategory.CellContentDoubleClick
+    Private Sub dgvItemCategory_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvItemCategory.CellContentDoubleClick
         frmadjustpdtform.lblID.Text = dgvItemCategory.CurrentRow.Cells(0).Value
         frmadjustpdtform.ShowDialog()
         GetData()

@@ -243,7 +243,7 @@ Public Class frmBusFeeReceiptPreview
             General.SendEmail(strError)
         End Try
     End Sub
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         '  This button saves the receipt and prints it to the configured printer
         'The first in the printing process is to save the form
         If SaveFormData() = True Then

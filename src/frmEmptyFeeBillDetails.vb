@@ -11,7 +11,7 @@ Public Class frmEmptyFeeBillDetails
         Me.BackColor = My.Settings.ColorSetting
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
+    Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
 
         Dim intPreference As Integer
 
