@@ -279,7 +279,7 @@ L0:
     Private Sub PrintReceipt()
         PrintDocument1.Print()
     End Sub
-    Private Sub dgvProduct_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvExpenses.CellClick
+    Private Sub dgvExpenses_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvExpenses.CellClick
         If dgvExpenses.CurrentRow.Cells("colExpense").Value Is Nothing Then Exit Sub
         ClearSomeControls()
         currentRowID = dgvExpenses.CurrentRow.Index

@@ -406,7 +406,7 @@ L0:
         Return ReceiptData
     End Function
 
-    Private Sub dgvProductSales_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvFees.CellContentClick
+    Private Sub dgvFees_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvFees.CellContentClick
         If dgvFees.CurrentRow.Cells("colItemCode").Value <> "" Then
             ' The row index is kept for btnEditSale, which removes by this index rather than by
             ' the current selection.
@@ -634,7 +634,7 @@ L0:
     End Sub
 
    
-    Private Sub pdtpriceDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles feeDataGridView.CellContentClick
+    Private Sub feeDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles feeDataGridView.CellContentClick
         If feeDataGridView.CurrentRow.Cells("feecode").Value.ToString() <> "" Then
             ' Setting the code fires txtFeeCode_TextChanged, which fills the item and price.
             txtFeeCode.Text = feeDataGridView.CurrentRow.Cells("feecode").Value.ToString()
