@@ -1070,11 +1070,11 @@ L0:
                         ' part is 38.4. An end-of-term score of 70 with Percentage2 at 60 gives
                         ' 42. OverAllTotalPercentage is then 80.4.
                         totalclass = subtotal_proj_HW + subtotal_CT + subtotal_cae
-                        Montlytotalpercentage = CDec((totalclass * Percentage1) / 100)
+                        Montlytotalpercentage = (totalclass * Percentage1) / 100
 
-                        EndOfTermPercentage = CDec((EndOfTermScore * Percentage2) / 100)
+                        EndOfTermPercentage = (EndOfTermScore * Percentage2) / 100
 
-                        OverAllTotalPercentage = CDec(Montlytotalpercentage + EndOfTermPercentage)
+                        OverAllTotalPercentage = Montlytotalpercentage + EndOfTermPercentage
 
                         ' Writes the row's totals against the ID label, which is one control after
                         ' remarks. The OverAllTotalPercentage stored here is the value
