@@ -950,7 +950,7 @@ L0:
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim strNo As Integer = 0
+            Dim rowNumber As Integer = 0
             Dim i As Integer = 1
             ' Walks every grid control in order and skips the labels. The offsets below hold only
             ' because Controls keeps the order the rows were added in. Each student row has 15
@@ -958,25 +958,25 @@ L0:
             ' hides the Counter field.
             For Counter As Integer = 0 To tlpCA.Controls.Count - 1
                 If tlpCA.Controls(Counter).GetType Is GetType(RichTextBox) Then
-                    ' strNo must equal the suffix given to the boxes when the row was built. Rows
+                    ' rowNumber must equal the suffix given to the boxes when the row was built. Rows
                     ' are matched 0, 1, 2 and so on in grid order, so the loaders must number rows
                     ' consecutively from 0 with no gaps or repeats.
-                    cae1 = "ClassAssignment1" & strNo
-                    cae2 = "ClassAssignment2" & strNo
-                    cae3 = "ClassAssignment3" & strNo
-                    cae4 = "ClassAssignment4" & strNo
+                    cae1 = "ClassAssignment1" & rowNumber
+                    cae2 = "ClassAssignment2" & rowNumber
+                    cae3 = "ClassAssignment3" & rowNumber
+                    cae4 = "ClassAssignment4" & rowNumber
 
-                    ct1 = "ClassTest1" & strNo
-                    ct2 = "ClassTest2" & strNo
-                    ct3 = "ClassTest3" & strNo
+                    ct1 = "ClassTest1" & rowNumber
+                    ct2 = "ClassTest2" & rowNumber
+                    ct3 = "ClassTest3" & rowNumber
 
-                    project_home_work_1 = "HomeWork1" & strNo
-                    project_home_work_2 = "HomeWork2" & strNo
-                    project_home_work_3 = "HomeWork3" & strNo
-                    project_home_work_4 = "HomeWork4" & strNo
+                    project_home_work_1 = "HomeWork1" & rowNumber
+                    project_home_work_2 = "HomeWork2" & rowNumber
+                    project_home_work_3 = "HomeWork3" & rowNumber
+                    project_home_work_4 = "HomeWork4" & rowNumber
 
-                    end_of_term_exam = "EndOfTerm" & strNo
-                    remarks = "Remarks" & strNo
+                    end_of_term_exam = "EndOfTerm" & rowNumber
+                    remarks = "Remarks" & rowNumber
 
                     ' Every score box's text goes into Remark, and only the remarks box's text
                     ' goes into RemarkText. The branches below therefore read the current box
@@ -1084,11 +1084,11 @@ L0:
                     End If
 
                     ' Remarks is the 13th and last box of a row, so i reaches 13 just after that
-                    ' row's totals are written. The per-row sums reset here and strNo moves on to
+                    ' row's totals are written. The per-row sums reset here and rowNumber moves on to
                     ' the next row's names. EndOfTermScore is not reset; the next row's
                     ' end-of-term box overwrites it.
                     If i = 13 Then
-                        strNo = strNo + 1
+                        rowNumber = rowNumber + 1
                         i = 0
                         subtotal_cae = 0
                         subtotal_CT = 0
