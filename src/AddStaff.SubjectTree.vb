@@ -11,7 +11,7 @@ Partial Public Class AddStaff
     Private Sub tvwClassSubject_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvwClassSubject.AfterSelect
 
         On Error GoTo Err_Renamed
-        strFromTreeview = True
+        blnFromTreeview = True
         ' Index is the position among siblings, not the depth.
         NodesLevelCounter = tvwClassSubject.SelectedNode.Index
 

@@ -80,6 +80,6 @@ Partial Public Class AddStaff
     ''' previous instance.
     ''' </summary>
     Dim IntialTree As Boolean
-    Dim strFromTreeview As Boolean
+    Dim blnFromTreeview As Boolean
 
 End Class

@@ -285,7 +285,7 @@ Error_Handler:
 
     Private Sub tvwClassSubject_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvwClassSubject.AfterSelect
         On Error GoTo Error_Handler
-        strFromTreeview = True
+        blnFromTreeview = True
         NodesLevelCounter = tvwClassSubject.SelectedNode.Index
         intSelectedNode = tvwClassSubject.SelectedNode.Index
 

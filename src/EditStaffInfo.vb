@@ -123,12 +123,12 @@ Partial Public Class EditStaffInfo
     ''' </summary>
     Private controlWithFocus As String, subjName As String
     ''' <summary>
-    ''' Only bytBLOBData is a Byte array here. IntialTree, IntialCombo, strFromTreeview and
+    ''' Only bytBLOBData is a Byte array here. IntialTree, IntialCombo, blnFromTreeview and
     ''' FromTreeviewDoubleClick all take the trailing As Boolean, so any name added before that
     ''' clause also becomes Boolean, and each one starts as False.
     ''' </summary>
     Private bytBLOBData As Byte()
     Private IntialTree As Boolean
-    Private strFromTreeview As Boolean
+    Private blnFromTreeview As Boolean
 
 End Class
