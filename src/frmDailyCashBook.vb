@@ -49,10 +49,10 @@ Public Class frmDailyCashBook
 
             While rd.Read
                 btnPrint.Enabled = True
-                Dim dgvrAward As New DataGridViewRow
-                dgvrAward.CreateCells(dgvGeneralLedger)
+                Dim dgvrLedger As New DataGridViewRow
+                dgvrLedger.CreateCells(dgvGeneralLedger)
 
-                With dgvrAward
+                With dgvrLedger
                     ' ctr is not reset between the five readers, so row numbers run on across
                     ' fees, feeding, transport, other income and sales rows.
                     .Cells(0).Value = ctr
@@ -81,13 +81,13 @@ Public Class frmDailyCashBook
 
                     ' The four totals read cells 10, 8, 11 and 14. Cells 11 and 14 hold text, and
                     ' Val reads empty text as 0.
-                    TotalCashTotal = TotalCashTotal + Val(dgvrAward.Cells(10).Value)
-                    TotalChequeTotal = TotalChequeTotal + Val(dgvrAward.Cells(8).Value)
-                    TotalShipTotal = TotalShipTotal + Val(dgvrAward.Cells(11).Value)
-                    TotalPostalOrderTotal = TotalPostalOrderTotal + Val(dgvrAward.Cells(14).Value)
+                    TotalCashTotal = TotalCashTotal + Val(dgvrLedger.Cells(10).Value)
+                    TotalChequeTotal = TotalChequeTotal + Val(dgvrLedger.Cells(8).Value)
+                    TotalShipTotal = TotalShipTotal + Val(dgvrLedger.Cells(11).Value)
+                    TotalPostalOrderTotal = TotalPostalOrderTotal + Val(dgvrLedger.Cells(14).Value)
                 End With
                 ctr = ctr + 1
-                dgvGeneralLedger.Rows.Add(dgvrAward)
+                dgvGeneralLedger.Rows.Add(dgvrLedger)
 
             End While
             rd.Close()
@@ -99,10 +99,10 @@ Public Class frmDailyCashBook
             rd = General.CreateReader(sql)
             While rd.Read
                 btnPrint.Enabled = True
-                Dim dgvrAward As New DataGridViewRow
-                dgvrAward.CreateCells(dgvGeneralLedger)
+                Dim dgvrLedger As New DataGridViewRow
+                dgvrLedger.CreateCells(dgvGeneralLedger)
 
-                With dgvrAward
+                With dgvrLedger
                     .Cells(0).Value = ctr
 
                     .Cells(1).Value = rd("PaidDate")
@@ -126,7 +126,7 @@ Public Class frmDailyCashBook
 
                 End With
                 ctr = ctr + 1
-                dgvGeneralLedger.Rows.Add(dgvrAward)
+                dgvGeneralLedger.Rows.Add(dgvrLedger)
 
             End While
             rd.Close()
@@ -137,10 +137,10 @@ Public Class frmDailyCashBook
             rd = General.CreateReader(sql)
             While rd.Read
                 btnPrint.Enabled = True
-                Dim dgvrAward As New DataGridViewRow
-                dgvrAward.CreateCells(dgvGeneralLedger)
+                Dim dgvrLedger As New DataGridViewRow
+                dgvrLedger.CreateCells(dgvGeneralLedger)
 
-                With dgvrAward
+                With dgvrLedger
                     .Cells(0).Value = ctr
 
                     .Cells(1).Value = rd("PaidDate")
@@ -163,7 +163,7 @@ Public Class frmDailyCashBook
                     TotalCashTotal = TotalCashTotal + Val(.Cells(7).Value)
                 End With
                 ctr = ctr + 1
-                dgvGeneralLedger.Rows.Add(dgvrAward)
+                dgvGeneralLedger.Rows.Add(dgvrLedger)
             End While
             rd.Close()
 
@@ -174,10 +174,10 @@ Public Class frmDailyCashBook
             rd = General.CreateReader(sql)
             While rd.Read
                 btnPrint.Enabled = True
-                Dim dgvrAward As New DataGridViewRow
-                dgvrAward.CreateCells(dgvGeneralLedger)
+                Dim dgvrLedger As New DataGridViewRow
+                dgvrLedger.CreateCells(dgvGeneralLedger)
 
-                With dgvrAward
+                With dgvrLedger
                     .Cells(0).Value = ctr
 
                     .Cells(1).Value = rd("PaidDate")
@@ -200,7 +200,7 @@ Public Class frmDailyCashBook
                     TotalCashTotal = TotalCashTotal + Val(.Cells(7).Value)
                 End With
                 ctr = ctr + 1
-                dgvGeneralLedger.Rows.Add(dgvrAward)
+                dgvGeneralLedger.Rows.Add(dgvrLedger)
             End While
             rd.Close()
             rd = Nothing
@@ -211,10 +211,10 @@ Public Class frmDailyCashBook
             ' Unlike the other four loops, this one does not enable btnPrint, so rows from
             ' tblIssues alone leave printing disabled.
             While rd.Read
-                Dim dgvrAward As New DataGridViewRow
-                dgvrAward.CreateCells(dgvGeneralLedger)
+                Dim dgvrLedger As New DataGridViewRow
+                dgvrLedger.CreateCells(dgvGeneralLedger)
 
-                With dgvrAward
+                With dgvrLedger
                     .Cells(0).Value = ctr
 
                     .Cells(1).Value = rd("DateIssued")
@@ -237,7 +237,7 @@ Public Class frmDailyCashBook
                     TotalCashTotal = TotalCashTotal + Val(.Cells(7).Value)
                 End With
                 ctr = ctr + 1
-                dgvGeneralLedger.Rows.Add(dgvrAward)
+                dgvGeneralLedger.Rows.Add(dgvrLedger)
             End While
             rd.Close()
             rd = Nothing
