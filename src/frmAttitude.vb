@@ -17,7 +17,7 @@ Public Class frmAttitude
 
     Private Sub NumericUpDown1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDown1.ValueChanged
         Dim txttmplate As New TextBox
-        Dim txtname As New Label
+        Dim lblName As New Label
         Dim cnt As Integer
         Dim txtcnt As Integer
         Dim i As Integer
@@ -41,7 +41,7 @@ Public Class frmAttitude
             txttmplate.Text = ""
             For i2 = txtcnt To Convert.ToInt32(NumericUpDown1.Value) - 1
                 txttmplate = New TextBox
-                txtname = New Label
+                lblName = New Label
 
 
                 If i2 = 0 Then
@@ -54,18 +54,18 @@ Public Class frmAttitude
                     txttmplate.Top = Me.Controls(Me.Controls.Count - 2).Top + 25
                 End If
 
-                txtname.Left = 20
-                txtname.Width = 80
-                txtname.Text = "Attitude " + CType(i2 + 1, String)
+                lblName.Left = 20
+                lblName.Width = 80
+                lblName.Text = "Attitude " + CType(i2 + 1, String)
                 ' The label is offset by 3 to line up with the box text.
-                txtname.Top = txttmplate.Top + 3
+                lblName.Top = txttmplate.Top + 3
 
                 txttmplate.Left = 100
                 txttmplate.Width = 180
                 txttmplate.Text = ""
 
                 Me.Controls.Add(txttmplate)
-                Me.Controls.Add(txtname)
+                Me.Controls.Add(lblName)
 
                 txttmplate.TabIndex = Convert.ToInt32(NumericUpDown1.Value)
             Next i2
