@@ -108,7 +108,7 @@ Public Class frmResizeStudentPhotos
         Next
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnResize.Click
+    Private Sub btnResize_Click(sender As Object, e As EventArgs) Handles btnResize.Click
         ' GetStudentCount must run first, since it sizes arr_students and GetStudentID fills that
         ' array by position.
         GetStudentCount()
