@@ -831,7 +831,7 @@ Public Class frmFeedingFee
         TransactionBegin()
         Try
 
-        For R = 0 To CInt(dgvFees.Rows.Count) - 1
+        For R = 0 To dgvFees.Rows.Count - 1
             ' A Nothing or "" day cell counts as no payment for that day.
             If (String.IsNullOrEmpty(dgvFees.Rows(R).Cells("colMonday").Value) = True) Then
                 dateMon = String.Empty
@@ -1012,7 +1012,7 @@ Public Class frmFeedingFee
             ExecuteSQL(strsql)
             'get fee paid by student_ID
 
-            For X = 0 To CInt(dgvFees.Rows.Count) - 1
+            For X = 0 To dgvFees.Rows.Count - 1
                 If String.IsNullOrEmpty(dgvFees.Rows(X).Cells("colMonday").Value) = False Then
                     datePaid = ConvertToDate(dgvFees.Rows(X).Cells("colMonDate").Value)
 

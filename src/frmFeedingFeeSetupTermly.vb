@@ -77,7 +77,7 @@ Public Class frmFeedingFeeSetupTermly
                     amount = DBGetDecimal(rsTerm("amount"))
                     ' Stored as "name|amount", e.g. "Feeding Fee|150.00". ApplyBillToStudents
                     ' splits it back on the pipe.
-                    StudentFeeArray(t, 3) = FeeName & "|" & CDec(amount)
+                    StudentFeeArray(t, 3) = FeeName & "|" & amount
                 End While
                 rsTerm.Close() : rsTerm = Nothing
             Next t

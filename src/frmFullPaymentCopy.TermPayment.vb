@@ -14,7 +14,7 @@ Partial Public Class frmFullPaymentCopy
             For intRow As Integer = 0 To dgvArrears.Rows.Count - 2
                 var = var + CType(dgvArrears.Rows(intRow).Cells("colTotalBill").Value(), Decimal)
             Next
-            Return CType(var, Decimal)
+            Return var
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim strError As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
@@ -31,7 +31,7 @@ Partial Public Class frmFullPaymentCopy
             For intRow As Integer = 0 To dgvArrears.Rows.Count - 2
                 var = var + CType(dgvArrears.Rows(intRow).Cells("colBursary").Value(), Decimal)
             Next
-            Return CType(var, Decimal)
+            Return var
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim strError As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"
@@ -47,7 +47,7 @@ Partial Public Class frmFullPaymentCopy
             For intRow As Integer = 0 To dgvArrears.Rows.Count - 2
                 var = var + CType(dgvArrears.Rows(intRow).Cells("colAmtPaid").Value(), Decimal)
             Next
-            Return CType(var, Decimal)
+            Return var
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim strError As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"

@@ -81,9 +81,9 @@ Partial Public Class frmMonthlyBill
             ' Only the "Other Fees" selection raises the balance. Every other selection is treated
             ' as a reduction and subtracted.
             If frmAddToMonthlyBill.cboScholarship.Text = "Other Fees" Then
-                NewValue = CDec(Value + CDec(Val(lblNewValue.Text)))
+                NewValue = Value + CDec(Val(lblNewValue.Text))
             Else
-                NewValue = CDec(Value - CDec(Val(lblNewValue.Text)))
+                NewValue = Value - CDec(Val(lblNewValue.Text))
             End If
             SQL = "UPDATE Totalbill SET feedue =" & General.DBNum(NewValue) & " where studentid=" & General.DBText(lblStudentID.Text)
             General.ExecuteSQL(SQL)

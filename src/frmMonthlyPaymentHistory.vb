@@ -532,7 +532,7 @@ Public Class frmMonthlyPaymentHistory
         Dim mySQL As String
         ' The logged-in user is recorded as ReceivedBy along with the new date.
         mySQL = "UPDATE feesPaid SET paymentdate=" & DBDate(PaymentDate) & ",ReceivedBy=" & DBText(LoggedInUserName) & " WHERE ReceiptNo=" & DBText(ReceiptNo)
-        ExecuteSQL(CStr(mySQL))
+        ExecuteSQL(mySQL)
         Me.Cursor = Cursors.Default
         Return True
     End Function
@@ -545,7 +545,7 @@ Public Class frmMonthlyPaymentHistory
         Dim mysql As String
         'Get TotalAmount Paid
         mysql = "SELECT unitprice FROM Feespaid where ReceiptNo=" & DBText(ReceiptNo)
-        Dim RdrFeesPaid As SqlClient.SqlDataReader = CreateReader(CStr(mysql))
+        Dim RdrFeesPaid As SqlClient.SqlDataReader = CreateReader(mysql)
         Dim AmtPaidOnFeesPaid As Decimal
         Dim NewAmountPaid As Decimal
         Dim newOriginalAmount As Decimal
@@ -563,7 +563,7 @@ Public Class frmMonthlyPaymentHistory
             NewAmountPaid = AmtPaidOnFeesPaid + Math.Abs(newOriginalAmount)
         End If
         mysql = "UPDATE feesPaid SET unitprice=" & DBNum(CStr(NewAmountPaid)) & ",paymentdate=" & DBDate(PaymentDate) & ",ReceivedBy=" & DBText(LoggedInUserName) & " WHERE ReceiptNo=" & DBText(ReceiptNo)
-        ExecuteSQL(CStr(mysql))
+        ExecuteSQL(mysql)
         Me.Cursor = Cursors.Default
         Return True
     End Function
@@ -574,7 +574,7 @@ Public Class frmMonthlyPaymentHistory
             Dim mysql As String
             'Get TotalAmount Paid
             mysql = "SELECT amtpaid FROM tblMonthlyFeeReceived where StudentID=" & DBText(lblStudentID.Text)
-            Dim RdrFee As SqlClient.SqlDataReader = CreateReader(CStr(mysql))
+            Dim RdrFee As SqlClient.SqlDataReader = CreateReader(mysql)
             Dim AmtPaidOnFeesPaid As Decimal
             Dim NewAmountPaid As Decimal
             Dim newOriginalAmount As Decimal

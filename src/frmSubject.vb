@@ -101,7 +101,7 @@ Public Class frmSubject
             ' 3 rows make 13; lowering the value to 1 runs Counter 12 and 9 (the end is 13 - 3*2 =
             ' 7), removes 6 controls and leaves 7. When the value equals the row count, the loop
             ' does not run.
-            For Counter = Me.Controls.Count - 1 To CInt(Me.Controls.Count - 3 * (NumCount - CInt(NumericUpDown1.Value))) Step -3
+            For Counter = Me.Controls.Count - 1 To Me.Controls.Count - 3 * (NumCount - CInt(NumericUpDown1.Value)) Step -3
                 Me.Controls.Remove(Me.Controls.Item(Counter))
                 Me.Controls.Remove(Me.Controls.Item(Counter - 1))
                 Me.Controls.Remove(Me.Controls.Item(Counter - 2))

@@ -79,7 +79,7 @@ Public Class frmUpdateStudentClassCA
     Private Sub cboSelectClass_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSelectClass.SelectedIndexChanged
         Dim classname As String
 
-        classname = CStr(DBCombo(cboSelectClass))
+        classname = DBCombo(cboSelectClass)
         GetStudentInClass(classname)
     End Sub
 
