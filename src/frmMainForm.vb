@@ -14,8 +14,7 @@ Partial Public Class frmMainForm
         End If
         ' ManageRecords is handed a new form instance on every click, so each opening starts from
         ' a fresh form rather than a default instance.
-        Dim BaseCodeForm As BaseCodeForm = New frmSubject
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmSubject)
         ListEditRecords = Nothing
     End Sub
 
@@ -29,8 +28,7 @@ Partial Public Class frmMainForm
             Exit Sub
         End If
 
-        Dim BaseCodeForm As BaseCodeForm = New frmClasses
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmClasses)
         ListEditRecords = Nothing
     End Sub
     Private Sub mnuHouses_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuHouses.Click
@@ -38,8 +36,7 @@ Partial Public Class frmMainForm
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
-        Dim BaseCodeForm As BaseCodeForm = New frmHouses
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmHouses)
         ListEditRecords = Nothing
     End Sub
     Private Sub mnuSchoolDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuSchoolDetails.Click
@@ -58,8 +55,7 @@ Partial Public Class frmMainForm
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
-        Dim BaseCodeForm As BaseCodeForm = New frmPrograms
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmPrograms)
         ListEditRecords = Nothing
     End Sub
     Private Sub mnuAdmissionYear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAdmissionYear.Click
@@ -67,8 +63,7 @@ Partial Public Class frmMainForm
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
-        Dim BaseCodeForm As BaseCodeForm = New frmEditAdmissionYr
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmEditAdmissionYr)
         ListEditRecords = Nothing
     End Sub
     ''' <summary>
@@ -102,8 +97,7 @@ Partial Public Class frmMainForm
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
-        Dim BaseCodeForm As BaseCodeForm = New frmStaffInfo
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmStaffInfo)
         ListEditRecords = Nothing
     End Sub
 
@@ -112,8 +106,7 @@ Partial Public Class frmMainForm
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
-        Dim BaseCodeForm As BaseCodeForm = New frmStudentInfo
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmStudentInfo)
         ListEditRecords = Nothing
     End Sub
 
@@ -594,8 +587,7 @@ Partial Public Class frmMainForm
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
-        Dim BaseCodeForm As BaseCodeForm = New frmNationality
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmNationality)
         ListEditRecords = Nothing
     End Sub
 
@@ -633,9 +625,7 @@ Partial Public Class frmMainForm
             MsgBox("You are not authorized to perform this task.", MsgBoxStyle.Exclamation, "ElneTec")
             Exit Sub
         End If
-        Dim BaseCodeForm As BaseCodeForm = New frmDepartment
-
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmDepartment)
         ListEditRecords = Nothing
     End Sub
 
@@ -770,8 +760,7 @@ Partial Public Class frmMainForm
     ''' from the toolbar depends only on SecuritySettings hiding the button through OtherStudentInfo.
     ''' </summary>
     Private Sub tsbOtherStudentInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbOtherStudentInfo.Click
-        Dim BaseCodeForm As BaseCodeForm = New frmStudentInfo
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmStudentInfo)
         ListEditRecords = Nothing
     End Sub
 
@@ -780,8 +769,7 @@ Partial Public Class frmMainForm
     ''' tsbOtherStaffInfo.
     ''' </summary>
     Private Sub tsbOtherStaffInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbOtherStaffInfo.Click
-        Dim BaseCodeForm As BaseCodeForm = New frmStaffInfo
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmStaffInfo)
         ListEditRecords = Nothing
     End Sub
 
@@ -790,8 +778,7 @@ Partial Public Class frmMainForm
     ''' same ManageNationality.
     ''' </summary>
     Private Sub tsbNationality_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbNationality.Click
-        Dim BaseCodeForm As BaseCodeForm = New frmNationality
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmNationality)
         ListEditRecords = Nothing
     End Sub
 
@@ -800,8 +787,7 @@ Partial Public Class frmMainForm
     ''' ManageHouse.
     ''' </summary>
     Private Sub tsbHouses_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbHouses.Click
-        Dim BaseCodeForm As BaseCodeForm = New frmHouses
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmHouses)
         ListEditRecords = Nothing
     End Sub
 
@@ -826,9 +812,7 @@ Partial Public Class frmMainForm
     ''' ManageDepartment.
     ''' </summary>
     Private Sub tsbDepartments_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDepartments.Click
-        Dim BaseCodeForm As BaseCodeForm = New frmDepartment
-
-        ListEditRecords.ManageRecords(BaseCodeForm)
+        ListEditRecords.ManageRecords(New frmDepartment)
         ListEditRecords = Nothing
     End Sub
 
