@@ -68,8 +68,7 @@ Public Class frmIncomeExpenditureSummary
                      " AND " & General.DBDate(dtpEndDate.Value) & ")"
             objDataReader = CreateReader(strSQL)
             While objDataReader.Read
-                Dim o As Object = objDataReader("DailyCashCounter")
-                Me.DailyCashCounter = General.DBGetInteger(o)
+                Me.DailyCashCounter = General.DBGetInteger(objDataReader("DailyCashCounter"))
             End While
             objDataReader.Close()
             objDataReader = Nothing

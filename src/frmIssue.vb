@@ -930,8 +930,7 @@ LoadError:
         Dim pcp As New PCPrint
         Try
             pcp.PrinterFont = New Font("Verdana", 8)
-            Dim TextToPrint As String = ""
-            pcp.TextToPrint = TextToPrint
+            pcp.TextToPrint = ""
 
             pcp.Print()
 

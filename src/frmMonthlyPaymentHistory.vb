@@ -645,8 +645,7 @@ Public Class frmMonthlyPaymentHistory
         ''' </summary>
         Public Overrides ReadOnly Property DefaultNewRowValue() As Object
             Get
-                Dim img As Image = My.Resources.add
-                Return img
+                Return My.Resources.add
             End Get
         End Property
     End Class

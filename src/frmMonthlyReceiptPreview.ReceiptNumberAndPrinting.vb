@@ -24,10 +24,9 @@ Partial Public Class frmMonthlyReceiptPreview
             ' With several matching rows the last one read wins. With none, currentValue stays 0
             ' and the UPDATE below matches no rows either.
             While rsBill.Read
-                Dim result As Object = rsBill.Item("amountpaid")
                 ' The stored decimal is kept with its cents, so 120.75 already paid
                 ' plus "30" typed gives 150.75.
-                currentValue = General.DBGetDecimal(result)
+                currentValue = General.DBGetDecimal(rsBill.Item("amountpaid"))
 
             End While
             rsBill.Close()
@@ -71,8 +70,7 @@ Partial Public Class frmMonthlyReceiptPreview
             rs = General.CreateReader(strSQL)
             Do While rs.Read
 
-                Dim result As Object = rs.Item("receiptno")
-                AutomaticID = General.DBGetInteger(result)
+                AutomaticID = General.DBGetInteger(rs.Item("receiptno"))
                 lblReceiptNumber.Text = "SFD" & AutomaticID
                 lblDupReceiptNo.Text = "SFD" & AutomaticID
                 ReceiptNumber = lblReceiptNumber.Text

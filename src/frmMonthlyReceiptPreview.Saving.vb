@@ -411,8 +411,7 @@ Partial Public Class frmMonthlyReceiptPreview
             strSql = "SELECT amountpaid FROM Totalbill where studentid=" & General.DBText(frmRetrieveReceipt.lblStudentID.Text)
             sdr = General.CreateReader(strSql)
             While sdr.Read
-                Dim oCounter As Object = sdr("amountpaid")
-                PreviousPaid = General.DBGetDecimal(oCounter)
+                PreviousPaid = General.DBGetDecimal(sdr("amountpaid"))
             End While
             sdr.Close()
             sdr = Nothing

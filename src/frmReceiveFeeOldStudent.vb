@@ -275,9 +275,7 @@ L0:
         Try
             pc.PrinterFont = New Font("Verdana", 8)
 
-            Dim _Text As String = ""
-
-            pc.TextToPrint = _Text
+            pc.TextToPrint = ""
             pc.Print()
             Return True
         Catch ex As Exception

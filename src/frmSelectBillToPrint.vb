@@ -490,9 +490,7 @@ Public Class frmSelectBillToPrint
                 dr = General.CreateReader(SQL)
                 While dr.Read()
 
-                    Dim byteImage As Object = dr.Item("Image")
-
-                    StudentBillArray(intCounter, 84) = byteImage
+                    StudentBillArray(intCounter, 84) = dr.Item("Image")
 
                 End While
                 dr.Close()

@@ -171,8 +171,7 @@ LocalError:
         Dim SecLevel As Integer
         Dim MyActive As Integer
 
-        Dim compound As Object = SecurityGroup.SelectedItem
-        SecLevel = DirectCast(compound, ValueDescriptionPair).Value
+        SecLevel = DirectCast(SecurityGroup.SelectedItem, ValueDescriptionPair).Value
 
         If RecordActive.Checked = True Then
             MyActive = 1
