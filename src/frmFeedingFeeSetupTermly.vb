@@ -858,13 +858,11 @@ L0:
     End Function
 
     Private Sub lbCheckAll_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lbCheckAll.LinkClicked
-        Dim uncheck As Boolean = True
-        Call UncheckPermission(uncheck)
+        Call UncheckPermission(True)
     End Sub
 
     Private Sub lbkUncheckAll_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lbkUncheckAll.LinkClicked
-        Dim uncheck As Boolean = False
-        Call UncheckPermission(uncheck)
+        Call UncheckPermission(False)
 
     End Sub
     Private Sub UncheckPermission(checkvalue As Boolean)
@@ -883,10 +881,9 @@ L0:
 
         Dim ClassList As String
         Dim rngList As Array
-        Dim uncheck As Boolean = False
         Dim i As Integer
 
-        Call UncheckAllClasses(uncheck)
+        Call UncheckAllClasses(False)
         ' Splitting ",4,7" gives "", "4" and "7". The empty first element is skipped below.
         ClassList = dgvFeedingFee.CurrentRow.Cells("ClassID").Value.ToString
         rngList = ClassList.Split(","c)
@@ -903,10 +900,9 @@ L0:
     End Sub
     Private Sub GetClass()
         Dim sSQL As String
-        Dim uncheck As Boolean = False
         Dim rsClass As SqlDataReader
         Try
-            Call UncheckAllClasses(uncheck)
+            Call UncheckAllClasses(False)
             lsbClass.Items.Clear()
             ' Lists only classes marked isshow='Yes', minus the two excluded IDs. The Items hold
             ' ListItemData, so CheckedItems(i).ToString() gives the name that GetClassID looks up.

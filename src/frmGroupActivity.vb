@@ -16,13 +16,12 @@ Public Class frmGroupActivity
 
     Private Sub GetActivity()
         Dim strActivity As String
-        Dim CheckvalueFalse As Boolean = False
         Dim rsActivity As SqlClient.SqlDataReader
         Dim activityname As String
 
         Try
             'uncheck everything
-            Call UncheckPermission(CheckvalueFalse)
+            Call UncheckPermission(False)
 
             'start cleared
             lsbPermissions.Items.Clear()
@@ -125,12 +124,11 @@ Public Class frmGroupActivity
 
         Dim strSQL As String
         Dim rsData As SqlClient.SqlDataReader
-        Dim ckvalue As Boolean = False
 
         Try
             ' Clear the previous group's checks first so only this group's activities remain
             ' ticked.
-            Call UncheckPermission(ckvalue)
+            Call UncheckPermission(False)
             strSQL = "SELECT ActivityID FROM vwGroupActivity WHERE GroupID=" & General.DBNum(intGroupID) & " ORDER BY FullName"
             rsData = CreateReader(strSQL)
 
@@ -175,8 +173,7 @@ Public Class frmGroupActivity
 
     Private Sub lbCheckAll_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbCheckAll.LinkClicked
 
-        Dim checkvalue As Boolean = True
-        Call UncheckPermission(checkvalue)
+        Call UncheckPermission(True)
 
     End Sub
 
@@ -279,8 +276,7 @@ Public Class frmGroupActivity
 
     Private Sub lbkUncheckAll_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbkUncheckAll.LinkClicked
 
-        Dim checkvalue As Boolean = False
-        Call UncheckPermission(checkvalue)
+        Call UncheckPermission(False)
 
     End Sub
 

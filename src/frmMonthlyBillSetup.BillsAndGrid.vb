@@ -470,12 +470,11 @@ Partial Public Class frmMonthlyBillSetup
     Private Sub GetClass()
         Dim strSQL As String = ""
         Dim MyReader As SqlDataReader
-        Dim checkvalue As Boolean = False
         Dim intLoop As Integer
 
 
         Try
-            UncheckAllClasses(checkvalue)
+            UncheckAllClasses(False)
             lsbClass.Items.Clear()
             strSQL = "SELECT classID,CLASSNAME FROM CLASS WHERE isshow='Yes' AND ClassID <> '233' AND ClassID <> '234' ORDER BY CLASSNAME ASC"
             MyReader = CreateReader(strSQL)

@@ -296,10 +296,9 @@ PROC_ERR:
     Private Sub CheckClasses()
         Dim Classes As String
         Dim Result As System.Array
-        Dim UnCheckAll As Boolean = False
         ' The loop below only sets checks and never clears them, so the classes from a previously
         ' selected fee are reset first.
-        UncheckAllClasses(UnCheckAll)
+        UncheckAllClasses(False)
         Classes = BillSetupDataGridView.CurrentRow.Cells("FormID").Value.ToString
         ' A stored value such as ",3,7" splits into "", "3" and "7". The empty first piece is
         ' skipped below.
@@ -316,9 +315,8 @@ PROC_ERR:
     End Sub
     Private Sub tsbNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbNew.Click
 
-        Dim CheckValue As Boolean = False
         ClearControlContent()
-        UncheckAllClasses(CheckValue)
+        UncheckAllClasses(False)
 
         ' With no fee ID, the next save inserts.
         lblFeeID.Text = ""
@@ -428,15 +426,13 @@ PROC_ERR:
     End Sub
 
     Private Sub lbCheckAll_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbCheckAll.LinkClicked
-        Dim CheckValue As Boolean = True
-        UncheckPermission(CheckValue)
+        UncheckPermission(True)
 
 
     End Sub
 
     Private Sub lbkUncheckAll_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbkUncheckAll.LinkClicked
-        Dim CheckValue As Boolean = False
-        UncheckPermission(CheckValue)
+        UncheckPermission(False)
 
 
     End Sub

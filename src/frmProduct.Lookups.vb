@@ -65,13 +65,12 @@ errHandler:
     ''' </summary>
     Private Sub GetClass()
         Dim SQL As String
-        Dim IsChecked As Boolean = False
         Dim rsR As SqlClient.SqlDataReader = Nothing
 
         Try
             ' Classes are unchecked before the list is cleared, so no checked state carries over
             ' into the reloaded list.
-            UncheckAllClasses(IsChecked)
+            UncheckAllClasses(False)
             lsbClass.Items.Clear()
             SQL = "SELECT classID,CLASSNAME FROM CLASS WHERE isshow='Yes' AND ClassID <> '233' AND ClassID <> '234' AND ISSHOW='Yes' ORDER BY CLASSNAME ASC"
             rsR = CreateReader(SQL)

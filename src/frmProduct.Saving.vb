@@ -312,8 +312,7 @@ Partial Public Class frmProduct
     End Sub
 
     Private Sub CheckVendors()
-        Dim checkvalue As Boolean = False
-        UncheckAllVendors(checkvalue)
+        UncheckAllVendors(False)
         Dim SQL As String
         Dim reader As SqlDataReader
         Dim i As Integer = 1

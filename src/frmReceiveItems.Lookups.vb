@@ -313,13 +313,12 @@ ErrorHandler:
     End Function
 
     Private Sub GetClass()
-        Dim United As Boolean = False
         Dim sSQL As String
         Dim dr As SqlDataReader = Nothing
         Try
 
             ' Done before the list is refilled, so no tick state carries over.
-            UncheckAllClasses(United)
+            UncheckAllClasses(False)
             lsbClass.Items.Clear()
             sSQL = "SELECT classID,CLASSNAME FROM CLASS " _
                         & "WHERE isshow='Yes' AND ClassID <> '233' AND ClassID <> '234' AND ISSHOW='Yes' ORDER BY CLASSNAME ASC"
@@ -346,13 +345,11 @@ ErrorHandler:
     End Sub
 
     Private Sub lbCheckAll_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbCheckAll.LinkClicked
-        Dim United As Boolean = True
-        UncheckClass(United)
+        UncheckClass(True)
     End Sub
 
     Private Sub lbkUncheckAll_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbkUncheckAll.LinkClicked
-        Dim United As Boolean = False
-        UncheckClass(United)
+        UncheckClass(False)
     End Sub
     ''' <summary>
     ''' Passing True ticks every class and False clears every class. Both link labels use this.

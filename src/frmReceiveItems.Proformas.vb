@@ -160,10 +160,9 @@ Partial Public Class frmReceiveItems
     Private Sub CheckClass()
         Dim ClassValue As String
         Dim SplitClass As Array
-        Dim Uncheck As Boolean = False
         ' All classes are unticked first, so only the classes listed for the current row remain
         ' checked.
-        UncheckAllClasses(Uncheck)
+        UncheckAllClasses(False)
         ' CurrentRow and its colClass value must both be set, or ToString throws here. Every row
         ' built in GetOrder leaves colClass unassigned.
         ClassValue = dgvItems.CurrentRow.Cells("colClass").Value.ToString
@@ -197,8 +196,7 @@ Partial Public Class frmReceiveItems
     Private Sub CheckClass(ByVal classid As String)
         Dim ClassValue As String
         Dim SplitClass As Array
-        Dim Uncheck As Boolean = False
-        UncheckAllClasses(Uncheck)
+        UncheckAllClasses(False)
         ' The checked set comes from the given classid, split the same way as in CheckClass().
         ClassValue = classid
 
