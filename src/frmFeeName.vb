@@ -386,10 +386,10 @@ ValidateError:
         Try
             ' If the active control is not a TextBox, the cast throws and the Catch ignores the
             ' click.
-            Dim InArray As TextBox = CType(Me.ActiveControl, TextBox)
-            If InArray IsNot Nothing Then
-                If InArray.CanUndo Then
-                    InArray.Undo()
+            Dim tb As TextBox = CType(Me.ActiveControl, TextBox)
+            If tb IsNot Nothing Then
+                If tb.CanUndo Then
+                    tb.Undo()
                 End If
 
             End If
@@ -401,11 +401,11 @@ ValidateError:
     Private Sub stbRedo_Click(sender As System.Object, e As System.EventArgs) Handles stbRedo.Click
         Dim activeForm As Form = Me.ActiveMdiChild
         Try
-            Dim InArray As TextBox = CType(Me.ActiveControl, TextBox)
-            If InArray IsNot Nothing Then
+            Dim tb As TextBox = CType(Me.ActiveControl, TextBox)
+            If tb IsNot Nothing Then
                 ' A TextBox keeps a single undo step. Undoing again after an Undo
                 ' restores the change that was undone.
-                If InArray.CanUndo Then InArray.Undo()
+                If tb.CanUndo Then tb.Undo()
             End If
         Catch
             Return
@@ -417,11 +417,11 @@ ValidateError:
 
 
         Try
-            Dim InArray As TextBox = CType(Me.ActiveControl, TextBox)
-            If InArray IsNot Nothing Then
-                If InArray.SelectedText <> "" Then
+            Dim tb As TextBox = CType(Me.ActiveControl, TextBox)
+            If tb IsNot Nothing Then
+                If tb.SelectedText <> "" Then
                     'copy selected text to clipboard
-                    InArray.Cut()
+                    tb.Cut()
                 End If
             End If
         Catch
@@ -435,11 +435,11 @@ ValidateError:
 
 
         Try
-            Dim InArray As TextBox = CType(Me.ActiveControl, TextBox)
-            If InArray IsNot Nothing Then
-                If InArray.SelectionLength > 0 Then
+            Dim tb As TextBox = CType(Me.ActiveControl, TextBox)
+            If tb IsNot Nothing Then
+                If tb.SelectionLength > 0 Then
                     ' Only the selected text goes to the clipboard, and the box is left unchanged.
-                    Clipboard.SetDataObject(InArray.SelectedText)
+                    Clipboard.SetDataObject(tb.SelectedText)
                 End If
             End If
         Catch
@@ -451,21 +451,21 @@ ValidateError:
 
     Private Sub stbPaste_Click(sender As System.Object, e As System.EventArgs) Handles stbPaste.Click
         Try
-            Dim InArray As TextBox = CType(Me.ActiveControl, TextBox)
+            Dim tb As TextBox = CType(Me.ActiveControl, TextBox)
             If Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
-                If InArray.SelectionLength > 0 Then
+                If tb.SelectionLength > 0 Then
 
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No Then
 
                         ' Answering No moves the caret past the selection, so the paste inserts
                         ' after it instead of replacing it.
-                        InArray.SelectionStart = InArray.SelectionStart + InArray.SelectionLength
-                        InArray.SelectionLength = 0
+                        tb.SelectionStart = tb.SelectionStart + tb.SelectionLength
+                        tb.SelectionLength = 0
                     End If
                 End If
 
 
-                InArray.Paste()
+                tb.Paste()
             End If
         Catch
             MessageBox.Show("You need to select a Text Box.")

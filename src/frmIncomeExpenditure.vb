@@ -621,9 +621,9 @@ Public Class frmIncomeExpenditure
 
     Private Sub MyPrintDocument_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles MyPrintDocument.PrintPage
         ' Call the DrawDataGridView function to draw the DataGridView.
-        Dim Done As Boolean = MyDataGridViewPrinter.DrawDataGridView(e.Graphics)
+        Dim morePages As Boolean = MyDataGridViewPrinter.DrawDataGridView(e.Graphics)
 
-        If Done = True Then
+        If morePages = True Then
             ' Check whether the current page is the last page and set the
             ' HasMorePages property accordingly
             e.HasMorePages = True

@@ -416,10 +416,10 @@ Public Class frmMonthlyPaymentHistory
         Try
             strSQL = "SELECT ID FROM tblMonthlyFeeReceived WHERE Term=" & DBText(Term) & " AND AcademicYear=" & DBText(AcademicYear) & " AND StudentID=" & DBText(lblStudentID.Text) & " AND BillMonth=" & DBText(BillMonth)
             RdrFeesPaid = CreateReader(strSQL)
-            Dim BooleanValue As Boolean = RdrFeesPaid.HasRows
+            Dim found As Boolean = RdrFeesPaid.HasRows
             RdrFeesPaid.Close()
             RdrFeesPaid = Nothing
-            Return BooleanValue
+            Return found
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim errs As String = ex.Message & vbCrLf & ex.StackTrace & vbCrLf & "Error"

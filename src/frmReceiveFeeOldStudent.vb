@@ -338,25 +338,25 @@ L0:
     Private Sub tsbPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPaste.Click
         Try
 
-            Dim frmSearchDoc As RichTextBox = DirectCast(Me.ActiveControl, RichTextBox)
+            Dim rtb As RichTextBox = DirectCast(Me.ActiveControl, RichTextBox)
 
 
             ' Only text on the clipboard is pasted.
             If Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
                 ' if selection make it a delete and insert
-                If frmSearchDoc.SelectionLength > 0 Then
+                If rtb.SelectionLength > 0 Then
                     ' Answering No moves the caret past the selection, so the paste is inserted
                     ' after it instead of replacing it.
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.No Then
                         ' set selection as current plus new selection
-                        frmSearchDoc.SelectionStart = frmSearchDoc.SelectionStart + frmSearchDoc.SelectionLength
-                        frmSearchDoc.SelectionLength = 0
+                        rtb.SelectionStart = rtb.SelectionStart + rtb.SelectionLength
+                        rtb.SelectionLength = 0
                     End If
 
                 End If
 
                 ' paste now
-                frmSearchDoc.Paste()
+                rtb.Paste()
             End If
 
         Catch

@@ -263,24 +263,24 @@ L0:
             'check table
             strSQL = "SELECT Stu_ParentID FROM tblFather WHERE Stu_ParentID=" & DBText(ParentID)
             dr = CreateReader(strSQL)
-            Dim test As Boolean = dr.HasRows
+            Dim hasFather As Boolean = dr.HasRows
             dr.Close()
             dr = Nothing
 
             strSQL = "SELECT Stu_ParentID FROM tblMother WHERE Stu_ParentID=" & DBText(ParentID)
             dr = CreateReader(strSQL)
-            Dim test1 As Boolean = dr.HasRows
+            Dim hasMother As Boolean = dr.HasRows
             dr.Close()
             dr = Nothing
 
             strSQL = "SELECT Stu_ParentID FROM vwStudentGuardian WHERE Stu_ParentID=" & DBText(ParentID)
             dr = CreateReader(strSQL)
-            Dim test2 As Boolean = dr.HasRows
+            Dim hasGuardian As Boolean = dr.HasRows
             dr.Close()
             dr = Nothing
 
             'get ParentName
-            If test = True Then
+            If hasFather = True Then
                 strSQL = "SELECT F_Title,FatherFirstName,FatherLastName,F_PostalAddress FROM tblFather WHERE Stu_ParentID=" & DBText(ParentID)
                 dr = CreateReader(strSQL)
                 While dr.Read
@@ -289,7 +289,7 @@ L0:
                 End While
                 dr.Close()
                 dr = Nothing
-            ElseIf test1 = True Then
+            ElseIf hasMother = True Then
                 strSQL = "SELECT M_Title,MotherFirstName,MotherLastName,M_PostalAddress FROM tblMother WHERE Stu_ParentID=" & DBText(ParentID)
                 dr = CreateReader(strSQL)
                 While dr.Read

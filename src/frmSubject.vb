@@ -510,20 +510,20 @@ ValidateFormDataErr:
         Try
             ' A non-TextBox active control fails here and shows the Catch message; a clipboard
             ' without text does nothing.
-            Dim zzpaste As TextBox = Me.ActiveControl
+            Dim tb As TextBox = Me.ActiveControl
             Dim zIData As IDataObject = Clipboard.GetDataObject()
 
             If zIData.GetDataPresent(DataFormats.Text) Then
-                If zzpaste.SelectionLength > 0 Then
+                If tb.SelectionLength > 0 Then
                     ' Answering No moves SelectionStart to the end of the old selection before
                     ' pasting; Yes pastes over the selection.
-                    Dim zpos As Boolean = MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No
-                    If zpos = True Then
-                        zzpaste.SelectionStart = zzpaste.SelectionStart + zzpaste.SelectionLength
-                        zzpaste.SelectionLength = 0
+                    Dim keepSelection As Boolean = MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = DialogResult.No
+                    If keepSelection = True Then
+                        tb.SelectionStart = tb.SelectionStart + tb.SelectionLength
+                        tb.SelectionLength = 0
                     End If
                 End If
-                zzpaste.Paste()
+                tb.Paste()
             End If
         Catch
             MessageBox.Show("You need to select a Text Box.")
