@@ -65,7 +65,7 @@ Public Class frmIssuedStockLeft
 
     End Sub
 
-    Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub LoadIssuedItems(sender As Object, e As EventArgs) Handles MyBase.Load
         ' GetIssuedItem only appends rows, so the grid is cleared first to avoid duplicates.
         ClearDataGridViewContent()
         GetIssuedItem()

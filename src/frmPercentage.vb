@@ -7,7 +7,7 @@ Public Class frmPercentage
     Dim UpdatePending As Boolean = False
     Private GradeAutoComplete As New AutoCompleteStringCollection()
     Private MyDataGridViewPrinter As DataGridViewPrinter
-    Private Sub CreateAcademicYear_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPercentage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = Theme
         GetPercentage()

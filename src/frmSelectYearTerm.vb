@@ -123,7 +123,7 @@ Public Class frmSelectYearTerm
     ''' or OldStudentInformation for a past student). The year list is made distinct and sorted in
     ''' ascending order.
     ''' </summary>
-    Private Sub selectclass_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSelectYearTerm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = Theme
         On Error GoTo L0

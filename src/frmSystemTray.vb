@@ -246,7 +246,7 @@ Partial Public Class frmSystemTray
 
 #End Region
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSystemTray_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' A #-prefixed table lives only in the SQL Server session that created it and is visible
         ' to that connection only.
         Me.CreateTempTable()
