@@ -473,7 +473,7 @@ ValidateError:
         End Try
     End Sub
 
-    Private Sub frmReceiptDescription_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFeeName_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = Theme
     End Sub

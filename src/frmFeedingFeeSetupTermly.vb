@@ -16,7 +16,7 @@ Public Class frmFeedingFeeSetupTermly
     Dim Term2 As Boolean
     Dim Term3 As Boolean
     Dim Ghanaian As Integer
-    Private Sub frmBusFeeSetup_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmFeedingFeeSetupTermly_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         ' Clears the edit state so the next time the form opens, Save starts in insert mode.
         lblFeeID.Text = ""
@@ -346,7 +346,7 @@ Public Class frmFeedingFeeSetupTermly
             SendEmail(body)
         End Try
     End Sub
-    Private Sub frmBusFeeSetup_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmFeedingFeeSetupTermly_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         Icon = My.Resources.elnetec
         BackColor = Theme

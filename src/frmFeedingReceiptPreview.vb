@@ -133,7 +133,7 @@ Public Class frmFeedingReceiptPreview
         Return plainText
     End Function
 
-    Private Sub frmReceiptPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFeedingReceiptPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GetSMSDetails()
         ' This runs before the Tag check, so the shared counter in receipt is advanced on every
         ' load of this form. GetAutomaticReceiptID reads the stored number and UpdateReceiptNo

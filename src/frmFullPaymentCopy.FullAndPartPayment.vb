@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 Partial Public Class frmFullPaymentCopy
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmFullPayment_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFullPaymentCopy_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Icon = My.Resources.elnetec
         Me.BackColor = My.Settings.ColorSetting

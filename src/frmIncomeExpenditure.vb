@@ -22,7 +22,7 @@ Public Class frmIncomeExpenditure
     ''' The combo is filled first, so its text is still empty and the first listing covers all
     ''' income and all expenses.
     ''' </summary>
-    Private Sub frmCashBook_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmIncomeExpenditure_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = General.Theme
         GetIncomeType()

@@ -13,7 +13,7 @@ Public Class frmIncomeExpenditureSummary
     Private TotalExpenditure, TotalRevenue As Decimal
     Private blnIncomeFailed As Boolean
 
-    Private Sub frmCashBook_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmIncomeExpenditureSummary_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Icon = My.Resources.elnetec
         Me.BackColor = General.Theme

@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 Imports System.Data.SqlClient
 Public Class frmIndustry
     Dim el As ErrorLogger = New ErrorLogger
-    Private Sub frmItemCategory_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmIndustry_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = General.Theme
         GetData()

@@ -457,7 +457,7 @@ DbErrorHandler:
         End Try
     End Sub
 
-    Private Sub frmAdmissionYear_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmInterest_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = Theme
 

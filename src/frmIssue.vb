@@ -16,7 +16,7 @@ Public Class frmIssue
 
     Dim el As New ErrorLogger
 
-    Private Sub Sales_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmIssue_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' KeyPreview is on, so F1 reaches the form even when a child control has focus.
         If (e.KeyCode = Keys.F1) Then
             Call General.OnlineHelp(Me, "selling_a_product.htm")
@@ -70,7 +70,7 @@ Public Class frmIssue
     ''' GetUnits must run before cboUoM.SelectedIndex = 0, because setting index 0 on an empty list
     ''' throws. GetIcons runs after the designer columns exist so that the icon columns land last.
     ''' </summary>
-    Private Sub Sales_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmIssue_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call ClearControlContent()
         Me.Icon = My.Resources.elnetec
         dgvIssues.AllowUserToAddRows = False

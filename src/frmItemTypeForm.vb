@@ -1,7 +1,7 @@
 Option Compare Text
 
 Public Class frmItemTypeForm
-    Private Sub frmItemType_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmItemTypeForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         GetCategory()
         ' Any Tag other than "Add" opens the form in edit mode. Option Compare Text makes this
         ' match case-insensitive.

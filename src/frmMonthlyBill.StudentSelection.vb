@@ -75,7 +75,7 @@ Partial Public Class frmMonthlyBill
             If Not rd Is Nothing Then rd.Close() : rd = Nothing
         End Try
     End Sub
-    Private Sub Bill_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frmMonthlyBill_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         GetIcons()
         GetNationality()
         Me.Icon = My.Resources.elnetec

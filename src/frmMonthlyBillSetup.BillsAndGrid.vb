@@ -264,7 +264,7 @@ Partial Public Class frmMonthlyBillSetup
         End Try
     End Sub
 
-    Private Sub BillSetup_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frmMonthlyBillSetup_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         'This forms is for setting up monthly bills
         Icon = My.Resources.elnetec
         GetAcademicYear()

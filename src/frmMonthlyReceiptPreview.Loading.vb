@@ -166,7 +166,7 @@ Partial Public Class frmMonthlyReceiptPreview
     ''' The font is set first, then the SMS settings, receipt number and school details are loaded,
     ''' and only then are the receipt fields filled.
     ''' </summary>
-    Private Sub frmReceiptPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMonthlyReceiptPreview_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Font = My.Settings.SystemFont
         Call ChangeFontName(Me, My.Settings.SystemFont)
 

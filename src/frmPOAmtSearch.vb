@@ -6,7 +6,7 @@ Imports System.Data.SqlClient
 Public Class frmPOAmtSearch
     Private el As ErrorLogger
 
-    Private Sub frmExpenseSearch_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPOAmtSearch_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Icon = My.Resources.elnetec
         BackColor = Theme
 

@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 Public Class frmPOSearchOrderNo
     Dim el As ErrorLogger
 
-    Private Sub frmExpenseSearchVoucher_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPOSearchOrderNo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = General.Theme
         GetSupplier()

@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 Public Class frmPOSearchSupplier
     Dim el As ErrorLogger
-    Private Sub frmExpenseSearch_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmPOSearchSupplier_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = General.Theme
         ' Clears the comparison items added in the designer so the list holds suppliers only.

@@ -31,7 +31,7 @@ Public Class frmPrintMonthlyBill
     ''' <summary>
     ''' ArrayCount must run before any bill is loaded, because it sizes both arrays.
     ''' </summary>
-    Private Sub frmSelectBillToPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrintMonthlyBill_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = Theme
         GetAcademicYear() 'populate list of academic years

@@ -10,7 +10,7 @@ Public Class frmPrintProgressReport
     Dim el As New ErrorLogger
     Dim reportFailed As Boolean = False
     Dim ScoreArray(0, 24)
-    Private Sub frmSelectReportToPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrintProgressReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = Theme
         GetAcademicYear()

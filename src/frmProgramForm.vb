@@ -11,7 +11,7 @@ Public Class frmProgramForm
 
     End Sub
 
-    Private Sub frmcurrencyForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmProgramForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.BackColor = General.Theme
         ClearControls()
     End Sub

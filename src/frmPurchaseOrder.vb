@@ -18,7 +18,7 @@ Public Class frmPurchaseOrder
     Dim decTotalSale As Decimal
 
 
-    Private Sub Sales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPurchaseOrder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ClearComboBoxes()
 

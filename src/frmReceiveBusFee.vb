@@ -17,7 +17,7 @@ Public Class frmReceiveBusFee
 
 #Region " EVENT PROCEDURES "
 
-    Private Sub Receipt_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmReceiveBusFee_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = My.Settings.ColorSetting
         ' The form is cleared before the lookup lists are filled, so it opens with empty entry

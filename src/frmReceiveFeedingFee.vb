@@ -11,7 +11,7 @@ Public Class frmReceiveFeedingFee
     'stores the currently sorting column header
     Private m_SortingColumn As ColumnHeader
 
-    Private Sub Receipt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmReceiveFeedingFee_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = My.Settings.ColorSetting
         ' The form is cleared before the classes load, so it opens with no pupil shown.

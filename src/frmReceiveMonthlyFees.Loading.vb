@@ -4,7 +4,7 @@ Imports DataGridViewAutoFilter
 Partial Public Class frmReceiveMonthlyFees
     Inherits System.Windows.Forms.Form
 
-    Private Sub Receipt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmReceiveMonthlyFees_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = My.Settings.ColorSetting
         ClearControlsOnForm()

@@ -467,7 +467,7 @@ LocalErr:
         End Try
     End Sub
 
-    Private Sub frmAdmissionYear_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmRemarks_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Icon = My.Resources.elnetec
         Me.BackColor = General.Theme
     End Sub

@@ -82,7 +82,7 @@ Public Class frmReportFeedingFeeTermly
 
     End Sub
 
-    Private Sub frmReportFeedingFee_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmReportFeedingFeeTermly_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = Theme
         ' The end date can't be set after today.

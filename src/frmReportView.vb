@@ -87,7 +87,7 @@ Public Class frmReportView
     Private upper19 As Decimal
     Private upper20 As Decimal
 
-    Private Sub frmCAPartialView_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmReportView_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.BackColor = General.Theme
         GetAcademicYear()
         GetCAPercentage()

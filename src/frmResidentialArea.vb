@@ -392,7 +392,7 @@ HandleErr:
         End Try
     End Sub
 
-    Private Sub frmNationality_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmResidentialArea_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = General.Theme
         ' This clears only text boxes that are direct children of the form.

@@ -15,7 +15,7 @@ Public Class frmRetrieveReceipt
     Dim el As New ErrorLogger
     Dim OldAccount As Decimal
     Dim Term As String
-    Private Sub Receipt_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub frmRetrieveReceipt_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.elnetec
         ' The form takes the shared Theme colour instead of the designer's background.
         Me.BackColor = Theme

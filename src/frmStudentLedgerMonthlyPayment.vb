@@ -9,7 +9,7 @@ Public Class frmStudentLedgerMonthlyPayment
     Dim TotalDebit, TotalCredit As String
     Dim transparentImage As Bitmap
 
-    Private Sub frmStudentGeneralLedger_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmStudentLedgerMonthlyPayment_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Icon = My.Resources.elnetec
         Me.BackColor = Theme
         BackColor = Theme

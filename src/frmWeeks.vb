@@ -482,7 +482,7 @@ ValidateError:
     End Sub
 
 
-    Private Sub frmNationality_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmWeeks_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Icon = My.Resources.elnetec
         BackColor = General.Theme
         ClearControls()
