@@ -591,7 +591,7 @@ Public Class frmFeedingFee
     End Sub
 #End Region
 
-    Private Sub dgvGeneralLedger_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFees.CellEndEdit
+    Private Sub dgvFees_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFees.CellEndEdit
 
         If dgvFees.CurrentCell.ColumnIndex <> 0 Then
             If dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colWeek").Value IsNot Nothing Then

@@ -629,7 +629,7 @@ L0:
         End Try
     End Function
 
-    Private Sub dgvBusFee_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvFeedingFee.CellClick
+    Private Sub dgvFeedingFee_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvFeedingFee.CellClick
         ' Loads the clicked row into the edit area. Setting lblFeeID puts Save into update mode,
         ' and CheckClasses re-ticks the classes stored with the fee.
         If dgvFeedingFee.CurrentRow.Cells("id").Value.ToString <> "" Then
@@ -716,7 +716,7 @@ L0:
             SendEmail(body)
         End Try
     End Sub
-    Private Sub dgvBusFee_RowHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvFeedingFee.RowHeaderMouseClick
+    Private Sub dgvFeedingFee_RowHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgvFeedingFee.RowHeaderMouseClick
         lblFeeID.Text = dgvFeedingFee.CurrentRow.Cells("id").Value.ToString
         Delete.Enabled = True
         ' Unlike CellClick, this clears the class ticks and does not re-tick them from the row.

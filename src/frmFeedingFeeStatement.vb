@@ -36,7 +36,7 @@ Public Class frmFeedingFeeStatement
         End Try
     End Sub
 
-    Private Sub cboBus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboClass.SelectedIndexChanged
+    Private Sub cboClass_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboClass.SelectedIndexChanged
         GetFeeDetails()
     End Sub
     Private Sub GetFeeDetails()

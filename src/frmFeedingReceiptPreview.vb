@@ -229,7 +229,7 @@ Public Class frmFeedingReceiptPreview
         End Try
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' The payment and bill update must succeed before anything is captured, texted or printed.
         ' On failure nothing is sent and the form closes.
         If SaveFormData() = True Then

@@ -162,7 +162,7 @@ ErrorHandler:
         End If
     End Sub
 
-    Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSubjectID.KeyDown
+    Private Sub txtSubjectID_KeyDown(sender As Object, e As KeyEventArgs) Handles txtSubjectID.KeyDown
 
     End Sub
 End Class

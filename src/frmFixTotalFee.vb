@@ -286,7 +286,7 @@ Public Class frmFixTotalFee
         End If
     End Sub
 
-    Private Sub cboSelectClass_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboClass.SelectedIndexChanged
+    Private Sub cboClass_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cboClass.SelectedIndexChanged
         GetStudentInClass(DBCombo(cboClass))
     End Sub
 

@@ -46,7 +46,7 @@ Public Class frmIndustry
         End Try
     End Sub
 
-    Private Sub DataGridView1_CellContentDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvItemCategory.CellContentDoubleClick
+    Private Sub dgvItemCategory_CellContentDoubleClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvItemCategory.CellContentDoubleClick
         ' The dialog takes the ID from lblID and its mode from Tag, so set both before ShowDialog;
         ' the reload runs after the modal dialog closes.
         frmIndustryForm.lblID.Text = CStr(dgvItemCategory.CurrentRow.Cells(0).Value)

@@ -625,7 +625,7 @@ LoadError:
         End If
         Return Text
     End Function
-    Private Sub dgvProductSales_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvIssues.CellClick
+    Private Sub dgvIssues_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvIssues.CellClick
         ''handles editing
         If dgvIssues.RowCount <> 0 Then
             If dgvIssues.CurrentRow.Cells("colItemCodeID").Value.ToString <> String.Empty Then
@@ -997,7 +997,7 @@ LoadError:
             MsgBox("Select Items to sell", MsgBoxStyle.Information, "ElneTec")
         End If
     End Sub
-    Private Sub rtbSearchString_KeyDown(sender As Object, e As KeyEventArgs) Handles txtReqNo.KeyDown
+    Private Sub txtReqNo_KeyDown(sender As Object, e As KeyEventArgs) Handles txtReqNo.KeyDown
         If e.KeyCode = Keys.Enter Then
             Call GetItems(txtReqNo.Text)
         End If
@@ -1005,7 +1005,7 @@ LoadError:
     Private Sub btnSearchID_Click(sender As Object, e As EventArgs) Handles btnSearchID.Click
         Call GetItems(txtReqNo.Text)
     End Sub
-    Private Sub rtbSearchString_TextChanged(sender As Object, e As EventArgs) Handles txtReqNo.TextChanged
+    Private Sub txtReqNo_TextChanged(sender As Object, e As EventArgs) Handles txtReqNo.TextChanged
     End Sub
     Private Sub lsbItems_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lsbItems.SelectedIndexChanged
         btnNext.Enabled = True

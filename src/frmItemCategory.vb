@@ -55,7 +55,7 @@ Public Class frmItemCategory
         End Try
     End Sub
 
-    Private Sub DataGridView1_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvItemCategory.CellContentDoubleClick
+    Private Sub dgvItemCategory_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvItemCategory.CellContentDoubleClick
         frmCategoryForm.lblID.Text = dgvItemCategory.CurrentRow.Cells(0).Value
         frmCategoryForm.Tag = "edit"
         ' ShowDialog blocks until the dialog closes, so the reload below sees its changes.

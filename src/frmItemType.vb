@@ -11,7 +11,7 @@ Public Class frmItemType
         GetCategoryType()
     End Sub
 
-    Private Sub DataGridView1_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvType.CellContentDoubleClick
+    Private Sub dgvType_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvType.CellContentDoubleClick
         ' Option Compare Text makes this column-name check case-insensitive.
         ' The edit dialog for colID is opened by dgvType_CellDoubleClick, which also fires here.
         If dgvType.Columns(e.ColumnIndex).Name = "colID" Then

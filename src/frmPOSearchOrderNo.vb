@@ -11,7 +11,7 @@ Public Class frmPOSearchOrderNo
         GetSupplier()
     End Sub
 
-    Private Sub btnSearchAmount_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
+    Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
 
         ' Close runs only after validation, so the label reads SearchAmount only when an order
         ' number was entered.

@@ -506,7 +506,7 @@ L0:
     End Sub
 
 
-    Private Sub dgvProduct_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvItems.CellClick
+    Private Sub dgvItems_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvItems.CellClick
 
         'this code handles the event when a row is selected to either be deleted or updated.
         'the first step is to clear all controls this is to ensure that no data from the previous 

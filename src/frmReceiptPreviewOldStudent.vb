@@ -155,7 +155,7 @@ Public Class frmReceiptPreviewOldStudent
     ''' The order matters: save first, then capture, then print. Nothing is printed unless
     ''' SaveFormData returns True, and the form closes either way.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
+    Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         If SaveFormData() Then
             ' The buttons are hidden before the capture so the image copied from the screen leaves
             ' them out. They are shown again once printing has been started.

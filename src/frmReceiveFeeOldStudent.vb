@@ -541,7 +541,7 @@ L0:
         End If
     End Sub
 
-    Private Sub chkAmount_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCheque.CheckedChanged
+    Private Sub chkCheque_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCheque.CheckedChanged
         If chkCheque.Checked = True Then
             rtbCheckAmount.Enabled = True
             rtbChequeNo.Enabled = True

@@ -160,7 +160,7 @@ ErrorHandler:
 
     End Function
 
-    Private Sub cboItemCode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboItem.SelectedIndexChanged
+    Private Sub cboItem_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboItem.SelectedIndexChanged
         GetItemCode()
         ' GetItemCode must run first because GetClassItem reads the code it writes into
         ' txtItemCode.

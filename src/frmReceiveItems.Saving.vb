@@ -621,7 +621,7 @@ err_handler:
         General.ExecuteSQL(strsql)
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
+    Private Sub btnRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefresh.Click
         ClearForm()
     End Sub
 

@@ -93,7 +93,7 @@ Partial Public Class frmReceiveMonthlyFees
             End If
         End If
     End Sub
-    Private Sub dgvGeneralLedger_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvFee.DataError
+    Private Sub dgvFee_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvFee.DataError
         ' Only formatting and preferred-size errors are suppressed; other data errors still throw.
         If (e.Context = DataGridViewDataErrorContexts.Formatting) Or (e.Context = DataGridViewDataErrorContexts.PreferredSize) Then
             e.ThrowException = False

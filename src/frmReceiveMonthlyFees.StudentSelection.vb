@@ -772,7 +772,7 @@ Partial Public Class frmReceiveMonthlyFees
     ''' Unchecking disables and empties all cheque fields, so rechecking starts blank.
     ''' ClearControlsOnForm unchecks the box, which runs this handler when it was checked.
     ''' </summary>
-    Private Sub chkAmount_CheckedChanged(sender As Object, e As EventArgs) Handles chkCheque.CheckedChanged
+    Private Sub chkCheque_CheckedChanged(sender As Object, e As EventArgs) Handles chkCheque.CheckedChanged
         If chkCheque.Checked = True Then
             rtbCheckAmount.Enabled = True
             rtbChequeNo.Enabled = True

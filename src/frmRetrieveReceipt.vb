@@ -25,7 +25,7 @@ Public Class frmRetrieveReceipt
         txtCash.Text = "Cash"
     End Sub
 
-    Private Sub lsbStudent_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lsbReceipts.SelectedIndexChanged
+    Private Sub lsbReceipts_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles lsbReceipts.SelectedIndexChanged
         Dim Items As ListView.SelectedListViewItemCollection = lsbReceipts.SelectedItems
         Dim lvItem As ListViewItem
         Dim ReceiptNo As String

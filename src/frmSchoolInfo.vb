@@ -311,7 +311,7 @@ CreateError:
 
     End Function
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnChangePix.Click
+    Private Sub btnChangePix_Click(sender As Object, e As EventArgs) Handles btnChangePix.Click
 
         With ofdSelectPhoto
             .Filter = "All Files|*.*|Bitmaps|*.bmp|GIFs|*.gif|JPEGs|*.jpg"

@@ -132,7 +132,7 @@ Public Class frmShipping
             End If
         End If
     End Sub
-    Private Sub DataGridView1_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles dgvItems.EditingControlShowing
+    Private Sub dgvItems_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles dgvItems.EditingControlShowing
         Try
             If dgvItems.CurrentCell.ColumnIndex = 1 Then
                 If TypeOf e.Control Is TextBox Then
@@ -327,7 +327,7 @@ L0:
     ''' ActiveTab follows the tab index: 0 is the receive tab, 1 the issue tab. When the index stays
     ''' at 0 at load, ActiveTab keeps its start value of 0, which matches.
     ''' </summary>
-    Private Sub tabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tacReceiveShip.SelectedIndexChanged
+    Private Sub tacReceiveShip_SelectedIndexChanged(sender As Object, e As EventArgs) Handles tacReceiveShip.SelectedIndexChanged
         ActiveTab = tacReceiveShip.SelectedIndex
     End Sub
 

@@ -442,7 +442,7 @@ Public Class frmTransportationFee
     End Sub
 #End Region
 #Region "DataGrid Functions"
-    Private Sub dgvGeneralLedger_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFees.CellEndEdit
+    Private Sub dgvFees_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvFees.CellEndEdit
 
         If dgvFees.CurrentCell.ColumnIndex <> 0 Then
             If dgvFees.Rows(dgvFees.CurrentRow.Index).Cells("colWeek").Value IsNot Nothing Then
