@@ -13,7 +13,7 @@ Partial Public Class frmMainForm
 
     End Sub
 
-    Private Sub mnuAttitude_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAttitude.Click
+    Private Sub mnuAttitude_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAttitude.Click
         ' The form passed in is built here with New, so each call works with a fresh frmAttitude
         ' instead of a shared one.
         Call ListEditRecords.ManageRecords(New frmAttitude)
@@ -74,7 +74,7 @@ Partial Public Class frmMainForm
         frmClassInventoryRecords.Show()
     End Sub
 
-    Private Sub frmStaffList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStaffList.Click
+    Private Sub mnuStaffList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuStaffList.Click
         frmStaffList.Show()
 
     End Sub

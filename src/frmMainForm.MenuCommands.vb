@@ -57,11 +57,7 @@ Partial Public Class frmMainForm
         My.Forms.ListEditRecords = Nothing
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause, not the method name, decides the trigger: this runs when tsbClassReport
-    ''' is clicked.
-    ''' </summary>
-    Private Sub tsbRefund_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClassReport.Click
+    Private Sub tsbClassReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClassReport.Click
         frmClassTestReport.Show()
     End Sub
 
@@ -128,11 +124,11 @@ Partial Public Class frmMainForm
     End Sub
 
 
-    Private Sub ShippmentToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles mnuReceivedItems.Click
+    Private Sub mnuReceivedItems_Click(sender As System.Object, e As System.EventArgs) Handles mnuReceivedItems.Click
         frmReceiveReport.Show()
     End Sub
 
-    Private Sub ProductCategoryToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles mnuIssuedItems.Click
+    Private Sub mnuIssuedItems_Click(sender As System.Object, e As System.EventArgs) Handles mnuIssuedItems.Click
         frmIssueReport.Show()
     End Sub
 
@@ -262,10 +258,7 @@ Partial Public Class frmMainForm
         frmMoveCA.Show()
     End Sub
 
-    ''' <summary>
-    ''' Wired to mnuAttendance despite the method name.
-    ''' </summary>
-    Private Sub mnuAttitude_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAttendance.Click
+    Private Sub mnuAttendance_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuAttendance.Click
         frmTotalAttendance.Show()
     End Sub
 

@@ -429,7 +429,7 @@ Partial Public Class frmMainForm
         frmReportFeedingFeeTermly.Show()
     End Sub
 
-    Private Sub MonthlyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles munTransportTermly.Click
+    Private Sub munTransportTermly_Click(sender As Object, e As EventArgs) Handles munTransportTermly.Click
         ' This handler and the one above differ only in the Tag string given to the shared termly
         ' form.
         frmReportFeedingFeeTermly.Tag = "transport"

@@ -547,7 +547,7 @@ Partial Public Class frmMainForm
         Expenses.Show()
     End Sub
 
-    Private Sub mnuExpenditureEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewExpenditure.Click
+    Private Sub mnuViewExpenditure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuViewExpenditure.Click
         frmExpenditureReport.Show()
     End Sub
 
@@ -600,7 +600,7 @@ Partial Public Class frmMainForm
         frmExchangeRate.ShowDialog()
     End Sub
 
-    Private Sub RedlToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCummulative.Click
+    Private Sub mnuCummulative_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuCummulative.Click
         CummulativeRecordStudents.Show()
     End Sub
 
@@ -703,7 +703,7 @@ Partial Public Class frmMainForm
         SelectCAOptions.ShowDialog()
     End Sub
 
-    Private Sub frmCummulative_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCummulative.Click
+    Private Sub tsbCummulative_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCummulative.Click
         CummulativeRecordStudents.Show()
     End Sub
 
@@ -727,11 +727,7 @@ Partial Public Class frmMainForm
         frmStudentGeneralLedger.Show()
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is wired to tsbExpenses and opens the expenses screen. The
-    ''' receipt button is handled by tsbReceipt_Click_1.
-    ''' </summary>
-    Private Sub tsbReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExpenses.Click
+    Private Sub tsbExpenses_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExpenses.Click
         Expenses.Show()
     End Sub
 
@@ -739,7 +735,7 @@ Partial Public Class frmMainForm
         frmAllStudent.Show()
     End Sub
 
-    Private Sub tsbReceipt_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbReceipt.Click
+    Private Sub tsbReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbReceipt.Click
         Receipt.Show()
     End Sub
 
