@@ -720,10 +720,9 @@ Partial Public Class frmUpdateDB
     End Sub
 
     ''' <summary>
-    ''' This method creates tblOldStudentConduct, not a table named after the method. Unlike
-    ''' tblConduct, that table has an attendance column and a primary key on att_ID.
+    ''' Unlike tblConduct, this table has an attendance column and a primary key on att_ID.
     ''' </summary>
-    Sub tblOldattendance()
+    Sub tblOldStudentConduct()
 
         Dim Sqlstring As String
         Sqlstring = "IF NOT EXISTS (SELECT * " & _

@@ -151,7 +151,7 @@ Partial Public Class frmUpdateDB
             tblTotalAttendance()
             tblPrintFeeSummary()
             tblCreditType()
-            tblOldattendance()
+            tblOldStudentConduct()
             tblStudentCredit()
             AltertblStudentBill()
             AltertblBillsMerge()
