@@ -273,7 +273,7 @@ Partial Public Class frmMainForm
         If SecurityProfile(LibrarySecurity.ManagePromotion) = False Then
             mnuPromote.Visible = False
         End If
-        ' ManageUsers hides only mnuSysUsers here. It is also the index most click handlers check
+        ' ManageUsers hides only mnuSysUsers here. It is also the right most click handlers check
         ' before opening their screen, so a user without ManageUsers still sees those items but gets the
         ' not-authorized message.
         If SecurityProfile(LibrarySecurity.ManageUsers) = False Then
