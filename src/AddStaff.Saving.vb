@@ -186,7 +186,7 @@ Partial Public Class AddStaff
 
         Dim insSQL As String
         insSQL = "INSERT INTO oldstaff " & _
-            "(firstname,middlename,lastname,datebirth,dateemployed,sex,department,maritalstatus,staffID,position,qualifications,phone,postaladdress,email,image,salary) " & _
+            "(firstname,middlename,lastname,datebirth,dateemployed,sex,department,physicaladdress,maritalstatus,staffID,position,qualifications,phone,postaladdress,email,image,salary) " & _
             "VALUES (" & _
             General.DBText(txtFirstname.Text) & "," & _
             General.DBText(txtMiddleName.Text) & "," & _
@@ -196,7 +196,7 @@ Partial Public Class AddStaff
             General.DBNum(cboSex.SelectedIndex) & "," & _
             General.DBCombo(cboDepartment) & "," & _
             General.DBText(txtResidentialAddress.Text) & "," & _
-            General.DBCombo(cboMaritalStatus) & "," & _
+            General.DBNum(cboMaritalStatus.SelectedIndex) & "," & _
             General.DBText(txtStaff_ID.Text) & "," & _
             General.DBText(txtPosition.Text) & "," & _
             General.DBText(rtbQualification.Text) & "," & _
