@@ -205,6 +205,7 @@ Err_Renamed:
             ExecuteSQL(strQuery)
         End If
 
+        TransactionCommit()
         Me.Cursor = Cursors.Default
         Return True
 
