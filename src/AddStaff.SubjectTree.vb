@@ -151,9 +151,9 @@ Err_Renamed:
         Me.Cursor = Cursors.WaitCursor
         strQuery = "UPDATE staff SET firstname = " & DBText(txtFirstname.Text) & ",middlename = " _
                               & DBText(txtMiddleName.Text) & ",lastname = " & DBText(txtLastName.Text) _
-                              & ",sex = " & DBText(cboSex.Text) & ",maritalstatus = " & DBText(cboMaritalStatus.Text) _
+                              & ",sex = " & DBNum(cboSex.SelectedIndex) & ",maritalstatus = " & DBNum(CStr(cboMaritalStatus.SelectedIndex)) _
                               & ",datebirth = " & DBDate(dtpDOB.Text) & ",dateemployed = " & DBDate(dtpDOE.Text) _
-                              & ",department = " & DBText(cboDepartment.Text) & ",physicaladdress = " & DBText(txtResidentialAddress.Text) _
+                              & ",department = " & DBCombo(cboDepartment) & ",physicaladdress = " & DBText(txtResidentialAddress.Text) _
                               & ",postaladdress = " & DBText(txtPostalAddress.Text) & ",image = " & DBText(txtFilePath.Text) _
                               & ",salary = " & DBText(txtSalary.Text) & ",email = " & DBText(txtEmail.Text) & ",position = " _
                               & DBText(txtPosition.Text) & ",phone = " & DBText(txtPhone.Text) _
