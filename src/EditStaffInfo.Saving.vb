@@ -20,7 +20,7 @@ Partial Public Class EditStaffInfo
             Dim StaffCommandInsert As New SqlCommand("INSERT INTO staff " & _
                                         "(firstname,middlename,lastname,sex,maritalstatus,datebirth,dateemployed,department,physicaladdress,postaladdress,salary,email,position,phone,qualifications,staffID) " & _
                                         " VALUES " & _
-                                        "(@txtFirstname,@txtMiddleName,@txtLastName,@cboSex,@cboMaritalStatus,@dtpDOB,@dtpDOE,@cboDepartment,@txtResidentialAddress,@txtPostalAddress,@txtSalary,@txtEmail,@txtPosition,@rtbQualification,@txtStaff_ID)", cnSQLConnect)
+                                        "(@txtFirstname,@txtMiddleName,@txtLastName,@cboSex,@cboMaritalStatus,@dtpDOB,@dtpDOE,@cboDepartment,@txtResidentialAddress,@txtPostalAddress,@txtSalary,@txtEmail,@txtPosition,@txtPhone,@rtbQualification,@txtStaff_ID)", cnSQLConnect)
 
             Dim param0000 As New SqlParameter("@txtFirstname", SqlDbType.VarChar, 4000)
             param0000.Value = txtFirstname.Text
@@ -43,7 +43,7 @@ Partial Public Class EditStaffInfo
             StaffCommandInsert.Parameters.Add(param0004)
 
             Dim param0005 As New SqlParameter("@cboSex", SqlDbType.Int)
-            param0005.Value = DBCombo(cboSex)
+            param0005.Value = cboSex.SelectedIndex
             StaffCommandInsert.Parameters.Add(param0005)
 
             Dim param0006 As New SqlParameter("@cboDepartment", SqlDbType.Int)
@@ -61,6 +61,30 @@ Partial Public Class EditStaffInfo
             Dim param0009 As New SqlParameter("@txtPosition", SqlDbType.VarChar)
             param0009.Value = txtPosition.Text
             StaffCommandInsert.Parameters.Add(param0009)
+
+            Dim param0011 As New SqlParameter("@cboMaritalStatus", SqlDbType.Int)
+            param0011.Value = cboMaritalStatus.SelectedIndex
+            StaffCommandInsert.Parameters.Add(param0011)
+
+            Dim param0012 As New SqlParameter("@txtPostalAddress", SqlDbType.VarChar, 4000)
+            param0012.Value = txtPostalAddress.Text
+            StaffCommandInsert.Parameters.Add(param0012)
+
+            Dim param0013 As New SqlParameter("@txtSalary", SqlDbType.VarChar, 4000)
+            param0013.Value = txtSalary.Text
+            StaffCommandInsert.Parameters.Add(param0013)
+
+            Dim param0014 As New SqlParameter("@txtEmail", SqlDbType.VarChar, 200)
+            param0014.Value = txtEmail.Text
+            StaffCommandInsert.Parameters.Add(param0014)
+
+            Dim param0015 As New SqlParameter("@txtPhone", SqlDbType.VarChar, 4000)
+            param0015.Value = txtPhone.Text
+            StaffCommandInsert.Parameters.Add(param0015)
+
+            Dim param0016 As New SqlParameter("@txtStaff_ID", SqlDbType.VarChar, 200)
+            param0016.Value = txtStaff_ID.Text
+            StaffCommandInsert.Parameters.Add(param0016)
 
             If txtFilePath.Text <> "" Then
                 Dim PictureFilePaths As IO.FileInfo
