@@ -460,7 +460,7 @@ L0:
                    DBNum(CStr(cboSex.SelectedIndex)) & "," & _
                    DBCombo(cboDepartment) & "," & _
                    DBText(txtResidentialAddress.Text) & "," & _
-                   DBCombo(cboMaritalStatus) & "," & _
+                   DBNum(CStr(cboMaritalStatus.SelectedIndex)) & "," & _
                    DBText(txtStaff_ID.Text) & "," & _
                    DBText(txtPosition.Text) & "," & _
                    DBText(rtbQualification.Text) & "," & _
