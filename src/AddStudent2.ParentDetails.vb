@@ -10,9 +10,9 @@ Partial Public Class AddStudent2
     ''' </summary>
     Private Sub GetStudentDetail()
         Try
-            ' Both of the father's name boxes are filled from the student's own first and last
-            ' name fields.
-            txtFatherFirstName.Text = AddStudent.txtFirstname.Text
+            ' The father shares the student's surname, not the student's first name, so his
+            ' first-name box is left empty for the user to fill.
+            txtFatherFirstName.Text = ""
             txtFatherLastName.Text = AddStudent.txtLastName.Text
             txtFatherPostalAddress.Text = AddStudent.txtPostalAddress.Text
             txtFatherResidentialAddress.Text = AddStudent.txtResidentialAddress.Text

@@ -15,7 +15,8 @@ Partial Public Class frmAddStudent2Monthly
             ' My.Forms.AddStudent is the form's default instance, which My.Forms creates on first
             ' use. If the student details were typed into a separately created AddStudent window,
             ' every value read here comes from a blank default instance instead.
-            txtFatherFirstName.Text = My.Forms.AddStudent.txtFirstname.Text
+            ' The father's first name is not the student's and is left for the user to enter.
+            txtFatherFirstName.Text = ""
             txtFatherLastName.Text = My.Forms.AddStudent.txtLastName.Text
 
             txtFatherPostalAddress.Text = My.Forms.AddStudent.txtPostalAddress.Text

@@ -22,6 +22,9 @@ Public Class StudentsTests
         If Query("SELECT ID FROM tblAcademicYear").Rows.Count = 0 Then Query("INSERT INTO tblAcademicYear (AcademicYear) VALUES (@p0)", CurrentAcademicYear)
     End Sub
 
+    ''' <summary>The father's first and last name as the parent details showed them, before his first name was typed.</summary>
+    Private Shared shownFather As String
+
     ''' <summary>Admits a student through Add Student (the class, house and programme of this run, quick-added once) and returns the new ID.</summary>
     Private Shared Function Admit(ByVal first As String) As String
         SeedLevel()
@@ -52,7 +55,11 @@ Public Class StudentsTests
         f.txtLastName.Text = "Mensah"
         f.txtPhoneSMS.Text = "0244123456"
         f.dtpDOB.Value = New Date(2012, 3, 4)
-        OnForm(Of AddStudent2)(Sub(p) p.tsbSave.PerformClick())
+        OnForm(Of AddStudent2)(Sub(p)
+                                   shownFather = p.txtFatherFirstName.Text & "|" & p.txtFatherLastName.Text
+                                   p.txtFatherFirstName.Text = "Kwame"
+                                   p.tsbSave.PerformClick()
+                               End Sub)
         Answer(DialogResult.Yes)
         f.tsbSave.PerformClick()
         Return id
@@ -119,7 +126,9 @@ Public Class StudentsTests
                 Assert.Equal("Natl " & Tag, Query("SELECT Nationality FROM tblNationality WHERE id=@p0", row("Nationality")).Rows(0)(0))
                 Assert.Equal(Query("SELECT * FROM student WHERE class=@p0", row("class")).Rows.Count, CInt(row("no_on_roll")))
                 Assert.NotNull(Image.FromStream(New MemoryStream(DirectCast(row("image"), Byte()))))
-                Assert.Equal("Kofi" & Tag, Query("SELECT fatherfirstname FROM tblFather WHERE stu_ParentID=@p0", row("parentid")).Rows(0)(0))
+                ' The father's box came with the student's surname only; his first name is the one typed.
+                Assert.Equal("|Mensah", shownFather)
+                Assert.Equal("Kwame", Query("SELECT fatherfirstname FROM tblFather WHERE stu_ParentID=@p0", row("parentid")).Rows(0)(0))
                 Assert.Contains("Student Information added", Messages)
                 Assert.Equal(1, Query("SELECT * FROM tblStudentBill WHERE StudentID=@p0 AND AcademicYear=@p1", id, CurrentAcademicYear).Rows.Count)
                 Assert.Equal(CInt(id.Substring(f.lblPrefix.Text.Length)) + 1, CInt(f.txtStudent_ID.Text))
