@@ -71,6 +71,7 @@ Partial Public Class EditStudentInfo
                 End If
             End If
         End If
+        Return True
     End Function
 
     Public Function InsertUpdateImage(ByRef _SqlConnection As SqlConnection, _
