@@ -348,6 +348,7 @@ Partial Public Class EditStudentInfo
         End While
         rdr.Close()
         rdr = Nothing
+        Exit Sub
 
 ErrorHandler:
         GeneralError("Get Total Attendance", Err.GetException)
