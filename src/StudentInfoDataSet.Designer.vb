@@ -674,7 +674,7 @@ Public Class StudentInfoDataSet
             MyBase.Columns.Add(Me.columnPhone)
             Me.columnemailAddress = New Global.System.Data.DataColumn("emailAddress", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnemailAddress)
-            Me.columnAdmissionYear = New Global.System.Data.DataColumn("AdmissionYear", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAdmissionYear = New Global.System.Data.DataColumn("AdmissionYear", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAdmissionYear)
             Me.columnParentID = New Global.System.Data.DataColumn("ParentID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnParentID)
