@@ -371,8 +371,8 @@ Public Class frmBusFeeReceiptPreview
                         "studentname=" & DBText(strReceivedFrom) & "," & _
                         "totalbill=" & DBNum(frmReceiveBusFee.lblTotalBill.Text) & "," & _
                         "ReceivedBy=" & DBText(LoggedInUserName) & _
-                        " WHERE ID=" & DBNum(9)
-                General.ExecuteSQL(strSQL)
+                        " WHERE receiptno=@p0"
+                Receipt.Query(strSQL, lblReceiptNumber.Text)
                 UpdateTotalBill()
             End If
 
