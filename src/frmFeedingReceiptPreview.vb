@@ -374,8 +374,8 @@ Public Class frmFeedingReceiptPreview
                     & ",receivedfrom=" & General.DBText(ReceivedFrom) _
                     & ",totalbill=" & General.DBNum(frmReceiveFeedingFee.lblTotalBill.Text) _
                     & ",ReceivedBy=" & General.DBText(General.LoggedInUserName) _
-                    & " WHERE ID=" & General.DBNum(9)
-                General.ExecuteSQL(Sql)
+                    & " WHERE receiptno=@p0"
+                Receipt.Query(Sql, Me.lblReceiptNumber.Text)
                 UpdateTotalBill()
             End If
             TransactionCommit()
