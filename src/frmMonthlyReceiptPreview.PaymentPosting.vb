@@ -283,7 +283,7 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                     mFeeRecord = False
                                                                     mBreakLoop = False
                                                                     mAmountLeft2 = mAmountLeft - Fees(i + 5, 0)
-                                                                    mAmountNeeded = mAmountLeft
+                                                                    mAmountNeeded = mAmountLeft2
                                                                 End If
 
                                                                 If mAmountLeft2 > 0 Then
