@@ -263,7 +263,10 @@ Partial Public Class frmMonthlyBill
 
             If dgvFees.Columns(e.ColumnIndex).Index = 7 Then
                 frmAddToMonthlyBill.Tag = "Add"
+                ' The dialog closes without a DialogResult either way; only a save sets lblNewValue.
+                lblNewValue.Text = ""
                 frmAddToMonthlyBill.ShowDialog()
+                If lblNewValue.Text = "" Then Exit Sub
                 WhatToPay()
                 ' The add dialog sets lblNewValue and the scholarship choice, so AddToBill has to
                 ' run after the dialog closes.
@@ -274,7 +277,9 @@ Partial Public Class frmMonthlyBill
 
             If dgvFees.Columns(e.ColumnIndex).Index = 8 Then
                 frmAddToMonthlyBill.Tag = "Edit"
+                lblNewValue.Text = ""
                 frmAddToMonthlyBill.ShowDialog()
+                If lblNewValue.Text = "" Then Exit Sub
                 WhatToPay()
                 GetTotalBill()
                 DebitCredit()

@@ -441,6 +441,14 @@ Public Class BillingTests
                 GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(8, bursary.Index)})
                 Assert.Equal(-150D, CDec(Query("SELECT Col2 FROM tblStudentBill WHERE StudentID='BIL063'").Rows(0)(0)))
                 Assert.Equal(50D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL063'").Rows(0)(0)))
+                ' Add to bill, then edit, each dialog closed without saving: the total stays.
+                For Each column As Integer In {7, 8}
+                    OnForm(Of frmAddToMonthlyBill)(Sub(a) a.Close())
+                    bursary = f.dgvFees.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colFeeName").Value) = "BURSARY J63")
+                    f.dgvFees.CurrentCell = bursary.Cells(column)
+                    GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(column, bursary.Index)})
+                    Assert.Equal(50D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL063'").Rows(0)(0)))
+                Next
                 f.Close()
             End Sub)
     End Sub
