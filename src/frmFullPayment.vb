@@ -395,7 +395,7 @@ Public Class frmFullPayment
                     _TotalBill += DBGetDecimal(rstList("feedue"))
                     _TotalPaid += DBGetDecimal(rstList("amountpaid"))
                     _TotalBursary += DBGetDecimal(rstList("bursary"))
-                    _TotalBalance = _TotalBill - DBGetDecimal(rstList("balance"))
+                    _TotalBalance += DBGetDecimal(rstList("balance"))
 
                 End With
 
@@ -459,7 +459,7 @@ Public Class frmFullPayment
                     .Cells(7).Value = DBGetDecimal(rstList("Balance"))
                     _TotalBill += DBGetDecimal(rstList("feedue"))
                     _TotalPaid += DBGetDecimal(rstList("AmountPaid"))
-                    _TotalBalance = _TotalBill - DBGetDecimal(rstList("Balance"))
+                    _TotalBalance += DBGetDecimal(rstList("Balance"))
                 End With
 
                 dgvArrears.Rows.Add(DGVRows)
@@ -537,7 +537,7 @@ Public Class frmFullPayment
                     _TotalBill += DBGetDecimal(rstList("feedue"))
                     _TotalPaid += DBGetDecimal(rstList("AmountPaid"))
                     _TotalBursary += DBGetDecimal(rstList("bursary"))
-                    _TotalBalance = _TotalBill - DBGetDecimal(rstList("Balance"))
+                    _TotalBalance += DBGetDecimal(rstList("Balance"))
                 End With
                 dgvArrears.Rows.Add(DGVRows)
                 intCount += 1

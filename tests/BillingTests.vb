@@ -158,6 +158,13 @@ Public Class BillingTests
                 Assert.True(Shown(f.dgvArrears, "BIL070"))
                 Assert.Equal(Total(f.dgvArrears, 4), CDec(f.btnTotalBill.Text))
                 Assert.Equal(Total(f.dgvArrears, 5), CDec(f.btnTotalPaid.Text))
+                ' Two students in credit: the balance total is the sum of their balances.
+                Query("INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL071', 'Kojo', 'Credit', 2, Nationality, class, house, 1 FROM Student WHERE student_ID='BIL070'; " &
+                      "INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL072', 'Yaa', 'Credit', 1, Nationality, class, house, 1 FROM Student WHERE student_ID='BIL070'; " &
+                      "INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL071', 70, 100), ('BIL072', 70, 90)")
+                Pick(f.cboStatus, "Over Payment (Credit)")
+                Assert.True(Shown(f.dgvArrears, "BIL071") AndAlso Shown(f.dgvArrears, "BIL072"))
+                Assert.Equal(Total(f.dgvArrears, 7), CDec(f.btnTotalBalance.Text))
                 f.Close()
             End Sub)
     End Sub
