@@ -538,20 +538,23 @@ Public Class frmMonthlyPaymentHistory
     End Function
     ''' <summary>
     ''' unitprice is adjusted by the same difference as the totals. For example, with unitprice 500,
-    ''' original 500 and new 450, the result is 450. Every feesPaid row on that receipt receives the
-    ''' same value.
+    ''' original 500 and new 450, the result is 450. Only the feesPaid row the value was read from
+    ''' changes; other rows on that receipt keep their amounts.
     ''' </summary>
     Private Function UpdateFeePaid(ByVal ReceiptNo As String, ByVal AmtPaid As Decimal, ByVal PaymentDate As Date, ByVal OriginalAmt As Decimal) As Boolean
         Dim mysql As String
         'Get TotalAmount Paid
-        mysql = "SELECT unitprice FROM Feespaid where ReceiptNo=" & DBText(ReceiptNo)
+        mysql = "SELECT ID,unitprice FROM Feespaid where ReceiptNo=" & DBText(ReceiptNo)
         Dim RdrFeesPaid As SqlClient.SqlDataReader = CreateReader(mysql)
         Dim AmtPaidOnFeesPaid As Decimal
         Dim NewAmountPaid As Decimal
         Dim newOriginalAmount As Decimal
-        ' With several rows on the receipt, the last one read supplies the starting value.
+        Dim FeesPaidID As Integer
+        ' With several rows on the receipt, the last one read supplies the starting value and is
+        ' the row updated.
         Do While RdrFeesPaid.Read
             AmtPaidOnFeesPaid = DBGetDecimal(RdrFeesPaid.Item("unitprice"))
+            FeesPaidID = DBGetInteger(RdrFeesPaid.Item("ID"))
         Loop
         RdrFeesPaid.Close()
         RdrFeesPaid = Nothing
@@ -562,7 +565,7 @@ Public Class frmMonthlyPaymentHistory
         Else
             NewAmountPaid = AmtPaidOnFeesPaid + Math.Abs(newOriginalAmount)
         End If
-        mysql = "UPDATE feesPaid SET unitprice=" & DBNum(CStr(NewAmountPaid)) & ",paymentdate=" & DBDate(PaymentDate) & ",ReceivedBy=" & DBText(LoggedInUserName) & " WHERE ReceiptNo=" & DBText(ReceiptNo)
+        mysql = "UPDATE feesPaid SET unitprice=" & DBNum(CStr(NewAmountPaid)) & ",paymentdate=" & DBDate(PaymentDate) & ",ReceivedBy=" & DBText(LoggedInUserName) & " WHERE ID=" & DBNum(CStr(FeesPaidID))
         ExecuteSQL(mysql)
         Me.Cursor = Cursors.Default
         Return True

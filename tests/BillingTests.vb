@@ -535,6 +535,9 @@ Public Class BillingTests
     <Fact>
     Public Sub J73_MonthlyPaymentHistoryIsShown()
         Run(Sub()
+                ' Receipt 7301 holds a tuition line of 300 and then this month's fee of 120.
+                SecondStudent()
+                Query("INSERT INTO feesPaid (itemname,unitprice,totalprice,PaymentDate,StudentID,ReceiptNo,paymenttype,receivedfrom,cashpayment,bankdraft,chequepayment,payinslip) VALUES ('TUITION',300,700,@p1,@p0,'7301','Receipt','Kwame Payer','True','False','False','False')", payer, Today)
                 Paid("7301", 120D)
                 MyProject.Forms.frmMainForm.mnuMonthlyPaymentHistory.PerformClick()
                 Dim f As frmMonthlyPaymentHistory = MyProject.Forms.frmMonthlyPaymentHistory
@@ -543,6 +546,14 @@ Public Class BillingTests
                 Pick(f.cboClass, "BILLING 2")
                 f.lsbStudent.Items.Cast(Of ListViewItem).First(Function(i) i.Text = payer).Selected = True
                 Assert.True(Shown(f.dgvGeneralLedger, "7301"))
+                ' The fee's payment is corrected to 100 and saved: the tuition line keeps its 300.
+                Dim row = f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells("colReceiptNo").Value) = "7301")
+                f.dgvGeneralLedger.CurrentCell = row.Cells("colAmtPaid")
+                f.dgvGeneralLedger.BeginEdit(True)
+                f.dgvGeneralLedger.EditingControl.Text = "100"
+                f.dgvGeneralLedger.EndEdit()
+                ClickCell(f.dgvGeneralLedger, row, 9)
+                Assert.Equal({300D, 100D}, Query("SELECT unitprice FROM feesPaid WHERE ReceiptNo='7301' ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0))))
                 f.Close()
             End Sub)
     End Sub
