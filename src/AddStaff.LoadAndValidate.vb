@@ -320,6 +320,7 @@ ERRORHANDLER:
 
         End If
 
+        Return True
     End Function
 #End Region 'Validate ComboBoxes
 
