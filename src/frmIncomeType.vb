@@ -101,11 +101,6 @@ Public Class frmIncomeType
 
         Dim SQL As String
 
-        If LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active Income.", MsgBoxStyle.Exclamation, "ElneTec")
-            Return False
-        End If
-
         ' Declining leaves the function's default Boolean, False, as the result.
         If MsgBox("Do you really wish to delete the selected income record?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "ElneTec") <> MsgBoxResult.Yes Then
             Exit Function

@@ -110,6 +110,11 @@ Public Class AccountsTests
     Public Sub J91_IncomeTypeIsAdded()
         Run(Sub()
                 Ready()
+                ' The first income type has the ID of the signed-in administrator.
+                Dim id As Integer = General.LoggedInUserID
+                If Query("SELECT ID FROM tblIncomeType WHERE ID=@p0", id).Rows.Count = 0 Then Query("INSERT INTO tblIncomeType (ID, CategoryName) VALUES (@p0, 'Gifts J91')", id)
+                Dim first As String = CStr(Query("SELECT CategoryName FROM tblIncomeType WHERE ID=@p0", id).Rows(0)(0))
+                Dim listed As Integer
                 OnForm(Of ListEditRecords)(Sub(f)
                                                OnForm(Of frmIncomeType)(Sub(t)
                                                                             t.NumericUpDown1.Value = 1
@@ -119,11 +124,17 @@ Public Class AccountsTests
                                                                         End Sub)
                                                f.ActAdd.PerformClick()
                                                Assert.Equal("Donations J91", f.RecordsList.Text)
+                                               f.RecordsList.SelectedIndex = f.RecordsList.FindStringExact(first)
+                                               Answer(DialogResult.Yes)
+                                               Click(f.ActDelete)
+                                               listed = f.RecordsList.FindStringExact(first)
                                                f.ActClose.PerformClick()
                                            End Sub)
                 MyProject.Forms.frmMainForm.mnuIncomeType.PerformClick()
                 Assert.Contains("Please supply tblIncomeType", Messages)
                 Assert.Equal(1, Query("SELECT ID FROM tblIncomeType WHERE CategoryName='Donations J91'").Rows.Count)
+                Assert.Equal(-1, listed)
+                Assert.Empty(Query("SELECT ID FROM tblIncomeType WHERE ID=@p0", id).Rows)
             End Sub)
     End Sub
 
