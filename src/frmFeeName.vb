@@ -122,13 +122,6 @@ Public Class frmFeeName
         Dim SQL As String
         On Error GoTo DbErr
 
-        If LoggedInUserID = recordID Then
-
-            MsgBox("You cannot delete the active Fee Name.", MsgBoxStyle.Exclamation, "ElneTec")
-            Return False
-
-        End If
-
         If Not (MsgBox("Do you really wish to delete the selected Fee Name?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "ElneTec") = MsgBoxResult.Yes) Then _
             Return False
 

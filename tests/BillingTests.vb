@@ -283,6 +283,21 @@ Public Class BillingTests
                 Dim bill = Query("SELECT ColName1, Col1 FROM tblStudentBill WHERE StudentID=@p0 AND BillMonth=@p1", student, ThisMonth)
                 Assert.Equal("FEEDING J59", bill.Rows(0)("ColName1"))
                 Assert.Equal(200D, CDec(bill.Rows(0)("Col1")))
+                ' The first fee name has the ID of the signed-in administrator, and is deleted like any other.
+                Dim id As Integer = General.LoggedInUserID
+                If Query("SELECT ID FROM tblFeeNames WHERE ID=@p0", id).Rows.Count = 0 Then Query("INSERT INTO tblFeeNames (ID, FeeName) VALUES (@p0, 'LEVY J60')", id)
+                Dim first As String = CStr(Query("SELECT FeeName FROM tblFeeNames WHERE ID=@p0", id).Rows(0)(0))
+                Dim listed As Integer
+                OnForm(Of ListEditRecords)(Sub(l)
+                                               l.RecordsList.SelectedIndex = l.RecordsList.FindStringExact(first)
+                                               Answer(DialogResult.Yes)
+                                               Click(l.ActDelete)
+                                               listed = l.RecordsList.FindStringExact(first)
+                                               l.ActClose.PerformClick()
+                                           End Sub)
+                MyProject.Forms.ListEditRecords.ManageRecords(New frmFeeName)
+                Assert.Equal(-1, listed)
+                Assert.Empty(Query("SELECT ID FROM tblFeeNames WHERE ID=@p0", id).Rows)
             End Sub)
     End Sub
 
