@@ -472,6 +472,7 @@ LoadError:
             End If
         Next
         ClearControlContent()
+        Call GetReceiptNo()
         MsgBox("Sale Complete", MsgBoxStyle.OkOnly, "ElneTec")
         Me.Cursor = Cursors.Default
         Return True

@@ -147,6 +147,7 @@ Public Class ShopTests
                 Ready()
                 Stock("121121", "Slate J121", 3D, 10)
                 Query("UPDATE tblItems SET barcodeval='121121' WHERE ItemCode='121121'; INSERT INTO tblClassItems (ItemCode, ClassID) VALUES ('121121', @p0)", classID)
+                Dim second As IEnumerable(Of Decimal) = Nothing
                 OnForm(Of frmIssue)(Sub(f)
                                         f.cboClass.SelectedIndex = Pick(f.cboClass, "SHOP CLASS")
                                         f.txtBarcode.Text = "121121"
@@ -160,12 +161,22 @@ Public Class ShopTests
                                         Assert.Equal("elneTec.ReportSIV.rdlc", r.ReportEmbeddedResource)
                                         Assert.Equal("Slate J121", CStr(CType(r.DataSources(0).Value, DataTable).Rows(0)("Article")))
                                         MyProject.Forms.ReportBuiltinViewer.Close()
+                                        ' A second sale on the same screen gets a voucher of its own.
+                                        f.txtBarcode.Text = "121121"
+                                        f.cboItemCode.SelectedIndex = Pick(f.cboItemCode, "121121 :: Slate J121")
+                                        f.nudQuantity.Value = 2
+                                        Click(f.btnOK)
+                                        Click(f.btnSave)
+                                        second = CType(Report().DataSources(0).Value, DataTable).Rows.Cast(Of DataRow).Select(Function(x) CDec(x("Qty"))).ToList()
+                                        MyProject.Forms.ReportBuiltinViewer.Close()
                                         f.Close()
                                     End Sub)
                 MyProject.Forms.frmIssue.ShowDialog()
                 Assert.Contains("Quantity to be issued is not avaliable, Please enter a less quantity or restock", Messages)
                 Assert.Contains("Sale Complete", Messages)
-                Assert.Equal(6D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode='121121'").Rows(0)(0)))
+                ' The second voucher lists the second sale alone.
+                Assert.Equal({2D}, second)
+                Assert.Equal(4D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode='121121'").Rows(0)(0)))
             End Sub)
     End Sub
 
