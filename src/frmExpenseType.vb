@@ -98,12 +98,6 @@ Public Class frmExpenseType
 
         On Error GoTo Error_Handler
 
-        If LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active Expense.", MsgBoxStyle.Exclamation, "ElneTec")
-            DeleteRecord = False
-            Exit Function
-        End If
-
         If MsgBox("Do you really wish to delete the selected expense record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "ElneTec") <> MsgBoxResult.Yes Then
             DeleteRecord = False
             Exit Function

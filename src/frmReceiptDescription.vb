@@ -110,14 +110,6 @@ Public Class frmReceiptDescription
         ' back and reports False.
         On Error GoTo DeleteRecordError
 
-        ' Make sure that we aren't trying to delete this user
-
-        If LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active Receipt Description.", vbExclamation + vbOKOnly, "ElneTec")
-            DeleteRecord = False
-            Exit Function
-        End If
-
         If MsgBox("Do you really wish to delete the selected receiption description record?", _
           vbQuestion + vbYesNo, "ElneTec") = vbNo Then
             DeleteRecord = False

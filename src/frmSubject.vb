@@ -162,12 +162,6 @@ Public Class frmSubject
         ' returns true if deleted succesfully
 
         On Error GoTo DeleteRecordErr
-        If LoggedInUserID = recordID Then
-            MsgBox("You cannot delete the active subject.", _
-              MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "ElneTec")
-            Return False
-        End If
-
         Dim strSQL As String
         'confirm delete attempt
         If MsgBox("Do you really wish to delete the selected subject?", _
