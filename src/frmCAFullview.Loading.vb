@@ -49,8 +49,10 @@ Partial Public Class frmCAFullview
 
         If Me.Tag = "Find" Then
             tsbSave.Enabled = False
+            btnSave.Enabled = False
         Else
             tsbSave.Enabled = True
+            btnSave.Enabled = True
         End If
 
         ' For SHS, the class ID label is filled only in first term.

@@ -189,6 +189,7 @@ Public Class AcademicsTests
                 Assert.Equal("ACA Maths", v.lblSub.Text)
                 Assert.Equal(80D, CDec(v.dgvCAs.Rows(0).Cells("colExamination").Value))
                 Assert.False(v.tsbSave.Enabled)
+                Assert.False(v.btnSave.Enabled)
                 v.Close()
                 f.rdoSummary.Checked = True
                 Click(f.btnContinue)
