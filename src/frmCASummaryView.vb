@@ -294,7 +294,8 @@ Public Class frmCASummaryView
 
                 Label.Text = StudentName
                 Label.Name = Reader.Item("subject").ToString
-                ' The suffix is the form-level Counter left by EditCA, not a local one.
+                ' The suffix is the form-level Counter left by EditCA, not a local one, and counts
+                ' on from there one row per student.
                 RichTextboxtemp.Name = "ClassTest" & Counter
                 RichTextboxtemp2.Name = "EndOfTerm" & Counter
                 RichTextboxtemp3.Name = "Remarks" & Counter
@@ -311,6 +312,7 @@ Public Class frmCASummaryView
                 Me.tlpCA.Controls.Add(labelposition)
                 Me.tlpCA.Controls.Add(RichTextboxtemp3)
                 Me.tlpCA.Controls.Add(IDLabel)
+                Counter = Counter + 1
             End While
 
             Me.Cursor = Cursors.Default

@@ -566,6 +566,43 @@ Public Class AcademicsTests
     End Sub
 
     <Fact>
+    Public Sub J20_SBAViewSavesEveryPupilNewToAnExistingSheet()
+        Run(Sub()
+                Ready()
+                ' Class ACA 6 has a sheet for ACA061 only; ACA062 and ACA063 join it.
+                Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES('ACA 6','Yes',3)")
+                For Each id In {"ACA061", "ACA062", "ACA063"}
+                    Exec("INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS,ResidenceType,Nationality,House,program) SELECT @p0,'Kwesi',@p1,c.ClassID,1,1,'0244000001',1,1,1,p.id FROM CLASS c, programs p WHERE c.ClassName='ACA 6' AND p.program_name='ACA GENERAL'; " &
+                         "INSERT INTO studentsubject SELECT @p0,SubjectID FROM SUBJECT WHERE SubjectName='ACA Science'", id, "Pupil" & id)
+                Next
+                Exec("INSERT INTO ContinuousAssessment(Student_ID,Subject,Class,Term,AcademicYear,TotalClassScorePercentage,endoftermscorepercentage,overalltotalpercentage) SELECT 'ACA061',s.SubjectID,c.ClassID,@p0,@p1,20,50,70 FROM SUBJECT s, CLASS c WHERE s.SubjectName='ACA Science' AND c.ClassName='ACA 6'", General.CurrentTerm, General.CurrentAcademicYear)
+                OnForm(Of SelectCAOptions)(Sub(f)
+                                               f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 6")
+                                               f.tlpSubject.Controls.OfType(Of RadioButton)().First(Function(r) r.Text = "ACA Science").Checked = True
+                                               f.rdoSBA.Checked = True
+                                               f.btnContinue.PerformClick()
+                                               f.Close()
+                                           End Sub)
+                MyProject.Forms.frmMainForm.mnuCA.PerformClick()
+                Pump()
+                Dim s = MyProject.Forms.frmCASummaryView
+                ' Each row's class test and exam boxes stand 5 and 4 places before its student ID.
+                For Each id In {"ACA062", "ACA063"}
+                    Dim at As Integer = s.tlpCA.Controls.IndexOf(s.tlpCA.Controls.OfType(Of Label)().First(Function(l) l.Text = id))
+                    s.tlpCA.Controls(at - 5).Text = "25"
+                    s.tlpCA.Controls(at - 4).Text = "60"
+                Next
+                Click(s.tsbSave)
+                For Each id In {"ACA062", "ACA063"}
+                    Dim rows = Query("SELECT overalltotalpercentage FROM ContinuousAssessment WHERE Student_ID=@p0", id).Rows
+                    Assert.Equal(1, rows.Count)
+                    Assert.Equal(85D, CDec(rows(0)(0)))
+                Next
+                s.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J20_ConvertedViewSavesRawScores()
         Run(Sub()
                 Ready()
