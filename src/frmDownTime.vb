@@ -12,7 +12,7 @@ Public Class frmDownTime
                 DBDate(dtpDownDate.Value) & "," & _
                 DBDate(dtpRepaired.Value) & "," & _
                 DBText(cboRegNo.Text) & "," & _
-                DBCombo(cboModel) & "," & _
+                DBText(cboModel.Text) & "," & _
                 DBText(rtbComments.Text) & ")"
 
             ExecuteSQL(sSQL)
@@ -27,7 +27,7 @@ Public Class frmDownTime
         Else
             sSQL = "UPDATE tblDownTime SET " & _
                     "make=" & DBCombo(cboMake) & "," & _
-                    "model=" & DBCombo(cboModel) & "," & _
+                    "model=" & DBText(cboModel.Text) & "," & _
                     "regno=" & DBText(cboRegNo.Text) & "," & _
                     "downdate=" & DBDate(dtpDownDate.Text) & "," & _
                     "repairdate=" & DBDate(dtpRepaired.Value) & "," & _
@@ -126,7 +126,7 @@ Public Class frmDownTime
         Dim rsData As SqlClient.SqlDataReader
         Dim sRegNo As String
         Dim iMake As Short
-        Dim iModel As Short
+        Dim sModel As String
 
 
         ClearControls()
@@ -135,10 +135,10 @@ Public Class frmDownTime
         sSQL = "SELECT * FROM tblDownTime WHERE id=" & DBNum(lblID.Text)
         rsData = CreateReader(sSQL)
         ' If several rows come back, the last one wins. If there are none, the cleared defaults
-        ' stay, and iMake and iModel remain 0.
+        ' stay, iMake remains 0 and sModel empty.
         While rsData.Read
             iMake = DBGetInteger(rsData.Item("make"))
-            iModel = DBGetInteger(rsData.Item("model"))
+            sModel = DBGetText(rsData.Item("model"))
             dtpDownDate.Value = DBGetText(rsData.Item("downdate"))
             dtpRepaired.Value = DBGetText(rsData.Item("repairdate"))
             sRegNo = DBGetText(rsData.Item("regno"))
@@ -157,8 +157,8 @@ Public Class frmDownTime
         Next
 
         ' Selecting the model fires GetRegNo, which refills cboRegNo, so the registration is set
-        ' only after this. The stored model holds the make id, so the model is found from the
-        ' saved regno.
+        ' only after this. Rows saved before hold the make id as model, so the model is found
+        ' from the saved regno.
         Dim cmd As New SqlClient.SqlCommand("SELECT model FROM tblVehicles WHERE regno=@regno", HyperplusDB, HoldTransaction)
         cmd.Parameters.AddWithValue("@regno", sRegNo)
         cboModel.SelectedIndex = cboModel.FindStringExact(DBGetText(cmd.ExecuteScalar()))

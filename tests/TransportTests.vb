@@ -231,6 +231,7 @@ Public Class TransportTests
                 Ctl(Of Button)(d, "btnSave").PerformClick()
                 d.Close()
                 Assert.Equal(1, Query("SELECT * FROM tblDownTime WHERE regno='GR 116-J'").Rows.Count)
+                Assert.Equal("GR 116-J", Query("SELECT model FROM tblDownTime WHERE regno='GR 116-J'").Rows(0)(0))
                 MyProject.Forms.frmDisplayDownTime.Close()
             End Sub)
     End Sub
