@@ -17,7 +17,7 @@ Public Class frmmileage
                      DBDate(dtpEntered.Value) & "," & _
                      DBText(rtbDetails.Text) & "," & _
                      DBText(cboRegNo.Text) & "," & _
-                     DBCombo(cboModel) & "," & _
+                     DBText(cboModel.Text) & "," & _
                      DBNum(nudMileage.Value) & ")"
             ExecuteSQL(strSQL)
             MsgBox("Save Successful", , "ElneTec")
@@ -31,7 +31,7 @@ Public Class frmmileage
         Else
             strSQL = "UPDATE tblMileage SET " & _
             "make=" & DBCombo(cboMake) & "," & _
-            "model=" & DBCombo(cboModel) & "," & _
+            "model=" & DBText(cboModel.Text) & "," & _
             "regno=" & DBText(cboRegNo.Text) & "," & _
             "dateentered=" & DBDate(dtpEntered.Text) & "," & _
             "mileage=" & DBNum(nudMileage.Value) & "," & _
@@ -115,7 +115,7 @@ Public Class frmmileage
         Dim dtrDetails As SqlDataReader
         ' Ids above 32767 overflow this Short and jump to the error handler.
         Dim iMakeID As Short
-        Dim iModelID As Short
+        Dim strModel As String
         Dim strRegNo As String
 
 
@@ -127,7 +127,7 @@ Public Class frmmileage
         ' last one wins.
         Do While dtrDetails.Read
             iMakeID = DBGetInteger(dtrDetails.Item("make"))
-            iModelID = DBGetInteger(dtrDetails.Item("model"))
+            strModel = DBGetText(dtrDetails.Item("model"))
             dtpEntered.Value = DBGetText(dtrDetails.Item("dateentered"))
             nudMileage.Value = DBGetDecimal(dtrDetails.Item("mileage"))
             strRegNo = DBGetText(dtrDetails.Item("regno"))
@@ -143,8 +143,8 @@ Public Class frmmileage
                 Exit For
             End If
         Next
-        ' Selecting the model likewise fills cboRegNo, which the next assignment needs. The stored
-        ' model holds the make id, so the model is found from the saved regno.
+        ' Selecting the model likewise fills cboRegNo, which the next assignment needs. Rows saved
+        ' before hold the make id as model, so the model is found from the saved regno.
         Dim cmd As New SqlCommand("SELECT model FROM tblVehicles WHERE regno=@regno", HyperplusDB, HoldTransaction)
         cmd.Parameters.AddWithValue("@regno", strRegNo)
         cboModel.SelectedIndex = cboModel.FindStringExact(DBGetText(cmd.ExecuteScalar()))

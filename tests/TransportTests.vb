@@ -223,6 +223,7 @@ Public Class TransportTests
                 Click(Ctl(Of Button)(m, "btnSave"))
                 m.Close()
                 Assert.Equal(15200, CInt(Query("SELECT mileage FROM tblMileage WHERE regno='GR 116-J'").Rows(0)(0)))
+                Assert.Equal("GR 116-J", Query("SELECT model FROM tblMileage WHERE regno='GR 116-J'").Rows(0)(0))
                 MyProject.Forms.frmDisplayMileage.Close()
                 Main.mnuDowntime.PerformClick()
                 MyProject.Forms.frmDisplayDownTime.btnAdd.PerformClick()
