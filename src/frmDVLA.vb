@@ -49,11 +49,11 @@ Public Class frmDVLA
 
     Private Sub SaveFormData()
         If btnSave.Text <> "Modify" Then
-            sqlText = "INSERT INTO tblInsuranceDVLA (bodytype,make,insurance,dvla,regno,model) VALUES (" & DBCombo(cboBodyType) & "," & DBCombo(cboMake) & "," & DBDate(dtpInsurance.Value) & "," & DBDate(dtpDVLA.Value) & "," & DBText(cboRegNo.Text) & "," & DBCombo(cboModel) & ")"
+            sqlText = "INSERT INTO tblInsuranceDVLA (bodytype,make,insurance,dvla,regno,model) VALUES (" & DBCombo(cboBodyType) & "," & DBCombo(cboMake) & "," & DBDate(dtpInsurance.Value) & "," & DBDate(dtpDVLA.Value) & "," & DBText(cboRegNo.Text) & "," & DBText(cboModel.Text) & ")"
             ExecuteSQL(sqlText)
             MsgBox("Save Successful", , "ElneTec")
         Else
-            sqlText = "UPDATE tblInsuranceDVLA SET make=" & DBCombo(cboMake) & ",model=" & DBCombo(cboModel) & ",regno=" & DBText(cboRegNo.Text) & ",insurance=" & DBDate(dtpInsurance.Text) & ",dvla=" & DBDate(dtpDVLA.Text) & " WHERE id=" & DBNum(lblID.Text)
+            sqlText = "UPDATE tblInsuranceDVLA SET make=" & DBCombo(cboMake) & ",model=" & DBText(cboModel.Text) & ",regno=" & DBText(cboRegNo.Text) & ",insurance=" & DBDate(dtpInsurance.Text) & ",dvla=" & DBDate(dtpDVLA.Text) & " WHERE id=" & DBNum(lblID.Text)
             ExecuteSQL(sqlText)
             MsgBox("Update Successful", , "ElneTec")
         End If
@@ -77,14 +77,14 @@ Public Class frmDVLA
         Dim Make As String
 
         Dim CategoryID As Short
-        Dim modelId As Short
+        Dim model As String
         ClearControls()
         On Error GoTo DispErr
         strSQL = "SELECT * FROM tblInsuranceDVLA WHERE id=" & DBNum(lblID.Text)
         myReader = CreateReader(strSQL)
         While myReader.Read
             CategoryID = DBGetInteger(myReader.Item("make"))
-            modelId = DBGetInteger(myReader.Item("model"))
+            model = DBGetText(myReader.Item("model"))
 
             dtpDVLA.Value = DBGetText(myReader.Item("dvla"))
             dtpInsurance.Value = DBGetText(myReader.Item("insurance"))
@@ -103,7 +103,7 @@ Public Class frmDVLA
                 Exit For
             End If
         Next
-        ' The stored model holds the make id, so the model is found from the saved regno.
+        ' Rows saved before hold the make id as model, so the model is found from the saved regno.
         Dim cmd As New SqlCommand("SELECT model FROM tblVehicles WHERE regno=@regno", HyperplusDB, HoldTransaction)
         cmd.Parameters.AddWithValue("@regno", Make)
         cboModel.SelectedIndex = cboModel.FindStringExact(DBGetText(cmd.ExecuteScalar()))

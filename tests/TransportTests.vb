@@ -252,6 +252,7 @@ Public Class TransportTests
                 Ctl(Of Button)(f, "btnSave").PerformClick()
                 f.Close()
                 Assert.Equal(1, Query("SELECT * FROM tblInsuranceDVLA WHERE regno='GR 118-J'").Rows.Count)
+                Assert.Equal("GR 118-J", Query("SELECT model FROM tblInsuranceDVLA WHERE regno='GR 118-J'").Rows(0)(0))
                 list.cboMake.SelectedIndex = list.cboMake.FindStringExact("Make J118")
                 list.cboModel.SelectedIndex = 0
                 list.cboRegNo.SelectedIndex = 0
