@@ -14,7 +14,7 @@ Public Class frmMaintenance
         Dim rsData As SqlDataReader
         Dim strRegNo As String
         Dim shtMake As Short
-        Dim shtModel As Short
+        Dim strModel As String
 
         ClearControls()
         On Error GoTo ProcError
@@ -26,7 +26,7 @@ Public Class frmMaintenance
 
         While rsData.Read
             shtMake = DBGetInteger(rsData!make)
-            shtModel = DBGetInteger(rsData!model)
+            strModel = DBGetText(rsData!model)
             dtpMaint.Value = DBGetText(rsData!maintdate)
             nudCost.Value = DBGetText(rsData!cost)
             rtbDetails.Text = DBGetText(rsData!repdetails)
@@ -42,7 +42,7 @@ Public Class frmMaintenance
             End If
         Next item
 
-        ' The stored model holds the make id, so the model is found from the saved regno.
+        ' Rows saved before hold the make id as model, so the model is found from the saved regno.
         Dim cmd As New SqlCommand("SELECT model FROM tblVehicles WHERE regno=@regno", HyperplusDB, HoldTransaction)
         cmd.Parameters.AddWithValue("@regno", strRegNo)
         cboModel.SelectedIndex = cboModel.FindStringExact(DBGetText(cmd.ExecuteScalar()))
@@ -122,7 +122,7 @@ ProcError:
         If btnSave.Text <> "Modify" Then
             strSQL = "INSERT INTO tblMaintenance (make,maintdate,repdetails,regno,cost,model) " & _
                      "VALUES (" & DBCombo(cboMake) & "," & DBDate(dtpMaint.Value) & "," & _
-                     DBText(rtbDetails.Text) & "," & DBText(cboRegNo.Text) & "," & DBNum(nudCost.Value) & "," & DBCombo(cboModel) & ")"
+                     DBText(rtbDetails.Text) & "," & DBText(cboRegNo.Text) & "," & DBNum(nudCost.Value) & "," & DBText(cboModel.Text) & ")"
 
             ExecuteSQL(strSQL)
 
@@ -136,7 +136,7 @@ ProcError:
         Else
 
             strSQL = "UPDATE tblMaintenance SET make=" & DBCombo(cboMake) & _
-            ",model=" & DBCombo(cboModel) & _
+            ",model=" & DBText(cboModel.Text) & _
             ",regno=" & DBText(cboRegNo.Text) & _
             ",maintdate=" & DBDate(dtpMaint.Text) & _
             ",cost=" & DBNum(nudCost.Value) & _

@@ -261,6 +261,12 @@ Public Class TransportTests
                 Query("INSERT INTO tblMaintenance (make,regno,maintdate,cost) SELECT make,regno,@p0,50 FROM tblVehicles WHERE regno='GR 118-J'", Today)
                 Query("INSERT INTO tblFuelAllocation (make,regno,datereceived,gallons,cost) SELECT make,regno,@p0,10,70 FROM tblVehicles WHERE regno='GR 118-J'", Today)
                 Main.mnuVehicleMaint.PerformClick()
+                MyProject.Forms.frmDisplayMaintenance.btnAdd.PerformClick()
+                Dim m As frmMaintenance = MyProject.Forms.frmMaintenance
+                FillVehicle(m, "Make J118")
+                Ctl(Of Button)(m, "btnSave").PerformClick()
+                m.Close()
+                Assert.Equal("GR 118-J", Query("SELECT model FROM tblMaintenance WHERE regno='GR 118-J' AND model IS NOT NULL").Rows(0)(0))
                 MyProject.Forms.frmDisplayMaintenance.btnShow.PerformClick()
                 Assert.Contains(MyProject.Forms.frmDisplayMaintenance.dgvDisplay.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(3).Value) = "GR 118-J" AndAlso CDec(r.Cells(5).Value) = 50D)
                 MyProject.Forms.frmDisplayMaintenance.Close()
