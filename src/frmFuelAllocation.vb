@@ -100,7 +100,7 @@ Public Class frmfuelallocation
              DBText(cboRegNo.Text) & "," & _
              DBNum(nudGallon.Value) & "," & _
              DBNum(nudCost.Value) & "," & _
-             DBCombo(cboModel) & _
+             DBText(cboModel.Text) & _
             ")"
 
             ExecuteSQL(strsql)
@@ -117,7 +117,7 @@ Public Class frmfuelallocation
         Else
 
             ' The button text stays "Modify", so every later save updates the same id.
-            strsql = "UPDATE tblFuelAllocation SET make=" & DBCombo(cboMake) & ",model=" & DBCombo(cboModel) & ",regno=" & DBText(cboRegNo.Text) & ",datereceived=" & DBDate(dtpReceived.Text) & ",cost=" & DBNum(nudCost.Value) & ",gallons=" & DBNum(nudGallon.Value) & ",comments=" & DBText(rtbDetails.Text) & " WHERE id=" & DBNum(lblID.Text)
+            strsql = "UPDATE tblFuelAllocation SET make=" & DBCombo(cboMake) & ",model=" & DBText(cboModel.Text) & ",regno=" & DBText(cboRegNo.Text) & ",datereceived=" & DBDate(dtpReceived.Text) & ",cost=" & DBNum(nudCost.Value) & ",gallons=" & DBNum(nudGallon.Value) & ",comments=" & DBText(rtbDetails.Text) & " WHERE id=" & DBNum(lblID.Text)
             ExecuteSQL(strsql)
 
             MsgBox("Update Successful", vbApplicationModal, "ElneTec")
@@ -156,7 +156,7 @@ Public Class frmfuelallocation
         Dim rs As SqlDataReader
 
         Dim sModel, sRegNo As String
-        Dim iMake, iModel As Short
+        Dim iMake As Short
 
         On Error GoTo ErrorHandler
 
@@ -167,7 +167,7 @@ Public Class frmfuelallocation
         Do While rs.Read
 
             iMake = DBGetInteger(rs("make"))
-            iModel = DBgetInteger(rs("model"))
+            sModel = DBGetText(rs("model"))
             dtpReceived.Value = DBGetText(rs("datereceived"))
             nudGallon.Value = DBGetDecimal(rs("gallons"))
             nudCost.Value = DBGetDecimal(rs("cost"))
@@ -192,7 +192,8 @@ Public Class frmfuelallocation
         Next item
 
         ' Selecting the model in turn runs GetRegNo, which fills cboRegNo before its text is set
-        ' below. The stored model holds the make id, so the model is found from the saved regno.
+        ' below. Rows saved before hold the make id as model, so the model is found from the saved
+        ' regno.
         Dim cmd As New SqlCommand("SELECT model FROM tblVehicles WHERE regno=@regno", HyperplusDB, HoldTransaction)
         cmd.Parameters.AddWithValue("@regno", sRegNo)
         cboModel.SelectedIndex = cboModel.FindStringExact(DBGetText(cmd.ExecuteScalar()))

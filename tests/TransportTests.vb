@@ -311,6 +311,7 @@ Public Class TransportTests
                 ClickOn(list.dgvDisplay, "OnCellContentClick", New DataGridViewCellEventArgs(list.dgvDisplay.Columns("colEdit").Index, row.Index))
                 Assert.Equal("GR 118-B", model)
                 Assert.Equal("GR 118-B", CStr(Query("SELECT regno FROM tblFuelAllocation WHERE id=@p0", id).Rows(0)(0)))
+                Assert.Equal("GR 118-B", CStr(Query("SELECT model FROM tblFuelAllocation WHERE id=@p0", id).Rows(0)(0)))
                 list.Close()
             End Sub)
     End Sub
