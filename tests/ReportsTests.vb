@@ -128,7 +128,7 @@ Public Class ReportsTests
                 Assert.True(preview())
                 Dim pages As String() = PrintedFromPreview(f.tsbPrintPreview, "RPT-P70").Split(ChrW(12))
                 Assert.StartsWith("Student Information", pages(0).Trim())
-                Assert.Contains(f.dgvStudents.Rows(0).Cells(f.colStudentID.Index).Value & " ", pages(0))
+                Assert.Contains(vbLf & "1 ", pages(0))
                 Assert.Contains(pages, Function(p) p.Contains("RPT-P70"))
                 Assert.Contains(pages, Function(p) p.Contains("Page 3"))
                 ' The columns that do not fit across come on later pages, headed again.
