@@ -151,7 +151,7 @@ Err_Renamed:
         Me.Cursor = Cursors.WaitCursor
         strQuery = "UPDATE staff SET firstname = " & DBText(txtFirstname.Text) & ",middlename = " _
                               & DBText(txtMiddleName.Text) & ",lastname = " & DBText(txtLastName.Text) _
-                              & ",sex = " & DBNum(cboSex.SelectedIndex) & ",maritalstatus = " & DBNum(CStr(cboMaritalStatus.SelectedIndex)) _
+                              & ",sex = " & DBNum(cboSex.SelectedIndex) & ",maritalstatus = " & DBNum(cboMaritalStatus.SelectedIndex) _
                               & ",datebirth = " & DBDate(dtpDOB.Text) & ",dateemployed = " & DBDate(dtpDOE.Text) _
                               & ",department = " & DBCombo(cboDepartment) & ",physicaladdress = " & DBText(txtResidentialAddress.Text) _
                               & ",postaladdress = " & DBText(txtPostalAddress.Text) & ",image = " & DBText(txtFilePath.Text) _
