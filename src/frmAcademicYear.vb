@@ -362,8 +362,8 @@ L0:
                     ' it instead of replacing it.
                     If MessageBox.Show("Do you want to paste over current selection?", _
                         "Cut Example", MessageBoxButtons.YesNo) _
-                    = System.Windows.Forms.DialogResult.No Then s.SelectionStart = _
-                     s.SelectionStart + s.SelectionLength
+                    = System.Windows.Forms.DialogResult.No Then s.Select( _
+                     s.SelectionStart + s.SelectionLength, 0)
                 End If
                 s.Paste()
             End If

@@ -472,7 +472,7 @@ DbError:
                     If MessageBox.Show("Do you want to paste over current selection?", "Cut Example", MessageBoxButtons.YesNo) = System.Windows.Forms.DialogResult.No Then
                         ' On "No", the caret moves to the end of the selection, so the paste
                         ' inserts after it instead of replacing it.
-                        textBox1.SelectionStart = textBox1.SelectionStart + textBox1.SelectionLength
+                        textBox1.Select(textBox1.SelectionStart + textBox1.SelectionLength, 0)
                     End If
                 End If
                 textBox1.Paste()
