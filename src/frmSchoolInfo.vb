@@ -96,6 +96,7 @@ Public Class frmSchoolInfo
             Dim mstream As New System.IO.MemoryStream(bytBLOBData)
             picPhoto.Image = System.Drawing.Bitmap.FromStream(mstream)
         End If
+        Exit Sub
 
 Label0:
         Call General.GeneralError("School Info.displaySchoolInfo()", Err.GetException)
