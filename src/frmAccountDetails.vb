@@ -60,17 +60,17 @@ Public Class frmAccountDetails
         Dim strSQL, strBalance As String
         Dim dtrReader As SqlDataReader
 
-        ' Debits minus credits, e.g. Dr 500 and Cr 200 give 300, shown as "300 Cr".
+        ' Debits minus credits, e.g. Dr 500 and Cr 200 give 300, shown as "300 Dr".
         strSQL = "SELECT SUM(Dr_Amount) - SUM(Cr_Amount) AS Balance FROM tblEntry WHERE AccountType=" & DBCombo(cboAccount)
 
         dtrReader = CreateReader(strSQL)
 
         While dtrReader.Read
             strBalance = CStr(CDec(If(IsDBNull(dtrReader("Balance")), 0, dtrReader("Balance"))))
-            If CDbl(strBalance) < 0 Then
+            If CDbl(strBalance) > 0 Then
                 lblBalanceText.Text = strBalance & " Dr"
             Else
-                lblBalanceText.Text = strBalance & " Cr"
+                lblBalanceText.Text = Math.Abs(CDec(strBalance)) & " Cr"
             End If
         End While
         dtrReader.Close()

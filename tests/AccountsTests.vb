@@ -234,11 +234,28 @@ Public Class AccountsTests
                 f.cboAccount.SelectedIndex = f.cboAccount.FindStringExact("CJ95 - Cash J95")
                 Assert.Equal("Float J95", f.dgvAccounts.Rows(0).Cells(2).Value)
                 Assert.Equal("Cash J95", f.dgvAccounts.Rows(0).Cells(5).Value)
-                Assert.Equal("300.00 Cr", f.lblBalanceText.Text)
+                Assert.Equal("300.00 Dr", f.lblBalanceText.Text)
                 Assert.Equal("A - Asset", f.lblTypeText.Text)
                 ' An account with no entries yet shows a zero balance.
                 f.cboAccount.SelectedIndex = f.cboAccount.FindStringExact("BJ95 - Bank J95")
                 Assert.Equal("0 Cr", f.lblBalanceText.Text)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J95_CreditBalanceShowsAsCreditWithoutASign()
+        Run(Sub()
+                Ready()
+                ' Account ID 1 is never listed, so a first account is added ahead of the one shown.
+                Query("INSERT INTO tblAccounts (AccountName,Abbrev,Type) VALUES ('Bank J95C','BJ95C','A')")
+                Query("INSERT INTO tblAccounts (AccountName,Abbrev,Type) VALUES ('Fees J95C','FJ95C','I')")
+                Dim id As Object = Query("SELECT ID FROM tblAccounts WHERE Abbrev='FJ95C'").Rows(0)(0)
+                Query("INSERT INTO tblEntry (TransID,TransactionDate,AccountType,OtherAC,Description,Dr_Amount,Cr_Amount) VALUES ('T95C',@p0,@p1,@p1,'Fees J95C',100,600)", Today, id)
+                MyProject.Forms.frmMainForm.tsbGeneralLedger.PerformClick()
+                Dim f As frmAccountDetails = MyProject.Forms.frmAccountDetails
+                Pick(f.cboAccount, "FJ95C - Fees J95C")
+                Assert.Equal("500.00 Cr", f.lblBalanceText.Text)
                 f.Close()
             End Sub)
     End Sub
