@@ -72,8 +72,8 @@ Partial Public Class frmProduct
                       General.DBNum(dgvMovementHistory.Rows(i).Cells("colQtyAfter").Value.ToString) & _
                       ")"
                 General.ExecuteSQL(xSql)
-                General.TransactionCommit()
             Next
+            General.TransactionCommit()
             Me.Cursor = Cursors.Default
             Return True
         Catch ex As Exception
@@ -122,8 +122,8 @@ Partial Public Class frmProduct
                       General.DBNum(dgvOrderHistory.Rows(i).Cells("colTotal").Value.ToString) & _
                       ")"
                 General.ExecuteSQL(xSql)
-                General.TransactionCommit()
             Next
+            General.TransactionCommit()
             Me.Cursor = Cursors.Default
             Return True
         Catch ex As Exception

@@ -227,6 +227,26 @@ Public Class ShopTests
     End Sub
 
     <Fact>
+    Public Sub J122_AnEmptyMovementListIsPrintedWithNoTransactionLeftOpen()
+        Run(Sub()
+                Ready()
+                MyProject.Forms.frmMainForm.mnuProductDetails.PerformClick()
+                Dim f As frmProduct = MyProject.Forms.frmProduct
+                f.TabControl1.SelectedTab = f.TabPage2
+                ' The list is saved for printing before the print dialog, which is cancelled.
+                OnDialog(Function(d)
+                             If d.GetType().Name <> "DialogForm" OrElse d.Text <> "Print" Then Return False
+                             d.BeginInvoke(Sub() d.DialogResult = DialogResult.Cancel)
+                             Return True
+                         End Function)
+                Click(f.btnMovementPrint)
+                ' A transaction left open would hold every later write the program makes without one of its own.
+                Assert.Equal(0, CInt(General.ExecuteSQLReturn("SELECT @@TRANCOUNT")))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J123_ProductListIsShownByCategory()
         Run(Sub()
                 Ready()
