@@ -389,6 +389,7 @@ LoadError:
         Dim QtyBefore, QtyAfter, QtyHistoryBefore, QtyHistoryAfter, OriginalQty As Decimal
 
         Me.Cursor = Cursors.WaitCursor
+        General.TransactionBegin()
         For i = 0 To dgvIssues.Rows.Count - 1
             ' colOriginalQty is empty for lines added on this screen, so it counts as 0. For
             ' loaded lines it holds the quantity last saved, which UpdateStock needs in Edit mode.
@@ -471,6 +472,7 @@ LoadError:
                 UpdateStock(dgvIssues.Rows(i).Cells("colItemCodeID").Value, dgvIssues.Rows(i).Cells("colQuantity").Value, "Edit", OriginalQty)
             End If
         Next
+        General.TransactionCommit()
         ClearControlContent()
         Call GetReceiptNo()
         MsgBox("Sale Complete", MsgBoxStyle.OkOnly, "ElneTec")
@@ -479,6 +481,7 @@ LoadError:
 LoadError:
         Me.Cursor = Cursors.Default
         Call General.GeneralError("frmIssue.SaveFormData", Err.GetException)
+        General.TransactionRollback()
         Return False
     End Function
     Private Sub ClearControlContent()
