@@ -29,6 +29,7 @@ Public Class frmSelectItems
     Private Sub FrmSelectItems_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Index 0 is "Name", the first search field in the designer list.
         cboSearch.SelectedIndex = 0
+        GetLocations("")
     End Sub
     Private Sub GetProducts(LocationID As Integer)
         Dim sSQL As String
@@ -75,19 +76,20 @@ GetProductsError:
         ' Option Compare Text makes this comparison case-insensitive, so "reload" also takes the
         ' unordered query.
         If str = "Reload" Then
-            sSQL = "SELECT Name FROM tblLocation WHERE isshow='Yes'"
+            sSQL = "SELECT ID,Name FROM tblLocation WHERE isshow='Yes'"
 
         Else
-            sSQL = "SELECT Name FROM tblLocation WHERE isshow='Yes' ORDER BY Name"
+            sSQL = "SELECT ID,Name FROM tblLocation WHERE isshow='Yes' ORDER BY Name"
         End If
 
         Dim objRd As SqlClient.SqlDataReader
 
 
         objRd = General.CreateReader(sSQL)
+        ' The list is cleared first, as Load fills it again each time the form is shown.
+        Me.cboLocation.Items.Clear()
         While objRd.Read = True
-            ' Names are added to what is already in the list; nothing is cleared first.
-            Me.cboLocation.Items.Add(objRd("Name"))
+            Me.cboLocation.Items.Add(New ListItemData(objRd("Name"), objRd("ID")))
         End While
         objRd.Close()
         objRd = Nothing
@@ -105,7 +107,7 @@ GetLocationsError:
 
     Private Sub cboLocation_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboLocation.SelectedIndexChanged
 
-        GetLocations(cboLocation.Text)
+        GetProducts(General.DBCombo(cboLocation))
     End Sub
 
     Private Sub dgvItemInStock_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvItemInStock.CellContentClick

@@ -395,6 +395,29 @@ Public Class ShopTests
     End Sub
 
     <Fact>
+    Public Sub J129_ItemsInStockAreListedForTheLocationPicked()
+        Run(Sub()
+                Ready()
+                Stock("SHOP-J129B", "Brush J129", 1D, 4)
+                Query("INSERT INTO tblLocation (Name, isshow) VALUES ('STORE J129', 'Yes'); " &
+                      "INSERT INTO tblItemLocQtyHistory (ItemCode, Location, Qty, QtyBefore, QtyAfter) SELECT 'SHOP-J129B', MAX(id), 4, 0, 4 FROM tblLocation WHERE Name='STORE J129'")
+                Dim locations As Integer = Query("SELECT * FROM tblLocation WHERE isshow='Yes'").Rows.Count
+                Dim items As New List(Of String), listed As New List(Of Integer)
+                For pass As Integer = 1 To 2
+                    OnForm(Of frmSelectItems)(Sub(f)
+                                                  f.cboLocation.SelectedIndex = Pick(f.cboLocation, "STORE J129")
+                                                  items.AddRange(f.dgvItemInStock.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("colItem").Value)))
+                                                  listed.Add(f.cboLocation.Items.Count)
+                                                  f.Close()
+                                              End Sub)
+                    MyProject.Forms.frmSelectItems.ShowDialog()
+                Next
+                Assert.Equal({"Brush J129", "Brush J129"}, items)
+                Assert.Equal({locations, locations}, listed)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J130_SupplierIsAddedAndOneWithoutATelephoneIsRefused()
         Run(Sub()
                 Ready()
