@@ -110,6 +110,8 @@ Public Class frmAddToStudentBill
             ' Slots run up to 30, so a last slot above 29 means the bill is full.
             If Bill.dgvFees.Rows(Index).Cells("colColumnName").Value > 29 = True Then
                 Bill.AddBillAccepted = False
+                ' Nothing is saved, so the bill must not add the amount to its total.
+                Bill.lblNewValue.Text = ""
 
                 MsgBox("You have exhausted the number of items you can add to a bill. The limit is 30 items. If there exist more items to be added please join two or more items together. Example PTA & SRC etc.")
             Else
@@ -147,6 +149,9 @@ Public Class frmAddToStudentBill
 
             Exit Sub
         Catch ex As Exception
+            ' The fee was not saved: the bill, which reads lblNewValue, must not count it.
+            Bill.AddBillAccepted = False
+            Bill.lblNewValue.Text = ""
             If Not dr Is Nothing Then dr.Close() : dr = Nothing
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim errmsg As String
@@ -177,6 +182,9 @@ Public Class frmAddToStudentBill
 
             Exit Sub
         Catch ex As Exception
+            ' The edit was not saved: the bill, which reads lblNewValue, must not count it.
+            Bill.EditBillAccepted = False
+            Bill.lblNewValue.Text = ""
             If Not dr Is Nothing Then dr.Close() : dr = Nothing
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim errmsg As String

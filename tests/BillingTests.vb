@@ -97,6 +97,35 @@ Public Class BillingTests
     End Sub
 
     <Fact>
+    Public Sub J61_AFeeAddedToAFullBillLeavesTheTotal()
+        Run(Sub()
+                Ready()
+                Dim slots = String.Join("", Enumerable.Range(1, 30).Select(Function(i) ", ColName" & i & ", Col" & i))
+                Dim fees = String.Join("", Enumerable.Range(1, 30).Select(Function(i) ", 'FEE " & i & "', 10"))
+                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 61F', 'Yes'); " &
+                      "INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL061F', 'Kojo', 'Full', 1, Nationality, (SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 61F'), house, 1 FROM Student WHERE student_ID=@p0; " &
+                      "INSERT INTO tblStudentBill (StudentID, Term, AcademicYear" & slots & ") VALUES ('BIL061F', 'FIRST TERM', @p1" & fees & "); INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL061F', 300, 0)", student, CurrentAcademicYear)
+                MyProject.Forms.frmMainForm.tsbBill.PerformClick()
+                Dim f As Bill = MyProject.Forms.Bill
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                Pick(f.cboTerm, "FIRST TERM")
+                Pick(f.cboClass, "BILLING 61F")
+                f.lsbStudent.Items(0).Selected = True
+                OnForm(Of frmAddToStudentBill)(Sub(a)
+                                                   a.cboScholarship.SelectedIndex = 0
+                                                   a.txtFeeName.Text = "LATE FEE"
+                                                   a.txtAmount.Text = "50"
+                                                   Click(a.tsbSave)
+                                               End Sub)
+                f.dgvFees.CurrentCell = f.dgvFees.Rows(0).Cells(7)
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(7, 0)})
+                Assert.Contains(Messages, Function(m) m.StartsWith("You have exhausted the number of items"))
+                Assert.Equal(300D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL061F'").Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J64_TermBillsOfAClassArePrinted()
         Run(Sub()
                 ApplyTuition()
