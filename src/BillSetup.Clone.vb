@@ -54,17 +54,14 @@ Partial Public Class BillSetup
                 Dim feetype As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("feetype").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("feetype").Value)
                 Dim formid As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("formid").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("formid").Value)
                 Dim form As String = IIf(Convert.ToString(BillSetupDataGridView.Rows(Row).Cells("form").Value) = String.Empty, "", BillSetupDataGridView.Rows(Row).Cells("form").Value)
-                ' While lblFeeID holds any text, no row is inserted, yet the list still reloads
-                ' and the success message still shows.
-                If lblFeeID.Text = String.Empty Then
-                    ' Each row is inserted on its own, so if one insert throws, rows already
-                    ' copied stay in otherfees and the catch reports failure.
-                    sql = "INSERT INTO otherfees (fee_name,amount,feetype,term1,term2,term3,Female,Male,DayStudent,Boarding,isshow,InternationalStudent,LocalStudent,Form,formID,AcademicYear,feecode) VALUES (" & General.DBText(fee_name) & "," & _
-                    General.DBText(amount) & "," & General.DBText(feetype) & "," & General.DBText(term1) & "," & _
-                    General.DBText(term2) & "," & General.DBText(term3) & "," & General.DBText(Fem) & "," & _
-                    General.DBText(Male) & "," & General.DBText(DayStudent) & "," & General.DBText(Boarding) & "," & General.DBText(isshow) & "," & General.DBText(InternationalStudent) & "," & General.DBText(LocalStudent) & "," & General.DBText(form) & "," & General.DBText(formid) & "," & General.DBText(Academic) & "," & General.DBText(FeeCode) & ")"
-                    General.ExecuteSQLReturn(sql)
-                End If
+                ' Every row is copied, whichever fee is selected for editing. Each row is inserted
+                ' on its own, so if one insert throws, rows already copied stay in otherfees and the
+                ' catch reports failure.
+                sql = "INSERT INTO otherfees (fee_name,amount,feetype,term1,term2,term3,Female,Male,DayStudent,Boarding,isshow,InternationalStudent,LocalStudent,Form,formID,AcademicYear,feecode) VALUES (" & General.DBText(fee_name) & "," & _
+                General.DBText(amount) & "," & General.DBText(feetype) & "," & General.DBText(term1) & "," & _
+                General.DBText(term2) & "," & General.DBText(term3) & "," & General.DBText(Fem) & "," & _
+                General.DBText(Male) & "," & General.DBText(DayStudent) & "," & General.DBText(Boarding) & "," & General.DBText(isshow) & "," & General.DBText(InternationalStudent) & "," & General.DBText(LocalStudent) & "," & General.DBText(form) & "," & General.DBText(formid) & "," & General.DBText(Academic) & "," & General.DBText(FeeCode) & ")"
+                General.ExecuteSQLReturn(sql)
             Next
             Me.Cursor = Cursors.Default
             reloadData()

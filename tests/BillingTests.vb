@@ -59,6 +59,33 @@ Public Class BillingTests
     End Sub
 
     <Fact>
+    Public Sub J58_FeesAreClonedWhileAFeeIsSelected()
+        Run(Sub()
+                ApplyTuition()
+                Query("INSERT INTO tblAcademicYear (AcademicYear) VALUES ('2058/2059')")
+                MyProject.Forms.frmMainForm.tsbFeeSetup.PerformClick()
+                Dim f As BillSetup = MyProject.Forms.BillSetup
+                Pick(f.cboFindAcademicYear, CurrentAcademicYear)
+                f.rdoFirst.Checked = True
+                Dim tuition = f.BillSetupDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("fee_name").Value) = "TUITION").Cells("fee_name")
+                f.BillSetupDataGridView.CurrentCell = tuition
+                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.BillSetupDataGridView, New Object() {New DataGridViewCellEventArgs(tuition.ColumnIndex, tuition.RowIndex)})
+                Assert.NotEqual("", f.lblFeeID.Text)
+                OnForm(Of frmCloneFee)(Sub(c)
+                                           Pick(c.cboTerm, "THIRD TERM")
+                                           Pick(c.cboToAcademicYrs, "2058/2059")
+                                           c.btnClone.PerformClick()
+                                       End Sub)
+                Click(f.tsbClone)
+                Assert.Contains("Bill successfully clone", Messages)
+                Dim copy = Query("SELECT amount, term3 FROM otherfees WHERE fee_name='TUITION' AND AcademicYear='2058/2059'")
+                Assert.Equal(500D, CDec(copy.Rows(0)("amount")))
+                Assert.True(CBool(copy.Rows(0)("term3")))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J61_StudentsTermBillIsShownAndPrinted()
         Run(Sub()
                 Ready()
