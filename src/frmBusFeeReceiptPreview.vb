@@ -453,7 +453,7 @@ Public Class frmBusFeeReceiptPreview
             If change < 0 Then
                 newBalance = prevPayment - change
             Else
-                newBalance = prevPayment + change
+                newBalance = prevPayment - change
             End If
             Me.Cursor = Cursors.WaitCursor
             strSQL = "UPDATE Totalbill SET amountpaid =" + General.DBNum(newBalance) + " where studentid=" + General.DBText(frmRetrieveReceipt.lblStudentID.Text)

@@ -478,13 +478,13 @@ Public Class frmFeedingReceiptPreview
             rdr.Close()
             rdr = Nothing
 
-            ' Old balance 200 with 150 paid now gives 50, and 150 with 200 gives -50. Both
-            ' branches add the absolute difference, so either case raises the stored amount by 50.
+            ' Old amount 200 with 150 paid now gives 50, and 150 with 200 gives -50. Both
+            ' branches take the difference off, so the stored amount falls or rises by 50.
             DifferenceMade = Val(frmRetrieveReceipt.txtOldBalance.Text) - Val(frmRetrieveReceipt.rtbAmountPaid.Text)
             If DifferenceMade < 0 Then
                 TotalAmountPaid = PreviousAmountPaid - DifferenceMade
             Else
-                TotalAmountPaid = PreviousAmountPaid + DifferenceMade
+                TotalAmountPaid = PreviousAmountPaid - DifferenceMade
             End If
             Me.Cursor = Cursors.WaitCursor
 
