@@ -224,6 +224,7 @@ Partial Public Class frmReceiveMonthlyFees
             Cursor = Cursors.Default
             Return True
         Catch ex As Exception
+            TransactionRollback()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim body As String = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             SendEmail(body)
