@@ -499,9 +499,9 @@ GetError:
         'This function is similar to the above except that it is used when there are students with Continuous assessment 
         Dim strSQL, strSQL1, strSql2 As String
         Dim dr As SqlDataReader
-        strSQL = "SELECT Student_ID from vwStudentCA where subject=" & General.DBText(SelectCAOptions.txtSubjectID.Text)
-        strSQL1 = "SELECT Student_ID from vwPastStudentCA where subject=" & General.DBText(SelectCAOptions.txtSubjectID.Text)
-        strSql2 = "SELECT Student_ID from vwStudentCA where subject=" & General.DBText(frmFindCA.txtSubjectID.Text)
+        strSQL = "SELECT Student_ID from vwStudentCA where subject=" & General.DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & General.DBText(cboTerm.Text) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+        strSQL1 = "SELECT Student_ID from vwPastStudentCA where subject=" & General.DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & General.DBText(cboTerm.Text) & " AND AcademicYear=" & General.DBText(cboAcademicYear.Text)
+        strSql2 = "SELECT Student_ID from vwStudentCA where subject=" & General.DBText(frmFindCA.txtSubjectID.Text) & " AND Term=" & General.DBText(frmFindCA.cboTerm.Text) & " AND AcademicYear=" & General.DBText(frmFindCA.cboAcademicYear.Text)
         Try
             If Me.Tag = "ReadOnly" Then
 

@@ -651,6 +651,39 @@ Public Class AcademicsTests
             End Sub)
     End Sub
 
+    ''' <summary>Class <paramref name="name"/> of pupils <paramref name="prefix"/>1, with an ACA Science mark this term, and
+    ''' <paramref name="prefix"/>2, with one only in 2001/2002; then that class and subject opened in the given view.</summary>
+    Private Shared Sub MarkedElsewhere(ByVal name As String, ByVal prefix As String, ByVal view As Func(Of SelectCAOptions, RadioButton))
+        Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES(@p0,'Yes',2)", name)
+        For Each t In {({prefix & "1", General.CurrentTerm, General.CurrentAcademicYear}), ({prefix & "2", "FIRST TERM", "2001/2002"})}
+            Exec("INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS,ResidenceType,Nationality,House,program) SELECT @p0,'Kwesi',@p0,c.ClassID,1,1,'0244000001',1,1,1,p.id FROM CLASS c, programs p WHERE c.ClassName=@p3 AND p.program_name='ACA GENERAL'; " &
+                 "INSERT INTO studentsubject SELECT @p0,SubjectID FROM SUBJECT WHERE SubjectName='ACA Science'; " &
+                 "INSERT INTO ContinuousAssessment(Student_ID,Subject,Class,Term,AcademicYear,TotalClassScorePercentage,endoftermscorepercentage,overalltotalpercentage) SELECT @p0,s.SubjectID,c.ClassID,@p1,@p2,20,50,70 FROM SUBJECT s, CLASS c WHERE s.SubjectName='ACA Science' AND c.ClassName=@p3", t(0), t(1), t(2), name)
+        Next
+        OnForm(Of SelectCAOptions)(Sub(f)
+                                       f.cboClass.SelectedIndex = f.cboClass.FindStringExact(name)
+                                       f.tlpSubject.Controls.OfType(Of RadioButton)().First(Function(r) r.Text = "ACA Science").Checked = True
+                                       view(f).Checked = True
+                                       f.btnContinue.PerformClick()
+                                       f.Close()
+                                   End Sub)
+        MyProject.Forms.frmMainForm.mnuCA.PerformClick()
+        Pump()
+    End Sub
+
+    <Fact>
+    Public Sub J20_ReportViewListsAPupilMarkedOnlyInAnotherYear()
+        Run(Sub()
+                Ready()
+                MarkedElsewhere("ACA 7", "ACA07", Function(f) f.rdoReport)
+                Dim r = MyProject.Forms.frmReportView
+                r.cboAcademicYear.Text = General.CurrentAcademicYear
+                r.cboTerm.Text = General.CurrentTerm
+                Assert.Equal({"ACA071", "ACA072"}, r.dgvCA.Rows.Cast(Of DataGridViewRow)().Where(Function(x) Not x.IsNewRow).Select(Function(x) CStr(x.Cells(2).Value)))
+                r.Close()
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub J20_StudentViewMovesAMarkToAnotherSubject()
         Run(Sub()
