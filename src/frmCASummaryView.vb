@@ -254,9 +254,9 @@ Public Class frmCASummaryView
         Dim IDLabel As Label
         Dim labeltotal As Label
         Dim labelposition As Label
-        ' Both exclusion lists filter by subject only, with no term, year or class.
-        Dim strStudents As String = "SELECT Student_ID from vwStudentCA where subject=" & DBText(SelectCAOptions.txtSubjectID.Text)
-        Dim strStudentsCont As String = "SELECT Student_ID from vwPastStudentCA where subject=" & DBText(SelectCAOptions.txtSubjectID.Text)
+        ' Both exclusion lists filter by subject, term and year, with no class.
+        Dim strStudents As String = "SELECT Student_ID from vwStudentCA where subject=" & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(Me.lblTerm.Text) & " AND AcademicYear=" & DBText(Me.lblAcademicYear.Text)
+        Dim strStudentsCont As String = "SELECT Student_ID from vwPastStudentCA where subject=" & DBText(SelectCAOptions.txtSubjectID.Text) & " AND Term=" & DBText(Me.lblTerm.Text) & " AND AcademicYear=" & DBText(Me.lblAcademicYear.Text)
 
 
         Try

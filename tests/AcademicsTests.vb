@@ -603,6 +603,17 @@ Public Class AcademicsTests
     End Sub
 
     <Fact>
+    Public Sub J20_SBAViewListsAPupilMarkedOnlyInAnotherYear()
+        Run(Sub()
+                Ready()
+                MarkedElsewhere("ACA 8", "ACA08", Function(f) f.rdoSBA)
+                Dim s = MyProject.Forms.frmCASummaryView
+                Assert.Contains("ACA082", s.tlpCA.Controls.OfType(Of Label)().Select(Function(l) l.Text))
+                s.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J20_ConvertedViewSavesRawScores()
         Run(Sub()
                 Ready()
