@@ -397,13 +397,13 @@ Public Class frmCASummaryView
                 Me.tlpCA.Controls.Add(RichTextboxtemp)
                 ' -1 is the blank marker SaveFormData writes for an empty score; it shows as an
                 ' empty box.
-                RichTextboxtemp.Text = IIf(Reader.Item("totalclassscorepercentage") IsNot DBNull.Value And Reader.Item("totalclassscorepercentage") <> -1, CDec(Reader.Item("totalclassscorepercentage")), "")
+                RichTextboxtemp.Text = If(Reader.Item("totalclassscorepercentage") IsNot DBNull.Value AndAlso Reader.Item("totalclassscorepercentage") <> -1, CDec(Reader.Item("totalclassscorepercentage")).ToString, "")
                 Me.tlpCA.Controls.Add(RichTextboxtemp2)
-                RichTextboxtemp2.Text = IIf(Reader.Item("endoftermscorepercentage") IsNot DBNull.Value And Reader.Item("endoftermscorepercentage") <> -1, CDec(Reader.Item("endoftermscorepercentage")), "")
+                RichTextboxtemp2.Text = If(Reader.Item("endoftermscorepercentage") IsNot DBNull.Value AndAlso Reader.Item("endoftermscorepercentage") <> -1, CDec(Reader.Item("endoftermscorepercentage")).ToString, "")
                 ' EndofTermLabel goes in the Total column and RemarkLabel in the Position column,
                 ' matching the header order.
                 Me.tlpCA.Controls.Add(EndofTermLabel)
-                EndofTermLabel.Text = IIf(Reader.Item("overalltotalpercentage") IsNot DBNull.Value And Reader.Item("overalltotalpercentage") <> -1, CDec(Reader.Item("overalltotalpercentage")), "")
+                EndofTermLabel.Text = If(Reader.Item("overalltotalpercentage") IsNot DBNull.Value AndAlso Reader.Item("overalltotalpercentage") <> -1, CDec(Reader.Item("overalltotalpercentage")).ToString, "")
                 Me.tlpCA.Controls.Add(RemarkLabel)
                 RemarkLabel.Text = Reader.Item("Positions").ToString
                 Me.tlpCA.Controls.Add(RichTextboxtemp3)

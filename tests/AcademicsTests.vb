@@ -614,6 +614,20 @@ Public Class AcademicsTests
     End Sub
 
     <Fact>
+    Public Sub J20_SBAViewShowsAMarkWithNoClassScore()
+        Run(Sub()
+                Ready()
+                ' ACA091's mark this term has an exam score and total but no class score.
+                MarkedElsewhere("ACA 9", "ACA09", Function(f) f.rdoSBA, DBNull.Value)
+                Dim s = MyProject.Forms.frmCASummaryView
+                Assert.Equal("", s.tlpCA.Controls("ClassTest0").Text)
+                Assert.Equal(50D, CDec(s.tlpCA.Controls("EndOfTerm0").Text))
+                Assert.Contains("ACA092", s.tlpCA.Controls.OfType(Of Label)().Select(Function(l) l.Text))
+                s.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J20_ConvertedViewSavesRawScores()
         Run(Sub()
                 Ready()
@@ -663,13 +677,13 @@ Public Class AcademicsTests
     End Sub
 
     ''' <summary>Class <paramref name="name"/> of pupils <paramref name="prefix"/>1, with an ACA Science mark this term, and
-    ''' <paramref name="prefix"/>2, with one only in 2001/2002; then that class and subject opened in the given view.</summary>
-    Private Shared Sub MarkedElsewhere(ByVal name As String, ByVal prefix As String, ByVal view As Func(Of SelectCAOptions, RadioButton))
+    ''' <paramref name="prefix"/>2, with one only in 2001/2002, both with the given class score; then that class and subject opened in the given view.</summary>
+    Private Shared Sub MarkedElsewhere(ByVal name As String, ByVal prefix As String, ByVal view As Func(Of SelectCAOptions, RadioButton), Optional ByVal classScore As Object = 20)
         Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES(@p0,'Yes',2)", name)
         For Each t In {({prefix & "1", General.CurrentTerm, General.CurrentAcademicYear}), ({prefix & "2", "FIRST TERM", "2001/2002"})}
             Exec("INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS,ResidenceType,Nationality,House,program) SELECT @p0,'Kwesi',@p0,c.ClassID,1,1,'0244000001',1,1,1,p.id FROM CLASS c, programs p WHERE c.ClassName=@p3 AND p.program_name='ACA GENERAL'; " &
                  "INSERT INTO studentsubject SELECT @p0,SubjectID FROM SUBJECT WHERE SubjectName='ACA Science'; " &
-                 "INSERT INTO ContinuousAssessment(Student_ID,Subject,Class,Term,AcademicYear,TotalClassScorePercentage,endoftermscorepercentage,overalltotalpercentage) SELECT @p0,s.SubjectID,c.ClassID,@p1,@p2,20,50,70 FROM SUBJECT s, CLASS c WHERE s.SubjectName='ACA Science' AND c.ClassName=@p3", t(0), t(1), t(2), name)
+                 "INSERT INTO ContinuousAssessment(Student_ID,Subject,Class,Term,AcademicYear,TotalClassScorePercentage,endoftermscorepercentage,overalltotalpercentage) SELECT @p0,s.SubjectID,c.ClassID,@p1,@p2,@p4,50,70 FROM SUBJECT s, CLASS c WHERE s.SubjectName='ACA Science' AND c.ClassName=@p3", t(0), t(1), t(2), name, classScore)
         Next
         OnForm(Of SelectCAOptions)(Sub(f)
                                        f.cboClass.SelectedIndex = f.cboClass.FindStringExact(name)
