@@ -1014,7 +1014,7 @@ ErrorHandler:
         Dim strsql As String
         Dim objDataReader As SqlClient.SqlDataReader
         Try
-            strsql = "DELETE FROM ContinuousAssessment WHERE ID =" & General.DBNum(colNo)
+            strsql = "DELETE FROM CAPastStudents WHERE ID =" & General.DBNum(colNo)
             General.ExecuteSQL(strsql)
         Catch ex As Exception
             If objDataReader IsNot Nothing Then

@@ -474,6 +474,29 @@ Public Class AcademicsTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J29_PastStudentsSubjectIsDeletedFromThePastMarks()
+        Run(Sub()
+                Ready()
+                ' Past student ACA019 of ACA 1 with an archived ACA English mark.
+                Exec("INSERT INTO OldStudents(student_ID,firstname,lastname,class,noofyears,program) SELECT 'ACA019','Efua','PupilACA019',@p0,3,id FROM programs WHERE program_name='ACA GENERAL'; " &
+                     "INSERT INTO CAPastStudents(ID,Student_ID,Subject,Class,Term,AcademicYear,overalltotalpercentage,endoftermscorepercentage,TotalClassScorePercentage) SELECT 901,'ACA019',SubjectID,@p0,@p1,@p2,70,50,20 FROM SUBJECT WHERE SubjectName='ACA English'", classID, General.CurrentTerm, General.CurrentAcademicYear)
+                MyProject.Forms.frmMainForm.frmPastStudentReport.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmFindPastStudentReport
+                f.rtbIndexNo.Text = "ACA019"
+                f.btnSearchID.PerformClick()
+                f.lsbStudent.Items(0).Selected = True
+                Pump()
+                Dim english = f.dgvStudentReport.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "ACA English")
+                f.dgvStudentReport.CurrentCell = english.Cells(8)
+                Answer(DialogResult.Yes)
+                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvStudentReport, New Object() {New DataGridViewCellEventArgs(8, english.Index)})
+                Assert.Equal(0, Query("SELECT * FROM CAPastStudents WHERE Student_ID='ACA019'").Rows.Count)
+                f.Close()
+            End Sub)
+    End Sub
+
     ''' <summary>Opens Students > Student Info > Past Students and loads past student ACA009.</summary>
     Private Shared Function PastStudentScreen() As OldStudentInformation
         MyProject.Forms.frmMainForm.ViewStudentsPast.PerformClick()
