@@ -422,7 +422,7 @@ Partial Public Class frmMonthlyReceiptPreview
             If Difference < 0 Then
                 NewAmountPaid = PreviousPaid - Difference
             Else
-                NewAmountPaid = PreviousPaid + Difference
+                NewAmountPaid = PreviousPaid - Difference
             End If
 
             Me.Cursor = Cursors.WaitCursor

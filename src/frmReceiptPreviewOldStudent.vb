@@ -442,7 +442,7 @@ Public Class frmReceiptPreviewOldStudent
             If Diff < 0 Then
                 newTotal = Total - Diff
             Else
-                newTotal = Total + Diff
+                newTotal = Total - Diff
             End If
 
 
