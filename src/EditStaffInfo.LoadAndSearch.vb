@@ -416,6 +416,8 @@ ErrorHandler:
             Cursor = Cursors.Default
             Return True
         Catch ex As Exception
+            Cursor = Cursors.Default
+            TransactionRollback()
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")
             Dim NL As String = ControlChars.NewLine
             Dim strErrorMessage As String
