@@ -344,15 +344,15 @@ Partial Public Class frmAddStudent2Monthly
             If GetBill(StudentFeeArray(i, 0)) = False Then
 
                 ' VALUES is positional against the column list. The order is StudentID, Term,
-                ' AcademicYear and Class, then ColName and Col pairs 1 to 25, then BillMonth,
-                ' BillDate and FeeCode1 to FeeCode25, 81 values in all. Adding or moving a column
+                ' AcademicYear and Class, then ColName and Col pairs 1 to 30, then BillMonth,
+                ' BillDate and FeeCode1 to FeeCode30, 96 values in all. Adding or moving a column
                 ' means putting its value at the same position.
                 strSQL = "INSERT INTO tblStudentBill " &
                 "(StudentID,Term,AcademicYear,Class,ColName1,Col1,ColName2,Col2,ColName3,Col3,ColName4,Col4,ColName5,Col5,ColName6,Col6,ColName7,Col7,ColName8,Col8,ColName9,Col9,ColName10,Col10,ColName11,Col11," &
-                "ColName12,Col12,ColName13,Col13,ColName14,Col14,ColName15,Col15,ColName16,Col16,ColName17,Col17,ColName18,Col18,ColName19,Col19,ColName20,Col20,ColName21,Col21,ColName22,Col22,ColName23,Col23,ColName24,Col24,ColName25,Col25," &
+                "ColName12,Col12,ColName13,Col13,ColName14,Col14,ColName15,Col15,ColName16,Col16,ColName17,Col17,ColName18,Col18,ColName19,Col19,ColName20,Col20,ColName21,Col21,ColName22,Col22,ColName23,Col23,ColName24,Col24,ColName25,Col25,ColName26,Col26,ColName27,Col27,ColName28,Col28,ColName29,Col29,ColName30,Col30," &
                 "BillMonth," &
                 "BillDate," &
-                "FeeCode1,FeeCode2,FeeCode3,FeeCode4,FeeCode5,FeeCode6,FeeCode7,FeeCode8,FeeCode9,FeeCode10,FeeCode11,FeeCode12,FeeCode13,FeeCode14,FeeCode15,FeeCode16,FeeCode17,FeeCode18,FeeCode19,FeeCode20,FeeCode21,FeeCode22,FeeCode23,FeeCode24,FeeCode25) " &
+                "FeeCode1,FeeCode2,FeeCode3,FeeCode4,FeeCode5,FeeCode6,FeeCode7,FeeCode8,FeeCode9,FeeCode10,FeeCode11,FeeCode12,FeeCode13,FeeCode14,FeeCode15,FeeCode16,FeeCode17,FeeCode18,FeeCode19,FeeCode20,FeeCode21,FeeCode22,FeeCode23,FeeCode24,FeeCode25,FeeCode26,FeeCode27,FeeCode28,FeeCode29,FeeCode30) " &
                 "VALUES (" &
                 General.DBText(StudentFeeArray(i, 0)) & ", " &
                 General.DBText(StudentFeeArray(i, 1)) & ", " &
@@ -408,12 +408,23 @@ Partial Public Class frmAddStudent2Monthly
                 General.DBNum(Col24) & ", " &
                 General.DBText(ColName25) & ", " &
                 General.DBNum(Col25) & ", " &
+                General.DBText(ColName26) & ", " &
+                General.DBNum(Col26) & ", " &
+                General.DBText(ColName27) & ", " &
+                General.DBNum(Col27) & ", " &
+                General.DBText(ColName28) & ", " &
+                General.DBNum(Col28) & ", " &
+                General.DBText(ColName29) & ", " &
+                General.DBNum(Col29) & ", " &
+                General.DBText(ColName30) & ", " &
+                General.DBNum(Col30) & ", " &
                 General.DBText(StudentFeeArray(i, 35)) & ", " &
                 General.DBDate(Today) & "," &
                 General.DBNum(LedgerType1) & ", " & General.DBNum(LedgerType2) & ", " & General.DBNum(LedgerType3) & ", " & General.DBNum(LedgerType4) & ", " & General.DBNum(LedgerType5) & ", " & General.DBNum(LedgerType6) & ", " & General.DBNum(LedgerType7) & ", " &
                 General.DBNum(LedgerType8) & ", " & General.DBNum(LedgerType9) & ", " & General.DBNum(LedgerType10) & ", " & General.DBNum(LedgerType11) & ", " & General.DBNum(LedgerType12) & ", " & General.DBNum(LedgerType13) & ", " & General.DBNum(LedgerType14) & ", " &
                 General.DBNum(LedgerType15) & ", " & General.DBNum(LedgerType16) & ", " & General.DBNum(LedgerType17) & ", " & General.DBNum(LedgerType18) & ", " & General.DBNum(LedgerType19) & ", " & General.DBNum(LedgerType20) & ", " & General.DBNum(LedgerType21) & ", " &
-                General.DBNum(LedgerType22) & ", " & General.DBNum(LedgerType23) & ", " & General.DBNum(LedgerType24) & ", " & General.DBNum(LedgerType25) & ")"
+                General.DBNum(LedgerType22) & ", " & General.DBNum(LedgerType23) & ", " & General.DBNum(LedgerType24) & ", " & General.DBNum(LedgerType25) & ", " &
+                General.DBNum(LedgerType26) & ", " & General.DBNum(LedgerType27) & ", " & General.DBNum(LedgerType28) & ", " & General.DBNum(LedgerType29) & ", " & General.DBNum(LedgerType30) & ")"
                 Call General.ExecuteSQLReturn(strSQL)
             Else
                 ' Only slots with a non-empty fee name are written. A slot left blank this time
@@ -553,6 +564,31 @@ Partial Public Class frmAddStudent2Monthly
                 End If
                 If ColName25 <> String.Empty Then
                     strSQL = "UPDATE tblStudentBill SET ColName25 =" & General.DBText(ColName25) & ", Col25 =" & General.DBNum(Col25) & ", BillMonth =" & General.DBText(StudentFeeArray(i, 35)) & ", Class =" & General.DBNum(StudentFeeArray(i, 34)) & ", FeeCode25 =" & General.DBNum(LedgerType25) & ", BillDate =" & General.DBDate(Today) _
+                    & " WHERE StudentID=" & General.DBText(StudentFeeArray(i, 0)) & " AND Term=" & General.DBText(StudentFeeArray(i, 1)) & " AND BillMonth=" & General.DBText(StudentFeeArray(i, 35)) & " AND AcademicYear=" & General.DBText(StudentFeeArray(i, 2))
+                    Call General.ExecuteSQL(strSQL)
+                End If
+                If ColName26 <> String.Empty Then
+                    strSQL = "UPDATE tblStudentBill SET ColName26 =" & General.DBText(ColName26) & ", Col26 =" & General.DBNum(Col26) & ", BillMonth =" & General.DBText(StudentFeeArray(i, 35)) & ", Class =" & General.DBNum(StudentFeeArray(i, 34)) & ", FeeCode26 =" & General.DBNum(LedgerType26) & ", BillDate =" & General.DBDate(Today) _
+                    & " WHERE StudentID=" & General.DBText(StudentFeeArray(i, 0)) & " AND Term=" & General.DBText(StudentFeeArray(i, 1)) & " AND BillMonth=" & General.DBText(StudentFeeArray(i, 35)) & " AND AcademicYear=" & General.DBText(StudentFeeArray(i, 2))
+                    Call General.ExecuteSQL(strSQL)
+                End If
+                If ColName27 <> String.Empty Then
+                    strSQL = "UPDATE tblStudentBill SET ColName27 =" & General.DBText(ColName27) & ", Col27 =" & General.DBNum(Col27) & ", BillMonth =" & General.DBText(StudentFeeArray(i, 35)) & ", Class =" & General.DBNum(StudentFeeArray(i, 34)) & ", FeeCode27 =" & General.DBNum(LedgerType27) & ", BillDate =" & General.DBDate(Today) _
+                    & " WHERE StudentID=" & General.DBText(StudentFeeArray(i, 0)) & " AND Term=" & General.DBText(StudentFeeArray(i, 1)) & " AND BillMonth=" & General.DBText(StudentFeeArray(i, 35)) & " AND AcademicYear=" & General.DBText(StudentFeeArray(i, 2))
+                    Call General.ExecuteSQL(strSQL)
+                End If
+                If ColName28 <> String.Empty Then
+                    strSQL = "UPDATE tblStudentBill SET ColName28 =" & General.DBText(ColName28) & ", Col28 =" & General.DBNum(Col28) & ", BillMonth =" & General.DBText(StudentFeeArray(i, 35)) & ", Class =" & General.DBNum(StudentFeeArray(i, 34)) & ", FeeCode28 =" & General.DBNum(LedgerType28) & ", BillDate =" & General.DBDate(Today) _
+                    & " WHERE StudentID=" & General.DBText(StudentFeeArray(i, 0)) & " AND Term=" & General.DBText(StudentFeeArray(i, 1)) & " AND BillMonth=" & General.DBText(StudentFeeArray(i, 35)) & " AND AcademicYear=" & General.DBText(StudentFeeArray(i, 2))
+                    Call General.ExecuteSQL(strSQL)
+                End If
+                If ColName29 <> String.Empty Then
+                    strSQL = "UPDATE tblStudentBill SET ColName29 =" & General.DBText(ColName29) & ", Col29 =" & General.DBNum(Col29) & ", BillMonth =" & General.DBText(StudentFeeArray(i, 35)) & ", Class =" & General.DBNum(StudentFeeArray(i, 34)) & ", FeeCode29 =" & General.DBNum(LedgerType29) & ", BillDate =" & General.DBDate(Today) _
+                    & " WHERE StudentID=" & General.DBText(StudentFeeArray(i, 0)) & " AND Term=" & General.DBText(StudentFeeArray(i, 1)) & " AND BillMonth=" & General.DBText(StudentFeeArray(i, 35)) & " AND AcademicYear=" & General.DBText(StudentFeeArray(i, 2))
+                    Call General.ExecuteSQL(strSQL)
+                End If
+                If ColName30 <> String.Empty Then
+                    strSQL = "UPDATE tblStudentBill SET ColName30 =" & General.DBText(ColName30) & ", Col30 =" & General.DBNum(Col30) & ", BillMonth =" & General.DBText(StudentFeeArray(i, 35)) & ", Class =" & General.DBNum(StudentFeeArray(i, 34)) & ", FeeCode30 =" & General.DBNum(LedgerType30) & ", BillDate =" & General.DBDate(Today) _
                     & " WHERE StudentID=" & General.DBText(StudentFeeArray(i, 0)) & " AND Term=" & General.DBText(StudentFeeArray(i, 1)) & " AND BillMonth=" & General.DBText(StudentFeeArray(i, 35)) & " AND AcademicYear=" & General.DBText(StudentFeeArray(i, 2))
                     Call General.ExecuteSQL(strSQL)
                 End If

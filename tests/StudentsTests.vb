@@ -152,6 +152,56 @@ Public Class StudentsTests
     End Sub
 
     <Fact>
+    Public Sub J5_AMonthlyAdmissionBillsAllTwentySevenFeesOfTheMonth()
+        Run(Sub()
+                Student()
+                ' The fees are for boarding girls of this run's class in a year of this case's own, so
+                ' only this admission bills them; the other students' blank bills of that year are dropped.
+                Dim own As String = "M" & Tag, year As String = CurrentAcademicYear, school As String = SchoolName
+                Dim cls As String = CStr(Query("SELECT MAX(ClassID) FROM CLASS WHERE ClassName=@p0", "Class " & Tag).Rows(0)(0))
+                For n As Integer = 1 To 27
+                    Query("INSERT INTO otherfees (feecode, fee_name, amount, FormID, term1, term2, term3, Female, Male, DayStudent, Boarding, InternationalStudent, LocalStudent, academicyear, isshow, BillMonth) " &
+                          "VALUES (@p0, @p1, @p0, @p2, @p3, @p4, @p5, 1, 0, 0, 1, 0, 1, @p6, 'Yes', @p7)", n, "FEE" & n, cls, CurrentTerm = "FIRST TERM", CurrentTerm = "SECOND TERM", CurrentTerm = "THIRD TERM", own, MonthName(Month(Today)))
+                Next
+                MyProject.Forms.frmMainForm.mnuAddStudent.PerformClick()
+                Pump()
+                Dim f As AddStudent = MyProject.Forms.AddStudent
+                Dim id As String = f.lblPrefix.Text & f.txtStudent_ID.Text
+                Pick(f.cboClass, "Class " & Tag)
+                Pick(f.cboHouse, "House " & Tag)
+                Pick(f.cboProgramme, "Prog " & Tag)
+                Pick(f.cboSex, "Female")
+                Pick(f.cboNationality, "Ghanaian")
+                Pick(f.cboResidenceType, "Boarding")
+                Pick(f.cboEducationLevel, "JHS")
+                f.txtFirstname.Text = "Adwoa" & Tag
+                f.txtLastName.Text = "Mensah"
+                f.txtPhoneSMS.Text = "0244123456"
+                OnForm(Of frmAddStudent2Monthly)(Sub(p)
+                                                     p.txtFatherFirstName.Text = "Kwame"
+                                                     CurrentAcademicYear = own
+                                                     p.tsbSave.PerformClick()
+                                                     CurrentAcademicYear = year
+                                                 End Sub)
+                Answer(DialogResult.Yes)
+                SchoolName = "DORLEVEX MONTESSORI SCHOOL"
+                Try
+                    f.tsbSave.PerformClick()
+                Finally
+                    SchoolName = school
+                    CurrentAcademicYear = year
+                End Try
+                f.Close()
+                Query("DELETE FROM tblStudentBill WHERE AcademicYear=@p0 AND StudentID<>@p1", own, id)
+                Dim bill As DataRow = Query("SELECT ColName26, Col27, FeeCode27 FROM tblStudentBill WHERE StudentID=@p0 AND AcademicYear=@p1", id, own).Rows(0)
+                Assert.Equal("FEE26", bill("ColName26").ToString())
+                Assert.Equal(27D, CDec(bill("Col27")))
+                Assert.Equal(27, CInt(bill("FeeCode27")))
+                Assert.Equal(378D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid=@p0", id).Rows(0)(0)))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J6_PrintTheAdmissionForm()
         Run(Sub()
                 SignedIn()
