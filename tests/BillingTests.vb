@@ -358,6 +358,36 @@ Public Class BillingTests
     End Sub
 
     <Fact>
+    Public Sub J59_AllTwentySevenMonthlyFeesOfAPupilAreApplied()
+        Run(Sub()
+                Ready()
+                ' The fees are for boarding girls of a class of this case, in a year of its own that only
+                ' this case bills; the blank bills the other students get in that year are dropped.
+                Dim own As String = "J59 OWN"
+                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 59', 'Yes'); INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) " &
+                      "SELECT 'BIL059', 'Adwoa', 'Boarder', 1, 1, (SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 59'), house, 2 FROM Student WHERE student_ID=@p0", student)
+                Dim cls As String = CStr(Query("SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 59'").Rows(0)(0))
+                For n As Integer = 1 To 27
+                    Query("INSERT INTO otherfees (feecode, fee_name, amount, FormID, term1, term2, term3, Female, Male, DayStudent, Boarding, InternationalStudent, LocalStudent, academicyear, isshow, BillMonth) " &
+                          "VALUES (@p0, @p1, @p0, @p2, 1, 0, 0, 1, 0, 0, 1, 0, 1, @p3, 'Yes', @p4)", n, "FEE J59 " & n, cls, own, ThisMonth)
+                Next
+                Dim f As frmMonthlyBillSetup = MyProject.Forms.frmMonthlyBillSetup
+                f.Show()
+                f.cboFindAcademicYear.Items.Add(own)
+                Pick(f.cboFindAcademicYear, own)
+                Pick(f.cboSearchMonth, ThisMonth)
+                Answer(DialogResult.Yes)
+                Click(f.tsbApplyBill)
+                f.Close()
+                Query("DELETE FROM tblStudentBill WHERE AcademicYear=@p0 AND StudentID<>'BIL059'", own)
+                Dim bill As DataRow = Query("SELECT ColName26, Col27, FeeCode27 FROM tblStudentBill WHERE StudentID='BIL059' AND AcademicYear=@p0", own).Rows(0)
+                Assert.Equal("FEE J59 26", bill("ColName26").ToString())
+                Assert.Equal(27D, CDec(bill("Col27")))
+                Assert.Equal(27, CInt(bill("FeeCode27")))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J68_MonthlyFeeIsReceivedTwiceAndTheReceiptsPrinted()
         Run(Sub()
                 ApplyMonthlyFee()
