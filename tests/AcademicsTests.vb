@@ -491,7 +491,7 @@ Public Class AcademicsTests
                 Dim english = f.dgvStudentReport.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "ACA English")
                 f.dgvStudentReport.CurrentCell = english.Cells(8)
                 Answer(DialogResult.Yes)
-                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvStudentReport, New Object() {New DataGridViewCellEventArgs(8, english.Index)})
+                ClickOn(f.dgvStudentReport, "OnCellContentClick", New DataGridViewCellEventArgs(8, english.Index))
                 Assert.Equal(0, Query("SELECT * FROM CAPastStudents WHERE Student_ID='ACA019'").Rows.Count)
                 f.Close()
             End Sub)

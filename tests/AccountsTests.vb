@@ -273,7 +273,7 @@ Public Class AccountsTests
                 Dim f As frmAccountDetails = MyProject.Forms.frmAccountDetails
                 Pick(f.cboAccount, "CJ95D - Cash J95D")
                 f.dgvAccounts.CurrentCell = f.dgvAccounts.Rows(0).Cells(2)
-                GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvAccounts, New Object() {New DataGridViewCellEventArgs(2, 0)})
+                ClickOn(f.dgvAccounts, "OnCellDoubleClick", New DataGridViewCellEventArgs(2, 0))
                 Dim entry As frmEntry = MyProject.Forms.frmEntry
                 Click(entry.tsbEntryDuplicate)
                 Click(entry.tsbEntrySave)

@@ -69,7 +69,7 @@ Public Class BillingTests
                 f.rdoFirst.Checked = True
                 Dim tuition = f.BillSetupDataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("fee_name").Value) = "TUITION").Cells("fee_name")
                 f.BillSetupDataGridView.CurrentCell = tuition
-                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.BillSetupDataGridView, New Object() {New DataGridViewCellEventArgs(tuition.ColumnIndex, tuition.RowIndex)})
+                ClickOn(f.BillSetupDataGridView, "OnCellClick", New DataGridViewCellEventArgs(tuition.ColumnIndex, tuition.RowIndex))
                 Assert.NotEqual("", f.lblFeeID.Text)
                 OnForm(Of frmCloneFee)(Sub(c)
                                            Pick(c.cboTerm, "THIRD TERM")
@@ -105,14 +105,14 @@ Public Class BillingTests
                                                    Click(a.tsbSave)
                                                End Sub)
                 f.dgvFees.CurrentCell = tuition.Cells(8)
-                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(8, tuition.Index)})
+                ClickOn(f.dgvFees, "OnCellContentClick", New DataGridViewCellEventArgs(8, tuition.Index))
                 Assert.Equal(450D, CDec(Query("SELECT Col1 FROM tblStudentBill WHERE StudentID='BIL061'").Rows(0)(0)))
                 Assert.Equal(450D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL061'").Rows(0)(0)))
                 ' Add to bill, then the dialog is closed without saving: the total stays.
                 OnForm(Of frmAddToStudentBill)(Sub(a) a.Close())
                 tuition = f.dgvFees.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colFeeName").Value) = "TUITION")
                 f.dgvFees.CurrentCell = tuition.Cells(7)
-                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(7, tuition.Index)})
+                ClickOn(f.dgvFees, "OnCellContentClick", New DataGridViewCellEventArgs(7, tuition.Index))
                 Assert.Equal(450D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL061'").Rows(0)(0)))
                 f.tsbPrint.PerformClick()
                 Dim report = MyProject.Forms.ReportBuiltinViewer.ReportContent.LocalReport
@@ -145,7 +145,7 @@ Public Class BillingTests
                                                    Click(a.tsbSave)
                                                End Sub)
                 f.dgvFees.CurrentCell = f.dgvFees.Rows(0).Cells(7)
-                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(7, 0)})
+                ClickOn(f.dgvFees, "OnCellContentClick", New DataGridViewCellEventArgs(7, 0))
                 Assert.Contains(Messages, Function(m) m.StartsWith("You have exhausted the number of items"))
                 Assert.Equal(300D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL061F'").Rows(0)(0)))
                 f.Close()
@@ -180,7 +180,7 @@ Public Class BillingTests
         Dim box As Rectangle = grid.GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False)
         Dim e As New MouseEventArgs(MouseButtons.Left, 2, box.X + 5, box.Y + 5, 0)
         For Each method In {"OnMouseDown", "OnMouseUp", "OnMouseDoubleClick"}
-            GetType(DataGridView).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {e})
+            ClickOn(grid, method, e)
         Next
     End Sub
 
@@ -546,7 +546,7 @@ Public Class BillingTests
                                                    Click(a.tsbSave)
                                                End Sub)
                 f.dgvFees.CurrentCell = bursary.Cells(8)
-                GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(8, bursary.Index)})
+                ClickOn(f.dgvFees, "OnCellContentClick", New DataGridViewCellEventArgs(8, bursary.Index))
                 Assert.Equal(-150D, CDec(Query("SELECT Col2 FROM tblStudentBill WHERE StudentID='BIL063'").Rows(0)(0)))
                 Assert.Equal(50D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL063'").Rows(0)(0)))
                 ' Add to bill, then edit, each dialog closed without saving: the total stays.
@@ -554,7 +554,7 @@ Public Class BillingTests
                     OnForm(Of frmAddToMonthlyBill)(Sub(a) a.Close())
                     bursary = f.dgvFees.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colFeeName").Value) = "BURSARY J63")
                     f.dgvFees.CurrentCell = bursary.Cells(column)
-                    GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvFees, New Object() {New DataGridViewCellEventArgs(column, bursary.Index)})
+                    ClickOn(f.dgvFees, "OnCellContentClick", New DataGridViewCellEventArgs(column, bursary.Index))
                     Assert.Equal(50D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL063'").Rows(0)(0)))
                 Next
                 f.Close()
@@ -704,7 +704,7 @@ Public Class BillingTests
 
     Private Shared Sub ClickCell(ByVal grid As DataGridView, ByVal row As DataGridViewRow, ByVal column As Integer)
         grid.CurrentCell = row.Cells(column)
-        GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(column, row.Index)})
+        ClickOn(grid, "OnCellClick", New DataGridViewCellEventArgs(column, row.Index))
     End Sub
 
     <Fact>

@@ -121,7 +121,7 @@ Public Class SetupTests
                 f.btnShow.PerformClick()
                 Dim row As DataGridViewRow = f.dgvAcademicYear.Rows.Cast(Of DataGridViewRow)().First(Function(r) CDate(r.Cells(1).Value) <= Today AndAlso CDate(r.Cells(2).Value) >= Today)
                 f.dgvAcademicYear.CurrentCell = row.Cells(1)
-                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvAcademicYear, {New DataGridViewCellEventArgs(1, row.Index)})
+                ClickOn(f.dgvAcademicYear, "OnCellClick", New DataGridViewCellEventArgs(1, row.Index))
                 Dim ends As Date = f.dtpTo.Value.Date.AddDays(7)
                 f.dtpTo.Value = ends
                 f.tsbSave.PerformClick()

@@ -565,7 +565,7 @@ Public Class ShopTests
                 Assert.Equal(31, CInt(f.dgvData.Rows(0).Cells(1).Value))
                 ' The found record is loaded back into the form by clicking its row.
                 f.dgvData.CurrentCell = f.dgvData.Rows(0).Cells(0)
-                GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.dgvData, New Object() {New DataGridViewCellEventArgs(0, 0)})
+                ClickOn(f.dgvData, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
                 Assert.Equal("Cracked", f.rtbChalkBoard.Text)
                 Assert.Equal("Good", f.rtbRemarks.Text)
                 Assert.Equal("SHOP CLASS", f.cboClass.Text)

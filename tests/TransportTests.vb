@@ -52,11 +52,6 @@ Public Class TransportTests
         Ctl(Of ComboBox)(f, "cboRegNo").SelectedIndex = 0
     End Sub
 
-    ''' <summary>Clicks a control as a user does (the ListViews load on Click).</summary>
-    Private Shared Sub ClickOn(ByVal c As Control, Optional ByVal method As String = "OnClick", Optional ByVal e As EventArgs = Nothing)
-        c.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, New Object() {If(e, EventArgs.Empty)})
-    End Sub
-
     ''' <summary>Types a value into a grid cell; False when the form refused it.</summary>
     Private Shared Function Typed(ByVal g As DataGridView, ByVal cell As DataGridViewCell, ByVal value As String) As Boolean
         g.CurrentCell = cell

@@ -90,9 +90,9 @@ Public Module Ui
                  End Function)
     End Sub
 
-    ''' <summary>A control's click as the code raises it, for a hidden control or one that acts on Click alone.</summary>
-    Public Sub ClickOn(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    ''' <summary>A control's click (or the event named) as the code raises it, for a hidden control, one that acts on Click alone, or a grid cell.</summary>
+    Public Sub ClickOn(ByVal c As Control, Optional ByVal method As String = "OnClick", Optional ByVal e As EventArgs = Nothing)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {If(e, EventArgs.Empty)})
     End Sub
 
     Public Sub Pick(ByVal box As ComboBox, ByVal text As String)
