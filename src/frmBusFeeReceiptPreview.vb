@@ -450,11 +450,7 @@ Public Class frmBusFeeReceiptPreview
             Dim newBalance As Decimal
             change = (Val(frmRetrieveReceipt.txtOldBalance.Text) - Val(frmRetrieveReceipt.rtbAmountPaid.Text))
 
-            If change < 0 Then
-                newBalance = prevPayment - change
-            Else
-                newBalance = prevPayment - change
-            End If
+            newBalance = prevPayment - change
             Me.Cursor = Cursors.WaitCursor
             strSQL = "UPDATE Totalbill SET amountpaid =" + General.DBNum(newBalance) + " where studentid=" + General.DBText(frmRetrieveReceipt.lblStudentID.Text)
             General.ExecuteSQL(strSQL)

@@ -478,14 +478,10 @@ Public Class frmFeedingReceiptPreview
             rdr.Close()
             rdr = Nothing
 
-            ' Old amount 200 with 150 paid now gives 50, and 150 with 200 gives -50. Both
-            ' branches take the difference off, so the stored amount falls or rises by 50.
+            ' Old amount 200 with 150 paid now gives 50, and 150 with 200 gives -50. The
+            ' difference is taken off, so the stored amount falls or rises by 50.
             DifferenceMade = Val(frmRetrieveReceipt.txtOldBalance.Text) - Val(frmRetrieveReceipt.rtbAmountPaid.Text)
-            If DifferenceMade < 0 Then
-                TotalAmountPaid = PreviousAmountPaid - DifferenceMade
-            Else
-                TotalAmountPaid = PreviousAmountPaid - DifferenceMade
-            End If
+            TotalAmountPaid = PreviousAmountPaid - DifferenceMade
             Me.Cursor = Cursors.WaitCursor
 
             'Update billed amount with current amount Paid 

@@ -419,11 +419,7 @@ Partial Public Class frmMonthlyReceiptPreview
 
             Difference = Val(frmRetrieveReceipt.txtOldBalance.Text) - Val(frmRetrieveReceipt.rtbAmountPaid.Text)
 
-            If Difference < 0 Then
-                NewAmountPaid = PreviousPaid - Difference
-            Else
-                NewAmountPaid = PreviousPaid - Difference
-            End If
+            NewAmountPaid = PreviousPaid - Difference
 
             Me.Cursor = Cursors.WaitCursor
             strSql = "UPDATE Totalbill SET amountpaid =" & General.DBNum(NewAmountPaid) & " where studentid=" & General.DBText(frmRetrieveReceipt.lblStudentID.Text)

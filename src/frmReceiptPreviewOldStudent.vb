@@ -439,11 +439,7 @@ Public Class frmReceiptPreviewOldStudent
             ' 2 here.
             Diff = Val(frmRetrieveReceipt.txtOldBalance.Text) - Val(frmRetrieveReceipt.rtbAmountPaid.Text)
 
-            If Diff < 0 Then
-                newTotal = Total - Diff
-            Else
-                newTotal = Total - Diff
-            End If
+            newTotal = Total - Diff
 
 
             Me.Cursor = Cursors.WaitCursor
