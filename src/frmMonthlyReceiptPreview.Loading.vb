@@ -234,11 +234,14 @@ Partial Public Class frmMonthlyReceiptPreview
                 ' Only this branch sets the receipt number labels here, and it prefixes the stored
                 ' number with "SFD".
                 lblReceiptNumber.Text = "SFD" & frmRetrieveReceipt.lblReceiptNo.Text
-                ' In this branch, term, academic year and the duplicate date still come from
-                ' frmReceiveMonthlyFees. These values therefore reflect that form's current state.
-                lblTerm.Text = frmReceiveMonthlyFees.PaymentTerm
-                lblAcademicYear.Text = frmReceiveMonthlyFees.cboAcademicYear.Text.ToUpper
-                lblDupDate.Text = frmReceiveMonthlyFees.dtpReceivedDate.Value
+                ' Term, academic year and date are the retrieved receipt's own, as saved with its
+                ' fee lines under its number.
+                For Each saved As DataRow In Receipt.Query("SELECT Term, AcademicYear, PaymentDate FROM tblHistoryMonthlyFeeReceived WHERE ReceiptNo=@p0", frmRetrieveReceipt.lblReceiptNo.Text).Rows
+                    lblTerm.Text = DBGetText(saved("Term"))
+                    lblAcademicYear.Text = DBGetText(saved("AcademicYear")).ToUpper
+                    lblDate.Text = DBGetText(saved("PaymentDate"))
+                    lblDupDate.Text = lblDate.Text
+                Next
                 lblDupCurrency.Text = "GHANA CEDIS"
                 lblDupReceivedFrom.Text = frmRetrieveReceipt.rtbReceivedFrom.Text.ToUpper
                 lblDupPaymentMode.Text = ((frmRetrieveReceipt.txtCash.Text & "/" & frmRetrieveReceipt.txtCheque.Text & "/" & frmRetrieveReceipt.txtPostalOrder.Text & "/" & frmRetrieveReceipt.txtPayInSlip.Text).ToUpper)
@@ -250,8 +253,8 @@ Partial Public Class frmMonthlyReceiptPreview
                 lblDupNarration.Text = frmRetrieveReceipt.rtbSchoolFees.Text.ToUpper
                 lblDupPayTo.Text = (LoggedInUserName)
                 lblDupReceiptNo.Text = "SFD" & frmRetrieveReceipt.lblReceiptNo.Text
-                lblDupTerm.Text = frmReceiveMonthlyFees.PaymentTerm
-                lblDupAcademicYear.Text = frmReceiveMonthlyFees.cboAcademicYear.Text.ToUpper
+                lblDupTerm.Text = lblTerm.Text
+                lblDupAcademicYear.Text = lblAcademicYear.Text
 
 
             End If
