@@ -150,23 +150,22 @@ Partial Public Class frmMonthlyReceiptPreview
                                 ' part of this bill can be paid.
                                 If mAmountLeft2 > 0 Then
                                     If mFeeRecord = False Then
-                                        ' Column 0 is written on its own, so AmountPaid ends up
-                                        ' equal to the bill's balance. That equals the bill's full
-                                        ' total only when column 2 was zero. For example, balance
-                                        ' 250 and paid 0 give AmountPaid 250, which clears a 250
-                                        ' bill.
+                                        ' The balance plus what was already paid is the bill's
+                                        ' full total, which clears bill i + 1. For example,
+                                        ' balance 200 and paid 50 give AmountPaid 250.
                                         SQLstring = "UPDATE tblStudentBill" &
-                                            " SET AmountPaid =" & General.DBNum(Fees(i + 1, 0)) &
+                                            " SET AmountPaid =" & General.DBNum(Fees(i + 1, 0) + Fees(i + 1, 2)) &
                                             " WHERE ID=" & General.DBNum(Fees(i + 1, 1)) &
                                             " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                         General.ExecuteSQL(SQLstring)
                                     Else
-                                        ' For the last bill, AmountPaid becomes the remainder
-                                        ' itself, even when that is more than the balance. For
-                                        ' example, 1000 against bills of 300 and 250 leaves 700,
-                                        ' and 700 is written to the second bill.
+                                        ' For the last bill, the whole remainder is added to what
+                                        ' it already had, even when that is more than the balance.
+                                        ' For example, 1000 against balances of 300 and 250, with
+                                        ' 50 already paid on the second, leaves 700, and 750 is
+                                        ' written to the second bill.
                                         SQLstring = "UPDATE tblStudentBill" &
-                                            " SET AmountPaid =" & General.DBNum(mAmountLeft2) &
+                                            " SET AmountPaid =" & General.DBNum(mAmountLeft2 + Fees(i + 1, 2)) &
                                             " WHERE ID=" & General.DBNum(Fees(i + 1, 1)) &
                                             " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                         General.ExecuteSQL(SQLstring)
@@ -192,15 +191,15 @@ Partial Public Class frmMonthlyReceiptPreview
                                         If mAmountLeft > 0 Then
                                             If mFeeRecord = False Then
                                                 SQLstring = "UPDATE tblStudentBill" &
-                                                    " SET AmountPaid =" & General.DBNum(Fees(i + 2, 0)) &
+                                                    " SET AmountPaid =" & General.DBNum(Fees(i + 2, 0) + Fees(i + 2, 2)) &
                                                     " WHERE ID=" & General.DBNum(Fees(i + 2, 1)) &
                                                     " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                 General.ExecuteSQL(SQLstring)
                                             Else
-                                                ' Last bill: the remainder in mAmountLeft is written
-                                                ' as AmountPaid.
+                                                ' Last bill: the remainder in mAmountLeft is added to
+                                                ' what it already had.
                                                 SQLstring = "UPDATE tblStudentBill" &
-                                                    " SET AmountPaid =" & General.DBNum(mAmountLeft) &
+                                                    " SET AmountPaid =" & General.DBNum(mAmountLeft + Fees(i + 2, 2)) &
                                                     " WHERE ID=" & General.DBNum(Fees(i + 2, 1)) &
                                                     " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                 General.ExecuteSQL(SQLstring)
@@ -227,13 +226,13 @@ Partial Public Class frmMonthlyReceiptPreview
                                                 If mAmountLeft2 > 0 Then
                                                     If mFeeRecord = False Then
                                                         SQLstring = "UPDATE tblStudentBill" &
-                                                            " SET AmountPaid =" & General.DBNum(Fees(i + 3, 0)) &
+                                                            " SET AmountPaid =" & General.DBNum(Fees(i + 3, 0) + Fees(i + 3, 2)) &
                                                             " WHERE ID=" & General.DBNum(Fees(i + 3, 1)) &
                                                             " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                         General.ExecuteSQL(SQLstring)
                                                     Else
                                                         SQLstring = "UPDATE tblStudentBill" &
-                                                            " SET AmountPaid =" & General.DBNum(mAmountLeft2) &
+                                                            " SET AmountPaid =" & General.DBNum(mAmountLeft2 + Fees(i + 3, 2)) &
                                                             " WHERE ID=" & General.DBNum(Fees(i + 3, 1)) &
                                                             " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                         General.ExecuteSQL(SQLstring)
@@ -259,13 +258,13 @@ Partial Public Class frmMonthlyReceiptPreview
                                                         If mAmountLeft > 0 Then
                                                             If mFeeRecord = False Then
                                                                 SQLstring = "UPDATE tblStudentBill" &
-                                                                    " SET AmountPaid =" & General.DBNum(Fees(i + 4, 0)) &
+                                                                    " SET AmountPaid =" & General.DBNum(Fees(i + 4, 0) + Fees(i + 4, 2)) &
                                                                     " WHERE ID=" & General.DBNum(Fees(i + 4, 1)) &
                                                                     " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                 General.ExecuteSQL(SQLstring)
                                                             Else
                                                                 SQLstring = "UPDATE tblStudentBill" &
-                                                                    " SET AmountPaid =" & General.DBNum(mAmountLeft) &
+                                                                    " SET AmountPaid =" & General.DBNum(mAmountLeft + Fees(i + 4, 2)) &
                                                                     " WHERE ID=" & General.DBNum(Fees(i + 4, 1)) &
                                                                     " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                 General.ExecuteSQL(SQLstring)
@@ -289,13 +288,13 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                 If mAmountLeft2 > 0 Then
                                                                     If mFeeRecord = False Then
                                                                         SQLstring = "UPDATE tblStudentBill" &
-                                                                            " SET AmountPaid =" & General.DBNum(Fees(i + 5, 0)) &
+                                                                            " SET AmountPaid =" & General.DBNum(Fees(i + 5, 0) + Fees(i + 5, 2)) &
                                                                             " WHERE ID=" & General.DBNum(Fees(i + 5, 1)) &
                                                                             " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                         General.ExecuteSQL(SQLstring)
                                                                     Else
                                                                         SQLstring = "UPDATE tblStudentBill" &
-                                                                            " SET AmountPaid =" & General.DBNum(mAmountLeft2) &
+                                                                            " SET AmountPaid =" & General.DBNum(mAmountLeft2 + Fees(i + 5, 2)) &
                                                                             " WHERE ID=" & General.DBNum(Fees(i + 5, 1)) &
                                                                             " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                         General.ExecuteSQL(SQLstring)
@@ -321,13 +320,13 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                         If mAmountLeft > 0 Then
                                                                             If mFeeRecord = False Then
                                                                                 SQLstring = "UPDATE tblStudentBill" &
-                                                                                    " SET AmountPaid =" & General.DBNum(Fees(i + 6, 0)) &
+                                                                                    " SET AmountPaid =" & General.DBNum(Fees(i + 6, 0) + Fees(i + 6, 2)) &
                                                                                     " WHERE ID=" & General.DBNum(Fees(i + 6, 1)) &
                                                                                     " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                                 General.ExecuteSQL(SQLstring)
                                                                             Else
                                                                                 SQLstring = "UPDATE tblStudentBill" &
-                                                                                    " SET AmountPaid =" & General.DBNum(mAmountLeft) &
+                                                                                    " SET AmountPaid =" & General.DBNum(mAmountLeft + Fees(i + 6, 2)) &
                                                                                     " WHERE ID=" & General.DBNum(Fees(i + 6, 1)) &
                                                                                     " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                                 General.ExecuteSQL(SQLstring)
@@ -351,13 +350,13 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                                 If mAmountLeft2 > 0 Then
                                                                                     If mFeeRecord = False Then
                                                                                         SQLstring = "UPDATE tblStudentBill" &
-                                                                                            " SET AmountPaid =" & General.DBNum(Fees(i + 7, 0)) &
+                                                                                            " SET AmountPaid =" & General.DBNum(Fees(i + 7, 0) + Fees(i + 7, 2)) &
                                                                                             " WHERE ID=" & General.DBNum(Fees(i + 7, 1)) &
                                                                                             " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                                         General.ExecuteSQL(SQLstring)
                                                                                     Else
                                                                                         SQLstring = "UPDATE tblStudentBill" &
-                                                                                            " SET AmountPaid =" & General.DBNum(mAmountLeft2) &
+                                                                                            " SET AmountPaid =" & General.DBNum(mAmountLeft2 + Fees(i + 7, 2)) &
                                                                                             " WHERE ID=" & General.DBNum(Fees(i + 7, 1)) &
                                                                                             " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                                         General.ExecuteSQL(SQLstring)
@@ -381,13 +380,13 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                                         If mAmountLeft > 0 Then
                                                                                             If mFeeRecord = False Then
                                                                                                 SQLstring = "UPDATE tblStudentBill" &
-                                                                                                    " SET AmountPaid =" & General.DBNum(Fees(i + 8, 0)) &
+                                                                                                    " SET AmountPaid =" & General.DBNum(Fees(i + 8, 0) + Fees(i + 8, 2)) &
                                                                                                     " WHERE ID=" & General.DBNum(Fees(i + 8, 1)) &
                                                                                                     " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                                                 General.ExecuteSQL(SQLstring)
                                                                                             Else
                                                                                                 SQLstring = "UPDATE tblStudentBill" &
-                                                                                                    " SET AmountPaid =" & General.DBNum(mAmountLeft) &
+                                                                                                    " SET AmountPaid =" & General.DBNum(mAmountLeft + Fees(i + 8, 2)) &
                                                                                                     " WHERE ID=" & General.DBNum(Fees(i + 8, 1)) &
                                                                                                     " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                                                 General.ExecuteSQL(SQLstring)
@@ -411,13 +410,13 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                                                 If mAmountLeft2 > 0 Then
                                                                                                     If mFeeRecord = False Then
                                                                                                         SQLstring = "UPDATE tblStudentBill" &
-                                                                                                            " SET AmountPaid =" & General.DBNum(Fees(i + 9, 0)) &
+                                                                                                            " SET AmountPaid =" & General.DBNum(Fees(i + 9, 0) + Fees(i + 9, 2)) &
                                                                                                             " WHERE ID=" & General.DBNum(Fees(i + 9, 1)) &
                                                                                                             " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                                                         General.ExecuteSQL(SQLstring)
                                                                                                     Else
                                                                                                         SQLstring = "UPDATE tblStudentBill" &
-                                                                                                            " SET AmountPaid =" & General.DBNum(mAmountLeft2) &
+                                                                                                            " SET AmountPaid =" & General.DBNum(mAmountLeft2 + Fees(i + 9, 2)) &
                                                                                                             " WHERE ID=" & General.DBNum(Fees(i + 9, 1)) &
                                                                                                             " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                                                         General.ExecuteSQL(SQLstring)
@@ -442,13 +441,13 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                                                         If mAmountLeft > 0 Then
                                                                                                             If mFeeRecord = False Then
                                                                                                                 SQLstring = "UPDATE tblStudentBill" &
-                                                                                                                    " SET AmountPaid =" & General.DBNum(Fees(i + 10, 0)) &
+                                                                                                                    " SET AmountPaid =" & General.DBNum(Fees(i + 10, 0) + Fees(i + 10, 2)) &
                                                                                                                     " WHERE ID=" & General.DBNum(Fees(i + 10, 1)) &
                                                                                                                     " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                                                                 General.ExecuteSQL(SQLstring)
                                                                                                             Else
                                                                                                                 SQLstring = "UPDATE tblStudentBill" &
-                                                                                                                    " SET AmountPaid =" & General.DBNum(mAmountLeft) &
+                                                                                                                    " SET AmountPaid =" & General.DBNum(mAmountLeft + Fees(i + 10, 2)) &
                                                                                                                     " WHERE ID=" & General.DBNum(Fees(i + 10, 1)) &
                                                                                                                     " AND StudentID=" & General.DBText(frmReceiveMonthlyFees.lblStudentID.Text)
                                                                                                                 General.ExecuteSQL(SQLstring)
