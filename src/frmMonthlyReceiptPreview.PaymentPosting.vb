@@ -145,10 +145,10 @@ Partial Public Class frmMonthlyReceiptPreview
                                     mAmountNeeded = mAmountLeft2
                                 End If
 
-                                ' Above zero means the remainder covers bill i + 1 in full, or
-                                ' bill i + 1 is the last and takes it all. Below zero means only
-                                ' part of this bill can be paid.
-                                If mAmountLeft2 > 0 Then
+                                ' Zero or above means the remainder covers bill i + 1 in full,
+                                ' or bill i + 1 is the last and takes it all. Below zero means
+                                ' only part of this bill can be paid.
+                                If mAmountLeft2 >= 0 Then
                                     If mFeeRecord = False Then
                                         ' The balance plus what was already paid is the bill's
                                         ' full total, which clears bill i + 1. For example,
@@ -188,7 +188,7 @@ Partial Public Class frmMonthlyReceiptPreview
                                             mAmountNeeded = mAmountLeft
                                         End If
 
-                                        If mAmountLeft > 0 Then
+                                        If mAmountLeft >= 0 Then
                                             If mFeeRecord = False Then
                                                 SQLstring = "UPDATE tblStudentBill" &
                                                     " SET AmountPaid =" & General.DBNum(Fees(i + 2, 0) + Fees(i + 2, 2)) &
@@ -223,7 +223,7 @@ Partial Public Class frmMonthlyReceiptPreview
                                                     mAmountNeeded = mAmountLeft2
                                                 End If
 
-                                                If mAmountLeft2 > 0 Then
+                                                If mAmountLeft2 >= 0 Then
                                                     If mFeeRecord = False Then
                                                         SQLstring = "UPDATE tblStudentBill" &
                                                             " SET AmountPaid =" & General.DBNum(Fees(i + 3, 0) + Fees(i + 3, 2)) &
@@ -255,7 +255,7 @@ Partial Public Class frmMonthlyReceiptPreview
                                                             mAmountNeeded = mAmountLeft
                                                         End If
 
-                                                        If mAmountLeft > 0 Then
+                                                        If mAmountLeft >= 0 Then
                                                             If mFeeRecord = False Then
                                                                 SQLstring = "UPDATE tblStudentBill" &
                                                                     " SET AmountPaid =" & General.DBNum(Fees(i + 4, 0) + Fees(i + 4, 2)) &
@@ -285,7 +285,7 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                     mAmountNeeded = mAmountLeft2
                                                                 End If
 
-                                                                If mAmountLeft2 > 0 Then
+                                                                If mAmountLeft2 >= 0 Then
                                                                     If mFeeRecord = False Then
                                                                         SQLstring = "UPDATE tblStudentBill" &
                                                                             " SET AmountPaid =" & General.DBNum(Fees(i + 5, 0) + Fees(i + 5, 2)) &
@@ -317,7 +317,7 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                             mAmountNeeded = mAmountLeft
                                                                         End If
 
-                                                                        If mAmountLeft > 0 Then
+                                                                        If mAmountLeft >= 0 Then
                                                                             If mFeeRecord = False Then
                                                                                 SQLstring = "UPDATE tblStudentBill" &
                                                                                     " SET AmountPaid =" & General.DBNum(Fees(i + 6, 0) + Fees(i + 6, 2)) &
@@ -347,7 +347,7 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                                     mAmountNeeded = mAmountLeft2
                                                                                 End If
 
-                                                                                If mAmountLeft2 > 0 Then
+                                                                                If mAmountLeft2 >= 0 Then
                                                                                     If mFeeRecord = False Then
                                                                                         SQLstring = "UPDATE tblStudentBill" &
                                                                                             " SET AmountPaid =" & General.DBNum(Fees(i + 7, 0) + Fees(i + 7, 2)) &
@@ -377,7 +377,7 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                                             mAmountNeeded = mAmountLeft
                                                                                         End If
 
-                                                                                        If mAmountLeft > 0 Then
+                                                                                        If mAmountLeft >= 0 Then
                                                                                             If mFeeRecord = False Then
                                                                                                 SQLstring = "UPDATE tblStudentBill" &
                                                                                                     " SET AmountPaid =" & General.DBNum(Fees(i + 8, 0) + Fees(i + 8, 2)) &
@@ -407,7 +407,7 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                                                     mAmountNeeded = mAmountLeft2
                                                                                                 End If
 
-                                                                                                If mAmountLeft2 > 0 Then
+                                                                                                If mAmountLeft2 >= 0 Then
                                                                                                     If mFeeRecord = False Then
                                                                                                         SQLstring = "UPDATE tblStudentBill" &
                                                                                                             " SET AmountPaid =" & General.DBNum(Fees(i + 9, 0) + Fees(i + 9, 2)) &
@@ -438,7 +438,7 @@ Partial Public Class frmMonthlyReceiptPreview
                                                                                                             mAmountNeeded = mAmountLeft
                                                                                                         End If
 
-                                                                                                        If mAmountLeft > 0 Then
+                                                                                                        If mAmountLeft >= 0 Then
                                                                                                             If mFeeRecord = False Then
                                                                                                                 SQLstring = "UPDATE tblStudentBill" &
                                                                                                                     " SET AmountPaid =" & General.DBNum(Fees(i + 10, 0) + Fees(i + 10, 2)) &
