@@ -432,7 +432,7 @@ Partial Public Class frmReceiveMonthlyFees
             srReceiptWriter.WriteLine()
             srReceiptWriter.WriteLine()
             srReceiptWriter.WriteLine("{0,5}", "Served By: " + LoggedInUserName)
-            srReceiptWriter.WriteLine("{0,5}", "Receipt #: " + lblClass.Text)
+            srReceiptWriter.WriteLine("{0,5}", "Receipt #: " + ReceiptNumber)
             srReceiptWriter.WriteLine("{0,5}", "Date of Sale: " + FormatDateTime(Today, DateFormat.LongDate))
             srReceiptWriter.WriteLine("{0,5}", "Time: " + FormatDateTime(Now, DateFormat.ShortTime))
             srReceiptWriter.WriteLine("{0,5}", "Student: " + lblStudentID.Text)
