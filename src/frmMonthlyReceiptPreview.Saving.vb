@@ -275,7 +275,7 @@ Partial Public Class frmMonthlyReceiptPreview
                     & General.DBText(frmReceiveMonthlyFees.rtbChequeBankBranch.Text) & "," _
                     & General.DBText(General.LoggedInUserName) & ")"
                 General.ExecuteSQLReturn(strSql)
-                UpdateBill()
+                If Not UpdateBill() Then Throw New Exception("The total bill could not be updated.")
             Else
                 strSql = "UPDATE feesPaid SET " _
                     & "itemname=" & General.DBText(frmRetrieveReceipt.rtbSchoolFees.Text) & ","
