@@ -22,7 +22,14 @@ Partial Public Class frmReceiveItems
             Dim ProformaExist As Boolean = False
             For j As Integer = 0 To Me.dgvItems.Rows.Count - 1
                 QtyBefore = GetQtyBefore(dgvItems.Rows(j).Cells("colItemCode").Value.ToString)
-                BeforeQty = QtyBefore
+                ' A saved receipt's row carries its ID in colID, and the stock already holds the
+                ' quantity it was saved with. A row not saved yet holds nothing in the stock.
+                BeforeQty = 0
+                If dgvItems.Rows(j).Cells("colID").Value.ToString <> "old" And dgvItems.Rows(j).Cells("colID").Value.ToString <> "new" Then
+                    Dim savedQty As New SqlCommand("SELECT ReceivedQty FROM tblReceiveAdvice WHERE ID=@id", General.HyperplusDB, General.HoldTransaction)
+                    savedQty.Parameters.AddWithValue("@id", CInt(dgvItems.Rows(j).Cells("colID").Value.ToString))
+                    BeforeQty = General.DBGetDecimal(savedQty.ExecuteScalar())
+                End If
                 ' CDbl throws on a non-numeric cell, and inside the Try that undoes every row
                 ' already written.
                 varQty = CDbl(dgvItems.Rows(j).Cells("colQty").Value.ToString)
@@ -31,12 +38,12 @@ Partial Public Class frmReceiveItems
                 Difference = BeforeQty - varQty
                 If lblType.Text <> "" Then
                     If BeforeQty > varQty Then
-                        ' In every branch Qty comes out equal to the grid quantity: before 10
-                        ' and grid 7 gives 10 - 3 = 7, and before 10 and grid 12 gives 10 + 2
-                        ' = 12.
+                        ' The stock moves by the change from the saved quantity: stock 25,
+                        ' saved 20 and grid 15 gives 25 - 5 = 20, and grid 22 gives 25 + 2 =
+                        ' 27. A row not saved yet adds its whole quantity.
                         Qty = QtyBefore - Difference ' Difference = BeforeQty - varQty
                     ElseIf BeforeQty = varQty Then
-                        Qty = BeforeQty
+                        Qty = QtyBefore
                     Else
                         Qty = QtyBefore + Math.Abs(Difference)
                     End If
@@ -224,8 +231,8 @@ Partial Public Class frmReceiveItems
                         General.ExecuteSQL(Sql)
                         Dim ItemCode As String = dgvItems.Rows(j).Cells("colItemCode").Value.ToString
 
-                        ' Edit mode overwrites stock on hand with Qty, which here equals the
-                        ' grid quantity.
+                        ' Edit mode sets stock on hand to Qty, the stock moved by the change
+                        ' from the receipt's saved quantity.
                         Sql = "UPDATE tblItemLocQty SET Qty=" & General.DBNum(Qty) & " ,ReceivedDate=" & General.DBDate(Today) & " WHERE ItemCode=" & General.DBText(ItemCode)
                         General.ExecuteSQL(Sql)
 

@@ -94,6 +94,52 @@ Public Class ShopTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J119_ACorrectedReceiptMovesTheStockByTheCorrectionOnly()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO tblClient (BusinessName) VALUES ('SHOP VENDOR J119C')")
+                MyProject.Forms.frmMainForm.ShippmentToolStripMenuItem.PerformClick()
+                Dim f As frmReceiveItems = MyProject.Forms.frmReceiveItems
+                ' 20 of a new item come on one waybill, then 5 more on another.
+                f.rdoNew.Checked = True
+                f.cboCategory.SelectedIndex = Pick(f.cboCategory, "SHOP BOOKS")
+                f.cboType.SelectedIndex = Pick(f.cboType, "NOTEBOOKS")
+                Dim code As String = f.txtItemCode.Text
+                f.txtWayBill.Text = "1191"
+                f.txtDetails.Text = "Diary J119"
+                f.cboVendor.SelectedIndex = Pick(f.cboVendor, "SHOP VENDOR J119C")
+                f.lsbClass.SetItemChecked(Pick(f.lsbClass, "SHOP CLASS"), True)
+                f.txtCost.Text = "1"
+                f.txtSellingPrice.Text = "2"
+                f.nudQuantity.Text = "20"
+                Click(f.btnAdd_Modify)
+                Click(f.btnSave)
+                f.rdoExist.Checked = True
+                f.cboCategory.SelectedIndex = Pick(f.cboCategory, "SHOP BOOKS")
+                f.cboType.SelectedIndex = Pick(f.cboType, "NOTEBOOKS")
+                f.cboItem.SelectedIndex = Pick(f.cboItem, "Diary J119")
+                f.txtWayBill.Text = "1192"
+                f.txtCost.Text = "1"
+                f.txtSellingPrice.Text = "2"
+                f.nudQuantity.Text = "5"
+                Click(f.btnAdd_Modify)
+                Click(f.btnSave)
+                Assert.Equal(25D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode=@p0", code).Rows(0)(0)))
+                ' The first receipt is found by its waybill and corrected from 20 to 15.
+                f.rtbSearchString.Text = "1191"
+                Click(f.btnSearchID)
+                f.lsbProforma.Items(0).Selected = True
+                Assert.Equal(20D, CDec(f.nudQuantity.Text))
+                f.nudQuantity.Text = "15"
+                Click(f.btnAdd_Modify)
+                Click(f.btnSave)
+                Assert.Equal(15D, CDec(Query("SELECT ReceivedQty FROM tblReceiveAdvice WHERE ItemCode=@p0 AND AdviceNo='1191'", code).Rows(0)(0)))
+                Assert.Equal(20D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode=@p0", code).Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
     ''' <summary>Types into the box as Mono delivers a typed key: WM_CHAR to the focused window, which the form sees first (KeyPreview).</summary>
     Private Shared Sub Type(ByVal box As Object, ByVal text As String)
         box.Focus()
