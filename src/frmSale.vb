@@ -361,6 +361,7 @@ L0:
         Me.Cursor = Cursors.Default
 
         Call GeneralError("frmIssue.SaveFormData", Err.GetException)
+        Call TransactionRollback()
 
         Return False
     End Function
