@@ -557,7 +557,7 @@ Partial Public Class frmUpdateDB
 
     ''' <summary>
     ''' Recreates vwUndeliveredOrder, which lists proforma, supplier id and supplier business name
-    ''' per order. It reads tblProductOrder and tblClient, so both tables must already exist when
+    ''' per order not yet received. It reads tblProductOrder and tblClient, so both tables must already exist when
     ''' this runs, since CREATE VIEW fails on a table that is not there.
     ''' </summary>
     Private Sub vwUndeliveredOrder()
@@ -573,10 +573,11 @@ Partial Public Class frmUpdateDB
         ExecuteSQLStmt(strsql)
 
         ' The INNER JOIN on Supplier = ClientID leaves out any order whose Supplier is NULL or
-        ' points at no existing client. The view applies no filter on Received or Status, so every
-        ' order with a matching client is listed.
+        ' points at no existing client. Only orders still marked Received "No", as a new order is
+        ' saved, are listed.
         strsql = "CREATE VIEW [dbo].[vwUndeliveredOrder] AS SELECT dbo.tblProductOrder.Proforma, dbo.tblProductOrder.Supplier, " +
-                 "dbo.tblClient.BusinessName FROM dbo.tblProductOrder INNER JOIN dbo.tblClient ON dbo.tblProductOrder.Supplier = dbo.tblClient.ClientID"
+                 "dbo.tblClient.BusinessName FROM dbo.tblProductOrder INNER JOIN dbo.tblClient ON dbo.tblProductOrder.Supplier = dbo.tblClient.ClientID " +
+                 "WHERE dbo.tblProductOrder.Received = 'No'"
         ExecuteSQLStmt(strsql)
     End Sub
     ''' <summary>

@@ -411,6 +411,28 @@ Public Class ShopTests
     End Sub
 
     <Fact>
+    Public Sub J128_AnOrderMarkedReceivedIsNoLongerListedAsUndelivered()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO tblClient (BusinessName) VALUES ('SHOP VENDOR J128U')")
+                MyProject.Forms.frmPurchaseOrder.Show()
+                Dim f As frmPurchaseOrder = MyProject.Forms.frmPurchaseOrder
+                f.cboSupplier.SelectedIndex = Pick(f.cboSupplier, "SHOP VENDOR J128U")
+                f.rtbProforma.Text = "LPO128B"
+                f.rtbDescription.Text = "Maps J128"
+                f.rtbUnitPrice.Text = "5"
+                f.rtbQuantity.Text = "2"
+                f.btnOK.PerformClick()
+                f.btnSave.PerformClick()
+                f.Close()
+                ' An earlier order of the same supplier, already marked received.
+                Query("INSERT INTO tblProductOrder (Supplier, Proforma, Quantity, Received, Status) SELECT ClientID, 'LPO128A', 2, 'Yes', 'Closed' FROM tblClient WHERE BusinessName='SHOP VENDOR J128U'")
+                Dim listed As DataTable = Query("SELECT DISTINCT Proforma FROM vwUndeliveredOrder WHERE BusinessName='SHOP VENDOR J128U'")
+                Assert.Equal({"LPO128B"}, listed.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J129_ItemsAreIssuedToAReceiverWhoMustBeNamed()
         Run(Sub()
                 Ready()
