@@ -441,9 +441,9 @@ Public Class AddStudent
         ' fails it stays empty, and CheckSubjects then only unchecks everything.
         SubjectText = String.Empty
         Try
-            ' LIKE '%x%' is a substring match on stage, so a class value of 1 also matches a stage
-            ' that holds 12.
-            strSQL = "SELECT subjectID FROM SUBJECT WHERE stage like '%" & DBCombo(cboClass) & "%'"
+            ' Stage holds class IDs after commas (",1,12"), so with commas around both, class 1
+            ' matches ",1," and not a stage that holds only 12.
+            strSQL = "SELECT subjectID FROM SUBJECT WHERE ',' + stage + ',' like '%," & DBCombo(cboClass) & ",%'"
             rsListing = General.CreateReader(strSQL)
             While rsListing.Read()
                 ' Each ID is prefixed with a comma, so IDs 3 and 7 give ",3,7". Splitting that

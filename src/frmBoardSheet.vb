@@ -312,9 +312,9 @@ Public Class frmBoardSheet
             If val = "" Then
                 sql = "SELECT SubjectID,SubjectName FROM Subject ORDER BY SubjectName ASC"
             Else
-                ' This keeps subjects whose STAGE text contains the selected class's DBCombo value
-                ' anywhere as a substring.
-                sql = "SELECT SubjectID,SubjectName FROM Subject WHERE STAGE LIKE '%" & General.DBCombo(cboClass) & "%' ORDER BY SubjectName ASC"
+                ' This keeps subjects whose comma-separated STAGE list holds the selected class's
+                ' DBCombo value as one whole entry.
+                sql = "SELECT SubjectID,SubjectName FROM Subject WHERE ',' + STAGE + ',' LIKE '%," & General.DBCombo(cboClass) & ",%' ORDER BY SubjectName ASC"
             End If
 
             oDataReader = General.CreateReader(sql)

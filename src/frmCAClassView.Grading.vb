@@ -502,9 +502,9 @@ Partial Public Class frmCAClassView
             cboSubject7.Text = ""
             cboSubject8.Text = ""
             cboSubject9.Text = ""
-            ' Stage is matched by substring, so any stage text containing the class value counts.
-            ' A class value of 1 also matches a stage holding 12.
-            selstr = "SELECT subjectID FROM SUBJECT WHERE stage like '%" & General.DBCombo(cboSelectClass) & "%'"
+            ' Stage is matched as a comma-separated list, so only a whole entry equal to the class
+            ' value counts. A class value of 1 does not match a stage holding only 12.
+            selstr = "SELECT subjectID FROM SUBJECT WHERE ',' + stage + ',' like '%," & General.DBCombo(cboSelectClass) & ",%'"
 
             reader = General.CreateReader(selstr)
 

@@ -55,8 +55,8 @@ Public Class frmPromotionCriteria
 
             dgvSubjects.Rows.Clear()
             ' Quotes are doubled so the class text stays inside the LIKE literal. Any stage
-            ' containing that text matches.
-            strCmb = "SELECT subjectID,subjectname FROM SUBJECT WHERE stage like '%" & Replace(General.DBCombo(cboClass), "'", "''") & "%'"
+            ' holding that text as one whole comma-separated entry matches.
+            strCmb = "SELECT subjectID,subjectname FROM SUBJECT WHERE ',' + stage + ',' like '%," & Replace(General.DBCombo(cboClass), "'", "''") & ",%'"
             reader = General.CreateReader(strCmb)
 
             While reader.Read

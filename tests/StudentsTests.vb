@@ -353,6 +353,27 @@ Public Class StudentsTests
     End Sub
 
     <Fact>
+    Public Sub J5_PickingAClassTicksOnlyThatClassesSubjects()
+        Run(Sub()
+                SignedIn()
+                ' Subject Own is taught in a class of this case's own; Other only in the class whose ID is that one's with a 1 after it.
+                Query("INSERT INTO CLASS (ClassName, ISSHOW, no_on_roll) VALUES (@p0, 'Yes', 0)", "Stage " & Tag)
+                Dim cls As String = CStr(Query("SELECT MAX(ClassID) FROM CLASS WHERE ClassName=@p0", "Stage " & Tag).Rows(0)(0))
+                Query("INSERT INTO SUBJECT (SubjectName, CATEGORY, stage) VALUES (@p0, 'Core', @p1)", "Own" & Tag, "," & cls)
+                Query("INSERT INTO SUBJECT (SubjectName, CATEGORY, stage) VALUES (@p0, 'Core', @p1)", "Other" & Tag, "," & cls & "1")
+                MyProject.Forms.frmMainForm.mnuAddStudent.PerformClick()
+                Pump()
+                Dim f As AddStudent = MyProject.Forms.AddStudent
+                Pick(f.cboClass, "Stage " & Tag)
+                Dim ticked = f.lsbSubjects.CheckedItems.Cast(Of Object).Select(Function(i) i.ToString()).ToList()
+                f.Close()
+                Query("DELETE FROM SUBJECT WHERE SubjectName IN (@p0, @p1)", "Own" & Tag, "Other" & Tag)
+                Assert.Contains("Own" & Tag, ticked)
+                Assert.DoesNotContain("Other" & Tag, ticked)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J9_GiveAStudentABursaryAndADiscountBothOnTheBill()
         Run(Sub()
                 Dim id As String = Student()
