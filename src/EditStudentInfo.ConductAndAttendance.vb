@@ -522,9 +522,9 @@ ErrorHandler:
                 Me.txtMiddlename.Text = DBGetText(rdr("Middlenames"))
                 Me.txtLastName.Text = DBGetText(rdr("lastname"))
                 ' DBNull.ToString returns "", so IIf does not throw on a null date, even though
-                ' both branches are evaluated.
-                Me.dtpDOB.Value = IIf(rdr("datebirth") Is DBNull.Value, Nothing, rdr("datebirth").ToString)
-                Me.dtpDOA.Value = IIf(rdr("dateadmitted") Is DBNull.Value, Nothing, rdr("dateadmitted").ToString)
+                ' both branches are evaluated. A null date shows today, as the cleared form does.
+                Me.dtpDOB.Value = IIf(rdr("datebirth") Is DBNull.Value, Today, rdr("datebirth").ToString)
+                Me.dtpDOA.Value = IIf(rdr("dateadmitted") Is DBNull.Value, Today, rdr("dateadmitted").ToString)
                 Me.cboClass.SelectedValue = DBGetInteger(rdr("class"))
                 ' OriginalClass records the class as loaded, separately from whatever the combo is
                 ' later changed to.
@@ -536,7 +536,7 @@ ErrorHandler:
 
                 Me.txtResidentialAddress.Text = DBGetText(rdr("physicaladdress"))
                 Me.txtParentID.Text = DBGetText(rdr("parentid"))
-                Me.dtpDAC.Value = IIf(rdr("datecommenced") Is DBNull.Value, Nothing, rdr("datecommenced"))
+                Me.dtpDAC.Value = IIf(rdr("datecommenced") Is DBNull.Value, Today, rdr("datecommenced"))
 
                 Me.txtEmailAddress.Text = DBGetText(rdr("EmailAddress"))
                 Me.txtPhoneSMS.Text = DBGetText(rdr("PhoneSMS"))

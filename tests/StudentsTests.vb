@@ -374,6 +374,23 @@ Public Class StudentsTests
     End Sub
 
     <Fact>
+    Public Sub J7_AStudentWithNoDatesIsShownWhole()
+        Run(Sub()
+                Student()
+                Dim id As String = Admit("Kojo" & Tag)
+                MyProject.Forms.AddStudent.Close()
+                ' A record kept from before the dates were filled in has none.
+                Query("UPDATE student SET datebirth=NULL, dateadmitted=NULL, datecommenced=NULL WHERE student_ID=@p0", id)
+                MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
+                Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
+                Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
+                Assert.Equal("Class " & Tag, f.cboClass.Text)
+                Assert.Equal("Kojo" & Tag & "  Mensah", f.lblStudentName.Text)
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J9_GiveAStudentABursaryAndADiscountBothOnTheBill()
         Run(Sub()
                 Dim id As String = Student()
