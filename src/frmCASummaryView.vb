@@ -749,9 +749,9 @@ L0:
                             TotalExamScore = -1
                         End If
                         Remark = Me.tlpCA.Controls(tlprowcol).Text
-                        ' Blank parts count as -1 in the sum: 25 with a blank exam gives 24, and
-                        ' both blank gives -2.
-                        OverallTotal = CDbl(TotalClassScore) + CDbl(TotalExamScore)
+                        ' Blank parts are stored as -1 but count as 0 in the sum: 25 with a blank
+                        ' exam gives 25, and both blank gives 0.
+                        OverallTotal = Math.Max(TotalClassScore, 0) + Math.Max(TotalExamScore, 0)
                         strSQL = "UPDATE continuousassessment SET remark = " & DBText(Remark) & ",subject = " & DBText(SelectCAOptions.txtSubjectID.Text) &
                             ",Class = " & DBCombo(SelectCAOptions.cboClass) & ",AcademicYear = " & DBText(Me.lblAcademicYear.Text) & ",Term = " & DBText(Me.lblTerm.Text) &
                             ",endoftermscorepercentage = " & TotalExamScore & ",OverAllTotalPercentage = " & DBNum(OverallTotal) & " WHERE Term = " & DBText(Me.lblTerm.Text) &

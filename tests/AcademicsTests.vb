@@ -589,6 +589,24 @@ Public Class AcademicsTests
     End Sub
 
     <Fact>
+    Public Sub J20_SBAViewTotalsABlankClassScoreAsNothing()
+        Run(Sub()
+                Ready()
+                ChooseCA(Function(f) f.rdoSBA, "ACA English")
+                Dim s = MyProject.Forms.frmCASummaryView
+                ' ACA002's class test and exam boxes stand 5 and 4 places before the student ID.
+                Dim at As Integer = s.tlpCA.Controls.IndexOf(s.tlpCA.Controls.OfType(Of Label)().First(Function(l) l.Text = "ACA002"))
+                s.tlpCA.Controls(at - 5).Text = ""
+                s.tlpCA.Controls(at - 4).Text = "60"
+                s.tsbSave.PerformClick()
+                Dim row = Query("SELECT TotalClassScorePercentage,overalltotalpercentage FROM ContinuousAssessment WHERE Student_ID='ACA002' AND Subject IN (SELECT SubjectID FROM SUBJECT WHERE SubjectName='ACA English')").Rows(0)
+                Assert.Equal(-1D, CDec(row(0)))
+                Assert.Equal(60D, CDec(row(1)))
+                s.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J20_SBAViewSavesEveryPupilNewToAnExistingSheet()
         Run(Sub()
                 Ready()
