@@ -4,8 +4,9 @@ Public Class frmDailyCashBook
     Dim MyDataGridViewPrinter As DataGridViewPrinter
     ''' <summary>
     ''' Fills the grid from five sources in a fixed order: fees, feeding, transport, other income
-    ''' and sales issues. It then writes the cash, cheque, pay-in slip, postal order and grand
-    ''' totals to the buttons.
+    ''' and sales issues. The last four are taken in cash, so the cheque, pay-in slip and postal
+    ''' order categories leave them out. It then writes the cash, cheque, pay-in slip, postal order
+    ''' and grand totals to the buttons.
     ''' </summary>
     Private Sub GetDailyCash()
         Dim TotalCashTotal, TotalChequeTotal, TotalShipTotal, TotalPostalOrderTotal As Decimal
@@ -19,6 +20,7 @@ Public Class frmDailyCashBook
             "FROM feesPaid INNER JOIN Student ON feesPaid.StudentID = Student.student_ID INNER JOIN " & _
             "class ON Student.class = class.classID"
         Dim ctr As Integer = 1
+        Dim CashIncome As Boolean = cboCategory.Text <> "Cheque Only" And cboCategory.Text <> "Pay In Slip Only" And cboCategory.Text <> "Postal Order/Bank Draft Only"
         Try
             ' check category by user
             If cboCategory.Text = "All" Then
@@ -97,7 +99,7 @@ Public Class frmDailyCashBook
             sql = "SELECT * FROM TBLFEEDINGFEEPAID WHERE  (PaidDate BETWEEN " & General.DBDate(dtpStartDate.Value) & _
                        " AND " & General.DBDate(dtpEndDate.Value) & ")"
             rd = General.CreateReader(sql)
-            While rd.Read
+            While CashIncome AndAlso rd.Read
                 btnPrint.Enabled = True
                 Dim dgvrLedger As New DataGridViewRow
                 dgvrLedger.CreateCells(dgvGeneralLedger)
@@ -135,7 +137,7 @@ Public Class frmDailyCashBook
             sql = "SELECT * FROM TBLTRANSPORTATIONFEEPAID WHERE  (PaidDate BETWEEN " & General.DBDate(dtpStartDate.Value) &
                       " AND " & General.DBDate(dtpEndDate.Value) & ")"
             rd = General.CreateReader(sql)
-            While rd.Read
+            While CashIncome AndAlso rd.Read
                 btnPrint.Enabled = True
                 Dim dgvrLedger As New DataGridViewRow
                 dgvrLedger.CreateCells(dgvGeneralLedger)
@@ -172,7 +174,7 @@ Public Class frmDailyCashBook
             sql = "SELECT * FROM TBLOTHERINCOME WHERE  (PaidDate BETWEEN " & General.DBDate(dtpStartDate.Value) &
                 " AND " & General.DBDate(dtpEndDate.Value) & ")"
             rd = General.CreateReader(sql)
-            While rd.Read
+            While CashIncome AndAlso rd.Read
                 btnPrint.Enabled = True
                 Dim dgvrLedger As New DataGridViewRow
                 dgvrLedger.CreateCells(dgvGeneralLedger)
@@ -210,7 +212,7 @@ Public Class frmDailyCashBook
             rd = General.CreateReader(sql)
             ' Unlike the other four loops, this one does not enable btnPrint, so rows from
             ' tblIssues alone leave printing disabled.
-            While rd.Read
+            While CashIncome AndAlso rd.Read
                 Dim dgvrLedger As New DataGridViewRow
                 dgvrLedger.CreateCells(dgvGeneralLedger)
 

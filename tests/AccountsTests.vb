@@ -178,6 +178,26 @@ Public Class AccountsTests
             End Sub)
     End Sub
 
+    ''' <summary>Feeding fees are taken in cash, so the cheque-only cash book leaves them out of its rows and its cash total.</summary>
+    <Fact>
+    Public Sub J92_ChequeOnlyCashBookLeavesOutFeesTakenInCash()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO tblFeedingFeePaid (FeeAmt,StudentName,PaidDate,Narration) VALUES (92,'Pupil J92C',@p0,'Feeding J92C')", New Date(2002, 3, 10))
+                MyProject.Forms.frmMainForm.mnuDailyCashBook.PerformClick()
+                Dim f As frmDailyCashBook = MyProject.Forms.frmDailyCashBook
+                f.dtpStartDate.Value = New Date(2002, 3, 1)
+                f.dtpEndDate.Value = New Date(2002, 3, 31)
+                For Each c In {Tuple.Create("Cash Only", 1), Tuple.Create("Cheque Only", 0)}
+                    Pick(f.cboCategory, c.Item1)
+                    Click(f.btnSearch)
+                    Assert.Equal(c.Item2, f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow).Count(Function(r) CStr(r.Cells(4).Value) = "Pupil J92C"))
+                Next
+                Assert.Equal("Total Cash Amount: GHC: 0", f.btnTotalCash.Text)
+                f.Close()
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub J93_J94_IncomeAndExpenditureAndItsSummaryArePrinted()
         Run(Sub()
