@@ -18,7 +18,7 @@ Public Class frmTax
                 With NewRows
                     .Cells(0).Value = ""
                     .Cells(1).Value = ""
-                    .Cells(2).ToolTipText = ""
+                    .Cells(2).Value = ""
                     .Cells(3).Value = ""
                 End With
                 dgvTax.Rows.Add(NewRows)
