@@ -217,11 +217,12 @@ Public Class frmAddToStudentBill
     End Sub
 
     ''' <summary>
-    ''' Enter saves directly. Unlike the Save button, it runs no ValidateFormData and does not set
-    ''' AmountAddFromAddToStudentBill.
+    ''' Enter saves after the same ValidateFormData checks as the Save button. Unlike that button,
+    ''' it does not set AmountAddFromAddToStudentBill.
     ''' </summary>
     Private Sub txtAmount_KeyDown(sender As Object, e As KeyEventArgs) Handles txtAmount.KeyDown
         If e.KeyCode = Keys.Enter = True Then
+            If ValidateFormData() = False Then Exit Sub
             If Me.Tag = "Add" = True Then
                 Bill.lblNewValue.Text = txtAmount.Text
                 AddFee()

@@ -153,6 +153,39 @@ Public Class BillingTests
     End Sub
 
     <Fact>
+    Public Sub J61_EnterInTheAmountBoxChecksTheFeeAsSaveDoes()
+        Run(Sub()
+                Ready()
+                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 61E', 'Yes'); " &
+                      "INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL061E', 'Yaw', 'Enter', 1, Nationality, (SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 61E'), house, 1 FROM Student WHERE student_ID=@p0; " &
+                      "INSERT INTO tblStudentBill (StudentID, Term, AcademicYear, ColName1, Col1) VALUES ('BIL061E', 'FIRST TERM', @p1, 'TUITION', 500); INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL061E', 500, 0)", student, CurrentAcademicYear)
+                MyProject.Forms.frmMainForm.tsbBill.PerformClick()
+                Dim f As Bill = MyProject.Forms.Bill
+                Pick(f.cboAcademicYear, CurrentAcademicYear)
+                Pick(f.cboTerm, "FIRST TERM")
+                Pick(f.cboClass, "BILLING 61E")
+                f.lsbStudent.Items(0).Selected = True
+                ' Add to bill with an amount but no fee name, and Enter in the amount box: the
+                ' dialog asks for the name as Save does, and nothing is added.
+                Dim stayed As Boolean
+                OnForm(Of frmAddToStudentBill)(Sub(a)
+                                                   a.cboScholarship.SelectedIndex = 0
+                                                   a.txtAmount.Text = "50"
+                                                   ClickOn(a.txtAmount, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                                                   stayed = a.Visible
+                                                   If a.Visible Then a.Close()
+                                               End Sub)
+                f.dgvFees.CurrentCell = f.dgvFees.Rows(0).Cells(7)
+                ClickOn(f.dgvFees, "OnCellContentClick", New DataGridViewCellEventArgs(7, 0))
+                Assert.Contains("Please enter Fee name", Messages)
+                Assert.True(stayed)
+                Assert.Equal(DBNull.Value, Query("SELECT Col26 FROM tblStudentBill WHERE StudentID='BIL061E'").Rows(0)(0))
+                Assert.Equal(500D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL061E'").Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J64_TermBillsOfAClassArePrinted()
         Run(Sub()
                 ApplyTuition()
