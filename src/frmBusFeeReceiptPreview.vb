@@ -355,7 +355,7 @@ Public Class frmBusFeeReceiptPreview
                          ")"
                 General.ExecuteSQLReturn(strSQL)
 
-                UpdateBill()
+                If Not UpdateBill() Then Throw New Exception("The total bill could not be updated.")
             Else
                 '  This is an update of the current receipt
                 strSQL = "UPDATE tblTransportfeesPaid SET " & _

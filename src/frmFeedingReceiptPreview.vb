@@ -362,7 +362,7 @@ Public Class frmFeedingReceiptPreview
                         & "," & General.DBText(ReceivedFrom) _
                         & "," & General.DBText(General.LoggedInUserName) & ")"
                 General.ExecuteSQLReturn(Sql) 'execute sql statement
-                UpdateBill()
+                If Not UpdateBill() Then Throw New Exception("The total bill could not be updated.")
             Else
                 Sql = "UPDATE tblFeedingfeesPaid" _
                     & " SET itemname=" & General.DBText(frmReceiveFeedingFee.cboDescription.Text) _
