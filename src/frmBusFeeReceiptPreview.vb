@@ -439,7 +439,7 @@ Public Class frmBusFeeReceiptPreview
         Dim prevPayment As Decimal
         Try
 
-            strSQL = "SELECT amountpaid FROM Totalbill where studentid=" + General.DBText(frmRetrieveReceipt.lblStudentID.Text)
+            strSQL = "SELECT amountpaid FROM tblTotalTransportbill where studentid=" + General.DBText(frmRetrieveReceipt.lblStudentID.Text)
             rst = General.CreateReader(strSQL)
             Do While rst.Read
                 prevPayment = General.DBGetDecimal(rst.Item("amountpaid"))
@@ -452,7 +452,7 @@ Public Class frmBusFeeReceiptPreview
 
             newBalance = prevPayment - change
             Me.Cursor = Cursors.WaitCursor
-            strSQL = "UPDATE Totalbill SET amountpaid =" + General.DBNum(newBalance) + " where studentid=" + General.DBText(frmRetrieveReceipt.lblStudentID.Text)
+            strSQL = "UPDATE tblTotalTransportbill SET amountpaid =" + General.DBNum(newBalance) + " where studentid=" + General.DBText(frmRetrieveReceipt.lblStudentID.Text)
             General.ExecuteSQL(strSQL)
             Me.Cursor = Cursors.Default
         Catch ex As Exception

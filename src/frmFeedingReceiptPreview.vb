@@ -459,7 +459,7 @@ Public Class frmFeedingReceiptPreview
     End Function
 
     ''' <summary>
-    ''' Recomputes amountpaid in Totalbill from the values on frmRetrieveReceipt.
+    ''' Recomputes amountpaid in tblTotalFeedingBill from the values on frmRetrieveReceipt.
     ''' </summary>
     Private Sub UpdateTotalBill()
         Dim Sql As String
@@ -470,7 +470,7 @@ Public Class frmFeedingReceiptPreview
 
         Try
             ' The last matching row wins; with none, PreviousAmountPaid stays 0.
-            Sql = "SELECT amountpaid FROM Totalbill where studentid=" & General.DBText(frmRetrieveReceipt.lblStudentID.Text)
+            Sql = "SELECT amountpaid FROM tblTotalFeedingBill where studentid=" & General.DBText(frmRetrieveReceipt.lblStudentID.Text)
             rdr = General.CreateReader(Sql)
             While rdr.Read
                 PreviousAmountPaid = General.DBGetDecimal(rdr.Item("amountpaid"))
@@ -485,7 +485,7 @@ Public Class frmFeedingReceiptPreview
             Me.Cursor = Cursors.WaitCursor
 
             'Update billed amount with current amount Paid 
-            Sql = "UPDATE Totalbill SET amountpaid =" & General.DBNum(TotalAmountPaid) & " where studentid=" & General.DBText(frmRetrieveReceipt.lblStudentID.Text)
+            Sql = "UPDATE tblTotalFeedingBill SET amountpaid =" & General.DBNum(TotalAmountPaid) & " where studentid=" & General.DBText(frmRetrieveReceipt.lblStudentID.Text)
             General.ExecuteSQL(Sql)
             Me.Cursor = Cursors.Default
         Catch ex As Exception
