@@ -37,16 +37,10 @@ Partial Public Class frmReceiveItems
                 Dim Difference As Decimal
                 Difference = BeforeQty - varQty
                 If lblType.Text <> "" Then
-                    If BeforeQty > varQty Then
-                        ' The stock moves by the change from the saved quantity: stock 25,
-                        ' saved 20 and grid 15 gives 25 - 5 = 20, and grid 22 gives 25 + 2 =
-                        ' 27. A row not saved yet adds its whole quantity.
-                        Qty = QtyBefore - Difference ' Difference = BeforeQty - varQty
-                    ElseIf BeforeQty = varQty Then
-                        Qty = QtyBefore
-                    Else
-                        Qty = QtyBefore + Math.Abs(Difference)
-                    End If
+                    ' The stock moves by the change from the saved quantity: stock 25, saved 20
+                    ' and grid 15 gives 25 - 5 = 20, and grid 22 gives 25 + 2 = 27. A row not
+                    ' saved yet adds its whole quantity.
+                    Qty = QtyBefore - Difference ' Difference = BeforeQty - varQty
                 Else
                     ' Outside edit mode the receipt adds to stock on hand, so before 10 and
                     ' received 5 gives 15.
