@@ -89,15 +89,7 @@ Public Class BillingTests
     Public Sub J61_StudentsTermBillIsShownAndPrinted()
         Run(Sub()
                 Ready()
-                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 61', 'Yes'); " &
-                      "INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL061', 'Efua', 'Edit', 2, Nationality, (SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 61'), house, 1 FROM Student WHERE student_ID=@p0; " &
-                      "INSERT INTO tblStudentBill (StudentID, Term, AcademicYear, ColName1, Col1) VALUES ('BIL061', 'FIRST TERM', @p1, 'TUITION', 500); INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL061', 500, 0)", student, CurrentAcademicYear)
-                MyProject.Forms.frmMainForm.tsbBill.PerformClick()
-                Dim f As Bill = MyProject.Forms.Bill
-                Pick(f.cboAcademicYear, CurrentAcademicYear)
-                Pick(f.cboTerm, "FIRST TERM")
-                Pick(f.cboClass, "BILLING 61")
-                f.lsbStudent.Items(0).Selected = True
+                Dim f As Bill = TermBillOf("BIL061", ", ColName1, Col1", ", 'TUITION', 500", 500)
                 Dim tuition = f.dgvFees.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("colFeeName").Value) = "TUITION")
                 OnForm(Of frmAddToStudentBill)(Sub(a)
                                                    a.cboScholarship.SelectedIndex = 0
@@ -129,15 +121,7 @@ Public Class BillingTests
                 Ready()
                 Dim slots = String.Join("", Enumerable.Range(1, 30).Select(Function(i) ", ColName" & i & ", Col" & i))
                 Dim fees = String.Join("", Enumerable.Range(1, 30).Select(Function(i) ", 'FEE " & i & "', 10"))
-                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 61F', 'Yes'); " &
-                      "INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL061F', 'Kojo', 'Full', 1, Nationality, (SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 61F'), house, 1 FROM Student WHERE student_ID=@p0; " &
-                      "INSERT INTO tblStudentBill (StudentID, Term, AcademicYear" & slots & ") VALUES ('BIL061F', 'FIRST TERM', @p1" & fees & "); INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL061F', 300, 0)", student, CurrentAcademicYear)
-                MyProject.Forms.frmMainForm.tsbBill.PerformClick()
-                Dim f As Bill = MyProject.Forms.Bill
-                Pick(f.cboAcademicYear, CurrentAcademicYear)
-                Pick(f.cboTerm, "FIRST TERM")
-                Pick(f.cboClass, "BILLING 61F")
-                f.lsbStudent.Items(0).Selected = True
+                Dim f As Bill = TermBillOf("BIL061F", slots, fees, 300)
                 OnForm(Of frmAddToStudentBill)(Sub(a)
                                                    a.cboScholarship.SelectedIndex = 0
                                                    a.txtFeeName.Text = "LATE FEE"
@@ -156,15 +140,7 @@ Public Class BillingTests
     Public Sub J61_EnterInTheAmountBoxChecksTheFeeAsSaveDoes()
         Run(Sub()
                 Ready()
-                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 61E', 'Yes'); " &
-                      "INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL061E', 'Yaw', 'Enter', 1, Nationality, (SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 61E'), house, 1 FROM Student WHERE student_ID=@p0; " &
-                      "INSERT INTO tblStudentBill (StudentID, Term, AcademicYear, ColName1, Col1) VALUES ('BIL061E', 'FIRST TERM', @p1, 'TUITION', 500); INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL061E', 500, 0)", student, CurrentAcademicYear)
-                MyProject.Forms.frmMainForm.tsbBill.PerformClick()
-                Dim f As Bill = MyProject.Forms.Bill
-                Pick(f.cboAcademicYear, CurrentAcademicYear)
-                Pick(f.cboTerm, "FIRST TERM")
-                Pick(f.cboClass, "BILLING 61E")
-                f.lsbStudent.Items(0).Selected = True
+                Dim f As Bill = TermBillOf("BIL061E", ", ColName1, Col1", ", 'TUITION', 500", 500)
                 ' Add to bill with an amount but no fee name, and Enter in the amount box: the
                 ' dialog asks for the name as Save does, and nothing is added.
                 Dim stayed As Boolean
@@ -184,6 +160,20 @@ Public Class BillingTests
                 f.Close()
             End Sub)
     End Sub
+
+    ''' <summary>A pupil of a class of its own with a first-term bill of the slots and values given (", ColName1, Col1" and ", 'TUITION', 500") and that total due, picked on the Bill screen as a user picks it.</summary>
+    Private Shared Function TermBillOf(ByVal id As String, ByVal slots As String, ByVal fees As String, ByVal due As Decimal) As Bill
+        Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES (@p2, 'Yes'); " &
+              "INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT @p2, 'Efua', 'Edit', 2, Nationality, (SELECT MAX(ClassID) FROM CLASS WHERE ClassName=@p2), house, 1 FROM Student WHERE student_ID=@p0; " &
+              "INSERT INTO tblStudentBill (StudentID, Term, AcademicYear" & slots & ") VALUES (@p2, 'FIRST TERM', @p1" & fees & "); INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES (@p2, @p3, 0)", student, CurrentAcademicYear, id, due)
+        MyProject.Forms.frmMainForm.tsbBill.PerformClick()
+        Dim f As Bill = MyProject.Forms.Bill
+        Pick(f.cboAcademicYear, CurrentAcademicYear)
+        Pick(f.cboTerm, "FIRST TERM")
+        Pick(f.cboClass, id)
+        f.lsbStudent.Items(0).Selected = True
+        Return f
+    End Function
 
     <Fact>
     Public Sub J64_TermBillsOfAClassArePrinted()
