@@ -436,7 +436,7 @@ Partial Public Class frmMonthlyReceiptPreview
             Dim strErr As String
             strErr = ex.Message & vbNewLine & ex.StackTrace & vbNewLine & "Error"
             General.SendEmail(strErr)
-
+            Throw
         End Try
     End Sub
 
