@@ -41,7 +41,7 @@ Public Class frmAddToStudentBill
             Return False
         End If
 
-        If txtAmount.Text = "" Then
+        If Not IsNumeric(txtAmount.Text) Then
             MsgBox("Please enter amount", MsgBoxStyle.Exclamation, "ElneTec")
             Me.txtAmount.Focus()
             Return False

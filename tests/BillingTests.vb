@@ -161,6 +161,32 @@ Public Class BillingTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J61_AnAmountOfOnlyAPointIsRefusedAsAnEmptyOneIs()
+        Run(Sub()
+                Ready()
+                Dim f As Bill = TermBillOf("BIL061D", ", ColName1, Col1", ", 'TUITION', 500", 500)
+                ' Add to bill with a fee named and "." as its amount, then Save: the dialog asks
+                ' for the amount and stays open, and nothing is added.
+                Dim stayed As Boolean
+                OnForm(Of frmAddToStudentBill)(Sub(a)
+                                                   a.cboScholarship.SelectedIndex = 0
+                                                   a.txtFeeName.Text = "LATE FEE"
+                                                   a.txtAmount.Text = "."
+                                                   Click(a.tsbSave)
+                                                   stayed = a.Visible
+                                                   If a.Visible Then a.Close()
+                                               End Sub)
+                f.dgvFees.CurrentCell = f.dgvFees.Rows(0).Cells(7)
+                ClickOn(f.dgvFees, "OnCellContentClick", New DataGridViewCellEventArgs(7, 0))
+                Assert.Contains("Please enter amount", Messages)
+                Assert.True(stayed)
+                Assert.Equal(DBNull.Value, Query("SELECT Col26 FROM tblStudentBill WHERE StudentID='BIL061D'").Rows(0)(0))
+                Assert.Equal(500D, CDec(Query("SELECT feedue FROM Totalbill WHERE studentid='BIL061D'").Rows(0)(0)))
+                f.Close()
+            End Sub)
+    End Sub
+
     ''' <summary>A pupil of a class of its own with a first-term bill of the slots and values given (", ColName1, Col1" and ", 'TUITION', 500") and that total due, picked on the Bill screen as a user picks it.</summary>
     Private Shared Function TermBillOf(ByVal id As String, ByVal slots As String, ByVal fees As String, ByVal due As Decimal) As Bill
         Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES (@p2, 'Yes'); " &
