@@ -807,9 +807,15 @@ Public Class frmStudentGeneralLedger
         Dim OldAmount As Decimal
         Dim ID As Integer
 
-        ' This picks a bill that is not fully paid. If no such row is found, AmtP and ID stay 0
-        ' and the UPDATE below targets ID 0.
-        sql = "SELECT TOP 1 amountpaid,ID FROM vwTotalStudentbill where (Totalbill <> AmountPaid) AND StudentID=" & General.DBText(Me.lblStudentID.Text)
+        ' Bills are paid oldest first. A rise goes to the oldest bill with something left to pay,
+        ' or to the newest bill when all are paid; a cut comes off the newest bill that has been
+        ' paid something, or the newest bill. A bill never paid has AmountPaid NULL, counted as 0.
+        ' Only a student with no bill leaves AmtP and ID at 0, and the UPDATE then changes nothing.
+        If AmtPaid > OriginalAmt Then
+            sql = "SELECT TOP 1 amountpaid,ID FROM vwTotalStudentbill where StudentID=" & General.DBText(Me.lblStudentID.Text) & " ORDER BY CASE WHEN Totalbill > CASE WHEN AmountPaid IS NULL THEN 0 ELSE AmountPaid END THEN 0 ELSE 1 END, CASE WHEN Totalbill > CASE WHEN AmountPaid IS NULL THEN 0 ELSE AmountPaid END THEN ID ELSE 0 - ID END"
+        Else
+            sql = "SELECT TOP 1 amountpaid,ID FROM vwTotalStudentbill where StudentID=" & General.DBText(Me.lblStudentID.Text) & " ORDER BY CASE WHEN AmountPaid > 0 THEN 0 ELSE 1 END, ID DESC"
+        End If
 
 
         dr = General.CreateReader(sql)

@@ -318,6 +318,49 @@ Public Class BillingTests
     End Sub
 
     <Fact>
+    Public Sub J71_APaymentCorrectedInTheLedgerMovesWhatItsBillHasPaid()
+        Run(Sub()
+                Ready()
+                ' The first-term bill of 500 is fully paid by receipt 7111; the second-term bill of
+                ' 200 has not been paid anything yet.
+                Query("INSERT INTO CLASS (ClassName, ISSHOW) VALUES ('BILLING 71', 'Yes'); " &
+                      "INSERT INTO Student (student_ID, firstname, lastname, sex, Nationality, class, house, ResidenceType) SELECT 'BIL071L', 'Yaw', 'Ledger', 2, Nationality, (SELECT MAX(ClassID) FROM CLASS WHERE ClassName='BILLING 71'), house, 1 FROM Student WHERE student_ID=@p0; " &
+                      "INSERT INTO tblStudentBill (StudentID, Term, AcademicYear, ColName1, Col1, BillDate, AmountPaid) VALUES ('BIL071L', 'FIRST TERM', @p1, 'TUITION', 500, @p2, 500); " &
+                      "INSERT INTO tblStudentBill (StudentID, Term, AcademicYear, ColName1, Col1, BillDate) VALUES ('BIL071L', 'SECOND TERM', @p1, 'TUITION', 200, @p2); " &
+                      "INSERT INTO Totalbill (studentid, feedue, amountpaid) VALUES ('BIL071L', 700, 500); " &
+                      "INSERT INTO feesPaid (itemname,unitprice,totalprice,PaymentDate,StudentID,ReceiptNo,paymenttype) VALUES ('SCHOOL FEES',500,700,@p2,'BIL071L','7111','Receipt')", student, CurrentAcademicYear, Today)
+                MyProject.Forms.frmMainForm.tsbStudentLedger.PerformClick()
+                Dim f As frmStudentGeneralLedger = MyProject.Forms.frmStudentGeneralLedger
+                Pick(f.cboSelectClass, "BILLING 71")
+                f.lsbStudent.Items(0).Selected = True
+                ClickOn(f.lsbStudent)
+                ' The payment is corrected from 500 to 300 and saved.
+                Dim row = f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells("colReceiptNo").Value) = "7111")
+                f.dgvGeneralLedger.CurrentCell = row.Cells("colCredit")
+                f.dgvGeneralLedger.BeginEdit(True)
+                f.dgvGeneralLedger.EditingControl.Text = "300"
+                f.dgvGeneralLedger.EndEdit()
+                ClickCell(f.dgvGeneralLedger, row, 8)
+                MyProject.Forms.frmPrintReceiptForStudentLedger.Close()
+                Assert.Equal(300D, CDec(Query("SELECT unitprice FROM feesPaid WHERE ReceiptNo='7111'").Rows(0)(0)))
+                Assert.Equal(300D, CDec(Query("SELECT amountpaid FROM Totalbill WHERE studentid='BIL071L'").Rows(0)(0)))
+                Assert.Equal(300D, CDec(Query("SELECT AmountPaid FROM tblStudentBill WHERE StudentID='BIL071L' AND Term='FIRST TERM'").Rows(0)(0)))
+                Assert.Equal(DBNull.Value, Query("SELECT AmountPaid FROM tblStudentBill WHERE StudentID='BIL071L' AND Term='SECOND TERM'").Rows(0)(0))
+                ' Corrected back to 500: the rise goes to the oldest bill with something left to pay.
+                row = f.dgvGeneralLedger.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells("colReceiptNo").Value) = "7111")
+                f.dgvGeneralLedger.CurrentCell = row.Cells("colCredit")
+                f.dgvGeneralLedger.BeginEdit(True)
+                f.dgvGeneralLedger.EditingControl.Text = "500"
+                f.dgvGeneralLedger.EndEdit()
+                ClickCell(f.dgvGeneralLedger, row, 8)
+                MyProject.Forms.frmPrintReceiptForStudentLedger.Close()
+                Assert.Equal(500D, CDec(Query("SELECT AmountPaid FROM tblStudentBill WHERE StudentID='BIL071L' AND Term='FIRST TERM'").Rows(0)(0)))
+                Assert.Equal(DBNull.Value, Query("SELECT AmountPaid FROM tblStudentBill WHERE StudentID='BIL071L' AND Term='SECOND TERM'").Rows(0)(0))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J74_FeeSummaryTotalsTheClassAndPrints()
         Run(Sub()
                 ApplyTuition()
