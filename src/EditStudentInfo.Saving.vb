@@ -218,7 +218,7 @@ Partial Public Class EditStudentInfo
 
                     strsqlStudent = "INSERT INTO tblFather " & _
                            "(f_title,fatherfirstname,fatherlastname,f_occupation,f_religion,f_education,f_physicaladdress,f_postaladdress,F_CellPhone,f_emailaddress,stu_parentID) " & _
-                           "VALUES (" & General.DBNum(cboFatherTitle.SelectedValue) & "," & General.DBText(txtFatherFirstName.Text) & "," & General.DBText(txtFatherLastName.Text) & "," & General.DBText(txtFatherOccupation.Text) & "," & General.DBText(txtFatherReligion.Text) & "," & General.DBText(txtFatherEduLevel.Text) & "," & General.DBText(txtFatherResidentialAddress.Text) & "," & General.DBText(txtFatherPostalAddress.Text) & "," & General.DBText(txtFatherPhone.Text) & "," & General.DBText(txtFatherEmailAddress.Text) & "," & General.DBText(txtOldParentID.Text) & ")"
+                           "VALUES (" & General.DBNum(cboFatherTitle.SelectedValue) & "," & General.DBText(txtFatherFirstName.Text) & "," & General.DBText(txtFatherLastName.Text) & "," & General.DBText(txtFatherOccupation.Text) & "," & General.DBText(txtFatherReligion.Text) & "," & General.DBText(txtFatherEduLevel.Text) & "," & General.DBText(txtFatherResidentialAddress.Text) & "," & General.DBText(txtFatherPostalAddress.Text) & "," & General.DBText(txtFatherPhone.Text) & "," & General.DBText(txtFatherEmailAddress.Text) & "," & General.DBText(txtParentID.Text) & ")"
 
                     General.ExecuteSQLReturn(strsqlStudent)
 
@@ -260,7 +260,7 @@ Partial Public Class EditStudentInfo
 
                     strsqlStudent = "INSERT INTO tblMother " & _
                            "(m_title,motherfirstname,motherlastname,m_occupation,m_religion,m_education,m_physicaladdress,m_postaladdress,m_cellphone,m_emailaddress,stu_parentID) " & _
-                           "VALUES (" & General.DBNum(cboMotherTitle.SelectedValue) & "," & General.DBText(txtMotherFirstName.Text) & "," & General.DBText(txtMotherLastName.Text) & "," & General.DBText(txtMotherOccupation.Text) & "," & General.DBText(txtMotherReligion.Text) & "," & General.DBText(txtMotherEduLevel.Text) & "," & General.DBText(txtMotherResidentialAddress.Text) & "," & General.DBText(txtMotherPostalAddress.Text) & "," & General.DBText(txtMotherPhone.Text) & "," & General.DBText(txtMotherEmailAddress.Text) & "," & General.DBText(txtOldParentID.Text) & ")"
+                           "VALUES (" & General.DBNum(cboMotherTitle.SelectedValue) & "," & General.DBText(txtMotherFirstName.Text) & "," & General.DBText(txtMotherLastName.Text) & "," & General.DBText(txtMotherOccupation.Text) & "," & General.DBText(txtMotherReligion.Text) & "," & General.DBText(txtMotherEduLevel.Text) & "," & General.DBText(txtMotherResidentialAddress.Text) & "," & General.DBText(txtMotherPostalAddress.Text) & "," & General.DBText(txtMotherPhone.Text) & "," & General.DBText(txtMotherEmailAddress.Text) & "," & General.DBText(txtParentID.Text) & ")"
 
                     General.ExecuteSQLReturn(strsqlStudent)
 
@@ -302,7 +302,7 @@ Partial Public Class EditStudentInfo
 
                     strsqlStudent = "INSERT INTO tblGuardian " & _
                            "(G_title,G_firstname,G_lastname,G_occupation,G_religion,G_education,G_physicaladdress,G_postaddress,G_cellphone,G_emailaddress,G_relationship,stu_parentID) " & _
-                           "VALUES (" & General.DBNum(cboGuardianTitle.SelectedValue) & "," & General.DBText(txtGuardianFirstName.Text) & "," & General.DBText(txtGuardianLastName.Text) & "," & General.DBText(txtGuardianOccupation.Text) & "," & General.DBText(txtGuardianReligion.Text) & "," & General.DBText(txtGuardianEduLevel.Text) & "," & General.DBText(txtGuardianResidentialAddress.Text) & "," & General.DBText(txtGuardianPostalAddress.Text) & "," & General.DBText(txtGuardianPhone.Text) & "," & General.DBText(txtGuardianEmailAddress.Text) & "," & General.DBText(txtGuardianRelationToStudent.Text) & "," & General.DBText(txtOldParentID.Text) & ")"
+                           "VALUES (" & General.DBNum(cboGuardianTitle.SelectedValue) & "," & General.DBText(txtGuardianFirstName.Text) & "," & General.DBText(txtGuardianLastName.Text) & "," & General.DBText(txtGuardianOccupation.Text) & "," & General.DBText(txtGuardianReligion.Text) & "," & General.DBText(txtGuardianEduLevel.Text) & "," & General.DBText(txtGuardianResidentialAddress.Text) & "," & General.DBText(txtGuardianPostalAddress.Text) & "," & General.DBText(txtGuardianPhone.Text) & "," & General.DBText(txtGuardianEmailAddress.Text) & "," & General.DBText(txtGuardianRelationToStudent.Text) & "," & General.DBText(txtParentID.Text) & ")"
 
                     General.ExecuteSQLReturn(strsqlStudent)
 
