@@ -536,6 +536,7 @@ ErrorHandler:
 
                 Me.txtResidentialAddress.Text = DBGetText(rdr("physicaladdress"))
                 Me.txtParentID.Text = DBGetText(rdr("parentid"))
+                Me.txtOldParentID.Text = DBGetText(rdr("parentid"))
                 Me.dtpDAC.Value = IIf(rdr("datecommenced") Is DBNull.Value, Today, rdr("datecommenced"))
 
                 Me.txtEmailAddress.Text = DBGetText(rdr("EmailAddress"))

@@ -407,6 +407,32 @@ Public Class StudentsTests
     End Sub
 
     <Fact>
+    Public Sub J7_ParentsGivenForAStudentLeaveTheParentsOfTheStudentShownBefore()
+        Run(Sub()
+                Student()
+                Dim shown As String = Admit("Akua" & Tag)
+                MyProject.Forms.AddStudent.Close()
+                Dim id As String = Admit("Kobina" & Tag)
+                MyProject.Forms.AddStudent.Close()
+                ' Akua, looked at first, has her father Kwame on record; Kobina has no parent on record.
+                For Each table In {"tblFather", "tblMother", "tblGuardian"}
+                    Query("DELETE FROM " & table & " WHERE stu_ParentID=@p0", ParentOf(id))
+                Next
+                MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
+                Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
+                Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, shown)
+                Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
+                f.txtFatherFirstName.Text = "Ekow"
+                f.txtFatherLastName.Text = "Kobina" & Tag
+                Click(f.tsbSaveDetail)
+                Assert.Equal("Student Information updated", Messages.Last())
+                Assert.Equal({"Kwame"}, Query("SELECT fatherfirstname FROM tblFather WHERE stu_ParentID=@p0", ParentOf(shown)).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+                Assert.Equal({"Ekow"}, Query("SELECT fatherfirstname FROM tblFather WHERE stu_ParentID=@p0", ParentOf(id)).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J7_AStudentWithNoDatesIsShownWhole()
         Run(Sub()
                 Student()
