@@ -266,7 +266,7 @@ Public Class frmFindPastStudentReport
             objDataReader.Close()
             objDataReader = Nothing
 
-            strsql = "SELECT Stu_ParentID FROM vwStudentGuardian WHERE Stu_ParentID=" & General.DBText(lblParentID.Text)
+            strsql = "SELECT Stu_ParentID FROM tblGuardian WHERE Stu_ParentID=" & General.DBText(lblParentID.Text)
             objDataReader = General.CreateReader(strsql)
             rr3 = objDataReader.HasRows
             objDataReader.Close()
@@ -298,6 +298,11 @@ Public Class frmFindPastStudentReport
 
                 objDataReader.Close()
                 objDataReader = Nothing
+            ElseIf rr3 Then
+                For Each guardian As DataRow In Receipt.Query("SELECT G_FirstName,G_LastName,G_PostAddress FROM tblGuardian WHERE Stu_ParentID=@p0", lblParentID.Text).Rows
+                    lblParentName.Text = General.DBGetText(guardian("G_FirstName")) & " " & General.DBGetText(guardian("G_LastName"))
+                    lblPostalAddress.Text = General.DBGetText(guardian("G_PostAddress"))
+                Next
             Else
 
             End If

@@ -273,7 +273,7 @@ L0:
             dr.Close()
             dr = Nothing
 
-            strSQL = "SELECT Stu_ParentID FROM vwStudentGuardian WHERE Stu_ParentID=" & DBText(ParentID)
+            strSQL = "SELECT Stu_ParentID FROM tblGuardian WHERE Stu_ParentID=" & DBText(ParentID)
             dr = CreateReader(strSQL)
             Dim hasGuardian As Boolean = dr.HasRows
             dr.Close()
@@ -298,6 +298,11 @@ L0:
                 End While
                 dr.Close()
                 dr = Nothing
+            ElseIf hasGuardian = True Then
+                For Each guardian As DataRow In Receipt.Query("SELECT G_FirstName,G_LastName,G_PostAddress FROM tblGuardian WHERE Stu_ParentID=@p0", ParentID).Rows
+                    ParentName = DBGetText(guardian("G_FirstName")) & " " & DBGetText(guardian("G_LastName"))
+                    PostalAddress = DBGetText(guardian("G_PostAddress"))
+                Next
             End If
         Catch ex As Exception
             el.WriteToErrorLog(ex.Message, ex.StackTrace, "Error")

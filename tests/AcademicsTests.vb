@@ -831,4 +831,65 @@ Public Class AcademicsTests
             End Sub)
     End Sub
 
+    ''' <summary>Past student ACA039 of ACA 1, whose only parent on record is her guardian Abena, with an archived ACA Maths mark of 70.</summary>
+    Private Shared Sub GuardianOnly()
+        If Query("SELECT * FROM OldStudents WHERE student_ID='ACA039'").Rows.Count > 0 Then Return
+        Exec("INSERT INTO OldStudents(student_ID,firstname,lastname,class,parentid,noofyears,program) SELECT 'ACA039','Adjoa','PupilACA039',@p0,'PACA039',3,id FROM programs WHERE program_name='ACA GENERAL'; INSERT INTO oldstudentsubject VALUES('ACA039',@p1); " &
+             "INSERT INTO tblGuardian(stu_ParentID,G_FirstName,G_LastName,G_postaddress) VALUES('PACA039','Abena','Guardian39','Box 39');" &
+             "INSERT INTO CAPastStudents(ID,Student_ID,Subject,Class,Term,AcademicYear,overalltotalpercentage,endoftermscorepercentage,TotalClassScorePercentage) VALUES(939,'ACA039',@p1,@p0,@p2,@p3,70,50,20)", classID, subjectID, General.CurrentTerm, General.CurrentAcademicYear)
+    End Sub
+
+    ''' <summary>The terminal report's row for ACA Maths, as the viewer shows it; the viewer is then closed.</summary>
+    Private Shared Function ShownMathsRow() As DataRow
+        Dim viewer = MyProject.Forms.ReportBuiltinViewer
+        Dim row = CType(viewer.ReportContent.LocalReport.DataSources(0).Value, DataTable).Rows.Cast(Of DataRow)().First(Function(r) r.ItemArray.Contains("ACA Maths"))
+        viewer.Close()
+        Return row
+    End Function
+
+    <Fact>
+    Public Sub J26_PastStudentsTerminalReportNamesTheGuardianOfAPupilWithOnlyAGuardian()
+        Run(Sub()
+                Ready()
+                GuardianOnly()
+                MyProject.Forms.frmMainForm.ViewStudentsPast.PerformClick()
+                Pump()
+                Dim o = MyProject.Forms.OldStudentInformation
+                o.rtbIndexNo.Text = "ACA039"
+                Click(o.btnSearchID)
+                o.lsbStudent.Items(0).Selected = True
+                Pump()
+                Click(o.tsbTerminalReports)
+                Pump()
+                Dim y = MyProject.Forms.frmSelectYearTerm
+                y.cboAcademicYear.Text = General.CurrentAcademicYear
+                y.cboTerm.Text = General.CurrentTerm
+                Click(y.btnSubmit)
+                Pump()
+                Dim row = ShownMathsRow()
+                Assert.Equal({"ACA039", "Abena Guardian39"}, {row("StudentID"), row("ParentName")})
+                o.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub J29_PastStudentReportNamesTheGuardianOfAPupilWithOnlyAGuardian()
+        Run(Sub()
+                Ready()
+                GuardianOnly()
+                MyProject.Forms.frmMainForm.frmPastStudentReport.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmFindPastStudentReport
+                f.rtbIndexNo.Text = "ACA039"
+                f.btnSearchID.PerformClick()
+                f.lsbStudent.Items(0).Selected = True
+                Pump()
+                Click(f.tsbPrint)
+                Pump()
+                Dim row = ShownMathsRow()
+                Assert.Equal({"ACA039", "Abena Guardian39", "Box 39"}, {row("StudentID"), row("ParentName"), row("PostalAddress")})
+                f.Close()
+            End Sub)
+    End Sub
+
 End Class
