@@ -355,11 +355,13 @@ Public Class frmFindPastStudentReport
     End Sub
 
     Private Sub btnLast_Click(sender As Object, e As EventArgs) Handles btnLast.Click
+        If lsbStudent.Items.Count = 0 Then Exit Sub
         Dim indx As Integer = lsbStudent.Items.Count - 1
         lsbStudent.Items(indx).Selected = True
     End Sub
 
     Private Sub btnFirst_Click(sender As Object, e As EventArgs) Handles btnFirst.Click
+        If lsbStudent.Items.Count = 0 Then Exit Sub
         lsbStudent.Items(0).Selected = True
     End Sub
 
