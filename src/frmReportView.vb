@@ -590,7 +590,7 @@ GetError:
                     .Cells(5).Value = TotalExamScore
                     .Cells(6).Value = TotalScore
                     .Cells(7).Value = General.DBGetInteger(dr("Positions"))
-                    .Cells(8).Value = GetGrade(TotalScore)
+                    .Cells(8).Value = If(TotalScore = String.Empty, String.Empty, GetGrade(TotalScore))
                     .Cells(9).Value = General.DBGetText(dr("remark"))
                 End With
 

@@ -750,6 +750,51 @@ Public Class AcademicsTests
             End Sub)
     End Sub
 
+    ''' <summary>Runs <paramref name="steps"/> with twenty grade bands of five marks, G1 from 95 down to G20 from 0; the table's own bands are put back after.</summary>
+    Private Shared Sub WithTwentyBands(ByVal steps As Action)
+        Dim bands As DataTable = Query("SELECT grade,lower_range,upper_range,comment FROM grade")
+        Exec("DELETE FROM grade")
+        Try
+            For i As Integer = 1 To 20
+                Exec("INSERT INTO grade(grade,lower_range,upper_range,comment) VALUES(@p0,@p1,@p2,'Band')", "G" & i, 100 - 5 * i, If(i = 1, 100, 100.99 - 5 * i))
+            Next
+            steps()
+        Finally
+            Exec("DELETE FROM grade")
+            For Each band As DataRow In bands.Rows
+                Exec("INSERT INTO grade(grade,lower_range,upper_range,comment) VALUES(@p0,@p1,@p2,@p3)", band.ItemArray)
+            Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J20_ReportViewGradesNoPupilWithoutAMark()
+        Run(Sub()
+                Ready()
+                ' Class ACA 11 of pupil ACA111, whose ACA Science mark of this term is entered with no score yet.
+                Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES('ACA 11','Yes',1); INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS,ResidenceType,Nationality,House,program) SELECT 'ACA111','Kwesi','PupilACA111',c.ClassID,1,1,'0244000001',1,1,1,p.id FROM CLASS c, programs p WHERE c.ClassName='ACA 11' AND p.program_name='ACA GENERAL'; " &
+                     "INSERT INTO studentsubject SELECT 'ACA111',SubjectID FROM SUBJECT WHERE SubjectName='ACA Science'; " &
+                     "INSERT INTO ContinuousAssessment(Student_ID,Subject,Class,Term,AcademicYear) SELECT 'ACA111',s.SubjectID,c.ClassID,@p0,@p1 FROM SUBJECT s, CLASS c WHERE s.SubjectName='ACA Science' AND c.ClassName='ACA 11'", General.CurrentTerm, General.CurrentAcademicYear)
+                WithTwentyBands(Sub()
+                                    OnForm(Of SelectCAOptions)(Sub(f)
+                                                                   f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 11")
+                                                                   f.tlpSubject.Controls.OfType(Of RadioButton)().First(Function(b) b.Text = "ACA Science").Checked = True
+                                                                   f.rdoReport.Checked = True
+                                                                   f.btnContinue.PerformClick()
+                                                                   f.Close()
+                                                               End Sub)
+                                    MyProject.Forms.frmMainForm.mnuCA.PerformClick()
+                                    Pump()
+                                    Dim r = MyProject.Forms.frmReportView
+                                    r.cboAcademicYear.Text = General.CurrentAcademicYear
+                                    r.cboTerm.Text = General.CurrentTerm
+                                    Dim row = r.dgvCA.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(2).Value) = "ACA111")
+                                    Assert.Equal({"", ""}, {CStr(row.Cells("colOverTotal").Value), CStr(row.Cells("colGrade").Value)})
+                                    r.Close()
+                                End Sub)
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub J20_StudentViewMovesAMarkToAnotherSubject()
         Run(Sub()
