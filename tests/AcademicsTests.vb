@@ -750,6 +750,36 @@ Public Class AcademicsTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J21_FoundReportViewWeighsTheMarksByTheirOwnPercentage()
+        Run(Sub()
+                Ready()
+                ' Class ACA 12 of pupil ACA121, whose only ACA Science mark is of 2001/2002, entered at 40% class score and 60% exam.
+                Dim weights As Integer = CInt(Query("SELECT MIN(percentage_id) FROM percentage WHERE percentage1=40 AND percentage2=60").Rows(0)(0))
+                Exec("IF NOT EXISTS (SELECT * FROM Year WHERE academicyear='2001/2002') INSERT INTO Year(startdate,enddate,term,academicyear) VALUES('2001-09-01','2001-12-20','FIRST TERM','2001/2002')")
+                Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES('ACA 12','Yes',1); INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS,ResidenceType,Nationality,House,program) SELECT 'ACA121','Kwesi','PupilACA121',c.ClassID,1,1,'0244000001',1,1,1,p.id FROM CLASS c, programs p WHERE c.ClassName='ACA 12' AND p.program_name='ACA GENERAL'; " &
+                     "INSERT INTO studentsubject SELECT 'ACA121',SubjectID FROM SUBJECT WHERE SubjectName='ACA Science'; " &
+                     "INSERT INTO ContinuousAssessment(Student_ID,Subject,Class,Term,AcademicYear,TotalClassScorePercentage,endoftermscorepercentage,overalltotalpercentage,Program) SELECT 'ACA121',s.SubjectID,c.ClassID,'FIRST TERM','2001/2002',20,50,70,@p0 FROM SUBJECT s, CLASS c WHERE s.SubjectName='ACA Science' AND c.ClassName='ACA 12'", weights)
+                MyProject.Forms.frmMainForm.mnuFindCA.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmFindCA
+                f.cboAcademicYear.Text = "2001/2002"
+                f.cboTerm.Text = "FIRST TERM"
+                f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 12")
+                f.tlpSubject.Controls.OfType(Of RadioButton)().First(Function(b) b.Text = "ACA Science").Checked = True
+                f.rdoReport.Checked = True
+                Click(f.btnContinue)
+                Pump()
+                ' The report view opens at its latest year; the term is picked there.
+                Dim r = MyProject.Forms.frmReportView
+                r.cboTerm.Text = "FIRST TERM"
+                Assert.Equal(70D, CDec(r.dgvCA.Rows.Cast(Of DataGridViewRow)().First(Function(x) CStr(x.Cells(2).Value) = "ACA121").Cells("colOverTotal").Value))
+                Assert.Equal({"40% of Class Score", "60% of Exam Score"}, {r.dgvCA.Columns("colTotalIA").HeaderText, r.dgvCA.Columns("colTotalExamPercentage").HeaderText})
+                r.Close()
+                f.Close()
+            End Sub)
+    End Sub
+
     ''' <summary>Runs <paramref name="steps"/> with twenty grade bands of five marks, G1 from 95 down to G20 from 0; the table's own bands are put back after.</summary>
     Private Shared Sub WithTwentyBands(ByVal steps As Action)
         Dim bands As DataTable = Query("SELECT grade,lower_range,upper_range,comment FROM grade")
