@@ -304,7 +304,8 @@ Public Class frmFindPastStudentReport
                     lblPostalAddress.Text = General.DBGetText(guardian("G_PostAddress"))
                 Next
             Else
-
+                lblParentName.Text = ""
+                lblPostalAddress.Text = ""
             End If
 
         Catch ex As Exception

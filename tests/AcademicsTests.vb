@@ -967,4 +967,28 @@ Public Class AcademicsTests
             End Sub)
     End Sub
 
+    <Fact>
+    Public Sub J29_PastStudentReportOfAPupilWithNoParentNamesNoneOfTheOneShownBefore()
+        Run(Sub()
+                Ready()
+                ' Past student ACA049 of ACA 1 has no parent on record and an archived ACA Maths mark of 60.
+                Exec("IF NOT EXISTS (SELECT * FROM OldStudents WHERE student_ID='ACA049') INSERT INTO OldStudents(student_ID,firstname,lastname,class,parentid,noofyears,program) SELECT 'ACA049','Ekua','PupilACA049',@p0,'PACA049',3,id FROM programs WHERE program_name='ACA GENERAL'; " &
+                     "IF NOT EXISTS (SELECT * FROM CAPastStudents WHERE ID=949) INSERT INTO CAPastStudents(ID,Student_ID,Subject,Class,Term,AcademicYear,overalltotalpercentage,endoftermscorepercentage,TotalClassScorePercentage) VALUES(949,'ACA049',@p1,@p0,@p2,@p3,60,40,20)", classID, subjectID, General.CurrentTerm, General.CurrentAcademicYear)
+                MyProject.Forms.frmMainForm.frmPastStudentReport.PerformClick()
+                Pump()
+                Dim f = MyProject.Forms.frmFindPastStudentReport
+                For Each id In {"ACA009", "ACA049"}
+                    f.rtbIndexNo.Text = id
+                    f.btnSearchID.PerformClick()
+                    f.lsbStudent.Items(0).Selected = True
+                    Pump()
+                Next
+                Click(f.tsbPrint)
+                Pump()
+                Dim row = ShownMathsRow()
+                Assert.Equal({"ACA049", "", ""}, {row("StudentID").ToString(), row("ParentName").ToString(), row("PostalAddress").ToString()})
+                f.Close()
+            End Sub)
+    End Sub
+
 End Class
