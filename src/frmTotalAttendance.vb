@@ -88,16 +88,16 @@ L0:
             ss = "UPDATE tblTotalAttendance SET attendance= " & DBNum(txtAttendance.Text) & _
             ",term=" & DBText(cboTerm.Text) & ",AcademicYear=" & DBText(cboAcademicYear.Text)
             ExecuteSQL(ss)
-            ' OutOf changes for every student record of the chosen term and year, and only when a
-            ' saved total already existed.
-            ss = "UPDATE Attendance SET OutOf= " & DBNum(txtAttendance.Text) & " WHERE term=" & DBText(cboTerm.Text) & " AND " & _
-            "AcademicYear=" & DBText(cboAcademicYear.Text)
-            ExecuteSQL(ss)
         Else
             ss = "INSERT INTO tblTotalAttendance (attendance,term,academicyear) VALUES (" & _
             DBNum(txtAttendance.Text) & "," & DBText(cboTerm.Text) & "," & DBText(cboAcademicYear.Text) & ")"
             ExecuteSQLReturn(ss)
         End If
+        ' OutOf changes for every student record of the chosen term and year, on the first save
+        ' of a total as on later ones.
+        ss = "UPDATE Attendance SET OutOf= " & DBNum(txtAttendance.Text) & " WHERE term=" & DBText(cboTerm.Text) & " AND " & _
+        "AcademicYear=" & DBText(cboAcademicYear.Text)
+        ExecuteSQL(ss)
 
         MsgBox("Update successful", vbOKOnly, "ElneTec")
         Return True

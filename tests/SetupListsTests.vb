@@ -189,6 +189,25 @@ Public Class SetupListsTests
     End Sub
 
     <Fact>
+    Public Sub J55_TheFirstTotalAttendanceSetsThePupilsOutOf()
+        Run(Sub()
+                SignedIn()
+                Query("DELETE FROM tblTotalAttendance")
+                MyProject.Forms.frmMainForm.mnuAttendance.PerformClick()
+                Pump()
+                Dim f As frmTotalAttendance = MyProject.Forms.frmTotalAttendance
+                f.cboTerm.SelectedIndex = 0
+                f.cboAcademicYear.SelectedIndex = 0
+                Dim pupil As String = Unique("P")
+                Query("INSERT INTO attendance (indexno, attendance, outof, term, academicyear) VALUES (@p0, 50, 0, 'FIRST TERM', @p1)", pupil, f.cboAcademicYear.Text)
+                f.txtAttendance.Text = "60"
+                f.btnSave.PerformClick()
+                f.Close()
+                Assert.Equal(60, CInt(Query("SELECT outof FROM attendance WHERE indexno=@p0", pupil).Rows(0)(0)))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EmptyEntriesAreRefused()
         Run(Sub()
                 SignedIn()
