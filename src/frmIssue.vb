@@ -387,6 +387,7 @@ LoadError:
         Dim strsql As String
         Dim i As Integer
         Dim QtyBefore, QtyAfter, QtyHistoryBefore, QtyHistoryAfter, OriginalQty As Decimal
+        Dim HistoryID As Object
 
         Me.Cursor = Cursors.WaitCursor
         General.TransactionBegin()
@@ -440,6 +441,9 @@ LoadError:
 
             Else
                 '' Save the changes made into the database...
+                ' The line's own history row is the one written with the values stored for the line,
+                ' so it is found before the UPDATE below changes them.
+                HistoryID = Receipt.Query("SELECT MAX(h.ID) FROM tblItemLocQtyHistory h INNER JOIN tblIssues i ON h.ItemCode=i.ItemCode AND COALESCE(h.Customer,'')=COALESCE(i.IssueTo,'') AND h.Qty=i.Qty AND h.ReceivedDate=i.DateIssued WHERE i.ID=@p0", dgvIssues.Rows(i).Cells("colID").Value).Rows(0)(0)
                 strsql = "UPDATE tblIssues SET " &
                 "Qty=" & General.DBNum(dgvIssues.Rows(i).Cells("colQuantity").Value) & "," &
                 "Unit=" & General.DBText(dgvIssues.Rows(i).Cells("colUnit").Value) & "," &
@@ -466,8 +470,8 @@ LoadError:
                 "QtyBefore=" & General.DBNum(QtyHistoryBefore) & "," &
                 "QtyAfter=" & General.DBNum(QtyHistoryAfter) & "," &
                 "ReceivedDate=" & General.DBDate(dgvIssues.Rows(i).Cells("colDate").Value)
-                strsql += " WHERE ItemCode=" & General.DBText(dgvIssues.Rows(i).Cells("colItemCodeID").Value.ToString)
-                General.ExecuteSQL(strsql)
+                strsql += " WHERE ID=@p0"
+                Receipt.Query(strsql, HistoryID)
 
                 UpdateStock(dgvIssues.Rows(i).Cells("colItemCodeID").Value, dgvIssues.Rows(i).Cells("colQuantity").Value, "Edit", OriginalQty)
             End If

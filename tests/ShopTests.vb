@@ -227,6 +227,46 @@ Public Class ShopTests
     End Sub
 
     <Fact>
+    Public Sub J121_ASavedLineChangedOnItsVoucherRewritesItsOwnStockHistoryOnly()
+        Run(Sub()
+                Ready()
+                Stock("176176", "Crayon J121", 2D, 25)
+                Query("UPDATE tblItems SET barcodeval='176176' WHERE ItemCode='176176'; INSERT INTO tblClassItems (ItemCode, ClassID) VALUES ('176176', @p0); " &
+                      "INSERT INTO tblUnits (UnitName, Units, isshow) VALUES ('EACH J121', 'EACH J121', 'Yes'); " &
+                      "INSERT INTO Student (student_ID, firstname, lastname, class) VALUES ('SHOP121A', 'Ama', 'J121', @p0), ('SHOP121K', 'Kofi', 'J121', @p0)", classID)
+                ' Two vouchers of the item as their saves leave them: 2 to Ama yesterday, then 3 to Kofi today.
+                For Each line In {New Object() {"9121", "Ama J121", 2, 30, Today.AddDays(-1)}, New Object() {"9122", "Kofi J121", 3, 28, Today}}
+                    Query("INSERT INTO tblIssues (ReceiptNo, DateIssued, ItemCode, Article, Qty, Unit, UnitPrice, Discount, TotalPrice, Class, IssueTo, SaleType) VALUES (@p0, @p4, '176176', 'Crayon J121', @p2, 'EACH J121', 2, 0, @p2 * 2, @p5, @p1, 'Cash'); " &
+                          "INSERT INTO tblItemLocQtyHistory (ItemCode, Customer, Qty, QtyBefore, QtyAfter, ReceivedDate) VALUES ('176176', @p1, @p2, @p3, @p3 - @p2, @p4)", line(0), line(1), line(2), line(3), line(4), classID)
+                Next
+                OnForm(Of frmIssue)(Sub(f)
+                                        ' On a cleared screen Ama's voucher is found, its line picked, the item scanned and 4 issued instead of 2.
+                                        Click(f.btnClear)
+                                        f.txtReqNo.Text = "9121"
+                                        Click(f.btnSearchID)
+                                        f.lsbItems.Items(0).Selected = True
+                                        Dim column As Integer = f.dgvIssues.Columns("colItemName").Index
+                                        f.dgvIssues.CurrentCell = f.dgvIssues.Rows(0).Cells(column)
+                                        ClickOn(f.dgvIssues, "OnCellClick", New DataGridViewCellEventArgs(column, 0))
+                                        f.txtBarcode.Text = "176176"
+                                        f.nudQuantity.Value = 4
+                                        Click(f.btnEditSale)
+                                        Click(f.btnSave)
+                                        Report()
+                                        MyProject.Forms.ReportBuiltinViewer.Close()
+                                        f.Close()
+                                    End Sub)
+                MyProject.Forms.frmIssue.ShowDialog()
+                Assert.Contains("Sale Complete", Messages)
+                Assert.Equal(4D, CDec(Query("SELECT Qty FROM tblIssues WHERE ReceiptNo='9121'").Rows(0)(0)))
+                Assert.Equal(23D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode='176176'").Rows(0)(0)))
+                ' Ama's row now shows 4; Kofi's row is as his save left it.
+                Dim history = Query("SELECT Customer, Qty FROM tblItemLocQtyHistory WHERE ItemCode='176176' ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0)) & " " & CDec(r(1))).ToList()
+                Assert.Equal({"Ama J121 4", "Kofi J121 3"}, history)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J122_ProductWithAPictureIsCreatedThenPickedChangedAndSavedAndOneWithoutANameIsRefused()
         Run(Sub()
                 Ready()
