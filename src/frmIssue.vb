@@ -436,8 +436,8 @@ LoadError:
                  General.DBDate(dgvIssues.Rows(i).Cells("colDate").Value) & ")"
                 General.ExecuteSQL(strsql)
 
-                UpdateStock(dgvIssues.Rows(i).Cells("colItemCodeID").Value, dgvIssues.Rows(i).Cells("colQuantity").Value, "Add", OriginalQty)
-                UpdateReceiptNo(ReceiptNo)
+                If Not UpdateStock(dgvIssues.Rows(i).Cells("colItemCodeID").Value, dgvIssues.Rows(i).Cells("colQuantity").Value, "Add", OriginalQty) Then Throw New Exception("The stock could not be updated.")
+                If Not UpdateReceiptNo(ReceiptNo) Then Throw New Exception("The receipt number could not be updated.")
 
             Else
                 '' Save the changes made into the database...
@@ -473,7 +473,7 @@ LoadError:
                 strsql += " WHERE ID=@p0"
                 Receipt.Query(strsql, HistoryID)
 
-                UpdateStock(dgvIssues.Rows(i).Cells("colItemCodeID").Value, dgvIssues.Rows(i).Cells("colQuantity").Value, "Edit", OriginalQty)
+                If Not UpdateStock(dgvIssues.Rows(i).Cells("colItemCodeID").Value, dgvIssues.Rows(i).Cells("colQuantity").Value, "Edit", OriginalQty) Then Throw New Exception("The stock could not be updated.")
             End If
         Next
         General.TransactionCommit()

@@ -347,10 +347,10 @@ L0:
                     DBNum(QtyAfter) & "," & _
                 DBDate(Now) & ")"
                 Call ExecuteSQL(Sql)
-                Call UpdateStock(tlp.Controls.Item("itemcode" & i).Text, CInt(tlp.Controls.Item("Qty" & i).Text), "Add", 0)
+                If Not UpdateStock(tlp.Controls.Item("itemcode" & i).Text, CInt(tlp.Controls.Item("Qty" & i).Text), "Add", 0) Then Throw New Exception("The stock could not be updated.")
             End If
         Next
-        Call UpdateReceiptNo(ReceiptNo)
+        If Not UpdateReceiptNo(ReceiptNo) Then Throw New Exception("The receipt number could not be updated.")
 
         Call TransactionCommit()
         Call ClearControlContent()
