@@ -254,6 +254,10 @@ Public Class ShopTests
                                         Click(f.btnSave)
                                         Report()
                                         MyProject.Forms.ReportBuiltinViewer.Close()
+                                        ' An empty search and New Sales leave the screen cleared for the next sale on it.
+                                        f.txtReqNo.Text = ""
+                                        Click(f.btnSearchID)
+                                        Click(f.btnClear)
                                         f.Close()
                                     End Sub)
                 MyProject.Forms.frmIssue.ShowDialog()
