@@ -660,7 +660,7 @@ LoadError:
                 btnSave.Enabled = True
 
 
-                cboUoM.SelectedIndex = 1
+                cboUoM.SelectedIndex = cboUoM.FindStringExact(dgvIssues.CurrentRow.Cells("colUnit").Value.ToString)
                 cboItemCode.SelectedIndex = cboItemCode.FindString(ItemID)
                 ' btnDelete only removes the row from the grid, so it is offered only for lines
                 ' not yet saved, which have an empty colID.

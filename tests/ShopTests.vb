@@ -271,6 +271,43 @@ Public Class ShopTests
     End Sub
 
     <Fact>
+    Public Sub J121_ASavedLineChangedOnItsVoucherKeepsItsUnit()
+        Run(Sub()
+                Ready()
+                Stock("177177", "Chalk J121", 1D, 20)
+                Query("UPDATE tblItems SET barcodeval='177177' WHERE ItemCode='177177'; INSERT INTO tblClassItems (ItemCode, ClassID) VALUES ('177177', @p0); " &
+                      "INSERT INTO tblUnits (UnitName, Units, isshow) VALUES ('TIN J121', 'TIN J121', 'Yes'), ('PACK J121', 'PACK J121', 'Yes'); " &
+                      "INSERT INTO tblIssues (ReceiptNo, DateIssued, ItemCode, Article, Qty, Unit, UnitPrice, Discount, TotalPrice, Class, SaleType) VALUES ('9123', @p1, '177177', 'Chalk J121', 2, 'PACK J121', 1, 0, 2, @p0, 'Cash')", classID, Today)
+                Dim shown As String = Nothing
+                OnForm(Of frmIssue)(Sub(f)
+                                        Click(f.btnClear)
+                                        f.txtReqNo.Text = "9123"
+                                        Click(f.btnSearchID)
+                                        f.lsbItems.Items(0).Selected = True
+                                        Dim column As Integer = f.dgvIssues.Columns("colItemName").Index
+                                        f.dgvIssues.CurrentCell = f.dgvIssues.Rows(0).Cells(column)
+                                        ClickOn(f.dgvIssues, "OnCellClick", New DataGridViewCellEventArgs(column, 0))
+                                        shown = f.cboUoM.Text
+                                        f.txtBarcode.Text = "177177"
+                                        f.nudQuantity.Value = 3
+                                        Click(f.btnEditSale)
+                                        Click(f.btnSave)
+                                        Report()
+                                        MyProject.Forms.ReportBuiltinViewer.Close()
+                                        ' An empty search and New Sales leave the screen cleared for the next sale on it.
+                                        f.txtReqNo.Text = ""
+                                        Click(f.btnSearchID)
+                                        Click(f.btnClear)
+                                        f.Close()
+                                    End Sub)
+                MyProject.Forms.frmIssue.ShowDialog()
+                ' The picked line showed the unit it was issued in, and keeps it.
+                Assert.Equal("PACK J121", shown)
+                Assert.Equal({"3.00 PACK J121"}, Query("SELECT Qty, Unit FROM tblIssues WHERE ReceiptNo='9123'").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0.00") & " " & CStr(r(1))))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J122_ProductWithAPictureIsCreatedThenPickedChangedAndSavedAndOneWithoutANameIsRefused()
         Run(Sub()
                 Ready()
