@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 
 Public Class frmSale
     Dim RowCount As Short
-    Dim ReceiptNo As Short
+    Dim ReceiptNo As Integer
     Dim el As ErrorLogger
 
     Private Sub frmSale_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress

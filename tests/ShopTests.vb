@@ -188,6 +188,29 @@ Public Class ShopTests
     End Sub
 
     <Fact>
+    Public Sub J120_ASaleTakesAReceiptNumberAbove32767AndMovesTheCounterOn()
+        Run(Sub()
+                Ready()
+                Stock("SHOP-J120X", "Eraser J120", 1D, 10)
+                ' The receipt counter, which fee receipts move too, after many receipts.
+                Query("UPDATE receipt SET receiptno=40000")
+                Messages.Clear()
+                MyProject.Forms.frmMainForm.SellToolStripMenuItem.PerformClick()
+                Dim sale As frmSale = MyProject.Forms.frmSale
+                Click(sale.btnSearch)
+                Dim picker As frmViewProducts = MyProject.Forms.frmViewProducts
+                picker.txtSearch.Text = "Eraser J120"
+                picker.dgvProducts.CurrentCell = picker.dgvProducts.Rows(0).Cells(0)
+                Click(picker.btnSelect)
+                Click(sale.btnSave)
+                sale.Close()
+                Assert.Equal({"Sale Complete"}, Messages)
+                Assert.Equal("40000", CStr(Query("SELECT ReceiptNo FROM tblIssues WHERE ItemCode='SHOP-J120X'").Rows(0)(0)))
+                Assert.Equal(40001, CInt(Query("SELECT receiptno FROM receipt").Rows(0)(0)))
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J121_ClassItemIsIssuedOnAStoreIssueVoucherAndTooManyAreRefused()
         Run(Sub()
                 Ready()
