@@ -256,7 +256,7 @@ Public Class ShopTests
                 Stock("176176", "Crayon J121", 2D, 25)
                 Query("UPDATE tblItems SET barcodeval='176176' WHERE ItemCode='176176'; INSERT INTO tblClassItems (ItemCode, ClassID) VALUES ('176176', @p0); " &
                       "INSERT INTO tblUnits (UnitName, Units, isshow) VALUES ('EACH J121', 'EACH J121', 'Yes'); " &
-                      "INSERT INTO Student (student_ID, firstname, lastname, class) VALUES ('SHOP121A', 'Ama', 'J121', @p0), ('SHOP121K', 'Kofi', 'J121', @p0)", classID)
+                      "INSERT INTO Student (student_ID, firstname, lastname, class, sex, Nationality, house, ResidenceType) VALUES ('SHOP121A', 'Ama', 'J121', @p0, 2, 1, 1, 1), ('SHOP121K', 'Kofi', 'J121', @p0, 1, 1, 1, 1)", classID)
                 ' Two vouchers of the item as their saves leave them: 2 to Ama yesterday, then 3 to Kofi today.
                 For Each line In {New Object() {"9121", "Ama J121", 2, 30, Today.AddDays(-1)}, New Object() {"9122", "Kofi J121", 3, 28, Today}}
                     Query("INSERT INTO tblIssues (ReceiptNo, DateIssued, ItemCode, Article, Qty, Unit, UnitPrice, Discount, TotalPrice, Class, IssueTo, SaleType) VALUES (@p0, @p4, '176176', 'Crayon J121', @p2, 'EACH J121', 2, 0, @p2 * 2, @p5, @p1, 'Cash'); " &
