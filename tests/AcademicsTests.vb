@@ -44,9 +44,9 @@ Public Class AcademicsTests
 
 
     ''' <summary>Picks class ACA 1 and ACA Maths on the CA options dialog in the given view.</summary>
-    Private Shared Sub ChooseCA(ByVal view As Func(Of SelectCAOptions, RadioButton), Optional ByVal subject As String = "ACA Maths")
+    Private Shared Sub ChooseCA(ByVal view As Func(Of SelectCAOptions, RadioButton), Optional ByVal subject As String = "ACA Maths", Optional ByVal className As String = "ACA 1")
         OnForm(Of SelectCAOptions)(Sub(f)
-                                       f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 1")
+                                       f.cboClass.SelectedIndex = f.cboClass.FindStringExact(className)
                                        f.tlpSubject.Controls.OfType(Of RadioButton)().First(Function(r) r.Text = subject).Checked = True
                                        view(f).Checked = True
                                        f.btnContinue.PerformClick()
@@ -474,6 +474,20 @@ Public Class AcademicsTests
             End Sub)
     End Sub
 
+    ''' <summary>Opens Find Past Student Report and finds and picks each past student given, in turn.</summary>
+    Private Shared Function PastStudentReport(ByVal ParamArray ids As String()) As frmFindPastStudentReport
+        MyProject.Forms.frmMainForm.frmPastStudentReport.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.frmFindPastStudentReport
+        For Each id In ids
+            f.rtbIndexNo.Text = id
+            f.btnSearchID.PerformClick()
+            f.lsbStudent.Items(0).Selected = True
+            Pump()
+        Next
+        Return f
+    End Function
+
     <Fact>
     Public Sub J29_PastStudentsSubjectIsDeletedFromThePastMarks()
         Run(Sub()
@@ -481,13 +495,7 @@ Public Class AcademicsTests
                 ' Past student ACA019 of ACA 1 with an archived ACA English mark.
                 Exec("INSERT INTO OldStudents(student_ID,firstname,lastname,class,noofyears,program) SELECT 'ACA019','Efua','PupilACA019',@p0,3,id FROM programs WHERE program_name='ACA GENERAL'; " &
                      "INSERT INTO CAPastStudents(ID,Student_ID,Subject,Class,Term,AcademicYear,overalltotalpercentage,endoftermscorepercentage,TotalClassScorePercentage) SELECT 901,'ACA019',SubjectID,@p0,@p1,@p2,70,50,20 FROM SUBJECT WHERE SubjectName='ACA English'", classID, General.CurrentTerm, General.CurrentAcademicYear)
-                MyProject.Forms.frmMainForm.frmPastStudentReport.PerformClick()
-                Pump()
-                Dim f = MyProject.Forms.frmFindPastStudentReport
-                f.rtbIndexNo.Text = "ACA019"
-                f.btnSearchID.PerformClick()
-                f.lsbStudent.Items(0).Selected = True
-                Pump()
+                Dim f = PastStudentReport("ACA019")
                 Dim english = f.dgvStudentReport.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "ACA English")
                 f.dgvStudentReport.CurrentCell = english.Cells(8)
                 Answer(DialogResult.Yes)
@@ -497,12 +505,12 @@ Public Class AcademicsTests
             End Sub)
     End Sub
 
-    ''' <summary>Opens Students > Student Info > Past Students and loads past student ACA009.</summary>
-    Private Shared Function PastStudentScreen() As OldStudentInformation
+    ''' <summary>Opens Students > Student Info > Past Students and loads past student ACA009, or the one given.</summary>
+    Private Shared Function PastStudentScreen(Optional ByVal id As String = "ACA009") As OldStudentInformation
         MyProject.Forms.frmMainForm.ViewStudentsPast.PerformClick()
         Pump()
         Dim o = MyProject.Forms.OldStudentInformation
-        o.rtbIndexNo.Text = "ACA009"
+        o.rtbIndexNo.Text = id
         Click(o.btnSearchID)
         o.lsbStudent.Items(0).Selected = True
         Pump()
@@ -617,15 +625,7 @@ Public Class AcademicsTests
                          "INSERT INTO studentsubject SELECT @p0,SubjectID FROM SUBJECT WHERE SubjectName='ACA Science'", id, "Pupil" & id)
                 Next
                 Exec("INSERT INTO ContinuousAssessment(Student_ID,Subject,Class,Term,AcademicYear,TotalClassScorePercentage,endoftermscorepercentage,overalltotalpercentage) SELECT 'ACA061',s.SubjectID,c.ClassID,@p0,@p1,20,50,70 FROM SUBJECT s, CLASS c WHERE s.SubjectName='ACA Science' AND c.ClassName='ACA 6'", General.CurrentTerm, General.CurrentAcademicYear)
-                OnForm(Of SelectCAOptions)(Sub(f)
-                                               f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 6")
-                                               f.tlpSubject.Controls.OfType(Of RadioButton)().First(Function(r) r.Text = "ACA Science").Checked = True
-                                               f.rdoSBA.Checked = True
-                                               f.btnContinue.PerformClick()
-                                               f.Close()
-                                           End Sub)
-                MyProject.Forms.frmMainForm.mnuCA.PerformClick()
-                Pump()
+                ChooseCA(Function(f) f.rdoSBA, "ACA Science", "ACA 6")
                 Dim s = MyProject.Forms.frmCASummaryView
                 ' Each row's class test and exam boxes stand 5 and 4 places before its student ID.
                 For Each id In {"ACA062", "ACA063"}
@@ -726,15 +726,7 @@ Public Class AcademicsTests
                  "INSERT INTO studentsubject SELECT @p0,SubjectID FROM SUBJECT WHERE SubjectName='ACA Science'; " &
                  "INSERT INTO ContinuousAssessment(Student_ID,Subject,Class,Term,AcademicYear,TotalClassScorePercentage,endoftermscorepercentage,overalltotalpercentage) SELECT @p0,s.SubjectID,c.ClassID,@p1,@p2,@p4,50,70 FROM SUBJECT s, CLASS c WHERE s.SubjectName='ACA Science' AND c.ClassName=@p3", t(0), t(1), t(2), name, classScore)
         Next
-        OnForm(Of SelectCAOptions)(Sub(f)
-                                       f.cboClass.SelectedIndex = f.cboClass.FindStringExact(name)
-                                       f.tlpSubject.Controls.OfType(Of RadioButton)().First(Function(r) r.Text = "ACA Science").Checked = True
-                                       view(f).Checked = True
-                                       f.btnContinue.PerformClick()
-                                       f.Close()
-                                   End Sub)
-        MyProject.Forms.frmMainForm.mnuCA.PerformClick()
-        Pump()
+        ChooseCA(view, "ACA Science", name)
     End Sub
 
     <Fact>
@@ -806,15 +798,7 @@ Public Class AcademicsTests
                      "INSERT INTO studentsubject SELECT 'ACA111',SubjectID FROM SUBJECT WHERE SubjectName='ACA Science'; " &
                      "INSERT INTO ContinuousAssessment(Student_ID,Subject,Class,Term,AcademicYear) SELECT 'ACA111',s.SubjectID,c.ClassID,@p0,@p1 FROM SUBJECT s, CLASS c WHERE s.SubjectName='ACA Science' AND c.ClassName='ACA 11'", General.CurrentTerm, General.CurrentAcademicYear)
                 WithTwentyBands(Sub()
-                                    OnForm(Of SelectCAOptions)(Sub(f)
-                                                                   f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 11")
-                                                                   f.tlpSubject.Controls.OfType(Of RadioButton)().First(Function(b) b.Text = "ACA Science").Checked = True
-                                                                   f.rdoReport.Checked = True
-                                                                   f.btnContinue.PerformClick()
-                                                                   f.Close()
-                                                               End Sub)
-                                    MyProject.Forms.frmMainForm.mnuCA.PerformClick()
-                                    Pump()
+                                    ChooseCA(Function(f) f.rdoReport, "ACA Science", "ACA 11")
                                     Dim r = MyProject.Forms.frmReportView
                                     r.cboAcademicYear.Text = General.CurrentAcademicYear
                                     r.cboTerm.Text = General.CurrentTerm
@@ -864,15 +848,7 @@ Public Class AcademicsTests
                 Ready()
                 Exec("INSERT INTO CLASS(ClassName,ISSHOW,no_on_roll) VALUES('ACA 5','Yes',1); INSERT INTO Student(student_ID,firstname,lastname,class,sex,Status,PhoneSMS,ResidenceType,Nationality,House,program) " &
                      "SELECT 'ACA005','Yaw','PupilACA005',c.ClassID,1,1,'0244000001',1,1,1,p.id FROM CLASS c, programs p WHERE c.ClassName='ACA 5' AND p.program_name='ACA GENERAL'; INSERT INTO studentsubject SELECT 'ACA005',SubjectID FROM SUBJECT WHERE SubjectName='ACA Science'")
-                OnForm(Of SelectCAOptions)(Sub(f)
-                                               f.cboClass.SelectedIndex = f.cboClass.FindStringExact("ACA 5")
-                                               f.tlpSubject.Controls.OfType(Of RadioButton)().First(Function(r) r.Text = "ACA Science").Checked = True
-                                               f.rdoSummary.Checked = True
-                                               f.btnContinue.PerformClick()
-                                               f.Close()
-                                           End Sub)
-                MyProject.Forms.frmMainForm.mnuCA.PerformClick()
-                Pump()
+                ChooseCA(Function(f) f.rdoSummary, "ACA Science", "ACA 5")
                 Dim p = MyProject.Forms.frmCAPartialView
                 p.cboAcademicYear.Text = General.CurrentAcademicYear
                 p.cboTerm.Text = General.CurrentTerm
@@ -927,13 +903,7 @@ Public Class AcademicsTests
         Run(Sub()
                 Ready()
                 GuardianOnly()
-                MyProject.Forms.frmMainForm.ViewStudentsPast.PerformClick()
-                Pump()
-                Dim o = MyProject.Forms.OldStudentInformation
-                o.rtbIndexNo.Text = "ACA039"
-                Click(o.btnSearchID)
-                o.lsbStudent.Items(0).Selected = True
-                Pump()
+                Dim o = PastStudentScreen("ACA039")
                 Click(o.tsbTerminalReports)
                 Pump()
                 Dim y = MyProject.Forms.frmSelectYearTerm
@@ -952,13 +922,7 @@ Public Class AcademicsTests
         Run(Sub()
                 Ready()
                 GuardianOnly()
-                MyProject.Forms.frmMainForm.frmPastStudentReport.PerformClick()
-                Pump()
-                Dim f = MyProject.Forms.frmFindPastStudentReport
-                f.rtbIndexNo.Text = "ACA039"
-                f.btnSearchID.PerformClick()
-                f.lsbStudent.Items(0).Selected = True
-                Pump()
+                Dim f = PastStudentReport("ACA039")
                 Click(f.tsbPrint)
                 Pump()
                 Dim row = ShownMathsRow()
@@ -974,15 +938,7 @@ Public Class AcademicsTests
                 ' Past student ACA049 of ACA 1 has no parent on record and an archived ACA Maths mark of 60.
                 Exec("IF NOT EXISTS (SELECT * FROM OldStudents WHERE student_ID='ACA049') INSERT INTO OldStudents(student_ID,firstname,lastname,class,parentid,noofyears,program) SELECT 'ACA049','Ekua','PupilACA049',@p0,'PACA049',3,id FROM programs WHERE program_name='ACA GENERAL'; " &
                      "IF NOT EXISTS (SELECT * FROM CAPastStudents WHERE ID=949) INSERT INTO CAPastStudents(ID,Student_ID,Subject,Class,Term,AcademicYear,overalltotalpercentage,endoftermscorepercentage,TotalClassScorePercentage) VALUES(949,'ACA049',@p1,@p0,@p2,@p3,60,40,20)", classID, subjectID, General.CurrentTerm, General.CurrentAcademicYear)
-                MyProject.Forms.frmMainForm.frmPastStudentReport.PerformClick()
-                Pump()
-                Dim f = MyProject.Forms.frmFindPastStudentReport
-                For Each id In {"ACA009", "ACA049"}
-                    f.rtbIndexNo.Text = id
-                    f.btnSearchID.PerformClick()
-                    f.lsbStudent.Items(0).Selected = True
-                    Pump()
-                Next
+                Dim f = PastStudentReport("ACA009", "ACA049")
                 Click(f.tsbPrint)
                 Pump()
                 Dim row = ShownMathsRow()

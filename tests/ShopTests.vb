@@ -249,6 +249,35 @@ Public Class ShopTests
             End Sub)
     End Sub
 
+    ''' <summary>On a cleared Sales screen, shown as a dialog as its menus show it, finds voucher <paramref name="voucher"/>, picks its line,
+    ''' scans <paramref name="barcode"/>, issues <paramref name="quantity"/> instead and saves; returns the unit the picked line showed.</summary>
+    Private Shared Function ChangeSavedLine(ByVal voucher As String, ByVal barcode As String, ByVal quantity As Integer) As String
+        Dim shown As String = Nothing
+        OnForm(Of frmIssue)(Sub(f)
+                                Click(f.btnClear)
+                                f.txtReqNo.Text = voucher
+                                Click(f.btnSearchID)
+                                f.lsbItems.Items(0).Selected = True
+                                Dim column As Integer = f.dgvIssues.Columns("colItemName").Index
+                                f.dgvIssues.CurrentCell = f.dgvIssues.Rows(0).Cells(column)
+                                ClickOn(f.dgvIssues, "OnCellClick", New DataGridViewCellEventArgs(column, 0))
+                                shown = f.cboUoM.Text
+                                f.txtBarcode.Text = barcode
+                                f.nudQuantity.Value = quantity
+                                Click(f.btnEditSale)
+                                Click(f.btnSave)
+                                Report()
+                                MyProject.Forms.ReportBuiltinViewer.Close()
+                                ' An empty search and New Sales leave the screen cleared for the next sale on it.
+                                f.txtReqNo.Text = ""
+                                Click(f.btnSearchID)
+                                Click(f.btnClear)
+                                f.Close()
+                            End Sub)
+        MyProject.Forms.frmIssue.ShowDialog()
+        Return shown
+    End Function
+
     <Fact>
     Public Sub J121_ASavedLineChangedOnItsVoucherRewritesItsOwnStockHistoryOnly()
         Run(Sub()
@@ -262,28 +291,8 @@ Public Class ShopTests
                     Query("INSERT INTO tblIssues (ReceiptNo, DateIssued, ItemCode, Article, Qty, Unit, UnitPrice, Discount, TotalPrice, Class, IssueTo, SaleType) VALUES (@p0, @p4, '176176', 'Crayon J121', @p2, 'EACH J121', 2, 0, @p2 * 2, @p5, @p1, 'Cash'); " &
                           "INSERT INTO tblItemLocQtyHistory (ItemCode, Customer, Qty, QtyBefore, QtyAfter, ReceivedDate) VALUES ('176176', @p1, @p2, @p3, @p3 - @p2, @p4)", line(0), line(1), line(2), line(3), line(4), classID)
                 Next
-                OnForm(Of frmIssue)(Sub(f)
-                                        ' On a cleared screen Ama's voucher is found, its line picked, the item scanned and 4 issued instead of 2.
-                                        Click(f.btnClear)
-                                        f.txtReqNo.Text = "9121"
-                                        Click(f.btnSearchID)
-                                        f.lsbItems.Items(0).Selected = True
-                                        Dim column As Integer = f.dgvIssues.Columns("colItemName").Index
-                                        f.dgvIssues.CurrentCell = f.dgvIssues.Rows(0).Cells(column)
-                                        ClickOn(f.dgvIssues, "OnCellClick", New DataGridViewCellEventArgs(column, 0))
-                                        f.txtBarcode.Text = "176176"
-                                        f.nudQuantity.Value = 4
-                                        Click(f.btnEditSale)
-                                        Click(f.btnSave)
-                                        Report()
-                                        MyProject.Forms.ReportBuiltinViewer.Close()
-                                        ' An empty search and New Sales leave the screen cleared for the next sale on it.
-                                        f.txtReqNo.Text = ""
-                                        Click(f.btnSearchID)
-                                        Click(f.btnClear)
-                                        f.Close()
-                                    End Sub)
-                MyProject.Forms.frmIssue.ShowDialog()
+                ' Ama's voucher: 4 issued instead of 2.
+                ChangeSavedLine("9121", "176176", 4)
                 Assert.Contains("Sale Complete", Messages)
                 Assert.Equal(4D, CDec(Query("SELECT Qty FROM tblIssues WHERE ReceiptNo='9121'").Rows(0)(0)))
                 Assert.Equal(23D, CDec(Query("SELECT Qty FROM tblItemLocQty WHERE ItemCode='176176'").Rows(0)(0)))
@@ -301,29 +310,7 @@ Public Class ShopTests
                 Query("UPDATE tblItems SET barcodeval='177177' WHERE ItemCode='177177'; INSERT INTO tblClassItems (ItemCode, ClassID) VALUES ('177177', @p0); " &
                       "INSERT INTO tblUnits (UnitName, Units, isshow) VALUES ('TIN J121', 'TIN J121', 'Yes'), ('PACK J121', 'PACK J121', 'Yes'); " &
                       "INSERT INTO tblIssues (ReceiptNo, DateIssued, ItemCode, Article, Qty, Unit, UnitPrice, Discount, TotalPrice, Class, SaleType) VALUES ('9123', @p1, '177177', 'Chalk J121', 2, 'PACK J121', 1, 0, 2, @p0, 'Cash')", classID, Today)
-                Dim shown As String = Nothing
-                OnForm(Of frmIssue)(Sub(f)
-                                        Click(f.btnClear)
-                                        f.txtReqNo.Text = "9123"
-                                        Click(f.btnSearchID)
-                                        f.lsbItems.Items(0).Selected = True
-                                        Dim column As Integer = f.dgvIssues.Columns("colItemName").Index
-                                        f.dgvIssues.CurrentCell = f.dgvIssues.Rows(0).Cells(column)
-                                        ClickOn(f.dgvIssues, "OnCellClick", New DataGridViewCellEventArgs(column, 0))
-                                        shown = f.cboUoM.Text
-                                        f.txtBarcode.Text = "177177"
-                                        f.nudQuantity.Value = 3
-                                        Click(f.btnEditSale)
-                                        Click(f.btnSave)
-                                        Report()
-                                        MyProject.Forms.ReportBuiltinViewer.Close()
-                                        ' An empty search and New Sales leave the screen cleared for the next sale on it.
-                                        f.txtReqNo.Text = ""
-                                        Click(f.btnSearchID)
-                                        Click(f.btnClear)
-                                        f.Close()
-                                    End Sub)
-                MyProject.Forms.frmIssue.ShowDialog()
+                Dim shown As String = ChangeSavedLine("9123", "177177", 3)
                 ' The picked line showed the unit it was issued in, and keeps it.
                 Assert.Equal("PACK J121", shown)
                 Assert.Equal({"3.00 PACK J121"}, Query("SELECT Qty, Unit FROM tblIssues WHERE ReceiptNo='9123'").Rows.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0.00") & " " & CStr(r(1))))
