@@ -168,6 +168,7 @@ Public Class SetupListsTests
     Public Sub J55_SetTheTotalAttendanceDays()
         Run(Sub()
                 SignedIn()
+                Query("DELETE FROM tblTotalAttendance")
                 MyProject.Forms.frmMainForm.mnuAttendance.PerformClick()
                 Pump()
                 Dim f As frmTotalAttendance = MyProject.Forms.frmTotalAttendance
@@ -178,32 +179,14 @@ Public Class SetupListsTests
                 For Each days As String In {"61", "62"}
                     f.txtAttendance.Text = days
                     f.btnSave.PerformClick()
+                    ' The first save of a total (none saved before) sets the pupils' out of, as a later one does.
+                    Assert.Equal(CInt(days), CInt(Query("SELECT outof FROM attendance WHERE indexno=@p0", pupil).Rows(0)(0)))
                 Next
                 f.Close()
                 Assert.Contains("Total Attendance save", Messages)
                 Dim row As DataRow = Query("SELECT * FROM tblTotalAttendance").Rows(0)
                 Assert.Equal(62, CInt(row("Attendance")))
                 Assert.Equal("SECOND TERM", row("Term"))
-                Assert.Equal(62, CInt(Query("SELECT outof FROM attendance WHERE indexno=@p0", pupil).Rows(0)(0)))
-            End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub J55_TheFirstTotalAttendanceSetsThePupilsOutOf()
-        Run(Sub()
-                SignedIn()
-                Query("DELETE FROM tblTotalAttendance")
-                MyProject.Forms.frmMainForm.mnuAttendance.PerformClick()
-                Pump()
-                Dim f As frmTotalAttendance = MyProject.Forms.frmTotalAttendance
-                f.cboTerm.SelectedIndex = 0
-                f.cboAcademicYear.SelectedIndex = 0
-                Dim pupil As String = Unique("P")
-                Query("INSERT INTO attendance (indexno, attendance, outof, term, academicyear) VALUES (@p0, 50, 0, 'FIRST TERM', @p1)", pupil, f.cboAcademicYear.Text)
-                f.txtAttendance.Text = "60"
-                f.btnSave.PerformClick()
-                f.Close()
-                Assert.Equal(60, CInt(Query("SELECT outof FROM attendance WHERE indexno=@p0", pupil).Rows(0)(0)))
             End Sub)
     End Sub
 

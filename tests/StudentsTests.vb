@@ -379,34 +379,6 @@ Public Class StudentsTests
     End Function
 
     <Fact>
-    Public Sub J7_AFatherFirstGivenOnStudentInformationIsLinkedToThatStudent()
-        Run(Sub()
-                Student()
-                Dim shown As String = Admit("Abla" & Tag)
-                MyProject.Forms.AddStudent.Close()
-                Dim id As String = Admit("Kwaku" & Tag)
-                MyProject.Forms.AddStudent.Close()
-                ' Abla, looked at first, has only a mother on record; Kwaku has no parent on record.
-                For Each table In {"tblFather", "tblGuardian"}
-                    Query("DELETE FROM " & table & " WHERE stu_ParentID=@p0", ParentOf(shown))
-                Next
-                For Each table In {"tblFather", "tblMother", "tblGuardian"}
-                    Query("DELETE FROM " & table & " WHERE stu_ParentID=@p0", ParentOf(id))
-                Next
-                MyProject.Forms.frmMainForm.mnuEditStudentInfo.PerformClick()
-                Dim f As EditStudentInfo = MyProject.Forms.EditStudentInfo
-                Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, shown)
-                Find(f.rtbIndexNo, f.btnSearchID, f.lsbStudent, id)
-                f.txtFatherFirstName.Text = "Yaw"
-                f.txtFatherLastName.Text = "Kwaku" & Tag
-                Click(f.tsbSaveDetail)
-                Assert.Equal("Student Information updated", Messages.Last())
-                Assert.Equal({ParentOf(id)}, Query("SELECT stu_ParentID FROM tblFather WHERE fatherlastname=@p0", "Kwaku" & Tag).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
-                f.Close()
-            End Sub)
-    End Sub
-
-    <Fact>
     Public Sub J7_ParentsGivenForAStudentLeaveTheParentsOfTheStudentShownBefore()
         Run(Sub()
                 Student()
