@@ -846,19 +846,14 @@ GetError:
     End Sub
     Private Sub GetPercentageUsed()
         'This function is used to get the percentage used by a particular class 
-        Dim dr As SqlDataReader
+        Dim dr As IDataReader
         Try
             Dim strSQL As String
             Dim CAPercentage As Integer
             ' Past students' marks are in CAPastStudents; opened from Find, the marks shown are those of Find's term and year.
             Dim ownCriteria As Boolean = Me.Tag = "ReadOnly" Or Me.Tag = "Modify"
             strSQL = "SELECT TOP(1) Program As Percentage from " & If(Me.Tag = "ReadOnly", "CAPastStudents", "ContinuousAssessment") & " where subject=@p0 AND Term=@p1 AND AcademicYear=@p2 AND Class=@p3"
-            Dim cmd As New SqlCommand(strSQL, General.HyperplusDB, General.HoldTransaction)
-            cmd.Parameters.AddWithValue("@p0", SelectCAOptions.txtSubjectID.Text)
-            cmd.Parameters.AddWithValue("@p1", If(ownCriteria, cboTerm, frmFindCA.cboTerm).Text)
-            cmd.Parameters.AddWithValue("@p2", If(ownCriteria, cboAcademicYear, frmFindCA.cboAcademicYear).Text)
-            cmd.Parameters.AddWithValue("@p3", CInt(General.DBCombo(SelectCAOptions.cboClass)))
-            dr = cmd.ExecuteReader()
+            dr = Receipt.Query(strSQL, SelectCAOptions.txtSubjectID.Text, If(ownCriteria, cboTerm, frmFindCA.cboTerm).Text, If(ownCriteria, cboAcademicYear, frmFindCA.cboAcademicYear).Text, CInt(General.DBCombo(SelectCAOptions.cboClass))).CreateDataReader()
             While dr.Read
 
                 CAPercentage = General.DBGetInteger(dr("Percentage"))

@@ -812,7 +812,7 @@ Public Class frmStudentGeneralLedger
         ' paid something, or the newest bill. A bill never paid has AmountPaid NULL, counted as 0.
         ' Only a student with no bill leaves AmtP and ID at 0, and the UPDATE then changes nothing.
         If AmtPaid > OriginalAmt Then
-            sql = "SELECT TOP 1 amountpaid,ID FROM vwTotalStudentbill where StudentID=" & General.DBText(Me.lblStudentID.Text) & " ORDER BY CASE WHEN Totalbill > CASE WHEN AmountPaid IS NULL THEN 0 ELSE AmountPaid END THEN 0 ELSE 1 END, CASE WHEN Totalbill > CASE WHEN AmountPaid IS NULL THEN 0 ELSE AmountPaid END THEN ID ELSE 0 - ID END"
+            sql = "SELECT TOP 1 amountpaid,ID FROM vwTotalStudentbill where StudentID=" & General.DBText(Me.lblStudentID.Text) & " ORDER BY CASE WHEN Totalbill > COALESCE(AmountPaid, 0) THEN 0 ELSE 1 END, CASE WHEN Totalbill > COALESCE(AmountPaid, 0) THEN ID ELSE 0 - ID END"
         Else
             sql = "SELECT TOP 1 amountpaid,ID FROM vwTotalStudentbill where StudentID=" & General.DBText(Me.lblStudentID.Text) & " ORDER BY CASE WHEN AmountPaid > 0 THEN 0 ELSE 1 END, ID DESC"
         End If
